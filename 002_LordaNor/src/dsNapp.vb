@@ -1,0 +1,2 @@
+Partial Class dsNapp
+End Class

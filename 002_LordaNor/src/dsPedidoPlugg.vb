@@ -1,0 +1,2 @@
+Partial Class dsPedidoPlugg
+End Class

@@ -1,0 +1,289 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCB_MensagemManutencao
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Ele pode ser modificado utilizando o Windows Form Designer.  
+    'Não o modifique utilizando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCB_MensagemManutencao))
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.LegendacamposBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCashBack = New LordaNor.dsCashBack()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coldescricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtDescricao = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtTexto = New DevExpress.XtraEditors.MemoEdit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LegendacamposBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCashBack, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        CType(Me.txtTexto.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 601)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(898, 69)
+        Me.PanelControl2.TabIndex = 2
+        '
+        'cmdCancela
+        '
+        Me.cmdCancela.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdCancela.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdCancela.ImageOptions.SvgImage = CType(resources.GetObject("cmdCancela.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdCancela.Location = New System.Drawing.Point(831, 2)
+        Me.cmdCancela.Name = "cmdCancela"
+        Me.cmdCancela.Size = New System.Drawing.Size(65, 65)
+        Me.cmdCancela.TabIndex = 1
+        Me.cmdCancela.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdConfirma.ImageOptions.SvgImage = CType(resources.GetObject("cmdConfirma.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(65, 65)
+        Me.cmdConfirma.TabIndex = 0
+        Me.cmdConfirma.Text = "Confirma"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.GridControl1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 330)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(898, 271)
+        Me.GroupControl1.TabIndex = 3
+        Me.GroupControl1.Text = "Legenda Campos"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.LegendacamposBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(2, 22)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMemoEdit1})
+        Me.GridControl1.Size = New System.Drawing.Size(894, 247)
+        Me.GridControl1.TabIndex = 15
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'LegendacamposBindingSource
+        '
+        Me.LegendacamposBindingSource.DataMember = "legenda_campos"
+        Me.LegendacamposBindingSource.DataSource = Me.DsCashBack
+        '
+        'DsCashBack
+        '
+        Me.DsCashBack.DataSetName = "dsCashBack"
+        Me.DsCashBack.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.GroupRow.ForeColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.coldescricao})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.GroupRowHeight = 28
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsCustomization.AllowRowSizing = True
+        Me.GridView1.OptionsView.RowAutoHeight = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn1.AppearanceCell.Options.UseFont = True
+        Me.GridColumn1.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GridColumn1.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn1.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn1.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GridColumn1.Caption = "Campo"
+        Me.GridColumn1.FieldName = "campo"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.OptionsColumn.AllowFocus = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 0
+        '
+        'coldescricao
+        '
+        Me.coldescricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceCell.Options.UseFont = True
+        Me.coldescricao.AppearanceCell.Options.UseTextOptions = True
+        Me.coldescricao.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coldescricao.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.coldescricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceHeader.Options.UseFont = True
+        Me.coldescricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.coldescricao.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coldescricao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.coldescricao.Caption = "Descrição"
+        Me.coldescricao.ColumnEdit = Me.RepositoryItemMemoEdit1
+        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.coldescricao.Name = "coldescricao"
+        Me.coldescricao.OptionsColumn.AllowEdit = False
+        Me.coldescricao.OptionsColumn.AllowFocus = False
+        Me.coldescricao.Visible = True
+        Me.coldescricao.VisibleIndex = 1
+        Me.coldescricao.Width = 269
+        '
+        'RepositoryItemMemoEdit1
+        '
+        Me.RepositoryItemMemoEdit1.Name = "RepositoryItemMemoEdit1"
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl2.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl2.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl2.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl2.Controls.Add(Me.txtDescricao)
+        Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl2.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(898, 60)
+        Me.GroupControl2.TabIndex = 0
+        Me.GroupControl2.Text = "Descrição"
+        '
+        'txtDescricao
+        '
+        Me.txtDescricao.EditValue = ""
+        Me.txtDescricao.EnterMoveNextControl = True
+        Me.txtDescricao.Location = New System.Drawing.Point(5, 25)
+        Me.txtDescricao.Name = "txtDescricao"
+        Me.txtDescricao.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescricao.Properties.Appearance.Options.UseFont = True
+        Me.txtDescricao.Properties.MaxLength = 25
+        Me.txtDescricao.Size = New System.Drawing.Size(788, 28)
+        Me.txtDescricao.TabIndex = 13
+        '
+        'GroupControl3
+        '
+        Me.GroupControl3.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl3.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl3.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl3.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl3.Controls.Add(Me.txtTexto)
+        Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl3.Location = New System.Drawing.Point(0, 60)
+        Me.GroupControl3.Name = "GroupControl3"
+        Me.GroupControl3.Size = New System.Drawing.Size(898, 270)
+        Me.GroupControl3.TabIndex = 1
+        Me.GroupControl3.Text = "Texto"
+        '
+        'txtTexto
+        '
+        Me.txtTexto.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtTexto.Location = New System.Drawing.Point(2, 22)
+        Me.txtTexto.Name = "txtTexto"
+        Me.txtTexto.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTexto.Properties.Appearance.Options.UseFont = True
+        Me.txtTexto.Properties.MaxLength = 200
+        Me.txtTexto.Size = New System.Drawing.Size(894, 246)
+        Me.txtTexto.TabIndex = 0
+        '
+        'frmCB_MensagemManutencao
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(898, 670)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.GroupControl3)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.Controls.Add(Me.GroupControl2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IconOptions.ShowIcon = False
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmCB_MensagemManutencao"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Mensagem Cashback"
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LegendacamposBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCashBack, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        CType(Me.txtTexto.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtDescricao As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtTexto As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents LegendacamposBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsCashBack As LordaNor.dsCashBack
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldescricao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+End Class

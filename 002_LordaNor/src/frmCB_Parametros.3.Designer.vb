@@ -1,0 +1,4 @@
+Partial Class frmCB_Parametros
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmClientesCrediario
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NavBarGroupControlContainer1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl18 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem2 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents cmdIncluir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAlterar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdEditarContratosLoja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTEF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdSair As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdVendaSemPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdHistorico As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdContratos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAutorizacoes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTroco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdCopiaPedidoLoja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdProcedimento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAvisosLoja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdImprimirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimirPedidoFotos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimirListagem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdProdutosEtiquetas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem4 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdFornecedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAtualizarValorRecebido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdCancelarPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdExcluirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdReceber As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdStatusRecebido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAbrirPedido As DevExpress.XtraBars.BarButtonItem
+
+    Friend WithEvents navLayout As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdDigital As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdFazerAcordo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents tilPrincipal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribG3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarSubItem5 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdExcluir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdOcorrencias As DevExpress.XtraBars.BarButtonItem
+End Class

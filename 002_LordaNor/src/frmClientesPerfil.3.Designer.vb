@@ -1,0 +1,4 @@
+Partial Class frmClientesPerfil
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

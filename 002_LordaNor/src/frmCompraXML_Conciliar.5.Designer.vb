@@ -1,0 +1,4 @@
+Partial Class frmCompraXML_Conciliar
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

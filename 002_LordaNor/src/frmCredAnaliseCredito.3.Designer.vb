@@ -1,0 +1,4 @@
+Partial Class frmCredAnaliseCredito
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,345 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCredFaixaScore
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Ele pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCredFaixaScore))
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.CredfaixascoreBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCrediario = New LordaNor.dsCrediario()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colinicio = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colfinal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coll1com = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coll1sem = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coll2com = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coll2sem = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navIncluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navAlterar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navExcluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navDetalhes = New DevExpress.XtraNavBar.NavBarItem()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CredfaixascoreBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCrediario, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.CredfaixascoreBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(121, 0)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(863, 611)
+        Me.GridControl1.TabIndex = 2
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'CredfaixascoreBindingSource
+        '
+        Me.CredfaixascoreBindingSource.DataMember = "cred_faixascore"
+        Me.CredfaixascoreBindingSource.DataSource = Me.DsCrediario
+        '
+        'DsCrediario
+        '
+        Me.DsCrediario.DataSetName = "dsCrediario"
+        Me.DsCrediario.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.ColumnPanelRowHeight = 50
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colinicio, Me.colfinal, Me.coll1com, Me.coll1sem, Me.coll2com, Me.coll2sem})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridView1.RowHeight = 25
+        '
+        'colinicio
+        '
+        Me.colinicio.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colinicio.AppearanceCell.Options.UseFont = True
+        Me.colinicio.AppearanceCell.Options.UseTextOptions = True
+        Me.colinicio.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colinicio.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colinicio.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colinicio.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colinicio.AppearanceHeader.Options.UseFont = True
+        Me.colinicio.AppearanceHeader.Options.UseTextOptions = True
+        Me.colinicio.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colinicio.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colinicio.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colinicio.Caption = "Score Inicial"
+        Me.colinicio.DisplayFormat.FormatString = "n0"
+        Me.colinicio.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colinicio.FieldName = "inicio"
+        Me.colinicio.Name = "colinicio"
+        Me.colinicio.OptionsColumn.AllowEdit = False
+        Me.colinicio.OptionsColumn.AllowFocus = False
+        Me.colinicio.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.colinicio.OptionsFilter.AllowAutoFilter = False
+        Me.colinicio.OptionsFilter.AllowFilter = False
+        Me.colinicio.Visible = True
+        Me.colinicio.VisibleIndex = 0
+        Me.colinicio.Width = 92
+        '
+        'colfinal
+        '
+        Me.colfinal.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colfinal.AppearanceCell.Options.UseFont = True
+        Me.colfinal.AppearanceCell.Options.UseTextOptions = True
+        Me.colfinal.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colfinal.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colfinal.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colfinal.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colfinal.AppearanceHeader.Options.UseFont = True
+        Me.colfinal.AppearanceHeader.Options.UseTextOptions = True
+        Me.colfinal.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colfinal.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colfinal.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colfinal.Caption = "Score Final"
+        Me.colfinal.DisplayFormat.FormatString = "n0"
+        Me.colfinal.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colfinal.FieldName = "final"
+        Me.colfinal.Name = "colfinal"
+        Me.colfinal.OptionsColumn.AllowEdit = False
+        Me.colfinal.OptionsColumn.AllowFocus = False
+        Me.colfinal.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.colfinal.OptionsFilter.AllowAutoFilter = False
+        Me.colfinal.OptionsFilter.AllowFilter = False
+        Me.colfinal.Visible = True
+        Me.colfinal.VisibleIndex = 1
+        Me.colfinal.Width = 96
+        '
+        'coll1com
+        '
+        Me.coll1com.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll1com.AppearanceCell.Options.UseFont = True
+        Me.coll1com.AppearanceCell.Options.UseTextOptions = True
+        Me.coll1com.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll1com.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll1com.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll1com.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll1com.AppearanceHeader.Options.UseFont = True
+        Me.coll1com.AppearanceHeader.Options.UseTextOptions = True
+        Me.coll1com.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll1com.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll1com.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll1com.Caption = "Limite 1ª Compra com Entrada"
+        Me.coll1com.DisplayFormat.FormatString = "n2"
+        Me.coll1com.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.coll1com.FieldName = "l1com"
+        Me.coll1com.Name = "coll1com"
+        Me.coll1com.OptionsColumn.AllowEdit = False
+        Me.coll1com.OptionsColumn.AllowFocus = False
+        Me.coll1com.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.coll1com.OptionsFilter.AllowAutoFilter = False
+        Me.coll1com.OptionsFilter.AllowFilter = False
+        Me.coll1com.Visible = True
+        Me.coll1com.VisibleIndex = 2
+        Me.coll1com.Width = 146
+        '
+        'coll1sem
+        '
+        Me.coll1sem.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll1sem.AppearanceCell.Options.UseFont = True
+        Me.coll1sem.AppearanceCell.Options.UseTextOptions = True
+        Me.coll1sem.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll1sem.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll1sem.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll1sem.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll1sem.AppearanceHeader.Options.UseFont = True
+        Me.coll1sem.AppearanceHeader.Options.UseTextOptions = True
+        Me.coll1sem.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll1sem.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll1sem.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll1sem.Caption = "Limite 1ª Compra sem Entrada"
+        Me.coll1sem.DisplayFormat.FormatString = "n2"
+        Me.coll1sem.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.coll1sem.FieldName = "l1sem"
+        Me.coll1sem.Name = "coll1sem"
+        Me.coll1sem.OptionsColumn.AllowEdit = False
+        Me.coll1sem.OptionsColumn.AllowFocus = False
+        Me.coll1sem.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.coll1sem.OptionsFilter.AllowAutoFilter = False
+        Me.coll1sem.OptionsFilter.AllowFilter = False
+        Me.coll1sem.Visible = True
+        Me.coll1sem.VisibleIndex = 3
+        Me.coll1sem.Width = 147
+        '
+        'coll2com
+        '
+        Me.coll2com.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll2com.AppearanceCell.Options.UseFont = True
+        Me.coll2com.AppearanceCell.Options.UseTextOptions = True
+        Me.coll2com.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll2com.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll2com.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll2com.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll2com.AppearanceHeader.Options.UseFont = True
+        Me.coll2com.AppearanceHeader.Options.UseTextOptions = True
+        Me.coll2com.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll2com.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll2com.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll2com.Caption = "Limite Cliente Compra com Entrada"
+        Me.coll2com.DisplayFormat.FormatString = "n2"
+        Me.coll2com.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.coll2com.FieldName = "l2com"
+        Me.coll2com.Name = "coll2com"
+        Me.coll2com.OptionsColumn.AllowEdit = False
+        Me.coll2com.OptionsColumn.AllowFocus = False
+        Me.coll2com.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.coll2com.OptionsFilter.AllowAutoFilter = False
+        Me.coll2com.OptionsFilter.AllowFilter = False
+        Me.coll2com.Visible = True
+        Me.coll2com.VisibleIndex = 4
+        Me.coll2com.Width = 135
+        '
+        'coll2sem
+        '
+        Me.coll2sem.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll2sem.AppearanceCell.Options.UseFont = True
+        Me.coll2sem.AppearanceCell.Options.UseTextOptions = True
+        Me.coll2sem.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll2sem.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll2sem.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll2sem.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coll2sem.AppearanceHeader.Options.UseFont = True
+        Me.coll2sem.AppearanceHeader.Options.UseTextOptions = True
+        Me.coll2sem.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.coll2sem.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coll2sem.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coll2sem.Caption = "Limite Cliente Compra sem Entrada"
+        Me.coll2sem.DisplayFormat.FormatString = "n2"
+        Me.coll2sem.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.coll2sem.FieldName = "l2sem"
+        Me.coll2sem.Name = "coll2sem"
+        Me.coll2sem.OptionsColumn.AllowEdit = False
+        Me.coll2sem.OptionsColumn.AllowFocus = False
+        Me.coll2sem.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.coll2sem.OptionsFilter.AllowAutoFilter = False
+        Me.coll2sem.OptionsFilter.AllowFilter = False
+        Me.coll2sem.Visible = True
+        Me.coll2sem.VisibleIndex = 5
+        Me.coll2sem.Width = 145
+        '
+        'NavBarControl1
+        '
+        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navIncluir, Me.navAlterar, Me.navExcluir, Me.navSair, Me.navDetalhes})
+        Me.NavBarControl1.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl1.Name = "NavBarControl1"
+        Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 121
+        Me.NavBarControl1.Size = New System.Drawing.Size(121, 611)
+        Me.NavBarControl1.TabIndex = 22
+        Me.NavBarControl1.Text = "NavBarControl1"
+        Me.NavBarControl1.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Caption = "Home"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navIncluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navAlterar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navExcluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'navIncluir
+        '
+        Me.navIncluir.Appearance.Options.UseTextOptions = True
+        Me.navIncluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navIncluir.Caption = "Incluir"
+        Me.navIncluir.ImageOptions.SvgImage = CType(resources.GetObject("navIncluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navIncluir.Name = "navIncluir"
+        '
+        'navAlterar
+        '
+        Me.navAlterar.Appearance.Options.UseTextOptions = True
+        Me.navAlterar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navAlterar.Caption = "Alterar"
+        Me.navAlterar.ImageOptions.SvgImage = CType(resources.GetObject("navAlterar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navAlterar.Name = "navAlterar"
+        '
+        'navExcluir
+        '
+        Me.navExcluir.Appearance.Options.UseTextOptions = True
+        Me.navExcluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navExcluir.Caption = "Excluir"
+        Me.navExcluir.ImageOptions.SvgImage = CType(resources.GetObject("navExcluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navExcluir.Name = "navExcluir"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SvgImage = CType(resources.GetObject("navSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSair.Name = "navSair"
+        '
+        'navDetalhes
+        '
+        Me.navDetalhes.Appearance.Options.UseTextOptions = True
+        Me.navDetalhes.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navDetalhes.Caption = "Detalhes"
+        Me.navDetalhes.ImageOptions.SmallImage = My.Resources.Resources._05_13
+        Me.navDetalhes.Name = "navDetalhes"
+        '
+        'frmCredFaixaScore
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(984, 611)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl1)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmCredFaixaScore"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Limites de Crédito por Faixa de Score"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CredfaixascoreBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCrediario, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents CredfaixascoreBindingSource As BindingSource
+    Friend WithEvents DsCrediario As dsCrediario
+    Friend WithEvents colinicio As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfinal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coll1com As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coll1sem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coll2com As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coll2sem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navIncluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navAlterar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navExcluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navDetalhes As DevExpress.XtraNavBar.NavBarItem
+End Class

@@ -1,0 +1,436 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmCredFaixasRendaManutencao
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado no Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCredFaixasRendaManutencao))
+        Dim EditorButtonImageOptions1 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject3 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject4 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject1 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject2 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions2 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject7 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject8 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject5 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject6 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions3 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject11 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject12 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject9 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject10 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions4 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject15 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject16 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject13 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject14 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions5 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject19 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject20 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject17 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject18 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions6 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject23 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject24 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject21 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject22 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit1 = New DevExpress.XtraEditors.CalcEdit()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit2 = New DevExpress.XtraEditors.CalcEdit()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.GroupControl9 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit3 = New DevExpress.XtraEditors.CalcEdit()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit4 = New DevExpress.XtraEditors.CalcEdit()
+        Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
+        Me.GroupControl6 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit6 = New DevExpress.XtraEditors.CalcEdit()
+        Me.GroupControl7 = New DevExpress.XtraEditors.GroupControl()
+        Me.CalcEdit5 = New DevExpress.XtraEditors.CalcEdit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl5.SuspendLayout()
+        CType(Me.CalcEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.CalcEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.GroupControl9, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl9.SuspendLayout()
+        CType(Me.CalcEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        CType(Me.CalcEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl4.SuspendLayout()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl6.SuspendLayout()
+        CType(Me.CalcEdit6.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl7.SuspendLayout()
+        CType(Me.CalcEdit5.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 230)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(334, 69)
+        Me.PanelControl2.TabIndex = 3
+        '
+        'cmdCancela
+        '
+        Me.cmdCancela.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdCancela.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdCancela.ImageOptions.SvgImage = CType(resources.GetObject("cmdCancela.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdCancela.Location = New System.Drawing.Point(267, 2)
+        Me.cmdCancela.Name = "cmdCancela"
+        Me.cmdCancela.Size = New System.Drawing.Size(65, 65)
+        Me.cmdCancela.TabIndex = 1
+        Me.cmdCancela.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdConfirma.ImageOptions.SvgImage = CType(resources.GetObject("cmdConfirma.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(65, 65)
+        Me.cmdConfirma.TabIndex = 0
+        Me.cmdConfirma.Text = "Confirma"
+        '
+        'GroupControl5
+        '
+        Me.GroupControl5.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl5.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl5.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl5.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl5.Controls.Add(Me.CalcEdit1)
+        Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl5.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl5.Name = "GroupControl5"
+        Me.GroupControl5.Size = New System.Drawing.Size(165, 51)
+        Me.GroupControl5.TabIndex = 0
+        Me.GroupControl5.Text = "Renda Inicial"
+        '
+        'CalcEdit1
+        '
+        Me.CalcEdit1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit1.EnterMoveNextControl = True
+        Me.CalcEdit1.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit1.Name = "CalcEdit1"
+        Me.CalcEdit1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit1.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions1, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject3, SerializableAppearanceObject4, SerializableAppearanceObject1, SerializableAppearanceObject2, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit1.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit1.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit1.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit1.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit1.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit1.Properties.MaxLength = 8
+        Me.CalcEdit1.Properties.NullText = "0"
+        Me.CalcEdit1.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit1.TabIndex = 3
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.CalcEdit2)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl1.Location = New System.Drawing.Point(167, 2)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(165, 51)
+        Me.GroupControl1.TabIndex = 1
+        Me.GroupControl1.Text = "Renda Final"
+        '
+        'CalcEdit2
+        '
+        Me.CalcEdit2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit2.EnterMoveNextControl = True
+        Me.CalcEdit2.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit2.Name = "CalcEdit2"
+        Me.CalcEdit2.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit2.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions2, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject7, SerializableAppearanceObject8, SerializableAppearanceObject5, SerializableAppearanceObject6, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit2.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit2.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit2.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit2.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit2.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit2.Properties.MaxLength = 8
+        Me.CalcEdit2.Properties.NullText = "0"
+        Me.CalcEdit2.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit2.TabIndex = 3
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.GroupControl1)
+        Me.PanelControl1.Controls.Add(Me.GroupControl5)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(334, 55)
+        Me.PanelControl1.TabIndex = 0
+        '
+        'GroupControl9
+        '
+        Me.GroupControl9.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl9.AppearanceCaption.ForeColor = System.Drawing.Color.Black
+        Me.GroupControl9.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl9.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl9.Controls.Add(Me.CalcEdit3)
+        Me.GroupControl9.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl9.Location = New System.Drawing.Point(2, 33)
+        Me.GroupControl9.Name = "GroupControl9"
+        Me.GroupControl9.Size = New System.Drawing.Size(165, 52)
+        Me.GroupControl9.TabIndex = 0
+        Me.GroupControl9.Text = "Plano com Entrada"
+        '
+        'CalcEdit3
+        '
+        Me.CalcEdit3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit3.EnterMoveNextControl = True
+        Me.CalcEdit3.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit3.Name = "CalcEdit3"
+        Me.CalcEdit3.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit3.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions3, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject11, SerializableAppearanceObject12, SerializableAppearanceObject9, SerializableAppearanceObject10, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit3.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit3.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit3.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit3.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit3.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit3.Properties.MaxLength = 8
+        Me.CalcEdit3.Properties.NullText = "0"
+        Me.CalcEdit3.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit3.TabIndex = 2
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl2.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl2.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl2.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl2.CaptionImageOptions.Image = My.Resources.Resources.altura30
+        Me.GroupControl2.Controls.Add(Me.GroupControl3)
+        Me.GroupControl2.Controls.Add(Me.GroupControl9)
+        Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl2.Location = New System.Drawing.Point(0, 55)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(334, 87)
+        Me.GroupControl2.TabIndex = 1
+        Me.GroupControl2.Text = "Percentual sobre Renda para 1ª Compra"
+        '
+        'GroupControl3
+        '
+        Me.GroupControl3.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl3.AppearanceCaption.ForeColor = System.Drawing.Color.Black
+        Me.GroupControl3.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl3.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl3.Controls.Add(Me.CalcEdit4)
+        Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl3.Location = New System.Drawing.Point(167, 33)
+        Me.GroupControl3.Name = "GroupControl3"
+        Me.GroupControl3.Size = New System.Drawing.Size(165, 52)
+        Me.GroupControl3.TabIndex = 1
+        Me.GroupControl3.Text = "Plano sem Entrada"
+        '
+        'CalcEdit4
+        '
+        Me.CalcEdit4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit4.EnterMoveNextControl = True
+        Me.CalcEdit4.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit4.Name = "CalcEdit4"
+        Me.CalcEdit4.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit4.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions4, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject15, SerializableAppearanceObject16, SerializableAppearanceObject13, SerializableAppearanceObject14, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit4.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit4.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit4.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit4.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit4.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit4.Properties.MaxLength = 8
+        Me.CalcEdit4.Properties.NullText = "0"
+        Me.CalcEdit4.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit4.TabIndex = 2
+        '
+        'GroupControl4
+        '
+        Me.GroupControl4.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl4.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl4.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl4.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl4.CaptionImageOptions.Image = My.Resources.Resources.altura30
+        Me.GroupControl4.Controls.Add(Me.GroupControl6)
+        Me.GroupControl4.Controls.Add(Me.GroupControl7)
+        Me.GroupControl4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl4.Location = New System.Drawing.Point(0, 142)
+        Me.GroupControl4.Name = "GroupControl4"
+        Me.GroupControl4.Size = New System.Drawing.Size(334, 87)
+        Me.GroupControl4.TabIndex = 2
+        Me.GroupControl4.Text = "Percentual sobre Renda para Cliente Crediário"
+        '
+        'GroupControl6
+        '
+        Me.GroupControl6.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl6.AppearanceCaption.ForeColor = System.Drawing.Color.Black
+        Me.GroupControl6.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl6.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl6.Controls.Add(Me.CalcEdit6)
+        Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl6.Location = New System.Drawing.Point(167, 33)
+        Me.GroupControl6.Name = "GroupControl6"
+        Me.GroupControl6.Size = New System.Drawing.Size(165, 52)
+        Me.GroupControl6.TabIndex = 1
+        Me.GroupControl6.Text = "Plano sem Entrada"
+        '
+        'CalcEdit6
+        '
+        Me.CalcEdit6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit6.EnterMoveNextControl = True
+        Me.CalcEdit6.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit6.Name = "CalcEdit6"
+        Me.CalcEdit6.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit6.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit6.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions5, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject19, SerializableAppearanceObject20, SerializableAppearanceObject17, SerializableAppearanceObject18, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit6.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit6.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit6.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit6.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit6.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit6.Properties.MaxLength = 8
+        Me.CalcEdit6.Properties.NullText = "0"
+        Me.CalcEdit6.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit6.TabIndex = 2
+        '
+        'GroupControl7
+        '
+        Me.GroupControl7.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl7.AppearanceCaption.ForeColor = System.Drawing.Color.Black
+        Me.GroupControl7.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl7.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl7.Controls.Add(Me.CalcEdit5)
+        Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl7.Location = New System.Drawing.Point(2, 33)
+        Me.GroupControl7.Name = "GroupControl7"
+        Me.GroupControl7.Size = New System.Drawing.Size(165, 52)
+        Me.GroupControl7.TabIndex = 0
+        Me.GroupControl7.Text = "Plano com Entrada"
+        '
+        'CalcEdit5
+        '
+        Me.CalcEdit5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalcEdit5.EnterMoveNextControl = True
+        Me.CalcEdit5.Location = New System.Drawing.Point(2, 22)
+        Me.CalcEdit5.Name = "CalcEdit5"
+        Me.CalcEdit5.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalcEdit5.Properties.Appearance.Options.UseFont = True
+        Me.CalcEdit5.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, False, False, EditorButtonImageOptions6, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject23, SerializableAppearanceObject24, SerializableAppearanceObject21, SerializableAppearanceObject22, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.CalcEdit5.Properties.DisplayFormat.FormatString = "n2"
+        Me.CalcEdit5.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit5.Properties.EditFormat.FormatString = "n2"
+        Me.CalcEdit5.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.CalcEdit5.Properties.Mask.EditMask = "n2"
+        Me.CalcEdit5.Properties.MaxLength = 8
+        Me.CalcEdit5.Properties.NullText = "0"
+        Me.CalcEdit5.Size = New System.Drawing.Size(161, 28)
+        Me.CalcEdit5.TabIndex = 2
+        '
+        'frmCredFaixasRendaManutencao
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(334, 299)
+        Me.Controls.Add(Me.GroupControl4)
+        Me.Controls.Add(Me.GroupControl2)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IconOptions.ShowIcon = False
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmCredFaixasRendaManutencao"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Limite sobre Renda"
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        CType(Me.CalcEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.CalcEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        CType(Me.GroupControl9, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl9.ResumeLayout(False)
+        CType(Me.CalcEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        CType(Me.CalcEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl4.ResumeLayout(False)
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl6.ResumeLayout(False)
+        CType(Me.CalcEdit6.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl7.ResumeLayout(False)
+        CType(Me.CalcEdit5.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CalcEdit3 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents CalcEdit1 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents CalcEdit2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CalcEdit4 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CalcEdit5 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CalcEdit6 As DevExpress.XtraEditors.CalcEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmFichaFuncionario
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

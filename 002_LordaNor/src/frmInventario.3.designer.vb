@@ -1,0 +1,4 @@
+Partial Class frmInventario
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,119 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmInventarioSistemaAnterior
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInventarioSistemaAnterior))
+        Me.GroupControl14 = New DevExpress.XtraEditors.GroupControl()
+        Me.optSistemaAnterior = New DevExpress.XtraEditors.RadioGroup()
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.GroupControl14, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl14.SuspendLayout()
+        CType(Me.optSistemaAnterior.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupControl14
+        '
+        Me.GroupControl14.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl14.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl14.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl14.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl14.Controls.Add(Me.optSistemaAnterior)
+        Me.GroupControl14.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl14.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl14.Name = "GroupControl14"
+        Me.GroupControl14.Size = New System.Drawing.Size(531, 251)
+        Me.GroupControl14.TabIndex = 18
+        Me.GroupControl14.Text = "Sistema Anterior"
+        '
+        'optSistemaAnterior
+        '
+        Me.optSistemaAnterior.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.optSistemaAnterior.Location = New System.Drawing.Point(2, 22)
+        Me.optSistemaAnterior.Name = "optSistemaAnterior"
+        Me.optSistemaAnterior.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.optSistemaAnterior.Properties.Appearance.Options.UseFont = True
+        Me.optSistemaAnterior.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Nenhum"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Retail"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Kyan"), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Next"), New DevExpress.XtraEditors.Controls.RadioGroupItem(4, "Micro Vix"), New DevExpress.XtraEditors.Controls.RadioGroupItem(5, "Romão"), New DevExpress.XtraEditors.Controls.RadioGroupItem(6, "Zenmetec"), New DevExpress.XtraEditors.Controls.RadioGroupItem(7, "Marcília"), New DevExpress.XtraEditors.Controls.RadioGroupItem(8, "Presence"), New DevExpress.XtraEditors.Controls.RadioGroupItem(9, "Millenium"), New DevExpress.XtraEditors.Controls.RadioGroupItem(10, "Easy Linx"), New DevExpress.XtraEditors.Controls.RadioGroupItem(11, "PortoGallo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(12, "DataSystem"), New DevExpress.XtraEditors.Controls.RadioGroupItem(13, "Sports Sales"), New DevExpress.XtraEditors.Controls.RadioGroupItem(14, "Pier7"), New DevExpress.XtraEditors.Controls.RadioGroupItem(15, "Nikkey"), New DevExpress.XtraEditors.Controls.RadioGroupItem(100, "LordaNor")})
+        Me.optSistemaAnterior.Size = New System.Drawing.Size(527, 227)
+        Me.optSistemaAnterior.TabIndex = 16
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 251)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(531, 69)
+        Me.PanelControl2.TabIndex = 0
+        '
+        'cmdCancela
+        '
+        Me.cmdCancela.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdCancela.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdCancela.ImageOptions.SvgImage = CType(resources.GetObject("cmdCancela.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdCancela.Location = New System.Drawing.Point(464, 2)
+        Me.cmdCancela.Name = "cmdCancela"
+        Me.cmdCancela.Size = New System.Drawing.Size(65, 65)
+        Me.cmdCancela.TabIndex = 1
+        Me.cmdCancela.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdConfirma.ImageOptions.SvgImage = CType(resources.GetObject("cmdConfirma.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(65, 65)
+        Me.cmdConfirma.TabIndex = 0
+        Me.cmdConfirma.Text = "Confirma"
+        '
+        'frmInventarioSistemaAnterior
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(531, 320)
+        Me.Controls.Add(Me.GroupControl14)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.IconOptions.ShowIcon = False
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmInventarioSistemaAnterior"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Configurar Sistema Anterior"
+        CType(Me.GroupControl14, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl14.ResumeLayout(False)
+        CType(Me.optSistemaAnterior.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optSistemaAnterior As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+End Class

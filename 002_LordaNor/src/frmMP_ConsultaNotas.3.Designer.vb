@@ -1,0 +1,4 @@
+Partial Class frmMP_ConsultaNotas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

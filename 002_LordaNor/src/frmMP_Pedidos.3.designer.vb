@@ -1,0 +1,4 @@
+Partial Class frmMP_Pedidos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

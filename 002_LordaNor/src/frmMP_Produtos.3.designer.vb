@@ -1,0 +1,57 @@
+Partial Class frmMP_Produtos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cmdExcluirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdReceber As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdStatusRecebido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAbrirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents navLayout As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdSalvarLayout1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdExcluirLayout1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdSair1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTransferencia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAtualizarEstoque As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem5 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdExcluir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdOcorrencias As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdCorrigirCPF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdVerCompras As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdPrecoPadrao As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdExcluirProduto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdExcluirCor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdBloqueio As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAtrelamento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem6 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdSair2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimirGrid As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents tilPrincipal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribG3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents fraAvancado As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmdListagemGeral As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NavBarControl2 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup4 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarGroupControlContainer1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdBuscaTodos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbMarca As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cmdBuscaMarca As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtModelo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdBuscaModelo As DevExpress.XtraEditors.SimpleButton
+End Class

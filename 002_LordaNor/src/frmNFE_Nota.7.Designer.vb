@@ -1,0 +1,4 @@
+Partial Class frmNFE_Nota
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmNFE_cfopmanutencao
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

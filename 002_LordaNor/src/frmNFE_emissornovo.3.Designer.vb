@@ -1,0 +1,4 @@
+Partial Class frmNFE_emissornovo
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,1845 @@
+Partial Class frmNotas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTA: O procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim GridFormatRule1 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Dim FormatConditionRuleValue1 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim GridFormatRule2 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Dim FormatConditionRuleValue2 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim GridFormatRule3 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Dim FormatConditionRuleValue3 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNotas))
+        Dim ButtonImageOptions1 As DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions = New DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit6 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.StatusgeralBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCadastros = New LordaNor.dsCadastros()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit3 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.RepositoryItemLookUpEdit5 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.NavBarGroup2 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navPedidoCompra = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navVerPedidos = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navFornecedor = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navNCM = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navZerarDiferenca = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navOutroAno = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navClonar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navPedidosdeCompra = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navNovoLancamento = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navEditarLancamento = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navExcluirLanca = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navArquivoDigital = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navImprimir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navConferidoRetaguarda = New DevExpress.XtraNavBar.NavBarItem()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.ConsultacnotaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsPagar = New LordaNor.dsPagar()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colcodigo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colnota = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coldtemissao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colccusto_descricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colfornecedor_descricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colgrupo_descricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colsubgrupo_descricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colcodigopedido = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
+        Me.colvlbruto = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colvldesconto = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colvlliquido = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.RepositoryItemLookUpEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.RepositoryItemLookUpEdit4 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.NavBarGroup3 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.NavBarItem6 = New DevExpress.XtraNavBar.NavBarItem()
+        Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtLancamento = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton5 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtNota = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.lookGrupo = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CpgrupoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.radioGrupo = New DevExpress.XtraEditors.RadioGroup()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.radioEmissao = New DevExpress.XtraEditors.RadioGroup()
+        Me.dtEmissao2 = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.dtEmissao1 = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblFornecedor = New DevExpress.XtraEditors.LabelControl()
+        Me.radioFornecedor = New DevExpress.XtraEditors.RadioGroup()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.NavBarControl2 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup4 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.NavBarGroupControlContainer1 = New DevExpress.XtraNavBar.NavBarGroupControlContainer()
+        Me.PanelControl17 = New DevExpress.XtraEditors.PanelControl()
+        Me.PanelControl18 = New DevExpress.XtraEditors.PanelControl()
+        Me.RibbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl()
+        Me.BarEditItem1 = New DevExpress.XtraBars.BarEditItem()
+        Me.BarEditItem2 = New DevExpress.XtraBars.BarEditItem()
+        Me.cmdEditarLancamento = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdExcluirLanca = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdEditarPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdTEF = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem1 = New DevExpress.XtraBars.BarSubItem()
+        Me.BarButtonItem6 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem7 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem8 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem9 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem10 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem11 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdSair = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdVendaSemPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdHistorico = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdSalvarCopia = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdArquivoDigital = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdTroco = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem2 = New DevExpress.XtraBars.BarSubItem()
+        Me.cmdCopiaPedidoLoja = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdProcedimento = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdAvisosLoja = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem3 = New DevExpress.XtraBars.BarSubItem()
+        Me.cmdImprimirPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdImprimirPedidoFotos = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdImprimirListagem = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdProdutosEtiquetas = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem12 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem16 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem4 = New DevExpress.XtraBars.BarSubItem()
+        Me.cmdNovo1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdNovo2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdNovo3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdNovo4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdNovo5 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdCancelarPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdExcluirPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdReceber = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdStatusRecebido = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdAbrirPedido = New DevExpress.XtraBars.BarButtonItem()
+        Me.navLayout = New DevExpress.XtraBars.BarSubItem()
+        Me.cmdSalvaLayout1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdExcluiLayout2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdSair1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdImprimir = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem5 = New DevExpress.XtraBars.BarSubItem()
+        Me.cmdVerCliente = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdMotivo = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdAlterarStatus = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdAlterarValor = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdConferidoRetaguarda = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdPedidoCompra = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdVerPedidos = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdFornecedor = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdNCM = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdZerarDiferenca = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdOutroAno = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdClonar = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdSair2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.cmdDatas = New DevExpress.XtraBars.BarButtonItem()
+        Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
+        Me.tilPrincipal = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.ribG3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.RibbonPage2 = New DevExpress.XtraBars.Ribbon.RibbonPage()
+        Me.RibbonPageGroup2 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        CType(Me.RepositoryItemLookUpEdit6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.StatusgeralBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ConsultacnotaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsPagar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl5.SuspendLayout()
+        CType(Me.txtLancamento.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl4.SuspendLayout()
+        CType(Me.txtNota.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        CType(Me.lookGrupo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CpgrupoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.radioGrupo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.radioEmissao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtEmissao2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtEmissao2.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtEmissao1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtEmissao1.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.radioFornecedor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.NavBarControl2.SuspendLayout()
+        Me.NavBarGroupControlContainer1.SuspendLayout()
+        CType(Me.PanelControl17, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl17.SuspendLayout()
+        CType(Me.PanelControl18, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl18.SuspendLayout()
+        CType(Me.RibbonControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridColumn3
+        '
+        Me.GridColumn3.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn3.AppearanceCell.Options.UseFont = True
+        Me.GridColumn3.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn3.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn3.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn3.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn3.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn3.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn3.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn3.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn3.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn3.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn3.Caption = "Conferido Retaguarda"
+        Me.GridColumn3.ColumnEdit = Me.RepositoryItemLookUpEdit6
+        Me.GridColumn3.FieldName = "cod_statusconferencia"
+        Me.GridColumn3.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn3.Name = "GridColumn3"
+        Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.OptionsColumn.AllowFocus = False
+        Me.GridColumn3.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'RepositoryItemLookUpEdit6
+        '
+        Me.RepositoryItemLookUpEdit6.AutoHeight = False
+        Me.RepositoryItemLookUpEdit6.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit6.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("sim_nao", "Conferido Retaguarda", 49, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit6.DataSource = Me.StatusgeralBindingSource
+        Me.RepositoryItemLookUpEdit6.DisplayMember = "sim_nao"
+        Me.RepositoryItemLookUpEdit6.Name = "RepositoryItemLookUpEdit6"
+        Me.RepositoryItemLookUpEdit6.ValueMember = "codigo"
+        '
+        'StatusgeralBindingSource
+        '
+        Me.StatusgeralBindingSource.DataMember = "status_geral"
+        Me.StatusgeralBindingSource.DataSource = Me.DsCadastros
+        '
+        'DsCadastros
+        '
+        Me.DsCadastros.DataSetName = "dsCadastros"
+        Me.DsCadastros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridColumn4
+        '
+        Me.GridColumn4.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn4.AppearanceCell.Options.UseFont = True
+        Me.GridColumn4.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn4.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn4.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn4.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn4.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn4.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn4.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn4.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn4.Caption = "Diferença Pedido"
+        Me.GridColumn4.DisplayFormat.FormatString = "n2"
+        Me.GridColumn4.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn4.FieldName = "diferencapedido"
+        Me.GridColumn4.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn4.Name = "GridColumn4"
+        Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.OptionsColumn.AllowFocus = False
+        '
+        'RepositoryItemLookUpEdit3
+        '
+        Me.RepositoryItemLookUpEdit3.AutoHeight = False
+        Me.RepositoryItemLookUpEdit3.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit3.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Status", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit3.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit3.Name = "RepositoryItemLookUpEdit3"
+        Me.RepositoryItemLookUpEdit3.ValueMember = "codigo"
+        '
+        'RepositoryItemLookUpEdit5
+        '
+        Me.RepositoryItemLookUpEdit5.AutoHeight = False
+        Me.RepositoryItemLookUpEdit5.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit5.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Procedimento Loja", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit5.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit5.Name = "RepositoryItemLookUpEdit5"
+        Me.RepositoryItemLookUpEdit5.ValueMember = "codigo"
+        '
+        'NavBarGroup2
+        '
+        Me.NavBarGroup2.Caption = "Mais Opções"
+        Me.NavBarGroup2.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navPedidoCompra), New DevExpress.XtraNavBar.NavBarItemLink(Me.navVerPedidos), New DevExpress.XtraNavBar.NavBarItemLink(Me.navFornecedor), New DevExpress.XtraNavBar.NavBarItemLink(Me.navNCM), New DevExpress.XtraNavBar.NavBarItemLink(Me.navZerarDiferenca), New DevExpress.XtraNavBar.NavBarItemLink(Me.navOutroAno), New DevExpress.XtraNavBar.NavBarItemLink(Me.navClonar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup2.Name = "NavBarGroup2"
+        '
+        'navPedidoCompra
+        '
+        Me.navPedidoCompra.Appearance.Options.UseTextOptions = True
+        Me.navPedidoCompra.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navPedidoCompra.Caption = "Buscar Pedido de Compra"
+        Me.navPedidoCompra.ImageOptions.SmallImage = My.Resources.Resources._05_13
+        Me.navPedidoCompra.Name = "navPedidoCompra"
+        Me.navPedidoCompra.Tag = "400100040"
+        '
+        'navVerPedidos
+        '
+        Me.navVerPedidos.Appearance.Options.UseTextOptions = True
+        Me.navVerPedidos.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navVerPedidos.Caption = "Ver Pedidos de Compra"
+        Me.navVerPedidos.ImageOptions.SmallImage = My.Resources.Resources._31_13
+        Me.navVerPedidos.Name = "navVerPedidos"
+        Me.navVerPedidos.Tag = "400100050"
+        '
+        'navFornecedor
+        '
+        Me.navFornecedor.Appearance.Options.UseTextOptions = True
+        Me.navFornecedor.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navFornecedor.Caption = "Cadastro do Fornecedor"
+        Me.navFornecedor.ImageOptions.SmallImage = My.Resources.Resources._01_65
+        Me.navFornecedor.Name = "navFornecedor"
+        Me.navFornecedor.Tag = "400100080"
+        '
+        'navNCM
+        '
+        Me.navNCM.Appearance.Options.UseTextOptions = True
+        Me.navNCM.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navNCM.Caption = "Acertar NCM"
+        Me.navNCM.ImageOptions.SmallImage = My.Resources.Resources._02_65
+        Me.navNCM.Name = "navNCM"
+        Me.navNCM.Tag = "400100090"
+        '
+        'navZerarDiferenca
+        '
+        Me.navZerarDiferenca.Appearance.Options.UseTextOptions = True
+        Me.navZerarDiferenca.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navZerarDiferenca.Caption = "Zerar Diferença"
+        Me.navZerarDiferenca.ImageOptions.SmallImage = My.Resources.Resources._01_71
+        Me.navZerarDiferenca.Name = "navZerarDiferenca"
+        Me.navZerarDiferenca.Tag = "400100110"
+        '
+        'navOutroAno
+        '
+        Me.navOutroAno.Appearance.Options.UseTextOptions = True
+        Me.navOutroAno.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navOutroAno.Caption = "Duplicar para outro ano"
+        Me.navOutroAno.ImageOptions.SmallImage = My.Resources.Resources._04_53
+        Me.navOutroAno.Name = "navOutroAno"
+        Me.navOutroAno.Tag = "400100120"
+        '
+        'navClonar
+        '
+        Me.navClonar.Appearance.Options.UseTextOptions = True
+        Me.navClonar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navClonar.Caption = "Clonar para Outras Lojas"
+        Me.navClonar.ImageOptions.SmallImage = My.Resources.Resources._07_49
+        Me.navClonar.Name = "navClonar"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SmallImage = My.Resources.Resources.sair
+        Me.navSair.Name = "navSair"
+        '
+        'navPedidosdeCompra
+        '
+        Me.navPedidosdeCompra.Appearance.Options.UseTextOptions = True
+        Me.navPedidosdeCompra.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navPedidosdeCompra.Caption = "Home"
+        Me.navPedidosdeCompra.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navNovoLancamento), New DevExpress.XtraNavBar.NavBarItemLink(Me.navEditarLancamento), New DevExpress.XtraNavBar.NavBarItemLink(Me.navExcluirLanca), New DevExpress.XtraNavBar.NavBarItemLink(Me.navArquivoDigital), New DevExpress.XtraNavBar.NavBarItemLink(Me.navImprimir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navConferidoRetaguarda), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.navPedidosdeCompra.Name = "navPedidosdeCompra"
+        '
+        'navNovoLancamento
+        '
+        Me.navNovoLancamento.Appearance.Options.UseTextOptions = True
+        Me.navNovoLancamento.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navNovoLancamento.Caption = "Novo Lançamento"
+        Me.navNovoLancamento.ImageOptions.SmallImage = My.Resources.Resources.incluir
+        Me.navNovoLancamento.Name = "navNovoLancamento"
+        Me.navNovoLancamento.Tag = "400100010"
+        '
+        'navEditarLancamento
+        '
+        Me.navEditarLancamento.Appearance.Options.UseTextOptions = True
+        Me.navEditarLancamento.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navEditarLancamento.Caption = "Editar Lançamento"
+        Me.navEditarLancamento.ImageOptions.SmallImage = My.Resources.Resources.alterar
+        Me.navEditarLancamento.Name = "navEditarLancamento"
+        Me.navEditarLancamento.Tag = "400100020"
+        '
+        'navExcluirLanca
+        '
+        Me.navExcluirLanca.Appearance.Options.UseTextOptions = True
+        Me.navExcluirLanca.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navExcluirLanca.Caption = "Excluir Lançamento"
+        Me.navExcluirLanca.ImageOptions.SmallImage = My.Resources.Resources.excluir
+        Me.navExcluirLanca.Name = "navExcluirLanca"
+        Me.navExcluirLanca.Tag = "400100030"
+        '
+        'navArquivoDigital
+        '
+        Me.navArquivoDigital.Appearance.Options.UseTextOptions = True
+        Me.navArquivoDigital.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navArquivoDigital.Caption = "Arquivo Digital"
+        Me.navArquivoDigital.ImageOptions.SmallImage = My.Resources.Resources._07_17
+        Me.navArquivoDigital.Name = "navArquivoDigital"
+        Me.navArquivoDigital.Tag = "400100060"
+        '
+        'navImprimir
+        '
+        Me.navImprimir.Appearance.Options.UseTextOptions = True
+        Me.navImprimir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navImprimir.Caption = "Imprimir Exportar"
+        Me.navImprimir.ImageOptions.SmallImage = My.Resources.Resources._01_29
+        Me.navImprimir.Name = "navImprimir"
+        Me.navImprimir.Tag = "400100070"
+        '
+        'navConferidoRetaguarda
+        '
+        Me.navConferidoRetaguarda.Appearance.Options.UseTextOptions = True
+        Me.navConferidoRetaguarda.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navConferidoRetaguarda.Caption = "Conferido Retaguarda"
+        Me.navConferidoRetaguarda.ImageOptions.SmallImage = My.Resources.Resources._02_33
+        Me.navConferidoRetaguarda.Name = "navConferidoRetaguarda"
+        Me.navConferidoRetaguarda.Tag = "400100100"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.ConsultacnotaBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(208, 127)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemLookUpEdit2, Me.RepositoryItemLookUpEdit3, Me.RepositoryItemLookUpEdit4, Me.RepositoryItemLookUpEdit5, Me.RepositoryItemMemoEdit1, Me.RepositoryItemLookUpEdit6})
+        Me.GridControl1.Size = New System.Drawing.Size(870, 634)
+        Me.GridControl1.TabIndex = 21
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'ConsultacnotaBindingSource
+        '
+        Me.ConsultacnotaBindingSource.DataMember = "consulta_cnota"
+        Me.ConsultacnotaBindingSource.DataSource = Me.DsPagar
+        '
+        'DsPagar
+        '
+        Me.DsPagar.DataSetName = "dsPagar"
+        Me.DsPagar.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.GroupRow.ForeColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView1.AppearancePrint.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView1.AppearancePrint.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView1.ColumnPanelRowHeight = 45
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colcodigo, Me.colnota, Me.coldtemissao, Me.colccusto_descricao, Me.colfornecedor_descricao, Me.colgrupo_descricao, Me.colsubgrupo_descricao, Me.colcodigopedido, Me.colvlbruto, Me.colvldesconto, Me.colvlliquido, Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn10})
+        GridFormatRule1.Column = Me.GridColumn3
+        GridFormatRule1.ColumnApplyTo = Me.GridColumn3
+        GridFormatRule1.Name = "Format0"
+        FormatConditionRuleValue1.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        FormatConditionRuleValue1.Appearance.ForeColor = System.Drawing.Color.White
+        FormatConditionRuleValue1.Appearance.Options.HighPriority = True
+        FormatConditionRuleValue1.Appearance.Options.UseBackColor = True
+        FormatConditionRuleValue1.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue1.Value1 = 0
+        GridFormatRule1.Rule = FormatConditionRuleValue1
+        GridFormatRule2.Column = Me.GridColumn4
+        GridFormatRule2.ColumnApplyTo = Me.GridColumn4
+        GridFormatRule2.Name = "Format1"
+        FormatConditionRuleValue2.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        FormatConditionRuleValue2.Appearance.ForeColor = System.Drawing.Color.White
+        FormatConditionRuleValue2.Appearance.Options.HighPriority = True
+        FormatConditionRuleValue2.Appearance.Options.UseBackColor = True
+        FormatConditionRuleValue2.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue2.Condition = DevExpress.XtraEditors.FormatCondition.Greater
+        FormatConditionRuleValue2.Value1 = 0.0!
+        GridFormatRule2.Rule = FormatConditionRuleValue2
+        GridFormatRule3.Column = Me.GridColumn4
+        GridFormatRule3.ColumnApplyTo = Me.GridColumn4
+        GridFormatRule3.Name = "Format2"
+        FormatConditionRuleValue3.Appearance.BackColor = System.Drawing.Color.Green
+        FormatConditionRuleValue3.Appearance.ForeColor = System.Drawing.Color.White
+        FormatConditionRuleValue3.Appearance.Options.HighPriority = True
+        FormatConditionRuleValue3.Appearance.Options.UseBackColor = True
+        FormatConditionRuleValue3.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue3.Condition = DevExpress.XtraEditors.FormatCondition.Less
+        FormatConditionRuleValue3.Value1 = 0.0!
+        GridFormatRule3.Rule = FormatConditionRuleValue3
+        Me.GridView1.FormatRules.Add(GridFormatRule1)
+        Me.GridView1.FormatRules.Add(GridFormatRule2)
+        Me.GridView1.FormatRules.Add(GridFormatRule3)
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.GroupRowHeight = 28
+        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vlbruto", Me.colvlbruto, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vldesconto", Me.colvldesconto, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vlliquido", Me.colvlliquido, "{0:n2}")})
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsCustomization.AllowRowSizing = True
+        Me.GridView1.OptionsDetail.EnableMasterViewMode = False
+        Me.GridView1.OptionsSelection.MultiSelect = True
+        Me.GridView1.OptionsView.RowAutoHeight = True
+        Me.GridView1.OptionsView.ShowAutoFilterRow = True
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        Me.GridView1.OptionsView.ShowFooter = True
+        '
+        'colcodigo
+        '
+        Me.colcodigo.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colcodigo.AppearanceCell.Options.UseFont = True
+        Me.colcodigo.AppearanceCell.Options.UseTextOptions = True
+        Me.colcodigo.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colcodigo.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colcodigo.AppearanceHeader.Options.UseFont = True
+        Me.colcodigo.AppearanceHeader.Options.UseTextOptions = True
+        Me.colcodigo.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colcodigo.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodigo.Caption = "Nº do Lançamento"
+        Me.colcodigo.FieldName = "codigo"
+        Me.colcodigo.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colcodigo.Name = "colcodigo"
+        Me.colcodigo.OptionsColumn.AllowEdit = False
+        Me.colcodigo.OptionsColumn.AllowFocus = False
+        Me.colcodigo.OptionsColumn.ReadOnly = True
+        Me.colcodigo.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colcodigo.Visible = True
+        Me.colcodigo.VisibleIndex = 0
+        Me.colcodigo.Width = 80
+        '
+        'colnota
+        '
+        Me.colnota.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colnota.AppearanceCell.Options.UseFont = True
+        Me.colnota.AppearanceCell.Options.UseTextOptions = True
+        Me.colnota.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colnota.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colnota.AppearanceHeader.Options.UseFont = True
+        Me.colnota.AppearanceHeader.Options.UseTextOptions = True
+        Me.colnota.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colnota.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colnota.Caption = "Nº da Nota"
+        Me.colnota.FieldName = "nota"
+        Me.colnota.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colnota.Name = "colnota"
+        Me.colnota.OptionsColumn.AllowEdit = False
+        Me.colnota.OptionsColumn.AllowFocus = False
+        Me.colnota.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colnota.Visible = True
+        Me.colnota.VisibleIndex = 1
+        Me.colnota.Width = 65
+        '
+        'coldtemissao
+        '
+        Me.coldtemissao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldtemissao.AppearanceCell.Options.UseFont = True
+        Me.coldtemissao.AppearanceCell.Options.UseTextOptions = True
+        Me.coldtemissao.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.coldtemissao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldtemissao.AppearanceHeader.Options.UseFont = True
+        Me.coldtemissao.AppearanceHeader.Options.UseTextOptions = True
+        Me.coldtemissao.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.coldtemissao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coldtemissao.Caption = "Data de Emissão"
+        Me.coldtemissao.FieldName = "dtemissao"
+        Me.coldtemissao.Name = "coldtemissao"
+        Me.coldtemissao.OptionsColumn.AllowEdit = False
+        Me.coldtemissao.OptionsColumn.AllowFocus = False
+        Me.coldtemissao.Visible = True
+        Me.coldtemissao.VisibleIndex = 2
+        Me.coldtemissao.Width = 82
+        '
+        'colccusto_descricao
+        '
+        Me.colccusto_descricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colccusto_descricao.AppearanceCell.Options.UseFont = True
+        Me.colccusto_descricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colccusto_descricao.AppearanceHeader.Options.UseFont = True
+        Me.colccusto_descricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.colccusto_descricao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colccusto_descricao.Caption = "Centro de Custo"
+        Me.colccusto_descricao.FieldName = "ccusto_descricao"
+        Me.colccusto_descricao.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colccusto_descricao.Name = "colccusto_descricao"
+        Me.colccusto_descricao.OptionsColumn.AllowEdit = False
+        Me.colccusto_descricao.OptionsColumn.AllowFocus = False
+        Me.colccusto_descricao.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colccusto_descricao.Visible = True
+        Me.colccusto_descricao.VisibleIndex = 3
+        Me.colccusto_descricao.Width = 95
+        '
+        'colfornecedor_descricao
+        '
+        Me.colfornecedor_descricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colfornecedor_descricao.AppearanceCell.Options.UseFont = True
+        Me.colfornecedor_descricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colfornecedor_descricao.AppearanceHeader.Options.UseFont = True
+        Me.colfornecedor_descricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.colfornecedor_descricao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colfornecedor_descricao.Caption = "Fornecedor"
+        Me.colfornecedor_descricao.FieldName = "fornecedor_descricao"
+        Me.colfornecedor_descricao.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colfornecedor_descricao.Name = "colfornecedor_descricao"
+        Me.colfornecedor_descricao.OptionsColumn.AllowEdit = False
+        Me.colfornecedor_descricao.OptionsColumn.AllowFocus = False
+        Me.colfornecedor_descricao.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colfornecedor_descricao.Visible = True
+        Me.colfornecedor_descricao.VisibleIndex = 4
+        Me.colfornecedor_descricao.Width = 149
+        '
+        'colgrupo_descricao
+        '
+        Me.colgrupo_descricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colgrupo_descricao.AppearanceCell.Options.UseFont = True
+        Me.colgrupo_descricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colgrupo_descricao.AppearanceHeader.Options.UseFont = True
+        Me.colgrupo_descricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.colgrupo_descricao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colgrupo_descricao.Caption = "Grupo de Conta"
+        Me.colgrupo_descricao.FieldName = "grupo_descricao"
+        Me.colgrupo_descricao.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colgrupo_descricao.Name = "colgrupo_descricao"
+        Me.colgrupo_descricao.OptionsColumn.AllowEdit = False
+        Me.colgrupo_descricao.OptionsColumn.AllowFocus = False
+        Me.colgrupo_descricao.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colgrupo_descricao.Visible = True
+        Me.colgrupo_descricao.VisibleIndex = 5
+        Me.colgrupo_descricao.Width = 81
+        '
+        'colsubgrupo_descricao
+        '
+        Me.colsubgrupo_descricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colsubgrupo_descricao.AppearanceCell.Options.UseFont = True
+        Me.colsubgrupo_descricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colsubgrupo_descricao.AppearanceHeader.Options.UseFont = True
+        Me.colsubgrupo_descricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.colsubgrupo_descricao.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colsubgrupo_descricao.Caption = "Subgrupo de Conta"
+        Me.colsubgrupo_descricao.FieldName = "subgrupo_descricao"
+        Me.colsubgrupo_descricao.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colsubgrupo_descricao.Name = "colsubgrupo_descricao"
+        Me.colsubgrupo_descricao.OptionsColumn.AllowEdit = False
+        Me.colsubgrupo_descricao.OptionsColumn.AllowFocus = False
+        Me.colsubgrupo_descricao.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colsubgrupo_descricao.Visible = True
+        Me.colsubgrupo_descricao.VisibleIndex = 6
+        Me.colsubgrupo_descricao.Width = 83
+        '
+        'colcodigopedido
+        '
+        Me.colcodigopedido.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colcodigopedido.AppearanceCell.Options.UseFont = True
+        Me.colcodigopedido.AppearanceCell.Options.UseTextOptions = True
+        Me.colcodigopedido.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colcodigopedido.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodigopedido.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colcodigopedido.AppearanceHeader.Options.UseFont = True
+        Me.colcodigopedido.AppearanceHeader.Options.UseTextOptions = True
+        Me.colcodigopedido.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colcodigopedido.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodigopedido.Caption = "Pedido de Compra"
+        Me.colcodigopedido.ColumnEdit = Me.RepositoryItemMemoEdit1
+        Me.colcodigopedido.FieldName = "relacao_pedidos"
+        Me.colcodigopedido.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colcodigopedido.Name = "colcodigopedido"
+        Me.colcodigopedido.OptionsColumn.AllowEdit = False
+        Me.colcodigopedido.OptionsColumn.AllowFocus = False
+        Me.colcodigopedido.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colcodigopedido.Visible = True
+        Me.colcodigopedido.VisibleIndex = 7
+        Me.colcodigopedido.Width = 72
+        '
+        'RepositoryItemMemoEdit1
+        '
+        Me.RepositoryItemMemoEdit1.Appearance.Options.UseTextOptions = True
+        Me.RepositoryItemMemoEdit1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.RepositoryItemMemoEdit1.Name = "RepositoryItemMemoEdit1"
+        '
+        'colvlbruto
+        '
+        Me.colvlbruto.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvlbruto.AppearanceCell.Options.UseFont = True
+        Me.colvlbruto.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvlbruto.AppearanceHeader.Options.UseFont = True
+        Me.colvlbruto.AppearanceHeader.Options.UseTextOptions = True
+        Me.colvlbruto.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colvlbruto.Caption = "Valor Bruto"
+        Me.colvlbruto.DisplayFormat.FormatString = "n2"
+        Me.colvlbruto.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colvlbruto.FieldName = "vlbruto"
+        Me.colvlbruto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colvlbruto.Name = "colvlbruto"
+        Me.colvlbruto.OptionsColumn.AllowEdit = False
+        Me.colvlbruto.OptionsColumn.AllowFocus = False
+        Me.colvlbruto.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vlbruto", "{0:n2}")})
+        Me.colvlbruto.Visible = True
+        Me.colvlbruto.VisibleIndex = 8
+        Me.colvlbruto.Width = 70
+        '
+        'colvldesconto
+        '
+        Me.colvldesconto.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvldesconto.AppearanceCell.Options.UseFont = True
+        Me.colvldesconto.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvldesconto.AppearanceHeader.Options.UseFont = True
+        Me.colvldesconto.AppearanceHeader.Options.UseTextOptions = True
+        Me.colvldesconto.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colvldesconto.Caption = "Desconto"
+        Me.colvldesconto.DisplayFormat.FormatString = "n2"
+        Me.colvldesconto.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colvldesconto.FieldName = "vldesconto"
+        Me.colvldesconto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colvldesconto.Name = "colvldesconto"
+        Me.colvldesconto.OptionsColumn.AllowEdit = False
+        Me.colvldesconto.OptionsColumn.AllowFocus = False
+        Me.colvldesconto.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vldesconto", "{0:n2}")})
+        Me.colvldesconto.Visible = True
+        Me.colvldesconto.VisibleIndex = 9
+        Me.colvldesconto.Width = 70
+        '
+        'colvlliquido
+        '
+        Me.colvlliquido.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvlliquido.AppearanceCell.Options.UseFont = True
+        Me.colvlliquido.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.colvlliquido.AppearanceHeader.Options.UseFont = True
+        Me.colvlliquido.AppearanceHeader.Options.UseTextOptions = True
+        Me.colvlliquido.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colvlliquido.Caption = "Valor Líquido"
+        Me.colvlliquido.DisplayFormat.FormatString = "n2"
+        Me.colvlliquido.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colvlliquido.FieldName = "vlliquido"
+        Me.colvlliquido.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.colvlliquido.Name = "colvlliquido"
+        Me.colvlliquido.OptionsColumn.AllowEdit = False
+        Me.colvlliquido.OptionsColumn.AllowFocus = False
+        Me.colvlliquido.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vlliquido", "{0:n2}")})
+        Me.colvlliquido.Visible = True
+        Me.colvlliquido.VisibleIndex = 10
+        Me.colvlliquido.Width = 88
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn1.AppearanceCell.Options.UseFont = True
+        Me.GridColumn1.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn1.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn1.Caption = "Usuário"
+        Me.GridColumn1.FieldName = "usuario_descricao"
+        Me.GridColumn1.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.OptionsColumn.AllowFocus = False
+        Me.GridColumn1.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'GridColumn2
+        '
+        Me.GridColumn2.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn2.AppearanceCell.Options.UseFont = True
+        Me.GridColumn2.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn2.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn2.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn2.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn2.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn2.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn2.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn2.Caption = "Data Lançamento"
+        Me.GridColumn2.DisplayFormat.FormatString = "d"
+        Me.GridColumn2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GridColumn2.FieldName = "dtlanca"
+        Me.GridColumn2.Name = "GridColumn2"
+        Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.OptionsColumn.AllowFocus = False
+        '
+        'GridColumn5
+        '
+        Me.GridColumn5.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn5.AppearanceCell.Options.UseFont = True
+        Me.GridColumn5.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn5.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn5.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn5.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn5.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn5.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn5.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn5.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn5.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn5.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn5.Caption = "CNPJ Fornecedor"
+        Me.GridColumn5.FieldName = "cnpj"
+        Me.GridColumn5.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn5.Name = "GridColumn5"
+        Me.GridColumn5.OptionsColumn.AllowEdit = False
+        Me.GridColumn5.OptionsColumn.AllowFocus = False
+        Me.GridColumn5.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'GridColumn6
+        '
+        Me.GridColumn6.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn6.AppearanceCell.Options.UseFont = True
+        Me.GridColumn6.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn6.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn6.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn6.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn6.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn6.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn6.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn6.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn6.Caption = "Razão Fornecedor"
+        Me.GridColumn6.FieldName = "razao"
+        Me.GridColumn6.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn6.Name = "GridColumn6"
+        Me.GridColumn6.OptionsColumn.AllowEdit = False
+        Me.GridColumn6.OptionsColumn.AllowFocus = False
+        Me.GridColumn6.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'GridColumn7
+        '
+        Me.GridColumn7.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn7.AppearanceCell.Options.UseFont = True
+        Me.GridColumn7.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn7.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn7.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn7.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn7.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn7.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn7.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn7.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn7.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn7.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn7.Caption = "UF Fornecedor"
+        Me.GridColumn7.FieldName = "estado"
+        Me.GridColumn7.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
+        Me.GridColumn7.Name = "GridColumn7"
+        Me.GridColumn7.OptionsColumn.AllowEdit = False
+        Me.GridColumn7.OptionsColumn.AllowFocus = False
+        Me.GridColumn7.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'GridColumn8
+        '
+        Me.GridColumn8.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn8.AppearanceCell.Options.UseFont = True
+        Me.GridColumn8.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn8.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn8.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn8.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn8.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn8.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn8.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn8.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridColumn8.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn8.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn8.Caption = "Data do Recebimento"
+        Me.GridColumn8.DisplayFormat.FormatString = "d"
+        Me.GridColumn8.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GridColumn8.FieldName = "dtprimeirorecebe"
+        Me.GridColumn8.Name = "GridColumn8"
+        Me.GridColumn8.OptionsColumn.AllowEdit = False
+        Me.GridColumn8.OptionsColumn.AllowFocus = False
+        '
+        'GridColumn10
+        '
+        Me.GridColumn10.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn10.AppearanceCell.Options.UseFont = True
+        Me.GridColumn10.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn10.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn10.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn10.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridColumn10.AppearanceHeader.Options.UseFont = True
+        Me.GridColumn10.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn10.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn10.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn10.Caption = "Chave Acesso NF-e"
+        Me.GridColumn10.FieldName = "chaveacesso"
+        Me.GridColumn10.Name = "GridColumn10"
+        Me.GridColumn10.OptionsColumn.AllowEdit = False
+        Me.GridColumn10.OptionsColumn.AllowFocus = False
+        Me.GridColumn10.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        '
+        'RepositoryItemLookUpEdit1
+        '
+        Me.RepositoryItemLookUpEdit1.AutoHeight = False
+        Me.RepositoryItemLookUpEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit1.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Status", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
+        '
+        'RepositoryItemLookUpEdit2
+        '
+        Me.RepositoryItemLookUpEdit2.AutoHeight = False
+        Me.RepositoryItemLookUpEdit2.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit2.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Forma de Pagamento", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
+        Me.RepositoryItemLookUpEdit2.ValueMember = "codigo"
+        '
+        'RepositoryItemLookUpEdit4
+        '
+        Me.RepositoryItemLookUpEdit4.AutoHeight = False
+        Me.RepositoryItemLookUpEdit4.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit4.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Usuário", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit4.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit4.Name = "RepositoryItemLookUpEdit4"
+        Me.RepositoryItemLookUpEdit4.ValueMember = "codigo"
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Appearance.Options.UseTextOptions = True
+        Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.NavBarGroup1.Caption = "Home"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'NavBarGroup3
+        '
+        Me.NavBarGroup3.Caption = "Mais Opções"
+        Me.NavBarGroup3.Name = "NavBarGroup3"
+        '
+        'NavBarItem6
+        '
+        Me.NavBarItem6.Appearance.Options.UseTextOptions = True
+        Me.NavBarItem6.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.NavBarItem6.Caption = "Cadastro do Fornecedor"
+        Me.NavBarItem6.ImageOptions.SmallImage = My.Resources.Resources._01_65
+        Me.NavBarItem6.Name = "NavBarItem6"
+        Me.NavBarItem6.Tag = "100100060"
+        '
+        'GroupControl5
+        '
+        Me.GroupControl5.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl5.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl5.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl5.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl5.Controls.Add(Me.txtLancamento)
+        Me.GroupControl5.Controls.Add(Me.SimpleButton2)
+        Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl5.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl5.Name = "GroupControl5"
+        Me.GroupControl5.Size = New System.Drawing.Size(204, 64)
+        Me.GroupControl5.TabIndex = 33
+        Me.GroupControl5.Text = "Lançamento"
+        '
+        'txtLancamento
+        '
+        Me.txtLancamento.Location = New System.Drawing.Point(6, 26)
+        Me.txtLancamento.Name = "txtLancamento"
+        Me.txtLancamento.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtLancamento.Properties.Appearance.Options.UseFont = True
+        Me.txtLancamento.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtLancamento.Properties.MaxLength = 10
+        Me.txtLancamento.Size = New System.Drawing.Size(150, 32)
+        Me.txtLancamento.TabIndex = 2
+        '
+        'SimpleButton2
+        '
+        Me.SimpleButton2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.SimpleButton2.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.SimpleButton2.ImageOptions.SvgImage = CType(resources.GetObject("SimpleButton2.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.SimpleButton2.Location = New System.Drawing.Point(162, 22)
+        Me.SimpleButton2.Name = "SimpleButton2"
+        Me.SimpleButton2.Size = New System.Drawing.Size(40, 40)
+        Me.SimpleButton2.TabIndex = 3
+        '
+        'SimpleButton5
+        '
+        Me.SimpleButton5.Appearance.Options.UseTextOptions = True
+        Me.SimpleButton5.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.SimpleButton5.Dock = System.Windows.Forms.DockStyle.Right
+        Me.SimpleButton5.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.SimpleButton5.ImageOptions.SvgImage = CType(resources.GetObject("SimpleButton5.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.SimpleButton5.Location = New System.Drawing.Point(142, 2)
+        Me.SimpleButton5.Name = "SimpleButton5"
+        Me.SimpleButton5.Size = New System.Drawing.Size(60, 60)
+        Me.SimpleButton5.TabIndex = 18
+        Me.SimpleButton5.Text = "Filtrar"
+        '
+        'GroupControl4
+        '
+        Me.GroupControl4.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl4.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl4.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl4.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl4.Controls.Add(Me.txtNota)
+        Me.GroupControl4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl4.Location = New System.Drawing.Point(2, 356)
+        Me.GroupControl4.Name = "GroupControl4"
+        Me.GroupControl4.Size = New System.Drawing.Size(204, 55)
+        Me.GroupControl4.TabIndex = 19
+        Me.GroupControl4.Text = "Nº da Nota"
+        '
+        'txtNota
+        '
+        Me.txtNota.EditValue = ""
+        Me.txtNota.Location = New System.Drawing.Point(6, 25)
+        Me.txtNota.Name = "txtNota"
+        Me.txtNota.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNota.Properties.Appearance.Options.UseFont = True
+        Me.txtNota.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtNota.Properties.MaxLength = 15
+        Me.txtNota.Size = New System.Drawing.Size(95, 24)
+        Me.txtNota.TabIndex = 3
+        '
+        'GroupControl3
+        '
+        Me.GroupControl3.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl3.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl3.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl3.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl3.Controls.Add(Me.lookGrupo)
+        Me.GroupControl3.Controls.Add(Me.radioGrupo)
+        Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl3.Location = New System.Drawing.Point(2, 269)
+        Me.GroupControl3.Name = "GroupControl3"
+        Me.GroupControl3.Size = New System.Drawing.Size(204, 87)
+        Me.GroupControl3.TabIndex = 13
+        Me.GroupControl3.Text = "Grupo de Conta"
+        '
+        'lookGrupo
+        '
+        Me.lookGrupo.Location = New System.Drawing.Point(6, 58)
+        Me.lookGrupo.Name = "lookGrupo"
+        Me.lookGrupo.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lookGrupo.Properties.Appearance.Options.UseFont = True
+        Me.lookGrupo.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lookGrupo.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.lookGrupo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.lookGrupo.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Grupo de Conta", 83, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.lookGrupo.Properties.DataSource = Me.CpgrupoBindingSource
+        Me.lookGrupo.Properties.DisplayMember = "descricao"
+        Me.lookGrupo.Properties.DropDownRows = 15
+        Me.lookGrupo.Properties.ValueMember = "codigo"
+        Me.lookGrupo.Size = New System.Drawing.Size(193, 24)
+        Me.lookGrupo.TabIndex = 20
+        '
+        'CpgrupoBindingSource
+        '
+        Me.CpgrupoBindingSource.DataMember = "cp_grupo"
+        Me.CpgrupoBindingSource.DataSource = Me.DsPagar
+        '
+        'radioGrupo
+        '
+        Me.radioGrupo.Dock = System.Windows.Forms.DockStyle.Top
+        Me.radioGrupo.Location = New System.Drawing.Point(2, 22)
+        Me.radioGrupo.Name = "radioGrupo"
+        Me.radioGrupo.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Escolher"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Todas")})
+        Me.radioGrupo.Size = New System.Drawing.Size(200, 32)
+        Me.radioGrupo.TabIndex = 19
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl2.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl2.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl2.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl2.Controls.Add(Me.radioEmissao)
+        Me.GroupControl2.Controls.Add(Me.dtEmissao2)
+        Me.GroupControl2.Controls.Add(Me.LabelControl2)
+        Me.GroupControl2.Controls.Add(Me.dtEmissao1)
+        Me.GroupControl2.Controls.Add(Me.LabelControl1)
+        Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl2.Location = New System.Drawing.Point(2, 168)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(204, 101)
+        Me.GroupControl2.TabIndex = 10
+        Me.GroupControl2.Text = "Período Emissão"
+        '
+        'radioEmissao
+        '
+        Me.radioEmissao.Dock = System.Windows.Forms.DockStyle.Top
+        Me.radioEmissao.Location = New System.Drawing.Point(2, 22)
+        Me.radioEmissao.Name = "radioEmissao"
+        Me.radioEmissao.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Escolher"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Todas")})
+        Me.radioEmissao.Size = New System.Drawing.Size(200, 32)
+        Me.radioEmissao.TabIndex = 20
+        '
+        'dtEmissao2
+        '
+        Me.dtEmissao2.EditValue = Nothing
+        Me.dtEmissao2.Location = New System.Drawing.Point(104, 71)
+        Me.dtEmissao2.Name = "dtEmissao2"
+        Me.dtEmissao2.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtEmissao2.Properties.Appearance.Options.UseFont = True
+        Me.dtEmissao2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtEmissao2.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtEmissao2.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.DateTimeMaskManager))
+        Me.dtEmissao2.Properties.MaskSettings.Set("useAdvancingCaret", True)
+        Me.dtEmissao2.Size = New System.Drawing.Size(95, 24)
+        Me.dtEmissao2.TabIndex = 12
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl2.Appearance.Options.UseFont = True
+        Me.LabelControl2.Location = New System.Drawing.Point(104, 59)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Padding = New System.Windows.Forms.Padding(5, 0, 0, 0)
+        Me.LabelControl2.Size = New System.Drawing.Size(27, 11)
+        Me.LabelControl2.TabIndex = 4
+        Me.LabelControl2.Text = "ATÉ:"
+        '
+        'dtEmissao1
+        '
+        Me.dtEmissao1.EditValue = Nothing
+        Me.dtEmissao1.Location = New System.Drawing.Point(6, 71)
+        Me.dtEmissao1.Name = "dtEmissao1"
+        Me.dtEmissao1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtEmissao1.Properties.Appearance.Options.UseFont = True
+        Me.dtEmissao1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtEmissao1.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtEmissao1.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.DateTimeMaskManager))
+        Me.dtEmissao1.Properties.MaskSettings.Set("useAdvancingCaret", True)
+        Me.dtEmissao1.Size = New System.Drawing.Size(95, 24)
+        Me.dtEmissao1.TabIndex = 11
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Location = New System.Drawing.Point(6, 59)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Padding = New System.Windows.Forms.Padding(5, 0, 0, 0)
+        Me.LabelControl1.Size = New System.Drawing.Size(21, 11)
+        Me.LabelControl1.TabIndex = 2
+        Me.LabelControl1.Text = "DE:"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.lblFornecedor)
+        Me.GroupControl1.Controls.Add(Me.radioFornecedor)
+        Me.GroupControl1.CustomHeaderButtons.AddRange(New DevExpress.XtraEditors.ButtonPanel.IBaseButton() {New DevExpress.XtraEditors.ButtonsPanelControl.GroupBoxButton("Buscar", True, ButtonImageOptions1, DevExpress.XtraBars.Docking2010.ButtonStyle.PushButton, "", -1, True, Nothing, True, False, True, Nothing, -1)})
+        Me.GroupControl1.CustomHeaderButtonsLocation = DevExpress.Utils.GroupElementLocation.AfterText
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl1.Location = New System.Drawing.Point(2, 66)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(204, 102)
+        Me.GroupControl1.TabIndex = 6
+        Me.GroupControl1.Text = "Fornecedor"
+        '
+        'lblFornecedor
+        '
+        Me.lblFornecedor.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFornecedor.Appearance.Options.UseFont = True
+        Me.lblFornecedor.Appearance.Options.UseTextOptions = True
+        Me.lblFornecedor.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.lblFornecedor.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblFornecedor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblFornecedor.Location = New System.Drawing.Point(2, 54)
+        Me.lblFornecedor.Name = "lblFornecedor"
+        Me.lblFornecedor.Padding = New System.Windows.Forms.Padding(5, 0, 0, 0)
+        Me.lblFornecedor.Size = New System.Drawing.Size(200, 46)
+        Me.lblFornecedor.TabIndex = 22
+        '
+        'radioFornecedor
+        '
+        Me.radioFornecedor.Dock = System.Windows.Forms.DockStyle.Top
+        Me.radioFornecedor.Location = New System.Drawing.Point(2, 22)
+        Me.radioFornecedor.Name = "radioFornecedor"
+        Me.radioFornecedor.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Escolher"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Todos")})
+        Me.radioFornecedor.Size = New System.Drawing.Size(200, 32)
+        Me.radioFornecedor.TabIndex = 21
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'NavBarControl2
+        '
+        Me.NavBarControl2.ActiveGroup = Me.NavBarGroup4
+        Me.NavBarControl2.Appearance.Button.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NavBarControl2.Appearance.Button.Options.UseFont = True
+        Me.NavBarControl2.Appearance.GroupHeader.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NavBarControl2.Appearance.GroupHeader.Options.UseFont = True
+        Me.NavBarControl2.Controls.Add(Me.NavBarGroupControlContainer1)
+        Me.NavBarControl2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl2.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup4})
+        Me.NavBarControl2.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl2.Name = "NavBarControl2"
+        Me.NavBarControl2.NavigationPaneMaxVisibleGroups = 0
+        Me.NavBarControl2.OptionsNavPane.ExpandedWidth = 208
+        Me.NavBarControl2.OptionsNavPane.ShowOverflowButton = False
+        Me.NavBarControl2.OptionsNavPane.ShowOverflowPanel = False
+        Me.NavBarControl2.OptionsNavPane.ShowSplitter = False
+        Me.NavBarControl2.ShowIcons = DevExpress.Utils.DefaultBoolean.[False]
+        Me.NavBarControl2.Size = New System.Drawing.Size(208, 761)
+        Me.NavBarControl2.TabIndex = 89
+        Me.NavBarControl2.Text = "Filtros"
+        Me.NavBarControl2.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup4
+        '
+        Me.NavBarGroup4.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NavBarGroup4.Appearance.Options.UseFont = True
+        Me.NavBarGroup4.Caption = "Filtros"
+        Me.NavBarGroup4.ControlContainer = Me.NavBarGroupControlContainer1
+        Me.NavBarGroup4.Expanded = True
+        Me.NavBarGroup4.GroupClientHeight = 583
+        Me.NavBarGroup4.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
+        Me.NavBarGroup4.Name = "NavBarGroup4"
+        '
+        'NavBarGroupControlContainer1
+        '
+        Me.NavBarGroupControlContainer1.Appearance.BackColor = System.Drawing.SystemColors.Control
+        Me.NavBarGroupControlContainer1.Appearance.Options.UseBackColor = True
+        Me.NavBarGroupControlContainer1.Controls.Add(Me.PanelControl17)
+        Me.NavBarGroupControlContainer1.Name = "NavBarGroupControlContainer1"
+        Me.NavBarGroupControlContainer1.Size = New System.Drawing.Size(208, 728)
+        Me.NavBarGroupControlContainer1.TabIndex = 0
+        '
+        'PanelControl17
+        '
+        Me.PanelControl17.Controls.Add(Me.PanelControl18)
+        Me.PanelControl17.Controls.Add(Me.GroupControl4)
+        Me.PanelControl17.Controls.Add(Me.GroupControl3)
+        Me.PanelControl17.Controls.Add(Me.GroupControl2)
+        Me.PanelControl17.Controls.Add(Me.GroupControl1)
+        Me.PanelControl17.Controls.Add(Me.GroupControl5)
+        Me.PanelControl17.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl17.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl17.Name = "PanelControl17"
+        Me.PanelControl17.Size = New System.Drawing.Size(208, 728)
+        Me.PanelControl17.TabIndex = 0
+        '
+        'PanelControl18
+        '
+        Me.PanelControl18.Controls.Add(Me.SimpleButton5)
+        Me.PanelControl18.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl18.Location = New System.Drawing.Point(2, 411)
+        Me.PanelControl18.Name = "PanelControl18"
+        Me.PanelControl18.Size = New System.Drawing.Size(204, 64)
+        Me.PanelControl18.TabIndex = 31
+        '
+        'RibbonControl1
+        '
+        '
+        '
+        '
+        Me.RibbonControl1.ExpandCollapseItem.Id = 0
+        Me.RibbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControl1.ExpandCollapseItem, Me.BarEditItem1, Me.BarEditItem2, Me.cmdEditarLancamento, Me.cmdExcluirLanca, Me.cmdEditarPedido, Me.BarButtonItem4, Me.cmdTEF, Me.BarSubItem1, Me.BarButtonItem6, Me.BarButtonItem7, Me.BarButtonItem8, Me.BarButtonItem9, Me.BarButtonItem10, Me.BarButtonItem11, Me.cmdSair, Me.cmdVendaSemPedido, Me.cmdHistorico, Me.cmdSalvarCopia, Me.cmdArquivoDigital, Me.cmdTroco, Me.BarSubItem2, Me.cmdCopiaPedidoLoja, Me.cmdProcedimento, Me.cmdAvisosLoja, Me.BarSubItem3, Me.cmdImprimirPedido, Me.BarButtonItem12, Me.cmdImprimirPedidoFotos, Me.cmdImprimirListagem, Me.cmdProdutosEtiquetas, Me.BarButtonItem16, Me.BarSubItem4, Me.cmdNovo1, Me.cmdNovo2, Me.cmdCancelarPedido, Me.cmdExcluirPedido, Me.cmdReceber, Me.cmdStatusRecebido, Me.cmdAbrirPedido, Me.navLayout, Me.cmdSalvaLayout1, Me.cmdExcluiLayout2, Me.cmdSair1, Me.cmdImprimir, Me.BarSubItem5, Me.cmdVerCliente, Me.cmdMotivo, Me.cmdAlterarStatus, Me.cmdAlterarValor, Me.cmdConferidoRetaguarda, Me.cmdNovo3, Me.cmdNovo5, Me.cmdNovo4, Me.cmdPedidoCompra, Me.cmdVerPedidos, Me.cmdFornecedor, Me.cmdNCM, Me.cmdZerarDiferenca, Me.cmdOutroAno, Me.cmdClonar, Me.cmdSair2, Me.cmdDatas})
+        Me.RibbonControl1.Location = New System.Drawing.Point(208, 0)
+        Me.RibbonControl1.MaxItemId = 64
+        Me.RibbonControl1.Name = "RibbonControl1"
+        Me.RibbonControl1.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.RibbonPage1, Me.RibbonPage2})
+        Me.RibbonControl1.ShowApplicationButton = DevExpress.Utils.DefaultBoolean.[False]
+        Me.RibbonControl1.ShowDisplayOptionsMenuButton = DevExpress.Utils.DefaultBoolean.[False]
+        Me.RibbonControl1.ShowExpandCollapseButton = DevExpress.Utils.DefaultBoolean.[False]
+        Me.RibbonControl1.ShowMoreCommandsButton = DevExpress.Utils.DefaultBoolean.[False]
+        Me.RibbonControl1.ShowPageHeadersInFormCaption = DevExpress.Utils.DefaultBoolean.[False]
+        Me.RibbonControl1.ShowQatLocationSelector = False
+        Me.RibbonControl1.ShowToolbarCustomizeItem = False
+        Me.RibbonControl1.Size = New System.Drawing.Size(870, 127)
+        Me.RibbonControl1.Toolbar.ShowCustomizeItem = False
+        Me.RibbonControl1.ToolbarLocation = DevExpress.XtraBars.Ribbon.RibbonQuickAccessToolbarLocation.Hidden
+        '
+        'BarEditItem1
+        '
+        Me.BarEditItem1.Caption = "Vendedor"
+        Me.BarEditItem1.Edit = Nothing
+        Me.BarEditItem1.Id = 1
+        Me.BarEditItem1.ImageOptions.SvgImage = CType(resources.GetObject("BarEditItem1.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarEditItem1.Name = "BarEditItem1"
+        Me.BarEditItem1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.SmallWithoutText
+        '
+        'BarEditItem2
+        '
+        Me.BarEditItem2.Caption = "Cliente"
+        Me.BarEditItem2.CaptionAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BarEditItem2.Edit = Nothing
+        Me.BarEditItem2.Id = 2
+        Me.BarEditItem2.ImageOptions.SvgImage = CType(resources.GetObject("BarEditItem2.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarEditItem2.Name = "BarEditItem2"
+        '
+        'cmdEditarLancamento
+        '
+        Me.cmdEditarLancamento.Caption = "Editar"
+        Me.cmdEditarLancamento.Id = 3
+        Me.cmdEditarLancamento.ImageOptions.SvgImage = CType(resources.GetObject("cmdEditarLancamento.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdEditarLancamento.Name = "cmdEditarLancamento"
+        Me.cmdEditarLancamento.Tag = "400100020"
+        '
+        'cmdExcluirLanca
+        '
+        Me.cmdExcluirLanca.Caption = "Excluir"
+        Me.cmdExcluirLanca.Id = 4
+        Me.cmdExcluirLanca.ImageOptions.SvgImage = CType(resources.GetObject("cmdExcluirLanca.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdExcluirLanca.Name = "cmdExcluirLanca"
+        Me.cmdExcluirLanca.Tag = "400100030"
+        '
+        'cmdEditarPedido
+        '
+        Me.cmdEditarPedido.Caption = "Visualizar e Imprimir"
+        Me.cmdEditarPedido.Id = 5
+        Me.cmdEditarPedido.ImageOptions.SvgImage = CType(resources.GetObject("cmdEditarPedido.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdEditarPedido.Name = "cmdEditarPedido"
+        Me.cmdEditarPedido.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdEditarPedido.Tag = "100100020"
+        '
+        'BarButtonItem4
+        '
+        Me.BarButtonItem4.Caption = "BarButtonItem4"
+        Me.BarButtonItem4.Id = 6
+        Me.BarButtonItem4.Name = "BarButtonItem4"
+        '
+        'cmdTEF
+        '
+        Me.cmdTEF.Caption = "TEF"
+        Me.cmdTEF.Id = 7
+        Me.cmdTEF.ImageOptions.SvgImage = CType(resources.GetObject("cmdTEF.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdTEF.Name = "cmdTEF"
+        '
+        'BarSubItem1
+        '
+        Me.BarSubItem1.Caption = "Correções"
+        Me.BarSubItem1.Id = 8
+        Me.BarSubItem1.ImageOptions.SvgImage = CType(resources.GetObject("BarSubItem1.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarSubItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem6), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem7), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem8), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem9)})
+        Me.BarSubItem1.Name = "BarSubItem1"
+        Me.BarSubItem1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'BarButtonItem6
+        '
+        Me.BarButtonItem6.Caption = "Limpar Desconto"
+        Me.BarButtonItem6.Id = 9
+        Me.BarButtonItem6.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem6.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem6.Name = "BarButtonItem6"
+        '
+        'BarButtonItem7
+        '
+        Me.BarButtonItem7.Caption = "Alterar Valor"
+        Me.BarButtonItem7.Id = 10
+        Me.BarButtonItem7.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem7.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem7.Name = "BarButtonItem7"
+        '
+        'BarButtonItem8
+        '
+        Me.BarButtonItem8.Caption = "Zerar Valor"
+        Me.BarButtonItem8.Id = 11
+        Me.BarButtonItem8.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem8.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem8.Name = "BarButtonItem8"
+        '
+        'BarButtonItem9
+        '
+        Me.BarButtonItem9.Caption = "Trocar Vendedor"
+        Me.BarButtonItem9.Id = 12
+        Me.BarButtonItem9.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem9.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem9.Name = "BarButtonItem9"
+        '
+        'BarButtonItem10
+        '
+        Me.BarButtonItem10.Caption = "Fotos"
+        Me.BarButtonItem10.Id = 13
+        Me.BarButtonItem10.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem10.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem10.Name = "BarButtonItem10"
+        '
+        'BarButtonItem11
+        '
+        Me.BarButtonItem11.Caption = "Brinde"
+        Me.BarButtonItem11.Id = 14
+        Me.BarButtonItem11.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem11.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarButtonItem11.Name = "BarButtonItem11"
+        '
+        'cmdSair
+        '
+        Me.cmdSair.Caption = "Cancelar"
+        Me.cmdSair.Id = 15
+        Me.cmdSair.ImageOptions.SvgImage = CType(resources.GetObject("cmdSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdSair.Name = "cmdSair"
+        Me.cmdSair.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdVendaSemPedido
+        '
+        Me.cmdVendaSemPedido.Caption = "Venda sem Pedido"
+        Me.cmdVendaSemPedido.Id = 17
+        Me.cmdVendaSemPedido.ImageOptions.SvgImage = CType(resources.GetObject("cmdVendaSemPedido.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdVendaSemPedido.Name = "cmdVendaSemPedido"
+        Me.cmdVendaSemPedido.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdHistorico
+        '
+        Me.cmdHistorico.Caption = "Enviado -> Finalizado"
+        Me.cmdHistorico.Id = 18
+        Me.cmdHistorico.ImageOptions.SvgImage = CType(resources.GetObject("cmdHistorico.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdHistorico.Name = "cmdHistorico"
+        Me.cmdHistorico.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdHistorico.Tag = "100100040"
+        '
+        'cmdSalvarCopia
+        '
+        Me.cmdSalvarCopia.Caption = "Salvar Cópia"
+        Me.cmdSalvarCopia.Id = 19
+        Me.cmdSalvarCopia.ImageOptions.SvgImage = CType(resources.GetObject("cmdSalvarCopia.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdSalvarCopia.Name = "cmdSalvarCopia"
+        Me.cmdSalvarCopia.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdSalvarCopia.Tag = "100100070"
+        '
+        'cmdArquivoDigital
+        '
+        Me.cmdArquivoDigital.Caption = "Arquivo Digital"
+        Me.cmdArquivoDigital.Id = 20
+        Me.cmdArquivoDigital.ImageOptions.SvgImage = CType(resources.GetObject("cmdArquivoDigital.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdArquivoDigital.Name = "cmdArquivoDigital"
+        Me.cmdArquivoDigital.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdArquivoDigital.Tag = "400100060"
+        '
+        'cmdTroco
+        '
+        Me.cmdTroco.Caption = "Troco"
+        Me.cmdTroco.Id = 21
+        Me.cmdTroco.ImageOptions.SvgImage = CType(resources.GetObject("cmdTroco.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdTroco.Name = "cmdTroco"
+        Me.cmdTroco.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'BarSubItem2
+        '
+        Me.BarSubItem2.Caption = "Opções Loja"
+        Me.BarSubItem2.Id = 22
+        Me.BarSubItem2.ImageOptions.SvgImage = CType(resources.GetObject("BarSubItem2.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarSubItem2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.cmdCopiaPedidoLoja), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdProcedimento), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdAvisosLoja)})
+        Me.BarSubItem2.Name = "BarSubItem2"
+        Me.BarSubItem2.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdCopiaPedidoLoja
+        '
+        Me.cmdCopiaPedidoLoja.Caption = "Cópia Pedido para Loja"
+        Me.cmdCopiaPedidoLoja.Id = 23
+        Me.cmdCopiaPedidoLoja.Name = "cmdCopiaPedidoLoja"
+        Me.cmdCopiaPedidoLoja.Tag = "100100025"
+        '
+        'cmdProcedimento
+        '
+        Me.cmdProcedimento.Caption = "Procedimento Loja"
+        Me.cmdProcedimento.Id = 24
+        Me.cmdProcedimento.Name = "cmdProcedimento"
+        Me.cmdProcedimento.Tag = "100100030"
+        '
+        'cmdAvisosLoja
+        '
+        Me.cmdAvisosLoja.Caption = "Avisos para Loja"
+        Me.cmdAvisosLoja.Id = 25
+        Me.cmdAvisosLoja.Name = "cmdAvisosLoja"
+        Me.cmdAvisosLoja.Tag = "100100065"
+        '
+        'BarSubItem3
+        '
+        Me.BarSubItem3.Caption = "Impressão"
+        Me.BarSubItem3.Id = 26
+        Me.BarSubItem3.ImageOptions.SvgImage = CType(resources.GetObject("BarSubItem3.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarSubItem3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.cmdImprimirPedido), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdImprimirPedidoFotos), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdImprimirListagem), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdProdutosEtiquetas)})
+        Me.BarSubItem3.Name = "BarSubItem3"
+        Me.BarSubItem3.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdImprimirPedido
+        '
+        Me.cmdImprimirPedido.Caption = "Imprimir Pedido"
+        Me.cmdImprimirPedido.Id = 27
+        Me.cmdImprimirPedido.Name = "cmdImprimirPedido"
+        Me.cmdImprimirPedido.Tag = "100100050"
+        '
+        'cmdImprimirPedidoFotos
+        '
+        Me.cmdImprimirPedidoFotos.Caption = "Imprimir Pedido/Fotos"
+        Me.cmdImprimirPedidoFotos.Id = 29
+        Me.cmdImprimirPedidoFotos.Name = "cmdImprimirPedidoFotos"
+        Me.cmdImprimirPedidoFotos.Tag = "100100140"
+        '
+        'cmdImprimirListagem
+        '
+        Me.cmdImprimirListagem.Caption = "Imprimir Listagem"
+        Me.cmdImprimirListagem.Id = 30
+        Me.cmdImprimirListagem.Name = "cmdImprimirListagem"
+        '
+        'cmdProdutosEtiquetas
+        '
+        Me.cmdProdutosEtiquetas.Caption = "Listagem para Fornecedor"
+        Me.cmdProdutosEtiquetas.Id = 31
+        Me.cmdProdutosEtiquetas.Name = "cmdProdutosEtiquetas"
+        '
+        'BarButtonItem12
+        '
+        Me.BarButtonItem12.Caption = "BarButtonItem12"
+        Me.BarButtonItem12.Id = 28
+        Me.BarButtonItem12.Name = "BarButtonItem12"
+        '
+        'BarButtonItem16
+        '
+        Me.BarButtonItem16.Caption = "Atualizar Recebido/Receber"
+        Me.BarButtonItem16.Id = 32
+        Me.BarButtonItem16.Name = "BarButtonItem16"
+        Me.BarButtonItem16.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'BarSubItem4
+        '
+        Me.BarSubItem4.Caption = "Novo & Lançamento"
+        Me.BarSubItem4.Id = 33
+        Me.BarSubItem4.ImageOptions.SvgImage = CType(resources.GetObject("BarSubItem4.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarSubItem4.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.cmdNovo1), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdNovo2), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdNovo3), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdNovo4), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdNovo5)})
+        Me.BarSubItem4.Name = "BarSubItem4"
+        Me.BarSubItem4.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdNovo1
+        '
+        Me.cmdNovo1.Caption = "Parcelamento"
+        Me.cmdNovo1.Id = 34
+        Me.cmdNovo1.Name = "cmdNovo1"
+        Me.cmdNovo1.Tag = "400100010"
+        '
+        'cmdNovo2
+        '
+        Me.cmdNovo2.Caption = "Parcela Única em Aberto"
+        Me.cmdNovo2.Id = 35
+        Me.cmdNovo2.Name = "cmdNovo2"
+        Me.cmdNovo2.Tag = "400100010"
+        '
+        'cmdNovo3
+        '
+        Me.cmdNovo3.Caption = "Parcela Única Paga"
+        Me.cmdNovo3.Id = 52
+        Me.cmdNovo3.Name = "cmdNovo3"
+        Me.cmdNovo3.Tag = "400100010"
+        '
+        'cmdNovo4
+        '
+        Me.cmdNovo4.Caption = "Lançamento por XML"
+        Me.cmdNovo4.Id = 54
+        Me.cmdNovo4.Name = "cmdNovo4"
+        Me.cmdNovo4.Tag = "400100010"
+        '
+        'cmdNovo5
+        '
+        Me.cmdNovo5.Caption = "Repositório NF-e"
+        Me.cmdNovo5.Id = 53
+        Me.cmdNovo5.Name = "cmdNovo5"
+        Me.cmdNovo5.Tag = "400100010"
+        '
+        'cmdCancelarPedido
+        '
+        Me.cmdCancelarPedido.Caption = "Cancelar Pedido"
+        Me.cmdCancelarPedido.Id = 36
+        Me.cmdCancelarPedido.Name = "cmdCancelarPedido"
+        Me.cmdCancelarPedido.Tag = "100100080"
+        '
+        'cmdExcluirPedido
+        '
+        Me.cmdExcluirPedido.Caption = "Excluir Pedido"
+        Me.cmdExcluirPedido.Id = 37
+        Me.cmdExcluirPedido.Name = "cmdExcluirPedido"
+        Me.cmdExcluirPedido.Tag = "100100110"
+        '
+        'cmdReceber
+        '
+        Me.cmdReceber.Caption = "Receber Mercadoria"
+        Me.cmdReceber.Id = 38
+        Me.cmdReceber.Name = "cmdReceber"
+        Me.cmdReceber.Tag = "100100120"
+        '
+        'cmdStatusRecebido
+        '
+        Me.cmdStatusRecebido.Caption = "Alterar Status para RECEBIDO"
+        Me.cmdStatusRecebido.Id = 39
+        Me.cmdStatusRecebido.Name = "cmdStatusRecebido"
+        Me.cmdStatusRecebido.Tag = "100100130"
+        '
+        'cmdAbrirPedido
+        '
+        Me.cmdAbrirPedido.Caption = "Alterar Status para EM ABERTO"
+        Me.cmdAbrirPedido.Id = 40
+        Me.cmdAbrirPedido.Name = "cmdAbrirPedido"
+        Me.cmdAbrirPedido.Tag = "100100150"
+        '
+        'navLayout
+        '
+        Me.navLayout.Caption = "Layout"
+        Me.navLayout.Id = 41
+        Me.navLayout.ImageOptions.SvgImage = CType(resources.GetObject("navLayout.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navLayout.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.cmdSalvaLayout1), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdExcluiLayout2)})
+        Me.navLayout.Name = "navLayout"
+        Me.navLayout.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdSalvaLayout1
+        '
+        Me.cmdSalvaLayout1.Caption = "Salvar"
+        Me.cmdSalvaLayout1.Id = 42
+        Me.cmdSalvaLayout1.Name = "cmdSalvaLayout1"
+        '
+        'cmdExcluiLayout2
+        '
+        Me.cmdExcluiLayout2.Caption = "Excluir"
+        Me.cmdExcluiLayout2.Id = 43
+        Me.cmdExcluiLayout2.Name = "cmdExcluiLayout2"
+        '
+        'cmdSair1
+        '
+        Me.cmdSair1.Caption = "Sair"
+        Me.cmdSair1.Id = 44
+        Me.cmdSair1.ImageOptions.SvgImage = CType(resources.GetObject("cmdSair1.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdSair1.Name = "cmdSair1"
+        Me.cmdSair1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdImprimir
+        '
+        Me.cmdImprimir.Caption = "Imprimir"
+        Me.cmdImprimir.Id = 45
+        Me.cmdImprimir.ImageOptions.SvgImage = CType(resources.GetObject("cmdImprimir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdImprimir.Name = "cmdImprimir"
+        Me.cmdImprimir.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdImprimir.Tag = "400100070"
+        '
+        'BarSubItem5
+        '
+        Me.BarSubItem5.Caption = "Opções do Cliente"
+        Me.BarSubItem5.Id = 46
+        Me.BarSubItem5.ImageOptions.SvgImage = CType(resources.GetObject("BarSubItem5.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.BarSubItem5.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.cmdVerCliente), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdMotivo), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdAlterarStatus), New DevExpress.XtraBars.LinkPersistInfo(Me.cmdAlterarValor)})
+        Me.BarSubItem5.Name = "BarSubItem5"
+        Me.BarSubItem5.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdVerCliente
+        '
+        Me.cmdVerCliente.Caption = "Ver Cliente"
+        Me.cmdVerCliente.Id = 47
+        Me.cmdVerCliente.Name = "cmdVerCliente"
+        Me.cmdVerCliente.Tag = "100130070"
+        '
+        'cmdMotivo
+        '
+        Me.cmdMotivo.Caption = "Ver Motivo"
+        Me.cmdMotivo.Id = 48
+        Me.cmdMotivo.Name = "cmdMotivo"
+        Me.cmdMotivo.Tag = "100130080"
+        '
+        'cmdAlterarStatus
+        '
+        Me.cmdAlterarStatus.Caption = "Alterar Status"
+        Me.cmdAlterarStatus.Id = 49
+        Me.cmdAlterarStatus.Name = "cmdAlterarStatus"
+        Me.cmdAlterarStatus.Tag = "100130090"
+        '
+        'cmdAlterarValor
+        '
+        Me.cmdAlterarValor.Caption = "Alterar Valor"
+        Me.cmdAlterarValor.Id = 50
+        Me.cmdAlterarValor.Name = "cmdAlterarValor"
+        Me.cmdAlterarValor.Tag = "100130100"
+        '
+        'cmdConferidoRetaguarda
+        '
+        Me.cmdConferidoRetaguarda.Caption = "Conferido Retaguarda"
+        Me.cmdConferidoRetaguarda.Id = 51
+        Me.cmdConferidoRetaguarda.ImageOptions.SvgImage = CType(resources.GetObject("cmdConferidoRetaguarda.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConferidoRetaguarda.Name = "cmdConferidoRetaguarda"
+        Me.cmdConferidoRetaguarda.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdConferidoRetaguarda.Tag = "400100100"
+        '
+        'cmdPedidoCompra
+        '
+        Me.cmdPedidoCompra.Caption = "Buscar Pedido de Compra"
+        Me.cmdPedidoCompra.Id = 55
+        Me.cmdPedidoCompra.ImageOptions.SvgImage = CType(resources.GetObject("cmdPedidoCompra.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdPedidoCompra.Name = "cmdPedidoCompra"
+        Me.cmdPedidoCompra.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdPedidoCompra.Tag = "400100040"
+        '
+        'cmdVerPedidos
+        '
+        Me.cmdVerPedidos.Caption = "Ver Pedidos de Compra"
+        Me.cmdVerPedidos.Id = 56
+        Me.cmdVerPedidos.ImageOptions.SvgImage = CType(resources.GetObject("cmdVerPedidos.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdVerPedidos.Name = "cmdVerPedidos"
+        Me.cmdVerPedidos.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdVerPedidos.Tag = "400100050"
+        '
+        'cmdFornecedor
+        '
+        Me.cmdFornecedor.Caption = "Cadastro do Fornecedor"
+        Me.cmdFornecedor.Id = 57
+        Me.cmdFornecedor.ImageOptions.SvgImage = CType(resources.GetObject("cmdFornecedor.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdFornecedor.Name = "cmdFornecedor"
+        Me.cmdFornecedor.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdFornecedor.Tag = "400100080"
+        '
+        'cmdNCM
+        '
+        Me.cmdNCM.Caption = "Acertar NCM"
+        Me.cmdNCM.Id = 58
+        Me.cmdNCM.ImageOptions.SvgImage = CType(resources.GetObject("cmdNCM.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdNCM.Name = "cmdNCM"
+        Me.cmdNCM.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdNCM.Tag = "400100090"
+        '
+        'cmdZerarDiferenca
+        '
+        Me.cmdZerarDiferenca.Caption = "Zerar Diferença"
+        Me.cmdZerarDiferenca.Id = 59
+        Me.cmdZerarDiferenca.ImageOptions.SvgImage = CType(resources.GetObject("cmdZerarDiferenca.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdZerarDiferenca.Name = "cmdZerarDiferenca"
+        Me.cmdZerarDiferenca.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdZerarDiferenca.Tag = "400100110"
+        '
+        'cmdOutroAno
+        '
+        Me.cmdOutroAno.Caption = "Duplicar para Outro Ano"
+        Me.cmdOutroAno.Id = 60
+        Me.cmdOutroAno.ImageOptions.SvgImage = CType(resources.GetObject("cmdOutroAno.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdOutroAno.Name = "cmdOutroAno"
+        Me.cmdOutroAno.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        Me.cmdOutroAno.Tag = "400100120"
+        '
+        'cmdClonar
+        '
+        Me.cmdClonar.Caption = "Clonar para Outras Lojas"
+        Me.cmdClonar.Id = 61
+        Me.cmdClonar.ImageOptions.SvgImage = CType(resources.GetObject("cmdClonar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdClonar.Name = "cmdClonar"
+        Me.cmdClonar.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdSair2
+        '
+        Me.cmdSair2.Caption = "Sair"
+        Me.cmdSair2.Id = 62
+        Me.cmdSair2.ImageOptions.SvgImage = CType(resources.GetObject("cmdSair2.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdSair2.Name = "cmdSair2"
+        Me.cmdSair2.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'cmdDatas
+        '
+        Me.cmdDatas.Caption = "Atualizar Recebimento"
+        Me.cmdDatas.Id = 63
+        Me.cmdDatas.ImageOptions.SvgImage = CType(resources.GetObject("cmdDatas.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdDatas.Name = "cmdDatas"
+        Me.cmdDatas.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'RibbonPage1
+        '
+        Me.RibbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.tilPrincipal, Me.ribG3})
+        Me.RibbonPage1.Name = "RibbonPage1"
+        Me.RibbonPage1.Text = "Principal"
+        '
+        'tilPrincipal
+        '
+        Me.tilPrincipal.ItemLinks.Add(Me.BarSubItem4)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdEditarLancamento)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdExcluirLanca)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdArquivoDigital)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdConferidoRetaguarda)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdDatas)
+        Me.tilPrincipal.ItemLinks.Add(Me.cmdImprimir)
+        Me.tilPrincipal.Name = "tilPrincipal"
+        '
+        'ribG3
+        '
+        Me.ribG3.ItemLinks.Add(Me.navLayout)
+        Me.ribG3.ItemLinks.Add(Me.cmdSair1)
+        Me.ribG3.Name = "ribG3"
+        '
+        'RibbonPage2
+        '
+        Me.RibbonPage2.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroup2, Me.RibbonPageGroup1})
+        Me.RibbonPage2.Name = "RibbonPage2"
+        Me.RibbonPage2.Text = "Mais Opções"
+        '
+        'RibbonPageGroup2
+        '
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdPedidoCompra)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdVerPedidos)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdFornecedor)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdNCM)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdZerarDiferenca)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdOutroAno)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.cmdClonar)
+        Me.RibbonPageGroup2.Name = "RibbonPageGroup2"
+        '
+        'RibbonPageGroup1
+        '
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.cmdSair2)
+        Me.RibbonPageGroup1.Name = "RibbonPageGroup1"
+        '
+        'frmNotas
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1078, 761)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.RibbonControl1)
+        Me.Controls.Add(Me.NavBarControl2)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmNotas"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Central de Lançamentos - Contas à Pagar"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.RepositoryItemLookUpEdit6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.StatusgeralBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ConsultacnotaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsPagar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        CType(Me.txtLancamento.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl4.ResumeLayout(False)
+        CType(Me.txtNota.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        CType(Me.lookGrupo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CpgrupoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.radioGrupo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        Me.GroupControl2.PerformLayout()
+        CType(Me.radioEmissao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtEmissao2.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtEmissao2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtEmissao1.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtEmissao1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.radioFornecedor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.NavBarControl2.ResumeLayout(False)
+        Me.NavBarGroupControlContainer1.ResumeLayout(False)
+        CType(Me.PanelControl17, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl17.ResumeLayout(False)
+        CType(Me.PanelControl18, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl18.ResumeLayout(False)
+        CType(Me.RibbonControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

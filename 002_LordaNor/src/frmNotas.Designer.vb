@@ -1,0 +1,28 @@
+Partial Class frmNotas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Private tbGrupo As New System.Data.DataTable
+    Private tbStatusSimNao As New System.Data.DataTable
+    Private tbDigitalParametros As New System.Data.DataTable
+    Public tbCentroCusto As New System.Data.DataTable
+    Public tbCPNota As New System.Data.DataTable
+    Public dsXMLNF As New System.Data.DataSet
+    Public tbBuscaFornecedor As New System.Data.DataTable
+    Public tbRepositorioCabec As New System.Data.DataTable
+    Public tbRepositorioDup As New System.Data.DataTable
+End Class

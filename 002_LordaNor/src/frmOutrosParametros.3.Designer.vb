@@ -1,0 +1,4 @@
+Partial Class frmOutrosParametros
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

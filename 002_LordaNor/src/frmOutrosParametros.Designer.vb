@@ -1,0 +1,155 @@
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Data.SqlClient
+Imports DevExpress.XtraEditors
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmOutrosParametros
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl11 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtPrefixoParcelamento As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spMargemRecebimento As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optPontos As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optEstoque As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optRestricao As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optMargemModeloCor As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optBaixaRetroativa As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl12 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spMaximo As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spMinimo As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl13 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optAlteraPrecoAuto As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl17 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spExtensaoVale As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl16 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spParcelasVale As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spDiaVale As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spTamanhoMotivo As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl19 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtObsPedidoVenda As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupControl23 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optAlteraPrecoTroca As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl22 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optOrdemImpressaoCupom As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl20 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optClienteTroca As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl24 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optUsarCodigoEAN As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl25 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spTamanhoMotivoVendaEx As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl27 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl26 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents calDescontoValeAutomatico As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl28 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optDescontoValeAutomaticoPromo As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl18 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl29 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optDescricaoExtrato As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl30 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optImpComprovanteFunc As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl31 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtObsSacolaCliente As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupControl32 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optImpressaoGerencial As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl34 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spQtdDiasRelatorio As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl33 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl35 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optAlteracaoPrecoFechaCaixa As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents fraFTP As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl37 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFTP_imagem As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl38 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFTP_caminho As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl39 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optCompactar As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl40 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFTP_senha As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl41 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFTP_usuario As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl42 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFTP_host As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents fraVelmerex As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtTesteLink As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GroupControl36 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl44 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents spAlertaTransferenciaDias As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl43 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents opttiporecebimentocompra As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl8 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl9 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl46 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optexibirfotopdv As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl45 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optDescricaoItemNFE As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl55 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents spqtddiasmovimentocaixa As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl47 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optTipoTransferenciaAuto As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl48 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optrecebimentocompleto As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl13 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl49 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optLancaPagarConciliacao As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl14 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl50 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optBuscaClienteNome As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl16 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl51 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optStatusInicialPedCompra As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl52 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optTipoExportarGrid As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GroupControl53 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optcustomediaponderada As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl54 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents caldiascupomtroca As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl56 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optpedcompra_usarultimocusto As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl18 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl57 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optTransfCaixaMesmoDia As DevExpress.XtraEditors.RadioGroup
+
+End Class

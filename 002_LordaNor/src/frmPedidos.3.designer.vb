@@ -1,0 +1,52 @@
+Partial Class frmPedidos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cmdNovoPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdEditarPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTEF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdSair As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdVendaSemPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdHistorico As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdSalvarCopia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAjustesGerais As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTroco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents tilPrincipal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribG1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdCopiaPedidoLoja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdProcedimento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAvisosLoja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ribG2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdImprimirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimirPedidoFotos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdImprimirListagem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdProdutosEtiquetas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem4 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents cmdFornecedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAtualizarValorRecebido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdCancelarPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdExcluirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdReceber As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdStatusRecebido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAbrirPedido As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents navLayout As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ribG3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MarcaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsProduto As LordaNor.dsProduto
+    Friend WithEvents cmdMostrarPendentes As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,25 @@
+Partial Class frmProduto
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Private tbComparaModelo As New dsProduto.modeloDataTable()
+    Private dsTabelas As New DataSet()
+    Private tbModelo As New DataTable()
+    Private tbModelo_Cor As New DataTable()
+    Private tbProduto As New DataTable()
+End Class

@@ -1,0 +1,3 @@
+Namespace webLordaNorRetaguarda
+
+End Namespace
