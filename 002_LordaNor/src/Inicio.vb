@@ -1,0 +1,5 @@
+Module Inicio
+    Sub Main()
+        Application.EnableVisualStyles()
+    End Sub
+End Module

@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# Builds everything, starts the database stand-in and runs the xunit tests under Mono.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build LordaNor.sln -c Release -v q -nologo
+if [ -f stubs/SqlServer/start.sh ]; then bash stubs/SqlServer/start.sh; fi
+out=tests/LordaNor.Tests/bin/Release/net48
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+set +e
+MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor | tee /tmp/xunit-lordanor.log
+rc=${PIPESTATUS[0]}
+set -e
+line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
+total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
+errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
+skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+echo "$((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+exit $rc
