@@ -3,7 +3,7 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build LordaNor.sln -c Release -v q -nologo
-if [ -f stubs/SqlServer/start.sh ]; then bash stubs/SqlServer/start.sh; fi
+bash stubs/SqlServer/start.sh --recriar
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e

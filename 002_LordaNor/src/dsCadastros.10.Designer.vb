@@ -9,7 +9,7 @@ Partial Public Class dsCadastros
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function Addvendedor_tipoRow(ByVal codigo As Integer, ByVal descricao As String) As vendedor_tipoRow
+        Public Overloads Function Addvendedor_tipoRow(ByVal codigo As Integer, ByVal descricao As String) As vendedor_tipoRow
             Dim rowvendedor_tipoRow As vendedor_tipoRow = CType(Me.NewRow,vendedor_tipoRow)
             Dim columnValuesArray() As Object = New Object() {codigo, descricao}
             rowvendedor_tipoRow.ItemArray = columnValuesArray

@@ -784,6 +784,7 @@ Partial Class frmMP_Parametros
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
+        InitializeComponentPart5()
 
     End Sub
 

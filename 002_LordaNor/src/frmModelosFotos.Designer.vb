@@ -571,6 +571,7 @@ Partial Class frmModelosFotos
         Me.PanelControl17.ResumeLayout(False)
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelControl2.ResumeLayout(False)
+        InitializeComponentPart2()
         Me.ResumeLayout(False)
 
     End Sub

@@ -592,6 +592,7 @@ Partial Class frmModelosFotosFTP
         Me.PanelControl2.ResumeLayout(False)
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl1.ResumeLayout(False)
+        InitializeComponentPart2()
         Me.ResumeLayout(False)
 
     End Sub

@@ -1,0 +1,3 @@
+' Tela de abertura (exibir_splash / fechar_splash).
+Public Class SplashScreen1
+End Class

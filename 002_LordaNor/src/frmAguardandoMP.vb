@@ -1,0 +1,3 @@
+' Janela de espera do marketplace (exibir_aguardando_marketplace).
+Public Class frmAguardandoMP
+End Class
