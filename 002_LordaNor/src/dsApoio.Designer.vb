@@ -48,66 +48,6 @@ Partial Public Class dsApoio
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property tbselectColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tbselect")
-            End Get
-        End Property
-
-        Public ReadOnly Property tbretornoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tbretorno")
-            End Get
-        End Property
-
-        Public ReadOnly Property camposColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("campos")
-            End Get
-        End Property
-
-        Public ReadOnly Property campochaveColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("campochave")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorchaveColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorchave")
-            End Get
-        End Property
-
-        Public ReadOnly Property campochave2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("campochave2")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorchave2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorchave2")
-            End Get
-        End Property
-
-        Public ReadOnly Property tborderColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tborder")
-            End Get
-        End Property
-
-        Public ReadOnly Property innerjoinColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("innerjoin")
-            End Get
-        End Property
-
-        Public ReadOnly Property campochavestringColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("campochavestring")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -168,96 +108,6 @@ Partial Public Class dsApoio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property tbselect() As String
-            Get
-                Return CType(Me("tbselect"), String)
-            End Get
-            Set
-                Me("tbselect") = value
-            End Set
-        End Property
-
-        Public Property tbretorno() As String
-            Get
-                Return CType(Me("tbretorno"), String)
-            End Get
-            Set
-                Me("tbretorno") = value
-            End Set
-        End Property
-
-        Public Property campos() As String
-            Get
-                Return CType(Me("campos"), String)
-            End Get
-            Set
-                Me("campos") = value
-            End Set
-        End Property
-
-        Public Property campochave() As String
-            Get
-                Return CType(Me("campochave"), String)
-            End Get
-            Set
-                Me("campochave") = value
-            End Set
-        End Property
-
-        Public Property valorchave() As Integer
-            Get
-                Return CType(Me("valorchave"), Integer)
-            End Get
-            Set
-                Me("valorchave") = value
-            End Set
-        End Property
-
-        Public Property campochave2() As String
-            Get
-                Return CType(Me("campochave2"), String)
-            End Get
-            Set
-                Me("campochave2") = value
-            End Set
-        End Property
-
-        Public Property valorchave2() As Integer
-            Get
-                Return CType(Me("valorchave2"), Integer)
-            End Get
-            Set
-                Me("valorchave2") = value
-            End Set
-        End Property
-
-        Public Property tborder() As String
-            Get
-                Return CType(Me("tborder"), String)
-            End Get
-            Set
-                Me("tborder") = value
-            End Set
-        End Property
-
-        Public Property innerjoin() As String
-            Get
-                Return CType(Me("innerjoin"), String)
-            End Get
-            Set
-                Me("innerjoin") = value
-            End Set
-        End Property
-
-        Public Property campochavestring() As String
-            Get
-                Return CType(Me("campochavestring"), String)
-            End Get
-            Set
-                Me("campochavestring") = value
-            End Set
-        End Property
     End Class
 
     Public Class TabelasSelectRowChangeEvent
@@ -299,18 +149,6 @@ Partial Public Class dsApoio
             Me.Columns.Add("registro", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property clienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property registroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("registro")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -372,24 +210,6 @@ Partial Public Class dsApoio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cliente() As String
-            Get
-                Return CType(Me("cliente"), String)
-            End Get
-            Set
-                Me("cliente") = value
-            End Set
-        End Property
-
-        Public Property registro() As String
-            Get
-                Return CType(Me("registro"), String)
-            End Get
-            Set
-                Me("registro") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientes_velmerexRowChangeEvent

@@ -126,30 +126,6 @@ Partial Public Class dsBancas
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -210,42 +186,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property marcar() As Boolean
-            Get
-                Return CType(Me("marcar"), Boolean)
-            End Get
-            Set
-                Me("marcar") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
     End Class
 
     Public Class escolhe_lojaRowChangeEvent
@@ -289,30 +229,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("ordem", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_categoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property descontoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("desconto")
-            End Get
-        End Property
-
-        Public ReadOnly Property ordemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ordem")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -374,42 +290,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_marca() As Integer
-            Get
-                Return CType(Me("cod_marca"), Integer)
-            End Get
-            Set
-                Me("cod_marca") = value
-            End Set
-        End Property
-
-        Public Property cod_categoria() As Integer
-            Get
-                Return CType(Me("cod_categoria"), Integer)
-            End Get
-            Set
-                Me("cod_categoria") = value
-            End Set
-        End Property
-
-        Public Property desconto() As Decimal
-            Get
-                Return CType(Me("desconto"), Decimal)
-            End Get
-            Set
-                Me("desconto") = value
-            End Set
-        End Property
-
-        Public Property ordem() As Integer
-            Get
-                Return CType(Me("ordem"), Integer)
-            End Get
-            Set
-                Me("ordem") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_itensRowChangeEvent
@@ -458,60 +338,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("qtdestoque", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property marca_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property modelo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("modelo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property tamanho_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tamanho_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property precobrutoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precobruto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precoliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdestoqueColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdestoque")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -573,87 +399,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codbarras() As Integer
-            Get
-                Return CType(Me("codbarras"), Integer)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property marca_descricao() As String
-            Get
-                Return CType(Me("marca_descricao"), String)
-            End Get
-            Set
-                Me("marca_descricao") = value
-            End Set
-        End Property
-
-        Public Property modelo_descricao() As String
-            Get
-                Return CType(Me("modelo_descricao"), String)
-            End Get
-            Set
-                Me("modelo_descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property tamanho_descricao() As String
-            Get
-                Return CType(Me("tamanho_descricao"), String)
-            End Get
-            Set
-                Me("tamanho_descricao") = value
-            End Set
-        End Property
-
-        Public Property precobruto() As Decimal
-            Get
-                Return CType(Me("precobruto"), Decimal)
-            End Get
-            Set
-                Me("precobruto") = value
-            End Set
-        End Property
-
-        Public Property precoliquido() As Decimal
-            Get
-                Return CType(Me("precoliquido"), Decimal)
-            End Get
-            Set
-                Me("precoliquido") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property qtdestoque() As Integer
-            Get
-                Return CType(Me("qtdestoque"), Integer)
-            End Get
-            Set
-                Me("qtdestoque") = value
-            End Set
-        End Property
     End Class
 
     Public Class banca_produtos_exibirRowChangeEvent
@@ -699,42 +444,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("precoliquido", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property generoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("genero")
-            End Get
-        End Property
-
-        Public ReadOnly Property categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("categoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property precopadraoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precopadrao")
-            End Get
-        End Property
-
-        Public ReadOnly Property precoliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoliquido")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -796,60 +505,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property marca() As String
-            Get
-                Return CType(Me("marca"), String)
-            End Get
-            Set
-                Me("marca") = value
-            End Set
-        End Property
-
-        Public Property genero() As String
-            Get
-                Return CType(Me("genero"), String)
-            End Get
-            Set
-                Me("genero") = value
-            End Set
-        End Property
-
-        Public Property categoria() As String
-            Get
-                Return CType(Me("categoria"), String)
-            End Get
-            Set
-                Me("categoria") = value
-            End Set
-        End Property
-
-        Public Property precopadrao() As Decimal
-            Get
-                Return CType(Me("precopadrao"), Decimal)
-            End Get
-            Set
-                Me("precopadrao") = value
-            End Set
-        End Property
-
-        Public Property precoliquido() As Decimal
-            Get
-                Return CType(Me("precoliquido"), Decimal)
-            End Get
-            Set
-                Me("precoliquido") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_modelosRowChangeEvent
@@ -895,42 +550,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("precoliquido", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property generoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("genero")
-            End Get
-        End Property
-
-        Public ReadOnly Property categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("categoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property precopadraoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precopadrao")
-            End Get
-        End Property
-
-        Public ReadOnly Property precoliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoliquido")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -992,60 +611,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property marca() As String
-            Get
-                Return CType(Me("marca"), String)
-            End Get
-            Set
-                Me("marca") = value
-            End Set
-        End Property
-
-        Public Property genero() As String
-            Get
-                Return CType(Me("genero"), String)
-            End Get
-            Set
-                Me("genero") = value
-            End Set
-        End Property
-
-        Public Property categoria() As String
-            Get
-                Return CType(Me("categoria"), String)
-            End Get
-            Set
-                Me("categoria") = value
-            End Set
-        End Property
-
-        Public Property precopadrao() As Decimal
-            Get
-                Return CType(Me("precopadrao"), Decimal)
-            End Get
-            Set
-                Me("precopadrao") = value
-            End Set
-        End Property
-
-        Public Property precoliquido() As Decimal
-            Get
-                Return CType(Me("precoliquido"), Decimal)
-            End Get
-            Set
-                Me("precoliquido") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_modelosbrindeRowChangeEvent
@@ -1088,24 +653,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("cod_cabec", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorlistaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorlista")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_cabecColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cabec")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1167,33 +714,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property valorlista() As Decimal
-            Get
-                Return CType(Me("valorlista"), Decimal)
-            End Get
-            Set
-                Me("valorlista") = value
-            End Set
-        End Property
-
-        Public Property cod_cabec() As Integer
-            Get
-                Return CType(Me("cod_cabec"), Integer)
-            End Get
-            Set
-                Me("cod_cabec") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_combolistaRowChangeEvent
@@ -1242,60 +762,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("cod_categoria", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property dtcriacaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtcriacao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtinicioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtinicio")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtfinalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtfinal")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlminimoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlminimo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_categoria")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1357,87 +823,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property dtcriacao() As Date
-            Get
-                Return CType(Me("dtcriacao"), Date)
-            End Get
-            Set
-                Me("dtcriacao") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property dtinicio() As Date
-            Get
-                Return CType(Me("dtinicio"), Date)
-            End Get
-            Set
-                Me("dtinicio") = value
-            End Set
-        End Property
-
-        Public Property dtfinal() As Date
-            Get
-                Return CType(Me("dtfinal"), Date)
-            End Get
-            Set
-                Me("dtfinal") = value
-            End Set
-        End Property
-
-        Public Property vlminimo() As Decimal
-            Get
-                Return CType(Me("vlminimo"), Decimal)
-            End Get
-            Set
-                Me("vlminimo") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property cod_marca() As Integer
-            Get
-                Return CType(Me("cod_marca"), Integer)
-            End Get
-            Set
-                Me("cod_marca") = value
-            End Set
-        End Property
-
-        Public Property cod_categoria() As Integer
-            Get
-                Return CType(Me("cod_categoria"), Integer)
-            End Get
-            Set
-                Me("cod_categoria") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_cabecbrindeRowChangeEvent
@@ -1479,18 +864,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1552,24 +925,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_statusRowChangeEvent
@@ -1616,48 +971,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("cod_status", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property dtcriacaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtcriacao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtinicioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtinicio")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtfinalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtfinal")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1719,69 +1032,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property dtcriacao() As Date
-            Get
-                Return CType(Me("dtcriacao"), Date)
-            End Get
-            Set
-                Me("dtcriacao") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property dtinicio() As Date
-            Get
-                Return CType(Me("dtinicio"), Date)
-            End Get
-            Set
-                Me("dtinicio") = value
-            End Set
-        End Property
-
-        Public Property dtfinal() As Date
-            Get
-                Return CType(Me("dtfinal"), Date)
-            End Get
-            Set
-                Me("dtfinal") = value
-            End Set
-        End Property
-
-        Public Property cod_tipo() As Integer
-            Get
-                Return CType(Me("cod_tipo"), Integer)
-            End Get
-            Set
-                Me("cod_tipo") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_cabecRowChangeEvent
@@ -1823,18 +1073,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1896,24 +1134,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_tipoRowChangeEvent
@@ -1955,18 +1175,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("descricao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2028,24 +1236,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_qtdpadraoRowChangeEvent
@@ -2092,48 +1282,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("valortotal", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property dtcriacaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtcriacao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd")
-            End Get
-        End Property
-
-        Public ReadOnly Property valortotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valortotal")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2195,69 +1343,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property dtcriacao() As Date
-            Get
-                Return CType(Me("dtcriacao"), Date)
-            End Get
-            Set
-                Me("dtcriacao") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cod_tipo() As Integer
-            Get
-                Return CType(Me("cod_tipo"), Integer)
-            End Get
-            Set
-                Me("cod_tipo") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property qtd() As Integer
-            Get
-                Return CType(Me("qtd"), Integer)
-            End Get
-            Set
-                Me("qtd") = value
-            End Set
-        End Property
-
-        Public Property valortotal() As Decimal
-            Get
-                Return CType(Me("valortotal"), Decimal)
-            End Get
-            Set
-                Me("valortotal") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_combocabecRowChangeEvent
@@ -2299,18 +1384,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2372,24 +1445,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_combotipoRowChangeEvent
@@ -2431,18 +1486,6 @@ Partial Public Class dsBancas
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2504,24 +1547,6 @@ Partial Public Class dsBancas
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class pr_combostatusRowChangeEvent

@@ -277,12 +277,6 @@ Partial Public Class dsClientes
             End Get
         End Property
 
-        Public ReadOnly Property cod_lojacadastroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojacadastro")
-            End Get
-        End Property
-
         Public ReadOnly Property datacadastroColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("datacadastro")
@@ -295,27 +289,9 @@ Partial Public Class dsClientes
             End Get
         End Property
 
-        Public ReadOnly Property bloqueiosmsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("bloqueiosms")
-            End Get
-        End Property
-
         Public ReadOnly Property cod_statuscrediarioColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("cod_statuscrediario")
-            End Get
-        End Property
-
-        Public ReadOnly Property negativadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("negativado")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuariocadastroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuariocadastro")
             End Get
         End Property
 
@@ -706,18 +682,6 @@ Partial Public Class dsClientes
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -778,24 +742,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientes_pessoaRowChangeEvent
@@ -837,18 +783,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -910,24 +844,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_sexoRowChangeEvent
@@ -969,18 +885,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1042,24 +946,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientes_ecivilRowChangeEvent
@@ -1101,18 +987,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1174,24 +1048,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientes_grupo1RowChangeEvent
@@ -1233,18 +1089,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1306,24 +1150,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientes_grupo2RowChangeEvent
@@ -1365,18 +1191,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1438,24 +1252,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_mesesRowChangeEvent
@@ -1496,12 +1292,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("sigla", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property siglaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("sigla")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1563,15 +1353,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property sigla() As String
-            Get
-                Return CType(Me("sigla"), String)
-            End Get
-            Set
-                Me("sigla") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_estadoRowChangeEvent
@@ -1808,102 +1589,6 @@ Partial Public Class dsClientes
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property codsexoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codsexo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codecivilColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codecivil")
-            End Get
-        End Property
-
-        Public ReadOnly Property nascimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nascimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property diamesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("diames")
-            End Get
-        End Property
-
-        Public ReadOnly Property fonecelularColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fonecelular")
-            End Get
-        End Property
-
-        Public ReadOnly Property emailColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("email")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojacadastroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojacadastro")
-            End Get
-        End Property
-
-        Public ReadOnly Property datacadastroincialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("datacadastroincial")
-            End Get
-        End Property
-
-        Public ReadOnly Property datacadastroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("datacadastro")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtultimacompraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtultimacompra")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdetotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdetotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property valortotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valortotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property ticketmedioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ticketmedio")
-            End Get
-        End Property
-
-        Public ReadOnly Property diasnaocompraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("diasnaocompra")
-            End Get
-        End Property
-
-        Public ReadOnly Property cpfColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cpf")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1964,150 +1649,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property codsexo() As Integer
-            Get
-                Return CType(Me("codsexo"), Integer)
-            End Get
-            Set
-                Me("codsexo") = value
-            End Set
-        End Property
-
-        Public Property codecivil() As Integer
-            Get
-                Return CType(Me("codecivil"), Integer)
-            End Get
-            Set
-                Me("codecivil") = value
-            End Set
-        End Property
-
-        Public Property nascimento() As Date
-            Get
-                Return CType(Me("nascimento"), Date)
-            End Get
-            Set
-                Me("nascimento") = value
-            End Set
-        End Property
-
-        Public Property diames() As String
-            Get
-                Return CType(Me("diames"), String)
-            End Get
-            Set
-                Me("diames") = value
-            End Set
-        End Property
-
-        Public Property fonecelular() As String
-            Get
-                Return CType(Me("fonecelular"), String)
-            End Get
-            Set
-                Me("fonecelular") = value
-            End Set
-        End Property
-
-        Public Property email() As String
-            Get
-                Return CType(Me("email"), String)
-            End Get
-            Set
-                Me("email") = value
-            End Set
-        End Property
-
-        Public Property cod_lojacadastro() As Integer
-            Get
-                Return CType(Me("cod_lojacadastro"), Integer)
-            End Get
-            Set
-                Me("cod_lojacadastro") = value
-            End Set
-        End Property
-
-        Public Property datacadastroincial() As Date
-            Get
-                Return CType(Me("datacadastroincial"), Date)
-            End Get
-            Set
-                Me("datacadastroincial") = value
-            End Set
-        End Property
-
-        Public Property datacadastro() As Date
-            Get
-                Return CType(Me("datacadastro"), Date)
-            End Get
-            Set
-                Me("datacadastro") = value
-            End Set
-        End Property
-
-        Public Property dtultimacompra() As Date
-            Get
-                Return CType(Me("dtultimacompra"), Date)
-            End Get
-            Set
-                Me("dtultimacompra") = value
-            End Set
-        End Property
-
-        Public Property qtdetotal() As Decimal
-            Get
-                Return CType(Me("qtdetotal"), Decimal)
-            End Get
-            Set
-                Me("qtdetotal") = value
-            End Set
-        End Property
-
-        Public Property valortotal() As Decimal
-            Get
-                Return CType(Me("valortotal"), Decimal)
-            End Get
-            Set
-                Me("valortotal") = value
-            End Set
-        End Property
-
-        Public Property ticketmedio() As Decimal
-            Get
-                Return CType(Me("ticketmedio"), Decimal)
-            End Get
-            Set
-                Me("ticketmedio") = value
-            End Set
-        End Property
-
-        Public Property diasnaocompra() As String
-            Get
-                Return CType(Me("diasnaocompra"), String)
-            End Get
-            Set
-                Me("diasnaocompra") = value
-            End Set
-        End Property
-
-        Public Property cpf() As String
-            Get
-                Return CType(Me("cpf"), String)
-            End Get
-            Set
-                Me("cpf") = value
-            End Set
-        End Property
     End Class
 
     Public Class clientesRFVRowChangeEvent
@@ -2156,60 +1697,6 @@ Partial Public Class dsClientes
             Me.Columns.Add("fantasia", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdtotalvendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdtotalvendas")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdnovoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdnovo")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdantigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdantigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdsemvinculoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdsemvinculo")
-            End Get
-        End Property
-
-        Public ReadOnly Property pernovosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pernovos")
-            End Get
-        End Property
-
-        Public ReadOnly Property pergeralColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pergeral")
-            End Get
-        End Property
-
-        Public ReadOnly Property persemvinculoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("persemvinculo")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2271,87 +1758,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property qtdtotalvendas() As Integer
-            Get
-                Return CType(Me("qtdtotalvendas"), Integer)
-            End Get
-            Set
-                Me("qtdtotalvendas") = value
-            End Set
-        End Property
-
-        Public Property qtdnovo() As Integer
-            Get
-                Return CType(Me("qtdnovo"), Integer)
-            End Get
-            Set
-                Me("qtdnovo") = value
-            End Set
-        End Property
-
-        Public Property qtdantigo() As Integer
-            Get
-                Return CType(Me("qtdantigo"), Integer)
-            End Get
-            Set
-                Me("qtdantigo") = value
-            End Set
-        End Property
-
-        Public Property qtdsemvinculo() As Integer
-            Get
-                Return CType(Me("qtdsemvinculo"), Integer)
-            End Get
-            Set
-                Me("qtdsemvinculo") = value
-            End Set
-        End Property
-
-        Public Property pernovos() As Decimal
-            Get
-                Return CType(Me("pernovos"), Decimal)
-            End Get
-            Set
-                Me("pernovos") = value
-            End Set
-        End Property
-
-        Public Property pergeral() As Decimal
-            Get
-                Return CType(Me("pergeral"), Decimal)
-            End Get
-            Set
-                Me("pergeral") = value
-            End Set
-        End Property
-
-        Public Property persemvinculo() As Decimal
-            Get
-                Return CType(Me("persemvinculo"), Decimal)
-            End Get
-            Set
-                Me("persemvinculo") = value
-            End Set
-        End Property
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
     End Class
 
     Public Class efetividade_cadastroRowChangeEvent
@@ -2415,144 +1821,6 @@ Partial Public Class dsClientes
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property datacadastroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("datacadastro")
-            End Get
-        End Property
-
-        Public ReadOnly Property fonecomColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fonecom")
-            End Get
-        End Property
-
-        Public ReadOnly Property foneresColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("foneres")
-            End Get
-        End Property
-
-        Public ReadOnly Property fonecelularColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fonecelular")
-            End Get
-        End Property
-
-        Public ReadOnly Property diamesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("diames")
-            End Get
-        End Property
-
-        Public ReadOnly Property nascimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nascimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property ecivil_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ecivil_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property sexo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("sexo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property emailColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("email")
-            End Get
-        End Property
-
-        Public ReadOnly Property estadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estado")
-            End Get
-        End Property
-
-        Public ReadOnly Property cidadeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cidade")
-            End Get
-        End Property
-
-        Public ReadOnly Property bairroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("bairro")
-            End Get
-        End Property
-
-        Public ReadOnly Property complementoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("complemento")
-            End Get
-        End Property
-
-        Public ReadOnly Property numeroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("numero")
-            End Get
-        End Property
-
-        Public ReadOnly Property logradouroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("logradouro")
-            End Get
-        End Property
-
-        Public ReadOnly Property tipologradouroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tipologradouro")
-            End Get
-        End Property
-
-        Public ReadOnly Property cepColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cep")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
-        Public ReadOnly Property cpfColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cpf")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo2_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo2_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo1_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo1_descricao")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2613,213 +1881,6 @@ Partial Public Class dsClientes
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property datacadastro() As Date
-            Get
-                Return CType(Me("datacadastro"), Date)
-            End Get
-            Set
-                Me("datacadastro") = value
-            End Set
-        End Property
-
-        Public Property fonecom() As String
-            Get
-                Return CType(Me("fonecom"), String)
-            End Get
-            Set
-                Me("fonecom") = value
-            End Set
-        End Property
-
-        Public Property foneres() As String
-            Get
-                Return CType(Me("foneres"), String)
-            End Get
-            Set
-                Me("foneres") = value
-            End Set
-        End Property
-
-        Public Property fonecelular() As String
-            Get
-                Return CType(Me("fonecelular"), String)
-            End Get
-            Set
-                Me("fonecelular") = value
-            End Set
-        End Property
-
-        Public Property diames() As String
-            Get
-                Return CType(Me("diames"), String)
-            End Get
-            Set
-                Me("diames") = value
-            End Set
-        End Property
-
-        Public Property nascimento() As Date
-            Get
-                Return CType(Me("nascimento"), Date)
-            End Get
-            Set
-                Me("nascimento") = value
-            End Set
-        End Property
-
-        Public Property ecivil_descricao() As String
-            Get
-                Return CType(Me("ecivil_descricao"), String)
-            End Get
-            Set
-                Me("ecivil_descricao") = value
-            End Set
-        End Property
-
-        Public Property sexo_descricao() As String
-            Get
-                Return CType(Me("sexo_descricao"), String)
-            End Get
-            Set
-                Me("sexo_descricao") = value
-            End Set
-        End Property
-
-        Public Property email() As String
-            Get
-                Return CType(Me("email"), String)
-            End Get
-            Set
-                Me("email") = value
-            End Set
-        End Property
-
-        Public Property estado() As String
-            Get
-                Return CType(Me("estado"), String)
-            End Get
-            Set
-                Me("estado") = value
-            End Set
-        End Property
-
-        Public Property cidade() As String
-            Get
-                Return CType(Me("cidade"), String)
-            End Get
-            Set
-                Me("cidade") = value
-            End Set
-        End Property
-
-        Public Property bairro() As String
-            Get
-                Return CType(Me("bairro"), String)
-            End Get
-            Set
-                Me("bairro") = value
-            End Set
-        End Property
-
-        Public Property complemento() As String
-            Get
-                Return CType(Me("complemento"), String)
-            End Get
-            Set
-                Me("complemento") = value
-            End Set
-        End Property
-
-        Public Property numero() As String
-            Get
-                Return CType(Me("numero"), String)
-            End Get
-            Set
-                Me("numero") = value
-            End Set
-        End Property
-
-        Public Property logradouro() As String
-            Get
-                Return CType(Me("logradouro"), String)
-            End Get
-            Set
-                Me("logradouro") = value
-            End Set
-        End Property
-
-        Public Property tipologradouro() As String
-            Get
-                Return CType(Me("tipologradouro"), String)
-            End Get
-            Set
-                Me("tipologradouro") = value
-            End Set
-        End Property
-
-        Public Property cep() As String
-            Get
-                Return CType(Me("cep"), String)
-            End Get
-            Set
-                Me("cep") = value
-            End Set
-        End Property
-
-        Public Property obs() As String
-            Get
-                Return CType(Me("obs"), String)
-            End Get
-            Set
-                Me("obs") = value
-            End Set
-        End Property
-
-        Public Property cnpj() As String
-            Get
-                Return CType(Me("cnpj"), String)
-            End Get
-            Set
-                Me("cnpj") = value
-            End Set
-        End Property
-
-        Public Property cpf() As String
-            Get
-                Return CType(Me("cpf"), String)
-            End Get
-            Set
-                Me("cpf") = value
-            End Set
-        End Property
-
-        Public Property grupo2_descricao() As String
-            Get
-                Return CType(Me("grupo2_descricao"), String)
-            End Get
-            Set
-                Me("grupo2_descricao") = value
-            End Set
-        End Property
-
-        Public Property grupo1_descricao() As String
-            Get
-                Return CType(Me("grupo1_descricao"), String)
-            End Get
-            Set
-                Me("grupo1_descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class cliente_resumoRowChangeEvent

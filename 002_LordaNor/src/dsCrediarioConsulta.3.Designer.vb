@@ -61,18 +61,6 @@ Partial Public Class dsCrediarioConsulta
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property dataexibeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dataexibe")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorexibeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorexibe")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -133,24 +121,6 @@ Partial Public Class dsCrediarioConsulta
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property dataexibe() As Date
-            Get
-                Return CType(Me("dataexibe"), Date)
-            End Get
-            Set
-                Me("dataexibe") = value
-            End Set
-        End Property
-
-        Public Property valorexibe() As Decimal
-            Get
-                Return CType(Me("valorexibe"), Decimal)
-            End Get
-            Set
-                Me("valorexibe") = value
-            End Set
-        End Property
     End Class
 
     Public Class consulta_agrupadoRowChangeEvent
@@ -186,12 +156,66 @@ Partial Public Class dsCrediarioConsulta
             MyBase.New(rb)
         End Sub
 
-        Public Property nome() As String
+        Public Property cod_lojacadastro() As Integer
             Get
-                Return CType(Me("nome"), String)
+                Return CType(Me("cod_lojacadastro"), Integer)
             End Get
             Set
-                Me("nome") = value
+                Me("cod_lojacadastro") = value
+            End Set
+        End Property
+
+        Public Property cod_statuscrediario() As Integer
+            Get
+                Return CType(Me("cod_statuscrediario"), Integer)
+            End Get
+            Set
+                Me("cod_statuscrediario") = value
+            End Set
+        End Property
+
+        Public Property codcli() As Integer
+            Get
+                Return CType(Me("codcli"), Integer)
+            End Get
+            Set
+                Me("codcli") = value
+            End Set
+        End Property
+
+        Public Property codloja() As Integer
+            Get
+                Return CType(Me("codloja"), Integer)
+            End Get
+            Set
+                Me("codloja") = value
+            End Set
+        End Property
+
+        Public Property codplano() As Integer
+            Get
+                Return CType(Me("codplano"), Integer)
+            End Get
+            Set
+                Me("codplano") = value
+            End Set
+        End Property
+
+        Public Property cpf() As String
+            Get
+                Return CType(Me("cpf"), String)
+            End Get
+            Set
+                Me("cpf") = value
+            End Set
+        End Property
+
+        Public Property dataultimocontato() As Date
+            Get
+                Return CType(Me("dataultimocontato"), Date)
+            End Get
+            Set
+                Me("dataultimocontato") = value
             End Set
         End Property
 
@@ -204,12 +228,84 @@ Partial Public Class dsCrediarioConsulta
             End Set
         End Property
 
+        Public Property fonecelular() As String
+            Get
+                Return CType(Me("fonecelular"), String)
+            End Get
+            Set
+                Me("fonecelular") = value
+            End Set
+        End Property
+
+        Public Property fonecom() As String
+            Get
+                Return CType(Me("fonecom"), String)
+            End Get
+            Set
+                Me("fonecom") = value
+            End Set
+        End Property
+
+        Public Property foneres() As String
+            Get
+                Return CType(Me("foneres"), String)
+            End Get
+            Set
+                Me("foneres") = value
+            End Set
+        End Property
+
+        Public Property hremissao() As TimeSpan
+            Get
+                Return CType(Me("hremissao"), TimeSpan)
+            End Get
+            Set
+                Me("hremissao") = value
+            End Set
+        End Property
+
         Public Property ncontrato() As String
             Get
                 Return CType(Me("ncontrato"), String)
             End Get
             Set
                 Me("ncontrato") = value
+            End Set
+        End Property
+
+        Public Property negativado() As Integer
+            Get
+                Return CType(Me("negativado"), Integer)
+            End Get
+            Set
+                Me("negativado") = value
+            End Set
+        End Property
+
+        Public Property nome() As String
+            Get
+                Return CType(Me("nome"), String)
+            End Get
+            Set
+                Me("nome") = value
+            End Set
+        End Property
+
+        Public Property nome_usuario() As String
+            Get
+                Return CType(Me("nome_usuario"), String)
+            End Get
+            Set
+                Me("nome_usuario") = value
+            End Set
+        End Property
+
+        Public Property qtdparcelas() As Integer
+            Get
+                Return CType(Me("qtdparcelas"), Integer)
+            End Get
+            Set
+                Me("qtdparcelas") = value
             End Set
         End Property
 
@@ -255,114 +351,6 @@ Partial Public Class dsCrediarioConsulta
             End Get
             Set
                 Me("vltotal") = value
-            End Set
-        End Property
-
-        Public Property negativado() As Integer
-            Get
-                Return CType(Me("negativado"), Integer)
-            End Get
-            Set
-                Me("negativado") = value
-            End Set
-        End Property
-
-        Public Property dataultimocontato() As Date
-            Get
-                Return CType(Me("dataultimocontato"), Date)
-            End Get
-            Set
-                Me("dataultimocontato") = value
-            End Set
-        End Property
-
-        Public Property cpf() As String
-            Get
-                Return CType(Me("cpf"), String)
-            End Get
-            Set
-                Me("cpf") = value
-            End Set
-        End Property
-
-        Public Property fonecelular() As String
-            Get
-                Return CType(Me("fonecelular"), String)
-            End Get
-            Set
-                Me("fonecelular") = value
-            End Set
-        End Property
-
-        Public Property foneres() As String
-            Get
-                Return CType(Me("foneres"), String)
-            End Get
-            Set
-                Me("foneres") = value
-            End Set
-        End Property
-
-        Public Property fonecom() As String
-            Get
-                Return CType(Me("fonecom"), String)
-            End Get
-            Set
-                Me("fonecom") = value
-            End Set
-        End Property
-
-        Public Property cod_statuscrediario() As Integer
-            Get
-                Return CType(Me("cod_statuscrediario"), Integer)
-            End Get
-            Set
-                Me("cod_statuscrediario") = value
-            End Set
-        End Property
-
-        Public Property codloja() As Integer
-            Get
-                Return CType(Me("codloja"), Integer)
-            End Get
-            Set
-                Me("codloja") = value
-            End Set
-        End Property
-
-        Public Property cod_lojacadastro() As Integer
-            Get
-                Return CType(Me("cod_lojacadastro"), Integer)
-            End Get
-            Set
-                Me("cod_lojacadastro") = value
-            End Set
-        End Property
-
-        Public Property qtdparcelas() As Integer
-            Get
-                Return CType(Me("qtdparcelas"), Integer)
-            End Get
-            Set
-                Me("qtdparcelas") = value
-            End Set
-        End Property
-
-        Public Property hremissao() As TimeSpan
-            Get
-                Return CType(Me("hremissao"), TimeSpan)
-            End Get
-            Set
-                Me("hremissao") = value
-            End Set
-        End Property
-
-        Public Property nome_usuario() As String
-            Get
-                Return CType(Me("nome_usuario"), String)
-            End Get
-            Set
-                Me("nome_usuario") = value
             End Set
         End Property
 
@@ -706,84 +694,6 @@ Partial Public Class dsCrediarioConsulta
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codlojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdcontratosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdcontratos")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdcontratosacordoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdcontratosacordo")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorcompraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorcompra")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorentradaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorentrada")
-            End Get
-        End Property
-
-        Public ReadOnly Property valortotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valortotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdparcvencColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdparcvenc")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlparcvencColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlparcvenc")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdparcvencpagaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdparcvencpaga")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlparcvencpagaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlparcvencpaga")
-            End Get
-        End Property
-
-        Public ReadOnly Property inadimplenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("inadimplencia")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdparcpagaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdparcpaga")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlparcpagaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlparcpaga")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -844,123 +754,6 @@ Partial Public Class dsCrediarioConsulta
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codloja() As Integer
-            Get
-                Return CType(Me("codloja"), Integer)
-            End Get
-            Set
-                Me("codloja") = value
-            End Set
-        End Property
-
-        Public Property qtdcontratos() As Integer
-            Get
-                Return CType(Me("qtdcontratos"), Integer)
-            End Get
-            Set
-                Me("qtdcontratos") = value
-            End Set
-        End Property
-
-        Public Property qtdcontratosacordo() As Integer
-            Get
-                Return CType(Me("qtdcontratosacordo"), Integer)
-            End Get
-            Set
-                Me("qtdcontratosacordo") = value
-            End Set
-        End Property
-
-        Public Property valorcompra() As Decimal
-            Get
-                Return CType(Me("valorcompra"), Decimal)
-            End Get
-            Set
-                Me("valorcompra") = value
-            End Set
-        End Property
-
-        Public Property valorentrada() As Decimal
-            Get
-                Return CType(Me("valorentrada"), Decimal)
-            End Get
-            Set
-                Me("valorentrada") = value
-            End Set
-        End Property
-
-        Public Property valortotal() As Decimal
-            Get
-                Return CType(Me("valortotal"), Decimal)
-            End Get
-            Set
-                Me("valortotal") = value
-            End Set
-        End Property
-
-        Public Property qtdparcvenc() As Integer
-            Get
-                Return CType(Me("qtdparcvenc"), Integer)
-            End Get
-            Set
-                Me("qtdparcvenc") = value
-            End Set
-        End Property
-
-        Public Property vlparcvenc() As Decimal
-            Get
-                Return CType(Me("vlparcvenc"), Decimal)
-            End Get
-            Set
-                Me("vlparcvenc") = value
-            End Set
-        End Property
-
-        Public Property qtdparcvencpaga() As Integer
-            Get
-                Return CType(Me("qtdparcvencpaga"), Integer)
-            End Get
-            Set
-                Me("qtdparcvencpaga") = value
-            End Set
-        End Property
-
-        Public Property vlparcvencpaga() As Decimal
-            Get
-                Return CType(Me("vlparcvencpaga"), Decimal)
-            End Get
-            Set
-                Me("vlparcvencpaga") = value
-            End Set
-        End Property
-
-        Public Property inadimplencia() As String
-            Get
-                Return CType(Me("inadimplencia"), String)
-            End Get
-            Set
-                Me("inadimplencia") = value
-            End Set
-        End Property
-
-        Public Property qtdparcpaga() As Integer
-            Get
-                Return CType(Me("qtdparcpaga"), Integer)
-            End Get
-            Set
-                Me("qtdparcpaga") = value
-            End Set
-        End Property
-
-        Public Property vlparcpaga() As Decimal
-            Get
-                Return CType(Me("vlparcpaga"), Decimal)
-            End Get
-            Set
-                Me("vlparcpaga") = value
-            End Set
-        End Property
     End Class
 
     Public Class geral_crediariolojaRowChangeEvent
@@ -1008,54 +801,6 @@ Partial Public Class dsCrediarioConsulta
             Me.Columns.Add("ano", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property abertoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("aberto")
-            End Get
-        End Property
-
-        Public ReadOnly Property atrasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("atrasado")
-            End Get
-        End Property
-
-        Public ReadOnly Property pagoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pago")
-            End Get
-        End Property
-
-        Public ReadOnly Property totalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("total")
-            End Get
-        End Property
-
-        Public ReadOnly Property percentualColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("percentual")
-            End Get
-        End Property
-
-        Public ReadOnly Property mesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("mes")
-            End Get
-        End Property
-
-        Public ReadOnly Property anoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ano")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1117,78 +862,6 @@ Partial Public Class dsCrediarioConsulta
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property aberto() As String
-            Get
-                Return CType(Me("aberto"), String)
-            End Get
-            Set
-                Me("aberto") = value
-            End Set
-        End Property
-
-        Public Property atrasado() As String
-            Get
-                Return CType(Me("atrasado"), String)
-            End Get
-            Set
-                Me("atrasado") = value
-            End Set
-        End Property
-
-        Public Property pago() As String
-            Get
-                Return CType(Me("pago"), String)
-            End Get
-            Set
-                Me("pago") = value
-            End Set
-        End Property
-
-        Public Property total() As Single
-            Get
-                Return CType(Me("total"), Single)
-            End Get
-            Set
-                Me("total") = value
-            End Set
-        End Property
-
-        Public Property percentual() As Decimal
-            Get
-                Return CType(Me("percentual"), Decimal)
-            End Get
-            Set
-                Me("percentual") = value
-            End Set
-        End Property
-
-        Public Property mes() As Integer
-            Get
-                Return CType(Me("mes"), Integer)
-            End Get
-            Set
-                Me("mes") = value
-            End Set
-        End Property
-
-        Public Property ano() As Integer
-            Get
-                Return CType(Me("ano"), Integer)
-            End Get
-            Set
-                Me("ano") = value
-            End Set
-        End Property
     End Class
 
     Public Class resumo_mensalRowChangeEvent

@@ -13,8 +13,8 @@ Partial Public Class dsCrediarioImp
         MyBase.Tables.Add(New cred_parcelaDataTable)
         MyBase.Tables.Add(New auxprotestoDataTable)
         MyBase.Tables.Add(New endereco01DataTable)
-        MyBase.Tables.Add(New carne03DataTable)
         MyBase.Tables.Add(New carne02DataTable)
+        MyBase.Tables.Add(New carne03DataTable)
         Me.EndInit
     End Sub
 
@@ -42,15 +42,15 @@ Partial Public Class dsCrediarioImp
         End Get
     End Property
 
-    Public ReadOnly Property carne03() As carne03DataTable
-        Get
-            Return CType(MyBase.Tables("carne03"), carne03DataTable)
-        End Get
-    End Property
-
     Public ReadOnly Property carne02() As carne02DataTable
         Get
             Return CType(MyBase.Tables("carne02"), carne02DataTable)
+        End Get
+    End Property
+
+    Public ReadOnly Property carne03() As carne03DataTable
+        Get
+            Return CType(MyBase.Tables("carne03"), carne03DataTable)
         End Get
     End Property
 
@@ -74,60 +74,6 @@ Partial Public Class dsCrediarioImp
             Me.Columns.Add("cpfcliente", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descrparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descrparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
-        Public ReadOnly Property ncontratoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncontrato")
-            End Get
-        End Property
-
-        Public ReadOnly Property enderecolojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("enderecoloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cidadelojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cidadeloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property fonelojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("foneloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nomecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cpfclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cpfcliente")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -189,87 +135,6 @@ Partial Public Class dsCrediarioImp
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descrparcela() As String
-            Get
-                Return CType(Me("descrparcela"), String)
-            End Get
-            Set
-                Me("descrparcela") = value
-            End Set
-        End Property
-
-        Public Property vencimento() As String
-            Get
-                Return CType(Me("vencimento"), String)
-            End Get
-            Set
-                Me("vencimento") = value
-            End Set
-        End Property
-
-        Public Property valor() As String
-            Get
-                Return CType(Me("valor"), String)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
-
-        Public Property ncontrato() As String
-            Get
-                Return CType(Me("ncontrato"), String)
-            End Get
-            Set
-                Me("ncontrato") = value
-            End Set
-        End Property
-
-        Public Property enderecoloja() As String
-            Get
-                Return CType(Me("enderecoloja"), String)
-            End Get
-            Set
-                Me("enderecoloja") = value
-            End Set
-        End Property
-
-        Public Property cidadeloja() As String
-            Get
-                Return CType(Me("cidadeloja"), String)
-            End Get
-            Set
-                Me("cidadeloja") = value
-            End Set
-        End Property
-
-        Public Property foneloja() As String
-            Get
-                Return CType(Me("foneloja"), String)
-            End Get
-            Set
-                Me("foneloja") = value
-            End Set
-        End Property
-
-        Public Property nomecliente() As String
-            Get
-                Return CType(Me("nomecliente"), String)
-            End Get
-            Set
-                Me("nomecliente") = value
-            End Set
-        End Property
-
-        Public Property cpfcliente() As String
-            Get
-                Return CType(Me("cpfcliente"), String)
-            End Get
-            Set
-                Me("cpfcliente") = value
-            End Set
-        End Property
     End Class
 
     Public Class carne01RowChangeEvent
@@ -327,12 +192,6 @@ Partial Public Class dsCrediarioImp
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property ncontratoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncontrato")
-            End Get
-        End Property
-
         Public ReadOnly Property descrparcelaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("descrparcela")
@@ -363,18 +222,6 @@ Partial Public Class dsCrediarioImp
             End Get
         End Property
 
-        Public ReadOnly Property diasatrasoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("diasatraso")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorcorrigidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorcorrigido")
-            End Get
-        End Property
-
         Public ReadOnly Property vlpagoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("vlpago")
@@ -384,48 +231,6 @@ Partial Public Class dsCrediarioImp
         Public ReadOnly Property ndocColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("ndoc")
-            End Get
-        End Property
-
-        Public ReadOnly Property protestoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("protesto")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorprotestoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorprotesto")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorcorrigidoavistaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorcorrigidoavista")
-            End Get
-        End Property
-
-        Public ReadOnly Property jurosparceladoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("jurosparcelado")
-            End Get
-        End Property
-
-        Public ReadOnly Property jurosavistaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("jurosavista")
             End Get
         End Property
 
@@ -684,18 +489,6 @@ Partial Public Class dsCrediarioImp
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -756,24 +549,6 @@ Partial Public Class dsCrediarioImp
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class auxprotestoRowChangeEvent
@@ -817,30 +592,6 @@ Partial Public Class dsCrediarioImp
             Me.Columns.Add("linha04", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property linha01Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha01")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha02Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha02")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha03Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha03")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha04Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha04")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -902,42 +653,6 @@ Partial Public Class dsCrediarioImp
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property linha01() As String
-            Get
-                Return CType(Me("linha01"), String)
-            End Get
-            Set
-                Me("linha01") = value
-            End Set
-        End Property
-
-        Public Property linha02() As String
-            Get
-                Return CType(Me("linha02"), String)
-            End Get
-            Set
-                Me("linha02") = value
-            End Set
-        End Property
-
-        Public Property linha03() As String
-            Get
-                Return CType(Me("linha03"), String)
-            End Get
-            Set
-                Me("linha03") = value
-            End Set
-        End Property
-
-        Public Property linha04() As String
-            Get
-                Return CType(Me("linha04"), String)
-            End Get
-            Set
-                Me("linha04") = value
-            End Set
-        End Property
     End Class
 
     Public Class endereco01RowChangeEvent
@@ -954,250 +669,6 @@ Partial Public Class dsCrediarioImp
         End Sub
 
         Public ReadOnly Property Row() As endereco01Row
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub carne03RowChangeEventHandler(ByVal sender As Object, ByVal e As carne03RowChangeEvent)
-
-    Partial Public Class carne03DataTable
-        Inherits Global.System.Data.TypedTableBase(Of carne03Row)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "carne03"
-            Me.BeginInit
-            Me.Columns.Add("descrparcela1", GetType(String))
-            Me.Columns.Add("vencimento1", GetType(String))
-            Me.Columns.Add("valor1", GetType(String))
-            Me.Columns.Add("descrparcela2", GetType(String))
-            Me.Columns.Add("vencimento2", GetType(String))
-            Me.Columns.Add("valor2", GetType(String))
-            Me.Columns.Add("descrparcela3", GetType(String))
-            Me.Columns.Add("vencimento3", GetType(String))
-            Me.Columns.Add("valor3", GetType(String))
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property descrparcela1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descrparcela1")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimento1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento1")
-            End Get
-        End Property
-
-        Public ReadOnly Property valor1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor1")
-            End Get
-        End Property
-
-        Public ReadOnly Property descrparcela2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descrparcela2")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimento2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento2")
-            End Get
-        End Property
-
-        Public ReadOnly Property valor2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor2")
-            End Get
-        End Property
-
-        Public ReadOnly Property descrparcela3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descrparcela3")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimento3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento3")
-            End Get
-        End Property
-
-        Public ReadOnly Property valor3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor3")
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As carne03Row
-            Get
-                Return CType(Me.Rows(index), carne03Row)
-            End Get
-        End Property
-
-        Public Event carne03RowChanging As carne03RowChangeEventHandler
-        Public Event carne03RowChanged As carne03RowChangeEventHandler
-        Public Event carne03RowDeleting As carne03RowChangeEventHandler
-        Public Event carne03RowDeleted As carne03RowChangeEventHandler
-
-        Public Function Newcarne03Row() As carne03Row
-            Return CType(Me.NewRow, carne03Row)
-        End Function
-
-        Public Sub Addcarne03Row(ByVal row As carne03Row)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New carne03Row(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(carne03Row)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent carne03RowChanging(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent carne03RowChanged(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent carne03RowDeleting(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent carne03RowDeleted(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class carne03Row
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-
-        Public Property descrparcela1() As String
-            Get
-                Return CType(Me("descrparcela1"), String)
-            End Get
-            Set
-                Me("descrparcela1") = value
-            End Set
-        End Property
-
-        Public Property vencimento1() As String
-            Get
-                Return CType(Me("vencimento1"), String)
-            End Get
-            Set
-                Me("vencimento1") = value
-            End Set
-        End Property
-
-        Public Property valor1() As String
-            Get
-                Return CType(Me("valor1"), String)
-            End Get
-            Set
-                Me("valor1") = value
-            End Set
-        End Property
-
-        Public Property descrparcela2() As String
-            Get
-                Return CType(Me("descrparcela2"), String)
-            End Get
-            Set
-                Me("descrparcela2") = value
-            End Set
-        End Property
-
-        Public Property vencimento2() As String
-            Get
-                Return CType(Me("vencimento2"), String)
-            End Get
-            Set
-                Me("vencimento2") = value
-            End Set
-        End Property
-
-        Public Property valor2() As String
-            Get
-                Return CType(Me("valor2"), String)
-            End Get
-            Set
-                Me("valor2") = value
-            End Set
-        End Property
-
-        Public Property descrparcela3() As String
-            Get
-                Return CType(Me("descrparcela3"), String)
-            End Get
-            Set
-                Me("descrparcela3") = value
-            End Set
-        End Property
-
-        Public Property vencimento3() As String
-            Get
-                Return CType(Me("vencimento3"), String)
-            End Get
-            Set
-                Me("vencimento3") = value
-            End Set
-        End Property
-
-        Public Property valor3() As String
-            Get
-                Return CType(Me("valor3"), String)
-            End Get
-            Set
-                Me("valor3") = value
-            End Set
-        End Property
-    End Class
-
-    Public Class carne03RowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As carne03Row
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As carne03Row, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As carne03Row
             Get
                 Return Me.eventRow
             End Get
@@ -1236,96 +707,6 @@ Partial Public Class dsCrediarioImp
             Me.Columns.Add("valorcorrigido", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property ncontratoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncontrato")
-            End Get
-        End Property
-
-        Public ReadOnly Property descrparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descrparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property enderecolojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("enderecoloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cidadelojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cidadeloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property fonelojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("foneloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nomecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property enderecoclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("enderecocliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cidadeclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cidadecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cepclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cepcliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property rgclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("rgcliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property nascimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nascimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorcorrigidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorcorrigido")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1387,141 +768,6 @@ Partial Public Class dsCrediarioImp
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ncontrato() As String
-            Get
-                Return CType(Me("ncontrato"), String)
-            End Get
-            Set
-                Me("ncontrato") = value
-            End Set
-        End Property
-
-        Public Property descrparcela() As String
-            Get
-                Return CType(Me("descrparcela"), String)
-            End Get
-            Set
-                Me("descrparcela") = value
-            End Set
-        End Property
-
-        Public Property vencimento() As String
-            Get
-                Return CType(Me("vencimento"), String)
-            End Get
-            Set
-                Me("vencimento") = value
-            End Set
-        End Property
-
-        Public Property valor() As String
-            Get
-                Return CType(Me("valor"), String)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property enderecoloja() As String
-            Get
-                Return CType(Me("enderecoloja"), String)
-            End Get
-            Set
-                Me("enderecoloja") = value
-            End Set
-        End Property
-
-        Public Property cidadeloja() As String
-            Get
-                Return CType(Me("cidadeloja"), String)
-            End Get
-            Set
-                Me("cidadeloja") = value
-            End Set
-        End Property
-
-        Public Property foneloja() As String
-            Get
-                Return CType(Me("foneloja"), String)
-            End Get
-            Set
-                Me("foneloja") = value
-            End Set
-        End Property
-
-        Public Property nomecliente() As String
-            Get
-                Return CType(Me("nomecliente"), String)
-            End Get
-            Set
-                Me("nomecliente") = value
-            End Set
-        End Property
-
-        Public Property enderecocliente() As String
-            Get
-                Return CType(Me("enderecocliente"), String)
-            End Get
-            Set
-                Me("enderecocliente") = value
-            End Set
-        End Property
-
-        Public Property cidadecliente() As String
-            Get
-                Return CType(Me("cidadecliente"), String)
-            End Get
-            Set
-                Me("cidadecliente") = value
-            End Set
-        End Property
-
-        Public Property cepcliente() As String
-            Get
-                Return CType(Me("cepcliente"), String)
-            End Get
-            Set
-                Me("cepcliente") = value
-            End Set
-        End Property
-
-        Public Property rgcliente() As String
-            Get
-                Return CType(Me("rgcliente"), String)
-            End Get
-            Set
-                Me("rgcliente") = value
-            End Set
-        End Property
-
-        Public Property nascimento() As String
-            Get
-                Return CType(Me("nascimento"), String)
-            End Get
-            Set
-                Me("nascimento") = value
-            End Set
-        End Property
-
-        Public Property valorcorrigido() As String
-            Get
-                Return CType(Me("valorcorrigido"), String)
-            End Get
-            Set
-                Me("valorcorrigido") = value
-            End Set
-        End Property
     End Class
 
     Public Class carne02RowChangeEvent
@@ -1538,6 +784,115 @@ Partial Public Class dsCrediarioImp
         End Sub
 
         Public ReadOnly Property Row() As carne02Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub carne03RowChangeEventHandler(ByVal sender As Object, ByVal e As carne03RowChangeEvent)
+
+    Partial Public Class carne03DataTable
+        Inherits Global.System.Data.TypedTableBase(Of carne03Row)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "carne03"
+            Me.BeginInit
+            Me.Columns.Add("descrparcela1", GetType(String))
+            Me.Columns.Add("vencimento1", GetType(String))
+            Me.Columns.Add("valor1", GetType(String))
+            Me.Columns.Add("descrparcela2", GetType(String))
+            Me.Columns.Add("vencimento2", GetType(String))
+            Me.Columns.Add("valor2", GetType(String))
+            Me.Columns.Add("descrparcela3", GetType(String))
+            Me.Columns.Add("vencimento3", GetType(String))
+            Me.Columns.Add("valor3", GetType(String))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As carne03Row
+            Get
+                Return CType(Me.Rows(index), carne03Row)
+            End Get
+        End Property
+
+        Public Event carne03RowChanging As carne03RowChangeEventHandler
+        Public Event carne03RowChanged As carne03RowChangeEventHandler
+        Public Event carne03RowDeleting As carne03RowChangeEventHandler
+        Public Event carne03RowDeleted As carne03RowChangeEventHandler
+
+        Public Function Newcarne03Row() As carne03Row
+            Return CType(Me.NewRow, carne03Row)
+        End Function
+
+        Public Sub Addcarne03Row(ByVal row As carne03Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New carne03Row(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(carne03Row)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent carne03RowChanging(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent carne03RowChanged(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent carne03RowDeleting(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent carne03RowDeleted(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class carne03Row
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class carne03RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As carne03Row
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As carne03Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As carne03Row
             Get
                 Return Me.eventRow
             End Get

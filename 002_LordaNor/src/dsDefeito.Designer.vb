@@ -116,96 +116,6 @@ Partial Public Class dsDefeito
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_fornecedorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_fornecedor")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_emissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_emissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtde_paresColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde_pares")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property chavecnpjfornecedorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("chavecnpjfornecedor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojaemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property custototalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("custototal")
-            End Get
-        End Property
-
-        Public ReadOnly Property tratativaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tratativa")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -266,141 +176,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property cod_fornecedor() As Integer
-            Get
-                Return CType(Me("cod_fornecedor"), Integer)
-            End Get
-            Set
-                Me("cod_fornecedor") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property usuario_emissao() As Integer
-            Get
-                Return CType(Me("usuario_emissao"), Integer)
-            End Get
-            Set
-                Me("usuario_emissao") = value
-            End Set
-        End Property
-
-        Public Property qtde_pares() As Integer
-            Get
-                Return CType(Me("qtde_pares"), Integer)
-            End Get
-            Set
-                Me("qtde_pares") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property chavecnpjfornecedor() As Integer
-            Get
-                Return CType(Me("chavecnpjfornecedor"), Integer)
-            End Get
-            Set
-                Me("chavecnpjfornecedor") = value
-            End Set
-        End Property
-
-        Public Property cod_lojaemissao() As Integer
-            Get
-                Return CType(Me("cod_lojaemissao"), Integer)
-            End Get
-            Set
-                Me("cod_lojaemissao") = value
-            End Set
-        End Property
-
-        Public Property custototal() As Decimal
-            Get
-                Return CType(Me("custototal"), Decimal)
-            End Get
-            Set
-                Me("custototal") = value
-            End Set
-        End Property
-
-        Public Property tratativa() As String
-            Get
-                Return CType(Me("tratativa"), String)
-            End Get
-            Set
-                Me("tratativa") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_agrupadoRowChangeEvent
@@ -442,18 +217,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -515,24 +278,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_statusRowChangeEvent
@@ -574,18 +319,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -647,24 +380,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_statuscontatoRowChangeEvent
@@ -706,18 +421,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -779,24 +482,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_statuspagamentoRowChangeEvent
@@ -861,150 +546,6 @@ Partial Public Class dsDefeito
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_emissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_emissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojasaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojasaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtsaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtsaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_saidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_saida")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_origemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_origem")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nomecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusanaliseColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_statusanalise")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statuspagamentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_statuspagamento")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statuscontatoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_statuscontato")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorcreditoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorcredito")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojausoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojauso")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdetotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdetotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property custototalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("custototal")
-            End Get
-        End Property
-
-        Public ReadOnly Property motivoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("motivo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property analiseclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("analisecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property codclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codcliente")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1065,222 +606,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property usuario_emissao() As Integer
-            Get
-                Return CType(Me("usuario_emissao"), Integer)
-            End Get
-            Set
-                Me("usuario_emissao") = value
-            End Set
-        End Property
-
-        Public Property cod_lojasaida() As Integer
-            Get
-                Return CType(Me("cod_lojasaida"), Integer)
-            End Get
-            Set
-                Me("cod_lojasaida") = value
-            End Set
-        End Property
-
-        Public Property dtsaida() As Date
-            Get
-                Return CType(Me("dtsaida"), Date)
-            End Get
-            Set
-                Me("dtsaida") = value
-            End Set
-        End Property
-
-        Public Property usuario_saida() As Integer
-            Get
-                Return CType(Me("usuario_saida"), Integer)
-            End Get
-            Set
-                Me("usuario_saida") = value
-            End Set
-        End Property
-
-        Public Property cod_origem() As Integer
-            Get
-                Return CType(Me("cod_origem"), Integer)
-            End Get
-            Set
-                Me("cod_origem") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property nomecliente() As String
-            Get
-                Return CType(Me("nomecliente"), String)
-            End Get
-            Set
-                Me("nomecliente") = value
-            End Set
-        End Property
-
-        Public Property cod_statusanalise() As Integer
-            Get
-                Return CType(Me("cod_statusanalise"), Integer)
-            End Get
-            Set
-                Me("cod_statusanalise") = value
-            End Set
-        End Property
-
-        Public Property cod_statuspagamento() As Integer
-            Get
-                Return CType(Me("cod_statuspagamento"), Integer)
-            End Get
-            Set
-                Me("cod_statuspagamento") = value
-            End Set
-        End Property
-
-        Public Property cod_statuscontato() As Integer
-            Get
-                Return CType(Me("cod_statuscontato"), Integer)
-            End Get
-            Set
-                Me("cod_statuscontato") = value
-            End Set
-        End Property
-
-        Public Property valorcredito() As Decimal
-            Get
-                Return CType(Me("valorcredito"), Decimal)
-            End Get
-            Set
-                Me("valorcredito") = value
-            End Set
-        End Property
-
-        Public Property cod_lojauso() As Integer
-            Get
-                Return CType(Me("cod_lojauso"), Integer)
-            End Get
-            Set
-                Me("cod_lojauso") = value
-            End Set
-        End Property
-
-        Public Property qtdetotal() As Decimal
-            Get
-                Return CType(Me("qtdetotal"), Decimal)
-            End Get
-            Set
-                Me("qtdetotal") = value
-            End Set
-        End Property
-
-        Public Property custototal() As Decimal
-            Get
-                Return CType(Me("custototal"), Decimal)
-            End Get
-            Set
-                Me("custototal") = value
-            End Set
-        End Property
-
-        Public Property motivo() As String
-            Get
-                Return CType(Me("motivo"), String)
-            End Get
-            Set
-                Me("motivo") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
-
-        Public Property analisecliente() As String
-            Get
-                Return CType(Me("analisecliente"), String)
-            End Get
-            Set
-                Me("analisecliente") = value
-            End Set
-        End Property
-
-        Public Property codcliente() As Integer
-            Get
-                Return CType(Me("codcliente"), Integer)
-            End Get
-            Set
-                Me("codcliente") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeitoRowChangeEvent
@@ -1322,18 +647,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1395,24 +708,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_origemRowChangeEvent
@@ -1454,18 +749,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1527,24 +810,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_statusanaliseRowChangeEvent
@@ -1598,90 +863,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigo_defeitoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo_defeito")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtsaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtsaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojasaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojasaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
-
-        Public ReadOnly Property marca_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property modelo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("modelo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property tamanho_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tamanho_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1743,132 +924,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property marcar() As Boolean
-            Get
-                Return CType(Me("marcar"), Boolean)
-            End Get
-            Set
-                Me("marcar") = value
-            End Set
-        End Property
-
-        Public Property codigo_defeito() As Integer
-            Get
-                Return CType(Me("codigo_defeito"), Integer)
-            End Get
-            Set
-                Me("codigo_defeito") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property dtsaida() As Date
-            Get
-                Return CType(Me("dtsaida"), Date)
-            End Get
-            Set
-                Me("dtsaida") = value
-            End Set
-        End Property
-
-        Public Property cod_lojasaida() As Integer
-            Get
-                Return CType(Me("cod_lojasaida"), Integer)
-            End Get
-            Set
-                Me("cod_lojasaida") = value
-            End Set
-        End Property
-
-        Public Property qtde() As Integer
-            Get
-                Return CType(Me("qtde"), Integer)
-            End Get
-            Set
-                Me("qtde") = value
-            End Set
-        End Property
-
-        Public Property marca_descricao() As String
-            Get
-                Return CType(Me("marca_descricao"), String)
-            End Get
-            Set
-                Me("marca_descricao") = value
-            End Set
-        End Property
-
-        Public Property modelo_descricao() As String
-            Get
-                Return CType(Me("modelo_descricao"), String)
-            End Get
-            Set
-                Me("modelo_descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property tamanho_descricao() As String
-            Get
-                Return CType(Me("tamanho_descricao"), String)
-            End Get
-            Set
-                Me("tamanho_descricao") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeitos_selecionarRowChangeEvent
@@ -1909,12 +964,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("cod_defeito", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_defeitoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_defeito")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1976,15 +1025,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_defeito() As Integer
-            Get
-                Return CType(Me("cod_defeito"), Integer)
-            End Get
-            Set
-                Me("cod_defeito") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_agrupado_itemRowChangeEvent
@@ -2035,72 +1075,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_modeloColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_modelo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tamanhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tamanho")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2162,105 +1136,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codbarras() As Integer
-            Get
-                Return CType(Me("codbarras"), Integer)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property descricao_marca() As String
-            Get
-                Return CType(Me("descricao_marca"), String)
-            End Get
-            Set
-                Me("descricao_marca") = value
-            End Set
-        End Property
-
-        Public Property descricao_modelo() As String
-            Get
-                Return CType(Me("descricao_modelo"), String)
-            End Get
-            Set
-                Me("descricao_modelo") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao_tamanho() As String
-            Get
-                Return CType(Me("descricao_tamanho"), String)
-            End Get
-            Set
-                Me("descricao_tamanho") = value
-            End Set
-        End Property
-
-        Public Property qtde() As Integer
-            Get
-                Return CType(Me("qtde"), Integer)
-            End Get
-            Set
-                Me("qtde") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_incluirRowChangeEvent
@@ -2311,72 +1186,6 @@ Partial Public Class dsDefeito
             Me.Columns.Add("descricao_marca", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
-            End Get
-        End Property
-
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_modeloColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_modelo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tamanhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tamanho")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_marca")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2438,105 +1247,6 @@ Partial Public Class dsDefeito
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property marcar() As Boolean
-            Get
-                Return CType(Me("marcar"), Boolean)
-            End Get
-            Set
-                Me("marcar") = value
-            End Set
-        End Property
-
-        Public Property codbarras() As Integer
-            Get
-                Return CType(Me("codbarras"), Integer)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property descricao_modelo() As String
-            Get
-                Return CType(Me("descricao_modelo"), String)
-            End Get
-            Set
-                Me("descricao_modelo") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao_tamanho() As String
-            Get
-                Return CType(Me("descricao_tamanho"), String)
-            End Get
-            Set
-                Me("descricao_tamanho") = value
-            End Set
-        End Property
-
-        Public Property qtde() As Integer
-            Get
-                Return CType(Me("qtde"), Integer)
-            End Get
-            Set
-                Me("qtde") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
-
-        Public Property descricao_marca() As String
-            Get
-                Return CType(Me("descricao_marca"), String)
-            End Get
-            Set
-                Me("descricao_marca") = value
-            End Set
-        End Property
     End Class
 
     Public Class defeito_agrupado_incluirRowChangeEvent

@@ -40,18 +40,6 @@ Partial Public Class dsDigital
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -112,24 +100,6 @@ Partial Public Class dsDigital
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property obs() As String
-            Get
-                Return CType(Me("obs"), String)
-            End Get
-            Set
-                Me("obs") = value
-            End Set
-        End Property
     End Class
 
     Public Class cores_fotosRowChangeEvent
@@ -171,18 +141,6 @@ Partial Public Class dsDigital
             Me.Columns.Add("obrigatorio", GetType(Boolean))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property obrigatorioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obrigatorio")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -244,24 +202,6 @@ Partial Public Class dsDigital
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property obrigatorio() As Boolean
-            Get
-                Return CType(Me("obrigatorio"), Boolean)
-            End Get
-            Set
-                Me("obrigatorio") = value
-            End Set
-        End Property
     End Class
 
     Public Class digital_tipodocRowChangeEvent

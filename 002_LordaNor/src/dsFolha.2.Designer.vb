@@ -27,24 +27,6 @@ Partial Public Class dsFolha
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property funcionarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("funcionario")
-            End Get
-        End Property
-
-        Public ReadOnly Property contaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("conta")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -105,33 +87,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property funcionario() As String
-            Get
-                Return CType(Me("funcionario"), String)
-            End Get
-            Set
-                Me("funcionario") = value
-            End Set
-        End Property
-
-        Public Property conta() As String
-            Get
-                Return CType(Me("conta"), String)
-            End Get
-            Set
-                Me("conta") = value
-            End Set
-        End Property
-
-        Public Property valor() As Decimal
-            Get
-                Return CType(Me("valor"), Decimal)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
     End Class
 
     Public Class capa_lojaRowChangeEvent
@@ -292,30 +247,6 @@ Partial Public Class dsFolha
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property totsegsabColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("totsegsab")
-            End Get
-        End Property
-
-        Public ReadOnly Property totdomferColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("totdomfer")
-            End Get
-        End Property
-
-        Public ReadOnly Property codfuncColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codfunc")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -376,42 +307,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property totsegsab() As String
-            Get
-                Return CType(Me("totsegsab"), String)
-            End Get
-            Set
-                Me("totsegsab") = value
-            End Set
-        End Property
-
-        Public Property totdomfer() As String
-            Get
-                Return CType(Me("totdomfer"), String)
-            End Get
-            Set
-                Me("totdomfer") = value
-            End Set
-        End Property
-
-        Public Property codfunc() As Integer
-            Get
-                Return CType(Me("codfunc"), Integer)
-            End Get
-            Set
-                Me("codfunc") = value
-            End Set
-        End Property
     End Class
 
     Public Class consulta_horaextraRowChangeEvent
@@ -786,18 +681,6 @@ Partial Public Class dsFolha
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property dtferiadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtferiado")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -858,24 +741,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property dtferiado() As Date
-            Get
-                Return CType(Me("dtferiado"), Date)
-            End Get
-            Set
-                Me("dtferiado") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_feriadocabRowChangeEvent
@@ -1040,54 +905,6 @@ Partial Public Class dsFolha
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property hrm1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("hrm1")
-            End Get
-        End Property
-
-        Public ReadOnly Property hrm2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("hrm2")
-            End Get
-        End Property
-
-        Public ReadOnly Property hrt1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("hrt1")
-            End Get
-        End Property
-
-        Public ReadOnly Property hrt2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("hrt2")
-            End Get
-        End Property
-
-        Public ReadOnly Property dthrextraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dthrextra")
-            End Get
-        End Property
-
-        Public ReadOnly Property minutosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("minutos")
-            End Get
-        End Property
-
-        Public ReadOnly Property coefColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("coef")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1148,78 +965,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property hrm1() As String
-            Get
-                Return CType(Me("hrm1"), String)
-            End Get
-            Set
-                Me("hrm1") = value
-            End Set
-        End Property
-
-        Public Property hrm2() As String
-            Get
-                Return CType(Me("hrm2"), String)
-            End Get
-            Set
-                Me("hrm2") = value
-            End Set
-        End Property
-
-        Public Property hrt1() As String
-            Get
-                Return CType(Me("hrt1"), String)
-            End Get
-            Set
-                Me("hrt1") = value
-            End Set
-        End Property
-
-        Public Property hrt2() As String
-            Get
-                Return CType(Me("hrt2"), String)
-            End Get
-            Set
-                Me("hrt2") = value
-            End Set
-        End Property
-
-        Public Property dthrextra() As Date
-            Get
-                Return CType(Me("dthrextra"), Date)
-            End Get
-            Set
-                Me("dthrextra") = value
-            End Set
-        End Property
-
-        Public Property minutos() As String
-            Get
-                Return CType(Me("minutos"), String)
-            End Get
-            Set
-                Me("minutos") = value
-            End Set
-        End Property
-
-        Public Property coef() As String
-            Get
-                Return CType(Me("coef"), String)
-            End Get
-            Set
-                Me("coef") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_hrextraRowChangeEvent
@@ -1269,18 +1014,6 @@ Partial Public Class dsFolha
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1342,24 +1075,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property valor() As Decimal
-            Get
-                Return CType(Me("valor"), Decimal)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
     End Class
 
     Public Class impreciboRowChangeEvent
@@ -1628,30 +1343,6 @@ Partial Public Class dsFolha
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property tiporeciboColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tiporecibo")
-            End Get
-        End Property
-
-        Public ReadOnly Property mesrefColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("mesref")
-            End Get
-        End Property
-
-        Public ReadOnly Property anorefColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("anoref")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1712,42 +1403,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property tiporecibo() As Integer
-            Get
-                Return CType(Me("tiporecibo"), Integer)
-            End Get
-            Set
-                Me("tiporecibo") = value
-            End Set
-        End Property
-
-        Public Property mesref() As Integer
-            Get
-                Return CType(Me("mesref"), Integer)
-            End Get
-            Set
-                Me("mesref") = value
-            End Set
-        End Property
-
-        Public Property anoref() As Integer
-            Get
-                Return CType(Me("anoref"), Integer)
-            End Get
-            Set
-                Me("anoref") = value
-            End Set
-        End Property
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
     End Class
 
     Public Class liberar_impressaoRowChangeEvent
@@ -2143,15 +1798,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codfunc() As Integer
-            Get
-                Return CType(Me("codfunc"), Integer)
-            End Get
-            Set
-                Me("codfunc") = value
-            End Set
-        End Property
     End Class
 
     Public Class rptReciboCabRowChangeEvent
@@ -2267,15 +1913,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codfunc() As Integer
-            Get
-                Return CType(Me("codfunc"), Integer)
-            End Get
-            Set
-                Me("codfunc") = value
-            End Set
-        End Property
     End Class
 
     Public Class rptReciboDetRowChangeEvent
@@ -2325,18 +1962,6 @@ Partial Public Class dsFolha
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2398,24 +2023,6 @@ Partial Public Class dsFolha
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class tiporecibopagtoRowChangeEvent

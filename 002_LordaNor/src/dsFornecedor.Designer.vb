@@ -13,6 +13,7 @@ Partial Public Class dsFornecedor
         MyBase.Tables.Add(New fornecedorDataTable)
         MyBase.Tables.Add(New completa_cepDataTable)
         MyBase.Tables.Add(New a_estadoDataTable)
+        MyBase.Tables.Add(New completa_cepDataTableDataTable)
         MyBase.Tables.Add(New fornecedorXMLDataTable)
         MyBase.Tables.Add(New fornecedor_marcaDataTable)
         MyBase.Tables.Add(New apoioenderecoDataTable)
@@ -40,6 +41,12 @@ Partial Public Class dsFornecedor
     Public ReadOnly Property a_estado() As a_estadoDataTable
         Get
             Return CType(MyBase.Tables("a_estado"), a_estadoDataTable)
+        End Get
+    End Property
+
+    Public ReadOnly Property completa_cepDataTable() As completa_cepDataTableDataTable
+        Get
+            Return CType(MyBase.Tables("completa_cepDataTable"), completa_cepDataTableDataTable)
         End Get
     End Property
 
@@ -76,30 +83,6 @@ Partial Public Class dsFornecedor
             Me.Columns.Add("linha1", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
-        Public ReadOnly Property chaveColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("chave")
-            End Get
-        End Property
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha1")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -161,42 +144,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cnpj() As String
-            Get
-                Return CType(Me("cnpj"), String)
-            End Get
-            Set
-                Me("cnpj") = value
-            End Set
-        End Property
-
-        Public Property chave() As Integer
-            Get
-                Return CType(Me("chave"), Integer)
-            End Get
-            Set
-                Me("chave") = value
-            End Set
-        End Property
-
-        Public Property razao() As String
-            Get
-                Return CType(Me("razao"), String)
-            End Get
-            Set
-                Me("razao") = value
-            End Set
-        End Property
-
-        Public Property linha1() As String
-            Get
-                Return CType(Me("linha1"), String)
-            End Get
-            Set
-                Me("linha1") = value
-            End Set
-        End Property
     End Class
 
     Public Class fornecedor_enderecoRowChangeEvent
@@ -239,24 +186,6 @@ Partial Public Class dsFornecedor
             Me.Columns.Add("razao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -318,33 +247,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property razao() As String
-            Get
-                Return CType(Me("razao"), String)
-            End Get
-            Set
-                Me("razao") = value
-            End Set
-        End Property
     End Class
 
     Public Class fornecedorRowChangeEvent
@@ -582,12 +484,6 @@ Partial Public Class dsFornecedor
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property siglaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("sigla")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -648,15 +544,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property sigla() As String
-            Get
-                Return CType(Me("sigla"), String)
-            End Get
-            Set
-                Me("sigla") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_estadoRowChangeEvent
@@ -685,6 +572,106 @@ Partial Public Class dsFornecedor
         End Property
     End Class
 
+    Public Delegate Sub completa_cepDataTableRowChangeEventHandler(ByVal sender As Object, ByVal e As completa_cepDataTableRowChangeEvent)
+
+    Partial Public Class completa_cepDataTableDataTable
+        Inherits Global.System.Data.TypedTableBase(Of completa_cepDataTableRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "completa_cepDataTable"
+            Me.BeginInit
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As completa_cepDataTableRow
+            Get
+                Return CType(Me.Rows(index), completa_cepDataTableRow)
+            End Get
+        End Property
+
+        Public Event completa_cepDataTableRowChanging As completa_cepDataTableRowChangeEventHandler
+        Public Event completa_cepDataTableRowChanged As completa_cepDataTableRowChangeEventHandler
+        Public Event completa_cepDataTableRowDeleting As completa_cepDataTableRowChangeEventHandler
+        Public Event completa_cepDataTableRowDeleted As completa_cepDataTableRowChangeEventHandler
+
+        Public Function Newcompleta_cepDataTableRow() As completa_cepDataTableRow
+            Return CType(Me.NewRow, completa_cepDataTableRow)
+        End Function
+
+        Public Sub Addcompleta_cepDataTableRow(ByVal row As completa_cepDataTableRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New completa_cepDataTableRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(completa_cepDataTableRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent completa_cepDataTableRowChanging(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent completa_cepDataTableRowChanged(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent completa_cepDataTableRowDeleting(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent completa_cepDataTableRowDeleted(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class completa_cepDataTableRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class completa_cepDataTableRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As completa_cepDataTableRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As completa_cepDataTableRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As completa_cepDataTableRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
     Public Delegate Sub fornecedorXMLRowChangeEventHandler(ByVal sender As Object, ByVal e As fornecedorXMLRowChangeEvent)
 
     Partial Public Class fornecedorXMLDataTable
@@ -698,18 +685,6 @@ Partial Public Class dsFornecedor
             Me.Columns.Add("razao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -771,24 +746,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property razao() As String
-            Get
-                Return CType(Me("razao"), String)
-            End Get
-            Set
-                Me("razao") = value
-            End Set
-        End Property
     End Class
 
     Public Class fornecedorXMLRowChangeEvent
@@ -829,12 +786,6 @@ Partial Public Class dsFornecedor
             Me.Columns.Add("cod_marca", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_marca")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -896,15 +847,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_marca() As Integer
-            Get
-                Return CType(Me("cod_marca"), Integer)
-            End Get
-            Set
-                Me("cod_marca") = value
-            End Set
-        End Property
     End Class
 
     Public Class fornecedor_marcaRowChangeEvent
@@ -946,18 +888,6 @@ Partial Public Class dsFornecedor
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1019,24 +949,6 @@ Partial Public Class dsFornecedor
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class apoioenderecoRowChangeEvent

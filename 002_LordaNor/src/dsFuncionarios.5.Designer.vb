@@ -152,18 +152,6 @@ Partial Public Class dsFuncionarios
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -224,24 +212,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_ecivilRowChangeEvent
@@ -283,18 +253,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -356,24 +314,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class a_sexoRowChangeEvent
@@ -436,138 +376,6 @@ Partial Public Class dsFuncionarios
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property faixaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("faixa")
-            End Get
-        End Property
-
-        Public ReadOnly Property l01Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l01")
-            End Get
-        End Property
-
-        Public ReadOnly Property l02Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l02")
-            End Get
-        End Property
-
-        Public ReadOnly Property l03Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l03")
-            End Get
-        End Property
-
-        Public ReadOnly Property l04Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l04")
-            End Get
-        End Property
-
-        Public ReadOnly Property l05Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l05")
-            End Get
-        End Property
-
-        Public ReadOnly Property l06Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l06")
-            End Get
-        End Property
-
-        Public ReadOnly Property l07Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l07")
-            End Get
-        End Property
-
-        Public ReadOnly Property l08Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l08")
-            End Get
-        End Property
-
-        Public ReadOnly Property l09Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l09")
-            End Get
-        End Property
-
-        Public ReadOnly Property l10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l10")
-            End Get
-        End Property
-
-        Public ReadOnly Property l11Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l11")
-            End Get
-        End Property
-
-        Public ReadOnly Property l12Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l12")
-            End Get
-        End Property
-
-        Public ReadOnly Property l13Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l13")
-            End Get
-        End Property
-
-        Public ReadOnly Property l14Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l14")
-            End Get
-        End Property
-
-        Public ReadOnly Property l15Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l15")
-            End Get
-        End Property
-
-        Public ReadOnly Property l16Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l16")
-            End Get
-        End Property
-
-        Public ReadOnly Property l17Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l17")
-            End Get
-        End Property
-
-        Public ReadOnly Property l18Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l18")
-            End Get
-        End Property
-
-        Public ReadOnly Property l19Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l19")
-            End Get
-        End Property
-
-        Public ReadOnly Property l20Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("l20")
-            End Get
-        End Property
-
-        Public ReadOnly Property totalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("total")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -628,204 +436,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property faixa() As Decimal
-            Get
-                Return CType(Me("faixa"), Decimal)
-            End Get
-            Set
-                Me("faixa") = value
-            End Set
-        End Property
-
-        Public Property l01() As String
-            Get
-                Return CType(Me("l01"), String)
-            End Get
-            Set
-                Me("l01") = value
-            End Set
-        End Property
-
-        Public Property l02() As String
-            Get
-                Return CType(Me("l02"), String)
-            End Get
-            Set
-                Me("l02") = value
-            End Set
-        End Property
-
-        Public Property l03() As String
-            Get
-                Return CType(Me("l03"), String)
-            End Get
-            Set
-                Me("l03") = value
-            End Set
-        End Property
-
-        Public Property l04() As String
-            Get
-                Return CType(Me("l04"), String)
-            End Get
-            Set
-                Me("l04") = value
-            End Set
-        End Property
-
-        Public Property l05() As String
-            Get
-                Return CType(Me("l05"), String)
-            End Get
-            Set
-                Me("l05") = value
-            End Set
-        End Property
-
-        Public Property l06() As String
-            Get
-                Return CType(Me("l06"), String)
-            End Get
-            Set
-                Me("l06") = value
-            End Set
-        End Property
-
-        Public Property l07() As String
-            Get
-                Return CType(Me("l07"), String)
-            End Get
-            Set
-                Me("l07") = value
-            End Set
-        End Property
-
-        Public Property l08() As String
-            Get
-                Return CType(Me("l08"), String)
-            End Get
-            Set
-                Me("l08") = value
-            End Set
-        End Property
-
-        Public Property l09() As String
-            Get
-                Return CType(Me("l09"), String)
-            End Get
-            Set
-                Me("l09") = value
-            End Set
-        End Property
-
-        Public Property l10() As String
-            Get
-                Return CType(Me("l10"), String)
-            End Get
-            Set
-                Me("l10") = value
-            End Set
-        End Property
-
-        Public Property l11() As String
-            Get
-                Return CType(Me("l11"), String)
-            End Get
-            Set
-                Me("l11") = value
-            End Set
-        End Property
-
-        Public Property l12() As String
-            Get
-                Return CType(Me("l12"), String)
-            End Get
-            Set
-                Me("l12") = value
-            End Set
-        End Property
-
-        Public Property l13() As String
-            Get
-                Return CType(Me("l13"), String)
-            End Get
-            Set
-                Me("l13") = value
-            End Set
-        End Property
-
-        Public Property l14() As String
-            Get
-                Return CType(Me("l14"), String)
-            End Get
-            Set
-                Me("l14") = value
-            End Set
-        End Property
-
-        Public Property l15() As String
-            Get
-                Return CType(Me("l15"), String)
-            End Get
-            Set
-                Me("l15") = value
-            End Set
-        End Property
-
-        Public Property l16() As String
-            Get
-                Return CType(Me("l16"), String)
-            End Get
-            Set
-                Me("l16") = value
-            End Set
-        End Property
-
-        Public Property l17() As String
-            Get
-                Return CType(Me("l17"), String)
-            End Get
-            Set
-                Me("l17") = value
-            End Set
-        End Property
-
-        Public Property l18() As String
-            Get
-                Return CType(Me("l18"), String)
-            End Get
-            Set
-                Me("l18") = value
-            End Set
-        End Property
-
-        Public Property l19() As String
-            Get
-                Return CType(Me("l19"), String)
-            End Get
-            Set
-                Me("l19") = value
-            End Set
-        End Property
-
-        Public Property l20() As String
-            Get
-                Return CType(Me("l20"), String)
-            End Get
-            Set
-                Me("l20") = value
-            End Set
-        End Property
-
-        Public Property total() As Single
-            Get
-                Return CType(Me("total"), Single)
-            End Get
-            Set
-                Me("total") = value
-            End Set
-        End Property
     End Class
 
     Public Class acompanhamento_dravevexRowChangeEvent
@@ -867,18 +477,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("coluna", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property colunaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("coluna")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -940,24 +538,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property coluna() As String
-            Get
-                Return CType(Me("coluna"), String)
-            End Get
-            Set
-                Me("coluna") = value
-            End Set
-        End Property
     End Class
 
     Public Class colunaauxRowChangeEvent
@@ -999,18 +579,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1072,24 +640,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_escolaridadeRowChangeEvent
@@ -1135,42 +685,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("cod_horario", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property funcaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("funcao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaregistroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojaregistro")
-            End Get
-        End Property
-
-        Public ReadOnly Property carteiratrabalhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("carteiratrabalho")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_horarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_horario")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1232,60 +746,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property funcao() As String
-            Get
-                Return CType(Me("funcao"), String)
-            End Get
-            Set
-                Me("funcao") = value
-            End Set
-        End Property
-
-        Public Property cod_lojaregistro() As Integer
-            Get
-                Return CType(Me("cod_lojaregistro"), Integer)
-            End Get
-            Set
-                Me("cod_lojaregistro") = value
-            End Set
-        End Property
-
-        Public Property carteiratrabalho() As String
-            Get
-                Return CType(Me("carteiratrabalho"), String)
-            End Get
-            Set
-                Me("carteiratrabalho") = value
-            End Set
-        End Property
-
-        Public Property cod_horario() As Integer
-            Get
-                Return CType(Me("cod_horario"), Integer)
-            End Get
-            Set
-                Me("cod_horario") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_etiquetaRowChangeEvent
@@ -1336,72 +796,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("linha3", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
-        Public ReadOnly Property enderecoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("endereco")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomefuncionarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nomefuncionario")
-            End Get
-        End Property
-
-        Public ReadOnly Property carteiratrabalhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("carteiratrabalho")
-            End Get
-        End Property
-
-        Public ReadOnly Property funcaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("funcao")
-            End Get
-        End Property
-
-        Public ReadOnly Property mesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("mes")
-            End Get
-        End Property
-
-        Public ReadOnly Property anoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ano")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha1")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha2")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha3")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1463,105 +857,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property razao() As String
-            Get
-                Return CType(Me("razao"), String)
-            End Get
-            Set
-                Me("razao") = value
-            End Set
-        End Property
-
-        Public Property cnpj() As String
-            Get
-                Return CType(Me("cnpj"), String)
-            End Get
-            Set
-                Me("cnpj") = value
-            End Set
-        End Property
-
-        Public Property endereco() As String
-            Get
-                Return CType(Me("endereco"), String)
-            End Get
-            Set
-                Me("endereco") = value
-            End Set
-        End Property
-
-        Public Property nomefuncionario() As String
-            Get
-                Return CType(Me("nomefuncionario"), String)
-            End Get
-            Set
-                Me("nomefuncionario") = value
-            End Set
-        End Property
-
-        Public Property carteiratrabalho() As String
-            Get
-                Return CType(Me("carteiratrabalho"), String)
-            End Get
-            Set
-                Me("carteiratrabalho") = value
-            End Set
-        End Property
-
-        Public Property funcao() As String
-            Get
-                Return CType(Me("funcao"), String)
-            End Get
-            Set
-                Me("funcao") = value
-            End Set
-        End Property
-
-        Public Property mes() As Integer
-            Get
-                Return CType(Me("mes"), Integer)
-            End Get
-            Set
-                Me("mes") = value
-            End Set
-        End Property
-
-        Public Property ano() As Integer
-            Get
-                Return CType(Me("ano"), Integer)
-            End Get
-            Set
-                Me("ano") = value
-            End Set
-        End Property
-
-        Public Property linha1() As String
-            Get
-                Return CType(Me("linha1"), String)
-            End Get
-            Set
-                Me("linha1") = value
-            End Set
-        End Property
-
-        Public Property linha2() As String
-            Get
-                Return CType(Me("linha2"), String)
-            End Get
-            Set
-                Me("linha2") = value
-            End Set
-        End Property
-
-        Public Property linha3() As String
-            Get
-                Return CType(Me("linha3"), String)
-            End Get
-            Set
-                Me("linha3") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_etiquetapontoRowChangeEvent
@@ -1608,48 +903,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("descricao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojatrabalhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojatrabalho")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaregistroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojaregistro")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtinicioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtinicio")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtfinalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtfinal")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1711,69 +964,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property cod_lojatrabalho() As Integer
-            Get
-                Return CType(Me("cod_lojatrabalho"), Integer)
-            End Get
-            Set
-                Me("cod_lojatrabalho") = value
-            End Set
-        End Property
-
-        Public Property cod_lojaregistro() As Integer
-            Get
-                Return CType(Me("cod_lojaregistro"), Integer)
-            End Get
-            Set
-                Me("cod_lojaregistro") = value
-            End Set
-        End Property
-
-        Public Property descricao_tipo() As String
-            Get
-                Return CType(Me("descricao_tipo"), String)
-            End Get
-            Set
-                Me("descricao_tipo") = value
-            End Set
-        End Property
-
-        Public Property dtinicio() As Date
-            Get
-                Return CType(Me("dtinicio"), Date)
-            End Get
-            Set
-                Me("dtinicio") = value
-            End Set
-        End Property
-
-        Public Property dtfinal() As Date
-            Get
-                Return CType(Me("dtfinal"), Date)
-            End Get
-            Set
-                Me("dtfinal") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_exibeocorrenciasRowChangeEvent
@@ -1815,18 +1005,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1888,24 +1066,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_funcaoRowChangeEvent
@@ -1950,36 +1110,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("linha3", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha1")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha2")
-            End Get
-        End Property
-
-        Public ReadOnly Property linha3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("linha3")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2041,51 +1171,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property linha1() As String
-            Get
-                Return CType(Me("linha1"), String)
-            End Get
-            Set
-                Me("linha1") = value
-            End Set
-        End Property
-
-        Public Property linha2() As String
-            Get
-                Return CType(Me("linha2"), String)
-            End Get
-            Set
-                Me("linha2") = value
-            End Set
-        End Property
-
-        Public Property linha3() As String
-            Get
-                Return CType(Me("linha3"), String)
-            End Get
-            Set
-                Me("linha3") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_horarioRowChangeEvent
@@ -2129,30 +1214,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("cod_tipopd", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property pdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pd")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_tipopdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_tipopd")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2214,42 +1275,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property pd() As String
-            Get
-                Return CType(Me("pd"), String)
-            End Get
-            Set
-                Me("pd") = value
-            End Set
-        End Property
-
-        Public Property cod_tipopd() As Integer
-            Get
-                Return CType(Me("cod_tipopd"), Integer)
-            End Get
-            Set
-                Me("cod_tipopd") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_pdRowChangeEvent
@@ -2300,72 +1325,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("liquidado", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojatrabalhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojatrabalho")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaregistroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojaregistro")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_pdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_pd")
-            End Get
-        End Property
-
-        Public ReadOnly Property emissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("emissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tipopdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tipopd")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
-        Public ReadOnly Property pdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pd")
-            End Get
-        End Property
-
-        Public ReadOnly Property liquidadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("liquidado")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2427,105 +1386,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
-
-        Public Property cod_lojatrabalho() As Integer
-            Get
-                Return CType(Me("cod_lojatrabalho"), Integer)
-            End Get
-            Set
-                Me("cod_lojatrabalho") = value
-            End Set
-        End Property
-
-        Public Property cod_lojaregistro() As Integer
-            Get
-                Return CType(Me("cod_lojaregistro"), Integer)
-            End Get
-            Set
-                Me("cod_lojaregistro") = value
-            End Set
-        End Property
-
-        Public Property descricao_pd() As String
-            Get
-                Return CType(Me("descricao_pd"), String)
-            End Get
-            Set
-                Me("descricao_pd") = value
-            End Set
-        End Property
-
-        Public Property emissao() As Date
-            Get
-                Return CType(Me("emissao"), Date)
-            End Get
-            Set
-                Me("emissao") = value
-            End Set
-        End Property
-
-        Public Property vencimento() As Date
-            Get
-                Return CType(Me("vencimento"), Date)
-            End Get
-            Set
-                Me("vencimento") = value
-            End Set
-        End Property
-
-        Public Property valor() As Decimal
-            Get
-                Return CType(Me("valor"), Decimal)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
-
-        Public Property descricao_tipopd() As String
-            Get
-                Return CType(Me("descricao_tipopd"), String)
-            End Get
-            Set
-                Me("descricao_tipopd") = value
-            End Set
-        End Property
-
-        Public Property obs() As String
-            Get
-                Return CType(Me("obs"), String)
-            End Get
-            Set
-                Me("obs") = value
-            End Set
-        End Property
-
-        Public Property pd() As String
-            Get
-                Return CType(Me("pd"), String)
-            End Get
-            Set
-                Me("pd") = value
-            End Set
-        End Property
-
-        Public Property liquidado() As String
-            Get
-                Return CType(Me("liquidado"), String)
-            End Get
-            Set
-                Me("liquidado") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_pdfuncionarioexibeRowChangeEvent
@@ -2567,18 +1427,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2640,24 +1488,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_statusRowChangeEvent
@@ -2699,18 +1529,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2772,24 +1590,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_tipoRowChangeEvent
@@ -2831,18 +1631,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2904,24 +1692,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_tipoocorrenciaRowChangeEvent
@@ -2963,18 +1733,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -3036,24 +1794,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class func_tipopdRowChangeEvent
@@ -3097,30 +1837,6 @@ Partial Public Class dsFuncionarios
             Me.Columns.Add("projecao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_vendedorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_vendedor")
-            End Get
-        End Property
-
-        Public ReadOnly Property total_vendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("total_vendas")
-            End Get
-        End Property
-
-        Public ReadOnly Property projecaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("projecao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -3182,42 +1898,6 @@ Partial Public Class dsFuncionarios
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property cod_vendedor() As Integer
-            Get
-                Return CType(Me("cod_vendedor"), Integer)
-            End Get
-            Set
-                Me("cod_vendedor") = value
-            End Set
-        End Property
-
-        Public Property total_vendas() As String
-            Get
-                Return CType(Me("total_vendas"), String)
-            End Get
-            Set
-                Me("total_vendas") = value
-            End Set
-        End Property
-
-        Public Property projecao() As String
-            Get
-                Return CType(Me("projecao"), String)
-            End Get
-            Set
-                Me("projecao") = value
-            End Set
-        End Property
     End Class
 
     Public Class projecao_dravevexRowChangeEvent

@@ -9,16 +9,10 @@ Partial Public Class dsLocal
         Me.BeginInit
         Me.DataSetName = "dsLocal"
         Me.Namespace = "http://tempuri.org/dsLocal.xsd"
-        MyBase.Tables.Add(New pastadigitalDataTable)
         MyBase.Tables.Add(New configDataTable)
+        MyBase.Tables.Add(New pastadigitalDataTable)
         Me.EndInit
     End Sub
-
-    Public ReadOnly Property pastadigital() As pastadigitalDataTable
-        Get
-            Return CType(MyBase.Tables("pastadigital"), pastadigitalDataTable)
-        End Get
-    End Property
 
     Public ReadOnly Property config() As configDataTable
         Get
@@ -26,122 +20,11 @@ Partial Public Class dsLocal
         End Get
     End Property
 
-    Public Delegate Sub pastadigitalRowChangeEventHandler(ByVal sender As Object, ByVal e As pastadigitalRowChangeEvent)
-
-    Partial Public Class pastadigitalDataTable
-        Inherits Global.System.Data.TypedTableBase(Of pastadigitalRow)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "pastadigital"
-            Me.BeginInit
-            Me.Columns.Add("fotos", GetType(String))
-            Me.Columns.Add("docpagar", GetType(String))
-            Me.Columns.Add("funcionarios", GetType(Decimal))
-            Me.Columns.Add("xmlpagar", GetType(String))
-            Me.Columns.Add("xmlrecebimento", GetType(String))
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property funcionariosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("funcionarios")
-            End Get
-        End Property
-
-        Public ReadOnly Property xmlrecebimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("xmlrecebimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As pastadigitalRow
-            Get
-                Return CType(Me.Rows(index), pastadigitalRow)
-            End Get
-        End Property
-
-        Public Event pastadigitalRowChanging As pastadigitalRowChangeEventHandler
-        Public Event pastadigitalRowChanged As pastadigitalRowChangeEventHandler
-        Public Event pastadigitalRowDeleting As pastadigitalRowChangeEventHandler
-        Public Event pastadigitalRowDeleted As pastadigitalRowChangeEventHandler
-
-        Public Function NewpastadigitalRow() As pastadigitalRow
-            Return CType(Me.NewRow, pastadigitalRow)
-        End Function
-
-        Public Sub AddpastadigitalRow(ByVal row As pastadigitalRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New pastadigitalRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(pastadigitalRow)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent pastadigitalRowChanging(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent pastadigitalRowChanged(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent pastadigitalRowDeleting(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent pastadigitalRowDeleted(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class pastadigitalRow
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class pastadigitalRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As pastadigitalRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As pastadigitalRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As pastadigitalRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
+    Public ReadOnly Property pastadigital() As pastadigitalDataTable
+        Get
+            Return CType(MyBase.Tables("pastadigital"), pastadigitalDataTable)
+        End Get
+    End Property
 
     Public Delegate Sub configRowChangeEventHandler(ByVal sender As Object, ByVal e As configRowChangeEvent)
 
@@ -233,6 +116,111 @@ Partial Public Class dsLocal
         End Sub
 
         Public ReadOnly Property Row() As configRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub pastadigitalRowChangeEventHandler(ByVal sender As Object, ByVal e As pastadigitalRowChangeEvent)
+
+    Partial Public Class pastadigitalDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pastadigitalRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "pastadigital"
+            Me.BeginInit
+            Me.Columns.Add("fotos", GetType(String))
+            Me.Columns.Add("docpagar", GetType(String))
+            Me.Columns.Add("funcionarios", GetType(String))
+            Me.Columns.Add("xmlpagar", GetType(String))
+            Me.Columns.Add("xmlrecebimento", GetType(String))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As pastadigitalRow
+            Get
+                Return CType(Me.Rows(index), pastadigitalRow)
+            End Get
+        End Property
+
+        Public Event pastadigitalRowChanging As pastadigitalRowChangeEventHandler
+        Public Event pastadigitalRowChanged As pastadigitalRowChangeEventHandler
+        Public Event pastadigitalRowDeleting As pastadigitalRowChangeEventHandler
+        Public Event pastadigitalRowDeleted As pastadigitalRowChangeEventHandler
+
+        Public Function NewpastadigitalRow() As pastadigitalRow
+            Return CType(Me.NewRow, pastadigitalRow)
+        End Function
+
+        Public Sub AddpastadigitalRow(ByVal row As pastadigitalRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New pastadigitalRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(pastadigitalRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent pastadigitalRowChanging(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent pastadigitalRowChanged(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent pastadigitalRowDeleting(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent pastadigitalRowDeleted(Me, New pastadigitalRowChangeEvent(CType(e.Row, pastadigitalRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class pastadigitalRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class pastadigitalRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As pastadigitalRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As pastadigitalRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As pastadigitalRow
             Get
                 Return Me.eventRow
             End Get

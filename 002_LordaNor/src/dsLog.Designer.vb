@@ -42,30 +42,6 @@ Partial Public Class dsLog
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property rotinaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("rotina")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -126,42 +102,6 @@ Partial Public Class dsLog
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property rotina() As String
-            Get
-                Return CType(Me("rotina"), String)
-            End Get
-            Set
-                Me("rotina") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property ativo() As Boolean
-            Get
-                Return CType(Me("ativo"), Boolean)
-            End Get
-            Set
-                Me("ativo") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class logs_tipoRowChangeEvent
@@ -208,48 +148,6 @@ Partial Public Class dsLog
             Me.Columns.Add("obs", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property dataColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("data")
-            End Get
-        End Property
-
-        Public ReadOnly Property horaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("hora")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property ndocumentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ndocumento")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -311,69 +209,6 @@ Partial Public Class dsLog
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property data() As Date
-            Get
-                Return CType(Me("data"), Date)
-            End Get
-            Set
-                Me("data") = value
-            End Set
-        End Property
-
-        Public Property hora() As String
-            Get
-                Return CType(Me("hora"), String)
-            End Get
-            Set
-                Me("hora") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property ndocumento() As String
-            Get
-                Return CType(Me("ndocumento"), String)
-            End Get
-            Set
-                Me("ndocumento") = value
-            End Set
-        End Property
-
-        Public Property cod_tipo() As Integer
-            Get
-                Return CType(Me("cod_tipo"), Integer)
-            End Get
-            Set
-                Me("cod_tipo") = value
-            End Set
-        End Property
-
-        Public Property obs() As String
-            Get
-                Return CType(Me("obs"), String)
-            End Get
-            Set
-                Me("obs") = value
-            End Set
-        End Property
     End Class
 
     Public Class logsRowChangeEvent

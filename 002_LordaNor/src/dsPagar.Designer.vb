@@ -178,42 +178,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -315,18 +279,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -431,30 +383,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -582,90 +510,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property nparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property extraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("extra")
-            End Get
-        End Property
-
-        Public ReadOnly Property vldescontoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vldesconto")
-            End Get
-        End Property
-
-        Public ReadOnly Property notaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nota")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlbrutoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlbruto")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
-        Public ReadOnly Property vljurosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vljuros")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_ccColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cc")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -769,24 +613,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricao_grupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_grupo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_subgrupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_subgrupo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -907,72 +733,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property nparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property vldescontoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vldesconto")
-            End Get
-        End Property
-
-        Public ReadOnly Property extraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("extra")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtpagamentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtpagamento")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_formapagtoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_formapagto")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_ccColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cc")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlpagoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlpago")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property vljurosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vljuros")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1075,18 +835,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1188,18 +936,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1304,30 +1040,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property ano_mesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ano_mes")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1434,24 +1146,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigopedidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigopedido")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vltotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vltotal")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1554,18 +1248,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1670,24 +1352,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1820,96 +1484,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property nparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtpagamentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtpagamento")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlpagoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlpago")
-            End Get
-        End Property
-
-        Public ReadOnly Property vljurosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vljuros")
-            End Get
-        End Property
-
-        Public ReadOnly Property extraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("extra")
-            End Get
-        End Property
-
-        Public ReadOnly Property vldescontoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vldesconto")
-            End Get
-        End Property
-
-        Public ReadOnly Property notaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nota")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlbrutoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlbruto")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
-        Public ReadOnly Property chaveacessoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("chaveacesso")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2011,18 +1585,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("vlpago", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property dtpagamentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtpagamento")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlpagoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlpago")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2135,36 +1697,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdparcelasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdparcelas")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2267,18 +1799,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("vlrateio", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2386,36 +1906,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("idDRE", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_grupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_grupo")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property incidenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("incidencia")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2537,78 +2027,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property notaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nota")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlbrutoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlbruto")
-            End Get
-        End Property
-
-        Public ReadOnly Property vldescontoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vldesconto")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
-            End Get
-        End Property
-
-        Public ReadOnly Property razaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("razao")
-            End Get
-        End Property
-
-        Public ReadOnly Property estadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estado")
-            End Get
-        End Property
-
-        Public ReadOnly Property chaveacessoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("chaveacesso")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2720,36 +2138,6 @@ Partial Public Class dsPagar
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property nparcelaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nparcela")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvencimentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvencimento")
-            End Get
-        End Property
-
-        Public ReadOnly Property vlliquidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vlliquido")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obs")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2851,18 +2239,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2973,54 +2349,6 @@ Partial Public Class dsPagar
             Me.Columns.Add("status_descricao", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property codigopedidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigopedido")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtentregaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtentrega")
-            End Get
-        End Property
-
-        Public ReadOnly Property vltotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vltotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdrecebidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdrecebida")
-            End Get
-        End Property
-
-        Public ReadOnly Property saldoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("saldo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get

@@ -68,18 +68,6 @@ Partial Public Class dsPremio
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -140,24 +128,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class valetrocastatusRowChangeEvent
@@ -202,36 +172,6 @@ Partial Public Class dsPremio
             Me.Columns.Add("valor", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_operacaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_operacao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dataColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("data")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -293,51 +233,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_operacao() As Integer
-            Get
-                Return CType(Me("cod_operacao"), Integer)
-            End Get
-            Set
-                Me("cod_operacao") = value
-            End Set
-        End Property
-
-        Public Property data() As Date
-            Get
-                Return CType(Me("data"), Date)
-            End Get
-            Set
-                Me("data") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property valor() As Decimal
-            Get
-                Return CType(Me("valor"), Decimal)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
     End Class
 
     Public Class valepresentehistoricoRowChangeEvent
@@ -379,18 +274,6 @@ Partial Public Class dsPremio
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -452,24 +335,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class valepresenteoperacaoRowChangeEvent
@@ -524,96 +389,6 @@ Partial Public Class dsPremio
             Me.Columns.Add("liberacomp", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property numeroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("numero")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property pedidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pedido")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvalidadeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvalidade")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtutilizaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtutiliza")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojausoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojauso")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorusadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorusado")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nomecliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cpfclienteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cpfcliente")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property liberaimpColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("liberaimp")
-            End Get
-        End Property
-
-        Public ReadOnly Property liberacompColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("liberacomp")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -675,141 +450,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property numero() As String
-            Get
-                Return CType(Me("numero"), String)
-            End Get
-            Set
-                Me("numero") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property pedido() As Integer
-            Get
-                Return CType(Me("pedido"), Integer)
-            End Get
-            Set
-                Me("pedido") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property dtvalidade() As Date
-            Get
-                Return CType(Me("dtvalidade"), Date)
-            End Get
-            Set
-                Me("dtvalidade") = value
-            End Set
-        End Property
-
-        Public Property valor() As Decimal
-            Get
-                Return CType(Me("valor"), Decimal)
-            End Get
-            Set
-                Me("valor") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property dtutiliza() As Date
-            Get
-                Return CType(Me("dtutiliza"), Date)
-            End Get
-            Set
-                Me("dtutiliza") = value
-            End Set
-        End Property
-
-        Public Property cod_lojauso() As Integer
-            Get
-                Return CType(Me("cod_lojauso"), Integer)
-            End Get
-            Set
-                Me("cod_lojauso") = value
-            End Set
-        End Property
-
-        Public Property valorusado() As Decimal
-            Get
-                Return CType(Me("valorusado"), Decimal)
-            End Get
-            Set
-                Me("valorusado") = value
-            End Set
-        End Property
-
-        Public Property nomecliente() As String
-            Get
-                Return CType(Me("nomecliente"), String)
-            End Get
-            Set
-                Me("nomecliente") = value
-            End Set
-        End Property
-
-        Public Property cpfcliente() As String
-            Get
-                Return CType(Me("cpfcliente"), String)
-            End Get
-            Set
-                Me("cpfcliente") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property liberaimp() As Integer
-            Get
-                Return CType(Me("liberaimp"), Integer)
-            End Get
-            Set
-                Me("liberaimp") = value
-            End Set
-        End Property
-
-        Public Property liberacomp() As Integer
-            Get
-                Return CType(Me("liberacomp"), Integer)
-            End Get
-            Set
-                Me("liberacomp") = value
-            End Set
-        End Property
     End Class
 
     Public Class valetrocaRowChangeEvent
@@ -857,54 +497,6 @@ Partial Public Class dsPremio
             Me.Columns.Add("liberacomp", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property numeroColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("numero")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtvalidadeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtvalidade")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorinicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorinicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property valorsaldoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valorsaldo")
-            End Get
-        End Property
-
-        Public ReadOnly Property liberaimpColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("liberaimp")
-            End Get
-        End Property
-
-        Public ReadOnly Property liberacompColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("liberacomp")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -966,78 +558,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property numero() As String
-            Get
-                Return CType(Me("numero"), String)
-            End Get
-            Set
-                Me("numero") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property dtvalidade() As Date
-            Get
-                Return CType(Me("dtvalidade"), Date)
-            End Get
-            Set
-                Me("dtvalidade") = value
-            End Set
-        End Property
-
-        Public Property valorinicial() As Decimal
-            Get
-                Return CType(Me("valorinicial"), Decimal)
-            End Get
-            Set
-                Me("valorinicial") = value
-            End Set
-        End Property
-
-        Public Property valorsaldo() As Decimal
-            Get
-                Return CType(Me("valorsaldo"), Decimal)
-            End Get
-            Set
-                Me("valorsaldo") = value
-            End Set
-        End Property
-
-        Public Property liberaimp() As Integer
-            Get
-                Return CType(Me("liberaimp"), Integer)
-            End Get
-            Set
-                Me("liberaimp") = value
-            End Set
-        End Property
-
-        Public Property liberacomp() As Integer
-            Get
-                Return CType(Me("liberacomp"), Integer)
-            End Get
-            Set
-                Me("liberacomp") = value
-            End Set
-        End Property
     End Class
 
     Public Class valepresenteRowChangeEvent
@@ -1081,30 +601,6 @@ Partial Public Class dsPremio
             Me.Columns.Add("pontos", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property marca_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property modelo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("modelo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property pontosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pontos")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1166,42 +662,6 @@ Partial Public Class dsPremio
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property marca_descricao() As String
-            Get
-                Return CType(Me("marca_descricao"), String)
-            End Get
-            Set
-                Me("marca_descricao") = value
-            End Set
-        End Property
-
-        Public Property modelo_descricao() As String
-            Get
-                Return CType(Me("modelo_descricao"), String)
-            End Get
-            Set
-                Me("modelo_descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_descricao() As String
-            Get
-                Return CType(Me("cor_descricao"), String)
-            End Get
-            Set
-                Me("cor_descricao") = value
-            End Set
-        End Property
-
-        Public Property pontos() As Integer
-            Get
-                Return CType(Me("pontos"), Integer)
-            End Get
-            Set
-                Me("pontos") = value
-            End Set
-        End Property
     End Class
 
     Public Class produtos_pontuadosRowChangeEvent

@@ -121,15 +121,15 @@ Partial Public Class dsProduto
             MyBase.New
             Me.TableName = "atribuir_codbarras"
             Me.BeginInit
-            Me.Columns.Add("cor_aux", GetType(String))
-            Me.Columns.Add("descricao", GetType(String))
-            Me.Columns.Add("codEAN", GetType(String))
-            Me.Columns.Add("codbarras", GetType(String))
-            Me.Columns.Add("codproprio", GetType(String))
             Me.Columns.Add("cod_cor", GetType(Integer))
+            Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("precocusto", GetType(Decimal))
             Me.Columns.Add("precovenda", GetType(Decimal))
             Me.Columns.Add("precovendainicial", GetType(Decimal))
+            Me.Columns.Add("descricao", GetType(String))
+            Me.Columns.Add("codEAN", GetType(Integer))
+            Me.Columns.Add("codbarras", GetType(Integer))
+            Me.Columns.Add("codproprio", GetType(Integer))
             Me.Columns.Add("sku", GetType(String))
             Me.EndInit
         End Sub
@@ -141,66 +141,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codEANColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codEAN")
-            End Get
-        End Property
-
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property codproprioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codproprio")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property skuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("sku")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -262,96 +202,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codEAN() As String
-            Get
-                Return CType(Me("codEAN"), String)
-            End Get
-            Set
-                Me("codEAN") = value
-            End Set
-        End Property
-
-        Public Property codbarras() As String
-            Get
-                Return CType(Me("codbarras"), String)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property codproprio() As String
-            Get
-                Return CType(Me("codproprio"), String)
-            End Get
-            Set
-                Me("codproprio") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
-
-        Public Property sku() As String
-            Get
-                Return CType(Me("sku"), String)
-            End Get
-            Set
-                Me("sku") = value
-            End Set
-        End Property
     End Class
 
     Public Class atribuir_codbarrasRowChangeEvent
@@ -410,42 +260,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property vendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vendas")
-            End Get
-        End Property
-
-        Public ReadOnly Property tributos_aproximadosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tributos_aproximados")
-            End Get
-        End Property
-
-        Public ReadOnly Property pontosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pontos")
-            End Get
-        End Property
-
-        Public ReadOnly Property ncmpadraoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncmpadrao")
             End Get
         End Property
 
@@ -509,69 +323,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property marca() As String
-            Get
-                Return CType(Me("marca"), String)
-            End Get
-            Set
-                Me("marca") = value
-            End Set
-        End Property
-
-        Public Property vendas() As Integer
-            Get
-                Return CType(Me("vendas"), Integer)
-            End Get
-            Set
-                Me("vendas") = value
-            End Set
-        End Property
-
-        Public Property tributos_aproximados() As Decimal
-            Get
-                Return CType(Me("tributos_aproximados"), Decimal)
-            End Get
-            Set
-                Me("tributos_aproximados") = value
-            End Set
-        End Property
-
-        Public Property pontos() As Integer
-            Get
-                Return CType(Me("pontos"), Integer)
-            End Get
-            Set
-                Me("pontos") = value
-            End Set
-        End Property
-
-        Public Property ncmpadrao() As String
-            Get
-                Return CType(Me("ncmpadrao"), String)
-            End Get
-            Set
-                Me("ncmpadrao") = value
-            End Set
-        End Property
     End Class
 
     Public Class categoriaRowChangeEvent
@@ -621,18 +372,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -694,24 +433,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class codigoslordanorRowChangeEvent
@@ -761,18 +482,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -834,24 +543,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class codigospropriosRowChangeEvent
@@ -905,12 +596,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
             End Get
         End Property
 
@@ -974,24 +659,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class colecaoRowChangeEvent
@@ -1045,12 +712,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
             End Get
         End Property
 
@@ -1184,30 +845,6 @@ Partial Public Class dsProduto
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_corauxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_coraux")
-            End Get
-        End Property
-
-        Public ReadOnly Property novaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nova")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_modelocorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_modelocor")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1268,42 +905,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property descricao_coraux() As String
-            Get
-                Return CType(Me("descricao_coraux"), String)
-            End Get
-            Set
-                Me("descricao_coraux") = value
-            End Set
-        End Property
-
-        Public Property nova() As String
-            Get
-                Return CType(Me("nova"), String)
-            End Get
-            Set
-                Me("nova") = value
-            End Set
-        End Property
-
-        Public Property cod_modelocor() As Integer
-            Get
-                Return CType(Me("cod_modelocor"), Integer)
-            End Get
-            Set
-                Me("cod_modelocor") = value
-            End Set
-        End Property
     End Class
 
     Public Class corauxRowChangeEvent
@@ -1499,18 +1100,6 @@ Partial Public Class dsProduto
             End Get
         End Property
 
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property vendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vendas")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1673,18 +1262,6 @@ Partial Public Class dsProduto
             End Get
         End Property
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property nomeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nome")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1745,33 +1322,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property nome() As String
-            Get
-                Return CType(Me("nome"), String)
-            End Get
-            Set
-                Me("nome") = value
-            End Set
-        End Property
     End Class
 
     Public Class gradeRowChangeEvent
@@ -1826,48 +1376,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property ordemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ordem")
-            End Get
-        End Property
-
-        Public ReadOnly Property novaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nova")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_tamanhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_tamanho")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_gradeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_grade")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1929,69 +1437,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property ordem() As Integer
-            Get
-                Return CType(Me("ordem"), Integer)
-            End Get
-            Set
-                Me("ordem") = value
-            End Set
-        End Property
-
-        Public Property nova() As String
-            Get
-                Return CType(Me("nova"), String)
-            End Get
-            Set
-                Me("nova") = value
-            End Set
-        End Property
-
-        Public Property cod_tamanho() As Integer
-            Get
-                Return CType(Me("cod_tamanho"), Integer)
-            End Get
-            Set
-                Me("cod_tamanho") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property cod_grade() As Integer
-            Get
-                Return CType(Me("cod_grade"), Integer)
-            End Get
-            Set
-                Me("cod_grade") = value
-            End Set
-        End Property
-
-        Public Property qtde() As Integer
-            Get
-                Return CType(Me("qtde"), Integer)
-            End Get
-            Set
-                Me("qtde") = value
-            End Set
-        End Property
     End Class
 
     Public Class gradeauxRowChangeEvent
@@ -2114,24 +1559,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_grade() As Integer
-            Get
-                Return CType(Me("cod_grade"), Integer)
-            End Get
-            Set
-                Me("cod_grade") = value
-            End Set
-        End Property
-
-        Public Property cod_tamanho() As Integer
-            Get
-                Return CType(Me("cod_tamanho"), Integer)
-            End Get
-            Set
-                Me("cod_tamanho") = value
-            End Set
-        End Property
     End Class
 
     Public Class gradetamanhoRowChangeEvent
@@ -2198,27 +1625,9 @@ Partial Public Class dsProduto
             End Get
         End Property
 
-        Public ReadOnly Property comissaogrupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("comissaogrupo")
-            End Get
-        End Property
-
         Public ReadOnly Property mpdescricaoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("mpdescricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property vendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vendas")
             End Get
         End Property
 
@@ -2390,42 +1799,6 @@ Partial Public Class dsProduto
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property dataalteraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dataaltera")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_usuario")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -2486,60 +1859,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property dataaltera() As Date
-            Get
-                Return CType(Me("dataaltera"), Date)
-            End Get
-            Set
-                Me("dataaltera") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property descricao_tipo() As String
-            Get
-                Return CType(Me("descricao_tipo"), String)
-            End Get
-            Set
-                Me("descricao_tipo") = value
-            End Set
-        End Property
-
-        Public Property descricao_usuario() As String
-            Get
-                Return CType(Me("descricao_usuario"), String)
-            End Get
-            Set
-                Me("descricao_usuario") = value
-            End Set
-        End Property
     End Class
 
     Public Class historicoprecoRowChangeEvent
@@ -2598,72 +1917,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property cod_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_grupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_grupo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_generoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_genero")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_categoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_modeloColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_modelo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property dataalteraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dataaltera")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tipo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_usuario")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2725,105 +1978,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_marca() As Integer
-            Get
-                Return CType(Me("cod_marca"), Integer)
-            End Get
-            Set
-                Me("cod_marca") = value
-            End Set
-        End Property
-
-        Public Property cod_grupo() As Integer
-            Get
-                Return CType(Me("cod_grupo"), Integer)
-            End Get
-            Set
-                Me("cod_grupo") = value
-            End Set
-        End Property
-
-        Public Property cod_genero() As Integer
-            Get
-                Return CType(Me("cod_genero"), Integer)
-            End Get
-            Set
-                Me("cod_genero") = value
-            End Set
-        End Property
-
-        Public Property cod_categoria() As Integer
-            Get
-                Return CType(Me("cod_categoria"), Integer)
-            End Get
-            Set
-                Me("cod_categoria") = value
-            End Set
-        End Property
-
-        Public Property descricao_modelo() As String
-            Get
-                Return CType(Me("descricao_modelo"), String)
-            End Get
-            Set
-                Me("descricao_modelo") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property dataaltera() As Date
-            Get
-                Return CType(Me("dataaltera"), Date)
-            End Get
-            Set
-                Me("dataaltera") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property descricao_tipo() As String
-            Get
-                Return CType(Me("descricao_tipo"), String)
-            End Get
-            Set
-                Me("descricao_tipo") = value
-            End Set
-        End Property
-
-        Public Property descricao_usuario() As String
-            Get
-                Return CType(Me("descricao_usuario"), String)
-            End Get
-            Set
-                Me("descricao_usuario") = value
-            End Set
-        End Property
     End Class
 
     Public Class historicoprecoperiodoRowChangeEvent
@@ -2887,30 +2041,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_fornecedorpadraoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_fornecedorpadrao")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property vendasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vendas")
-            End Get
-        End Property
-
-        Public ReadOnly Property cnpjColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cnpj")
             End Get
         End Property
 
@@ -3078,12 +2208,12 @@ Partial Public Class dsProduto
             Me.Columns.Add("cod_regimeentrada", GetType(Integer))
             Me.Columns.Add("grade_vitrine", GetType(String))
             Me.Columns.Add("ncm", GetType(String))
-            Me.Columns.Add("ativo", GetType(Boolean))
             Me.Columns.Add("cod_cor", GetType(Integer))
             Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("precocusto", GetType(Decimal))
             Me.Columns.Add("precovenda", GetType(Decimal))
             Me.Columns.Add("precovendainicial", GetType(Decimal))
+            Me.Columns.Add("ativo", GetType(Boolean))
             Me.EndInit
         End Sub
 
@@ -3146,66 +2276,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property picmscompraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("picmscompra")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_regimeentradaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_regimeentrada")
-            End Get
-        End Property
-
-        Public ReadOnly Property grade_vitrineColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grade_vitrine")
-            End Get
-        End Property
-
-        Public ReadOnly Property ncmColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncm")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
             End Get
         End Property
 
@@ -3387,15 +2457,6 @@ Partial Public Class dsProduto
             End Set
         End Property
 
-        Public Property ativo() As Boolean
-            Get
-                Return CType(Me("ativo"), Boolean)
-            End Get
-            Set
-                Me("ativo") = value
-            End Set
-        End Property
-
         Public Property cod_cor() As Integer
             Get
                 Return CType(Me("cod_cor"), Integer)
@@ -3438,6 +2499,15 @@ Partial Public Class dsProduto
             End Get
             Set
                 Me("precovendainicial") = value
+            End Set
+        End Property
+
+        Public Property ativo() As Boolean
+            Get
+                Return CType(Me("ativo"), Boolean)
+            End Get
+            Set
+                Me("ativo") = value
             End Set
         End Property
     End Class
@@ -3522,60 +2592,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precoparceladoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoparcelado")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property pontosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("pontos")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtrecebeultColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtrecebeult")
-            End Get
-        End Property
-
-        Public ReadOnly Property precoatacadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoatacado")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtrecebepriColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtrecebepri")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
             End Get
         End Property
 
@@ -3808,30 +2824,6 @@ Partial Public Class dsProduto
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property letraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("letra")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -3892,42 +2884,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property letra() As String
-            Get
-                Return CType(Me("letra"), String)
-            End Get
-            Set
-                Me("letra") = value
-            End Set
-        End Property
     End Class
 
     Public Class modelo_cor_auxRowChangeEvent
@@ -3970,11 +2926,12 @@ Partial Public Class dsProduto
             Me.Columns.Add("cod_grupo", GetType(Integer))
             Me.Columns.Add("cod_genero", GetType(Integer))
             Me.Columns.Add("cod_categoria", GetType(Integer))
-            Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("cod_subcategoria", GetType(Integer))
             Me.Columns.Add("cod_colecao", GetType(Integer))
-            Me.Columns.Add("qtdfotos", GetType(Integer))
             Me.Columns.Add("temfoto", GetType(String))
+            Me.Columns.Add("modelofoto", GetType(String))
+            Me.Columns.Add("cor_aux", GetType(String))
+            Me.Columns.Add("qtdfotos", GetType(Integer))
             Me.EndInit
         End Sub
 
@@ -3985,66 +2942,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_grupoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_grupo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_generoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_genero")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_categoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_categoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_subcategoriaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_subcategoria")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_colecaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_colecao")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdfotosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdfotos")
-            End Get
-        End Property
-
-        Public ReadOnly Property temfotoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("temfoto")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -4106,96 +3003,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cod_marca() As Integer
-            Get
-                Return CType(Me("cod_marca"), Integer)
-            End Get
-            Set
-                Me("cod_marca") = value
-            End Set
-        End Property
-
-        Public Property cod_grupo() As Integer
-            Get
-                Return CType(Me("cod_grupo"), Integer)
-            End Get
-            Set
-                Me("cod_grupo") = value
-            End Set
-        End Property
-
-        Public Property cod_genero() As Integer
-            Get
-                Return CType(Me("cod_genero"), Integer)
-            End Get
-            Set
-                Me("cod_genero") = value
-            End Set
-        End Property
-
-        Public Property cod_categoria() As Integer
-            Get
-                Return CType(Me("cod_categoria"), Integer)
-            End Get
-            Set
-                Me("cod_categoria") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property cod_subcategoria() As Integer
-            Get
-                Return CType(Me("cod_subcategoria"), Integer)
-            End Get
-            Set
-                Me("cod_subcategoria") = value
-            End Set
-        End Property
-
-        Public Property cod_colecao() As Integer
-            Get
-                Return CType(Me("cod_colecao"), Integer)
-            End Get
-            Set
-                Me("cod_colecao") = value
-            End Set
-        End Property
-
-        Public Property qtdfotos() As Integer
-            Get
-                Return CType(Me("qtdfotos"), Integer)
-            End Get
-            Set
-                Me("qtdfotos") = value
-            End Set
-        End Property
-
-        Public Property temfoto() As String
-            Get
-                Return CType(Me("temfoto"), String)
-            End Get
-            Set
-                Me("temfoto") = value
-            End Set
-        End Property
     End Class
 
     Public Class modelo_fotoRowChangeEvent
@@ -4249,42 +3056,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precolojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precoloja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_modelocorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_modelocor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_modeloColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_modelo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -4346,60 +3117,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property precoloja() As Decimal
-            Get
-                Return CType(Me("precoloja"), Decimal)
-            End Get
-            Set
-                Me("precoloja") = value
-            End Set
-        End Property
-
-        Public Property cod_modelocor() As Integer
-            Get
-                Return CType(Me("cod_modelocor"), Integer)
-            End Get
-            Set
-                Me("cod_modelocor") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property cod_modelo() As Integer
-            Get
-                Return CType(Me("cod_modelo"), Integer)
-            End Get
-            Set
-                Me("cod_modelo") = value
-            End Set
-        End Property
     End Class
 
     Public Class preco_lojaRowChangeEvent
@@ -4472,24 +3189,6 @@ Partial Public Class dsProduto
             End Get
         End Property
 
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property codproprioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codproprio")
-            End Get
-        End Property
-
-        Public ReadOnly Property codEANColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codEAN")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -4550,60 +3249,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property cod_tamanho() As Integer
-            Get
-                Return CType(Me("cod_tamanho"), Integer)
-            End Get
-            Set
-                Me("cod_tamanho") = value
-            End Set
-        End Property
-
-        Public Property cod_modelocor() As Integer
-            Get
-                Return CType(Me("cod_modelocor"), Integer)
-            End Get
-            Set
-                Me("cod_modelocor") = value
-            End Set
-        End Property
-
-        Public Property codbarras() As String
-            Get
-                Return CType(Me("codbarras"), String)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property codproprio() As String
-            Get
-                Return CType(Me("codproprio"), String)
-            End Get
-            Set
-                Me("codproprio") = value
-            End Set
-        End Property
-
-        Public Property codEAN() As String
-            Get
-                Return CType(Me("codEAN"), String)
-            End Get
-            Set
-                Me("codEAN") = value
-            End Set
-        End Property
     End Class
 
     Public Class produtoRowChangeEvent
@@ -4762,18 +3407,6 @@ Partial Public Class dsProduto
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -4834,24 +3467,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class regime_entradaRowChangeEvent
@@ -4905,12 +3520,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
             End Get
         End Property
 
@@ -4974,24 +3583,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
     End Class
 
     Public Class subcategoriaRowChangeEvent
@@ -5052,12 +3643,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property ordemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ordem")
             End Get
         End Property
 
@@ -5293,13 +3878,13 @@ Partial Public Class dsProduto
             MyBase.New
             Me.TableName = "tamanho_do_produto_ok"
             Me.BeginInit
-            Me.Columns.Add("ok", GetType(Boolean))
-            Me.Columns.Add("descricao", GetType(String))
             Me.Columns.Add("cod_cor", GetType(Integer))
             Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("precocusto", GetType(Decimal))
             Me.Columns.Add("precovenda", GetType(Decimal))
             Me.Columns.Add("precovendainicial", GetType(Decimal))
+            Me.Columns.Add("ok", GetType(Boolean))
+            Me.Columns.Add("descricao", GetType(String))
             Me.EndInit
         End Sub
 
@@ -5310,48 +3895,6 @@ Partial Public Class dsProduto
 
         Friend Sub InitVars()
         End Sub
-
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -5413,69 +3956,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
     End Class
 
     Public Class tamanho_do_produto_okRowChangeEvent
@@ -5635,24 +4115,6 @@ Partial Public Class dsProduto
         Friend Sub InitVars()
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property ordemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ordem")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -5713,33 +4175,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property ordem() As Integer
-            Get
-                Return CType(Me("ordem"), Integer)
-            End Get
-            Set
-                Me("ordem") = value
-            End Set
-        End Property
     End Class
 
     Public Class tamanhoauxRowChangeEvent
@@ -5794,18 +4229,6 @@ Partial Public Class dsProduto
         Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property fracionadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fracionado")
             End Get
         End Property
 
@@ -5869,33 +4292,6 @@ Partial Public Class dsProduto
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property fracionado() As String
-            Get
-                Return CType(Me("fracionado"), String)
-            End Get
-            Set
-                Me("fracionado") = value
-            End Set
-        End Property
     End Class
 
     Public Class unidadeRowChangeEvent

@@ -34,24 +34,6 @@ Partial Public Class dsRPE
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property okColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ok")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdparcelasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdparcelas")
-            End Get
-        End Property
-
-        Public ReadOnly Property parceladoadmColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("parceladoadm")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -112,33 +94,6 @@ Partial Public Class dsRPE
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property ok() As Boolean
-            Get
-                Return CType(Me("ok"), Boolean)
-            End Get
-            Set
-                Me("ok") = value
-            End Set
-        End Property
-
-        Public Property qtdparcelas() As Integer
-            Get
-                Return CType(Me("qtdparcelas"), Integer)
-            End Get
-            Set
-                Me("qtdparcelas") = value
-            End Set
-        End Property
-
-        Public Property parceladoadm() As Boolean
-            Get
-                Return CType(Me("parceladoadm"), Boolean)
-            End Get
-            Set
-                Me("parceladoadm") = value
-            End Set
-        End Property
     End Class
 
     Public Class rpe_parcelamentoRowChangeEvent

@@ -74,12 +74,6 @@ Partial Public Class dsRecebimento
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -140,15 +134,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class modelos_ncmRowChangeEvent
@@ -189,12 +174,6 @@ Partial Public Class dsRecebimento
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -256,15 +235,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class receber_modelosRowChangeEvent
@@ -413,54 +383,6 @@ Partial Public Class dsRecebimento
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tamanhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tamanho")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde")
-            End Get
-        End Property
-
-        Public ReadOnly Property recebidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("recebido")
-            End Get
-        End Property
-
-        Public ReadOnly Property receberColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("receber")
-            End Get
-        End Property
-
-        Public ReadOnly Property ncmColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncm")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -521,78 +443,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codbarras() As Integer
-            Get
-                Return CType(Me("codbarras"), Integer)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao_tamanho() As String
-            Get
-                Return CType(Me("descricao_tamanho"), String)
-            End Get
-            Set
-                Me("descricao_tamanho") = value
-            End Set
-        End Property
-
-        Public Property qtde() As Integer
-            Get
-                Return CType(Me("qtde"), Integer)
-            End Get
-            Set
-                Me("qtde") = value
-            End Set
-        End Property
-
-        Public Property recebido() As Integer
-            Get
-                Return CType(Me("recebido"), Integer)
-            End Get
-            Set
-                Me("recebido") = value
-            End Set
-        End Property
-
-        Public Property receber() As Integer
-            Get
-                Return CType(Me("receber"), Integer)
-            End Get
-            Set
-                Me("receber") = value
-            End Set
-        End Property
-
-        Public Property ncm() As String
-            Get
-                Return CType(Me("ncm"), String)
-            End Get
-            Set
-                Me("ncm") = value
-            End Set
-        End Property
     End Class
 
     Public Class pedcompra_receberRowChangeEvent
@@ -640,54 +490,6 @@ Partial Public Class dsRecebimento
             Me.Columns.Add("qtd", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property marca_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property genero_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("genero_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property categoria_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("categoria_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property tamanho_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tamanho_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -749,78 +551,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property marca_descricao() As String
-            Get
-                Return CType(Me("marca_descricao"), String)
-            End Get
-            Set
-                Me("marca_descricao") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property grupo_descricao() As String
-            Get
-                Return CType(Me("grupo_descricao"), String)
-            End Get
-            Set
-                Me("grupo_descricao") = value
-            End Set
-        End Property
-
-        Public Property genero_descricao() As String
-            Get
-                Return CType(Me("genero_descricao"), String)
-            End Get
-            Set
-                Me("genero_descricao") = value
-            End Set
-        End Property
-
-        Public Property categoria_descricao() As String
-            Get
-                Return CType(Me("categoria_descricao"), String)
-            End Get
-            Set
-                Me("categoria_descricao") = value
-            End Set
-        End Property
-
-        Public Property tamanho_descricao() As String
-            Get
-                Return CType(Me("tamanho_descricao"), String)
-            End Get
-            Set
-                Me("tamanho_descricao") = value
-            End Set
-        End Property
-
-        Public Property qtd() As Integer
-            Get
-                Return CType(Me("qtd"), Integer)
-            End Get
-            Set
-                Me("qtd") = value
-            End Set
-        End Property
     End Class
 
     Public Class sp_veritensRowChangeEvent
@@ -871,72 +601,6 @@ Partial Public Class dsRecebimento
             Me.Columns.Add("obsmarca", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojafeitoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojafeito")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property datarecebeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("datarecebe")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdtotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdtotal")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtdocumentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtdocumento")
-            End Get
-        End Property
-
-        Public ReadOnly Property vldocumentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vldocumento")
-            End Get
-        End Property
-
-        Public ReadOnly Property nrdocumentoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("nrdocumento")
-            End Get
-        End Property
-
-        Public ReadOnly Property obsmarcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("obsmarca")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -998,105 +662,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property cod_lojafeito() As Integer
-            Get
-                Return CType(Me("cod_lojafeito"), Integer)
-            End Get
-            Set
-                Me("cod_lojafeito") = value
-            End Set
-        End Property
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property cod_usuario() As Integer
-            Get
-                Return CType(Me("cod_usuario"), Integer)
-            End Get
-            Set
-                Me("cod_usuario") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property datarecebe() As Date
-            Get
-                Return CType(Me("datarecebe"), Date)
-            End Get
-            Set
-                Me("datarecebe") = value
-            End Set
-        End Property
-
-        Public Property qtdtotal() As Integer
-            Get
-                Return CType(Me("qtdtotal"), Integer)
-            End Get
-            Set
-                Me("qtdtotal") = value
-            End Set
-        End Property
-
-        Public Property dtdocumento() As Date
-            Get
-                Return CType(Me("dtdocumento"), Date)
-            End Get
-            Set
-                Me("dtdocumento") = value
-            End Set
-        End Property
-
-        Public Property vldocumento() As Decimal
-            Get
-                Return CType(Me("vldocumento"), Decimal)
-            End Get
-            Set
-                Me("vldocumento") = value
-            End Set
-        End Property
-
-        Public Property nrdocumento() As String
-            Get
-                Return CType(Me("nrdocumento"), String)
-            End Get
-            Set
-                Me("nrdocumento") = value
-            End Set
-        End Property
-
-        Public Property obsmarca() As String
-            Get
-                Return CType(Me("obsmarca"), String)
-            End Get
-            Set
-                Me("obsmarca") = value
-            End Set
-        End Property
     End Class
 
     Public Class sp_cabecRowChangeEvent
@@ -1138,18 +703,6 @@ Partial Public Class dsRecebimento
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1211,24 +764,6 @@ Partial Public Class dsRecebimento
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class sp_statusRowChangeEvent

@@ -35,30 +35,6 @@ Partial Public Class dsRetornoWeb
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property vfColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("vf")
-            End Get
-        End Property
-
-        Public ReadOnly Property mensagemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("mensagem")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigo2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo2")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -119,42 +95,6 @@ Partial Public Class dsRetornoWeb
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property vf() As Boolean
-            Get
-                Return CType(Me("vf"), Boolean)
-            End Get
-            Set
-                Me("vf") = value
-            End Set
-        End Property
-
-        Public Property mensagem() As String
-            Get
-                Return CType(Me("mensagem"), String)
-            End Get
-            Set
-                Me("mensagem") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property codigo2() As Integer
-            Get
-                Return CType(Me("codigo2"), Integer)
-            End Get
-            Set
-                Me("codigo2") = value
-            End Set
-        End Property
     End Class
 
     Public Class retornoRowChangeEvent

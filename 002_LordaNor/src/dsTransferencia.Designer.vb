@@ -89,18 +89,6 @@ Partial Public Class dsTransferencia
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -161,24 +149,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferencia_statusRowChangeEvent
@@ -240,132 +210,6 @@ Partial Public Class dsTransferencia
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_emissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_emissao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojasaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojasaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtsaidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtsaida")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_saidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_saida")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_lojaentradaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_lojaentrada")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtentradaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtentrada")
-            End Get
-        End Property
-
-        Public ReadOnly Property usuario_entradaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("usuario_entrada")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_origemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_origem")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtde_totalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtde_total")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtd_transferidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd_transferida")
-            End Get
-        End Property
-
-        Public ReadOnly Property valor_transferidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("valor_transferido")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property marcarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marcar")
-            End Get
-        End Property
-
-        Public ReadOnly Property jaselecionadaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("jaselecionada")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -426,195 +270,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property dtemissao() As Date
-            Get
-                Return CType(Me("dtemissao"), Date)
-            End Get
-            Set
-                Me("dtemissao") = value
-            End Set
-        End Property
-
-        Public Property usuario_emissao() As Integer
-            Get
-                Return CType(Me("usuario_emissao"), Integer)
-            End Get
-            Set
-                Me("usuario_emissao") = value
-            End Set
-        End Property
-
-        Public Property cod_lojasaida() As Integer
-            Get
-                Return CType(Me("cod_lojasaida"), Integer)
-            End Get
-            Set
-                Me("cod_lojasaida") = value
-            End Set
-        End Property
-
-        Public Property dtsaida() As Date
-            Get
-                Return CType(Me("dtsaida"), Date)
-            End Get
-            Set
-                Me("dtsaida") = value
-            End Set
-        End Property
-
-        Public Property usuario_saida() As Integer
-            Get
-                Return CType(Me("usuario_saida"), Integer)
-            End Get
-            Set
-                Me("usuario_saida") = value
-            End Set
-        End Property
-
-        Public Property cod_lojaentrada() As Integer
-            Get
-                Return CType(Me("cod_lojaentrada"), Integer)
-            End Get
-            Set
-                Me("cod_lojaentrada") = value
-            End Set
-        End Property
-
-        Public Property dtentrada() As Date
-            Get
-                Return CType(Me("dtentrada"), Date)
-            End Get
-            Set
-                Me("dtentrada") = value
-            End Set
-        End Property
-
-        Public Property usuario_entrada() As Integer
-            Get
-                Return CType(Me("usuario_entrada"), Integer)
-            End Get
-            Set
-                Me("usuario_entrada") = value
-            End Set
-        End Property
-
-        Public Property cod_origem() As Integer
-            Get
-                Return CType(Me("cod_origem"), Integer)
-            End Get
-            Set
-                Me("cod_origem") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property qtde_total() As Integer
-            Get
-                Return CType(Me("qtde_total"), Integer)
-            End Get
-            Set
-                Me("qtde_total") = value
-            End Set
-        End Property
-
-        Public Property qtd_transferida() As Integer
-            Get
-                Return CType(Me("qtd_transferida"), Integer)
-            End Get
-            Set
-                Me("qtd_transferida") = value
-            End Set
-        End Property
-
-        Public Property valor_transferido() As Decimal
-            Get
-                Return CType(Me("valor_transferido"), Decimal)
-            End Get
-            Set
-                Me("valor_transferido") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
-
-        Public Property marcar() As Boolean
-            Get
-                Return CType(Me("marcar"), Boolean)
-            End Get
-            Set
-                Me("marcar") = value
-            End Set
-        End Property
-
-        Public Property jaselecionada() As String
-            Get
-                Return CType(Me("jaselecionada"), String)
-            End Get
-            Set
-                Me("jaselecionada") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferenciaRowChangeEvent
@@ -656,18 +311,6 @@ Partial Public Class dsTransferencia
             Me.Columns.Add("codigo", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -729,24 +372,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferencia_origemRowChangeEvent
@@ -784,120 +409,24 @@ Partial Public Class dsTransferencia
             MyBase.New
             Me.TableName = "transferencia_incluir"
             Me.BeginInit
+            Me.Columns.Add("cod_cor", GetType(Integer))
+            Me.Columns.Add("cor_aux", GetType(String))
+            Me.Columns.Add("precocusto", GetType(Decimal))
+            Me.Columns.Add("precovenda", GetType(Decimal))
+            Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.Columns.Add("cod_transferencia", GetType(Integer))
             Me.Columns.Add("codbarras", GetType(Integer))
             Me.Columns.Add("descricao_marca", GetType(String))
             Me.Columns.Add("descricao_modelo", GetType(String))
-            Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("descricao_tamanho", GetType(String))
             Me.Columns.Add("transferir", GetType(String))
             Me.Columns.Add("cod_status", GetType(Integer))
-            Me.Columns.Add("cod_cor", GetType(Integer))
-            Me.Columns.Add("precocusto", GetType(Decimal))
-            Me.Columns.Add("precovenda", GetType(Decimal))
-            Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.Columns.Add("estoqueorigem", GetType(String))
             Me.Columns.Add("estoquedestino", GetType(String))
             Me.Columns.Add("transferido", GetType(String))
             Me.Columns.Add("ncm", GetType(String))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_transferenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_transferencia")
-            End Get
-        End Property
-
-        Public ReadOnly Property codbarrasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codbarras")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_marcaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_marca")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_modeloColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_modelo")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricao_tamanhoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao_tamanho")
-            End Get
-        End Property
-
-        Public ReadOnly Property transferirColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("transferir")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_statusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_status")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
-
-        Public ReadOnly Property estoqueorigemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estoqueorigem")
-            End Get
-        End Property
-
-        Public ReadOnly Property estoquedestinoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estoquedestino")
-            End Get
-        End Property
-
-        Public ReadOnly Property transferidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("transferido")
-            End Get
-        End Property
-
-        Public ReadOnly Property ncmColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ncm")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -959,150 +488,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_transferencia() As Integer
-            Get
-                Return CType(Me("cod_transferencia"), Integer)
-            End Get
-            Set
-                Me("cod_transferencia") = value
-            End Set
-        End Property
-
-        Public Property codbarras() As Integer
-            Get
-                Return CType(Me("codbarras"), Integer)
-            End Get
-            Set
-                Me("codbarras") = value
-            End Set
-        End Property
-
-        Public Property descricao_marca() As String
-            Get
-                Return CType(Me("descricao_marca"), String)
-            End Get
-            Set
-                Me("descricao_marca") = value
-            End Set
-        End Property
-
-        Public Property descricao_modelo() As String
-            Get
-                Return CType(Me("descricao_modelo"), String)
-            End Get
-            Set
-                Me("descricao_modelo") = value
-            End Set
-        End Property
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao_tamanho() As String
-            Get
-                Return CType(Me("descricao_tamanho"), String)
-            End Get
-            Set
-                Me("descricao_tamanho") = value
-            End Set
-        End Property
-
-        Public Property transferir() As String
-            Get
-                Return CType(Me("transferir"), String)
-            End Get
-            Set
-                Me("transferir") = value
-            End Set
-        End Property
-
-        Public Property cod_status() As Integer
-            Get
-                Return CType(Me("cod_status"), Integer)
-            End Get
-            Set
-                Me("cod_status") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
-
-        Public Property estoqueorigem() As String
-            Get
-                Return CType(Me("estoqueorigem"), String)
-            End Get
-            Set
-                Me("estoqueorigem") = value
-            End Set
-        End Property
-
-        Public Property estoquedestino() As String
-            Get
-                Return CType(Me("estoquedestino"), String)
-            End Get
-            Set
-                Me("estoquedestino") = value
-            End Set
-        End Property
-
-        Public Property transferido() As String
-            Get
-                Return CType(Me("transferido"), String)
-            End Get
-            Set
-                Me("transferido") = value
-            End Set
-        End Property
-
-        Public Property ncm() As String
-            Get
-                Return CType(Me("ncm"), String)
-            End Get
-            Set
-                Me("ncm") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferencia_incluirRowChangeEvent
@@ -1151,60 +536,6 @@ Partial Public Class dsTransferencia
             Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property estoqueorigemColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estoqueorigem")
-            End Get
-        End Property
-
-        Public ReadOnly Property estoquedestinoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("estoquedestino")
-            End Get
-        End Property
-
-        Public ReadOnly Property transferirColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("transferir")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_corColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_cor")
-            End Get
-        End Property
-
-        Public ReadOnly Property precocustoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precocusto")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovenda")
-            End Get
-        End Property
-
-        Public ReadOnly Property precovendainicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("precovendainicial")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1266,87 +597,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cor_aux() As String
-            Get
-                Return CType(Me("cor_aux"), String)
-            End Get
-            Set
-                Me("cor_aux") = value
-            End Set
-        End Property
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property estoqueorigem() As String
-            Get
-                Return CType(Me("estoqueorigem"), String)
-            End Get
-            Set
-                Me("estoqueorigem") = value
-            End Set
-        End Property
-
-        Public Property estoquedestino() As String
-            Get
-                Return CType(Me("estoquedestino"), String)
-            End Get
-            Set
-                Me("estoquedestino") = value
-            End Set
-        End Property
-
-        Public Property transferir() As String
-            Get
-                Return CType(Me("transferir"), String)
-            End Get
-            Set
-                Me("transferir") = value
-            End Set
-        End Property
-
-        Public Property cod_cor() As Integer
-            Get
-                Return CType(Me("cod_cor"), Integer)
-            End Get
-            Set
-                Me("cod_cor") = value
-            End Set
-        End Property
-
-        Public Property precocusto() As Decimal
-            Get
-                Return CType(Me("precocusto"), Decimal)
-            End Get
-            Set
-                Me("precocusto") = value
-            End Set
-        End Property
-
-        Public Property precovenda() As Decimal
-            Get
-                Return CType(Me("precovenda"), Decimal)
-            End Get
-            Set
-                Me("precovenda") = value
-            End Set
-        End Property
-
-        Public Property precovendainicial() As Decimal
-            Get
-                Return CType(Me("precovendainicial"), Decimal)
-            End Get
-            Set
-                Me("precovendainicial") = value
-            End Set
-        End Property
     End Class
 
     Public Class qtd_transferenciaRowChangeEvent
@@ -1398,18 +648,6 @@ Partial Public Class dsTransferencia
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property cod_usuarioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_usuario")
-            End Get
-        End Property
-
-        Public ReadOnly Property dtemissaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("dtemissao")
-            End Get
-        End Property
-
         Public ReadOnly Property cod_lojasaidaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("cod_lojasaida")
@@ -1422,45 +660,9 @@ Partial Public Class dsTransferencia
             End Get
         End Property
 
-        Public ReadOnly Property marca_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("marca_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property cor_auxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cor_aux")
-            End Get
-        End Property
-
-        Public ReadOnly Property tamanho_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("tamanho_descricao")
-            End Get
-        End Property
-
         Public ReadOnly Property qtde_originalColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("qtde_original")
-            End Get
-        End Property
-
-        Public ReadOnly Property grupo_descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("grupo_descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
             End Get
         End Property
 
@@ -1665,18 +867,6 @@ Partial Public Class dsTransferencia
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property ativoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ativo")
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
@@ -1737,24 +927,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property ativo() As Boolean
-            Get
-                Return CType(Me("ativo"), Boolean)
-            End Get
-            Set
-                Me("ativo") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferencia_motoristaRowChangeEvent
@@ -1798,30 +970,6 @@ Partial Public Class dsTransferencia
             Me.Columns.Add("percentual", GetType(Decimal))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property cod_lojaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_loja")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtd1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd1")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtd2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd2")
-            End Get
-        End Property
-
-        Public ReadOnly Property percentualColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("percentual")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -1883,42 +1031,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property cod_loja() As Integer
-            Get
-                Return CType(Me("cod_loja"), Integer)
-            End Get
-            Set
-                Me("cod_loja") = value
-            End Set
-        End Property
-
-        Public Property qtd1() As Integer
-            Get
-                Return CType(Me("qtd1"), Integer)
-            End Get
-            Set
-                Me("qtd1") = value
-            End Set
-        End Property
-
-        Public Property qtd2() As Integer
-            Get
-                Return CType(Me("qtd2"), Integer)
-            End Get
-            Set
-                Me("qtd2") = value
-            End Set
-        End Property
-
-        Public Property percentual() As Decimal
-            Get
-                Return CType(Me("percentual"), Decimal)
-            End Get
-            Set
-                Me("percentual") = value
-            End Set
-        End Property
     End Class
 
     Public Class transferencia_percentualRowChangeEvent
@@ -1964,42 +1076,6 @@ Partial Public Class dsTransferencia
             Me.Columns.Add("cod_modelocor", GetType(Integer))
             Me.EndInit
         End Sub
-
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("descricao")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdatualColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtdatual")
-            End Get
-        End Property
-
-        Public ReadOnly Property qtdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("qtd")
-            End Get
-        End Property
-
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("codigo")
-            End Get
-        End Property
-
-        Public ReadOnly Property fantasiaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("fantasia")
-            End Get
-        End Property
-
-        Public ReadOnly Property cod_modelocorColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("cod_modelocor")
-            End Get
-        End Property
 
         Public ReadOnly Property Count() As Integer
             Get
@@ -2061,60 +1137,6 @@ Partial Public Class dsTransferencia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
-
-        Public Property descricao() As String
-            Get
-                Return CType(Me("descricao"), String)
-            End Get
-            Set
-                Me("descricao") = value
-            End Set
-        End Property
-
-        Public Property qtdatual() As Integer
-            Get
-                Return CType(Me("qtdatual"), Integer)
-            End Get
-            Set
-                Me("qtdatual") = value
-            End Set
-        End Property
-
-        Public Property qtd() As Integer
-            Get
-                Return CType(Me("qtd"), Integer)
-            End Get
-            Set
-                Me("qtd") = value
-            End Set
-        End Property
-
-        Public Property codigo() As Integer
-            Get
-                Return CType(Me("codigo"), Integer)
-            End Get
-            Set
-                Me("codigo") = value
-            End Set
-        End Property
-
-        Public Property fantasia() As String
-            Get
-                Return CType(Me("fantasia"), String)
-            End Get
-            Set
-                Me("fantasia") = value
-            End Set
-        End Property
-
-        Public Property cod_modelocor() As Integer
-            Get
-                Return CType(Me("cod_modelocor"), Integer)
-            End Get
-            Set
-                Me("cod_modelocor") = value
-            End Set
-        End Property
     End Class
 
     Public Class loja_transferenciaRowChangeEvent

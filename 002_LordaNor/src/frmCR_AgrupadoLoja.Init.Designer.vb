@@ -167,8 +167,8 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.RadioGroup1)
         Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl3.Controls.Add(Me.RadioGroup1)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 82)
@@ -216,6 +216,7 @@ Partial Class frmCR_AgrupadoLoja
         Me.colqtde_total.FieldName = "qtde_total"
         Me.colqtde_total.Name = "colqtde_total"
         Me.colqtde_total.OptionsColumn.AllowEdit = False
+        Me.colqtde_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_total", "{0:n2}")})
         Me.colqtde_total.Visible = True
         Me.colqtde_total.VisibleIndex = 1
         '
@@ -225,6 +226,7 @@ Partial Class frmCR_AgrupadoLoja
         Me.colqtde_vendas.FieldName = "qtde_vendas"
         Me.colqtde_vendas.Name = "colqtde_vendas"
         Me.colqtde_vendas.OptionsColumn.AllowEdit = False
+        Me.colqtde_vendas.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_vendas", "{0:n2}")})
         Me.colqtde_vendas.Visible = True
         Me.colqtde_vendas.VisibleIndex = 2
         '
@@ -234,14 +236,19 @@ Partial Class frmCR_AgrupadoLoja
         Me.colvalor_total.FieldName = "valor_total"
         Me.colvalor_total.Name = "colvalor_total"
         Me.colvalor_total.OptionsColumn.AllowEdit = False
+        Me.colvalor_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valor_total", "{0:n2}")})
         Me.colvalor_total.Visible = True
         Me.colvalor_total.VisibleIndex = 3
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Meta"
+        Me.GridColumn1.FieldName = "meta"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "meta", "{0:n2}")})
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 4
         '
         'DsCadastros
         '
@@ -250,9 +257,13 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Custo total"
+        Me.GridColumn2.FieldName = "custo_total"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "custo_total", "{0:n2}")})
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 5
         '
         'PanelControl4
         '
@@ -262,15 +273,23 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Desconto total"
+        Me.GridColumn3.FieldName = "desconto_total"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "desconto_total", "{0:n2}")})
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 6
         '
         'GridColumn4
         '
-        Me.GridColumn4.Caption = ""
+        Me.GridColumn4.Caption = "Resultadoanterior"
+        Me.GridColumn4.FieldName = "resultadoanterior"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "resultadoanterior", "{0:n2}")})
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 7
         '
         'DsVenda
         '
@@ -283,7 +302,7 @@ Partial Class frmCR_AgrupadoLoja
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 152)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 76)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -302,9 +321,13 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GridColumn5
         '
-        Me.GridColumn5.Caption = ""
+        Me.GridColumn5.Caption = "Vendaanterior"
+        Me.GridColumn5.FieldName = "vendaanterior"
         Me.GridColumn5.Name = "GridColumn5"
         Me.GridColumn5.OptionsColumn.AllowEdit = False
+        Me.GridColumn5.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vendaanterior", "{0:n2}")})
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 8
         '
         'GroupControl6
         '
@@ -324,9 +347,13 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GridColumn6
         '
-        Me.GridColumn6.Caption = ""
+        Me.GridColumn6.Caption = "venda PU"
+        Me.GridColumn6.FieldName = "vendaPU"
         Me.GridColumn6.Name = "GridColumn6"
         Me.GridColumn6.OptionsColumn.AllowEdit = False
+        Me.GridColumn6.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vendaPU", "{0:n2}")})
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 9
         '
         'GridColumn7
         '
@@ -336,12 +363,12 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GroupControl7
         '
-        Me.GroupControl7.Controls.Add(Me.RadioGroup3)
         Me.GroupControl7.Controls.Add(Me.LookUpEdit3)
+        Me.GroupControl7.Controls.Add(Me.RadioGroup3)
         Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(204, 82)
-        Me.GroupControl7.Text = "Vendatipo"
+        Me.GroupControl7.Text = "Tipo de Venda"
         '
         'LookUpEdit3
         '
@@ -431,8 +458,8 @@ Partial Class frmCR_AgrupadoLoja
         '
         'GroupControl12
         '
-        Me.GroupControl12.Controls.Add(Me.optGenero)
         Me.GroupControl12.Controls.Add(Me.cmbGenero)
+        Me.GroupControl12.Controls.Add(Me.optGenero)
         Me.GroupControl12.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl12.Name = "GroupControl12"
         Me.GroupControl12.Size = New System.Drawing.Size(204, 82)

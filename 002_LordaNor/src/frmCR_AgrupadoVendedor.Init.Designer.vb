@@ -105,6 +105,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colqtde_total.FieldName = "qtde_total"
         Me.colqtde_total.Name = "colqtde_total"
         Me.colqtde_total.OptionsColumn.AllowEdit = False
+        Me.colqtde_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_total", "{0:n2}")})
         Me.colqtde_total.Visible = True
         Me.colqtde_total.VisibleIndex = 1
         '
@@ -114,6 +115,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colqtde_vendas.FieldName = "qtde_vendas"
         Me.colqtde_vendas.Name = "colqtde_vendas"
         Me.colqtde_vendas.OptionsColumn.AllowEdit = False
+        Me.colqtde_vendas.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_vendas", "{0:n2}")})
         Me.colqtde_vendas.Visible = True
         Me.colqtde_vendas.VisibleIndex = 2
         '
@@ -123,14 +125,19 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colvalor_total.FieldName = "valor_total"
         Me.colvalor_total.Name = "colvalor_total"
         Me.colvalor_total.OptionsColumn.AllowEdit = False
+        Me.colvalor_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valor_total", "{0:n2}")})
         Me.colvalor_total.Visible = True
         Me.colvalor_total.VisibleIndex = 3
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "venda PU"
+        Me.GridColumn1.FieldName = "vendaPU"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vendaPU", "{0:n2}")})
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 4
         '
         'GridColumn2
         '
@@ -140,9 +147,9 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'SimpleButton5
         '
-        Me.SimpleButton5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.SimpleButton5.Dock = System.Windows.Forms.DockStyle.Right
         Me.SimpleButton5.Name = "SimpleButton5"
-        Me.SimpleButton5.Size = New System.Drawing.Size(200, 24)
+        Me.SimpleButton5.Size = New System.Drawing.Size(60, 60)
         Me.SimpleButton5.Text = "Filtrar"
         '
         'dtFinal
@@ -227,6 +234,7 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'PanelControl3
         '
+        Me.PanelControl3.Controls.Add(Me.SimpleButton5)
         Me.PanelControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl3.Name = "PanelControl3"
         Me.PanelControl3.Size = New System.Drawing.Size(204, 64)
@@ -237,8 +245,9 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colmeta.FieldName = "meta"
         Me.colmeta.Name = "colmeta"
         Me.colmeta.OptionsColumn.AllowEdit = False
+        Me.colmeta.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "meta", "{0:n2}")})
         Me.colmeta.Visible = True
-        Me.colmeta.VisibleIndex = 4
+        Me.colmeta.VisibleIndex = 5
         '
         'colatingemeta
         '
@@ -247,7 +256,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colatingemeta.Name = "colatingemeta"
         Me.colatingemeta.OptionsColumn.AllowEdit = False
         Me.colatingemeta.Visible = True
-        Me.colatingemeta.VisibleIndex = 5
+        Me.colatingemeta.VisibleIndex = 6
         '
         'DsVenda
         '
@@ -256,15 +265,11 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'fraLayout
         '
-        Me.fraLayout.Controls.Add(Me.cmbGrupo)
-        Me.fraLayout.Controls.Add(Me.RadioGroup2)
-        Me.fraLayout.Controls.Add(Me.RadioGroup3)
-        Me.fraLayout.Controls.Add(Me.LookUpEdit3)
         Me.fraLayout.Controls.Add(Me.cmdSalvarLayout)
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 268)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 76)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -319,13 +324,11 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GroupControl5
         '
-        Me.GroupControl5.Controls.Add(Me.optGenero)
-        Me.GroupControl5.Controls.Add(Me.cmbGenero)
-        Me.GroupControl5.Controls.Add(Me.RadioGroup4)
         Me.GroupControl5.Controls.Add(Me.cmbCategoria)
+        Me.GroupControl5.Controls.Add(Me.RadioGroup4)
         Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl5.Name = "GroupControl5"
-        Me.GroupControl5.Size = New System.Drawing.Size(204, 140)
+        Me.GroupControl5.Size = New System.Drawing.Size(204, 82)
         Me.GroupControl5.Text = "Categoria"
         '
         'cmbCategoria
@@ -368,16 +371,21 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'NavBarControl3
         '
+        Me.NavBarControl3.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl3.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl3.Controls.Add(Me.NavBarGroupControlContainer2)
         Me.NavBarControl3.Dock = System.Windows.Forms.DockStyle.Left
         Me.NavBarControl3.Name = "NavBarControl3"
         Me.NavBarControl3.OptionsNavPane.ExpandedWidth = 208
         Me.NavBarControl3.Size = New System.Drawing.Size(208, 662)
-        Me.NavBarControl3.Text = "NavBarControl3"
+        Me.NavBarControl3.Text = "Filtros"
         '
         'NavBarGroup1
         '
-        Me.NavBarGroup1.Caption = "Opções"
-        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navImprimir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Caption = "Filtros"
+        Me.NavBarGroup1.ControlContainer = Me.NavBarGroupControlContainer2
+        Me.NavBarGroup1.GroupClientHeight = 583
+        Me.NavBarGroup1.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
         Me.NavBarGroup1.Expanded = True
         Me.NavBarGroup1.Name = "NavBarGroup1"
         '
@@ -391,6 +399,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.NavBarGroupControlContainer2.Controls.Add(Me.GroupControl12)
         Me.NavBarGroupControlContainer2.Controls.Add(Me.GroupControl5)
         Me.NavBarGroupControlContainer2.Controls.Add(Me.fraLayout)
+        Me.NavBarGroupControlContainer2.Controls.Add(Me.PanelControl3)
         Me.NavBarGroupControlContainer2.Name = "NavBarGroupControlContainer2"
         Me.NavBarGroupControlContainer2.Size = New System.Drawing.Size(208, 629)
         '
@@ -408,37 +417,47 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GroupControl12
         '
+        Me.GroupControl12.Controls.Add(Me.cmbGrupo)
+        Me.GroupControl12.Controls.Add(Me.RadioGroup2)
         Me.GroupControl12.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl12.Name = "GroupControl12"
-        Me.GroupControl12.Size = New System.Drawing.Size(204, 40)
-        Me.GroupControl12.Text = ""
+        Me.GroupControl12.Size = New System.Drawing.Size(204, 82)
+        Me.GroupControl12.Text = "Grupo"
         '
         'GroupControl1
         '
+        Me.GroupControl1.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl1.Controls.Add(Me.RadioGroup1)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(204, 40)
-        Me.GroupControl1.Text = ""
+        Me.GroupControl1.Size = New System.Drawing.Size(204, 82)
+        Me.GroupControl1.Text = "Marca"
         '
         'GroupControl4
         '
+        Me.GroupControl4.Controls.Add(Me.LookUpEdit3)
+        Me.GroupControl4.Controls.Add(Me.RadioGroup3)
         Me.GroupControl4.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl4.Name = "GroupControl4"
-        Me.GroupControl4.Size = New System.Drawing.Size(204, 40)
-        Me.GroupControl4.Text = ""
+        Me.GroupControl4.Size = New System.Drawing.Size(204, 82)
+        Me.GroupControl4.Text = "Tipo de Venda"
         '
         'GroupControl13
         '
+        Me.GroupControl13.Controls.Add(Me.cmbGenero)
+        Me.GroupControl13.Controls.Add(Me.optGenero)
         Me.GroupControl13.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl13.Name = "GroupControl13"
-        Me.GroupControl13.Size = New System.Drawing.Size(204, 40)
-        Me.GroupControl13.Text = ""
+        Me.GroupControl13.Size = New System.Drawing.Size(204, 82)
+        Me.GroupControl13.Text = "Gênero"
         '
         'fraPeriodo
         '
+        Me.fraPeriodo.Controls.Add(Me.dtInicio)
+        Me.fraPeriodo.Controls.Add(Me.dtFinal)
         Me.fraPeriodo.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraPeriodo.Name = "fraPeriodo"
-        Me.fraPeriodo.Size = New System.Drawing.Size(204, 40)
+        Me.fraPeriodo.Size = New System.Drawing.Size(204, 76)
         Me.fraPeriodo.Text = "Período"
         '
         'GridColumn7
@@ -473,13 +492,13 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GroupControl2
         '
-        Me.GroupControl2.Controls.Add(Me.optDtCadastro)
         Me.GroupControl2.Controls.Add(Me.LabelControl1)
         Me.GroupControl2.Controls.Add(Me.dtCadastro)
+        Me.GroupControl2.Controls.Add(Me.optDtCadastro)
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl2.Name = "GroupControl2"
         Me.GroupControl2.Size = New System.Drawing.Size(204, 108)
-        Me.GroupControl2.Text = "Período"
+        Me.GroupControl2.Text = "Dt Cadastro"
         '
         'dtCadastro
         '
@@ -508,15 +527,8 @@ Partial Class frmCR_AgrupadoVendedor
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(984, 662)
         Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl3)
         Me.Controls.Add(Me.NavBarControl1)
-        Me.Controls.Add(Me.fraLayout)
-        Me.Controls.Add(Me.GroupControl5)
-        Me.Controls.Add(Me.GroupControl12)
-        Me.Controls.Add(Me.GroupControl1)
-        Me.Controls.Add(Me.GroupControl4)
-        Me.Controls.Add(Me.GroupControl13)
-        Me.Controls.Add(Me.fraPeriodo)
-        Me.Controls.Add(Me.GroupControl2)
         Me.Name = "frmCR_AgrupadoVendedor"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Agrupado Vendedor"

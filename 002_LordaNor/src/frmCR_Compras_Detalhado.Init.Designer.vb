@@ -81,6 +81,7 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.RecebimentodetalhadoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -102,7 +103,7 @@ Partial Class frmCR_Compras_Detalhado
         Me.fraPeriodo.Controls.Add(Me.dtFinal)
         Me.fraPeriodo.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraPeriodo.Name = "fraPeriodo"
-        Me.fraPeriodo.Size = New System.Drawing.Size(204, 192)
+        Me.fraPeriodo.Size = New System.Drawing.Size(204, 154)
         Me.fraPeriodo.Text = "Período"
         '
         'dtFinal
@@ -142,16 +143,20 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GroupControl1
         '
-        Me.GroupControl1.Controls.Add(Me.RadioGroup2)
         Me.GroupControl1.Controls.Add(Me.LookUpEdit2)
+        Me.GroupControl1.Controls.Add(Me.RadioGroup2)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl1.Name = "GroupControl1"
         Me.GroupControl1.Size = New System.Drawing.Size(204, 82)
-        Me.GroupControl1.Text = ""
+        Me.GroupControl1.Text = "Loja"
         '
         'LookUpEdit2
         '
         Me.LookUpEdit2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.LookUpEdit2.Properties.DataSource = Me.LojaBindingSource
+        Me.LookUpEdit2.Properties.DisplayMember = "fantasia"
+        Me.LookUpEdit2.Properties.DropDownRows = 15
+        Me.LookUpEdit2.Properties.ValueMember = "codigo"
         Me.LookUpEdit2.Name = "LookUpEdit2"
         Me.LookUpEdit2.Size = New System.Drawing.Size(194, 24)
         '
@@ -164,18 +169,18 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GroupControl3
         '
+        Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
         Me.GroupControl3.Controls.Add(Me.RadioGroup3)
         Me.GroupControl3.Controls.Add(Me.RadioGroup1)
-        Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 114)
-        Me.GroupControl3.Text = "Recebimentodetalhado"
+        Me.GroupControl3.Text = "Marca"
         '
         'LookUpEdit1
         '
         Me.LookUpEdit1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.LookUpEdit1.Properties.DataSource = Me.RecebimentodetalhadoBindingSource
+        Me.LookUpEdit1.Properties.DataSource = Me.MarcaBindingSource
         Me.LookUpEdit1.Properties.DisplayMember = "descricao"
         Me.LookUpEdit1.Properties.DropDownRows = 15
         Me.LookUpEdit1.Properties.ValueMember = "codigo"
@@ -235,6 +240,7 @@ Partial Class frmCR_Compras_Detalhado
         Me.colqtde_total.FieldName = "qtde_total"
         Me.colqtde_total.Name = "colqtde_total"
         Me.colqtde_total.OptionsColumn.AllowEdit = False
+        Me.colqtde_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_total", "{0:n2}")})
         Me.colqtde_total.Visible = True
         Me.colqtde_total.VisibleIndex = 0
         '
@@ -316,12 +322,12 @@ Partial Class frmCR_Compras_Detalhado
         '
         'fraLayout
         '
-        Me.fraLayout.Controls.Add(Me.optData)
         Me.fraLayout.Controls.Add(Me.cmdSalvarLayout)
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
+        Me.fraLayout.Controls.Add(Me.optData)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 184)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 108)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout

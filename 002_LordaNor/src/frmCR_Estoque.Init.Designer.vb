@@ -166,7 +166,7 @@ Partial Class frmCR_Estoque
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.EstoquepormarcaBindingSource
+        Me.GridControl1.DataSource = Me.EstoquegeralnovoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -181,8 +181,8 @@ Partial Class frmCR_Estoque
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 82)
@@ -192,6 +192,11 @@ Partial Class frmCR_Estoque
         '
         Me.DsCR.DataSetName = "dsCR"
         Me.DsCR.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EstoquepormarcaBindingSource
+        '
+        Me.EstoquepormarcaBindingSource.DataMember = "estoque_por_marca"
+        Me.EstoquepormarcaBindingSource.DataSource = Me.DsCR
         '
         'coldescricao
         '
@@ -267,9 +272,12 @@ Partial Class frmCR_Estoque
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Unb qtdreceber"
+        Me.GridColumn1.FieldName = "unb_qtdreceber"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 8
         '
         'coldtrecebeult
         '
@@ -278,25 +286,36 @@ Partial Class frmCR_Estoque
         Me.coldtrecebeult.Name = "coldtrecebeult"
         Me.coldtrecebeult.OptionsColumn.AllowEdit = False
         Me.coldtrecebeult.Visible = True
-        Me.coldtrecebeult.VisibleIndex = 8
+        Me.coldtrecebeult.VisibleIndex = 9
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Unb datareceber"
+        Me.GridColumn2.FieldName = "unb_datareceber"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 10
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Unb valorcusto"
+        Me.GridColumn3.FieldName = "unb_valorcusto"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorcusto", "{0:n2}")})
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 11
         '
         'GridColumn4
         '
-        Me.GridColumn4.Caption = ""
+        Me.GridColumn4.Caption = "Unb valorvenda"
+        Me.GridColumn4.FieldName = "unb_valorvenda"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorvenda", "{0:n2}")})
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 12
         '
         'LookUpEdit1
         '
@@ -577,8 +596,8 @@ Partial Class frmCR_Estoque
         '
         'GroupControl2
         '
-        Me.GroupControl2.Controls.Add(Me.optFornecedor)
         Me.GroupControl2.Controls.Add(Me.LookUpEdit2)
+        Me.GroupControl2.Controls.Add(Me.optFornecedor)
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl2.Name = "GroupControl2"
         Me.GroupControl2.Size = New System.Drawing.Size(204, 82)

@@ -86,7 +86,7 @@ Partial Class frmCR_EstoqueVendas
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.EstoquepormarcaBindingSource
+        Me.GridControl1.DataSource = Me.EstoquegeralnovoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -101,8 +101,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 82)
@@ -112,6 +112,11 @@ Partial Class frmCR_EstoqueVendas
         '
         Me.DsCR.DataSetName = "dsCR"
         Me.DsCR.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EstoquepormarcaBindingSource
+        '
+        Me.EstoquepormarcaBindingSource.DataMember = "estoque_por_marca"
+        Me.EstoquepormarcaBindingSource.DataSource = Me.DsCR
         '
         'coldescricao
         '
@@ -229,8 +234,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'NavBarControl2
         '
-        Me.NavBarControl2.ActiveGroup = Me.NavBarGroup2
-        Me.NavBarControl2.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup2})
+        Me.NavBarControl2.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl2.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
         Me.NavBarControl2.Controls.Add(Me.NavBarGroupControlContainer1)
         Me.NavBarControl2.Dock = System.Windows.Forms.DockStyle.Left
         Me.NavBarControl2.Name = "NavBarControl2"
@@ -240,10 +245,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'NavBarGroup2
         '
-        Me.NavBarGroup2.Caption = "Filtros"
-        Me.NavBarGroup2.ControlContainer = Me.NavBarGroupControlContainer1
-        Me.NavBarGroup2.GroupClientHeight = 583
-        Me.NavBarGroup2.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
+        Me.NavBarGroup2.Caption = "Opções"
+        Me.NavBarGroup2.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {})
         Me.NavBarGroup2.Expanded = True
         Me.NavBarGroup2.Name = "NavBarGroup2"
         '
@@ -281,6 +284,11 @@ Partial Class frmCR_EstoqueVendas
         Me.cmdFiltrar.Size = New System.Drawing.Size(60, 60)
         Me.cmdFiltrar.Text = "Filtrar"
         '
+        'FornecedorBindingSource
+        '
+        Me.FornecedorBindingSource.DataMember = "fornecedor"
+        Me.FornecedorBindingSource.DataSource = Me.DsFornecedor
+        '
         'DsFornecedor
         '
         Me.DsFornecedor.DataSetName = "dsFornecedor"
@@ -288,8 +296,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'GroupControl5
         '
-        Me.GroupControl5.Controls.Add(Me.optCategoria)
         Me.GroupControl5.Controls.Add(Me.cmbCategoria)
+        Me.GroupControl5.Controls.Add(Me.optCategoria)
         Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl5.Name = "GroupControl5"
         Me.GroupControl5.Size = New System.Drawing.Size(204, 82)
@@ -310,8 +318,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'GroupControl1
         '
-        Me.GroupControl1.Controls.Add(Me.optSubcategoria)
         Me.GroupControl1.Controls.Add(Me.cmbsubcategoria)
+        Me.GroupControl1.Controls.Add(Me.optSubcategoria)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl1.Name = "GroupControl1"
         Me.GroupControl1.Size = New System.Drawing.Size(204, 82)
@@ -360,7 +368,7 @@ Partial Class frmCR_EstoqueVendas
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 216)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 102)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -386,8 +394,6 @@ Partial Class frmCR_EstoqueVendas
         '
         'NavBarControl1
         '
-        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
-        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
         Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
         Me.NavBarControl1.Name = "NavBarControl1"
         Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 121
@@ -396,8 +402,10 @@ Partial Class frmCR_EstoqueVendas
         '
         'NavBarGroup1
         '
-        Me.NavBarGroup1.Caption = "Opções"
-        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {})
+        Me.NavBarGroup1.Caption = "Filtros"
+        Me.NavBarGroup1.ControlContainer = Me.NavBarGroupControlContainer1
+        Me.NavBarGroup1.GroupClientHeight = 583
+        Me.NavBarGroup1.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
         Me.NavBarGroup1.Expanded = True
         Me.NavBarGroup1.Name = "NavBarGroup1"
         '
@@ -423,7 +431,7 @@ Partial Class frmCR_EstoqueVendas
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.EstoquegeralnovoBindingSource
+        Me.GridControl2.DataSource = Me.EstoquevendasBindingSource
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.Name = "GridControl2"
@@ -502,8 +510,8 @@ Partial Class frmCR_EstoqueVendas
         '
         'GroupControl11
         '
-        Me.GroupControl11.Controls.Add(Me.optLoja)
         Me.GroupControl11.Controls.Add(Me.cmbLoja)
+        Me.GroupControl11.Controls.Add(Me.optLoja)
         Me.GroupControl11.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl11.Name = "GroupControl11"
         Me.GroupControl11.Size = New System.Drawing.Size(204, 82)

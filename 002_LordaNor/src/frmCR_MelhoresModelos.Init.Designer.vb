@@ -163,20 +163,29 @@ Partial Class frmCR_MelhoresModelos
         Me.coltotal_qtde.FieldName = "total_qtde"
         Me.coltotal_qtde.Name = "coltotal_qtde"
         Me.coltotal_qtde.OptionsColumn.AllowEdit = False
+        Me.coltotal_qtde.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_qtde", "{0:n2}")})
         Me.coltotal_qtde.Visible = True
         Me.coltotal_qtde.VisibleIndex = 6
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Total custo"
+        Me.GridColumn3.FieldName = "total_custo"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_custo", "{0:n2}")})
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 7
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Total venda"
+        Me.GridColumn2.FieldName = "total_venda"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_venda", "{0:n2}")})
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 8
         '
         'GridColumn1
         '
@@ -193,8 +202,8 @@ Partial Class frmCR_MelhoresModelos
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.RadioGroup1)
         Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl3.Controls.Add(Me.RadioGroup1)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 82)
@@ -319,8 +328,8 @@ Partial Class frmCR_MelhoresModelos
         '
         'GroupControl5
         '
-        Me.GroupControl5.Controls.Add(Me.RadioGroup3)
         Me.GroupControl5.Controls.Add(Me.LookUpEdit2)
+        Me.GroupControl5.Controls.Add(Me.RadioGroup3)
         Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl5.Name = "GroupControl5"
         Me.GroupControl5.Size = New System.Drawing.Size(204, 82)
@@ -423,7 +432,7 @@ Partial Class frmCR_MelhoresModelos
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 152)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 76)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout

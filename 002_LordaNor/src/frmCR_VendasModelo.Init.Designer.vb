@@ -218,6 +218,7 @@ Partial Class frmCR_VendasModelo
         Me.coltotal_venda.FieldName = "total_venda"
         Me.coltotal_venda.Name = "coltotal_venda"
         Me.coltotal_venda.OptionsColumn.AllowEdit = False
+        Me.coltotal_venda.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_venda", "{0:n2}")})
         Me.coltotal_venda.Visible = True
         Me.coltotal_venda.VisibleIndex = 0
         '
@@ -287,15 +288,23 @@ Partial Class frmCR_VendasModelo
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Qtde venda"
+        Me.GridColumn1.FieldName = "qtde_venda"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_venda", "{0:n2}")})
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 7
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Total custo"
+        Me.GridColumn2.FieldName = "total_custo"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_custo", "{0:n2}")})
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 8
         '
         'GridColumn3
         '
@@ -371,7 +380,7 @@ Partial Class frmCR_VendasModelo
         Me.GroupControl9.Controls.Add(Me.lblMediaCusto)
         Me.GroupControl9.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl9.Name = "GroupControl9"
-        Me.GroupControl9.Size = New System.Drawing.Size(204, 166)
+        Me.GroupControl9.Size = New System.Drawing.Size(204, 128)
         Me.GroupControl9.Text = "Media Custo"
         '
         'lblMediaCusto
@@ -404,13 +413,13 @@ Partial Class frmCR_VendasModelo
         '
         'fraLayout
         '
-        Me.fraLayout.Controls.Add(Me.RadioGroup1)
         Me.fraLayout.Controls.Add(Me.LookUpEdit1)
         Me.fraLayout.Controls.Add(Me.cmdSalvarLayout)
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
+        Me.fraLayout.Controls.Add(Me.RadioGroup1)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 210)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 134)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -435,7 +444,7 @@ Partial Class frmCR_VendasModelo
         'LookUpEdit1
         '
         Me.LookUpEdit1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.LookUpEdit1.Properties.DataSource = Me.SubcategoriaBindingSource
+        Me.LookUpEdit1.Properties.DataSource = Me.MarcaBindingSource
         Me.LookUpEdit1.Properties.DisplayMember = "descricao"
         Me.LookUpEdit1.Properties.DropDownRows = 15
         Me.LookUpEdit1.Properties.ValueMember = "codigo"

@@ -97,7 +97,7 @@ Partial Class frmComissoesPremios
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.metaBindingSource1
+        Me.GridControl1.DataSource = Me.AgrupadovendedorBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -139,15 +139,23 @@ Partial Class frmComissoesPremios
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Pecas"
+        Me.GridColumn1.FieldName = "pecas"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "pecas", "{0:n2}")})
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 3
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Vendas"
+        Me.GridColumn2.FieldName = "vendas"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vendas", "{0:n2}")})
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 4
         '
         'SimpleButton5
         '
@@ -205,9 +213,13 @@ Partial Class frmComissoesPremios
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Valorpagar"
+        Me.GridColumn3.FieldName = "valorpagar"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valorpagar", "{0:n2}")})
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 5
         '
         'PanelControl3
         '
@@ -258,7 +270,7 @@ Partial Class frmComissoesPremios
         Me.colmeta.Name = "colmeta"
         Me.colmeta.OptionsColumn.AllowEdit = False
         Me.colmeta.Visible = True
-        Me.colmeta.VisibleIndex = 3
+        Me.colmeta.VisibleIndex = 6
         '
         'colatingemeta
         '
@@ -267,7 +279,7 @@ Partial Class frmComissoesPremios
         Me.colatingemeta.Name = "colatingemeta"
         Me.colatingemeta.OptionsColumn.AllowEdit = False
         Me.colatingemeta.Visible = True
-        Me.colatingemeta.VisibleIndex = 4
+        Me.colatingemeta.VisibleIndex = 7
         '
         'DsVenda
         '
@@ -280,7 +292,7 @@ Partial Class frmComissoesPremios
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 152)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 76)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -303,13 +315,13 @@ Partial Class frmComissoesPremios
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl3.Text = "Agrupadovendedor"
+        Me.GroupControl3.Text = "Loja"
         '
         'LookUpEdit2
         '
         Me.LookUpEdit2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.LookUpEdit2.Properties.DataSource = Me.AgrupadovendedorBindingSource
-        Me.LookUpEdit2.Properties.DisplayMember = "descricao"
+        Me.LookUpEdit2.Properties.DataSource = Me.LojaBindingSource
+        Me.LookUpEdit2.Properties.DisplayMember = "fantasia"
         Me.LookUpEdit2.Properties.DropDownRows = 15
         Me.LookUpEdit2.Properties.ValueMember = "codigo"
         Me.LookUpEdit2.Name = "LookUpEdit2"
@@ -317,9 +329,13 @@ Partial Class frmComissoesPremios
         '
         'GridColumn14
         '
-        Me.GridColumn14.Caption = ""
+        Me.GridColumn14.Caption = "Atendimentos"
+        Me.GridColumn14.FieldName = "atendimentos"
         Me.GridColumn14.Name = "GridColumn14"
         Me.GridColumn14.OptionsColumn.AllowEdit = False
+        Me.GridColumn14.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "atendimentos", "{0:n2}")})
+        Me.GridColumn14.Visible = True
+        Me.GridColumn14.VisibleIndex = 8
         '
         'GridColumn15
         '
@@ -453,10 +469,20 @@ Partial Class frmComissoesPremios
         Me.GridColumn26.Name = "GridColumn26"
         Me.GridColumn26.OptionsColumn.AllowEdit = False
         '
+        'AgrupadovendedorBindingSource
+        '
+        Me.AgrupadovendedorBindingSource.DataMember = "agrupado_vendedor"
+        Me.AgrupadovendedorBindingSource.DataSource = Me.DsFinanceito
+        '
         'DsFinanceito
         '
         Me.DsFinanceito.DataSetName = "dsFinanceito"
         Me.DsFinanceito.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'agrupado_vendedorBindingSource
+        '
+        Me.agrupado_vendedorBindingSource.DataMember = "agrupado_vendedor"
+        Me.agrupado_vendedorBindingSource.DataSource = Me.DsFinanceito
         '
         'GridColumn27
         '

@@ -441,7 +441,7 @@ Partial Public Class frmMP_Parametros
 
     End Function
 
-    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         If Not confirma("FTP VELMEREX", "Confirma configuração do FTP Velmerex OFICIAL ?") Then
             Exit Sub
         End If
@@ -461,7 +461,7 @@ Partial Public Class frmMP_Parametros
 
     End Sub
 
-    Private Sub cmdPastasFTP_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPastasFTP_Click(sender As Object, e As EventArgs) Handles cmdPastasFTP.Click
         If Not confirma("Pastas FTP", "Confirma criação das Pastas de FTP ?") Then
             Exit Sub
         End If

@@ -5,7 +5,7 @@ Partial Public Class frmMP_ProdutosManutencao
     ''' Sets up the form before display: a new listing gets empty fields, and an existing one is
     ''' filled in and may have saving blocked.
     ''' </summary>
-    Private Sub frmMP_ProdutosManutencao_Load(sender As Object, e As EventArgs)
+    Private Sub frmMP_ProdutosManutencao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The column is added only on the first opening, because adding "linkfoto" a second time
         ' to the same table would throw.
         If tbLinksPai.Columns.Count = 0 Then

@@ -89,7 +89,7 @@ Partial Class frmPR_ModelosEstoque
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.EstoquepormarcaBindingSource
+        Me.GridControl1.DataSource = Me.EstoquegeralnovoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -111,8 +111,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Controls.Add(Me.LookUpEdit1)
+        Me.GroupControl3.Controls.Add(Me.optMarca)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(204, 82)
@@ -122,6 +122,11 @@ Partial Class frmPR_ModelosEstoque
         '
         Me.DsCR.DataSetName = "dsCR"
         Me.DsCR.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EstoquepormarcaBindingSource
+        '
+        Me.EstoquepormarcaBindingSource.DataMember = "estoque_por_marca"
+        Me.EstoquepormarcaBindingSource.DataSource = Me.DsCR
         '
         'coldescricao
         '
@@ -197,9 +202,13 @@ Partial Class frmPR_ModelosEstoque
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Unb valorcusto"
+        Me.GridColumn1.FieldName = "unb_valorcusto"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorcusto", "{0:n2}")})
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 8
         '
         'coldtrecebeult
         '
@@ -208,13 +217,17 @@ Partial Class frmPR_ModelosEstoque
         Me.coldtrecebeult.Name = "coldtrecebeult"
         Me.coldtrecebeult.OptionsColumn.AllowEdit = False
         Me.coldtrecebeult.Visible = True
-        Me.coldtrecebeult.VisibleIndex = 8
+        Me.coldtrecebeult.VisibleIndex = 9
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Unb valorvenda"
+        Me.GridColumn2.FieldName = "unb_valorvenda"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorvenda", "{0:n2}")})
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 10
         '
         'GridColumn3
         '
@@ -308,7 +321,7 @@ Partial Class frmPR_ModelosEstoque
         Me.GroupControl2.Controls.Add(Me.dtFinal)
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(204, 192)
+        Me.GroupControl2.Size = New System.Drawing.Size(204, 154)
         Me.GroupControl2.Text = "Período"
         '
         'dtFinal
@@ -446,7 +459,7 @@ Partial Class frmPR_ModelosEstoque
         Me.fraLayout.Controls.Add(Me.cmdExcluirLayout)
         Me.fraLayout.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraLayout.Name = "fraLayout"
-        Me.fraLayout.Size = New System.Drawing.Size(204, 152)
+        Me.fraLayout.Size = New System.Drawing.Size(204, 76)
         Me.fraLayout.Text = "Layout"
         '
         'cmdExcluirLayout
@@ -524,6 +537,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'NavBarControl2
         '
+        Me.NavBarControl2.ActiveGroup = Me.NavBarGroup4
+        Me.NavBarControl2.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup4})
         Me.NavBarControl2.Controls.Add(Me.NavBarGroupControlContainer1)
         Me.NavBarControl2.Dock = System.Windows.Forms.DockStyle.Left
         Me.NavBarControl2.Name = "NavBarControl2"
@@ -533,8 +548,10 @@ Partial Class frmPR_ModelosEstoque
         '
         'NavBarGroup4
         '
-        Me.NavBarGroup4.Caption = "Opções"
-        Me.NavBarGroup4.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navEstoque), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSelecionar)})
+        Me.NavBarGroup4.Caption = "Filtros"
+        Me.NavBarGroup4.ControlContainer = Me.NavBarGroupControlContainer1
+        Me.NavBarGroup4.GroupClientHeight = 583
+        Me.NavBarGroup4.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
         Me.NavBarGroup4.Expanded = True
         Me.NavBarGroup4.Name = "NavBarGroup4"
         '

@@ -45,11 +45,9 @@ Namespace DevExpress.Data
         End Sub
         Public Property RowHandle As Integer
         Public Property GroupRowHandle As Integer
-        Public Property GroupLevel As Integer
         Public Property FieldValue As Object
         Public Property SummaryProcess As CustomSummaryProcess
         Public Property TotalValue As Object
-        Public Property TotalValueReady As Boolean
         Public Property Item As Object
         Public Property IsTotalSummary As Boolean = True
         Public ReadOnly Property IsGroupSummary As Boolean
@@ -97,7 +95,6 @@ Namespace DevExpress.Data
         Inherits EventArgs
         Public Property Value As Object
         Public Property IsGetData As Boolean
-        Public Property IsSetData As Boolean
         Public Property ListSourceRowIndex As Integer
         Public Property Row As Object
     End Class

@@ -17,8 +17,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public Property AllowFormSkin As Boolean = True
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
@@ -40,8 +38,6 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipTitle As String
         Public Property SuperTip As SuperToolTip
         Public Property ToolTipController As ToolTipController
-        Public Property ToolTipIconType As Integer
-        Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public Property BorderStyle As BorderStyles
         Protected Overridable Sub ApplyAppearance()
             Appearance.ApplyTo(Me)
@@ -117,11 +113,8 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Property EnterMoveNextControl As Boolean
-        Public Property ErrorText As String
-        Public Property ErrorIcon As Image
         Public Property IsModified As Boolean
         Public Property OldEditValue As Object
-        Public Property InplaceType As Integer
         Public Property MenuManager As Object
 
         Public Property EditValue As Object
@@ -230,17 +223,8 @@ Namespace DevExpress.XtraEditors
                 End Try
             Next
         End Sub
-        Public Function DoValidate() As Boolean
-            GravarVinculos()
-            Dim a As New CancelEventArgs
-            OnValidating(a)
-            If Not a.Cancel Then OnValidated(EventArgs.Empty)
-            Return Not a.Cancel
-        End Function
         Public Overridable Sub Reset()
             EditValue = Nothing
-        End Sub
-        Public Sub SendKey(e As KeyEventArgs)
         End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
@@ -383,11 +367,6 @@ Namespace DevExpress.XtraEditors
         Public Sub ScrollToCaret()
             Caixa?.ScrollToCaret()
         End Sub
-        Public ReadOnly Property MaskBox As TextBox
-            Get
-                Return Caixa
-            End Get
-        End Property
     End Class
 End Namespace
 
@@ -453,11 +432,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property BorderStyle As BorderStyles
         Public Property NullText As String = ""
         Public Property AllowNullInput As DefaultBoolean
-        Public Property ExportMode As Integer
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property EditFormat As New FormatInfo
@@ -478,7 +454,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
         Public Event ParseEditValue As ConvertEditValueEventHandler
-        Public Event FormatEditValue As ConvertEditValueEventHandler
         Public Event Click As EventHandler
         Public Event KeyDown As KeyEventHandler
         Public Event KeyUp As KeyEventHandler
@@ -523,21 +498,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return GetDisplayText(value)
         End Function
         ' Makes a working editor that uses these settings (for the cells of a grid).
-        Public Overridable Function CreateEditor() As BaseEdit
-            Dim t As Type = Nothing
-            For Each sufixo In {"", "Edit", "Control"}
-                t = [GetType]().Assembly.GetType("DevExpress.XtraEditors." & EditorTypeName & sufixo)
-                If t IsNot Nothing AndAlso GetType(BaseEdit).IsAssignableFrom(t) Then Exit For
-                t = Nothing
-            Next
-            Dim ed = CType(Activator.CreateInstance(If(t, GetType(TextEdit))), BaseEdit)
-            If ed.Properties.GetType().IsAssignableFrom([GetType]()) Then
-                ed.TrocarPropriedades(Me)
-            Else
-                ed.Properties.Assign(Me)
-            End If
-            Return ed
-        End Function
         ' Copies the settings of another item.
         Public Overridable Sub Assign(item As RepositoryItem)
             If item Is Nothing Then Return
@@ -589,10 +549,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property TextEditStyle As TextEditStyles
         Public Property AutoComplete As Boolean
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property ValidateOnEnterKey As Boolean
         Public Property BeepOnError As Boolean
         Public Property HideSelection As Boolean = True
-        Public Property ContextImageOptions As Object
         Public Overrides Sub Assign(item As RepositoryItem)
             MyBase.Assign(item)
             Dim t = TryCast(item, RepositoryItemTextEdit)

@@ -42,14 +42,12 @@ Namespace DevExpress.XtraEditors
     Public Class ImageOptionsBase
         Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As Svg.SvgImageColorizationMode
         Public Property ImageList As Object
         Public Property ImageIndex As Integer = -1
-        Public Property ImageUri As Object
+        Public ReadOnly Property ImageUri As New DxImageUri
         Public Property Location As ImageLocation
         Public Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer
         Public Property AllowGlyphSkinning As DefaultBoolean
         ' The picture to draw: the Image, or the one at ImageIndex of the ImageList.
         Public Function GetImage() As Image
@@ -74,8 +72,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
-        Public Property ContentImage As Image
-        Public Property ContentImageAlignment As ContentAlignment
         Private wBorda As BorderStyles
         Public Shadows Property BorderStyle As BorderStyles
             Get
@@ -112,7 +108,6 @@ Namespace DevExpress.XtraEditors
         Public Property ShowCaption As Boolean = True
         Public Property GroupStyle As Integer
         Public Property CaptionImageOptions As New ImageOptionsBase
-        Public Property ButtonInterval As Integer
         Public Property CustomHeaderButtonsLocation As GroupElementLocation
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
@@ -190,18 +185,13 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
-        Public ReadOnly Property AppearancePressed As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property ImageOptions As New SimpleButtonImageOptions
-        Public Property PaintStyle As BaseButtonPaintStyle
         Public Property AllowFocus As Boolean = True
         Public Property ToolTip As String
         Public Property ToolTipTitle As String
         Public Property SuperTip As SuperToolTip
-        Public Property AutoWidthInLayoutControl As Boolean
-        Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property ShowFocusRectangle As DefaultBoolean
         Public Property ButtonStyle As BorderStyles
         Public Property AllowGlyphSkinning As DefaultBoolean
         Public Shadows Property Image As Image
@@ -279,6 +269,7 @@ Namespace DevExpress.XtraEditors
         Private Sub rb_CheckedChanged(sender As Object, e As EventArgs)
             If wAtualizando OrElse Not CType(sender, RadioButton).Checked Then Return
             SelectedIndex = CInt(CType(sender, RadioButton).Tag)
+            GravarVinculos()
         End Sub
         Public Property SelectedIndex As Integer
             Get
@@ -402,9 +393,7 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public ReadOnly Property Items As New RadioGroupItemCollection
         Public Property Columns As Integer
-        Public Property EnableFocusRect As Boolean
         Public Property GlyphAlignment As HorzAlignment
-        Public Property ItemsLayout As Integer
         Public Overrides Function GetDisplayText(value As Object) As String
             Dim it = Items.GetItemByValue(value)
             Return If(it IsNot Nothing, it.Description, MyBase.GetDisplayText(value))

@@ -69,7 +69,6 @@ Namespace DevExpress.XtraEditors
         Private wPopup As ToolStripDropDown
         Public Event QueryPopUp As CancelEventHandler
         Public Event Popup As EventHandler
-        Public Event QueryCloseUp As CancelEventHandler
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As ClosedEventHandler
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
@@ -109,9 +108,6 @@ Namespace DevExpress.XtraEditors
         Public Sub ClosePopup()
             If wPopup IsNot Nothing Then wPopup.Close()
         End Sub
-        Public Sub CancelPopup()
-            ClosePopup()
-        End Sub
         ' Closes the drop-down and takes the value chosen in it.
         Protected Sub FecharPopup(valor As Object)
             Dim a As New CloseUpEventArgs(valor, True)
@@ -119,6 +115,7 @@ Namespace DevExpress.XtraEditors
             Properties.RaiseCloseUp(Me, a)
             ClosePopup()
             If a.AcceptValue Then EditValue = a.Value
+            GravarVinculos()
             wInner.Focus()
         End Sub
         Protected Overrides Sub ClicarBotao(eb As EditorButton)
@@ -407,9 +404,6 @@ Namespace DevExpress.XtraEditors
         Public Function GetSelectedDataRow() As Object
             Return Properties.GetDataSourceRowByKeyValue(EditValue)
         End Function
-        Public Function GetColumnValue(fieldName As String) As Object
-            Return FonteDados.Campo(GetSelectedDataRow(), fieldName)
-        End Function
         Public Property ItemIndex As Integer
             Get
                 Return Properties.IndiceDoValor(EditValue)
@@ -620,19 +614,6 @@ Namespace DevExpress.XtraEditors
                                     End Sub
             Return clb
         End Function
-        Public Sub CheckAll()
-            Properties.CarregarItens()
-            For Each it As CheckedListBoxItem In Properties.Items
-                it.CheckState = CheckState.Checked
-            Next
-            EditValue = Properties.ValorMarcado()
-        End Sub
-        Public Sub SetEditValue(value As Object)
-            EditValue = value
-        End Sub
-        Public Sub RefreshEditValue()
-            EditValue = Properties.ValorMarcado()
-        End Sub
         Public Overrides Sub RefreshDisplay()
             Properties.MarcarPeloValor(EditValue)
             MyBase.RefreshDisplay()

@@ -31,10 +31,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
         Public ReadOnly Property ImageOptions As New ImageOptionsBase
         Public Property AllowHtmlString As Boolean
-        Public Property LineVisible As Boolean
-        Public Property LineLocation As Integer
-        Public Property LineOrientation As LabelLineOrientation
-        Public Property ShowLineShadow As Boolean
         Public Property ImageAlignToText As ImageAlignToText
         Public Property ToolTip As String
         Public Property SuperTip As SuperToolTip
@@ -94,7 +90,9 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim c As New CheckBox With {.AutoEllipsis = True}
             AddHandler c.CheckedChanged, Sub(s, e)
-                                             If Not wAtualizando Then EditValue = If(c.Checked, Properties.ValueChecked, Properties.ValueUnchecked)
+                                             If wAtualizando Then Return
+                                             EditValue = If(c.Checked, Properties.ValueChecked, Properties.ValueUnchecked)
+                                             GravarVinculos()
                                          End Sub
             Return c
         End Function
@@ -149,14 +147,6 @@ Namespace DevExpress.XtraEditors
     End Class
     Public Class ToggleSwitch
         Inherits CheckEdit
-        Public Property IsOn As Boolean
-            Get
-                Return Checked
-            End Get
-            Set(value As Boolean)
-                Checked = value
-            End Set
-        End Property
         Public Event Toggled As EventHandler
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
@@ -208,11 +198,6 @@ Namespace DevExpress.XtraEditors
                                                  End Sub
             wc.DownloadDataAsync(New Uri(url))
         End Sub
-        Public Sub LoadImage()
-            Using d As New OpenFileDialog With {.Filter = "Imagens|*.bmp;*.jpg;*.jpeg;*.png;*.gif|Todos|*.*"}
-                If d.ShowDialog() = DialogResult.OK Then EditValue = IO.File.ReadAllBytes(d.FileName)
-            End Using
-        End Sub
     End Class
 
     ' A progress bar; EditValue is the position.
@@ -243,9 +228,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Sub Increment(valor As Integer)
             Position += valor
-        End Sub
-        Public Sub ResetProgress()
-            Position = Properties.Minimum
         End Sub
         Public Overrides Sub RefreshDisplay()
             Dim p = CType(wInner, ProgressBar)
@@ -377,17 +359,7 @@ Namespace DevExpress.XtraEditors
                 MyBase.FixedPanel = CType(CInt(value), FixedPanel)
             End Set
         End Property
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return If(Panel1Collapsed, SplitPanelVisibility.Panel2, If(Panel2Collapsed, SplitPanelVisibility.Panel1, SplitPanelVisibility.Both))
-            End Get
-            Set(value As SplitPanelVisibility)
-                Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
-                Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
-            End Set
-        End Property
         Public Property Collapsed As Boolean
-        Public Property CollapsePanel As SplitFixedPanel
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -407,7 +379,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
-        Public Property FireScrollEventOnMouseWheel As Boolean
         Public Shadows Property BorderStyle As BorderStyles
     End Class
     Public Class XtraUserControl
@@ -507,17 +478,12 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Groups As New ListaAvisada(Of TileGroup)
         Public ReadOnly Property AppearanceItem As New TileItemAppearances
-        Public ReadOnly Property AppearanceText As New AppearanceObject
         Public Property ItemSize As Integer = 120
         Public Property MaxId As Integer
         Public Property Orientation As Orientation
         Public Property AllowDrag As Boolean
-        Public Property AllowSelectedItem As Boolean
-        Public Property ShowText As Boolean
         Public Property ColumnCount As Integer
         Public Property RowCount As Integer
-        Public Property IndentBetweenItems As Integer
-        Public Property IndentBetweenGroups As Integer
         Friend Sub RaiseItemClick(item As TileItem)
             RaiseEvent ItemClick(Me, New TileItemEventArgs(item))
         End Sub
@@ -565,21 +531,6 @@ Namespace DevExpress.XtraEditors
         Public Property Value2 As Object
         Public Property Expression As String
         ' True when the value meets the condition.
-        Public Function Atende(valor As Object) As Boolean
-            If valor Is Nothing OrElse IsDBNull(valor) Then Return False
-            Dim c = Comparar(valor, Value1)
-            Select Case Condition
-                Case FormatCondition.Equal : Return c = 0
-                Case FormatCondition.NotEqual : Return c <> 0
-                Case FormatCondition.Less : Return c < 0
-                Case FormatCondition.Greater : Return c > 0
-                Case FormatCondition.LessOrEqual : Return c <= 0
-                Case FormatCondition.GreaterOrEqual : Return c >= 0
-                Case FormatCondition.Between : Return c >= 0 AndAlso Comparar(valor, Value2) <= 0
-                Case FormatCondition.NotBetween : Return c < 0 OrElse Comparar(valor, Value2) > 0
-            End Select
-            Return False
-        End Function
         Friend Shared Function Comparar(a As Object, b As Object) As Integer
             If b Is Nothing OrElse IsDBNull(b) Then Return 1
             If IsNumeric(a) AndAlso IsNumeric(b) Then Return CDec(a).CompareTo(CDec(b))
@@ -607,11 +558,7 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
-        Public Property CheckStyle As CheckStyles
         Public Property GlyphAlignment As HorzAlignment
-        Public Property AllowGrayed As Boolean
-        Public Property CheckBoxOptions As New Object
         Public Event CheckedChanged As EventHandler
         Public Sub RaiseCheckedChanged(sender As Object, e As EventArgs)
             RaiseEvent CheckedChanged(sender, e)
@@ -619,17 +566,11 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
     Public Class RepositoryItemToggleSwitch
         Inherits RepositoryItemCheckEdit
-        Public Property OnText As String
-        Public Property OffText As String
     End Class
     Public Class RepositoryItemPictureEdit
         Inherits RepositoryItem
         Public Property SizeMode As PictureSizeMode
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property ShowMenu As Boolean = True
-        Public Property PictureStoreMode As Integer
-        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property ShowZoomSubMenu As DefaultBoolean
         Friend Shared Function ComoImagem(v As Object) As Image
             If TypeOf v Is Image Then Return CType(v, Image)
             If TypeOf v Is Byte() AndAlso CType(v, Byte()).Length > 0 Then
@@ -648,9 +589,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property [Step] As Integer = 10
         Public Property PercentView As Boolean = True
         Public Property ShowTitle As Boolean
-        Public Property ProgressViewStyle As Integer
-        Public Property StartColor As Color
-        Public Property EndColor As Color
     End Class
     Public Class RepositoryItemMarqueeProgressBar
         Inherits RepositoryItemProgressBar
@@ -659,9 +597,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public Property Minimum As Integer
         Public Property Maximum As Integer = 10
-        Public Property SmallChange As Integer = 1
-        Public Property LargeChange As Integer = 5
-        Public Property TickFrequency As Integer = 1
     End Class
     Public Class RepositoryItemZoomTrackBar
         Inherits RepositoryItemTrackBar

@@ -334,10 +334,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType
         Public Property EditMask As String = ""
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property PlaceHolder As Char = "_"c
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property IgnoreMaskBlank As Boolean = True
         Public Property BeepOnError As Boolean
         Public Property AutoComplete As AutoCompleteType
         Public Property Culture As CultureInfo
@@ -376,14 +372,6 @@ Namespace DevExpress.XtraEditors.Mask
             wValores.TryGetValue(name, v)
             Return v
         End Function
-        Public Property MaskExpression As String
-            Get
-                Return wMask.EditMask
-            End Get
-            Set(value As String)
-                wMask.EditMask = value
-            End Set
-        End Property
     End Class
 End Namespace
 
@@ -480,7 +468,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return ButtonPredefines.Ellipsis
             End Get
         End Property
-        Public Property ButtonsStyle As BorderStyles
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
         Public Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
@@ -498,11 +485,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject
-        Public Property PopupFormSize As Size
         Public Property PopupFormMinSize As Size
-        Public Property ShowPopupShadow As Boolean = True
-        Public Property PopupSizeable As Boolean
-        Public Property ShowDropDown As Integer
         Public Property CloseUpKey As KeyShortcut
         Public Property AllowDropDownWhenReadOnly As DefaultBoolean
         Public Event QueryPopUp As CancelEventHandler
@@ -520,14 +503,8 @@ Namespace DevExpress.XtraEditors.Repository
             Mask.MaskType = MaskType.DateTime
         End Sub
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit
-        Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
         Public Property MinValue As Date
         Public Property MaxValue As Date
-        Public Property ShowClear As Boolean = True
-        Public Property ShowToday As Boolean = True
-        Public Property CalendarView As Integer
-        Public Property VistaCalendarViewStyle As Integer
         Protected Overrides ReadOnly Property ValorData As Boolean
             Get
                 Return True
@@ -549,8 +526,6 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemBaseSpinEdit
-        Public Property TimeEditStyle As Integer
-        Public Property TouchUIMaxValue As Date
         Public Overrides Function GetDisplayText(value As Object) As String
             If TypeOf value Is Date AndAlso DisplayFormat.FormatString = "" Then Return CDate(value).ToString("T")
             Return MyBase.GetDisplayText(value)
@@ -574,8 +549,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MaxValue As Decimal
         Public Property MinValue As Decimal
         Public Property Increment As Decimal = 1
-        Public Property IsFloatValue As Boolean = True
-        Public Property SpinStyle As Integer
         Protected Overrides ReadOnly Property ValorNumerico As Boolean
             Get
                 Return True
@@ -584,8 +557,6 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
     Public Class RepositoryItemCalcEdit
         Inherits RepositoryItemPopupBase
-        Public Property Precision As Integer = 6
-        Public Property ShowCloseButton As Boolean
         Protected Overrides ReadOnly Property ValorNumerico As Boolean
             Get
                 Return True
@@ -595,10 +566,8 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemMemoEdit
         Inherits RepositoryItemTextEdit
         Public Property AcceptsReturn As Boolean = True
-        Public Property AcceptsTab As Boolean
         Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
         Public Property WordWrap As Boolean = True
-        Public Property LinesCount As Integer
     End Class
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
@@ -609,7 +578,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property SingleClick As Boolean
         Public Property Caption As String
-        Public Property LinkColor As Color
         Public Event OpenLink As OpenLinkEventHandler
         Public Sub RaiseOpenLink(sender As Object, e As OpenLinkEventArgs)
             RaiseEvent OpenLink(sender, e)
@@ -649,15 +617,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property ShowHeader As Boolean = True
         Public Property ShowFooter As Boolean = True
-        Public Property ShowLines As Boolean = True
         Public Property PopupWidth As Integer
-        Public Property BestFitMode As Integer
-        Public Property SearchMode As Integer
-        Public Property AutoSearchColumnIndex As Integer
-        Public Property HeaderClickMode As Integer
         Public Property ImmediatePopup As Boolean
-        Public Property KeyMember As String
-        Public Event ProcessNewValue As EventHandler
         Friend Overridable Function ColunasVisiveis() As List(Of LookUpColumnInfo)
             Return New List(Of LookUpColumnInfo) From {New LookUpColumnInfo(DisplayMember, DisplayMember)}
         End Function
@@ -679,17 +640,6 @@ Namespace DevExpress.XtraEditors.Repository
             Dim i = IndiceDoValor(keyValue)
             Return If(i >= 0, FonteDados.Linhas(DataSource)(i), Nothing)
         End Function
-        Public Function GetDataSourceRowIndexByKeyValue(keyValue As Object) As Integer
-            Return IndiceDoValor(keyValue)
-        End Function
-        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
-            Dim l = FonteDados.Linhas(DataSource)
-            Return If(rowIndex >= 0 AndAlso rowIndex < l.Count, FonteDados.Campo(l(rowIndex), fieldName), Nothing)
-        End Function
-        Public Function GetDisplayValueByKeyValue(keyValue As Object) As Object
-            Dim r = GetDataSourceRowByKeyValue(keyValue)
-            Return If(r IsNot Nothing, FonteDados.Campo(r, If(DisplayMember <> "", DisplayMember, ValueMember)), Nothing)
-        End Function
         Public Function GetKeyValueByDisplayText(displayText As String) As Object
             For Each r In FonteDados.Linhas(DataSource)
                 If String.Equals(TextoDaLinha(r), displayText, StringComparison.CurrentCultureIgnoreCase) Then Return ValorDaLinha(r)
@@ -707,8 +657,6 @@ Namespace DevExpress.XtraEditors.Repository
             Dim l = TryCast(item, RepositoryItemLookUpEditBase)
             If l Is Nothing Then Return
             wFonte = l.DataSource : wDisplay = l.DisplayMember : wValue = l.ValueMember : DropDownRows = l.DropDownRows : ShowHeader = l.ShowHeader
-        End Sub
-        Public Sub ForceInitialize()
         End Sub
     End Class
     Public Class RepositoryItemLookUpEdit
@@ -743,7 +691,20 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
-        Public Property PopupFilterMode As Integer
+        ' The drop-down lists the visible columns of the grid view when it has any.
+        Friend Overrides Function ColunasVisiveis() As List(Of LookUpColumnInfo)
+            Dim l As New List(Of LookUpColumnInfo)
+            Try
+                Dim v As Object = PopupView
+                If v IsNot Nothing Then
+                    For Each c As Object In v.Columns
+                        If c.Visible Then l.Add(New LookUpColumnInfo(CStr(c.FieldName), CStr(c.Caption)))
+                    Next
+                End If
+            Catch
+            End Try
+            Return If(l.Count > 0, l, MyBase.ColunasVisiveis())
+        End Function
     End Class
     Public Class RepositoryItemGridLookUpEdit
         Inherits RepositoryItemGridLookUpEditBase
@@ -782,8 +743,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemImageComboBox
         Inherits RepositoryItemComboBox
         Public Shadows ReadOnly Property Items As New ImageComboBoxItemCollection
-        Public Property SmallImages As Object
-        Public Property LargeImages As Object
         Public Overrides Function GetDisplayText(value As Object) As String
             For Each it In Items
                 If TypeOf it Is ImageComboBoxItem AndAlso RadioGroupItemCollection.ValoresIguais(CType(it, ImageComboBoxItem).Value, value) Then Return CType(it, ImageComboBoxItem).Description
@@ -807,10 +766,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueMember As String = ""
         Public Property DropDownRows As Integer = 7
         Public Property SeparatorChar As Char = ","c
-        Public Property SelectAllItemVisible As Boolean = True
-        Public Property SelectAllItemCaption As String
-        Public Property ShowButtons As Boolean
-        Public Property EditValueType As Integer
         Private wFonteCarregada As Object
         ' Fills Items from the data source when one is given.
         Friend Sub CarregarItens()
@@ -831,10 +786,6 @@ Namespace DevExpress.XtraEditors.Repository
                 it.CheckState = If(partes.Contains(Convert.ToString(it.Value)), CheckState.Checked, CheckState.Unchecked)
             Next
         End Sub
-        Public Function GetCheckedItems() As Object
-            MarcarPeloValor(OwnerEdit?.EditValue)
-            Return ValorMarcado()
-        End Function
         Public Overrides Function GetDisplayText(value As Object) As String
             MarcarPeloValor(value)
             Return String.Join(SeparatorChar & " ", Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.ToString()))

@@ -11,16 +11,11 @@ Namespace DevExpress.Skins
         Public Shared Sub EnableFormSkins()
             FormSkinsEnabled = True
         End Sub
-        Public Shared Sub EnableMdiFormSkins()
-        End Sub
     End Class
 End Namespace
 
 Namespace DevExpress.UserSkins
     Public Class BonusSkins
-        Public Shared Sub Register()
-            Skins.SkinManager.Default.RegisterAssembly(GetType(BonusSkins).Assembly)
-        End Sub
     End Class
 End Namespace
 
@@ -37,18 +32,12 @@ Namespace DevExpress.LookAndFeel
         Public Property SkinName As String = ""
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
         End Sub
         Public Sub SetSkinStyle(skinName As String, palette As String)
             Me.SkinName = skinName
         End Sub
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                Return If(UseDefaultLookAndFeel AndAlso Me IsNot [Default], [Default].SkinName, SkinName)
-            End Get
-        End Property
     End Class
     Public Class DefaultLookAndFeel
         Inherits ComponentModel.Component
@@ -105,11 +94,6 @@ Namespace DevExpress.XtraSplashScreen
             wForm.Dispose()
             wForm = Nothing
         End Sub
-        Public Shared Sub SetWaitFormCaption(caption As String)
-            If IsSplashFormVisible Then wForm.Text = caption
-        End Sub
-        Public Shared Sub SetWaitFormDescription(description As String)
-        End Sub
     End Class
     Public Class SplashScreen
         Inherits XtraEditors.XtraForm
@@ -124,11 +108,6 @@ End Namespace
 Namespace DevExpress.XtraWaitForm
     Public Class WaitForm
         Inherits XtraEditors.XtraForm
-        Public Overridable Sub SetCaption(caption As String)
-            Text = caption
-        End Sub
-        Public Overridable Sub SetDescription(description As String)
-        End Sub
         Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
         End Sub
     End Class
@@ -160,10 +139,6 @@ Namespace DevExpress.XtraWaitForm
                 wDescricao = value : wRotulo.Text = wCaption & vbCrLf & wDescricao
             End Set
         End Property
-        Public Property ShowDescription As Boolean = True
-        Public Property AnimationToTextDistance As Integer
-        Public Property WaitAnimationType As Integer
         Public Property ImageHorzOffset As Integer
-        Public Property LineAnimationElementType As Integer
     End Class
 End Namespace

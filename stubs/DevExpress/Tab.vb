@@ -4,10 +4,6 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraTab
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject
-        Public ReadOnly Property PageClient As New AppearanceObject
     End Class
     Public Class XtraTabPage
         Inherits TabPage
@@ -15,15 +11,6 @@ Namespace DevExpress.XtraTab
         Friend Property Dono As XtraTabControl
         Public ReadOnly Property Appearance As New PageAppearance
         Public ReadOnly Property ImageOptions As New XtraEditors.ImageOptionsBase
-        Public Property Tooltip As String
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(value As Boolean)
-                Enabled = value
-            End Set
-        End Property
         ' A hidden page leaves the tab strip and comes back at its place; it stays in TabPages.
         Public Property PageVisible As Boolean
             Get
@@ -141,10 +128,6 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearancePage As New PageAppearance
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
-        Public Property ShowTabHeader As DefaultBoolean
-        Public Property HeaderLocation As Integer
-        Public Property HeaderOrientation As Integer
-        Public Property ClosePageButtonShowMode As Integer
         Public Property BorderStyle As Integer
         Public Property SelectedTabPage As XtraTabPage
             Get

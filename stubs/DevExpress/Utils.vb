@@ -69,8 +69,6 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
-        Public Property UseWordWrap As Boolean
         Public Property HighPriority As Boolean
     End Class
 
@@ -95,12 +93,8 @@ Namespace DevExpress.Utils
         Public Event Changed As EventHandler
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New AppearanceTextOptions
-        Public Property BackColor2 As Color
         Public Property BorderColor As Color
-        Public Property GradientMode As Drawing2D.LinearGradientMode
         Public Property Image As Image
-        Public Property FontSizeDelta As Integer
-        Public Property FontStyleDelta As FontStyle
         Public Property Font As Font
             Get
                 Return wf
@@ -188,8 +182,6 @@ Namespace DevExpress.Utils
     End Class
     Public Class ToolTipController
         Inherits Component
-        Public Property AutoPopDelay As Integer
-        Public Property InitialDelay As Integer
     End Class
 
     Public Class KeyShortcut
@@ -200,6 +192,11 @@ Namespace DevExpress.Utils
         End Sub
         Public Property Key As Keys
         Public Shared ReadOnly Property Empty As New KeyShortcut
+    End Class
+
+    ' Names a picture of the library's image gallery; this stand-in has no gallery.
+    Public Class DxImageUri
+        Public Property Uri As String
     End Class
 
     Public Structure PointFloat
@@ -247,7 +244,6 @@ Namespace DevExpress.Utils
                 Return ImageList.Images
             End Get
         End Property
-        Public Property ImageStream As Object
         Public Sub AddImage(img As Image)
             ImageList.Images.Add(img)
         End Sub
@@ -273,9 +269,6 @@ Namespace DevExpress.Utils.Svg
             Bytes = ms.ToArray()
         End Sub
         Public Property Bytes As Byte()
-        Public Shared Function FromFile(path As String) As SvgImage
-            Return New SvgImage With {.Bytes = IO.File.ReadAllBytes(path)}
-        End Function
         Public Shared Function FromStream(stream As IO.Stream) As SvgImage
             Return New SvgImage(stream)
         End Function

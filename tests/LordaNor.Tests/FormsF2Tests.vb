@@ -1,14 +1,22 @@
-' Screens whose designer reads the form's own resources (ComponentResourceManager) are built from them.
+' A screen whose designer reads the form's own resources (ComponentResourceManager) opens and does its job.
 Imports LordaNor
 
 Public Class FormsF2Tests
 
     <Fact>
-    Public Sub Tela_com_recursos_do_designer_e_montada()
-        Using frm As New frmFornecedorMarcas
-            Assert.Equal("Marcas do Fornecedor", frm.Text)
-            Assert.Equal("Salvar", frm.SimpleButton2.Text)
-        End Using
+    Public Sub Tela_de_data_abre_com_seus_recursos_e_devolve_a_data()
+        stPegaData.titulo = "Vencimento"
+        stPegaData.inicio = New Date(2026, 3, 15)
+        stPegaData.confirma = False
+        Dim frm As New frmPegaDataUnica
+        frm.Show()
+        Assert.Equal("Vencimento", frm.fraTitulo.Text)
+        Assert.Equal(New Date(2026, 3, 15), frm.dtInicio.DateTime)
+
+        frm.dtInicio.DateTime = New Date(2026, 4, 1)
+        frm.cmdConfirma.PerformClick()
+        Assert.True(stPegaData.confirma)
+        Assert.Equal(New Date(2026, 4, 1), stPegaData.inicio)
     End Sub
 
 End Class

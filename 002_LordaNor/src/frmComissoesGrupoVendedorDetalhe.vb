@@ -1,0 +1,44 @@
+Public Class frmComissoesGrupoVendedorDetalhe
+
+    Dim tbDados As New DataTable
+
+    Private Sub frmComissoesGrupoVendedorDetalhe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Not carrega_dataset() Then
+            Me.Dispose()
+            Exit Sub
+        End If
+    End Sub
+
+    Function carrega_dataset() As Boolean
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tbDados = WebServiceLocal.carrega_cadastro_padrao_int_2order(wn_wregcliente, "vendedor", "codigo,descricao,comissao", "descricao", "", "cod_loja", frmComissoesGrupoVendedor.tbComissoes.Rows(wn_linhadev(frmComissoesGrupoVendedor.GridView1)).Item("cod_loja"))
+            Else
+                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
+                ws = criar_obj_web(0)
+                tbDados = ws.carrega_cadastro_padrao_int_2order(wn_wregcliente, "vendedor", "codigo,descricao,comissao", "descricao", "", "cod_loja", frmComissoesGrupoVendedor.tbComissoes.Rows(wn_linhadev(frmComissoesGrupoVendedor.GridView1)).Item("cod_loja"))
+            End If
+            fechar_aguardando()
+            If tbDados.Columns.Count = 0 Then
+                erro_comum("Não foi possível carregar tabelas do Servidor.")
+                Return False
+            End If
+            GridControl1.DataSource = tbDados
+            Return True
+        Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
+            Return False
+        End Try
+    End Function
+
+    Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
+        ImpressaoDev.botao_imprimir(GridControl1, GridView1, Me.Text, False)
+    End Sub
+
+    Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
+        Me.Dispose()
+    End Sub
+
+End Class

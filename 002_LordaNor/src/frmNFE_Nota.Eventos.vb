@@ -1,0 +1,74 @@
+Partial Public Class frmNFE_Nota
+
+    Private Sub cmdSalvaL_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSalvaL.ItemClick
+        salvar_layout_grid(GridView1, Me.Name, True)
+    End Sub
+
+    Private Sub cmExcluirL_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmExcluirL.ItemClick
+        excluir_layout_grid(Me.Name, True)
+    End Sub
+
+    Private Sub cmdSair1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSair1.ItemClick
+        If confirma("Sair", "Pode sair sem salvar ?") Then Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' pessoa 1 shows the CPF/RG panel, any other value the CNPJ/IE panel.
+    ''' </summary>
+    Function acerta_frame_pessoa() As Boolean
+        fraFisica.Visible = (optPessoa.EditValue = 1)
+        fraJuridica.Visible = (optPessoa.EditValue <> 1)
+        Return True
+    End Function
+
+    Private Sub optPessoa_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optPessoa.SelectedIndexChanged
+        acerta_frame_pessoa()
+    End Sub
+
+    Private Sub txtCPF_LostFocus(sender As Object, e As EventArgs) Handles txtCPF.LostFocus
+        ' Only the look of the field changes; saving checks the document again.
+        Dim wl_invalido As Boolean = Trim(txtCPF.Text) <> "" AndAlso Trim(txtCPF.Text) <> ".   .   -" AndAlso Not Valida_CPF(txtCPF.Text)
+        fraCPF.Text = IIf(wl_invalido, "CPF inválido", "CPF")
+        txtCPF.Properties.Appearance.BackColor = IIf(wl_invalido, Color.Red, Color.Transparent)
+        txtCPF.Properties.Appearance.ForeColor = IIf(wl_invalido, Color.White, Color.Black)
+    End Sub
+
+    Private Sub txtCNPJ_LostFocus(sender As Object, e As EventArgs) Handles txtCNPJ.LostFocus
+        Dim wl_invalido As Boolean = Trim(txtCNPJ.Text) <> "" AndAlso Trim(txtCNPJ.Text) <> ".   .   /    -" AndAlso Not Valida_CNPJ(txtCNPJ.Text)
+        fraCNPJ.Text = IIf(wl_invalido, "CNPJ inválido", "CNPJ")
+        txtCNPJ.Properties.Appearance.BackColor = IIf(wl_invalido, Color.Red, Color.Transparent)
+        txtCNPJ.Properties.Appearance.ForeColor = IIf(wl_invalido, Color.White, Color.Black)
+    End Sub
+
+    Private Sub GridControl1_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles GridControl1.ProcessGridKey
+        ' Delete removes the selected rows; RowDeleting asks first.
+        If e.KeyData = Keys.Delete Then
+            GridView1.DeleteSelectedRows()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub GridControl2_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles GridControl2.ProcessGridKey
+        If e.KeyData = Keys.Delete Then
+            GridView2.DeleteSelectedRows()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub cmdBuscarTransportadora_Click(sender As Object, e As EventArgs) Handles cmdBuscarTransportadora.Click
+        stNFE.selecionar = True
+        stNFEDestino.confirma = False
+        frmNFE_transportelista.ShowDialog()
+        If Not stNFEDestino.confirma Then Exit Sub
+        stNFE.codtransportadora = stNFEDestino.codigo
+        lblTransportadora.Text = stNFEDestino.razao
+        dsNota.Tables("nfe_cabec").Rows(0)("cod_transportadora") = stNFEDestino.codigo
+    End Sub
+
+    Private Sub cmdExcluirTransportadora_Click(sender As Object, e As EventArgs) Handles cmdExcluirTransportadora.Click
+        stNFE.codtransportadora = 0
+        lblTransportadora.Text = ""
+        dsNota.Tables("nfe_cabec").Rows(0)("cod_transportadora") = DBNull.Value
+    End Sub
+
+End Class
