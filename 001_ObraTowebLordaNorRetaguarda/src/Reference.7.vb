@@ -661,11 +661,11 @@ Public Partial Class frmMP_CarregarNotasEmitidasCompletedEventArgs
     End Sub
     
     '''<remarks/>
-    Public ReadOnly Property Result() As System.Data.DataTable
+    Public ReadOnly Property Result() As System.Data.DataSet
         Get
             Me.RaiseExceptionIfNecessary
             ' Zero rows and Nothing are both possible results here.
-            Return CType(Me.results(0),System.Data.DataTable)
+            Return CType(Me.results(0),System.Data.DataSet)
         End Get
     End Property
 End Class

@@ -14,27 +14,27 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsCR_EstoquePassadoTeoricoPadrao", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsCR_EstoquePassadoTeoricoPadrao(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer) As System.Data.DataSet
+    Public Function dsCR_EstoquePassadoTeoricoPadrao(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer, ByVal wn_resultado As Integer) As System.Data.DataSet
         ' Invoke finds the SOAP metadata by this method name, so the string must match the
         ' Function's name. The array must list the arguments in signature order. In wrapped
         ' literal style each parameter name becomes an XML element name, so renaming a
         ' parameter changes what the server receives. This call blocks the calling thread
         ' until the response or a fault arrives.
-        Dim results() As Object = Me.Invoke("dsCR_EstoquePassadoTeoricoPadrao", New Object() {wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula})
+        Dim results() As Object = Me.Invoke("dsCR_EstoquePassadoTeoricoPadrao", New Object() {wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula, wn_resultado})
         ' The response holds a single return value at index 0. CType passes a Nothing result
         ' through as Nothing, so callers must handle a null DataSet.
         Return CType(results(0),System.Data.DataSet)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub dsCR_EstoquePassadoTeoricoPadraoAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer)
+    Public Overloads Sub dsCR_EstoquePassadoTeoricoPadraoAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer, ByVal wn_resultado As Integer)
         ' Passing Nothing as userState means the completion handler cannot tell this call
         ' apart from other pending calls on the same instance.
-        Me.dsCR_EstoquePassadoTeoricoPadraoAsync(wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula, Nothing)
+        Me.dsCR_EstoquePassadoTeoricoPadraoAsync(wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula, wn_resultado, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub dsCR_EstoquePassadoTeoricoPadraoAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer, ByVal userState As Object)
+    Public Overloads Sub dsCR_EstoquePassadoTeoricoPadraoAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_marca As Integer, ByVal wn_tipoconsula As Integer, ByVal wn_resultado As Integer, ByVal userState As Object)
         ' The callback delegate is created once and reused by every later call on this
         ' instance. It is never reassigned after that.
         If (Me.dsCR_EstoquePassadoTeoricoPadraoOperationCompleted Is Nothing) Then
@@ -44,7 +44,7 @@ Partial Public Class ServiceNVRetaguarda
         ' instance need distinct userState objects, or InvokeAsync rejects the repeated one.
         ' The method name and argument order must match the synchronous Function, as for
         ' Invoke.
-        Me.InvokeAsync("dsCR_EstoquePassadoTeoricoPadrao", New Object() {wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula}, Me.dsCR_EstoquePassadoTeoricoPadraoOperationCompleted, userState)
+        Me.InvokeAsync("dsCR_EstoquePassadoTeoricoPadrao", New Object() {wn_registro, wn_codigoloja, wn_marca, wn_tipoconsula, wn_resultado}, Me.dsCR_EstoquePassadoTeoricoPadraoOperationCompleted, userState)
     End Sub
     
     ''' <summary>

@@ -444,28 +444,28 @@ Partial Public Class ServiceNVRetaguarda
     ''' The barcode is a String, so leading zeros survive that an Integer would drop.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsInventario_sortido", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsInventario_sortido(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer) As System.Data.DataTable
+    Public Function dsInventario_sortido(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer, ByVal wn_tipo As Integer) As System.Data.DataTable
         ' The order is registration, barcode, store code. The store parameter here is named
         ' wn_codigoloja, not wn_cod_loja.
-        Dim results() As Object = Me.Invoke("dsInventario_sortido", New Object() {wn_registro, wc_codbarras, wn_codigoloja})
+        Dim results() As Object = Me.Invoke("dsInventario_sortido", New Object() {wn_registro, wc_codbarras, wn_codigoloja, wn_tipo})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
     ''' <summary>
     ''' Passes Nothing as userState.
     ''' </summary>
-    Public Overloads Sub dsInventario_sortidoAsync(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer)
-        Me.dsInventario_sortidoAsync(wn_registro, wc_codbarras, wn_codigoloja, Nothing)
+    Public Overloads Sub dsInventario_sortidoAsync(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer, ByVal wn_tipo As Integer)
+        Me.dsInventario_sortidoAsync(wn_registro, wc_codbarras, wn_codigoloja, wn_tipo, Nothing)
     End Sub
     
     ''' <summary>
     ''' Delegate created once and reused.
     ''' </summary>
-    Public Overloads Sub dsInventario_sortidoAsync(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer, ByVal userState As Object)
+    Public Overloads Sub dsInventario_sortidoAsync(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer, ByVal wn_tipo As Integer, ByVal userState As Object)
         If (Me.dsInventario_sortidoOperationCompleted Is Nothing) Then
             Me.dsInventario_sortidoOperationCompleted = AddressOf Me.OndsInventario_sortidoOperationCompleted
         End If
-        Me.InvokeAsync("dsInventario_sortido", New Object() {wn_registro, wc_codbarras, wn_codigoloja}, Me.dsInventario_sortidoOperationCompleted, userState)
+        Me.InvokeAsync("dsInventario_sortido", New Object() {wn_registro, wc_codbarras, wn_codigoloja, wn_tipo}, Me.dsInventario_sortidoOperationCompleted, userState)
     End Sub
     
     ''' <summary>

@@ -88,26 +88,26 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmTransfenciaEstoqueLojas_Salvar", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmTransfenciaEstoqueLojas_Salvar(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal tbEnvio As System.Data.DataTable) As System.Data.DataTable
+    Public Function frmTransfenciaEstoqueLojas_Salvar(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable) As System.Data.DataTable
         ' A DataTable argument is written with its schema and rows as a diffgram, so row
         ' states and original values travel too. Whether AcceptChanges ran before the call
         ' changes what the server receives. A table with an empty TableName cannot be
         ' serialized, and the call throws before any request is sent.
-        Dim results() As Object = Me.Invoke("frmTransfenciaEstoqueLojas_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, tbEnvio})
+        Dim results() As Object = Me.Invoke("frmTransfenciaEstoqueLojas_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, wn_codusuario, tbEnvio})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub frmTransfenciaEstoqueLojas_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal tbEnvio As System.Data.DataTable)
+    Public Overloads Sub frmTransfenciaEstoqueLojas_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable)
         ' Passes Nothing as userState. Only one call started this way may be pending on the
         ' instance at a time.
-        Me.frmTransfenciaEstoqueLojas_SalvarAsync(wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, tbEnvio, Nothing)
+        Me.frmTransfenciaEstoqueLojas_SalvarAsync(wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, wn_codusuario, tbEnvio, Nothing)
     End Sub
     
-    Public Overloads Sub frmTransfenciaEstoqueLojas_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal tbEnvio As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub frmTransfenciaEstoqueLojas_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_tamanho As Integer, ByVal wn_lojasaida As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable, ByVal userState As Object)
         If (Me.frmTransfenciaEstoqueLojas_SalvarOperationCompleted Is Nothing) Then
             Me.frmTransfenciaEstoqueLojas_SalvarOperationCompleted = AddressOf Me.OnfrmTransfenciaEstoqueLojas_SalvarOperationCompleted
         End If
-        Me.InvokeAsync("frmTransfenciaEstoqueLojas_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, tbEnvio}, Me.frmTransfenciaEstoqueLojas_SalvarOperationCompleted, userState)
+        Me.InvokeAsync("frmTransfenciaEstoqueLojas_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_tamanho, wn_lojasaida, wn_codusuario, tbEnvio}, Me.frmTransfenciaEstoqueLojas_SalvarOperationCompleted, userState)
     End Sub
     
     Private Sub OnfrmTransfenciaEstoqueLojas_SalvarOperationCompleted(ByVal arg As Object)
@@ -146,24 +146,24 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmTransferecnaiAuto_Gerar", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmTransferecnaiAuto_Gerar(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable) As System.Data.DataTable
+    Public Function frmTransferecnaiAuto_Gerar(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal wn_tipotransferenciaauto As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable) As System.Data.DataTable
         ' tbCabec and tbItem are both DataTable, so passing them in swapped order compiles and
         ' sends header rows as items. The array below must keep the header before the items.
-        Dim results() As Object = Me.Invoke("frmTransferecnaiAuto_Gerar", New Object() {wn_registro, wn_usuario, tbCabec, tbItem})
+        Dim results() As Object = Me.Invoke("frmTransferecnaiAuto_Gerar", New Object() {wn_registro, wn_usuario, wn_tipotransferenciaauto, tbCabec, tbItem})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub frmTransferecnaiAuto_GerarAsync(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable)
-        Me.frmTransferecnaiAuto_GerarAsync(wn_registro, wn_usuario, tbCabec, tbItem, Nothing)
+    Public Overloads Sub frmTransferecnaiAuto_GerarAsync(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal wn_tipotransferenciaauto As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable)
+        Me.frmTransferecnaiAuto_GerarAsync(wn_registro, wn_usuario, wn_tipotransferenciaauto, tbCabec, tbItem, Nothing)
     End Sub
     
-    Public Overloads Sub frmTransferecnaiAuto_GerarAsync(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub frmTransferecnaiAuto_GerarAsync(ByVal wn_registro As Integer, ByVal wn_usuario As Integer, ByVal wn_tipotransferenciaauto As Integer, ByVal tbCabec As System.Data.DataTable, ByVal tbItem As System.Data.DataTable, ByVal userState As Object)
         If (Me.frmTransferecnaiAuto_GerarOperationCompleted Is Nothing) Then
             Me.frmTransferecnaiAuto_GerarOperationCompleted = AddressOf Me.OnfrmTransferecnaiAuto_GerarOperationCompleted
         End If
         ' The header table must come before the item table in this array, matching the
         ' method's parameter order.
-        Me.InvokeAsync("frmTransferecnaiAuto_Gerar", New Object() {wn_registro, wn_usuario, tbCabec, tbItem}, Me.frmTransferecnaiAuto_GerarOperationCompleted, userState)
+        Me.InvokeAsync("frmTransferecnaiAuto_Gerar", New Object() {wn_registro, wn_usuario, wn_tipotransferenciaauto, tbCabec, tbItem}, Me.frmTransferecnaiAuto_GerarOperationCompleted, userState)
     End Sub
     
     Private Sub OnfrmTransferecnaiAuto_GerarOperationCompleted(ByVal arg As Object)
@@ -202,22 +202,22 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmTransfenciaEstoqueLojasMultiplo_Salvar", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmTransfenciaEstoqueLojasMultiplo_Salvar(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal tbEnvio As System.Data.DataTable) As System.Data.DataTable
+    Public Function frmTransfenciaEstoqueLojasMultiplo_Salvar(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable) As System.Data.DataTable
         ' This differs from the single-size save by having no wn_tamanho or wn_lojasaida. The
         ' array holds four values in this order.
-        Dim results() As Object = Me.Invoke("frmTransfenciaEstoqueLojasMultiplo_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, tbEnvio})
+        Dim results() As Object = Me.Invoke("frmTransfenciaEstoqueLojasMultiplo_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_codusuario, tbEnvio})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal tbEnvio As System.Data.DataTable)
-        Me.frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(wn_registro, wn_modelo, wn_modelocor, tbEnvio, Nothing)
+    Public Overloads Sub frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable)
+        Me.frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(wn_registro, wn_modelo, wn_modelocor, wn_codusuario, tbEnvio, Nothing)
     End Sub
     
-    Public Overloads Sub frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal tbEnvio As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub frmTransfenciaEstoqueLojasMultiplo_SalvarAsync(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As System.Data.DataTable, ByVal userState As Object)
         If (Me.frmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted Is Nothing) Then
             Me.frmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted = AddressOf Me.OnfrmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted
         End If
-        Me.InvokeAsync("frmTransfenciaEstoqueLojasMultiplo_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, tbEnvio}, Me.frmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted, userState)
+        Me.InvokeAsync("frmTransfenciaEstoqueLojasMultiplo_Salvar", New Object() {wn_registro, wn_modelo, wn_modelocor, wn_codusuario, tbEnvio}, Me.frmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted, userState)
     End Sub
     
     Private Sub OnfrmTransfenciaEstoqueLojasMultiplo_SalvarOperationCompleted(ByVal arg As Object)

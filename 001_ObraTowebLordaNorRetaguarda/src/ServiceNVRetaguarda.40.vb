@@ -208,23 +208,23 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsConsultas_Evrovia", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsConsultas_Evrovia(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer) As System.Data.DataSet
-        Dim results() As Object = Me.Invoke("dsConsultas_Evrovia", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja})
+    Public Function dsConsultas_Evrovia(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("dsConsultas_Evrovia", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas})
         ' The reply is deserialized into a new DataSet on each call. Tables from an earlier
         ' call do not change.
         Return CType(results(0),System.Data.DataSet)
     End Function
     
-    Public Overloads Sub dsConsultas_EvroviaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer)
+    Public Overloads Sub dsConsultas_EvroviaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable)
         ' This forwards to the full overload with Nothing as the state.
-        Me.dsConsultas_EvroviaAsync(wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja, Nothing)
+        Me.dsConsultas_EvroviaAsync(wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas, Nothing)
     End Sub
     
-    Public Overloads Sub dsConsultas_EvroviaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer, ByVal userState As Object)
+    Public Overloads Sub dsConsultas_EvroviaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable, ByVal userState As Object)
         If (Me.dsConsultas_EvroviaOperationCompleted Is Nothing) Then
             Me.dsConsultas_EvroviaOperationCompleted = AddressOf Me.OndsConsultas_EvroviaOperationCompleted
         End If
-        Me.InvokeAsync("dsConsultas_Evrovia", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja}, Me.dsConsultas_EvroviaOperationCompleted, userState)
+        Me.InvokeAsync("dsConsultas_Evrovia", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas}, Me.dsConsultas_EvroviaOperationCompleted, userState)
     End Sub
     
     Private Sub OndsConsultas_EvroviaOperationCompleted(ByVal arg As Object)
@@ -235,21 +235,21 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsConsultas_EvroviaGrupo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsConsultas_EvroviaGrupo(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer) As System.Data.DataSet
-        Dim results() As Object = Me.Invoke("dsConsultas_EvroviaGrupo", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja})
+    Public Function dsConsultas_EvroviaGrupo(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("dsConsultas_EvroviaGrupo", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas})
         ' The cast fails with an InvalidCastException if the reply is not a DataSet.
         Return CType(results(0),System.Data.DataSet)
     End Function
     
-    Public Overloads Sub dsConsultas_EvroviaGrupoAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer)
-        Me.dsConsultas_EvroviaGrupoAsync(wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja, Nothing)
+    Public Overloads Sub dsConsultas_EvroviaGrupoAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable)
+        Me.dsConsultas_EvroviaGrupoAsync(wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas, Nothing)
     End Sub
     
-    Public Overloads Sub dsConsultas_EvroviaGrupoAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal wn_loja As Integer, ByVal userState As Object)
+    Public Overloads Sub dsConsultas_EvroviaGrupoAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As System.Data.DataTable, ByVal userState As Object)
         If (Me.dsConsultas_EvroviaGrupoOperationCompleted Is Nothing) Then
             Me.dsConsultas_EvroviaGrupoOperationCompleted = AddressOf Me.OndsConsultas_EvroviaGrupoOperationCompleted
         End If
-        Me.InvokeAsync("dsConsultas_EvroviaGrupo", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, wn_loja}, Me.dsConsultas_EvroviaGrupoOperationCompleted, userState)
+        Me.InvokeAsync("dsConsultas_EvroviaGrupo", New Object() {wn_registro, wd_inicio, wd_final, wd_iniciocompara, wd_finalcompara, tbLojas}, Me.dsConsultas_EvroviaGrupoOperationCompleted, userState)
     End Sub
     
     Private Sub OndsConsultas_EvroviaGrupoOperationCompleted(ByVal arg As Object)
@@ -338,21 +338,21 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsConsultas_Open", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsConsultas_Open(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer) As System.Data.DataSet
-        Dim results() As Object = Me.Invoke("dsConsultas_Open", New Object() {wn_registro, wd_data, wn_loja})
+    Public Function dsConsultas_Open(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer, ByVal tbLojas As System.Data.DataTable) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("dsConsultas_Open", New Object() {wn_registro, wd_data, wn_loja, tbLojas})
         Return CType(results(0),System.Data.DataSet)
     End Function
     
-    Public Overloads Sub dsConsultas_OpenAsync(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer)
+    Public Overloads Sub dsConsultas_OpenAsync(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer, ByVal tbLojas As System.Data.DataTable)
         ' This forwards with Nothing as the state.
-        Me.dsConsultas_OpenAsync(wn_registro, wd_data, wn_loja, Nothing)
+        Me.dsConsultas_OpenAsync(wn_registro, wd_data, wn_loja, tbLojas, Nothing)
     End Sub
     
-    Public Overloads Sub dsConsultas_OpenAsync(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer, ByVal userState As Object)
+    Public Overloads Sub dsConsultas_OpenAsync(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer, ByVal tbLojas As System.Data.DataTable, ByVal userState As Object)
         If (Me.dsConsultas_OpenOperationCompleted Is Nothing) Then
             Me.dsConsultas_OpenOperationCompleted = AddressOf Me.OndsConsultas_OpenOperationCompleted
         End If
-        Me.InvokeAsync("dsConsultas_Open", New Object() {wn_registro, wd_data, wn_loja}, Me.dsConsultas_OpenOperationCompleted, userState)
+        Me.InvokeAsync("dsConsultas_Open", New Object() {wn_registro, wd_data, wn_loja, tbLojas}, Me.dsConsultas_OpenOperationCompleted, userState)
     End Sub
     
     Private Sub OndsConsultas_OpenOperationCompleted(ByVal arg As Object)

@@ -83,23 +83,23 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsCR_agrupado_loja_marca_grupo_base_zero", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsCR_agrupado_loja_marca_grupo_base_zero(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer) As System.Data.DataTable
+    Public Function dsCR_agrupado_loja_marca_grupo_base_zero(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer, ByVal wn_vendascashback As Integer) As System.Data.DataTable
         ' tbGrupos and tbGeneros travel as XML, and each needs a TableName or serialization
         ' fails before the request is sent. The Date values go out as xs:dateTime, and their
         ' Kind decides whether an offset is written. The hour strings are sent as given, with
         ' no format check on this side.
-        Dim results() As Object = Me.Invoke("dsCR_agrupado_loja_marca_grupo_base_zero", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero})
+        Dim results() As Object = Me.Invoke("dsCR_agrupado_loja_marca_grupo_base_zero", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero, wn_vendascashback})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub dsCR_agrupado_loja_marca_grupo_base_zeroAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer)
+    Public Overloads Sub dsCR_agrupado_loja_marca_grupo_base_zeroAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer, ByVal wn_vendascashback As Integer)
         ' Passing Nothing as userState means CancelAsync cannot reach this particular call.
-        Me.dsCR_agrupado_loja_marca_grupo_base_zeroAsync(wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero, Nothing)
+        Me.dsCR_agrupado_loja_marca_grupo_base_zeroAsync(wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero, wn_vendascashback, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub dsCR_agrupado_loja_marca_grupo_base_zeroAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer, ByVal userState As Object)
+    Public Overloads Sub dsCR_agrupado_loja_marca_grupo_base_zeroAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_hrInicio As String, ByVal wc_hrfinal As String, ByVal wn_codloja As Integer, ByVal wn_basezero As Integer, ByVal wn_vendascashback As Integer, ByVal userState As Object)
         ' Lazy, shared callback. It is assigned once and kept for the life of this proxy
         ' instance.
         If (Me.dsCR_agrupado_loja_marca_grupo_base_zeroOperationCompleted Is Nothing) Then
@@ -107,7 +107,7 @@ Partial Public Class ServiceNVRetaguarda
         End If
         ' Thirteen values in the declared order. The DataTables are serialized at send time,
         ' so later edits by the caller do not reach a request already written.
-        Me.InvokeAsync("dsCR_agrupado_loja_marca_grupo_base_zero", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero}, Me.dsCR_agrupado_loja_marca_grupo_base_zeroOperationCompleted, userState)
+        Me.InvokeAsync("dsCR_agrupado_loja_marca_grupo_base_zero", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_hrInicio, wc_hrfinal, wn_codloja, wn_basezero, wn_vendascashback}, Me.dsCR_agrupado_loja_marca_grupo_base_zeroOperationCompleted, userState)
     End Sub
     
     Private Sub OndsCR_agrupado_loja_marca_grupo_base_zeroOperationCompleted(ByVal arg As Object)

@@ -20,24 +20,24 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsCR_agrupado_vendedor_marca_tipo_grupo_categoria", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsCR_agrupado_vendedor_marca_tipo_grupo_categoria(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable) As System.Data.DataTable
+    Public Function dsCR_agrupado_vendedor_marca_tipo_grupo_categoria(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable, ByVal wl_cadastro As Boolean, ByVal wd_cadastro As Date) As System.Data.DataTable
         ' Each element of this array is written as a child element named after the matching
         ' parameter, in array order, so the array must list the parameters exactly as they
         ' appear in the signature. Renaming a parameter renames the XML element the service
         ' receives.
-        Dim results() As Object = Me.Invoke("dsCR_agrupado_vendedor_marca_tipo_grupo_categoria", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias})
+        Dim results() As Object = Me.Invoke("dsCR_agrupado_vendedor_marca_tipo_grupo_categoria", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias, wl_cadastro, wd_cadastro})
         ' The result array holds only the return value, at index 0. A SOAP fault from the
         ' service is thrown as a SoapException by Invoke and never reaches this cast.
         Return CType(results(0),System.Data.DataTable)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable)
-        Me.dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias, Nothing)
+    Public Overloads Sub dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable, ByVal wl_cadastro As Boolean, ByVal wd_cadastro As Date)
+        Me.dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias, wl_cadastro, wd_cadastro, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As System.Data.DataTable, ByVal wc_genero As String, ByVal tbGeneros As System.Data.DataTable, ByVal wc_categoria As String, ByVal wn_codloja As Integer, ByVal tbCategorias As System.Data.DataTable, ByVal wl_cadastro As Boolean, ByVal wd_cadastro As Date, ByVal userState As Object)
         ' The completion delegate is created the first time this is called and then reused, so
         ' every later call shares one callback instance.
         If (Me.dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaOperationCompleted Is Nothing) Then
@@ -46,7 +46,7 @@ Partial Public Class ServiceNVRetaguarda
         ' A userState other than Nothing also serves as the key for CancelAsync. It must not
         ' be reused while a call carrying it is still pending, because the base class rejects
         ' a duplicate key. Calls passing Nothing are not tracked by key.
-        Me.InvokeAsync("dsCR_agrupado_vendedor_marca_tipo_grupo_categoria", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias}, Me.dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaOperationCompleted, userState)
+        Me.InvokeAsync("dsCR_agrupado_vendedor_marca_tipo_grupo_categoria", New Object() {wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, wn_codloja, tbCategorias, wl_cadastro, wd_cadastro}, Me.dsCR_agrupado_vendedor_marca_tipo_grupo_categoriaOperationCompleted, userState)
     End Sub
     
     ''' <summary>
@@ -68,28 +68,28 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/dsCR_estoque_vendas_pedido", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function dsCR_estoque_vendas_pedido(ByVal wn_registro As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable) As System.Data.DataTable
+    Public Function dsCR_estoque_vendas_pedido(ByVal wn_registro As Integer, ByVal wn_codmodelo As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable, ByVal wn_vlminimo As Single, ByVal wn_vlmaximo As Single) As System.Data.DataTable
         ' Six DataTables travel in one request, and each one needs a non-empty TableName to
         ' serialize. The request size grows with the rows in all of them.
-        Dim results() As Object = Me.Invoke("dsCR_estoque_vendas_pedido", New Object() {wn_registro, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas})
+        Dim results() As Object = Me.Invoke("dsCR_estoque_vendas_pedido", New Object() {wn_registro, wn_codmodelo, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas, wn_vlminimo, wn_vlmaximo})
         ' The cast succeeds for a returned table or for Nothing. Any other payload type would
         ' fail here.
         Return CType(results(0),System.Data.DataTable)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub dsCR_estoque_vendas_pedidoAsync(ByVal wn_registro As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable)
-        Me.dsCR_estoque_vendas_pedidoAsync(wn_registro, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas, Nothing)
+    Public Overloads Sub dsCR_estoque_vendas_pedidoAsync(ByVal wn_registro As Integer, ByVal wn_codmodelo As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable, ByVal wn_vlminimo As Single, ByVal wn_vlmaximo As Single)
+        Me.dsCR_estoque_vendas_pedidoAsync(wn_registro, wn_codmodelo, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas, wn_vlminimo, wn_vlmaximo, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub dsCR_estoque_vendas_pedidoAsync(ByVal wn_registro As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub dsCR_estoque_vendas_pedidoAsync(ByVal wn_registro As Integer, ByVal wn_codmodelo As Integer, ByVal tbGrupo As System.Data.DataTable, ByVal tbGenero As System.Data.DataTable, ByVal tbCategoria As System.Data.DataTable, ByVal tbSubCategoria As System.Data.DataTable, ByVal tbMarca As System.Data.DataTable, ByVal tbDatas As System.Data.DataTable, ByVal wn_vlminimo As Single, ByVal wn_vlmaximo As Single, ByVal userState As Object)
         If (Me.dsCR_estoque_vendas_pedidoOperationCompleted Is Nothing) Then
             Me.dsCR_estoque_vendas_pedidoOperationCompleted = AddressOf Me.OndsCR_estoque_vendas_pedidoOperationCompleted
         End If
         ' Arguments are captured in the array when the call is queued. Later changes to these
         ' DataTables, made before the request is written, may still be sent.
-        Me.InvokeAsync("dsCR_estoque_vendas_pedido", New Object() {wn_registro, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas}, Me.dsCR_estoque_vendas_pedidoOperationCompleted, userState)
+        Me.InvokeAsync("dsCR_estoque_vendas_pedido", New Object() {wn_registro, wn_codmodelo, tbGrupo, tbGenero, tbCategoria, tbSubCategoria, tbMarca, tbDatas, wn_vlminimo, wn_vlmaximo}, Me.dsCR_estoque_vendas_pedidoOperationCompleted, userState)
     End Sub
     
     Private Sub OndsCR_estoque_vendas_pedidoOperationCompleted(ByVal arg As Object)

@@ -258,23 +258,23 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmInventario_efetivar_inventario_Servidor_marca", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmInventario_efetivar_inventario_Servidor_marca(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable) As System.Data.DataTable
+    Public Function frmInventario_efetivar_inventario_Servidor_marca(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable, ByVal wl_excluironline As Boolean) As System.Data.DataTable
         ' Eight values go out in the order they are declared, with the three integer codes
         ' before the two tables. Swapping two Integer arguments still compiles and still
         ' reaches the server, so a mistake here shows up only in the stored inventory.
-        Dim results() As Object = Me.Invoke("frmInventario_efetivar_inventario_Servidor_marca", New Object() {wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos})
+        Dim results() As Object = Me.Invoke("frmInventario_efetivar_inventario_Servidor_marca", New Object() {wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos, wl_excluironline})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub frmInventario_efetivar_inventario_Servidor_marcaAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable)
+    Public Overloads Sub frmInventario_efetivar_inventario_Servidor_marcaAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable, ByVal wl_excluironline As Boolean)
         ' Passes Nothing as userState, so all calls made through this overload share one state
         ' value.
-        Me.frmInventario_efetivar_inventario_Servidor_marcaAsync(wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos, Nothing)
+        Me.frmInventario_efetivar_inventario_Servidor_marcaAsync(wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos, wl_excluironline, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub frmInventario_efetivar_inventario_Servidor_marcaAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable, ByVal userState As Object)
+    Public Overloads Sub frmInventario_efetivar_inventario_Servidor_marcaAsync(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_codigousuario As Integer, ByVal wn_inventario_inicial As Integer, ByVal wn_tipo_invertario As Integer, ByVal wn_codmarca As Integer, ByVal tbDiferencas As System.Data.DataTable, ByVal tbModelos As System.Data.DataTable, ByVal wl_excluironline As Boolean, ByVal userState As Object)
         ' The delegate is made once on first use and reused by every later asynchronous commit
         ' by brand.
         If (Me.frmInventario_efetivar_inventario_Servidor_marcaOperationCompleted Is Nothing) Then
@@ -282,7 +282,7 @@ Partial Public Class ServiceNVRetaguarda
         End If
         ' The argument list must match the synchronous call on the same operation one for one.
         ' Both paths serialize against the same method signature.
-        Me.InvokeAsync("frmInventario_efetivar_inventario_Servidor_marca", New Object() {wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos}, Me.frmInventario_efetivar_inventario_Servidor_marcaOperationCompleted, userState)
+        Me.InvokeAsync("frmInventario_efetivar_inventario_Servidor_marca", New Object() {wn_registro, wn_codigoloja, wn_codigousuario, wn_inventario_inicial, wn_tipo_invertario, wn_codmarca, tbDiferencas, tbModelos, wl_excluironline}, Me.frmInventario_efetivar_inventario_Servidor_marcaOperationCompleted, userState)
     End Sub
     
     Private Sub OnfrmInventario_efetivar_inventario_Servidor_marcaOperationCompleted(ByVal arg As Object)

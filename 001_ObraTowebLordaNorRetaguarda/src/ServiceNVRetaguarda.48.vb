@@ -185,27 +185,27 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmUsuarioStatus_Gravar_U", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmUsuarioStatus_Gravar_U(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal tbLojas As DataTable) As DataTable
+    Public Function frmUsuarioStatus_Gravar_U(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal wl_statuswebloja As Boolean, ByVal wn_codlojaweb As Integer, ByVal tbLojas As System.Data.DataTable) As DataTable
         ' The four Booleans are positional and share a type. Swapping two still compiles and
         ' silently sends the wrong flags.
-        Dim results() As Object = Me.Invoke("frmUsuarioStatus_Gravar_U", New Object() {wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, tbLojas})
+        Dim results() As Object = Me.Invoke("frmUsuarioStatus_Gravar_U", New Object() {wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, wl_statuswebloja, wn_codlojaweb, tbLojas})
         Return CType(results(0),DataTable)
     End Function
     
     '''<remarks/>
-    Public Overloads Sub frmUsuarioStatus_Gravar_UAsync(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal tbLojas As DataTable)
+    Public Overloads Sub frmUsuarioStatus_Gravar_UAsync(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal wl_statuswebloja As Boolean, ByVal wn_codlojaweb As Integer, ByVal tbLojas As System.Data.DataTable)
         ' This forwards with userState Nothing, and the Boolean order stays as in the
         ' synchronous call.
-        Me.frmUsuarioStatus_Gravar_UAsync(wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, tbLojas, Nothing)
+        Me.frmUsuarioStatus_Gravar_UAsync(wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, wl_statuswebloja, wn_codlojaweb, tbLojas, Nothing)
     End Sub
     
     '''<remarks/>
-    Public Overloads Sub frmUsuarioStatus_Gravar_UAsync(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal tbLojas As DataTable, ByVal userState As Object)
+    Public Overloads Sub frmUsuarioStatus_Gravar_UAsync(ByVal wn_registro As Integer, ByVal wl_status As Boolean, ByVal wl_statusloja As Boolean, ByVal wl_statusweb As Boolean, ByVal wl_webrestrita As Boolean, ByVal wn_codigousuario As Integer, ByVal wl_statuswebloja As Boolean, ByVal wn_codlojaweb As Integer, ByVal tbLojas As System.Data.DataTable, ByVal userState As Object)
         If (Me.frmUsuarioStatus_Gravar_UOperationCompleted Is Nothing) Then
             Me.frmUsuarioStatus_Gravar_UOperationCompleted = AddressOf Me.OnfrmUsuarioStatus_Gravar_UOperationCompleted
         End If
         ' The four flags keep the synchronous order. A mismatch still compiles.
-        Me.InvokeAsync("frmUsuarioStatus_Gravar_U", New Object() {wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, tbLojas}, Me.frmUsuarioStatus_Gravar_UOperationCompleted, userState)
+        Me.InvokeAsync("frmUsuarioStatus_Gravar_U", New Object() {wn_registro, wl_status, wl_statusloja, wl_statusweb, wl_webrestrita, wn_codigousuario, wl_statuswebloja, wn_codlojaweb, tbLojas}, Me.frmUsuarioStatus_Gravar_UOperationCompleted, userState)
     End Sub
     
     Private Sub OnfrmUsuarioStatus_Gravar_UOperationCompleted(ByVal arg As Object)

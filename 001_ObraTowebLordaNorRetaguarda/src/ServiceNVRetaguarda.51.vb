@@ -169,11 +169,11 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmMP_CarregarNotasEmitidas", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmMP_CarregarNotasEmitidas(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_emissor As Integer, ByVal wn_cfop As Integer) As System.Data.DataTable
+    Public Function frmMP_CarregarNotasEmitidas(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_emissor As Integer, ByVal wn_cfop As Integer) As System.Data.DataSet
         ' wd_inicio and wd_final are sent as XML dateTime values. Their Kind affects how the
         ' time is written, so pass both dates with the same Kind.
         Dim results() As Object = Me.Invoke("frmMP_CarregarNotasEmitidas", New Object() {wn_registro, wd_inicio, wd_final, wn_emissor, wn_cfop})
-        Return CType(results(0),System.Data.DataTable)
+        Return CType(results(0),System.Data.DataSet)
     End Function
     
     '''<remarks/>

@@ -392,7 +392,7 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/atualizar_tabelas_padrao", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function atualizar_tabelas_padrao(ByVal wn_registro As Integer, ByVal tbTabelas As System.Data.DataTable, ByVal tbCampos As System.Data.DataTable, ByVal wc_tabelacodigo As String, ByVal wc_campocodigo As String, ByVal wn_voltarchave As Integer) As System.Data.DataTable
+    Public Function atualizar_tabelas_padrao(ByVal wn_registro As Integer, ByVal tbTabelas As System.Data.DataTable, ByVal tbCampos As System.Data.DataTable, Optional ByVal wc_tabelacodigo As String = "", Optional ByVal wc_campocodigo As String = "", Optional ByVal wn_voltarchave As Integer = 0) As System.Data.DataTable
         ' Both tbTabelas and tbCampos are serialized into the request, and each needs a
         ' TableName. wc_tabelacodigo and wc_campocodigo are both Strings, so swapping them
         ' still compiles.

@@ -76,23 +76,23 @@ Partial Public Class ServiceNVRetaguarda
     ''' twin must keep exactly the signature order.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CDESC_GerarCupom", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function CDESC_GerarCupom(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer) As System.Data.DataTable
-        Dim results() As Object = Me.Invoke("CDESC_GerarCupom", New Object() {wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja})
+    Public Function CDESC_GerarCupom(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer, ByVal wn_semcompra As Integer, ByVal wd_iniciosemcompra As Date, ByVal wd_finalsemcompra As Date, ByVal wn_recompra As Integer, ByVal wd_iniciorecompra As Date, ByVal wd_finalrecompra As Date) As System.Data.DataTable
+        Dim results() As Object = Me.Invoke("CDESC_GerarCupom", New Object() {wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja, wn_semcompra, wd_iniciosemcompra, wd_finalsemcompra, wn_recompra, wd_iniciorecompra, wd_finalrecompra})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub CDESC_GerarCupomAsync(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer)
-        Me.CDESC_GerarCupomAsync(wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja, Nothing)
+    Public Overloads Sub CDESC_GerarCupomAsync(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer, ByVal wn_semcompra As Integer, ByVal wd_iniciosemcompra As Date, ByVal wd_finalsemcompra As Date, ByVal wn_recompra As Integer, ByVal wd_iniciorecompra As Date, ByVal wd_finalrecompra As Date)
+        Me.CDESC_GerarCupomAsync(wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja, wn_semcompra, wd_iniciosemcompra, wd_finalsemcompra, wn_recompra, wd_iniciorecompra, wd_finalrecompra, Nothing)
     End Sub
     
-    Public Overloads Sub CDESC_GerarCupomAsync(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer, ByVal userState As Object)
+    Public Overloads Sub CDESC_GerarCupomAsync(ByVal wn_registro As Integer, ByVal wn_pessoa As Integer, ByVal wn_sexo As Integer, ByVal wn_ecivil As Integer, ByVal wn_mes As Integer, ByVal wc_messtring As String, ByVal wn_grupo1 As Integer, ByVal wn_grupo2 As Integer, ByVal wl_semcupomvalido As Boolean, ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer, ByVal wn_semcompra As Integer, ByVal wd_iniciosemcompra As Date, ByVal wd_finalsemcompra As Date, ByVal wn_recompra As Integer, ByVal wd_iniciorecompra As Date, ByVal wd_finalrecompra As Date, ByVal userState As Object)
         If (Me.CDESC_GerarCupomOperationCompleted Is Nothing) Then
             Me.CDESC_GerarCupomOperationCompleted = AddressOf Me.OnCDESC_GerarCupomOperationCompleted
         End If
         ' This array must keep the same order as the synchronous call above. A mismatch
         ' between them would make the two paths send different requests for the same
         ' arguments.
-        Me.InvokeAsync("CDESC_GerarCupom", New Object() {wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja}, Me.CDESC_GerarCupomOperationCompleted, userState)
+        Me.InvokeAsync("CDESC_GerarCupom", New Object() {wn_registro, wn_pessoa, wn_sexo, wn_ecivil, wn_mes, wc_messtring, wn_grupo1, wn_grupo2, wl_semcupomvalido, wn_periodocompra, wn_marca, wn_genero, wn_categoria, wn_tamanho, wd_inicio, wd_final, wn_periodocadastro, wd_iniciocadastro, wd_finalcadastro, wn_loja, wn_semcompra, wd_iniciosemcompra, wd_finalsemcompra, wn_recompra, wd_iniciorecompra, wd_finalrecompra}, Me.CDESC_GerarCupomOperationCompleted, userState)
     End Sub
     
     Private Sub OnCDESC_GerarCupomOperationCompleted(ByVal arg As Object)
@@ -164,20 +164,20 @@ Partial Public Class ServiceNVRetaguarda
     ''' arrives as the nearest binary value.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CDESC_CriarCupom", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function CDESC_CriarCupom(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer) As System.Data.DataTable
-        Dim results() As Object = Me.Invoke("CDESC_CriarCupom", New Object() {wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade})
+    Public Function CDESC_CriarCupom(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer, ByVal wn_vlminimo As Single, ByVal wl_valorvariavel As Boolean) As System.Data.DataTable
+        Dim results() As Object = Me.Invoke("CDESC_CriarCupom", New Object() {wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade, wn_vlminimo, wl_valorvariavel})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub CDESC_CriarCupomAsync(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer)
-        Me.CDESC_CriarCupomAsync(wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade, Nothing)
+    Public Overloads Sub CDESC_CriarCupomAsync(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer, ByVal wn_vlminimo As Single, ByVal wl_valorvariavel As Boolean)
+        Me.CDESC_CriarCupomAsync(wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade, wn_vlminimo, wl_valorvariavel, Nothing)
     End Sub
     
-    Public Overloads Sub CDESC_CriarCupomAsync(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer, ByVal userState As Object)
+    Public Overloads Sub CDESC_CriarCupomAsync(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer, ByVal wn_vlminimo As Single, ByVal wl_valorvariavel As Boolean, ByVal userState As Object)
         If (Me.CDESC_CriarCupomOperationCompleted Is Nothing) Then
             Me.CDESC_CriarCupomOperationCompleted = AddressOf Me.OnCDESC_CriarCupomOperationCompleted
         End If
-        Me.InvokeAsync("CDESC_CriarCupom", New Object() {wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade}, Me.CDESC_CriarCupomOperationCompleted, userState)
+        Me.InvokeAsync("CDESC_CriarCupom", New Object() {wn_registro, wn_codigo, wc_descricao, wn_marca, wn_categoria, wn_codmsg, wn_desconto, wn_validade, wn_vlminimo, wl_valorvariavel}, Me.CDESC_CriarCupomOperationCompleted, userState)
     End Sub
     
     Private Sub OnCDESC_CriarCupomOperationCompleted(ByVal arg As Object)
@@ -194,22 +194,22 @@ Partial Public Class ServiceNVRetaguarda
     ''' reach the server differently depending on how it was built.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CDESC_ConsultaGerencial", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function CDESC_ConsultaGerencial(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer) As System.Data.DataTable
-        Dim results() As Object = Me.Invoke("CDESC_ConsultaGerencial", New Object() {wn_registro, wd_inicio, wd_final, wn_loja})
+    Public Function CDESC_ConsultaGerencial(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer, ByVal wn_codtipo As Integer) As System.Data.DataTable
+        Dim results() As Object = Me.Invoke("CDESC_ConsultaGerencial", New Object() {wn_registro, wd_inicio, wd_final, wn_loja, wn_codtipo})
         Return CType(results(0),System.Data.DataTable)
     End Function
     
-    Public Overloads Sub CDESC_ConsultaGerencialAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer)
-        Me.CDESC_ConsultaGerencialAsync(wn_registro, wd_inicio, wd_final, wn_loja, Nothing)
+    Public Overloads Sub CDESC_ConsultaGerencialAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer, ByVal wn_codtipo As Integer)
+        Me.CDESC_ConsultaGerencialAsync(wn_registro, wd_inicio, wd_final, wn_loja, wn_codtipo, Nothing)
     End Sub
     
-    Public Overloads Sub CDESC_ConsultaGerencialAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer, ByVal userState As Object)
+    Public Overloads Sub CDESC_ConsultaGerencialAsync(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer, ByVal wn_codtipo As Integer, ByVal userState As Object)
         ' The delegate stored here is shared by all later CDESC_ConsultaGerencialAsync calls
         ' on this instance.
         If (Me.CDESC_ConsultaGerencialOperationCompleted Is Nothing) Then
             Me.CDESC_ConsultaGerencialOperationCompleted = AddressOf Me.OnCDESC_ConsultaGerencialOperationCompleted
         End If
-        Me.InvokeAsync("CDESC_ConsultaGerencial", New Object() {wn_registro, wd_inicio, wd_final, wn_loja}, Me.CDESC_ConsultaGerencialOperationCompleted, userState)
+        Me.InvokeAsync("CDESC_ConsultaGerencial", New Object() {wn_registro, wd_inicio, wd_final, wn_loja, wn_codtipo}, Me.CDESC_ConsultaGerencialOperationCompleted, userState)
     End Sub
     
     Private Sub OnCDESC_ConsultaGerencialOperationCompleted(ByVal arg As Object)

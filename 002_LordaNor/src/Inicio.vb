@@ -1,5 +1,63 @@
+Imports System.IO
+
 Module Inicio
     Sub Main()
         Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+
+        ' Sem parametros.xml na pasta atual, a janela de conexão da parte 001 grava o arquivo primeiro.
+        If Not File.Exists(CurDir() & "\parametros.xml") Then
+            Dim frmConexao As New ObraTo.frmInicial
+            frmConexao.ShowDialog()
+            If Not File.Exists(CurDir() & "\parametros.xml") Then Exit Sub
+        End If
+
+        If Not ler_parametros() Then Exit Sub
+        wc_versao = My.Application.Info.Version.ToString
+
+        Application.Run(My.Forms.frmInicial)
     End Sub
+
+    ''' <summary>
+    ''' Lê o parametros.xml gravado pela janela de conexão (tabela parametros do dsLocal da parte 001)
+    ''' e monta a conexão direta ou web.
+    ''' </summary>
+    Function ler_parametros() As Boolean
+        Try
+            Dim dsParametros As New DataSet
+            dsParametros.ReadXml(CurDir() & "\parametros.xml")
+            Dim rw As DataRow = dsParametros.Tables("parametros").Rows(0)
+
+            wn_wregcliente = CInt(campo_parametro(rw, "nome_banco"))
+            wn_registrocliente = wn_wregcliente
+            stUsuario.tipoconexao = CInt(campo_parametro(rw, "tipo_conexao"))
+
+            If stUsuario.tipoconexao = 0 Then
+                wc_tipoacesso = "D"
+                ' A mesma string que testar_conexao_direta da janela de conexão monta.
+                Dim wc_senha As String = ObraTo.Senhas.descriptografa(campo_parametro(rw, "senha_banco"))
+                If Trim(campo_parametro(rw, "porta_banco")) <> "" Then
+                    wc_cnDireta = "User ID=" & campo_parametro(rw, "usuario_banco") & ";PWD=" & wc_senha & ";Initial Catalog=DB" & campo_parametro(rw, "nome_banco") & ";Connect Timeout=5;Data Source=" & campo_parametro(rw, "endereco_banco") & "," & campo_parametro(rw, "porta_banco")
+                Else
+                    wc_cnDireta = "User ID=" & campo_parametro(rw, "usuario_banco") & ";PWD=" & wc_senha & ";Initial Catalog=DB" & campo_parametro(rw, "nome_banco") & ";Connect Timeout=5;Data Source=" & campo_parametro(rw, "endereco_banco")
+                End If
+                stUsuario.localconexao = campo_parametro(rw, "endereco_banco")
+            Else
+                wc_tipoacesso = "W"
+                ' O endereço do serviço é o mesmo que o proxy da parte 001 usa.
+                wc_cnWeb = New ObraTo.webLordaNorRetaguarda.ServiceNVRetaguarda().Url
+                stUsuario.localconexao = wc_cnWeb
+            End If
+            Return True
+        Catch ex As Exception
+            erro_comum("Não foi possível ler os parâmetros de conexão (parametros.xml): " & ex.Message)
+            Return False
+        End Try
+    End Function
+
+    ' WriteXml omite as colunas nulas.
+    Private Function campo_parametro(ByVal rw As DataRow, ByVal wc_campo As String) As String
+        If Not rw.Table.Columns.Contains(wc_campo) OrElse IsDBNull(rw.Item(wc_campo)) Then Return ""
+        Return CStr(rw.Item(wc_campo))
+    End Function
 End Module

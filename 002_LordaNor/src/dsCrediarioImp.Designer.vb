@@ -13,8 +13,8 @@ Partial Public Class dsCrediarioImp
         MyBase.Tables.Add(New cred_parcelaDataTable)
         MyBase.Tables.Add(New auxprotestoDataTable)
         MyBase.Tables.Add(New endereco01DataTable)
-        MyBase.Tables.Add(New carne02DataTable)
         MyBase.Tables.Add(New carne03DataTable)
+        MyBase.Tables.Add(New carne02DataTable)
         Me.EndInit
     End Sub
 
@@ -42,15 +42,15 @@ Partial Public Class dsCrediarioImp
         End Get
     End Property
 
-    Public ReadOnly Property carne02() As carne02DataTable
-        Get
-            Return CType(MyBase.Tables("carne02"), carne02DataTable)
-        End Get
-    End Property
-
     Public ReadOnly Property carne03() As carne03DataTable
         Get
             Return CType(MyBase.Tables("carne03"), carne03DataTable)
+        End Get
+    End Property
+
+    Public ReadOnly Property carne02() As carne02DataTable
+        Get
+            Return CType(MyBase.Tables("carne02"), carne02DataTable)
         End Get
     End Property
 
@@ -681,6 +681,115 @@ Partial Public Class dsCrediarioImp
         End Property
     End Class
 
+    Public Delegate Sub carne03RowChangeEventHandler(ByVal sender As Object, ByVal e As carne03RowChangeEvent)
+
+    Partial Public Class carne03DataTable
+        Inherits Global.System.Data.TypedTableBase(Of carne03Row)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "carne03"
+            Me.BeginInit
+            Me.Columns.Add("descrparcela1", GetType(String))
+            Me.Columns.Add("vencimento1", GetType(String))
+            Me.Columns.Add("valor1", GetType(String))
+            Me.Columns.Add("descrparcela2", GetType(String))
+            Me.Columns.Add("vencimento2", GetType(String))
+            Me.Columns.Add("valor2", GetType(String))
+            Me.Columns.Add("descrparcela3", GetType(String))
+            Me.Columns.Add("vencimento3", GetType(String))
+            Me.Columns.Add("valor3", GetType(String))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As carne03Row
+            Get
+                Return CType(Me.Rows(index), carne03Row)
+            End Get
+        End Property
+
+        Public Event carne03RowChanging As carne03RowChangeEventHandler
+        Public Event carne03RowChanged As carne03RowChangeEventHandler
+        Public Event carne03RowDeleting As carne03RowChangeEventHandler
+        Public Event carne03RowDeleted As carne03RowChangeEventHandler
+
+        Public Function Newcarne03Row() As carne03Row
+            Return CType(Me.NewRow, carne03Row)
+        End Function
+
+        Public Sub Addcarne03Row(ByVal row As carne03Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New carne03Row(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(carne03Row)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent carne03RowChanging(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent carne03RowChanged(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent carne03RowDeleting(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent carne03RowDeleted(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class carne03Row
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class carne03RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As carne03Row
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As carne03Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As carne03Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
     Public Delegate Sub carne02RowChangeEventHandler(ByVal sender As Object, ByVal e As carne02RowChangeEvent)
 
     Partial Public Class carne02DataTable
@@ -784,115 +893,6 @@ Partial Public Class dsCrediarioImp
         End Sub
 
         Public ReadOnly Property Row() As carne02Row
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub carne03RowChangeEventHandler(ByVal sender As Object, ByVal e As carne03RowChangeEvent)
-
-    Partial Public Class carne03DataTable
-        Inherits Global.System.Data.TypedTableBase(Of carne03Row)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "carne03"
-            Me.BeginInit
-            Me.Columns.Add("descrparcela1", GetType(String))
-            Me.Columns.Add("vencimento1", GetType(String))
-            Me.Columns.Add("valor1", GetType(String))
-            Me.Columns.Add("descrparcela2", GetType(String))
-            Me.Columns.Add("vencimento2", GetType(String))
-            Me.Columns.Add("valor2", GetType(String))
-            Me.Columns.Add("descrparcela3", GetType(String))
-            Me.Columns.Add("vencimento3", GetType(String))
-            Me.Columns.Add("valor3", GetType(String))
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As carne03Row
-            Get
-                Return CType(Me.Rows(index), carne03Row)
-            End Get
-        End Property
-
-        Public Event carne03RowChanging As carne03RowChangeEventHandler
-        Public Event carne03RowChanged As carne03RowChangeEventHandler
-        Public Event carne03RowDeleting As carne03RowChangeEventHandler
-        Public Event carne03RowDeleted As carne03RowChangeEventHandler
-
-        Public Function Newcarne03Row() As carne03Row
-            Return CType(Me.NewRow, carne03Row)
-        End Function
-
-        Public Sub Addcarne03Row(ByVal row As carne03Row)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New carne03Row(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(carne03Row)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent carne03RowChanging(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent carne03RowChanged(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent carne03RowDeleting(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent carne03RowDeleted(Me, New carne03RowChangeEvent(CType(e.Row, carne03Row), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class carne03Row
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class carne03RowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As carne03Row
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As carne03Row, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As carne03Row
             Get
                 Return Me.eventRow
             End Get

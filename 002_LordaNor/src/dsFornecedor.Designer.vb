@@ -9,26 +9,25 @@ Partial Public Class dsFornecedor
         Me.BeginInit
         Me.DataSetName = "dsFornecedor"
         Me.Namespace = "http://tempuri.org/dsFornecedor.xsd"
-        MyBase.Tables.Add(New fornecedor_enderecoDataTable)
         MyBase.Tables.Add(New fornecedorDataTable)
+        MyBase.Tables.Add(New fornecedor_enderecoDataTable)
         MyBase.Tables.Add(New completa_cepDataTable)
         MyBase.Tables.Add(New a_estadoDataTable)
-        MyBase.Tables.Add(New completa_cepDataTableDataTable)
         MyBase.Tables.Add(New fornecedorXMLDataTable)
         MyBase.Tables.Add(New fornecedor_marcaDataTable)
         MyBase.Tables.Add(New apoioenderecoDataTable)
         Me.EndInit
     End Sub
 
-    Public ReadOnly Property fornecedor_endereco() As fornecedor_enderecoDataTable
-        Get
-            Return CType(MyBase.Tables("fornecedor_endereco"), fornecedor_enderecoDataTable)
-        End Get
-    End Property
-
     Public ReadOnly Property fornecedor() As fornecedorDataTable
         Get
             Return CType(MyBase.Tables("fornecedor"), fornecedorDataTable)
+        End Get
+    End Property
+
+    Public ReadOnly Property fornecedor_endereco() As fornecedor_enderecoDataTable
+        Get
+            Return CType(MyBase.Tables("fornecedor_endereco"), fornecedor_enderecoDataTable)
         End Get
     End Property
 
@@ -41,12 +40,6 @@ Partial Public Class dsFornecedor
     Public ReadOnly Property a_estado() As a_estadoDataTable
         Get
             Return CType(MyBase.Tables("a_estado"), a_estadoDataTable)
-        End Get
-    End Property
-
-    Public ReadOnly Property completa_cepDataTable() As completa_cepDataTableDataTable
-        Get
-            Return CType(MyBase.Tables("completa_cepDataTable"), completa_cepDataTableDataTable)
         End Get
     End Property
 
@@ -67,6 +60,109 @@ Partial Public Class dsFornecedor
             Return CType(MyBase.Tables("apoioendereco"), apoioenderecoDataTable)
         End Get
     End Property
+
+    Public Delegate Sub fornecedorRowChangeEventHandler(ByVal sender As Object, ByVal e As fornecedorRowChangeEvent)
+
+    Partial Public Class fornecedorDataTable
+        Inherits Global.System.Data.TypedTableBase(Of fornecedorRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "fornecedor"
+            Me.BeginInit
+            Me.Columns.Add("fantasia", GetType(String))
+            Me.Columns.Add("codigo", GetType(Integer))
+            Me.Columns.Add("razao", GetType(String))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As fornecedorRow
+            Get
+                Return CType(Me.Rows(index), fornecedorRow)
+            End Get
+        End Property
+
+        Public Event fornecedorRowChanging As fornecedorRowChangeEventHandler
+        Public Event fornecedorRowChanged As fornecedorRowChangeEventHandler
+        Public Event fornecedorRowDeleting As fornecedorRowChangeEventHandler
+        Public Event fornecedorRowDeleted As fornecedorRowChangeEventHandler
+
+        Public Function NewfornecedorRow() As fornecedorRow
+            Return CType(Me.NewRow, fornecedorRow)
+        End Function
+
+        Public Sub AddfornecedorRow(ByVal row As fornecedorRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New fornecedorRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(fornecedorRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent fornecedorRowChanging(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent fornecedorRowChanged(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent fornecedorRowDeleting(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent fornecedorRowDeleted(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class fornecedorRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class fornecedorRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As fornecedorRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As fornecedorRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As fornecedorRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 
     Public Delegate Sub fornecedor_enderecoRowChangeEventHandler(ByVal sender As Object, ByVal e As fornecedor_enderecoRowChangeEvent)
 
@@ -160,109 +256,6 @@ Partial Public Class dsFornecedor
         End Sub
 
         Public ReadOnly Property Row() As fornecedor_enderecoRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub fornecedorRowChangeEventHandler(ByVal sender As Object, ByVal e As fornecedorRowChangeEvent)
-
-    Partial Public Class fornecedorDataTable
-        Inherits Global.System.Data.TypedTableBase(Of fornecedorRow)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "fornecedor"
-            Me.BeginInit
-            Me.Columns.Add("fantasia", GetType(String))
-            Me.Columns.Add("codigo", GetType(Integer))
-            Me.Columns.Add("razao", GetType(String))
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As fornecedorRow
-            Get
-                Return CType(Me.Rows(index), fornecedorRow)
-            End Get
-        End Property
-
-        Public Event fornecedorRowChanging As fornecedorRowChangeEventHandler
-        Public Event fornecedorRowChanged As fornecedorRowChangeEventHandler
-        Public Event fornecedorRowDeleting As fornecedorRowChangeEventHandler
-        Public Event fornecedorRowDeleted As fornecedorRowChangeEventHandler
-
-        Public Function NewfornecedorRow() As fornecedorRow
-            Return CType(Me.NewRow, fornecedorRow)
-        End Function
-
-        Public Sub AddfornecedorRow(ByVal row As fornecedorRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New fornecedorRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(fornecedorRow)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent fornecedorRowChanging(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent fornecedorRowChanged(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent fornecedorRowDeleting(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent fornecedorRowDeleted(Me, New fornecedorRowChangeEvent(CType(e.Row, fornecedorRow), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class fornecedorRow
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class fornecedorRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As fornecedorRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As fornecedorRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As fornecedorRow
             Get
                 Return Me.eventRow
             End Get
@@ -560,106 +553,6 @@ Partial Public Class dsFornecedor
         End Sub
 
         Public ReadOnly Property Row() As a_estadoRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub completa_cepDataTableRowChangeEventHandler(ByVal sender As Object, ByVal e As completa_cepDataTableRowChangeEvent)
-
-    Partial Public Class completa_cepDataTableDataTable
-        Inherits Global.System.Data.TypedTableBase(Of completa_cepDataTableRow)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "completa_cepDataTable"
-            Me.BeginInit
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As completa_cepDataTableRow
-            Get
-                Return CType(Me.Rows(index), completa_cepDataTableRow)
-            End Get
-        End Property
-
-        Public Event completa_cepDataTableRowChanging As completa_cepDataTableRowChangeEventHandler
-        Public Event completa_cepDataTableRowChanged As completa_cepDataTableRowChangeEventHandler
-        Public Event completa_cepDataTableRowDeleting As completa_cepDataTableRowChangeEventHandler
-        Public Event completa_cepDataTableRowDeleted As completa_cepDataTableRowChangeEventHandler
-
-        Public Function Newcompleta_cepDataTableRow() As completa_cepDataTableRow
-            Return CType(Me.NewRow, completa_cepDataTableRow)
-        End Function
-
-        Public Sub Addcompleta_cepDataTableRow(ByVal row As completa_cepDataTableRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New completa_cepDataTableRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(completa_cepDataTableRow)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent completa_cepDataTableRowChanging(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent completa_cepDataTableRowChanged(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent completa_cepDataTableRowDeleting(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent completa_cepDataTableRowDeleted(Me, New completa_cepDataTableRowChangeEvent(CType(e.Row, completa_cepDataTableRow), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class completa_cepDataTableRow
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class completa_cepDataTableRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As completa_cepDataTableRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As completa_cepDataTableRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As completa_cepDataTableRow
             Get
                 Return Me.eventRow
             End Get

@@ -9,14 +9,26 @@ Partial Public Class dsImpPedidoCompra
         Me.BeginInit
         Me.DataSetName = "dsImpPedidoCompra"
         Me.Namespace = "http://tempuri.org/dsImpPedidoCompra.xsd"
+        MyBase.Tables.Add(New itemDataTable)
+        MyBase.Tables.Add(New item_lojaDataTable)
         MyBase.Tables.Add(New lojaDataTable)
         MyBase.Tables.Add(New tamanhoDataTable)
         MyBase.Tables.Add(New pedido_itemDataTable)
         MyBase.Tables.Add(New pedido_item_lojaDataTable)
-        MyBase.Tables.Add(New itemDataTable)
-        MyBase.Tables.Add(New item_lojaDataTable)
         Me.EndInit
     End Sub
+
+    Public ReadOnly Property item() As itemDataTable
+        Get
+            Return CType(MyBase.Tables("item"), itemDataTable)
+        End Get
+    End Property
+
+    Public ReadOnly Property item_loja() As item_lojaDataTable
+        Get
+            Return CType(MyBase.Tables("item_loja"), item_lojaDataTable)
+        End Get
+    End Property
 
     Public ReadOnly Property loja() As lojaDataTable
         Get
@@ -42,17 +54,207 @@ Partial Public Class dsImpPedidoCompra
         End Get
     End Property
 
-    Public ReadOnly Property item() As itemDataTable
-        Get
-            Return CType(MyBase.Tables("item"), itemDataTable)
-        End Get
-    End Property
+    Public Delegate Sub itemRowChangeEventHandler(ByVal sender As Object, ByVal e As itemRowChangeEvent)
 
-    Public ReadOnly Property item_loja() As item_lojaDataTable
-        Get
-            Return CType(MyBase.Tables("item_loja"), item_lojaDataTable)
-        End Get
-    End Property
+    Partial Public Class itemDataTable
+        Inherits Global.System.Data.TypedTableBase(Of itemRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "item"
+            Me.BeginInit
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As itemRow
+            Get
+                Return CType(Me.Rows(index), itemRow)
+            End Get
+        End Property
+
+        Public Event itemRowChanging As itemRowChangeEventHandler
+        Public Event itemRowChanged As itemRowChangeEventHandler
+        Public Event itemRowDeleting As itemRowChangeEventHandler
+        Public Event itemRowDeleted As itemRowChangeEventHandler
+
+        Public Function NewitemRow() As itemRow
+            Return CType(Me.NewRow, itemRow)
+        End Function
+
+        Public Sub AdditemRow(ByVal row As itemRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New itemRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(itemRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent itemRowChanging(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent itemRowChanged(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent itemRowDeleting(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent itemRowDeleted(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class itemRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class itemRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As itemRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As itemRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As itemRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub item_lojaRowChangeEventHandler(ByVal sender As Object, ByVal e As item_lojaRowChangeEvent)
+
+    Partial Public Class item_lojaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of item_lojaRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "item_loja"
+            Me.BeginInit
+            Me.Columns.Add("loja", GetType(Integer))
+            Me.Columns.Add("precototal", GetType(Decimal))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As item_lojaRow
+            Get
+                Return CType(Me.Rows(index), item_lojaRow)
+            End Get
+        End Property
+
+        Public Event item_lojaRowChanging As item_lojaRowChangeEventHandler
+        Public Event item_lojaRowChanged As item_lojaRowChangeEventHandler
+        Public Event item_lojaRowDeleting As item_lojaRowChangeEventHandler
+        Public Event item_lojaRowDeleted As item_lojaRowChangeEventHandler
+
+        Public Function Newitem_lojaRow() As item_lojaRow
+            Return CType(Me.NewRow, item_lojaRow)
+        End Function
+
+        Public Sub Additem_lojaRow(ByVal row As item_lojaRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New item_lojaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(item_lojaRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent item_lojaRowChanging(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent item_lojaRowChanged(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent item_lojaRowDeleting(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent item_lojaRowDeleted(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class item_lojaRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class item_lojaRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As item_lojaRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As item_lojaRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As item_lojaRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 
     Public Delegate Sub lojaRowChangeEventHandler(ByVal sender As Object, ByVal e As lojaRowChangeEvent)
 
@@ -532,208 +734,6 @@ Partial Public Class dsImpPedidoCompra
         End Sub
 
         Public ReadOnly Property Row() As pedido_item_lojaRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub itemRowChangeEventHandler(ByVal sender As Object, ByVal e As itemRowChangeEvent)
-
-    Partial Public Class itemDataTable
-        Inherits Global.System.Data.TypedTableBase(Of itemRow)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "item"
-            Me.BeginInit
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As itemRow
-            Get
-                Return CType(Me.Rows(index), itemRow)
-            End Get
-        End Property
-
-        Public Event itemRowChanging As itemRowChangeEventHandler
-        Public Event itemRowChanged As itemRowChangeEventHandler
-        Public Event itemRowDeleting As itemRowChangeEventHandler
-        Public Event itemRowDeleted As itemRowChangeEventHandler
-
-        Public Function NewitemRow() As itemRow
-            Return CType(Me.NewRow, itemRow)
-        End Function
-
-        Public Sub AdditemRow(ByVal row As itemRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New itemRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(itemRow)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent itemRowChanging(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent itemRowChanged(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent itemRowDeleting(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent itemRowDeleted(Me, New itemRowChangeEvent(CType(e.Row, itemRow), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class itemRow
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class itemRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As itemRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As itemRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As itemRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub item_lojaRowChangeEventHandler(ByVal sender As Object, ByVal e As item_lojaRowChangeEvent)
-
-    Partial Public Class item_lojaDataTable
-        Inherits Global.System.Data.TypedTableBase(Of item_lojaRow)
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "item_loja"
-            Me.BeginInit
-            Me.Columns.Add("loja", GetType(Integer))
-            Me.Columns.Add("precototal", GetType(Decimal))
-            Me.EndInit
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As item_lojaRow
-            Get
-                Return CType(Me.Rows(index), item_lojaRow)
-            End Get
-        End Property
-
-        Public Event item_lojaRowChanging As item_lojaRowChangeEventHandler
-        Public Event item_lojaRowChanged As item_lojaRowChangeEventHandler
-        Public Event item_lojaRowDeleting As item_lojaRowChangeEventHandler
-        Public Event item_lojaRowDeleted As item_lojaRowChangeEventHandler
-
-        Public Function Newitem_lojaRow() As item_lojaRow
-            Return CType(Me.NewRow, item_lojaRow)
-        End Function
-
-        Public Sub Additem_lojaRow(ByVal row As item_lojaRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New item_lojaRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(item_lojaRow)
-        End Function
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent item_lojaRowChanging(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent item_lojaRowChanged(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent item_lojaRowDeleting(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent item_lojaRowDeleted(Me, New item_lojaRowChangeEvent(CType(e.Row, item_lojaRow), e.Action))
-        End Sub
-    End Class
-
-    Partial Public Class item_lojaRow
-        Inherits Global.System.Data.DataRow
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-    End Class
-
-    Public Class item_lojaRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As item_lojaRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As item_lojaRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As item_lojaRow
             Get
                 Return Me.eventRow
             End Get

@@ -409,18 +409,18 @@ Partial Public Class dsTransferencia
             MyBase.New
             Me.TableName = "transferencia_incluir"
             Me.BeginInit
-            Me.Columns.Add("cod_cor", GetType(Integer))
-            Me.Columns.Add("cor_aux", GetType(String))
-            Me.Columns.Add("precocusto", GetType(Decimal))
-            Me.Columns.Add("precovenda", GetType(Decimal))
-            Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.Columns.Add("cod_transferencia", GetType(Integer))
             Me.Columns.Add("codbarras", GetType(Integer))
             Me.Columns.Add("descricao_marca", GetType(String))
             Me.Columns.Add("descricao_modelo", GetType(String))
+            Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("descricao_tamanho", GetType(String))
             Me.Columns.Add("transferir", GetType(String))
             Me.Columns.Add("cod_status", GetType(Integer))
+            Me.Columns.Add("cod_cor", GetType(Integer))
+            Me.Columns.Add("precocusto", GetType(Decimal))
+            Me.Columns.Add("precovenda", GetType(Decimal))
+            Me.Columns.Add("precovendainicial", GetType(Decimal))
             Me.Columns.Add("estoqueorigem", GetType(String))
             Me.Columns.Add("estoquedestino", GetType(String))
             Me.Columns.Add("transferido", GetType(String))

@@ -52,10 +52,6 @@ Partial Public Class frmCR_Compras_Detalhado
         frmEstoqueRecebimentos.ShowDialog()
     End Sub
 
-    Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
-        botao_imprimir(GridControl1, GridView1, "Compras Detalhadas", True)
-    End Sub
-
     Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
         Me.Dispose()
     End Sub

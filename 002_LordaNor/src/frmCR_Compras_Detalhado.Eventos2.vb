@@ -21,4 +21,8 @@ Partial Public Class frmCR_Compras_Detalhado
         frmDigitalFotos.ShowDialog()
     End Sub
 
+    Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
+        botao_imprimir(GridControl1, GridView1, "Compras Detalhadas", True)
+    End Sub
+
 End Class

@@ -200,7 +200,7 @@ Partial Class frmCR_Estoque
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descricao"
+        Me.coldescricao.Caption = "Descrição"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False
@@ -393,7 +393,7 @@ Partial Class frmCR_Estoque
         Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl6.Name = "GroupControl6"
         Me.GroupControl6.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl6.Text = "Markup Medio"
+        Me.GroupControl6.Text = "Markup Médio"
         '
         'lblMarkupMedio
         '
@@ -432,7 +432,7 @@ Partial Class frmCR_Estoque
         Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl7.Text = "Markup Medio Efetivo"
+        Me.GroupControl7.Text = "Markup Médio Efetivo"
         '
         'lblMarkupMedioEfetivo
         '
@@ -675,12 +675,12 @@ Partial Class frmCR_Estoque
         '
         'cmdPrecoVenda
         '
-        Me.cmdPrecoVenda.Caption = "Preco Venda"
+        Me.cmdPrecoVenda.Caption = "Preço Venda"
         Me.cmdPrecoVenda.Name = "cmdPrecoVenda"
         '
         'cmdPrecoCusto
         '
-        Me.cmdPrecoCusto.Caption = "Preco Custo"
+        Me.cmdPrecoCusto.Caption = "Preço Custo"
         Me.cmdPrecoCusto.Name = "cmdPrecoCusto"
         '
         'BarButtonItem4
@@ -985,7 +985,7 @@ Partial Class frmCR_Estoque
         '
         'cmdAlteracaoPreco
         '
-        Me.cmdAlteracaoPreco.Caption = "Alteracao Preco"
+        Me.cmdAlteracaoPreco.Caption = "Alteracao Preço"
         Me.cmdAlteracaoPreco.Name = "cmdAlteracaoPreco"
         '
         'GridColumn27

@@ -120,7 +120,7 @@ Partial Class frmCR_EstoqueVendas
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descricao"
+        Me.coldescricao.Caption = "Descrição"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False

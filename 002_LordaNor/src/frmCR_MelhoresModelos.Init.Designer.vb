@@ -387,7 +387,7 @@ Partial Class frmCR_MelhoresModelos
         Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl6.Name = "GroupControl6"
         Me.GroupControl6.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl6.Text = "Markup Medio"
+        Me.GroupControl6.Text = "Markup Médio"
         '
         'lblMarkupMedio
         '

@@ -260,7 +260,7 @@ Partial Class frmCR_VendasModelo
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descricao"
+        Me.coldescricao.Caption = "Descrição"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False
@@ -348,7 +348,7 @@ Partial Class frmCR_VendasModelo
         Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl6.Name = "GroupControl6"
         Me.GroupControl6.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl6.Text = "Markup Medio"
+        Me.GroupControl6.Text = "Markup Médio"
         '
         'lblMarkupMedio
         '

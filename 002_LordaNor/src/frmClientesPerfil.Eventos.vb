@@ -126,11 +126,6 @@ Partial Public Class frmClientesPerfil
         frmBuscaComprasCliente.ShowDialog()
     End Sub
 
-    Private Sub navImprimir_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles navImprimir.LinkClicked
-        If tbClientes.Rows.Count = 0 Then Exit Sub
-        botao_imprimir(GridControl1, GridView1, "Lista Clientes", True)
-    End Sub
-
     Private Sub navSair_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles navSair.LinkClicked
         Me.Dispose()
     End Sub

@@ -108,4 +108,9 @@ Partial Public Class frmClientesPerfil
         frmClientesResumo.ShowDialog()
     End Sub
 
+    Private Sub navImprimir_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles navImprimir.LinkClicked
+        If tbClientes.Rows.Count = 0 Then Exit Sub
+        botao_imprimir(GridControl1, GridView1, "Lista Clientes", True)
+    End Sub
+
 End Class

@@ -139,7 +139,7 @@ Partial Class frmComissoesPremios
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = "Pecas"
+        Me.GridColumn1.Caption = "Peças"
         Me.GridColumn1.FieldName = "pecas"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
@@ -636,7 +636,7 @@ Partial Class frmComissoesPremios
         Me.Controls.Add(Me.NavBarControl1)
         Me.Name = "frmComissoesPremios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Comissoes Prêmios"
+        Me.Text = "Comissões Prêmios"
         Me.ResumeLayout(False)
     End Sub
 

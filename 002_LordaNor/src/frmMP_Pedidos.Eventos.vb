@@ -52,8 +52,4 @@ Partial Public Class frmMP_Pedidos
         frmMP_Danfe.ShowDialog()
     End Sub
 
-    Private Sub cmdImprimirExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimirExportar.ItemClick
-        botao_imprimir(GridControl1, GridView1, "Pedidos Marketplace", True)
-    End Sub
-
 End Class

@@ -185,9 +185,4 @@ Partial Public Class frmMP_Produtos
         frmMP_ProdutosAtrelamentoGeral.ShowDialog()
     End Sub
 
-    Private Sub cmdImprimirGrid_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimirGrid.ItemClick
-        If tbMPModelo Is Nothing Then Exit Sub
-        botao_imprimir(GridControl1, GridView1, "Produtos Marketplace", True)
-    End Sub
-
 End Class

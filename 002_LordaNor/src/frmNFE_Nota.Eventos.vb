@@ -71,4 +71,38 @@ Partial Public Class frmNFE_Nota
         dsNota.Tables("nfe_cabec").Rows(0)("cod_transportadora") = DBNull.Value
     End Sub
 
+    Private Sub cmdLimparItens_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLimparItens.ItemClick
+        If DsNFE.nfe_itens.Rows.Count = 0 Then Exit Sub
+        If Not confirma("Limpar", "Pode excluir todos os itens da nota ?") Then Exit Sub
+        DsNFE.nfe_itens.Rows.Clear()
+    End Sub
+
+    Private Sub cmdPICMS_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdPICMS.ItemClick
+        ' The same ICMS rate goes to every item of the note.
+        If DsNFE.nfe_itens.Rows.Count = 0 Then Exit Sub
+        Dim wc_valor As String = Trim(InputBox("% ICMS para todos os itens", "Padronizar % ICMS", ""))
+        If wc_valor = "" Then Exit Sub
+        If Not IsNumeric(wc_valor) Then
+            mensagem("Atenção!", "Informe um percentual válido.")
+            Exit Sub
+        End If
+        For Each rw As DataRow In DsNFE.nfe_itens.Rows
+            rw("P_icms_aliquota") = CDec(wc_valor)
+        Next
+    End Sub
+
+    Private Sub cmdPNCM_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdPNCM.ItemClick
+        ' The same NCM goes to every item of the note.
+        If DsNFE.nfe_itens.Rows.Count = 0 Then Exit Sub
+        Dim wc_ncm As String = Trim(InputBox("NCM para todos os itens", "Padronizar NCM", ""))
+        If wc_ncm = "" Then Exit Sub
+        If Len(wc_ncm) <> 8 Or Not IsNumeric(wc_ncm) Then
+            mensagem("Atenção!", "NCM deve ter 8 dígitos.")
+            Exit Sub
+        End If
+        For Each rw As DataRow In DsNFE.nfe_itens.Rows
+            rw("ncm") = wc_ncm
+        Next
+    End Sub
+
 End Class

@@ -53,9 +53,4 @@ Partial Public Class frmNFE_Painel
         frmNFE_AjusteImpostos.ShowDialog()
     End Sub
 
-    Private Sub cmdImprimirLista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimirLista.ItemClick
-        If tbNotas.Rows.Count = 0 Then Exit Sub
-        botao_imprimir(GridControl1, GridView1, "Notas Fiscais Eletrônicas", True)
-    End Sub
-
 End Class

@@ -76,9 +76,13 @@ Partial Public Class frmNotas
         tbCPNota.AcceptChanges()
     End Sub
 
-    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick
-        If tbCPNota.Rows.Count = 0 Then Exit Sub
-        botao_imprimir(GridControl1, GridView1, "Lançamentos de Contas a Pagar", True)
+    Private Sub cmdFornecedor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdFornecedor.ItemClick
+        If Not linha_valida(GridView1) Then Exit Sub
+        If IsDBNull(tbCPNota.Rows(wn_linhadev(GridView1))("cod_fornecedor")) Then Exit Sub
+        stFornecedor.codigo = tbCPNota.Rows(wn_linhadev(GridView1))("cod_fornecedor")
+        stFornecedor.mostrarbotaosalvar = True
+        frmFornecedorManutencao.Dispose()
+        frmFornecedorManutencao.ShowDialog()
     End Sub
 
     Private Sub cmdSalvaLayout1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSalvaLayout1.ItemClick

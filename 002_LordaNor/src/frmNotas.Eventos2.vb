@@ -102,4 +102,54 @@ Partial Public Class frmNotas
         frmNotasVerPedido.ShowDialog()
     End Sub
 
+    Private Sub cmdArquivoDigital_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdArquivoDigital.ItemClick
+        If Not verifica_nomes_pastas_digitais() Then
+            erro_comum("Não foi possível verificar a configuração da Pasta Digital")
+            Exit Sub
+        End If
+        If stDigital.pasta_fotos = "" Then
+            mensagem("Atenção!", "Para utilizar o arquivo digital de Contas à Pagar, faça a configuração da PASTA DIGITAL no grupo MANUTENÇÃO.")
+            Exit Sub
+        End If
+        If Not linha_valida(GridView1) Then Exit Sub
+        With tbCPNota.Rows(wn_linhadev(GridView1))
+            stPagarNota.codnota = .Item("codigo")
+            stPagarNota.dtemissao = .Item("dtemissao")
+            stPagarNota.fornecedor = .Item("fornecedor_descricao") & ""
+            stPagarNota.grupo = .Item("grupo_descricao") & ""
+            stPagarNota.subgrupo = .Item("subgrupo_descricao") & ""
+            stPagarNota.valor = .Item("vlliquido")
+        End With
+        stDigital.so_exibir = False
+        stDigital.pagar_ou_funcionario = "P"
+        frmDigitalPagar.Dispose()
+        frmDigitalPagar.ShowDialog()
+    End Sub
+
+    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick
+        If tbCPNota.Rows.Count = 0 Then Exit Sub
+        botao_imprimir(GridControl1, GridView1, "Lançamentos de Contas a Pagar", True)
+    End Sub
+
+    Private Sub cmdPedidoCompra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdPedidoCompra.ItemClick
+        ' Lists the entries linked to the purchase order typed in the dialog.
+        wl_confirma = False
+        frmNotasBuscarPedido.ShowDialog()
+        If Not wl_confirma Then Exit Sub
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tbCPNota = WebServiceLocal.dsPagar_consulta_cnota_pedcompra(wn_wregcliente, stPedido.codigopedido)
+            Else
+                Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                tbCPNota = svc.dsPagar_consulta_cnota_pedcompra(wn_wregcliente, stPedido.codigopedido)
+            End If
+            fechar_aguardando()
+            ConsultacnotaBindingSource.DataSource = tbCPNota
+        Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
+        End Try
+    End Sub
+
 End Class

@@ -130,7 +130,7 @@ Partial Class frmPR_ModelosEstoque
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descricao"
+        Me.coldescricao.Caption = "Descrição"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False
@@ -398,7 +398,7 @@ Partial Class frmPR_ModelosEstoque
         Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl6.Name = "GroupControl6"
         Me.GroupControl6.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl6.Text = "Markup Medio"
+        Me.GroupControl6.Text = "Markup Médio"
         '
         'lblMarkupMedio
         '
@@ -437,7 +437,7 @@ Partial Class frmPR_ModelosEstoque
         Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(204, 50)
-        Me.GroupControl7.Text = "Markup Medio Efetivo"
+        Me.GroupControl7.Text = "Markup Médio Efetivo"
         '
         'lblMarkupMedioEfetivo
         '

@@ -99,11 +99,6 @@ Partial Public Class frmProvisoes
         duplicar_provisao(0)
     End Sub
 
-    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick
-        If tbCPNota.Rows.Count = 0 Then Exit Sub
-        botao_imprimir(GridControl1, GridView1, "Provisões", True)
-    End Sub
-
     Private Sub cmdSalvaLayout1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSalvaLayout1.ItemClick
         salvar_layout_grid(GridView1, Me.Name, True)
     End Sub

@@ -39,4 +39,9 @@ Partial Public Class frmProvisoes
         duplicar_provisao(wn_codigocentrocusto)
     End Sub
 
+    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick
+        If tbCPNota.Rows.Count = 0 Then Exit Sub
+        botao_imprimir(GridControl1, GridView1, "Provisões", True)
+    End Sub
+
 End Class

@@ -5,16 +5,19 @@ Imports Newtonsoft.Json.Linq
 Imports RestSharp
 
 Module napp_api
+    ' Address of the Napp service: LN_NAPP_URL, or the stand-in on this machine.
+    Private ReadOnly wc_urlnapp As String = If(Environment.GetEnvironmentVariable("LN_NAPP_URL"), "http://127.0.0.1:8091/napp")
+
     Public Function napp_autenticar_usuario(ByVal wc_usuario As String, ByVal wc_senha As String) As String
         Dim statusCode As Integer = 0
         napp_autenticar_usuario = ""
 
         Try
             'cria objeto cliente
-            Dim cliente As RestClient = New RestClient("https://pubdata.nappsolutions.io/api/auth")
+            Dim cliente As RestClient = New RestClient(wc_urlnapp & "/api/auth")
 
             'cria objeto solicitação
-            Dim request As RestRequest = New RestRequest("https://pubdata.nappsolutions.io/api/auth", Method.POST)
+            Dim request As RestRequest = New RestRequest(wc_urlnapp & "/api/auth", Method.POST)
 
             'define formato padrão Json
             request.RequestFormat = DataFormat.Json
@@ -60,10 +63,10 @@ Module napp_api
         Dim statusCode As Integer = 0
         Try
             'cria objeto cliente
-            Dim cliente As RestClient = New RestClient("https://pubdata.nappsolutions.io/api/upload")
+            Dim cliente As RestClient = New RestClient(wc_urlnapp & "/api/upload")
 
             'cria objeto solicitação
-            Dim request As RestRequest = New RestRequest("https://pubdata.nappsolutions.io/api/upload", Method.POST)
+            Dim request As RestRequest = New RestRequest(wc_urlnapp & "/api/upload", Method.POST)
 
             'define formato padrão Json
             request.RequestFormat = DataFormat.Json
@@ -166,9 +169,9 @@ Module napp_api
         Dim dr As DataRow
         Try
             'cria objeto cliente
-            Dim cliente As RestClient = New RestClient("https://pubdata.nappsolutions.io/api/files/list")
+            Dim cliente As RestClient = New RestClient(wc_urlnapp & "/api/files/list")
             'cria objeto solicitação
-            Dim request As RestRequest = New RestRequest("https://pubdata.nappsolutions.io/api/files/list?access=loja.exemplo_centro", Method.GET)
+            Dim request As RestRequest = New RestRequest(wc_urlnapp & "/api/files/list?access=loja.exemplo_centro", Method.GET)
 
             'define formato padrão Json
             request.RequestFormat = DataFormat.Json
@@ -221,9 +224,9 @@ Module napp_api
 
         Try
             'cria objeto cliente
-            Dim cliente As RestClient = New RestClient("https://pubdata.nappsolutions.io/api/files/download")
+            Dim cliente As RestClient = New RestClient(wc_urlnapp & "/api/files/download")
             'cria objeto solicitação
-            Dim request As RestRequest = New RestRequest("https://pubdata.nappsolutions.io/api/files/download", Method.POST)
+            Dim request As RestRequest = New RestRequest(wc_urlnapp & "/api/files/download", Method.POST)
 
             'define formato padrão Json
             request.RequestFormat = DataFormat.Json

@@ -5,6 +5,9 @@ Imports RestSharp
 
 Module rotinas_plugg
 
+    ' Address of the marketplace hub: LN_PLUGG_URL, or the stand-in on this machine.
+    Private ReadOnly wc_urlplugg As String = If(Environment.GetEnvironmentVariable("LN_PLUGG_URL"), "http://127.0.0.1:8091/plugg")
+
     ''' <summary>
     ''' Replaces every CR and every LF with &lt;br&gt; for the hub's description field, so a CRLF
     ''' pair gives two tags. Example: "a" CRLF "b" becomes "a&lt;br&gt;&lt;br&gt;b". Empty input
@@ -410,8 +413,8 @@ Module rotinas_plugg
             End If
 
             If wl_exibir_aguardando Then exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/oauth/token")
-            Dim request As New RestRequest("https://api.plugg.to/oauth/token", Method.POST)
+            Dim client As New RestClient(wc_urlplugg & "/oauth/token")
+            Dim request As New RestRequest(wc_urlplugg & "/oauth/token", Method.POST)
 
             request.RequestFormat = DataFormat.Json
 
@@ -479,8 +482,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -537,8 +540,8 @@ Module rotinas_plugg
 
         Try
 
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skufilho & "/stock")
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skufilho & "/stock", Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skufilho & "/stock")
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skufilho & "/stock", Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -601,8 +604,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.DELETE)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.DELETE)
 
             request.RequestFormat = DataFormat.Json
 
@@ -648,8 +651,8 @@ Module rotinas_plugg
         stMarketPlace.StatusCode = 0
 
         Try
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -684,8 +687,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -792,8 +795,8 @@ Module rotinas_plugg
             End If
 
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders?" & wc_status, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders?" & wc_status, Method.GET)
 
             request.RequestFormat = DataFormat.Json
 
@@ -859,8 +862,8 @@ Module rotinas_plugg
         If stMarketPlace.autenticacao_ok = False Then Return dtAux
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders?" & wc_c, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders?" & wc_c, Method.GET)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -903,8 +906,8 @@ Module rotinas_plugg
         If stMarketPlace.autenticacao_ok = False Then Return dsAux
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_ID, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_ID, Method.GET)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -1418,8 +1421,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1459,8 +1462,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skufilho)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skufilho, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skufilho)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skufilho, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1505,8 +1508,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders/" & wc_idplugg)
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idplugg, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders/" & wc_idplugg)
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idplugg, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1564,8 +1567,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders/" & wc_idplugg)
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idplugg, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders/" & wc_idplugg)
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idplugg, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1624,8 +1627,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders/" & wc_idplugg)
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idplugg, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/orders/" & wc_idplugg)
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idplugg, Method.GET)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1695,8 +1698,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders/" & wc_idplugg)
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idplugg, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders/" & wc_idplugg)
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idplugg, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1752,8 +1755,8 @@ Module rotinas_plugg
         Dim wc_json As String = criar_json_nfe(wc_idshipment, wc_chaveacesso, wc_link, wc_nota, wc_serie, wd_data, wc_cfop, wc_statusplugg)
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idorder, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idorder, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1810,8 +1813,8 @@ Module rotinas_plugg
         Dim wc_json As String = "{'status':'" & wc_statusplugg & "'}"
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idorder, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idorder, Method.PUT)
 
             request.RequestFormat = DataFormat.Json
 
@@ -1863,8 +1866,8 @@ Module rotinas_plugg
         Dim wc_json As String = "{'status':'" & wc_statusplugg & "','shipments':[{'id':'" & wc_idshipment & "','track_code':'" & wc_codigorastreio & "','track_url':'" & wc_linkrastreio & "','date_shipped':'" & wc_data & "'}]}"
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/orders")
-            Dim request As New RestRequest("https://api.plugg.to/orders/" & wc_idorder, Method.PUT)
+            Dim client As New RestClient(wc_urlplugg & "/orders")
+            Dim request As New RestRequest(wc_urlplugg & "/orders/" & wc_idorder, Method.PUT)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -1921,8 +1924,8 @@ Module rotinas_plugg
         Next
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/labels")
-            Dim request As New RestRequest("https://api.plugg.to/labels?orders=" & wc_idplugg, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/labels")
+            Dim request As New RestRequest(wc_urlplugg & "/labels?orders=" & wc_idplugg, Method.GET)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -1998,8 +2001,8 @@ Module rotinas_plugg
         If stMarketPlace.autenticacao_ok = False Then Return wc_retorno
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/products")
-            Dim request As New RestRequest("https://api.plugg.to/products", Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/products")
+            Dim request As New RestRequest(wc_urlplugg & "/products", Method.GET)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -2041,8 +2044,8 @@ Module rotinas_plugg
 
         Try
             exibir_aguardando_marketplace()
-            Dim client As New RestClient("https://api.plugg.to/skus/" & wc_skupai)
-            Dim request As New RestRequest("https://api.plugg.to/skus/" & wc_skupai, Method.GET)
+            Dim client As New RestClient(wc_urlplugg & "/skus/" & wc_skupai)
+            Dim request As New RestRequest(wc_urlplugg & "/skus/" & wc_skupai, Method.GET)
             request.RequestFormat = DataFormat.Json
             request.AddHeader("Authorization", "Bearer " & stMarketPlace.token)
             request.AddHeader("Accept", "application/json")
@@ -3113,6 +3116,11 @@ Module rotinas_plugg
             erro_comum(Err.Description)
             Return False
         End Try
+    End Function
+
+    ' True when the text holds either of the two.
+    Private Function verificar_texto_existe_string_2(ByVal wc_texto As String, ByVal wc_procura1 As String, ByVal wc_procura2 As String) As Boolean
+        Return verificar_texto_existe_string(wc_texto, wc_procura1) Or verificar_texto_existe_string(wc_texto, wc_procura2)
     End Function
 
 End Module

@@ -17,6 +17,12 @@ static int eventos = 0;
 
 static const char *SEM_SERVIDOR = "Servidor da SEFAZ inacessivel: nenhum servidor de NF-e configurado nesta maquina.";
 
+/* The program names files Windows-style (folder\file): the folder separator becomes '/'. */
+static void caminho(char *destino, size_t tamanho, const char *nome) {
+    snprintf(destino, tamanho, "%s", nome ? nome : "");
+    for (char *p = destino; *p; p++) if (*p == '\\') *p = '/';
+}
+
 static void guardar(const char *texto) {
     free(ultimo);
     ultimo = strdup(texto);
@@ -75,7 +81,7 @@ static void ler_arquivo(const char *nome) {
 
 intptr_t NFE_Inicializar(const char *eArqConfig, const char *eChaveCrypt) {
     nchaves = 0;
-    snprintf(arquivo, sizeof arquivo, "%s", eArqConfig ? eArqConfig : "");
+    caminho(arquivo, sizeof arquivo, eArqConfig);
     if (arquivo[0]) ler_arquivo(arquivo);
     guardar("");
     return 0;
@@ -94,7 +100,8 @@ intptr_t NFE_ConfigGravarValor(const char *eSessao, const char *eChave, const ch
 }
 
 intptr_t NFE_ConfigGravar(const char *eArqConfig) {
-    const char *nome = eArqConfig && eArqConfig[0] ? eArqConfig : arquivo;
+    char nome[1024];
+    caminho(nome, sizeof nome, eArqConfig && eArqConfig[0] ? eArqConfig : arquivo);
     FILE *f = fopen(nome, "w");
     if (!f) { guardar("Nao foi possivel gravar o arquivo de configuracao."); return -5; }
     for (int s = 0; s < nchaves; s++) {
