@@ -3,11 +3,18 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build LordaNor.sln -c Release -v q -nologo
+# the NF-e library's native stand-in, beside LordaNor.exe and the tests
+bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48
+bash stubs/ACBr/build.sh tests/LordaNor.Tests/bin/Release/net48
 bash stubs/SqlServer/start.sh --recriar
+# the other stand-ins the tests reach (each start.sh builds it if needed and waits for its port)
+for s in stubs/*/start.sh; do
+  [ "$s" = stubs/SqlServer/start.sh ] || { bash "$s" --parar; bash "$s"; }
+done
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor | tee /tmp/xunit-lordanor.log
+MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none | tee /tmp/xunit-lordanor.log
 rc=${PIPESTATUS[0]}
 set -e
 line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)

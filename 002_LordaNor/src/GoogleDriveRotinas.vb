@@ -72,4 +72,26 @@ Module GoogleDriveRotinas
         End Try
     End Function
 
+    ' Contents of a downloaded file.
+    Public Function retorna_byte(ByVal wc_arquivo As String) As Byte()
+        Return File.ReadAllBytes(wc_arquivo)
+    End Function
+
+    ''' <summary>
+    ''' False, with a message, when the chosen file is missing or empty, or when it goes to Google
+    ''' Drive (wl_online) and is larger than 10 MB.
+    ''' </summary>
+    Public Function tamanho_do_arquivo(ByVal wc_arquivo As String, ByVal wl_online As Boolean) As Boolean
+        Dim arquivo As New FileInfo(wc_arquivo)
+        If Not arquivo.Exists OrElse arquivo.Length = 0 Then
+            mensagem("Atenção!", "Arquivo vazio ou não encontrado.")
+            Return False
+        End If
+        If wl_online AndAlso arquivo.Length > 10 * 1024 * 1024 Then
+            mensagem("Atenção!", "O arquivo tem mais de 10 MB.")
+            Return False
+        End If
+        Return True
+    End Function
+
 End Module

@@ -190,7 +190,7 @@ Partial Public Class frmCB_Administrar
         If wc_tipoacesso = "D" Then
             Try
                 exibir_aguardando()
-                tbdadosemail = CB_ReativarCashback_MassaDataPercentual(wn_wregcliente, stCashBack.valiade_reativa, stCashBack.percentual_reativa, tbenv)
+                tbdadosemail = CB_ReativarCashback_MassaDataPercentual(wn_wregcliente, DateDiff(DateInterval.Day, Today, stCashBack.valiade_reativa), stCashBack.percentual_reativa, tbenv)
             Catch ex As Exception
                 wservidorOK = False
             Finally
@@ -202,7 +202,7 @@ Partial Public Class frmCB_Administrar
                 Dim wws As LordaNor.webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 wws = New LordaNor.webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 wws = criar_obj_web(0)
-                tbdadosemail = wws.CB_ReativarCashback_MassaDataPercentual(wn_wregcliente, stCashBack.valiade_reativa, stCashBack.percentual_reativa, tbenv)
+                tbdadosemail = wws.CB_ReativarCashback_MassaDataPercentual(wn_wregcliente, DateDiff(DateInterval.Day, Today, stCashBack.valiade_reativa), stCashBack.percentual_reativa, tbenv)
             Catch ex As Exception
                 wservidorOK = False
             Finally

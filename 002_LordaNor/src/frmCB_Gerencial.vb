@@ -35,7 +35,7 @@ Public Class frmCB_Gerencial
                 tbLoja_resumo = dsCadastros_loja_resumo_ativasretaguarda(wn_wregcliente)
             Else
                 Dim obj_webSac As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                obj_webSac = criar_obj_web(EnumAmbiente.ambRetaguarda)
+                obj_webSac = criar_obj_web(0)
                 tbLoja_resumo = obj_webSac.dsCadastros_loja_resumo_ativasretaguarda(wn_wregcliente)
             End If
 
@@ -87,7 +87,7 @@ Public Class frmCB_Gerencial
                 tbGerencial = CB_ConsultaGerencial(wn_wregcliente, pmDataInicio, pmDataFinal, pmCodloja)
             Else
                 Dim objWebCB As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                objWebCB = criar_obj_web(EnumAmbiente.ambRetaguarda)
+                objWebCB = criar_obj_web(0)
                 tbGerencial = objWebCB.CB_ConsultaGerencial(wn_wregcliente, pmDataInicio, pmDataFinal, pmCodloja)
             End If
 

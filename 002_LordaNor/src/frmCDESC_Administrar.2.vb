@@ -103,7 +103,7 @@ Partial Public Class frmCDESC_Administrar
                 dsTabelas = WebServiceLocal.carrega_lista_tabelas(VariaveisPublicas.wn_wregcliente, tbC)
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(TpAmbiente.Retaguarda)
+                ws = criar_obj_web(0)
                 dsTabelas = ws.carrega_lista_tabelas(VariaveisPublicas.wn_wregcliente, tbC)
             End If
             fechar_aguardando()
@@ -143,7 +143,7 @@ Partial Public Class frmCDESC_Administrar
                 tbQtdSMS = WebServiceLocal.CB_QtdSMSEnviadoMesCorrente(VariaveisPublicas.wn_wregcliente)
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(TpAmbiente.Retaguarda)
+                ws = criar_obj_web(0)
                 tbQtdSMS = ws.CB_QtdSMSEnviadoMesCorrente(VariaveisPublicas.wn_wregcliente)
             End If
             fechar_aguardando()
@@ -227,7 +227,7 @@ Partial Public Class frmCDESC_Administrar
                                                           , wn_compra, wd_compra1, wd_compra2)
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(TpAmbiente.PontoVenda)
+                ws = criar_obj_web(0)
 
                 tbCash = ws.CB_SelectAdministrar(VariaveisPublicas.wn_wregcliente, wn_codcliente _
                                                           , wn_tipodata, wn_emissao, wd_emisssao1, wd_emissao2 _
@@ -273,7 +273,7 @@ Partial Public Class frmCDESC_Administrar
             Try
                 exibir_aguardando()
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(TpAmbiente.Retaguarda)
+                ws = criar_obj_web(0)
                 tbX = ws.CB_RegistrarNovaMensagem(VariaveisPublicas.wn_wregcliente, wn_codigo, wc_celular, wn_codtipomsg)
             Catch ex As Exception
                 wl_vok = False

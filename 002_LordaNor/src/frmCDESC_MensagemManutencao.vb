@@ -106,17 +106,17 @@ Public Class frmCDESC_MensagemManutencao
 
             Call tabelas_IUD_inserirtabela(dt_tabelas, "insert", "cb_tipomensagem", "", 0)
 
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "descricao", "String", 0, Today, txtDescricao.Text)
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "texto", "String", 0, Today, txtTexto.Text)
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "cod_tipo", "Int", stCashBack.codtipocashcupom, Today)
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "msginicial", "Bit", 0, Today)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "descricao", "String", 0, Today, txtDescricao.Text, 0, False)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "texto", "String", 0, Today, txtTexto.Text, 0, False)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "cod_tipo", "Int", stCashBack.codtipocashcupom, Today, "", 0, False)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "msginicial", "Bit", 0, Today, "", 0, False)
             Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "ativo", "Bit", 0, Today, "", 0, True)
 
         Else
 
             Call tabelas_IUD_inserirtabela(dt_tabelas, "update", "cb_tipomensagem", "codigo", stCashBack.codigo)
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "descricao", "String", 0, Today, txtDescricao.Text)
-            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "texto", "String", 0, Today, txtTexto.Text)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "descricao", "String", 0, Today, txtDescricao.Text, 0, False)
+            Call tabelas_IUD_inserircampo(dt_campos, "cb_tipomensagem", "texto", "String", 0, Today, txtTexto.Text, 0, False)
 
         End If
 

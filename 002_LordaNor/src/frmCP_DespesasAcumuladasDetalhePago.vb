@@ -107,7 +107,7 @@ Public Class frmCP_DespesasAcumuladasDetalhePago
                 tbTitulo = WebServiceLocal.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tabelas, campos, where, join, order, grupo)
             Else
                 Dim wsretaguardav As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                wsretaguardav = criar_obj_web(tipowebretaguarda.NVRetaguarda)
+                wsretaguardav = criar_obj_web(0)
                 tbTitulo = wsretaguardav.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tabelas, campos, where, join, order, grupo)
             End If
 

@@ -161,7 +161,7 @@ Partial Public Class frmCR_AgrupadoVendedor
                 dsTabelas = select_tabelas_padrao(wn_wregcliente, dt_Tabelas, dt_campos, dt_where, dt_Join, dt_order, dt_group)
             Else
                 Dim cls_retaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                cls_retaguarda = criar_obj_web(criar_objeto_retaguarda)
+                cls_retaguarda = criar_obj_web(0)
                 dsTabelas = cls_retaguarda.select_tabelas_padrao(wn_wregcliente, dt_Tabelas, dt_campos, dt_where, dt_Join, dt_order, dt_group)
             End If
             Call fechar_aguardando()
@@ -365,7 +365,7 @@ Partial Public Class frmCR_AgrupadoVendedor
                     tbMetas_vendedor = dsVenda_metas_vendedor_loja_mes_ano(wn_wregcliente, 0, wn_mes, wn_ano)
                 Else
                     Dim cls_Retaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                    cls_Retaguarda = criar_obj_web(criar_objeto_retaguarda)
+                    cls_Retaguarda = criar_obj_web(0)
                     tbmetas_loja = cls_Retaguarda.dsVenda_metas_loja_mes_ano(wn_wregcliente, wn_mes, wn_ano)
                     tbMetas_vendedor = cls_Retaguarda.dsVenda_metas_vendedor_loja_mes_ano(wn_wregcliente, 0, wn_mes, wn_ano)
                 End If
@@ -377,7 +377,7 @@ Partial Public Class frmCR_AgrupadoVendedor
                 tbagrupado_vendedor = dsCR_agrupado_vendedor_marca_tipo_grupo_categoria(wn_wregcliente, wd_inicio, wd_final, wn_filtro_marca, wn_filtro_vtipo, wc_grupo, dtGrupos, wc_genero, dtgeneros, wc_categoria, stUsuario.cod_loja, dtcategorias, wl_cadastro, wd_cadastro)
             Else
                 Dim cls_Retaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                cls_Retaguarda = criar_obj_web(criar_objeto_retaguarda)
+                cls_Retaguarda = criar_obj_web(0)
                 tbagrupado_vendedor = cls_Retaguarda.dsCR_agrupado_vendedor_marca_tipo_grupo_categoria(wn_wregcliente, wd_inicio, wd_final, wn_filtro_marca, wn_filtro_vtipo, wc_grupo, dtGrupos, wc_genero, dtgeneros, wc_categoria, stUsuario.cod_loja, dtcategorias, wl_cadastro, wd_cadastro)
             End If
             ' An empty result is reported and the grid keeps its previous data.

@@ -267,9 +267,9 @@ Public Class frmCR_EstoquePassadoModelo
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
         ' The store name is added to the title only when a single store was chosen.
         If optLoja.EditValue = 1 Then
-            ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Estoque em " & format_data(dtInicio.DateTime) & " - Loja: " & cmbLoja.Text, True, False)
+            ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Estoque em " & format_data(dtInicio.DateTime) & " - Loja: " & cmbLoja.Text, True)
         Else
-            ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Estoque em " & format_data(dtInicio.DateTime), True, False)
+            ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Estoque em " & format_data(dtInicio.DateTime), True)
         End If
     End Sub
 

@@ -93,7 +93,7 @@ Partial Public Class frmCR_EstoqueVendas
                 dsTabelas = carrega_lista_tabelas(wn_wregcliente, dsenv)
             Else
                 Dim dao As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient()
-                dao = criar_obj_web(TipoWS.Retaguarda)
+                dao = criar_obj_web(0)
                 dsTabelas = dao.carrega_lista_tabelas(wn_wregcliente, dsenv)
             End If
             fechar_aguardando()
@@ -239,7 +239,7 @@ Partial Public Class frmCR_EstoqueVendas
                 dsConsulta = dsCR_Estoque_Vendas(wn_wregcliente, wd_inicio, wd_final, wn_marca, wn_loja, wc_categoria_tipo, dtWcategorias, wc_subcategoria_tipo, dtWsubcategorias)
             Else
                 Dim dao As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient()
-                dao = criar_obj_web(TipoWS.Relatorios)
+                dao = criar_obj_web(0)
                 dsConsulta = dao.dsCR_Estoque_Vendas(wn_wregcliente, wd_inicio, wd_final, wn_marca, wn_loja, wc_categoria_tipo, dtWcategorias, wc_subcategoria_tipo, dtWsubcategorias)
             End If
             fechar_aguardando()
@@ -357,23 +357,23 @@ Partial Public Class frmCR_EstoqueVendas
         ' "venda_item" are what devolver_qtd reads.
         tabelas_SELECT_criar(dta_tabelas, dta_campos, dta_join, dta_where, dta_order, dta_group)
         'ESTOQUE
-        tabelas_SELECT_inserirtabela(dta_tabelas, "estoque", "estoque")
+        tabelas_SELECT_inserirtabela(dta_tabelas, "estoque", "estoque", 0)
         tabelas_SELECT_inserircampos(dta_campos, "estoque", "isnull(sum(qtde),0) as qtdtotal")
         tabelas_SELECT_inserircampos(dta_campos, "estoque", "cod_loja")
 
         ' The product code is passed as a parameter on each of the two selects.
-        tabelas_SELECT_inserirwhere(dta_where, "estoque", "cod_produto", "Int", wn_codigoproduto)
+        tabelas_SELECT_inserirwhere(dta_where, "estoque", "cod_produto", "Int", wn_codigoproduto, Today, "", 0, False, "=")
 
         tabelas_SELECT_inserirgroup(dta_group, "estoque", "cod_loja")
 
         'VENDAS
-        tabelas_SELECT_inserirtabela(dta_tabelas, "venda_item", "venda_item")
+        tabelas_SELECT_inserirtabela(dta_tabelas, "venda_item", "venda_item", 0)
         tabelas_SELECT_inserircampos(dta_campos, "venda_item", "isnull(sum(qtde),0) as qtdtotal")
         tabelas_SELECT_inserircampos(dta_campos, "venda_item", "cod_loja")
 
         tabelas_SELECT_inserirjoin(dta_join, "venda_item", "inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo")
 
-        tabelas_SELECT_inserirwhere(dta_where, "venda_item", "cod_produto", "Int", wn_codigoproduto)
+        tabelas_SELECT_inserirwhere(dta_where, "venda_item", "cod_produto", "Int", wn_codigoproduto, Today, "", 0, False, "=")
         tabelas_SELECT_inserirwhere(dta_where, "venda_item", "venda_cabec.dtvenda", "Date", 0, wd_inicio, "", 0, False, ">=")
         tabelas_SELECT_inserirwhere(dta_where, "venda_item", "venda_cabec.dtvenda", "Date", 0, wd_final, "", 0, False, "<=")
         tabelas_SELECT_inserirgroup(dta_group, "venda_item", "cod_loja")
@@ -387,7 +387,7 @@ Partial Public Class frmCR_EstoqueVendas
                 dsselect = select_tabelas_padrao(wn_wregcliente, dta_tabelas, dta_campos, dta_where, dta_join, dta_order, dta_group)
             Else
                 Dim dao As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient()
-                dao = criar_obj_web(TipoWS.Retaguarda)
+                dao = criar_obj_web(0)
                 dsselect = dao.select_tabelas_padrao(wn_wregcliente, dta_tabelas, dta_campos, dta_where, dta_join, dta_order, dta_group)
             End If
             fechar_aguardando()

@@ -49,7 +49,7 @@ Public Class frmClientesResumo
                       tbGroup)
             Else
                 Dim WebService As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WebService = criar_obj_web(webm_tiporetaguarda.Retaguarda)
+                WebService = criar_obj_web(0)
                 tbCliente = WebService.select_tabelas_padrao_unica(wn_wregcliente,
                        tbTabelas,
                        tbCampos,

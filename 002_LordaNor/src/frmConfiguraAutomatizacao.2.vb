@@ -66,7 +66,7 @@ Partial Public Class frmConfiguraAutomatizacao
                 tbCanal = WebServiceLocal.carrega_cadastro_padrao_campos(VariaveisPublicas.wn_wregcliente, "mp_canal", "codigo,descricao,auto_confirmadados", "descricao", "")
             Else
                 Dim wcf_Web_retaguarda As New LordaNor.webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient()
-                wcf_Web_retaguarda = Rotinas.criar_obj_web(Rotinas.tipowebservice.RETAGUARDA)
+                wcf_Web_retaguarda = Rotinas.criar_obj_web(0)
                 tbParametros = wcf_Web_retaguarda.carrega_cadastro_padrao(VariaveisPublicas.wn_wregcliente, "mp_parametros", "codigo")
                 tbLoja = wcf_Web_retaguarda.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbs, cams, whe, joi, ord, gro)
                 tbComputadores = wcf_Web_retaguarda.carrega_cadastro_padrao(VariaveisPublicas.wn_wregcliente, "computadores", "nome")

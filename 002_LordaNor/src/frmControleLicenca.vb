@@ -132,8 +132,8 @@ Public Class frmControleLicenca
     Function consiste_campos() As Boolean
         ' The trimmed text is written back to the editors, so the later checks and both save steps
         ' see the same values.
-        TextEdit1.Text = Trim(TextEdit1.Text)
-        TextEdit2.Text = Trim(TextEdit2.Text)
+        TextEdit1.Text = Strings.Trim(TextEdit1.Text)
+        TextEdit2.Text = Strings.Trim(TextEdit2.Text)
         ''Consiste Final
         If TextEdit2.Text = "" Then
             mensagem("Atenção!", "Informe o número de Registro do Cliente.")

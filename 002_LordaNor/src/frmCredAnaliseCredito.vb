@@ -1,7 +1,6 @@
 Partial Public Class frmCredAnaliseCredito
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Const CP_NOCLOSE_BUTTON As Integer = &H200
     Protected Overrides ReadOnly Property CreateParams As CreateParams
         Get
             Dim Params As CreateParams = MyBase.CreateParams

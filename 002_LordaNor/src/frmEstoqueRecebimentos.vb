@@ -10,7 +10,7 @@ Public Class frmEstoqueRecebimentos
                 LabelControl1.Text = Trim(frmEstoque.LabelControl2.Text) & " " & Trim(frmEstoque.LabelControl1.Text)
                 carregar_local()
                 carregar_datas()
-            Case "frmCR_Estoque", "frmGradeVendasModelo"
+            Case "frmCR_Estoque", "frmGradeVendasModelo", "frmCR_Compras_Detalhado"
                 LabelControl1.Text = stModelo.descr_marca & " " & stModelo.descr_modelo
                 carregar_datas_pelo_modelo()
         End Select
@@ -102,7 +102,7 @@ Public Class frmEstoqueRecebimentos
             Case "frmEstoque"
                 ' The print title must match the label text built in Load for the same caller.
                 ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Últimos recebimentos do modelo: " & Trim(frmEstoque.LabelControl2.Text) & " " & Trim(frmEstoque.LabelControl1.Text), False)
-            Case "frmCR_Estoque", "frmGradeVendasModelo"
+            Case "frmCR_Estoque", "frmGradeVendasModelo", "frmCR_Compras_Detalhado"
                 ImpressaoDev.botao_imprimir(GridControl1, GridView1, "Últimos recebimentos do modelo: " & stModelo.descr_marca & " " & stModelo.descr_modelo, False)
         End Select
     End Sub

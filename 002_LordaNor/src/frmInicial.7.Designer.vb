@@ -3,6 +3,10 @@ Partial Class frmInicial
 
     Public Sub New()
         InitializeComponent()
+        InitializeRibbon()
+        ' carregar_dataset limpa as tabelas antes de recarregá-las.
+        tbControle = DsLogin.controle
+        tbParametros = DsCadastros.parametros
     End Sub
 
     ' Cria os controles que as outras partes de frmInicial declaram.

@@ -21,9 +21,6 @@ Partial Public Class frmInicial
             Exit Sub
         End If
 
-        ' carregar_dataset limpa as tabelas antes de recarregá-las.
-        tbControle = DsLogin.controle
-        tbParametros = DsCadastros.parametros
         exibir_splash()
         If Not carregar_dataset() Then
             Me.Close()

@@ -87,7 +87,7 @@ Partial Public Class frmMP_RetiradasFull
                 tbloja = WebServiceLocal.dsCadastros_loja_resumo_ativas(wn_wregcliente)
             Else
                 Dim SQL As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                SQL = criar_obj_web(chamarweb.LordaNorRetaguarda)
+                SQL = criar_obj_web(0)
                 tbContasFull = SQL.select_tabelas_padrao_unica(wn_wregcliente, tabelas_temp, campos_temp, where_temp, join_temp, order_temp, group_temp)
                 tbtransferencia_status = SQL.carrega_cadastro_padrao(wn_wregcliente, "transferenciafull_status", "codigo")
                 tbusuario = SQL.carrega_cadastro_padrao_2order(wn_wregcliente, "usuario", "codigo,descricao", "cod_loja", "descricao", "")

@@ -22,7 +22,7 @@ Public Class frmModelosFotos
                 dsTabelas = WebServiceLocal.frmModelos_CarregaBasico(wn_wregcliente, 1)
             Else
                 Dim WServiceLordaNorRetaguarda = New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WServiceLordaNorRetaguarda = criar_obj_web(NomeClasses.WServiceLordaNorRetaguarda)
+                WServiceLordaNorRetaguarda = criar_obj_web(0)
                 dsTabelas = WServiceLordaNorRetaguarda.frmModelos_CarregaBasico(wn_wregcliente, 1)
             End If
             fechar_aguardando()
@@ -106,7 +106,7 @@ Public Class frmModelosFotos
                 tbModelos = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
             Else
                 Dim WServiceLordaNorRetaguarda = New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WServiceLordaNorRetaguarda = criar_obj_web(NomeClasses.WServiceLordaNorRetaguarda)
+                WServiceLordaNorRetaguarda = criar_obj_web(0)
                 tbModelos = WServiceLordaNorRetaguarda.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
             End If
             fechar_aguardando()

@@ -519,7 +519,7 @@ Partial Public Class frmNFE_Emitir
                 If stNFE.notamarketplace = True And stNFE.notamarketplaceVE = "V" And stNFE.notamarketplacepuxarbase64 = True Then
                     ' A failure here only warns. wc_erro stays empty, so the emission still counts
                     ' as successful.
-                    If Not RotinasDados.inserir_bloco64_xml_nfe(stNFE.codnota, RotinasDados.montar_link_publico_xml(stNFE.chaveacesso), stNFE.chaveacesso, wc_base64) Then
+                    If Not RotinasDados.inserir_bloco64_xml_nfe(stNFE.codnota, NFeRotinas.montar_link_publico_xml(stNFE.chaveacesso), stNFE.chaveacesso, wc_base64) Then
                         mensagem("Atenção!", "Não foi possivel gravar arquivo XML para envio de link público.")
                     End If
                 End If

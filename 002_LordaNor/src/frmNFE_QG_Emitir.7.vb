@@ -77,13 +77,13 @@ Partial Public Class frmNFE_QG_Emitir
         Rotinas.tabelas_IUD_inserirtabela(tbParam, "update", "nfe_cabec", "codigo", VariaveisPublicas.stNFE.codnota)
 
         ' All reply fields go into one update of nfe_cabec, keyed by the note code.
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cod_status", "Int", VariaveisPublicas.stNFE.codstatus, Today, "")
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "chaveacesso", "String", 0, Today, VariaveisPublicas.stNFE.chaveacesso)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "linkpdf", "String", 0, Today, VariaveisPublicas.stNFE.linkpdf)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "linkxml", "String", 0, Today, VariaveisPublicas.stNFE.linkxml)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "codigosefaz", "String", 0, Today, VariaveisPublicas.stNFE.codigosefaz)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "mensagemsefaz", "String", 0, Today, VariaveisPublicas.stNFE.mensagemsefaz)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "dtemissao", "Date", 0, VariaveisPublicas.stNFE.dataemissao)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cod_status", "Int", VariaveisPublicas.stNFE.codstatus, Today, "", 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "chaveacesso", "String", 0, Today, VariaveisPublicas.stNFE.chaveacesso, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "linkpdf", "String", 0, Today, VariaveisPublicas.stNFE.linkpdf, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "linkxml", "String", 0, Today, VariaveisPublicas.stNFE.linkxml, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "codigosefaz", "String", 0, Today, VariaveisPublicas.stNFE.codigosefaz, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "mensagemsefaz", "String", 0, Today, VariaveisPublicas.stNFE.mensagemsefaz, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "dtemissao", "Date", 0, VariaveisPublicas.stNFE.dataemissao, "", 0, False)
 
         Dim wl_alterarstatus As Boolean = False
         Dim wn_codpedidomp As Integer = 0
@@ -124,7 +124,7 @@ Partial Public Class frmNFE_QG_Emitir
 
         If VariaveisPublicas.wc_tipoacesso = "D" Then
             Try
-                wtbRetorno = WebServiceLocal.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos)
+                wtbRetorno = WebServiceLocal.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos, "", "", 0)
                 ' The status change is sent only after the note update returns without an
                 ' exception. Both calls share one Try, so a failure in either is reported as a
                 ' lost connection, even if the note update had already gone through.
@@ -137,8 +137,8 @@ Partial Public Class frmNFE_QG_Emitir
         Else
             Try
                 Dim wv_WebService As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                wv_WebService = Rotinas.criar_obj_web()
-                wtbRetorno = wv_WebService.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos)
+                wv_WebService = Rotinas.criar_obj_web(0)
+                wtbRetorno = wv_WebService.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos, "", "", 0)
                 If wl_alterarstatus Then
                     wtbPedidosMP = wv_WebService.frmMP_AlteraStatusNFeEmitidaCompleta(VariaveisPublicas.wn_wregcliente, wn_codpedidomp, wn_novostatus)
                 End If
@@ -175,7 +175,7 @@ Partial Public Class frmNFE_QG_Emitir
         If VariaveisPublicas.stMarketPlace.ativo Then
             If Not VariaveisPublicas.stMarketPlace.pedidoentrelojas Then
 
-                If Not RotinasDados.inserir_bloco64_xml_nfe(VariaveisPublicas.stNFE.codnota, RotinasDados.montar_link_publico_xml(VariaveisPublicas.stNFE.chaveacesso), VariaveisPublicas.stNFE.chaveacesso, wc_xml) Then
+                If Not RotinasDados.inserir_bloco64_xml_nfe(VariaveisPublicas.stNFE.codnota, NFeRotinas.montar_link_publico_xml(VariaveisPublicas.stNFE.chaveacesso), VariaveisPublicas.stNFE.chaveacesso, wc_xml) Then
                     Rotinas.mensagem("Atenção!", "Não foi possivel gravar arquivo XML para envio de link público.")
                 End If
             End If
@@ -211,7 +211,7 @@ Partial Public Class frmNFE_QG_Emitir
         Rotinas.tabelas_SELECT_inserirjoin(tbJoin, "mp_pedido", "inner join mp_canal on mp_pedido.cod_canal=mp_canal.codigo")
 
 
-        Rotinas.tabelas_SELECT_inserirwhere(tbWhere, "mp_pedido", "mp_pedido.codigo", "Int", wn_codpedido, Today)
+        Rotinas.tabelas_SELECT_inserirwhere(tbWhere, "mp_pedido", "mp_pedido.codigo", "Int", wn_codpedido, Today, "", 0, False, "=")
 
         tbPedidoMp.Rows.Clear()
 
@@ -222,7 +222,7 @@ Partial Public Class frmNFE_QG_Emitir
                 tbPedidoMp = WebServiceLocal.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbTabelas, tbCampos, tbWhere, tbJoin, tbOrder, tbGroup)
             Else
                 Dim wv_WebService As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                wv_WebService = Rotinas.criar_obj_web()
+                wv_WebService = Rotinas.criar_obj_web(0)
                 tbPedidoMp = wv_WebService.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbTabelas, tbCampos, tbWhere, tbJoin, tbOrder, tbGroup)
             End If
 
@@ -317,25 +317,25 @@ Partial Public Class frmNFE_QG_Emitir
 
         ' Only the cce_ fields are written. The status set above stays in memory and is not saved
         ' by this method.
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_seq", "Int", VariaveisPublicas.stNFE.cceseq, Today, "")
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_data", "Date", 0, VariaveisPublicas.stNFE.dataemissao)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_pdf", "String", 0, Today, VariaveisPublicas.stNFE.linkpdf)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_xml", "String", 0, Today, VariaveisPublicas.stNFE.linkxml)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_seq", "Int", VariaveisPublicas.stNFE.cceseq, Today, "", 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_data", "Date", 0, VariaveisPublicas.stNFE.dataemissao, "", 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_pdf", "String", 0, Today, VariaveisPublicas.stNFE.linkpdf, 0, False)
+        Rotinas.tabelas_IUD_inserircampo(tbCampos, "nfe_cabec", "cce_xml", "String", 0, Today, VariaveisPublicas.stNFE.linkxml, 0, False)
 
         Dim wl_conectado = True
         Dim tbRetorno As New DataTable
 
         If VariaveisPublicas.wc_tipoacesso = "D" Then
             Try
-                tbRetorno = WebServiceLocal.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos)
+                tbRetorno = WebServiceLocal.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos, "", "", 0)
             Catch ex As Exception
                 wl_conectado = False
             End Try
         Else
             Try
                 Dim wv_WebService As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                wv_WebService = Rotinas.criar_obj_web()
-                tbRetorno = wv_WebService.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos)
+                wv_WebService = Rotinas.criar_obj_web(0)
+                tbRetorno = wv_WebService.atualizar_tabelas_padrao(VariaveisPublicas.wn_wregcliente, tbParam, tbCampos, "", "", 0)
             Catch ex As Exception
                 wl_conectado = False
             End Try

@@ -74,7 +74,7 @@ Public Class frmNotasLancarParcelamento
                 tbFormaPagto = select_tabelas_padrao_unica(wn_wregcliente, tbtable, tbfields, tbwhere, tbjoin, tborder, tbgroup)
             Else
                 Dim proxy As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                proxy = CType(criar_obj_web(tp_ServicoWeb.tpServicoLordaNorRetaguarda), webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient)
+                proxy = CType(criar_obj_web(0), webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient)
                 tbFormaPagto = proxy.select_tabelas_padrao_unica(wn_wregcliente, tbtable, tbfields, tbwhere, tbjoin, tborder, tbgroup)
             End If
             Call fechar_aguardando()

@@ -1,12 +1,6 @@
 Partial Public Class frmPedidos
   Inherits DevExpress.XtraEditors.XtraForm
 
-  Dim tbUsuario As DataTable,
-      tbFormapagto As DataTable,
-      tbPedcompra_status As DataTable,
-      tbPedcompra_statusrecebe As DataTable,
-      tbComprador As DataTable,
-      tbLoja As DataTable
 
   Private Sub frmPedidos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 

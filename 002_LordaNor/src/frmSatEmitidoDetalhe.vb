@@ -43,7 +43,7 @@ Public Class frmSatEmitidoDetalhe
                 tbCaixaProdutos = WebServiceLocal.nfeConsulta_satProdutos(wn_wregcliente, wn_codigo, wc_tipo)
             Else
                 Dim wk As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                wk = criar_obj_web(tipo_web.retaguarda)
+                wk = criar_obj_web(0)
                 tbCaixaFinanceiro = wk.nfeConsulta_satFinanceiro(wn_wregcliente, wn_codigo, wc_tipo)
                 tbCaixaProdutos = wk.nfeConsulta_satProdutos(wn_wregcliente, wn_codigo, wc_tipo)
             End If

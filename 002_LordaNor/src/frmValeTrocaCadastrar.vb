@@ -155,12 +155,12 @@ Public Class frmValeTrocaCadastrar
             ' and status are not sent.
             tabelas_IUD_inserirtabela(wtb_tabelas, "update", "valetroca", "codigo", wn_codigo)
 
-            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "dtvalidade", "Date", 0, dtValidade.DateTime)
+            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "dtvalidade", "Date", 0, dtValidade.DateTime, "", 0, False)
             ' The value sits in the slot for its type: dates sixth, strings seventh, decimals
             ' eighth.
-            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "valor", "Decimal", 0, Today, "", calValor.Value)
-            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "nomecliente", "String", 0, Today, txtCliente.Text)
-            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "cpfcliente", "String", 0, Today, txtCPF.Text)
+            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "valor", "Decimal", 0, Today, "", calValor.Value, False)
+            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "nomecliente", "String", 0, Today, txtCliente.Text, 0, False)
+            tabelas_IUD_inserircampo(wtb_campos, "valetroca", "cpfcliente", "String", 0, Today, txtCPF.Text, 0, False)
 
             If wc_tipoacesso = "D" Then
                 Try

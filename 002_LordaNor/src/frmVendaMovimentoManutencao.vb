@@ -105,7 +105,7 @@ Public Class frmVendaMovimentoManutencao
                 tbFormaPagto = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "cp_formapagto", "codigo")
             Else
                 Dim WebServiceRetaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WebServiceRetaguarda = criar_obj_web(enum_WebService.Retaguarda)
+                WebServiceRetaguarda = criar_obj_web(0)
 
                 tbvenda_tipo = WebServiceRetaguarda.carrega_cadastro_padrao_2order(wn_wregcliente, "venda_tipo", "*", "codigo", "", "tipovenda=0")
                 tbloja = WebServiceRetaguarda.dsCadastros_loja_resumo_ativas(wn_wregcliente)
@@ -209,7 +209,7 @@ Public Class frmVendaMovimentoManutencao
                 exibir_aguardando()
 
                 Dim WebServiceRetaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WebServiceRetaguarda = criar_obj_web(enum_WebService.Retaguarda)
+                WebServiceRetaguarda = criar_obj_web(0)
 
                 tbretorno = WebServiceRetaguarda.frmVendaMovimentoManutencao_I(wn_wregcliente,
                                                                           txtDescricao.Text,
@@ -278,7 +278,7 @@ Public Class frmVendaMovimentoManutencao
                 exibir_aguardando()
 
                 Dim WebServiceRetaguarda As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                WebServiceRetaguarda = criar_obj_web(enum_WebService.Retaguarda)
+                WebServiceRetaguarda = criar_obj_web(0)
 
                 tbretorno = WebServiceRetaguarda.frmVendaMovimentoManutencao_U(
                     wn_wregcliente,

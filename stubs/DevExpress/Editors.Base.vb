@@ -23,6 +23,11 @@ Namespace DevExpress.XtraEditors
             Appearance.ApplyTo(Me)
             MyBase.OnLoad(e)
         End Sub
+        ' Mono leaves the other windows disabled when a modal form is disposed without being closed.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso Modal AndAlso Visible Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     ' Base of the stand-in controls: keeps an appearance and applies its font and colours.

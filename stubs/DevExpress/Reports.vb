@@ -218,6 +218,10 @@ Namespace DevExpress.XtraReports.UI
             JanelaVisualizacao.Mostrar(Titulo(), Linhas())
         End Sub
 
+        Public Sub Print(ByVal printerName As String)
+            Print()
+        End Sub
+
         Private Function Titulo() As String
             Return If(String.IsNullOrEmpty(Name), Me.GetType().Name, Name)
         End Function

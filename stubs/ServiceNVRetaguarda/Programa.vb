@@ -13,9 +13,9 @@ Module Programa
     Private tipoCliente As Type
 
     ' usage: ServiceNVRetaguarda.exe [--porta N] [--conexao "...Initial Catalog=DB{0}..."]
-    '   (or LN_RETAGUARDA_PORTA, default 8091; LN_RETAGUARDA_CONEXAO, {0} is the call's wn_registro)
+    '   (or LN_RETAGUARDA_PORTA, default 8092; LN_RETAGUARDA_CONEXAO, {0} is the call's wn_registro)
     Sub Main(ByVal args As String())
-        Dim wn_porta As Integer = CInt(If(Environment.GetEnvironmentVariable("LN_RETAGUARDA_PORTA"), "8091"))
+        Dim wn_porta As Integer = CInt(If(Environment.GetEnvironmentVariable("LN_RETAGUARDA_PORTA"), "8092"))
         wc_conexao = If(Environment.GetEnvironmentVariable("LN_RETAGUARDA_CONEXAO"),
                         "User ID=sa;PWD=x;Initial Catalog=DB{0};Connect Timeout=5;Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1433"))
         For i As Integer = 0 To args.Length - 2
@@ -68,6 +68,7 @@ Module Programa
     ' Calls WebServiceLocal.<operation> with the request's arguments and writes its answer as the proxy reads it.
     Private Function executar(ByVal no_operacao As XmlElement) As String
         Dim wc_operacao As String = no_operacao.LocalName
+        Console.WriteLine(Now.ToString("HH:mm:ss") & " " & wc_operacao)
         Dim funcoes As MethodInfo() = tipoFuncoes.GetMethods(BindingFlags.Public Or BindingFlags.Static).Where(Function(m) String.Equals(m.Name, wc_operacao, StringComparison.OrdinalIgnoreCase)).ToArray()
         If funcoes.Length = 0 Then
             Throw New Exception("Operação " & wc_operacao & " não existe em WebServiceLocal.")
@@ -99,7 +100,7 @@ Module Programa
         Next
 
         ' The call's registration picks the database, as string_conexao does in direct mode.
-        tipoVariaveis.GetField("wc_cnDireta").SetValue(Nothing, String.Format(wc_conexao, valores(0)))
+        tipoVariaveis.GetField("wc_cnDireta").SetValue(Nothing, String.Format(wc_conexao, If(valores.Length > 0, valores(0), "")))
         Dim resultado As Object = funcao.Invoke(Nothing, valores)
 
         Dim sb As New StringBuilder()

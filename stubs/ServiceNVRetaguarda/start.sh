@@ -1,12 +1,12 @@
 #!/usr/bin/env bash
 # Stands in for the program's own SOAP service (web mode): builds stubs/ServiceNVRetaguarda (with LordaNor.exe)
-# when needed and starts it on 127.0.0.1:$LN_RETAGUARDA_PORTA (8091) in the background; it reaches the
+# and starts it on 127.0.0.1:$LN_RETAGUARDA_PORTA (8092) in the background; it reaches the
 # SQL Server stand-in (LN_SQL_PORTA, 1433) as direct mode does.
 # Usage: bash stubs/ServiceNVRetaguarda/start.sh [--parar]
 # Address: http://127.0.0.1:PORT/ServiceNVRetaguarda.asmx
 set -euo pipefail
 aqui="$(cd "$(dirname "$0")" && pwd)"
-porta="${LN_RETAGUARDA_PORTA:-8091}"
+porta="${LN_RETAGUARDA_PORTA:-8092}"
 saida="$aqui/bin/start"
 atende() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 
@@ -15,8 +15,8 @@ if [ "${1:-}" = "--parar" ]; then
   exit 0
 fi
 if atende "$porta"; then echo "ServiceNVRetaguarda stand-in already answers on 127.0.0.1:$porta"; exit 0; fi
-if [ ! -f "$saida/ServiceNVRetaguarda.exe" ] || [ -n "$(find "$aqui" "$aqui/../../002_LordaNor/src" "$aqui/../../001_ObraTowebLordaNorRetaguarda/src" -name '*.vb' -newer "$saida/ServiceNVRetaguarda.exe" -not -path '*/obj/*' -not -path '*/bin/*' -print -quit)" ]; then
-  dotnet build "$aqui/ServiceNVRetaguarda.vbproj" -v q -nologo -o "$saida" >/dev/null
+if ! saida_build="$(dotnet build "$aqui/ServiceNVRetaguarda.vbproj" -c Release -v q -nologo -o "$saida" 2>&1)"; then
+  echo "start.sh: the build failed:" >&2; grep -E " error " <<<"$saida_build" | sort -u >&2; exit 1
 fi
 MONO_IOMAP=all nohup mono "$saida/ServiceNVRetaguarda.exe" --porta "$porta" >"$saida/retaguarda.$porta.log" 2>&1 &
 echo $! >"$saida/retaguarda.$porta.pid"

@@ -22,7 +22,6 @@ Module Programa
     Private Sub atender(ByVal ctx As HttpListenerContext)
         Dim wc_caminho As String = ctx.Request.Url.AbsolutePath.ToLowerInvariant()
         Dim wn_status As Integer = 200
-        Dim wc_tipo As String = "text/xml; charset=utf-8"
         Dim wc_resposta As String
         Try
             If ctx.Request.HttpMethod = "GET" Then
@@ -51,7 +50,7 @@ Module Programa
         End Try
         Dim wb As Byte() = Encoding.UTF8.GetBytes(wc_resposta)
         ctx.Response.StatusCode = wn_status
-        ctx.Response.ContentType = wc_tipo
+        ctx.Response.ContentType = "text/xml; charset=utf-8"
         ctx.Response.ContentLength64 = wb.Length
         ctx.Response.OutputStream.Write(wb, 0, wb.Length)
         ctx.Response.Close()

@@ -143,4 +143,23 @@ Public Class EventosTests
         Assert.Equal(3, CInt(tb.Rows(0)("cod_status")))
     End Sub
 
+    <Fact>
+    Public Sub Produto_marketplace_listado_e_bloqueado_para_alteracao()
+        WebServiceLocal.carrega_cadastro_query(1, "insert into modelo (descricao) values ('MODELO EVENTOS')")
+        WebServiceLocal.carrega_cadastro_query(1, "insert into mp_modelo (cod_modelo, produtomp, modelo_ativo, bloqueioeditar) values (" & ultimo_codigo("modelo") & ", 'PRODUTO EVENTOS', 1, 0)")
+        Dim wn_produto As Integer = ultimo_codigo("mp_modelo")
+
+        Using frm As New frmMP_Produtos
+            frm.Show()
+            frm.cmdBuscaTodos.PerformClick()
+            Dim rw As DataRow = frm.tbMPModelo.Select("codigo=" & wn_produto)(0)
+            frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbMPModelo.Rows.IndexOf(rw))
+            Using tm = responder_dialogos()
+                frm.cmdBloqueio.PerformClick()
+            End Using
+        End Using
+        Dim tb As DataTable = WebServiceLocal.carrega_cadastro_query(1, "select bloqueioeditar from mp_modelo where codigo=" & wn_produto)
+        Assert.True(CBool(tb.Rows(0)("bloqueioeditar")))
+    End Sub
+
 End Class

@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8090/ServiceNVRetaguarda.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8092/ServiceNVRetaguarda.asmx")>  _
         Public ReadOnly Property ObraTo_webLordaNorRetaguarda_ServiceNVRetaguarda() As String
             Get
                 Return CType(Me("ObraTo_webLordaNorRetaguarda_ServiceNVRetaguarda"),String)
