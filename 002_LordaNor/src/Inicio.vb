@@ -14,6 +14,9 @@ Module Inicio
 
         If Not ler_parametros() Then Exit Sub
         wc_versao = My.Application.Info.Version.ToString
+        ' Endereços dos serviços de licença e de CEP.
+        wc_cnWebVelmerex = Environment.GetEnvironmentVariable("LN_WEBADM_URL")
+        wc_cnWebDNE = Environment.GetEnvironmentVariable("LN_WEBDNE_URL")
 
         Application.Run(My.Forms.frmInicial)
     End Sub

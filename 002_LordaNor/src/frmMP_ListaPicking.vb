@@ -36,6 +36,7 @@ Partial Public Class frmMP_ListaPicking
     ''' </summary>
     Public dsPedido As DataSet
     Public dsTabelas As DataSet
+    Public tbCanaisPossiveis As New DataTable
     ''' <summary>
     ''' An Integer field with no initializer starts at 0, so the starting value cannot be told apart
     ''' from an explicit assignment of 0.
