@@ -42,6 +42,16 @@ Partial Class rptCredAutorizacaoCompra01
         Me.xrtEndereco = New DevExpress.XtraReports.UI.XRLabel()
         Me.xrtNascimento = New DevExpress.XtraReports.UI.XRLabel()
         Me.xrtRG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblCliente = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblCompra = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblContrato = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblData = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblEntrada = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblParcelas = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblPlano = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblUsuario = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblValorParcelas = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrBarCode1 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrPictureBox1 = New DevExpress.XtraReports.UI.XRPictureBox()
         Me.XrPictureBox1.LocationFloat = New DevExpress.Utils.PointFloat(0!, 0!)
         Me.XrPictureBox1.Name = "XrPictureBox1"
@@ -146,9 +156,49 @@ Partial Class rptCredAutorizacaoCompra01
         Me.xrtRG.Name = "xrtRG"
         Me.xrtRG.SizeF = New System.Drawing.SizeF(650!, 20!)
         Me.xrtRG.Text = ""
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG})
+        Me.lblCliente.LocationFloat = New DevExpress.Utils.PointFloat(0!, 614!)
+        Me.lblCliente.Name = "lblCliente"
+        Me.lblCliente.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblCliente.Text = ""
+        Me.lblCompra.LocationFloat = New DevExpress.Utils.PointFloat(0!, 636!)
+        Me.lblCompra.Name = "lblCompra"
+        Me.lblCompra.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblCompra.Text = ""
+        Me.lblContrato.LocationFloat = New DevExpress.Utils.PointFloat(0!, 658!)
+        Me.lblContrato.Name = "lblContrato"
+        Me.lblContrato.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblContrato.Text = ""
+        Me.lblData.LocationFloat = New DevExpress.Utils.PointFloat(0!, 680!)
+        Me.lblData.Name = "lblData"
+        Me.lblData.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblData.Text = ""
+        Me.lblEntrada.LocationFloat = New DevExpress.Utils.PointFloat(0!, 702!)
+        Me.lblEntrada.Name = "lblEntrada"
+        Me.lblEntrada.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblEntrada.Text = ""
+        Me.lblParcelas.LocationFloat = New DevExpress.Utils.PointFloat(0!, 724!)
+        Me.lblParcelas.Name = "lblParcelas"
+        Me.lblParcelas.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblParcelas.Text = ""
+        Me.lblPlano.LocationFloat = New DevExpress.Utils.PointFloat(0!, 746!)
+        Me.lblPlano.Name = "lblPlano"
+        Me.lblPlano.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblPlano.Text = ""
+        Me.lblUsuario.LocationFloat = New DevExpress.Utils.PointFloat(0!, 768!)
+        Me.lblUsuario.Name = "lblUsuario"
+        Me.lblUsuario.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblUsuario.Text = ""
+        Me.lblValorParcelas.LocationFloat = New DevExpress.Utils.PointFloat(0!, 790!)
+        Me.lblValorParcelas.Name = "lblValorParcelas"
+        Me.lblValorParcelas.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblValorParcelas.Text = ""
+        Me.XrBarCode1.LocationFloat = New DevExpress.Utils.PointFloat(0!, 812!)
+        Me.XrBarCode1.Name = "XrBarCode1"
+        Me.XrBarCode1.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.XrBarCode1.Text = ""
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCliente, Me.lblCompra, Me.lblContrato, Me.lblData, Me.lblEntrada, Me.lblParcelas, Me.lblPlano, Me.lblUsuario, Me.lblValorParcelas, Me.XrBarCode1})
         Me.Detail.Name = "Detail"
-        Me.Detail.HeightF = 614!
+        Me.Detail.HeightF = 834!
         Me.TopMargin.Name = "TopMargin"
         Me.TopMargin.HeightF = 30!
         Me.BottomMargin.Name = "BottomMargin"
@@ -188,4 +238,14 @@ Partial Class rptCredAutorizacaoCompra01
     Friend WithEvents xrtNascimento As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents xrtRG As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrPictureBox1 As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents lblCliente As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCompra As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblContrato As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblData As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblEntrada As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblParcelas As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPlano As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblUsuario As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblValorParcelas As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrBarCode1 As DevExpress.XtraReports.UI.XRLabel
 End Class

@@ -42,6 +42,14 @@ Partial Class rptCredContrato03
         Me.xrtEndereco = New DevExpress.XtraReports.UI.XRLabel()
         Me.xrtNascimento = New DevExpress.XtraReports.UI.XRLabel()
         Me.xrtRG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblCPF = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblCliente = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtCompra = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtEntrada = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtJuros = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtSaldo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtSaldoParcial = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrtTac = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrPictureBox1 = New DevExpress.XtraReports.UI.XRPictureBox()
         Me.XrPictureBox1.LocationFloat = New DevExpress.Utils.PointFloat(0!, 0!)
         Me.XrPictureBox1.Name = "XrPictureBox1"
@@ -146,9 +154,41 @@ Partial Class rptCredContrato03
         Me.xrtRG.Name = "xrtRG"
         Me.xrtRG.SizeF = New System.Drawing.SizeF(650!, 20!)
         Me.xrtRG.Text = ""
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG})
+        Me.lblCPF.LocationFloat = New DevExpress.Utils.PointFloat(0!, 614!)
+        Me.lblCPF.Name = "lblCPF"
+        Me.lblCPF.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblCPF.Text = ""
+        Me.lblCliente.LocationFloat = New DevExpress.Utils.PointFloat(0!, 636!)
+        Me.lblCliente.Name = "lblCliente"
+        Me.lblCliente.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.lblCliente.Text = ""
+        Me.xrtCompra.LocationFloat = New DevExpress.Utils.PointFloat(0!, 658!)
+        Me.xrtCompra.Name = "xrtCompra"
+        Me.xrtCompra.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtCompra.Text = ""
+        Me.xrtEntrada.LocationFloat = New DevExpress.Utils.PointFloat(0!, 680!)
+        Me.xrtEntrada.Name = "xrtEntrada"
+        Me.xrtEntrada.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtEntrada.Text = ""
+        Me.xrtJuros.LocationFloat = New DevExpress.Utils.PointFloat(0!, 702!)
+        Me.xrtJuros.Name = "xrtJuros"
+        Me.xrtJuros.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtJuros.Text = ""
+        Me.xrtSaldo.LocationFloat = New DevExpress.Utils.PointFloat(0!, 724!)
+        Me.xrtSaldo.Name = "xrtSaldo"
+        Me.xrtSaldo.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtSaldo.Text = ""
+        Me.xrtSaldoParcial.LocationFloat = New DevExpress.Utils.PointFloat(0!, 746!)
+        Me.xrtSaldoParcial.Name = "xrtSaldoParcial"
+        Me.xrtSaldoParcial.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtSaldoParcial.Text = ""
+        Me.xrtTac.LocationFloat = New DevExpress.Utils.PointFloat(0!, 768!)
+        Me.xrtTac.Name = "xrtTac"
+        Me.xrtTac.SizeF = New System.Drawing.SizeF(650!, 20!)
+        Me.xrtTac.Text = ""
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCPF, Me.lblCliente, Me.xrtCompra, Me.xrtEntrada, Me.xrtJuros, Me.xrtSaldo, Me.xrtSaldoParcial, Me.xrtTac})
         Me.Detail.Name = "Detail"
-        Me.Detail.HeightF = 614!
+        Me.Detail.HeightF = 790!
         Me.TopMargin.Name = "TopMargin"
         Me.TopMargin.HeightF = 30!
         Me.BottomMargin.Name = "BottomMargin"
@@ -188,4 +228,12 @@ Partial Class rptCredContrato03
     Friend WithEvents xrtNascimento As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents xrtRG As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrPictureBox1 As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents lblCPF As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCliente As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtCompra As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtEntrada As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtJuros As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtSaldo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtSaldoParcial As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrtTac As DevExpress.XtraReports.UI.XRLabel
 End Class
