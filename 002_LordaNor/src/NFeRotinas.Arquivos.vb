@@ -17,21 +17,26 @@ Partial Module NFeRotinas
     ' montar_link_publico_xml gives its public link.
     Public Function fazer_upload_arquivo_xml(ByVal wc_nomearquivo As String, ByVal wc_arquivolocal As String, ByVal wc_host As String, ByVal wc_usuario As String, ByVal wc_senha As String) As Boolean
         Try
-            Dim ftp As Net.FtpWebRequest = Net.WebRequest.Create(New Uri("ftp://" & Trim(wc_host).TrimEnd("/"c) & "/" & Trim(wc_nomearquivo) & ".xml"))
-            ftp.Method = System.Net.WebRequestMethods.Ftp.UploadFile
-            ftp.UseBinary = True
-            ftp.Credentials = New System.Net.NetworkCredential(wc_usuario, wc_senha)
-            Dim conteudo() As Byte = IO.File.ReadAllBytes(wc_arquivolocal)
-            ftp.ContentLength = conteudo.Length
-            Using ftpConteudo As IO.Stream = ftp.GetRequestStream()
-                ftpConteudo.Write(conteudo, 0, conteudo.Length)
-            End Using
-            ftp.GetResponse().Close()
+            enviar_arquivo_FTP("ftp://" & Trim(wc_host).TrimEnd("/"c) & "/" & Trim(wc_nomearquivo) & ".xml", wc_arquivolocal, wc_usuario, wc_senha)
             Return True
         Catch ex As Exception
             Return False
         End Try
     End Function
+
+    ' Sends the local file to the FTP address wc_caminhoftp; a failure throws.
+    Public Sub enviar_arquivo_FTP(ByVal wc_caminhoftp As String, ByVal wc_arquivolocal As String, ByVal wc_usuario As String, ByVal wc_senha As String)
+        Dim ftp As Net.FtpWebRequest = Net.WebRequest.Create(New Uri(wc_caminhoftp))
+        ftp.Method = System.Net.WebRequestMethods.Ftp.UploadFile
+        ftp.UseBinary = True
+        ftp.Credentials = New System.Net.NetworkCredential(wc_usuario, wc_senha)
+        Dim conteudo() As Byte = IO.File.ReadAllBytes(wc_arquivolocal)
+        ftp.ContentLength = conteudo.Length
+        Using ftpConteudo As IO.Stream = ftp.GetRequestStream()
+            ftpConteudo.Write(conteudo, 0, conteudo.Length)
+        End Using
+        ftp.GetResponse().Close()
+    End Sub
 
     ' Adds one line of an ACBr INI text: "[SECAO]" alone, "chave=valor", or an empty line for an
     ' empty key. With wl_omitirvazio a key whose value is empty is left out.

@@ -109,58 +109,16 @@ Partial Public Class frmMP_Pedidos
     End Function
 
     Function upload_arquivos_FTP(ByVal wc_caminhoftp As String, ByVal wc_caminholocal As String, ByVal wc_usuario As String, ByVal wc_senha As String) As Boolean
-        Dim e As String = ""
-        Dim wc_ok As Boolean = True
         exibir_aguardando()
-
         Try
-            Dim uri As New Uri(wc_caminhoftp)
-            Dim zcaminholocal As String = wc_caminholocal
-
-            Dim ftp As Net.FtpWebRequest = Net.WebRequest.Create(uri)
-            ftp.Method = System.Net.WebRequestMethods.Ftp.UploadFile
-            ftp.UseBinary = True
-
-            Dim arquivostream As System.IO.FileStream = _
-            New System.IO.FileStream(wc_caminholocal, IO.FileMode.Open)
-
-            Dim arquivobinario As New IO.BinaryReader(arquivostream)
-
-            Dim conteudo() As Byte = arquivobinario.ReadBytes(arquivostream.Length)
-
-            arquivobinario.Close()
-            arquivostream.Close()
-
-            ftp.ContentLength = conteudo.Length
-            ftp.Credentials = New System.Net.NetworkCredential(wc_usuario, wc_senha)
-
-            Dim ftpConteudo As System.IO.Stream
-
-            ftpConteudo = ftp.GetRequestStream()
-            ftpConteudo.Write(conteudo, 0, conteudo.Length)
-            ftpConteudo.Close()
-
-            Dim ftpresponse As System.Net.FtpWebResponse
-            ftpresponse = ftp.GetResponse()
-            ftpresponse.Close()
-
-            wc_ok = True
-
+            NFeRotinas.enviar_arquivo_FTP(wc_caminhoftp, wc_caminholocal, wc_usuario, wc_senha)
+            fechar_aguardando()
+            Return True
         Catch ex As Exception
-            e = Err.Description
-            wc_ok = False
+            fechar_aguardando()
+            If ex.Message <> "" Then erro_comum(ex.Message)
+            Return False
         End Try
-
-        fechar_aguardando()
-
-        If Not wc_ok Then
-            If e <> "" Then
-                erro_comum(e)
-            End If
-        End If
-
-        Return wc_ok
-
     End Function
 
 End Class
