@@ -7,7 +7,7 @@ Public Class BancoTests
 
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
-        VariaveisPublicas.wc_cnDireta = "User ID=sa;PWD=x;Initial Catalog=DB2026570;Connect Timeout=5;Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1433")
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
     End Sub
 
     Private Function qtd_marcas(ByVal wc_descricao As String) As Integer

@@ -8,7 +8,7 @@ Public Class EventosTests
         System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         VariaveisPublicas.wc_tipoacesso = "D"
         VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = "User ID=sa;PWD=x;Initial Catalog=DB2026570;Connect Timeout=5;Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1433")
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
     End Sub
 
     ''' <summary>

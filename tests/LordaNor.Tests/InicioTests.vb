@@ -6,7 +6,7 @@ Public Class InicioTests
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
         VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = "User ID=sa;PWD=x;Initial Catalog=DB2026570;Connect Timeout=5;Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1433")
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
     End Sub
 
     Private Function sql(ByVal wc_sql As String) As DataTable

@@ -10,7 +10,7 @@ Public Class ServicosTests
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
         VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = "User ID=sa;PWD=x;Initial Catalog=DB2026570;Connect Timeout=5;Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1433")
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
         VariaveisPublicas.wc_cnWebDNE = wc_servicos & "/dne/service.asmx"
         VariaveisPublicas.wc_cnWebVelmerex = wc_servicos & "/admservicenv.asmx"
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", wc_servicos & "/invoicy/homologacao")
