@@ -2519,7 +2519,7 @@ create table pedcompra_item (
   cod_pedcompra int,
   cod_produto int,
   cod_tamanho int,
-  conciliadoxml bit,
+  conciliadoxml bit default 0,
   precocompraparcelado decimal(18,4),
   precocusto decimal(18,4),
   precocustobruto decimal(18,4),
@@ -3628,4 +3628,27 @@ GO
 IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'pedido_item') BEGIN create table pedido_item (codigo int identity(1,1) primary key,cod_pedido int,cod_produto int,qtde int,precopadrao decimal(18,4),desconto_v decimal(18,4),precoliquido decimal(18,4),precototal decimal(18,4),operacao varchar(10)) END
 GO
 IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_pedido' AND COLUMN_NAME = 'fibge') BEGIN alter table mp_pedido add fibge int END
+GO
+-- store and supplier address of a reconciled XML (frmCompraXML_Conciliar, frmCompraXML)
+alter table repositorio_nfe add cod_lojaconcilia int, cod_chavefornecedorendereco int
+GO
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'sacola_item') BEGIN create table sacola_item (codigo int identity(1,1) primary key,cod_sacola int,cod_produto int,qtdsaida int,qtdretorno int,precovenda decimal(18,4)) END
+GO
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'clientes' AND COLUMN_NAME = 'filtroextra') BEGIN alter table clientes add filtroextra bit END
+GO
+-- store whose data prints on the credit contracts (frmCredCarregaContratoCompleto)
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'loja' AND COLUMN_NAME = 'lojaimpressaocontrato') BEGIN alter table loja add lojaimpressaocontrato int END
+GO
+-- active current accounts offered by the payables entry (frmNotasLancar filters ativo=1)
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cp_contacorrente' AND COLUMN_NAME = 'ativo') BEGIN alter table cp_contacorrente add ativo bit END
+GO
+-- marketplace orders screens (frmMP_Pedidos, frmMP_PedidosLoja): hub field of the order id, sku table per channel, delivery types
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_parametros' AND COLUMN_NAME = 'campo_originalid') BEGIN alter table mp_parametros add campo_originalid int END
+GO
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_canal' AND COLUMN_NAME = 'nometabelasku') BEGIN alter table mp_canal add nometabelasku varchar(100) END
+GO
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'mp_tipoentrega') BEGIN create table mp_tipoentrega (codigo int identity(1,1) primary key,descricao_api varchar(100),descricao_net varchar(100)) END
+GO
+-- store's NF-e certificate (frmNFE_emissornovo saves it, frmNFE_VerDadosCertificado shows it)
+IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'loja' AND COLUMN_NAME = 'dadospfx') BEGIN alter table loja add dadospfx varchar(max), senhapfx varchar(100), senhapfxcrypto varchar(200) END
 GO

@@ -2,127 +2,34 @@ Imports System.Data.SqlClient
 
 Partial Module WebServiceLocal
 
-#Region "auxiliares A1"
-    ' Message of the last select that failed here (the caller only sees an empty table).
-    Friend a1_ultimo_erro As String = ""
-
-    ' Runs one select; wo_param holds pairs of parameter name and value.
-    Private Function a1_consulta(ByVal wn_registro As Integer, ByVal wc_sql As String, ByVal ParamArray wo_param() As Object) As DataTable
-        Dim cn As New SqlConnection
-        cn.ConnectionString = string_conexao(wn_registro)
-        Dim tb As New DataTable("retorno")
-        Dim cm As New SqlCommand
-        cm.Connection = cn
-        cm.CommandText = wc_sql
-        For i As Integer = 0 To wo_param.Length - 2 Step 2
-            cm.Parameters.AddWithValue(wo_param(i), wo_param(i + 1))
-        Next
-        Try
-            Dim da As New SqlDataAdapter(cm)
-            da.Fill(tb)
-        Catch ex As Exception
-            a1_ultimo_erro = ex.Message
-            tb.Columns.Clear()
-        End Try
-        Return tb
-    End Function
-
-    ' Adds one select to a DataSet under the given name; False when it fails.
-    Private Function a1_consulta_ds(ByVal wn_registro As Integer, ByVal ds As DataSet, ByVal wc_tabela As String, ByVal wc_sql As String, ByVal ParamArray wo_param() As Object) As Boolean
-        Dim tb As DataTable = a1_consulta(wn_registro, wc_sql, wo_param)
-        tb.TableName = wc_tabela
-        ds.Tables.Add(tb)
-        Return tb.Columns.Count > 0
-    End Function
-
-    ' " and campo in (@px0,@px1...)" for the codigo column of tb, its values added to wo_param; "" when tb is empty.
-    Private Function a1_filtro_lista(ByVal wc_campo As String, ByVal tb As DataTable, ByVal wc_prefixo As String, ByVal wo_param As List(Of Object)) As String
-        If tb Is Nothing OrElse tb.Rows.Count = 0 Then Return ""
-        Dim wc_lista As String = ""
-        For i As Integer = 0 To tb.Rows.Count - 1
-            wc_lista &= If(i = 0, "", ",") & "@" & wc_prefixo & i
-            wo_param.Add(wc_prefixo & i)
-            wo_param.Add(tb.Rows(i)(0))
-        Next
-        Return " and " & wc_campo & " in (" & wc_lista & ")"
-    End Function
-
-    Private Function a1_cmd(ByVal cn As SqlConnection, ByVal tran As SqlTransaction, ByVal wc_sql As String, ByVal ParamArray wo_param() As Object) As SqlCommand
-        Dim cm As New SqlCommand
-        cm.Connection = cn
-        cm.Transaction = tran
-        cm.CommandText = wc_sql
-        For i As Integer = 0 To wo_param.Length - 2 Step 2
-            cm.Parameters.AddWithValue(wo_param(i), IIf(wo_param(i + 1) Is Nothing, DBNull.Value, wo_param(i + 1)))
-        Next
-        Return cm
-    End Function
-
-    ' Runs wf_acao in one transaction and returns the retorno table (vf, mensagem, codigo = what wf_acao returns).
-    Private Function a1_transacao(ByVal wn_registro As Integer, ByVal wf_acao As Func(Of SqlConnection, SqlTransaction, Integer)) As DataTable
-        Dim cn As New SqlConnection
-        cn.ConnectionString = string_conexao(wn_registro)
-        Dim dtb As New dsRetornoWeb.retornoDataTable
-        dtb.Rows.Add()
-        dtb.Rows(0)("mensagem") = ""
-        dtb.Rows(0)("vf") = False
-        dtb.Rows(0)("codigo") = 0
-        Dim tran1 As SqlTransaction
-        Try
-            abrir_cnSQL(cn)
-            tran1 = cn.BeginTransaction()
-        Catch ex As Exception
-            Rotinas.fechar_cn(cn)
-            dtb.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
-            Return dtb
-        End Try
-        Try
-            Dim wn_codigo As Integer = wf_acao(cn, tran1)
-            tran1.Commit()
-            Rotinas.fechar_cn(cn)
-            dtb.Rows(0)("vf") = True
-            dtb.Rows(0)("codigo") = wn_codigo
-        Catch ex As Exception
-            Try
-                tran1.Rollback()
-                Rotinas.fechar_cn(cn)
-                dtb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
-            Catch exc As Exception
-                dtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
-            End Try
-        End Try
-        Return dtb
-    End Function
-#End Region
-
 #Region "lojas"
     Public Function dsCadastros_loja_resumo_ativas(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo,fantasia,siglaloja from loja where ativo=1 order by codigo")
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,siglaloja from loja where ativo=1 order by codigo")
     End Function
 
     Public Function dsCadastros_loja_resumo_ativasretaguarda(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo")
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo")
     End Function
 
     Public Function dsCadastros_loja_resumo_todas(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo,fantasia,siglaloja from loja order by codigo")
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,siglaloja from loja order by codigo")
     End Function
 #End Region
 
 #Region "cashback e cupom de desconto"
     Public Function CB_QtdSMSEnviado(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select month(dtmensagem) as mes,year(dtmensagem) as ano,count(*) as qtde from cb_mensagem group by year(dtmensagem),month(dtmensagem) order by year(dtmensagem) desc,month(dtmensagem) desc")
+        Return wsb_consulta(wn_registro, "retorno", "select month(dtmensagem) as mes,year(dtmensagem) as ano,count(*) as qtde from cb_mensagem group by year(dtmensagem),month(dtmensagem) order by year(dtmensagem) desc,month(dtmensagem) desc")
     End Function
 
     Public Function CB_QtdSMSEnviadoMesCorrente(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select count(*) as qtde from cb_mensagem where month(dtmensagem)=month(getdate()) and year(dtmensagem)=year(getdate())")
+        Return wsb_consulta(wn_registro, "retorno", "select count(*) as qtde from cb_mensagem where month(dtmensagem)=month(getdate()) and year(dtmensagem)=year(getdate())")
     End Function
 
     ' Status 1 (em aberto) past its validity becomes 4 (vencido).
     Public Function CB_MudarStatusVencido(ByVal wn_registro As Integer) As Boolean
-        Dim tb As DataTable = a1_transacao(wn_registro, Function(cn, tr)
-                                                             Return a1_cmd(cn, tr, "update cb_cabec set cod_status=4 where cod_status=1 and dtvalidade<@phoje", "phoje", Today).ExecuteNonQuery()
-                                                         End Function)
+        Dim tb As DataTable = wsb_gravar(wn_registro, Sub(cm, rr)
+                                                             rr("codigo") = wsb_exec(cm, "update cb_cabec set cod_status=4 where cod_status=1 and dtvalidade<@phoje", "phoje", Today)
+                                                         End Sub)
         Return tb.Rows(0)("vf")
     End Function
 
@@ -132,7 +39,7 @@ Partial Module WebServiceLocal
 
     ' Credits used (dtefetiva) in the period, per day.
     Public Function CDESC_ConsultaGerencial(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_loja As Integer, ByVal wn_codtipo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select dtefetiva,count(*) as qtde,sum(vlemissao) as vlcashback,sum(vlvenda) as vlvenda,cast(0 as decimal(18,2)) as medcashback,cast(0 as decimal(18,2)) as medvenda,cast(0 as decimal(18,2)) as percentual" &
+        Return wsb_consulta(wn_registro, "retorno", "select dtefetiva,count(*) as qtde,sum(vlemissao) as vlcashback,sum(vlvenda) as vlvenda,cast(0 as decimal(18,2)) as medcashback,cast(0 as decimal(18,2)) as medvenda,cast(0 as decimal(18,2)) as percentual" &
                            " from cb_cabec where dtefetiva>=@pinicio and dtefetiva<=@pfinal and cod_tipo=@pcodtipo and (cod_lojacb=@ploja or @ploja=0) group by dtefetiva order by dtefetiva",
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "pcodtipo", wn_codtipo, "ploja", wn_loja)
     End Function
@@ -160,27 +67,26 @@ Partial Module WebServiceLocal
         End If
         If wn_status <> 0 Then wc_sql &= " and cb_cabec.cod_status=@pstatus" : wo.AddRange({"pstatus", wn_status})
         If wn_codloja <> 0 Then wc_sql &= " and cb_cabec.cod_lojacb=@pcodloja" : wo.AddRange({"pcodloja", wn_codloja})
-        wc_sql &= a1_filtro_lista("cb_cabec.cod_lojacb", tbLojas, "ploja", wo)
+        wc_sql &= wsb_filtro_lista("cb_cabec.cod_lojacb", tbLojas, "ploja", wo)
         If wn_naocompra = 1 Then wc_sql &= " and not exists (select 1 from venda_cabec where venda_cabec.codcliente=cb_cabec.cod_cliente and venda_cabec.dtvenda>=@pnaocompra)"
         If wn_valorcash = 1 Then wc_sql &= " and cb_cabec.vlemissao>=@pvalor1 and cb_cabec.vlemissao<=@pvalor2"
         If wn_compra = 1 Then wc_sql &= " and exists (select 1 from venda_cabec where venda_cabec.codcliente=cb_cabec.cod_cliente and venda_cabec.dtvenda>=@pcompra1 and venda_cabec.dtvenda<=@pcompra2)"
-        Return a1_consulta(wn_registro, wc_sql & " order by clientes.nome", wo.ToArray)
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by clientes.nome", wo.ToArray)
     End Function
 
     ' Open credits of one store (0 = all) for the store to contact; periodo 1 filters the validity.
     Public Function CB_SelectContatoLoja(ByVal wn_registro As Integer, ByVal wn_periodo As Integer, ByVal wd_validade1 As Date, ByVal wd_validade2 As Date, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal wn_vendedor As Integer) As DataTable
         Dim wc_sql As String = a1_cb_campos & " and cb_cabec.cod_tipo=@pcodtipo and cb_cabec.cod_status=1 and (cb_cabec.cod_lojacb=@pcodloja or @pcodloja=0)"
         If wn_periodo = 1 Then wc_sql &= " and cb_cabec.dtvalidade>=@pvalidade1 and cb_cabec.dtvalidade<=@pvalidade2"
-        Return a1_consulta(wn_registro, wc_sql & " order by cb_cabec.dtvalidade,clientes.nome", "pcodtipo", wn_codtipo, "pcodloja", wn_codloja, "pvalidade1", wd_validade1.Date, "pvalidade2", wd_validade2.Date)
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by cb_cabec.dtvalidade,clientes.nome", "pcodtipo", wn_codtipo, "pcodloja", wn_codloja, "pvalidade1", wd_validade1.Date, "pvalidade2", wd_validade2.Date)
     End Function
 
     Public Function CB_ConfigurarEnvioAutomatico(ByVal wn_registro As Integer, ByVal tbEnvio As DataTable) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              For Each lin As DataRow In tbEnvio.Rows
-                                                 a1_cmd(cn, tr, "update loja set cod_tipomsg=@pcod_tipomsg,cod_wa=@pcod_wa where codigo=@pcodigo", "pcod_tipomsg", lin("cod_tipomsg"), "pcod_wa", lin("cod_wa"), "pcodigo", lin("codigo")).ExecuteNonQuery()
+                                                 wsb_exec(cm, "update loja set cod_tipomsg=@pcod_tipomsg,cod_wa=@pcod_wa where codigo=@pcodigo", "pcod_tipomsg", lin("cod_tipomsg"), "pcod_wa", lin("cod_wa"), "pcodigo", lin("codigo"))
                                              Next
-                                             Return 0
-                                         End Function)
+                                         End Sub)
     End Function
 
     Public Function CB_RenegociarCashback(ByVal wn_registro As Integer, ByVal wn_codcashback As Integer, ByVal wn_validade As Integer, ByVal wn_percentual As Single) As DataTable
@@ -192,22 +98,22 @@ Partial Module WebServiceLocal
 
     ' Reopens the listed credits once: new validity from today and a new minimum percentage.
     Public Function CB_ReativarCashback_MassaDataPercentual(ByVal wn_registro As Integer, ByVal wn_validade As Integer, ByVal wn_percentual As Single, ByVal tbCodigos As DataTable) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              For Each lin As DataRow In tbCodigos.Rows
-                                                 a1_cmd(cn, tr, "update cb_cabec set cod_status=1,dtvalidade=@pdtvalidade,percentualmincabec=@ppercentual,cashbackreativado=1 where codigo=@pcodigo",
-                                                        "pdtvalidade", Today.AddDays(wn_validade), "ppercentual", wn_percentual, "pcodigo", lin("codigo")).ExecuteNonQuery()
+                                                 wsb_exec(cm, "update cb_cabec set cod_status=1,dtvalidade=@pdtvalidade,percentualmincabec=@ppercentual,cashbackreativado=1 where codigo=@pcodigo",
+                                                        "pdtvalidade", Today.AddDays(wn_validade), "ppercentual", wn_percentual, "pcodigo", lin("codigo"))
                                              Next
-                                             Return tbCodigos.Rows.Count
-                                         End Function)
+                                             rr("codigo") = tbCodigos.Rows.Count
+                                         End Sub)
     End Function
 
     Public Function CB_RegistrarNovaMensagem(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_celular As String, ByVal wn_tipomsg As Integer) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
-                                             a1_cmd(cn, tr, "insert into cb_mensagem (cod_cabec,cod_tipomsg,dtmensagem,hrmensagem,celmensagem) values (@pcod_cabec,@pcod_tipomsg,@pdtmensagem,@phrmensagem,@pcelmensagem)",
-                                                    "pcod_cabec", wn_codigo, "pcod_tipomsg", wn_tipomsg, "pdtmensagem", Today, "phrmensagem", Now.TimeOfDay, "pcelmensagem", wc_celular).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "update cb_cabec set celatual=@pcelatual,cod_tipomsg=@pcod_tipomsg where codigo=@pcodigo", "pcelatual", wc_celular, "pcod_tipomsg", wn_tipomsg, "pcodigo", wn_codigo).ExecuteNonQuery()
-                                             Return wn_codigo
-                                         End Function)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
+                                             wsb_exec(cm, "insert into cb_mensagem (cod_cabec,cod_tipomsg,dtmensagem,hrmensagem,celmensagem) values (@pcod_cabec,@pcod_tipomsg,@pdtmensagem,@phrmensagem,@pcelmensagem)",
+                                                    "pcod_cabec", wn_codigo, "pcod_tipomsg", wn_tipomsg, "pdtmensagem", Today, "phrmensagem", Now.TimeOfDay, "pcelmensagem", wc_celular)
+                                             wsb_exec(cm, "update cb_cabec set celatual=@pcelatual,cod_tipomsg=@pcod_tipomsg where codigo=@pcodigo", "pcelatual", wc_celular, "pcod_tipomsg", wn_tipomsg, "pcodigo", wn_codigo)
+                                             rr("codigo") = wn_codigo
+                                         End Sub)
     End Function
 
     Public Function CB_RegistrarLordaNor(ByVal wn_registro As Integer, ByVal wn_codcliente As Integer, ByVal wc_codigocb As String, ByVal wc_celular As String, ByVal wn_valor As Single, ByVal wn_tipo As Integer, ByVal wn_tipomsg As Integer, ByVal wn_codstatus As Integer, ByVal wn_diasvalidade As Integer, ByVal wn_codlojacb As Integer, ByVal tbListaVendas As DataTable) As DataTable
@@ -223,27 +129,27 @@ Partial Module WebServiceLocal
     Private Function a1_registrar_credito(ByVal wn_registro As Integer, ByVal wn_codcliente As Integer, ByVal wc_codigocb As String, ByVal wc_celular As String, ByVal wn_valor As Single, ByVal wn_tipo As Integer, ByVal wn_tipomsg As Integer, ByVal wn_codstatus As Integer, ByVal wn_diasvalidade As Integer, ByVal wn_codlojacb As Integer, ByVal wn_codcupom As Integer, ByVal tbListaVendas As DataTable) As DataTable
         Dim wd_emissao As Date = Today
         Dim wd_validade As Date = Today.AddDays(wn_diasvalidade)
-        Dim tb As DataTable = a1_transacao(wn_registro, Function(cn, tr)
+        Dim tb As DataTable = wsb_gravar(wn_registro, Sub(cm, rr)
                                                              Dim wn_vlvenda As Decimal = 0
                                                              If tbListaVendas IsNot Nothing Then
                                                                  For Each lin As DataRow In tbListaVendas.Rows
-                                                                     wn_vlvenda += a1_cmd(cn, tr, "select isnull(sum(vlliquido),0) from venda_cabec where codigo=@pcodigo", "pcodigo", lin("codigo")).ExecuteScalar
+                                                                     wn_vlvenda += wsb_escalar(cm, "select isnull(sum(vlliquido),0) from venda_cabec where codigo=@pcodigo", "pcodigo", lin("codigo"))
                                                                  Next
                                                              End If
-                                                             a1_cmd(cn, tr, "insert into cb_cabec (cod_cliente,codigocb,celemissao,celatual,vlemissao,vlemissaoinicial,cod_tipo,cod_tipomsg,cod_status,dtemissao,hremissao,dtvalidade,cod_lojacb,vlvenda,cod_cupom,percentualmincabec,cashbackreativado)" &
+                                                             wsb_exec(cm, "insert into cb_cabec (cod_cliente,codigocb,celemissao,celatual,vlemissao,vlemissaoinicial,cod_tipo,cod_tipomsg,cod_status,dtemissao,hremissao,dtvalidade,cod_lojacb,vlvenda,cod_cupom,percentualmincabec,cashbackreativado)" &
                                                                     " values (@pcod_cliente,@pcodigocb,@pcel,@pcel,@pvalor,@pvalor,@pcod_tipo,@pcod_tipomsg,@pcod_status,@pdtemissao,@phremissao,@pdtvalidade,@pcod_lojacb,@pvlvenda,@pcod_cupom,isnull((select top 1 percentualmin from cb_parametros),0),0)",
                                                                     "pcod_cliente", wn_codcliente, "pcodigocb", wc_codigocb, "pcel", wc_celular, "pvalor", wn_valor, "pcod_tipo", wn_tipo, "pcod_tipomsg", wn_tipomsg, "pcod_status", wn_codstatus,
-                                                                    "pdtemissao", wd_emissao, "phremissao", Now.TimeOfDay, "pdtvalidade", wd_validade, "pcod_lojacb", wn_codlojacb, "pvlvenda", wn_vlvenda, "pcod_cupom", wn_codcupom).ExecuteNonQuery()
-                                                             Dim wn_codigo As Integer = a1_cmd(cn, tr, "select top 1 codigo from cb_cabec order by codigo desc").ExecuteScalar
-                                                             a1_cmd(cn, tr, "insert into cb_mensagem (cod_cabec,cod_tipomsg,dtmensagem,hrmensagem,celmensagem) values (@pcod_cabec,@pcod_tipomsg,@pdtmensagem,@phrmensagem,@pcelmensagem)",
-                                                                    "pcod_cabec", wn_codigo, "pcod_tipomsg", wn_tipomsg, "pdtmensagem", wd_emissao, "phrmensagem", Now.TimeOfDay, "pcelmensagem", wc_celular).ExecuteNonQuery()
+                                                                    "pdtemissao", wd_emissao, "phremissao", Now.TimeOfDay, "pdtvalidade", wd_validade, "pcod_lojacb", wn_codlojacb, "pvlvenda", wn_vlvenda, "pcod_cupom", wn_codcupom)
+                                                             Dim wn_codigo As Integer = wsb_escalar(cm, "select top 1 codigo from cb_cabec order by codigo desc")
+                                                             wsb_exec(cm, "insert into cb_mensagem (cod_cabec,cod_tipomsg,dtmensagem,hrmensagem,celmensagem) values (@pcod_cabec,@pcod_tipomsg,@pdtmensagem,@phrmensagem,@pcelmensagem)",
+                                                                    "pcod_cabec", wn_codigo, "pcod_tipomsg", wn_tipomsg, "pdtmensagem", wd_emissao, "phrmensagem", Now.TimeOfDay, "pcelmensagem", wc_celular)
                                                              If tbListaVendas IsNot Nothing Then
                                                                  For Each lin As DataRow In tbListaVendas.Rows
-                                                                     a1_cmd(cn, tr, "update venda_cabec set cod_cashback=@pcod_cashback where codigo=@pcodigo", "pcod_cashback", wn_codigo, "pcodigo", lin("codigo")).ExecuteNonQuery()
+                                                                     wsb_exec(cm, "update venda_cabec set cod_cashback=@pcod_cashback where codigo=@pcodigo", "pcod_cashback", wn_codigo, "pcodigo", lin("codigo"))
                                                                  Next
                                                              End If
-                                                             Return wn_codigo
-                                                         End Function)
+                                                             rr("codigo") = wn_codigo
+                                                         End Sub)
         tb.Columns.Add("dtemissao", GetType(Date))
         tb.Columns.Add("dtvalidade", GetType(Date))
         tb.Rows(0)("dtemissao") = wd_emissao
@@ -252,12 +158,12 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function CB_ApagarLordaNor(ByVal wn_registro As Integer, ByVal wn_codcashback As Integer, ByVal tbListaVendas As DataTable) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
-                                             a1_cmd(cn, tr, "update venda_cabec set cod_cashback=null where cod_cashback=@pcodigo", "pcodigo", wn_codcashback).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "delete from cb_mensagem where cod_cabec=@pcodigo", "pcodigo", wn_codcashback).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "delete from cb_cabec where codigo=@pcodigo", "pcodigo", wn_codcashback).ExecuteNonQuery()
-                                             Return wn_codcashback
-                                         End Function)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
+                                             wsb_exec(cm, "update venda_cabec set cod_cashback=null where cod_cashback=@pcodigo", "pcodigo", wn_codcashback)
+                                             wsb_exec(cm, "delete from cb_mensagem where cod_cabec=@pcodigo", "pcodigo", wn_codcashback)
+                                             wsb_exec(cm, "delete from cb_cabec where codigo=@pcodigo", "pcodigo", wn_codcashback)
+                                             rr("codigo") = wn_codcashback
+                                         End Sub)
     End Function
 
     ' Sales of the period not yet credited (vendas), their payments with the cashback percentage of the
@@ -267,14 +173,14 @@ Partial Module WebServiceLocal
         Dim wo As New List(Of Object)
         wo.AddRange({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "pvlminimo", wn_vlminimo})
         Dim wc_where As String = " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.codcliente>0 and venda_cabec.cod_cashback is null and venda_cabec.vlliquido>=@pvlminimo" &
-            a1_filtro_lista("venda_cabec.cod_loja", tbLojas, "ploja", wo)
+            wsb_filtro_lista("venda_cabec.cod_loja", tbLojas, "ploja", wo)
         If wc_considerarvendadesconto = "N" Then wc_where &= " and isnull(venda_cabec.vldesconto,0)=0"
         If Not wl_permitirparafuncionario Then wc_where &= " and venda_cabec.codcliente not in (select clientes.codigo from clientes inner join func_cadastro on clientes.cpf=func_cadastro.cpf)"
         Dim wp() As Object = wo.ToArray
-        If Not a1_consulta_ds(wn_registro, ds, "vendas", "select venda_cabec.codigo,venda_cabec.codcliente,venda_cabec.cod_loja,venda_cabec.dtvenda,venda_cabec.vlliquido,cast(0 as decimal(18,2)) as valorcashback from venda_cabec" & wc_where & " order by venda_cabec.dtvenda,venda_cabec.codigo", wp) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "financeiro", "select venda_financeiro.cod_origem,venda_financeiro.valor,isnull(venda_pagto.cashback,0) as cashback from venda_financeiro inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" &
+        If Not wsb_consulta_ds(wn_registro, ds, "vendas", "select venda_cabec.codigo,venda_cabec.codcliente,venda_cabec.cod_loja,venda_cabec.dtvenda,venda_cabec.vlliquido,cast(0 as decimal(18,2)) as valorcashback from venda_cabec" & wc_where & " order by venda_cabec.dtvenda,venda_cabec.codigo", wp) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "financeiro", "select venda_financeiro.cod_origem,venda_financeiro.valor,isnull(venda_pagto.cashback,0) as cashback from venda_financeiro inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" &
                               " where venda_financeiro.cod_origem in (select venda_cabec.codigo from venda_cabec" & wc_where & ")", wp) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "clientes", "select clientes.codigo as codcliente,clientes.nome,clientes.fonecelular,cast(0 as bit) as ok,cast(0 as decimal(18,2)) as valorcashback,0 as cod_lojacb,cast('' as varchar(200)) as retorno,cast('' as varchar(500)) as mensagem,cast('' as varchar(500)) as errodetalhe" &
+           Not wsb_consulta_ds(wn_registro, ds, "clientes", "select clientes.codigo as codcliente,clientes.nome,clientes.fonecelular,cast(0 as bit) as ok,cast(0 as decimal(18,2)) as valorcashback,0 as cod_lojacb,cast('' as varchar(200)) as retorno,cast('' as varchar(500)) as mensagem,cast('' as varchar(500)) as errodetalhe" &
                               " from clientes where clientes.codigo in (select venda_cabec.codcliente from venda_cabec" & wc_where & ") order by clientes.nome", wp) Then
             Return New DataSet
         End If
@@ -283,20 +189,21 @@ Partial Module WebServiceLocal
 
     ' codigo 0 saves a new coupon; the retorno codigo is the coupon's code.
     Public Function CDESC_CriarCupom(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_codmsg As Integer, ByVal wn_desconto As Single, ByVal wn_validade As Integer, ByVal wn_vlminimo As Single, ByVal wl_valorvariavel As Boolean) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wo() As Object = {"pdescricao", wc_descricao, "pcod_marca", wn_marca, "pcod_categoria", wn_categoria, "pcod_tipomsg", wn_codmsg, "pdesconto", wn_desconto, "pvalidadedias", wn_validade, "pvlminimo", wn_vlminimo, "pvalorvariavel", wl_valorvariavel, "pcodigo", wn_codigo, "pdtcriacao", Today}
                                              If wn_codigo = 0 Then
-                                                 a1_cmd(cn, tr, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,vlminimo,valorvariavel,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao)", wo).ExecuteNonQuery()
-                                                 Return a1_cmd(cn, tr, "select top 1 codigo from cb_cupomdesconto order by codigo desc").ExecuteScalar
+                                                 wsb_exec(cm, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,vlminimo,valorvariavel,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao)", wo)
+                                                 rr("codigo") = wsb_escalar(cm, "select top 1 codigo from cb_cupomdesconto order by codigo desc")
+                                             Else
+                                                 wsb_exec(cm, "update cb_cupomdesconto set descricao=@pdescricao,cod_marca=@pcod_marca,cod_categoria=@pcod_categoria,cod_tipomsg=@pcod_tipomsg,desconto=@pdesconto,validadedias=@pvalidadedias,vlminimo=@pvlminimo,valorvariavel=@pvalorvariavel where codigo=@pcodigo", wo)
+                                                 rr("codigo") = wn_codigo
                                              End If
-                                             a1_cmd(cn, tr, "update cb_cupomdesconto set descricao=@pdescricao,cod_marca=@pcod_marca,cod_categoria=@pcod_categoria,cod_tipomsg=@pcod_tipomsg,desconto=@pdesconto,validadedias=@pvalidadedias,vlminimo=@pvlminimo,valorvariavel=@pvalorvariavel where codigo=@pcodigo", wo).ExecuteNonQuery()
-                                             Return wn_codigo
-                                         End Function)
+                                         End Sub)
     End Function
 
     ' A coupon is in use while a credit made from it is still open; one row per such credit.
     Public Function CDESC_CupomEmUso(ByVal wn_registro As Integer, ByVal wn_codigo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo from cb_cabec where cod_cupom=@pcodigo and cod_status=1", "pcodigo", wn_codigo)
+        Return wsb_consulta(wn_registro, "retorno", "select codigo from cb_cabec where cod_cupom=@pcodigo and cod_status=1", "pcodigo", wn_codigo)
     End Function
 
     ' Customers for a coupon campaign; a code of 0 (or option 0) leaves that filter off.
@@ -327,7 +234,7 @@ Partial Module WebServiceLocal
         End If
         If wn_semcompra = 1 Then wc_sql &= " and not exists (select 1 from venda_cabec where venda_cabec.codcliente=clientes.codigo and venda_cabec.dtvenda>=@psem1 and venda_cabec.dtvenda<=@psem2)"
         If wn_recompra = 1 Then wc_sql &= " and exists (select 1 from venda_cabec where venda_cabec.codcliente=clientes.codigo and venda_cabec.dtvenda>=@pre1 and venda_cabec.dtvenda<=@pre2)"
-        Return a1_consulta(wn_registro, wc_sql & " order by clientes.nome", "ppessoa", wn_pessoa, "psexo", wn_sexo, "pecivil", wn_ecivil, "pmes", wn_mes, "pgrupo1", wn_grupo1, "pgrupo2", wn_grupo2, "ploja", wn_loja,
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by clientes.nome", "ppessoa", wn_pessoa, "psexo", wn_sexo, "pecivil", wn_ecivil, "pmes", wn_mes, "pgrupo1", wn_grupo1, "pgrupo2", wn_grupo2, "ploja", wn_loja,
                            "pcad1", wd_iniciocadastro.Date, "pcad2", wd_finalcadastro.Date.AddDays(1), "phoje", Today, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "pmarca", wn_marca, "pgenero", wn_genero,
                            "pcategoria", wn_categoria, "ptamanho", wn_tamanho, "psem1", wd_iniciosemcompra.Date, "psem2", wd_finalsemcompra.Date, "pre1", wd_iniciorecompra.Date, "pre2", wd_finalrecompra.Date)
     End Function

@@ -7,7 +7,7 @@ Partial Module WebServiceLocal
 
     ' Sales of one year per month (loja 0 = all stores).
     Public Function dsCR_vendas_loja_ano(ByVal wn_registro As Integer, ByVal wn_ano As Integer, ByVal wn_loja As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select month(dtvenda) as mesvenda,sum(vlliquido) as total_venda from venda_cabec where year(dtvenda)=@pano and (cod_loja=@ploja or @ploja=0) group by month(dtvenda) order by month(dtvenda)",
+        Return wsb_consulta(wn_registro, "retorno", "select month(dtvenda) as mesvenda,sum(vlliquido) as total_venda from venda_cabec where year(dtvenda)=@pano and (cod_loja=@ploja or @ploja=0) group by month(dtvenda) order by month(dtvenda)",
                            "pano", wn_ano, "ploja", wn_loja)
     End Function
 
@@ -16,8 +16,8 @@ Partial Module WebServiceLocal
         Dim ds As New DataSet
         Dim wd_final As Date = New Date(wn_ano, wn_mes, 1).AddMonths(1).AddDays(-1)
         Dim wd_inicio As Date = New Date(wn_ano, wn_mes, 1).AddMonths(-11)
-        If Not a1_consulta_ds(wn_registro, ds, "lojas", "select codigo,fantasia from loja where ativoretaguarda=1 order by codigo") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "vendas", "select venda_cabec.cod_loja,year(venda_cabec.dtvenda) as ano,month(venda_cabec.dtvenda) as mes,sum(venda_item.precoliquido*venda_item.qtde) as valor" & a2_venda_modelo &
+        If Not wsb_consulta_ds(wn_registro, ds, "lojas", "select codigo,fantasia from loja where ativoretaguarda=1 order by codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "vendas", "select venda_cabec.cod_loja,year(venda_cabec.dtvenda) as ano,month(venda_cabec.dtvenda) as mes,sum(venda_item.precoliquido*venda_item.qtde) as valor" & a2_venda_modelo &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (modelo.cod_marca=@pmarca or @pmarca=0) and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" &
                               " and (modelo.cod_genero=@pgenero or @pgenero=0) and (modelo.cod_categoria=@pcategoria or @pcategoria=0) group by venda_cabec.cod_loja,year(venda_cabec.dtvenda),month(venda_cabec.dtvenda)",
                               "pinicio", wd_inicio, "pfinal", wd_final, "pmarca", wn_marca, "pgrupo", wn_grupo, "pgenero", wn_genero, "pcategoria", wn_categoria) Then
@@ -33,7 +33,7 @@ Partial Module WebServiceLocal
     ' Sales per day of the stores wn_lojainicio to wn_lojafinal, only on the week days ticked.
     Public Function dsCR_vendas_dia_semana(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer, ByVal wn_lojafinal As Integer, ByVal wl_dom As Boolean, ByVal wl_seg As Boolean, ByVal wl_ter As Boolean, ByVal wl_qua As Boolean, ByVal wl_qui As Boolean, ByVal wl_sex As Boolean, ByVal wl_sab As Boolean) As DataTable
         If wn_lojafinal = 0 Then wn_lojafinal = wn_lojainicio
-        Dim tb As DataTable = a1_consulta(wn_registro, "select sum(vlliquido) as total_venda,dtvenda from venda_cabec where dtvenda>=@pinicio and dtvenda<=@pfinal and ((cod_loja>=@plojainicio and cod_loja<=@plojafinal) or @plojainicio=0) group by dtvenda order by dtvenda",
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select sum(vlliquido) as total_venda,dtvenda from venda_cabec where dtvenda>=@pinicio and dtvenda<=@pfinal and ((cod_loja>=@plojainicio and cod_loja<=@plojafinal) or @plojainicio=0) group by dtvenda order by dtvenda",
                                           "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "plojainicio", wn_lojainicio, "plojafinal", wn_lojafinal)
         If tb.Columns.Count = 0 Then Return tb
         Dim wl_dias() As Boolean = {wl_dom, wl_seg, wl_ter, wl_qua, wl_qui, wl_sex, wl_sab}
@@ -45,7 +45,7 @@ Partial Module WebServiceLocal
 
     ' Sales count (atendimentos) and value (vendas) per hour (0-23) and week day (1 = Sunday to 7).
     Public Function dsCR_horario_pico(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codloja As Integer) As DataTable
-        Dim tbVendas As DataTable = a1_consulta(wn_registro, "select dtvenda,hrvenda,vlliquido from venda_cabec where dtvenda>=@pinicio and dtvenda<=@pfinal and (cod_loja=@ploja or @ploja=0) and hrvenda is not null",
+        Dim tbVendas As DataTable = wsb_consulta(wn_registro, "retorno", "select dtvenda,hrvenda,vlliquido from venda_cabec where dtvenda>=@pinicio and dtvenda<=@pfinal and (cod_loja=@ploja or @ploja=0) and hrvenda is not null",
                                                 "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_codloja)
         If tbVendas.Columns.Count = 0 Then Return tbVendas
         Dim tb As New DataTable("retorno")
@@ -72,26 +72,26 @@ Partial Module WebServiceLocal
     ' Best brands of the period by quantity (ordem 1) or value; loja/grupo 0 and an empty list leave the filter off.
     Public Function dsCR_melhores_marcas(ByVal wn_registro As Integer, ByVal wn_top As Integer, ByVal wn_ordem As Integer, ByVal wn_loja As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_grupo As Integer, ByVal tbCategorias As DataTable) As DataTable
         Dim wo As New List(Of Object)({"ptop", wn_top, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_loja, "pgrupo", wn_grupo})
-        Return a1_consulta(wn_registro, "select top (@ptop) " & a2_somas & ",marca.descricao as marca_descricao,CAST(0 AS int) AS unb_estoque,CAST(0 AS int) AS unb_posicao,modelo.cod_marca as marca_codigo" & a2_venda_modelo &
+        Return wsb_consulta(wn_registro, "retorno", "select top (@ptop) " & a2_somas & ",marca.descricao as marca_descricao,CAST(0 AS int) AS unb_estoque,CAST(0 AS int) AS unb_posicao,modelo.cod_marca as marca_codigo" & a2_venda_modelo &
                            " inner join marca on modelo.cod_marca=marca.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0) and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" &
-                           a1_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo) & " group by modelo.cod_marca,marca.descricao order by " & If(wn_ordem = 1, "sum(venda_item.qtde) desc", "sum(venda_item.precoliquido*venda_item.qtde) desc"),
+                           wsb_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo) & " group by modelo.cod_marca,marca.descricao order by " & If(wn_ordem = 1, "sum(venda_item.qtde) desc", "sum(venda_item.precoliquido*venda_item.qtde) desc"),
                            wo.ToArray)
     End Function
 
     Public Function dsCR_melhores_marcas_estoque(ByVal wn_registro As Integer, ByVal wn_loja As Integer, ByVal wn_grupo As Integer, ByVal tbCategorias As DataTable) As DataTable
         Dim wo As New List(Of Object)({"ploja", wn_loja, "pgrupo", wn_grupo})
-        Return a1_consulta(wn_registro, "select sum(estoque.qtde) as estoque_total,modelo.cod_marca as marca_codigo from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where (estoque.cod_loja=@ploja or @ploja=0) and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" &
-                           a1_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo) & " group by modelo.cod_marca", wo.ToArray)
+        Return wsb_consulta(wn_registro, "retorno", "select sum(estoque.qtde) as estoque_total,modelo.cod_marca as marca_codigo from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where (estoque.cod_loja=@ploja or @ploja=0) and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" &
+                           wsb_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo) & " group by modelo.cod_marca", wo.ToArray)
     End Function
 
     ' One brand per store: tbMarcasLoja (sales) and tbEstoqueLoja (stock).
     Public Function dsCR_melhores_marcas_detalheloja(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_marca As Integer, ByVal wn_grupo As Integer, ByVal tbCategorias As DataTable) As DataSet
         Dim ds As New DataSet
         Dim wo As New List(Of Object)({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "pmarca", wn_marca, "pgrupo", wn_grupo})
-        Dim wc_filtro As String = " and modelo.cod_marca=@pmarca and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" & a1_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo)
-        If Not a1_consulta_ds(wn_registro, ds, "tbMarcasLoja", "select " & a2_somas & ",CAST(0 AS int) AS unb_estoque,venda_cabec.cod_loja as loja_codigo" & a2_venda_modelo &
+        Dim wc_filtro As String = " and modelo.cod_marca=@pmarca and (modelo.cod_grupo=@pgrupo or @pgrupo=0)" & wsb_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo)
+        If Not wsb_consulta_ds(wn_registro, ds, "tbMarcasLoja", "select " & a2_somas & ",CAST(0 AS int) AS unb_estoque,venda_cabec.cod_loja as loja_codigo" & a2_venda_modelo &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal" & wc_filtro & " group by venda_cabec.cod_loja", wo.ToArray) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "tbEstoqueLoja", "select sum(estoque.qtde) as estoque_total,estoque.cod_loja as loja_codigo from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where 1=1" & wc_filtro & " group by estoque.cod_loja", wo.ToArray) Then
+           Not wsb_consulta_ds(wn_registro, ds, "tbEstoqueLoja", "select sum(estoque.qtde) as estoque_total,estoque.cod_loja as loja_codigo from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where 1=1" & wc_filtro & " group by estoque.cod_loja", wo.ToArray) Then
             Return New DataSet
         End If
         Return ds
@@ -103,7 +103,7 @@ Partial Module WebServiceLocal
         Dim wc_grupo As String = "modelo.codigo,modelo.descricao,marca.descricao,genero.descricao,categoria.descricao" & If(wl_cor, ",modelo_cor.codigo,modelo_cor.cor_aux,modelo_cor.precovenda,modelo_cor.precocusto,modelo_cor.dtrecebeult", "")
         Dim wc_estoque As String = If(wl_cor, "(select isnull(sum(estoque.qtde),0) from estoque inner join produto p2 on estoque.cod_produto=p2.codigo where p2.cod_modelocor=modelo_cor.codigo and (estoque.cod_loja=@ploja or @ploja=0))",
                                        "(select isnull(sum(estoque.qtde),0) from estoque where estoque.cod_modelo=modelo.codigo and (estoque.cod_loja=@ploja or @ploja=0))")
-        Dim tb As DataTable = a1_consulta(wn_registro, "select top (@ptop) marca.descricao as marca_descricao,modelo.descricao as modelo_descricao,genero.descricao as genero_descricao,categoria.descricao as categoria_descricao" &
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select top (@ptop) marca.descricao as marca_descricao,modelo.descricao as modelo_descricao,genero.descricao as genero_descricao,categoria.descricao as categoria_descricao" &
                                           If(wl_cor, ",modelo_cor.cor_aux,modelo_cor.precovenda,modelo_cor.precocusto,modelo_cor.dtrecebeult", ",cast('' as varchar(100)) as cor_aux,max(modelo_cor.precovenda) as precovenda,max(modelo_cor.precocusto) as precocusto,max(modelo_cor.dtrecebeult) as dtrecebeult") &
                                           ",modelo.codigo as codigo_modelo," & a2_somas & "," & wc_estoque & " as total_estoque,CAST(0 AS int) as dias_acabar,cast('' as varchar(7)) as mesano" & a2_venda_modelo &
                                           " inner join marca on modelo.cod_marca=marca.codigo left join genero on modelo.cod_genero=genero.codigo left join categoria on modelo.cod_categoria=categoria.codigo" &

@@ -4,7 +4,7 @@ Partial Module WebServiceLocal
     ' Orders due in the period (pedidos) and the buyers' quotas of the listed months (cotas: cod_comprador, cotatotal).
     Public Function dsCR_compras_e_cotas(ByVal wn_registro As Integer, ByVal wd_dtentrega1 As Date, ByVal wd_dtentrega2 As Date, ByVal tbMesAno As DataTable) As DataSet
         Dim ds As New DataSet
-        If Not a1_consulta_ds(wn_registro, ds, "pedidos", "select pedcompra.codigo,pedcompra.codigopedido,pedcompra.cod_comprador,comprador.descricao as comprador,pedcompra.dtentrega,pedcompra.vltotal,pedcompra.vltotal as valorbase" &
+        If Not wsb_consulta_ds(wn_registro, ds, "pedidos", "select pedcompra.codigo,pedcompra.codigopedido,pedcompra.cod_comprador,comprador.descricao as comprador,pedcompra.dtentrega,pedcompra.vltotal,pedcompra.vltotal as valorbase" &
                               ",pedcompra.dtentrega as dataref,cast('' as varchar(7)) as referencia from pedcompra left join comprador on pedcompra.cod_comprador=comprador.codigo" &
                               " where pedcompra.dtentrega>=@pinicio and pedcompra.dtentrega<@pfinal order by comprador.descricao,pedcompra.dtentrega", "pinicio", wd_dtentrega1.Date, "pfinal", wd_dtentrega2.Date.AddDays(1)) Then
             Return New DataSet
@@ -15,7 +15,7 @@ Partial Module WebServiceLocal
                 lin("referencia") = Format(CDate(lin("dtentrega")), "MM/yyyy")
             End If
         Next
-        Dim tbCotas As DataTable = a1_consulta(wn_registro, "select cod_comprador,mes,ano,cota from cota_comprador")
+        Dim tbCotas As DataTable = wsb_consulta(wn_registro, "retorno", "select cod_comprador,mes,ano,cota from cota_comprador")
         If tbCotas.Columns.Count = 0 Then Return New DataSet
         Dim tb As New DataTable("cotas")
         tb.Columns.Add("cod_comprador", GetType(Integer))
@@ -39,11 +39,11 @@ Partial Module WebServiceLocal
         Dim ds As New DataSet
         Dim wc_tab As String = a3_chave_tipo(wn_tipo)
         Dim wc_data As String = If(wn_tipodata = 1, "pedcompra.dtemissao", "pedcompra.dtentrega")
-        If Not a1_consulta_ds(wn_registro, ds, "compras", "select modelo.cod_" & wc_tab & " as codigo_geral," & wc_tab & ".descricao as descricao_geral,sum(pedcompra_item.qtde*pedcompra_item.precocusto) as valor_total" &
+        If Not wsb_consulta_ds(wn_registro, ds, "compras", "select modelo.cod_" & wc_tab & " as codigo_geral," & wc_tab & ".descricao as descricao_geral,sum(pedcompra_item.qtde*pedcompra_item.precocusto) as valor_total" &
                               " from pedcompra_item inner join pedcompra on pedcompra_item.cod_pedcompra=pedcompra.codigo inner join modelo on pedcompra_item.cod_modelo=modelo.codigo left join " & wc_tab & " on modelo.cod_" & wc_tab & "=" & wc_tab & ".codigo" &
                               " where " & wc_data & ">=@pinicio and " & wc_data & "<@pfinal and (pedcompra_item.cod_loja=@ploja or @ploja=0) group by modelo.cod_" & wc_tab & "," & wc_tab & ".descricao",
                               "pinicio", wd_iniciocompras.Date, "pfinal", wd_finalcompras.Date.AddDays(1), "ploja", wn_loja) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "vendas", "select modelo.cod_" & wc_tab & " as codigo_geral," & wc_tab & ".descricao as descricao_geral,sum(venda_item.qtde*venda_item.precoliquido) as valor_total" & a2_venda_modelo &
+           Not wsb_consulta_ds(wn_registro, ds, "vendas", "select modelo.cod_" & wc_tab & " as codigo_geral," & wc_tab & ".descricao as descricao_geral,sum(venda_item.qtde*venda_item.precoliquido) as valor_total" & a2_venda_modelo &
                               " left join " & wc_tab & " on modelo.cod_" & wc_tab & "=" & wc_tab & ".codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)" &
                               " group by modelo.cod_" & wc_tab & "," & wc_tab & ".descricao", "pinicio", wd_iniciovendas.Date, "pfinal", wd_finalvendas.Date, "ploja", wn_loja) Then
             Return New DataSet
@@ -58,10 +58,10 @@ Partial Module WebServiceLocal
                                  ByVal wc_extra As String, ByVal wo As List(Of Object), ByVal wc_campos As String, ByVal wc_join As String, ByVal wc_agrupar As String) As DataTable
         wo.AddRange({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "pmarca", wn_marca, "ptipo", wn_codtipo, "ploja", wn_loja})
         Dim wc_where As String = " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (modelo.cod_marca=@pmarca or @pmarca=0) and (venda_cabec.cod_tipo=@ptipo or @ptipo=0) and (venda_cabec.cod_loja=@ploja or @ploja=0)" & wc_extra
-        If wc_grupo = "V" Then wc_where &= a1_filtro_lista("modelo.cod_grupo", tbGrupos, "pgrupo", wo)
-        If wc_genero = "V" Then wc_where &= a1_filtro_lista("modelo.cod_genero", tbGeneros, "pgenero", wo)
-        If wc_categoria = "V" Then wc_where &= a1_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo)
-        Return a1_consulta(wn_registro, "select " & wc_campos & ",sum(venda_item.qtde) as qtde_total,count(distinct venda_cabec.codigo) as qtde_vendas,sum(venda_item.qtde*venda_item.precoliquido) as valor_total" &
+        If wc_grupo = "V" Then wc_where &= wsb_filtro_lista("modelo.cod_grupo", tbGrupos, "pgrupo", wo)
+        If wc_genero = "V" Then wc_where &= wsb_filtro_lista("modelo.cod_genero", tbGeneros, "pgenero", wo)
+        If wc_categoria = "V" Then wc_where &= wsb_filtro_lista("modelo.cod_categoria", tbCategorias, "pcategoria", wo)
+        Return wsb_consulta(wn_registro, "retorno", "select " & wc_campos & ",sum(venda_item.qtde) as qtde_total,count(distinct venda_cabec.codigo) as qtde_vendas,sum(venda_item.qtde*venda_item.precoliquido) as valor_total" &
                            ",sum(venda_item.qtde*venda_item.desconto_v) as desconto_total,sum(venda_item.qtde*venda_item.precocusto) as custo_total,sum(venda_item.qtde*isnull(modelo_cor.pontos,0)) as pontos_total" &
                            ",cast(0 as decimal(18,2)) as valor_PA,cast(0 as decimal(18,2)) as valor_TM,cast(0 as decimal(18,2)) as meta" & a2_venda_modelo & wc_join & wc_where & " group by " & wc_agrupar, wo.ToArray)
     End Function

@@ -3,7 +3,7 @@ Partial Module WebServiceLocal
 #Region "caixa e comissoes"
     ' Prefix shown before the instalment price ("" when no store has one).
     Public Function dsCadastros_Verifica_Prefixo(ByVal wn_registro As Integer) As String
-        Dim tb As DataTable = a1_consulta(wn_registro, "select top 1 prefixo_parcelamento from loja where isnull(prefixo_parcelamento,'')<>'' order by codigo")
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select top 1 prefixo_parcelamento from loja where isnull(prefixo_parcelamento,'')<>'' order by codigo")
         If tb.Rows.Count = 0 Then Return ""
         Return Trim(tb.Rows(0)(0))
     End Function
@@ -13,7 +13,7 @@ Partial Module WebServiceLocal
 
     ' Sales of one store in the period; grupo <> 0 keeps the sales paid with that payment group.
     Public Function dsCaixa_operacoes_venda(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer, ByVal wn_codgrupo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select venda_cabec.*" & a5_venda_campos & " from venda_cabec" & String.Format(a5_venda_join, "venda_cabec") &
+        Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.*" & a5_venda_campos & " from venda_cabec" & String.Format(a5_venda_join, "venda_cabec") &
                            " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja" &
                            " and (@pgrupo=0 or exists (select 1 from venda_financeiro where venda_financeiro.cod_origem=venda_cabec.codigo and venda_financeiro.cod_grupo=@pgrupo)) order by venda_cabec.dtvenda,venda_cabec.hrvenda",
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio, "pgrupo", wn_codgrupo)
@@ -22,7 +22,7 @@ Partial Module WebServiceLocal
     ' Cancelled sales of one store, by sale date (tipo 1) or cancel date (tipo 2).
     Public Function dsCaixa_operacoes_vendaEX(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer, ByVal wn_codgrupo As Integer, ByVal wn_tipo As Integer) As DataTable
         Dim wc_data As String = If(wn_tipo = 2, "venda_cabecex.dtcancela", "venda_cabecex.dtvenda")
-        Return a1_consulta(wn_registro, "select venda_cabecex.*" & a5_venda_campos & " from venda_cabecex" & String.Format(a5_venda_join, "venda_cabecex") &
+        Return wsb_consulta(wn_registro, "retorno", "select venda_cabecex.*" & a5_venda_campos & " from venda_cabecex" & String.Format(a5_venda_join, "venda_cabecex") &
                            " where " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal and venda_cabecex.cod_loja=@ploja" &
                            " and (@pgrupo=0 or exists (select 1 from venda_financeiroex where venda_financeiroex.cod_origem=venda_cabecex.codigo and venda_financeiroex.cod_grupo=@pgrupo)) order by " & wc_data,
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio, "pgrupo", wn_codgrupo)
@@ -30,7 +30,7 @@ Partial Module WebServiceLocal
 
     ' One row per payment of the store's sales in the period.
     Public Function dsCaixa_operacoes_venda_pagamento(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select venda_cabec.*,venda_financeiro.cod_grupo,venda_financeiro.valor,venda_pagto.descricao as pagto_descricao" & a5_venda_campos &
+        Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.*,venda_financeiro.cod_grupo,venda_financeiro.valor,venda_pagto.descricao as pagto_descricao" & a5_venda_campos &
                            " from venda_financeiro inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo left join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" & String.Format(a5_venda_join, "venda_cabec") &
                            " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja order by venda_cabec.dtvenda,venda_cabec.hrvenda",
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio)
@@ -38,26 +38,24 @@ Partial Module WebServiceLocal
 
     ' Cancels a sale: it moves with its items and payments to the ...ex tables and its items go back to the store's stock.
     Public Function dsCaixa_CancelarVenda(ByVal wn_registro As Integer, ByVal wn_codigoloja As Integer, ByVal wn_chaveretaguarda As Integer) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wo() As Object = {"pcodigo", wn_chaveretaguarda, "ploja", wn_codigoloja, "pdtcancela", Today, "phrcancela", Now.TimeOfDay}
-                                             If a1_cmd(cn, tr, "insert into venda_cabecex (codigo,cod_loja,dtvenda,hrvenda,tiposn,bccomissao,cod_tipo,cod_usuario,cod_vendedor,codcliente,cpfcnpj,estacao,pedido,valemercadoria,vldesconto,vlliquido,cod_funcionario,dtcancela,hrcancela,motivocancela)" &
+                                             If wsb_exec(cm, "insert into venda_cabecex (codigo,cod_loja,dtvenda,hrvenda,tiposn,bccomissao,cod_tipo,cod_usuario,cod_vendedor,codcliente,cpfcnpj,estacao,pedido,valemercadoria,vldesconto,vlliquido,cod_funcionario,dtcancela,hrcancela,motivocancela)" &
                                                            " select codigo,cod_loja,dtvenda,hrvenda,tiposn,bccomissao,cod_tipo,cod_usuario,cod_vendedor,codcliente,cpfcnpj,estacao,pedido,valemercadoria,vldesconto,vlliquido,cod_funcionario,@pdtcancela,@phrcancela,'RETAGUARDA'" &
-                                                           " from venda_cabec where codigo=@pcodigo and cod_loja=@ploja", wo).ExecuteNonQuery() = 0 Then
+                                                           " from venda_cabec where codigo=@pcodigo and cod_loja=@ploja", wo) = 0 Then
                                                  Throw New Exception("Venda não encontrada.")
                                              End If
-                                             Dim tbItens As New DataTable
-                                             Dim da As New SqlClient.SqlDataAdapter(a1_cmd(cn, tr, "select cod_produto,sum(qtde) as qtde from venda_item where cod_venda=@pcodigo group by cod_produto", wo))
-                                             da.Fill(tbItens)
+                                             Dim tbItens As DataTable = wsb_tabela(cm, "", "select cod_produto,sum(qtde) as qtde from venda_item where cod_venda=@pcodigo group by cod_produto", wo)
                                              For Each item As DataRow In tbItens.Rows
-                                                 a1_cmd(cn, tr, "update estoque set qtde=qtde+@pqtde where cod_loja=@ploja and cod_produto=@pproduto", "pqtde", item("qtde"), "ploja", wn_codigoloja, "pproduto", item("cod_produto")).ExecuteNonQuery()
+                                                 wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@ploja and cod_produto=@pproduto", "pqtde", item("qtde"), "ploja", wn_codigoloja, "pproduto", item("cod_produto"))
                                              Next
-                                             a1_cmd(cn, tr, "insert into venda_itemex (cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v) select cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v from venda_item where cod_venda=@pcodigo", wo).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "insert into venda_financeiroex (cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu) select cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu from venda_financeiro where cod_origem=@pcodigo", wo).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "delete from venda_financeiro where cod_origem=@pcodigo", wo).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "delete from venda_item where cod_venda=@pcodigo", wo).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "delete from venda_cabec where codigo=@pcodigo", wo).ExecuteNonQuery()
-                                             Return wn_chaveretaguarda
-                                         End Function)
+                                             wsb_exec(cm, "insert into venda_itemex (cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v) select cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v from venda_item where cod_venda=@pcodigo", wo)
+                                             wsb_exec(cm, "insert into venda_financeiroex (cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu) select cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu from venda_financeiro where cod_origem=@pcodigo", wo)
+                                             wsb_exec(cm, "delete from venda_financeiro where cod_origem=@pcodigo", wo)
+                                             wsb_exec(cm, "delete from venda_item where cod_venda=@pcodigo", wo)
+                                             wsb_exec(cm, "delete from venda_cabec where codigo=@pcodigo", wo)
+                                             rr("codigo") = wn_chaveretaguarda
+                                         End Sub)
     End Function
 
     ' Store orders of the period by order date (tipo 1) or cancel date: pedido_cabec, pedido_item and
@@ -66,9 +64,9 @@ Partial Module WebServiceLocal
         Dim ds As New DataSet
         Dim wc_where As String = If(wn_tipo = 2, " where pedido_cabec.datacancela>=@pinicio and pedido_cabec.datacancela<=@pfinal", " where pedido_cabec.data>=@pinicio and pedido_cabec.data<=@pfinal")
         Dim wo() As Object = {"pinicio", wd_inicio, "pfinal", wd_final}
-        If Not a1_consulta_ds(wn_registro, ds, "pedido_cabec", "select pedido_cabec.* from pedido_cabec" & wc_where & " order by pedido_cabec.data", wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "pedido_item", "select pedido_item.* from pedido_item inner join pedido_cabec on pedido_item.cod_pedido=pedido_cabec.codigo" & wc_where, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "pedido_produto", "select pedido_item.*,pedido_cabec.codigopedloja,pedido_cabec.data,pedido_cabec.cod_vendedor,pedido_cabec.cod_status,pedido_cabec.cod_vendatipo,marca.descricao as marca_descricao" &
+        If Not wsb_consulta_ds(wn_registro, ds, "pedido_cabec", "select pedido_cabec.* from pedido_cabec" & wc_where & " order by pedido_cabec.data", wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "pedido_item", "select pedido_item.* from pedido_item inner join pedido_cabec on pedido_item.cod_pedido=pedido_cabec.codigo" & wc_where, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "pedido_produto", "select pedido_item.*,pedido_cabec.codigopedloja,pedido_cabec.data,pedido_cabec.cod_vendedor,pedido_cabec.cod_status,pedido_cabec.cod_vendatipo,marca.descricao as marca_descricao" &
                               ",modelo.descricao as modelo_descricao,modelo.cod_unidade,modelo_cor.cor_aux,tamanho.descricao as tamanho_descricao,categoria.descricao as categoria_descricao" &
                               " from pedido_item inner join pedido_cabec on pedido_item.cod_pedido=pedido_cabec.codigo" & String.Format(a3_produto_modelo, "pedido_item") &
                               " left join marca on modelo.cod_marca=marca.codigo left join tamanho on produto.cod_tamanho=tamanho.codigo left join categoria on modelo.cod_categoria=categoria.codigo" & wc_where, wo) Then
@@ -99,18 +97,18 @@ Partial Module WebServiceLocal
         Dim wc_somas As String = ",sum(venda_item.qtde) as qtde_total,count(distinct venda_item.cod_venda) as qtde_vendas,sum(venda_item.qtde*venda_item.precoliquido) as valor_total,sum(venda_item.qtde*venda_item.desconto_v) as desconto_total"
         Dim wo() As Object = {"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_codloja, "piniciotipo", 0, "pfinaltipo", 10, "pmes1", wd_inicio.Year * 100 + wd_inicio.Month, "pmes2", If(wl_mensal, wd_final.Year * 100 + wd_final.Month, wd_inicio.Year * 100 + wd_inicio.Month)}
         Dim wo_troca() As Object = {"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_codloja, "piniciotipo", 1, "pfinaltipo", 1}
-        If Not a1_consulta_ds(wn_registro, ds, "consulta", wc_select & wc_somas & ",CAST(0 AS int) AS qtde_totalsemtroca,CAST(0 AS int) AS qtde_vendassemtroca,cast(0 as decimal(18,2)) as valor_basecalculo,cast('' as varchar(7)) as anomes" & wc_where, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "semtroca", wc_select & wc_somas & wc_where, wo_troca) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "valores_base", wc_select & ",sum(venda_cabec.bccomissao) as base_calculo from venda_cabec inner join vendedor on venda_cabec.cod_vendedor=vendedor.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja" &
+        If Not wsb_consulta_ds(wn_registro, ds, "consulta", wc_select & wc_somas & ",CAST(0 AS int) AS qtde_totalsemtroca,CAST(0 AS int) AS qtde_vendassemtroca,cast(0 as decimal(18,2)) as valor_basecalculo,cast('' as varchar(7)) as anomes" & wc_where, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "semtroca", wc_select & wc_somas & wc_where, wo_troca) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "valores_base", wc_select & ",sum(venda_cabec.bccomissao) as base_calculo from venda_cabec inner join vendedor on venda_cabec.cod_vendedor=vendedor.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja" &
                               wc_vendedor & " group by venda_cabec.cod_vendedor" & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "metas_loja", "select * from metas_loja where cod_loja=@ploja and ano*100+mes>=@pmes1 and ano*100+mes<=@pmes2" & If(wl_meta, "", " and 1=0"), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "metas_vendedor", "select * from metas_loja_vendedor where cod_loja=@ploja and ano*100+mes>=@pmes1 and ano*100+mes<=@pmes2" & If(wl_meta, "", " and 1=0"), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "loja_configcomissao", "select * from loja_configcomissao where cod_loja=@ploja", wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "vendedores", "select * from vendedor where cod_loja=@ploja" & wc_vendedor & " order by descricao", wo) Then
+           Not wsb_consulta_ds(wn_registro, ds, "metas_loja", "select * from metas_loja where cod_loja=@ploja and ano*100+mes>=@pmes1 and ano*100+mes<=@pmes2" & If(wl_meta, "", " and 1=0"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "metas_vendedor", "select * from metas_loja_vendedor where cod_loja=@ploja and ano*100+mes>=@pmes1 and ano*100+mes<=@pmes2" & If(wl_meta, "", " and 1=0"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "loja_configcomissao", "select * from loja_configcomissao where cod_loja=@ploja", wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "vendedores", "select * from vendedor where cod_loja=@ploja" & wc_vendedor & " order by descricao", wo) Then
             Return New DataSet
         End If
         For Each wc_tabela As String In {"loja_pa", "loja_tm", "loja_pecas", "loja_atendimentos", "loja_ponta", "loja_premio"}
-            If Not a1_consulta_ds(wn_registro, ds, wc_tabela, "select * from " & wc_tabela & " where cod_loja=@ploja order by faixa", wo) Then Return New DataSet
+            If Not wsb_consulta_ds(wn_registro, ds, wc_tabela, "select * from " & wc_tabela & " where cod_loja=@ploja order by faixa", wo) Then Return New DataSet
         Next
         For Each lin As DataRow In ds.Tables("consulta").Rows
             Dim wc_filtro As String = "cod_vendedor=" & lin("cod_vendedor") & If(wl_mensal, " and ano=" & lin("ano") & " and mes=" & lin("mes"), "")

@@ -4,7 +4,7 @@ Partial Module WebServiceLocal
     ' Orders of the suppliers wn_codfornecedor1 to 2 by delivery (tipodata 1) or issue date; model and store 0 = all.
     Public Function dsCompra_pedcompra_consulta_filtros_novo(ByVal wn_registro As Integer, ByVal wn_codfornecedor1 As Integer, ByVal wn_codfornecedor2 As Integer, ByVal wn_tipodata As Integer, ByVal wd_data1 As Date, ByVal wd_data2 As Date, ByVal wn_codigomodelo As Integer, ByVal wn_codloja As Integer) As DataTable
         Dim wc_data As String = If(wn_tipodata = 1, "pedcompra.dtentrega", "pedcompra.dtemissao")
-        Return a1_consulta(wn_registro, "select pedcompra.*,fornecedor.fantasia,cast(0 as decimal(18,2)) as valorrecebidoitem,cast(0 as decimal(18,2)) as valorreceberitem from pedcompra inner join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo" &
+        Return wsb_consulta(wn_registro, "retorno", "select pedcompra.*,fornecedor.fantasia,cast(0 as decimal(18,2)) as valorrecebidoitem,cast(0 as decimal(18,2)) as valorreceberitem from pedcompra inner join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo" &
                            " where pedcompra.cod_fornecedor>=@pfornecedor1 and pedcompra.cod_fornecedor<=@pfornecedor2 and " & wc_data & ">=@pdata1 and " & wc_data & "<@pdata2" &
                            " and (@pmodelo=0 or exists (select 1 from pedcompra_item where pedcompra_item.cod_pedcompra=pedcompra.codigo and pedcompra_item.cod_modelo=@pmodelo))" &
                            " and (@ploja=0 or exists (select 1 from pedcompra_item where pedcompra_item.cod_pedcompra=pedcompra.codigo and pedcompra_item.cod_loja=@ploja)) order by pedcompra.codigopedido",
@@ -13,7 +13,7 @@ Partial Module WebServiceLocal
 
     ' Value received and still to receive (at cost) of each listed order (cod_pedcompra).
     Public Function dsCompra_Atualizar_Valor_Recebido(ByVal wn_registro As Integer, ByVal tbListaPedidos As DataTable) As DataTable
-        Dim tb As DataTable = a1_consulta(wn_registro, "select cod_pedcompra,sum(recebido*precocusto) as valorrecebidoitem,sum(saldo*precocusto) as valorreceberitem from pedcompra_item group by cod_pedcompra")
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select cod_pedcompra,sum(recebido*precocusto) as valorrecebidoitem,sum(saldo*precocusto) as valorreceberitem from pedcompra_item group by cod_pedcompra")
         If tb.Columns.Count = 0 Then Return tb
         Dim wl_lista As New HashSet(Of Integer)
         For Each lin As DataRow In tbListaPedidos.Rows
@@ -26,12 +26,12 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function dsCompra_pedcompra_recebecabec_pedcompra(ByVal wn_registro As Integer, ByVal wn_cod_pedcompra As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select * from pedcompra_recebecabec where cod_pedcompra=@pcod_pedcompra order by data", "pcod_pedcompra", wn_cod_pedcompra)
+        Return wsb_consulta(wn_registro, "retorno", "select * from pedcompra_recebecabec where cod_pedcompra=@pcod_pedcompra order by data", "pcod_pedcompra", wn_cod_pedcompra)
     End Function
 
     ' Balance of each bank account: credits less debits of its statement.
     Public Function dsConsulta_saldos_contas_correntes(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select cp_contacorrente.codigo,cp_contacorrente.descricao,isnull((select sum(isnull(valorc,0)-isnull(valord,0)) from cp_extrato where cp_extrato.cod_cc=cp_contacorrente.codigo),0) as saldo from cp_contacorrente order by cp_contacorrente.descricao")
+        Return wsb_consulta(wn_registro, "retorno", "select cp_contacorrente.codigo,cp_contacorrente.descricao,isnull((select sum(isnull(valorc,0)-isnull(valord,0)) from cp_extrato where cp_extrato.cod_cc=cp_contacorrente.codigo),0) as saldo from cp_contacorrente order by cp_contacorrente.descricao")
     End Function
 
     ' Key columns of the management reports: grupo and categoria, or grupo alone.
@@ -43,13 +43,13 @@ Partial Module WebServiceLocal
     Private Function a6_vendas(ByVal wn_registro As Integer, ByVal ds As DataSet, ByVal wc_nome As String, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wc_filtro As String, ByVal wo As List(Of Object), ByVal wc_chave As String, Optional ByVal wc_alias As String = "") As Boolean
         Dim wp As New List(Of Object)(wo)
         wp.AddRange({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date})
-        Return a1_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & wc_alias & ",sum(venda_item.qtde*venda_item.precoliquido) as valorvenda,sum(venda_item.qtde) as qtdvendida,sum(venda_item.qtde*venda_item.precocusto) as custototal" & a2_venda_modelo &
+        Return wsb_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & wc_alias & ",sum(venda_item.qtde*venda_item.precoliquido) as valorvenda,sum(venda_item.qtde) as qtdvendida,sum(venda_item.qtde*venda_item.precocusto) as custototal" & a2_venda_modelo &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and modelo.cod_grupo is not null" & wc_filtro.Replace("{loja}", "venda_cabec.cod_loja") & " group by " & wc_chave, wp.ToArray)
     End Function
 
     ' Current stock per key: totalquantidade, totalcusto, totalvenda.
     Private Function a6_estoque(ByVal wn_registro As Integer, ByVal ds As DataSet, ByVal wc_filtro As String, ByVal wo As List(Of Object), ByVal wc_chave As String) As Boolean
-        Return a1_consulta_ds(wn_registro, ds, "estoqueatual", "select " & wc_chave & If(wc_chave = "", "", ",") & "isnull(sum(estoque.qtde),0) as totalquantidade,isnull(sum(estoque.qtde*modelo_cor.precocusto),0) as totalcusto,isnull(sum(estoque.qtde*modelo_cor.precovenda),0) as totalvenda from estoque" &
+        Return wsb_consulta_ds(wn_registro, ds, "estoqueatual", "select " & wc_chave & If(wc_chave = "", "", ",") & "isnull(sum(estoque.qtde),0) as totalquantidade,isnull(sum(estoque.qtde*modelo_cor.precocusto),0) as totalcusto,isnull(sum(estoque.qtde*modelo_cor.precovenda),0) as totalvenda from estoque" &
                               String.Format(a3_produto_modelo, "estoque") & " where modelo.cod_grupo is not null" & wc_filtro.Replace("{loja}", "estoque.cod_loja") & If(wc_chave = "", "", " group by " & wc_chave), wo.ToArray)
     End Function
 
@@ -58,7 +58,7 @@ Partial Module WebServiceLocal
         Dim wp As New List(Of Object)(wo)
         wp.AddRange({"pdesde", wd_desde.Date})
         Dim wc_qtde As String = "(case when estoquecctipo.operacao='S' then -abs(estoquecc.qtde) when estoquecctipo.operacao='E' then abs(estoquecc.qtde) else estoquecc.qtde end)"
-        Return a1_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & If(wc_chave = "", "", ",") & "isnull(sum(" & wc_qtde & "),0) as quantidade,isnull(sum(" & wc_qtde & "),0) as totalquantidade,isnull(sum(" & wc_qtde & "*modelo_cor.precocusto),0) as valorcusto" &
+        Return wsb_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & If(wc_chave = "", "", ",") & "isnull(sum(" & wc_qtde & "),0) as quantidade,isnull(sum(" & wc_qtde & "),0) as totalquantidade,isnull(sum(" & wc_qtde & "*modelo_cor.precocusto),0) as valorcusto" &
                               ",isnull(sum(" & wc_qtde & "*modelo_cor.precovenda),0) as valorvenda from estoquecc left join estoquecctipo on estoquecc.cod_tipo=estoquecctipo.codigo" & String.Format(a3_produto_modelo, "estoquecc") &
                               " where estoquecc.dtmovimento>=@pdesde and modelo.cod_grupo is not null" & wc_filtro.Replace("{loja}", "estoquecc.cod_loja") & If(wc_chave = "", "", " group by " & wc_chave), wp.ToArray)
     End Function
@@ -67,7 +67,7 @@ Partial Module WebServiceLocal
     Private Function a6_pedidos(ByVal wn_registro As Integer, ByVal ds As DataSet, ByVal wc_nome As String, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wc_filtro As String, ByVal wo As List(Of Object), ByVal wc_chave As String) As Boolean
         Dim wp As New List(Of Object)(wo)
         wp.AddRange({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date})
-        Return a1_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & ",sum(pedcompra_item.qtde*pedcompra_item.precocusto) as totalpedido,sum(pedcompra_item.qtde) as totalpedidoqtd from pedcompra_item inner join pedcompra on pedcompra_item.cod_pedcompra=pedcompra.codigo" &
+        Return wsb_consulta_ds(wn_registro, ds, wc_nome, "select " & wc_chave & ",sum(pedcompra_item.qtde*pedcompra_item.precocusto) as totalpedido,sum(pedcompra_item.qtde) as totalpedidoqtd from pedcompra_item inner join pedcompra on pedcompra_item.cod_pedcompra=pedcompra.codigo" &
                               " inner join modelo on pedcompra_item.cod_modelo=modelo.codigo where pedcompra.dtentrega>=@pinicio and pedcompra.dtentrega<=@pfinal and modelo.cod_grupo is not null" & wc_filtro.Replace("{loja}", "pedcompra_item.cod_loja") & " group by " & wc_chave, wp.ToArray)
     End Function
 
@@ -77,7 +77,7 @@ Partial Module WebServiceLocal
         For Each wc_col As String In wc_colunas.Split(","c)
             wc_campos &= ",cast(0 as decimal(18,2)) as " & wc_col
         Next
-        Return a1_consulta_ds(wn_registro, ds, "grupocategoria", "select grupo.codigo as grupo" & If(wl_categoria, ",categoria.codigo as categoria", "") & wc_campos & " from grupo" & If(wl_categoria, ",categoria order by grupo.codigo,categoria.codigo", " order by grupo.codigo"))
+        Return wsb_consulta_ds(wn_registro, ds, "grupocategoria", "select grupo.codigo as grupo" & If(wl_categoria, ",categoria.codigo as categoria", "") & wc_campos & " from grupo" & If(wl_categoria, ",categoria order by grupo.codigo,categoria.codigo", " order by grupo.codigo"))
     End Function
 
     Private Const a6_colunas_evrovia As String = "vanterior,vatual,qtdanterior,qtdatual,custoanterior,custoatual,custoestoquehoje,qtdestoquehoje,ehojevenda,eatualcusto,eatualvenda,qtdestoqueatual,eanteriorcusto,eanteriorvenda,qtdestoqueanterior," &
@@ -89,7 +89,7 @@ Partial Module WebServiceLocal
     Private Function a6_evrovia(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wd_iniciocompara As Date, ByVal wd_finalcompara As Date, ByVal tbLojas As DataTable, ByVal wl_categoria As Boolean) As DataSet
         Dim ds As New DataSet
         Dim wo As New List(Of Object)
-        Dim wc_filtro As String = a1_filtro_lista("{loja}", tbLojas, "ploja", wo)
+        Dim wc_filtro As String = wsb_filtro_lista("{loja}", tbLojas, "ploja", wo)
         Dim wc_chave As String = a6_chave(wl_categoria)
         If Not a6_grupocategoria(wn_registro, ds, wl_categoria, a6_colunas_evrovia) OrElse
            Not a6_vendas(wn_registro, ds, "vendasatual", wd_inicio, wd_final, wc_filtro, wo, wc_chave) OrElse
@@ -120,7 +120,7 @@ Partial Module WebServiceLocal
     Public Function dsConsultas_Open(ByVal wn_registro As Integer, ByVal wd_data As Date, ByVal wn_loja As Integer, ByVal tbLojas As DataTable) As DataSet
         Dim ds As New DataSet
         Dim wo As New List(Of Object)
-        Dim wc_filtro As String = If(wn_loja = 1, a1_filtro_lista("{loja}", tbLojas, "ploja", wo), "")
+        Dim wc_filtro As String = If(wn_loja = 1, wsb_filtro_lista("{loja}", tbLojas, "ploja", wo), "")
         Dim wc_chave As String = a6_chave(True)
         Dim wd_inicio As Date = New Date(wd_data.Year, wd_data.Month, 1)
         Dim wd_final As Date = wd_inicio.AddMonths(1).AddDays(-1)
@@ -164,7 +164,7 @@ Partial Module WebServiceLocal
         Dim wo() As Object = {"pinicio", wd_inicio.Date, "pfinal", wd_final.Date}
         Dim wc_periodo As String = " venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal"
         Dim wc_pagto As String = "isnull((select sum(venda_financeiro.valor) from venda_financeiro inner join venda_cabec vc on venda_financeiro.cod_origem=vc.codigo where vc.cod_loja=venda_cabec.cod_loja and vc.dtvenda>=@pinicio and vc.dtvenda<=@pfinal and {0}),0)"
-        If Not a1_consulta_ds(wn_registro, ds, "principal", "select venda_cabec.cod_loja,sum(venda_cabec.vlliquido) as valor_total,count(*) as qtde_vendas" &
+        If Not wsb_consulta_ds(wn_registro, ds, "principal", "select venda_cabec.cod_loja,sum(venda_cabec.vlliquido) as valor_total,count(*) as qtde_vendas" &
                               ",isnull((select sum(venda_item.qtde) from venda_item inner join venda_cabec vc on venda_item.cod_venda=vc.codigo where vc.cod_loja=venda_cabec.cod_loja and vc.dtvenda>=@pinicio and vc.dtvenda<=@pfinal),0) as qtde_total" &
                               ",count(distinct venda_cabec.cod_vendedor) as vendedores," & String.Format(wc_pagto, "venda_financeiro.cod_grupo=1") & " as avistavalor," & String.Format(wc_pagto, "venda_financeiro.cod_grupo=2") & " as cartaovalor" &
                               "," & String.Format(wc_pagto, "isnull(venda_financeiro.cod_grupo,0) not in (1,2)") & " as outrosvalor,sum(case when venda_cabec.cod_funcionario>0 then venda_cabec.vlliquido else 0 end) as funcionarios" &
@@ -172,7 +172,7 @@ Partial Module WebServiceLocal
                               ",cast(0 as decimal(18,2)) as avistapor,cast(0 as decimal(18,2)) as cartaopor,cast(0 as decimal(18,2)) as outrospor,cast(0 as decimal(18,2)) as funcionariospor,cast(0 as decimal(18,2)) as extra,cast(0 as decimal(18,2)) as extrapor" &
                               ",cast(0 as decimal(18,2)) as participa1,cast(0 as decimal(18,2)) as participa2,cast(0 as decimal(18,2)) as participa3,cast(0 as decimal(18,2)) as participa4,cast(0 as decimal(18,2)) as participa5,cast(0 as decimal(18,2)) as prazogeral" &
                               " from venda_cabec where" & wc_periodo & " group by venda_cabec.cod_loja order by venda_cabec.cod_loja", wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "somamedia", "select case when venda_financeiro.cod_grupo=1 then 1 when venda_financeiro.cod_grupo=2 then 2 else 3 end as codaux" &
+           Not wsb_consulta_ds(wn_registro, ds, "somamedia", "select case when venda_financeiro.cod_grupo=1 then 1 when venda_financeiro.cod_grupo=2 then 2 else 3 end as codaux" &
                               ",isnull(sum(venda_financeiro.valor*datediff(day,venda_cabec.dtvenda,venda_financeiro.data))/nullif(sum(venda_financeiro.valor),0),0) as mediadias" &
                               " from venda_financeiro inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo where" & wc_periodo &
                               " group by case when venda_financeiro.cod_grupo=1 then 1 when venda_financeiro.cod_grupo=2 then 2 else 3 end", wo) Then

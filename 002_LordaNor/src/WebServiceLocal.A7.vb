@@ -8,12 +8,12 @@ Partial Module WebServiceLocal
             " from defeito left join clientes on defeito.codcliente=clientes.codigo where (defeito.cod_lojasaida=@ploja or @ploja=0) and (defeito.cod_status=@pstatus or @pstatus=0)"
         If wl_periodo Then wc_sql &= " and defeito.dtemissao>=@pinicio and defeito.dtemissao<=@pfinal"
         If wl_analisecliente Then wc_sql &= " and defeito.analisecliente=1"
-        Return a1_consulta(wn_registro, wc_sql & " order by defeito.codigo", "ploja", wn_codloja, "pstatus", wn_codstatus, "pinicio", wd_dtemissao1.Date, "pfinal", wd_dtemissao2.Date)
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by defeito.codigo", "ploja", wn_codloja, "pstatus", wn_codstatus, "pinicio", wd_dtemissao1.Date, "pfinal", wd_dtemissao2.Date)
     End Function
 
     ' Statement lines of one bank account in the period.
     Public Function dsEntradasSaidasCC_Detalhado(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codconta As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo,data,hora,descricao as descricaoauxiliar,isnull(valorc,0) as valorentrada,isnull(valord,0) as valorsaida,cod_titulo from cp_extrato where cod_cc=@pconta and data>=@pinicio and data<@pfinal order by data,codigo",
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,data,hora,descricao as descricaoauxiliar,isnull(valorc,0) as valorentrada,isnull(valord,0) as valorsaida,cod_titulo from cp_extrato where cod_cc=@pconta and data>=@pinicio and data<@pfinal order by data,codigo",
                            "pconta", wn_codconta, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1))
     End Function
 
@@ -23,7 +23,7 @@ Partial Module WebServiceLocal
 
     ' The sent rows (cor_aux, fantasia, cod_modelocor, codigo = store) with the last receiving date filled in.
     Public Function dsEstoque_consulta_recebimentos(ByVal wn_registro As Integer, ByVal tb As DataTable) As DataTable
-        Dim tbDatas As DataTable = a1_consulta(wn_registro, a7_recebimentos & " group by produto.cod_modelocor,pedcompra_recebecabec.cod_loja")
+        Dim tbDatas As DataTable = wsb_consulta(wn_registro, "retorno", a7_recebimentos & " group by produto.cod_modelocor,pedcompra_recebecabec.cod_loja")
         If tbDatas.Columns.Count = 0 Then Return tbDatas
         Dim tbRetorno As DataTable = tb.Copy
         tbRetorno.TableName = "retorno"
@@ -37,7 +37,7 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function dsEstoque_consulta_recebimentos_pelo_modelo(ByVal wn_registro As Integer, ByVal wn_codigomodelo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select modelo_cor.cor_aux,loja.fantasia,modelo_cor.codigo as cod_modelocor,loja.codigo,max(pedcompra_recebecabec.data) as data from pedcompra_recebeitens" &
+        Return wsb_consulta(wn_registro, "retorno", "select modelo_cor.cor_aux,loja.fantasia,modelo_cor.codigo as cod_modelocor,loja.codigo,max(pedcompra_recebecabec.data) as data from pedcompra_recebeitens" &
                            " inner join pedcompra_recebecabec on pedcompra_recebeitens.cod_recebecabec=pedcompra_recebecabec.codigo inner join produto on pedcompra_recebeitens.cod_produto=produto.codigo" &
                            " inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join loja on pedcompra_recebecabec.cod_loja=loja.codigo where modelo_cor.cod_modelo=@pmodelo" &
                            " group by modelo_cor.cor_aux,loja.fantasia,modelo_cor.codigo,loja.codigo order by modelo_cor.cor_aux,loja.fantasia", "pmodelo", wn_codigomodelo)
@@ -45,19 +45,19 @@ Partial Module WebServiceLocal
 
     ' Stock rows of one model at the two stores of a transfer.
     Public Function dsEstoque_estoque_transferencia(ByVal wn_registro As Integer, ByVal wn_cod_loja1 As Integer, ByVal wn_cod_loja2 As Integer, ByVal wn_cod_modelo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select * from estoque where cod_modelo=@pmodelo and (cod_loja=@ploja1 or cod_loja=@ploja2)", "pmodelo", wn_cod_modelo, "ploja1", wn_cod_loja1, "ploja2", wn_cod_loja2)
+        Return wsb_consulta(wn_registro, "retorno", "select * from estoque where cod_modelo=@pmodelo and (cod_loja=@ploja1 or cod_loja=@ploja2)", "pmodelo", wn_cod_modelo, "ploja1", wn_cod_loja1, "ploja2", wn_cod_loja2)
     End Function
 
     ' Sales of the month per store, for the projection.
     Public Function dsFinanceiro_acompanhamento_dravevex(ByVal wn_registro As Integer, ByVal wn_mes As Integer, ByVal wn_ano As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select venda_cabec.cod_loja,loja.siglaloja,sum(venda_cabec.vlliquido) as total_vendas,cast(0 as decimal(18,2)) as projecao from venda_cabec inner join loja on venda_cabec.cod_loja=loja.codigo" &
+        Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.cod_loja,loja.siglaloja,sum(venda_cabec.vlliquido) as total_vendas,cast(0 as decimal(18,2)) as projecao from venda_cabec inner join loja on venda_cabec.cod_loja=loja.codigo" &
                            " where month(venda_cabec.dtvenda)=@pmes and year(venda_cabec.dtvenda)=@pano group by venda_cabec.cod_loja,loja.siglaloja order by venda_cabec.cod_loja", "pmes", wn_mes, "pano", wn_ano)
     End Function
 
     ' Stock per store and model with NCM and values (modelos), for the SPED inventory.
     Public Function dsFinanceiro_carregar_sped(ByVal wn_registro As Integer) As DataSet
         Dim ds As New DataSet
-        If Not a1_consulta_ds(wn_registro, ds, "modelos", "select estoque.cod_loja,modelo.codigo,modelo.descricao,modelo.ncm,categoria.ncmpadrao,sum(estoque.qtde) as total_estoque,max(modelo_cor.precocusto) as preco_custo,max(modelo_cor.precovenda) as preco_venda" &
+        If Not wsb_consulta_ds(wn_registro, ds, "modelos", "select estoque.cod_loja,modelo.codigo,modelo.descricao,modelo.ncm,categoria.ncmpadrao,sum(estoque.qtde) as total_estoque,max(modelo_cor.precocusto) as preco_custo,max(modelo_cor.precovenda) as preco_venda" &
                               ",sum(estoque.qtde*modelo_cor.precocusto) as total_custo from estoque" & String.Format(a3_produto_modelo, "estoque") & " left join categoria on modelo.cod_categoria=categoria.codigo" &
                               " group by estoque.cod_loja,modelo.codigo,modelo.descricao,modelo.ncm,categoria.ncmpadrao having sum(estoque.qtde)>0 order by estoque.cod_loja,modelo.descricao") Then
             Return New DataSet
@@ -70,7 +70,7 @@ Partial Module WebServiceLocal
     Public Function dsFinanceiro_consulta_conciliacao(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_tipodata As Integer, ByVal wn_status As Integer) As DataSet
         Dim ds As New DataSet
         Dim wc_data As String = If(wn_tipodata = 2, "venda_cabec.dtvenda", If(wn_tipodata = 3, "venda_parcelas.dtpagamento", "venda_parcelas.vencimento"))
-        If Not a1_consulta_ds(wn_registro, ds, "detalhado", "select venda_parcelas.codigo,venda_cabec.codigo as codigovenda,venda_cabec.dtvenda,venda_cabec.cod_loja,venda_financeiro.codigo as codigofinanceiro,venda_financeiro.cod_pagto,venda_financeiro.valor as valorfinanceiro" &
+        If Not wsb_consulta_ds(wn_registro, ds, "detalhado", "select venda_parcelas.codigo,venda_cabec.codigo as codigovenda,venda_cabec.dtvenda,venda_cabec.cod_loja,venda_financeiro.codigo as codigofinanceiro,venda_financeiro.cod_pagto,venda_financeiro.valor as valorfinanceiro" &
                               ",venda_financeiro.cod_grupo,venda_parcelas.vencimento,venda_parcelas.nparcela,venda_parcelas.qtdparcelas,venda_parcelas.valorbruto,venda_parcelas.taxa,venda_parcelas.valorliquido,venda_parcelas.cod_conta,venda_parcelas.nsu as NSU" &
                               ",venda_parcelas.cod_status,venda_parcelas.dtpagamento from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo" &
                               " where " & wc_data & ">=@pinicio and " & wc_data & "<@pfinal and (venda_parcelas.cod_status=@pstatus or @pstatus<1 or @pstatus>3) order by venda_parcelas.vencimento",
@@ -108,7 +108,7 @@ Partial Module WebServiceLocal
             " from pedcompra inner join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo inner join formapagto on pedcompra.cod_formapagto=formapagto.codigo inner join formapagto_dias on formapagto_dias.cod_formapagto=formapagto.codigo" &
             " left join comprador on pedcompra.cod_comprador=comprador.codigo where dateadd(day,formapagto_dias.qtde,pedcompra.dtentrega)>=@pinicio and dateadd(day,formapagto_dias.qtde,pedcompra.dtentrega)<@pfinal and (pedcompra.cod_comprador=@pcomprador or @pcomprador=0)"
         If wl_dataentrega Then wc_sql &= " and pedcompra.dtentrega>=@pentrega1 and pedcompra.dtentrega<@pentrega2"
-        If Not a1_consulta_ds(wn_registro, ds, "pedidos", wc_sql & " order by dtvencimento", "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pcomprador", wn_comprador,
+        If Not wsb_consulta_ds(wn_registro, ds, "pedidos", wc_sql & " order by dtvencimento", "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pcomprador", wn_comprador,
                               "pentrega1", wd_entregainicio.Date, "pentrega2", wd_entregafinal.Date.AddDays(1)) Then
             Return New DataSet
         End If
@@ -125,7 +125,7 @@ Partial Module WebServiceLocal
     Public Function dsFinanceiro_previsao_pedidos_mes_saldo(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_comprador As Integer, ByVal wl_somentesaldo As Boolean, ByVal wl_dataentregaalterada As Boolean, ByVal wn_loja As Integer) As DataTable
         Dim wc_entrega As String = If(wl_dataentregaalterada, "(case when pedcompra.saldo>0 and pedcompra.dtentrega<@phoje then @phoje else pedcompra.dtentrega end)", "pedcompra.dtentrega")
         Dim wc_valor As String = If(wl_somentesaldo, "isnull((select sum(pedcompra_item.saldo*pedcompra_item.precocusto) from pedcompra_item where pedcompra_item.cod_pedcompra=pedcompra.codigo),0)", "pedcompra.vltotal")
-        Dim tb As DataTable = a1_consulta(wn_registro, "select pedcompra.codigo,pedcompra.codigopedido,fornecedor.fantasia,pedcompra.cod_formapagto,pedcompra.cod_fornecedor," & wc_entrega & " as dtentrega," & wc_valor & " as vltotal" &
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select pedcompra.codigo,pedcompra.codigopedido,fornecedor.fantasia,pedcompra.cod_formapagto,pedcompra.cod_fornecedor," & wc_entrega & " as dtentrega," & wc_valor & " as vltotal" &
                                           ",0 as mes,0 as ano from pedcompra inner join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo where " & wc_entrega & ">=@pinicio and " & wc_entrega & "<@pfinal" &
                                           " and (pedcompra.cod_comprador=@pcomprador or @pcomprador=0) and (@ploja=0 or exists (select 1 from pedcompra_item where pedcompra_item.cod_pedcompra=pedcompra.codigo and pedcompra_item.cod_loja=@ploja))" &
                                           If(wl_somentesaldo, " and pedcompra.saldo>0", "") & " order by dtentrega",
@@ -138,7 +138,7 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function dsFornecedor_fornecedor_resumo(ByVal wn_registro As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select codigo,fantasia,razao from fornecedor order by fantasia")
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,razao from fornecedor order by fantasia")
     End Function
 
     ' Key of the sales analysis: 1 marca, 2 grupo, 3 genero, 4 categoria.
@@ -155,8 +155,8 @@ Partial Module WebServiceLocal
     Public Function dsGerencialVendasAnaliseGrafica_lista(ByVal wn_registro As Integer, ByVal wn_ordem As Integer, ByVal wn_top As Integer, ByVal wn_modalidade As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal tbLojas As DataTable) As DataTable
         Dim wc_tab As String = a7_modalidade(wn_modalidade)
         Dim wo As New List(Of Object)({"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ptop", If(wn_top > 0, wn_top, Integer.MaxValue)})
-        Return a1_consulta(wn_registro, "select top (@ptop) " & wc_tab & ".codigo," & wc_tab & ".descricao,sum(venda_item.qtde*venda_item.precoliquido) as total_venda,sum(venda_item.qtde) as total_qtde" & a2_venda_modelo &
-                           " inner join " & wc_tab & " on modelo.cod_" & wc_tab & "=" & wc_tab & ".codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal" & a1_filtro_lista("venda_cabec.cod_loja", tbLojas, "ploja", wo) &
+        Return wsb_consulta(wn_registro, "retorno", "select top (@ptop) " & wc_tab & ".codigo," & wc_tab & ".descricao,sum(venda_item.qtde*venda_item.precoliquido) as total_venda,sum(venda_item.qtde) as total_qtde" & a2_venda_modelo &
+                           " inner join " & wc_tab & " on modelo.cod_" & wc_tab & "=" & wc_tab & ".codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal" & wsb_filtro_lista("venda_cabec.cod_loja", tbLojas, "ploja", wo) &
                            " group by " & wc_tab & ".codigo," & wc_tab & ".descricao order by " & If(wn_ordem = 1, "sum(venda_item.qtde) desc", "sum(venda_item.qtde*venda_item.precoliquido) desc"), wo.ToArray)
     End Function
 
@@ -164,8 +164,8 @@ Partial Module WebServiceLocal
     Public Function dsGerencialVendasAnaliseGrafica_grafico(ByVal wn_registro As Integer, ByVal wn_modalidade As Integer, ByVal tbLojas As DataTable) As DataTable
         Dim wc_tab As String = a7_modalidade(wn_modalidade)
         Dim wo As New List(Of Object)
-        Return a1_consulta(wn_registro, "select modelo.cod_" & wc_tab & " as codigo,sum(estoque.qtde) as total_estoque from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where modelo.cod_" & wc_tab & " is not null" &
-                           a1_filtro_lista("estoque.cod_loja", tbLojas, "ploja", wo) & " group by modelo.cod_" & wc_tab, wo.ToArray)
+        Return wsb_consulta(wn_registro, "retorno", "select modelo.cod_" & wc_tab & " as codigo,sum(estoque.qtde) as total_estoque from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where modelo.cod_" & wc_tab & " is not null" &
+                           wsb_filtro_lista("estoque.cod_loja", tbLojas, "ploja", wo) & " group by modelo.cod_" & wc_tab, wo.ToArray)
     End Function
 
     ' Models with stock at the store; the brand or category variants narrow them.
@@ -182,7 +182,7 @@ Partial Module WebServiceLocal
     End Function
 
     Private Function a7_modelos_com_estoque(ByVal wn_registro As Integer, ByVal wn_cod_loja As Integer, ByVal wc_filtro As String, ByVal wn_codigo As Integer) As DataTable
-        Return a1_consulta(wn_registro, "select modelo.codigo,modelo.descricao,modelo.cod_marca from modelo where exists (select 1 from estoque where estoque.cod_modelo=modelo.codigo and estoque.cod_loja=@ploja and estoque.qtde<>0)" & wc_filtro &
+        Return wsb_consulta(wn_registro, "retorno", "select modelo.codigo,modelo.descricao,modelo.cod_marca from modelo where exists (select 1 from estoque where estoque.cod_modelo=modelo.codigo and estoque.cod_loja=@ploja and estoque.qtde<>0)" & wc_filtro &
                            " order by modelo.descricao", "ploja", wn_cod_loja, "pcodigo", wn_codigo)
     End Function
 
@@ -193,25 +193,25 @@ Partial Module WebServiceLocal
     ' The product read (by codbarras, or codean with tipo 2, codproprio with tipo 3) with its stock at the store.
     Public Function dsInventario_sortido(ByVal wn_registro As Integer, ByVal wc_codbarras As String, ByVal wn_codigoloja As Integer, ByVal wn_tipo As Integer) As DataTable
         Dim wc_campo As String = If(wn_tipo = 2, "produto.codean", If(wn_tipo = 3, "produto.codproprio", "produto.codbarras"))
-        Return a1_consulta(wn_registro, a7_produto_campos & " where " & wc_campo & "=@pcodigo", "ploja", wn_codigoloja, "pcodigo", Trim(wc_codbarras))
+        Return wsb_consulta(wn_registro, "retorno", a7_produto_campos & " where " & wc_campo & "=@pcodigo", "ploja", wn_codigoloja, "pcodigo", Trim(wc_codbarras))
     End Function
 
     ' The products of one model with their stock at the store.
     Public Function dsInventario_sortido_produtos(ByVal wn_registro As Integer, ByVal wn_codigomodelo As Integer, ByVal wn_codigoloja As Integer) As DataTable
-        Return a1_consulta(wn_registro, a7_produto_campos.Replace("select produto.codigo", "select cast(0 as bit) as marcar,produto.codigo") & " where modelo.codigo=@pmodelo order by modelo_cor.cor_aux,tamanho.ordem", "ploja", wn_codigoloja, "pmodelo", wn_codigomodelo)
+        Return wsb_consulta(wn_registro, "retorno", a7_produto_campos.Replace("select produto.codigo", "select cast(0 as bit) as marcar,produto.codigo") & " where modelo.codigo=@pmodelo order by modelo_cor.cor_aux,tamanho.ordem", "ploja", wn_codigoloja, "pmodelo", wn_codigomodelo)
     End Function
 
     ' True when another bill has the same supplier CNPJ key and number, or the same access key.
     Public Function dsPagar_DuplicidadeNF(ByVal wn_registro As Integer, ByVal wc_chavecnpj As Integer, ByVal wc_nota As String, ByVal wn_codigolancamento As Integer, ByVal wc_chaveacesso As String) As Boolean
-        Dim tb As DataTable = a1_consulta(wn_registro, "select count(*) from cp_nota where codigo<>@pcodigo and ((chavecnpj=@pchavecnpj and nota=@pnota) or (@pchaveacesso<>'' and chaveacesso=@pchaveacesso))",
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select count(*) from cp_nota where codigo<>@pcodigo and ((chavecnpj=@pchavecnpj and nota=@pnota) or (@pchaveacesso<>'' and chaveacesso=@pchaveacesso))",
                                           "pcodigo", wn_codigolancamento, "pchavecnpj", wc_chavecnpj, "pnota", Trim(wc_nota), "pchaveacesso", Trim(wc_chaveacesso))
-        If tb.Rows.Count = 0 Then Throw New Exception(a1_ultimo_erro)
+        If tb.Rows.Count = 0 Then Throw New Exception(wsb_ultimo_erro)
         Return tb.Rows(0)(0) > 0
     End Function
 
     ' One bill with its descriptions and linked purchase orders.
     Public Function dsPagar_consulta_cnota_codigo(ByVal wn_registro As Integer, ByVal wn_codigo As Integer) As DataTable
-        Dim tb As DataTable = a1_consulta(wn_registro, "select cp_nota.*,cp_ccusto.descricao as ccusto_descricao,fornecedor.fantasia as fornecedor_descricao,fornecedor.razao,cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" &
+        Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select cp_nota.*,cp_ccusto.descricao as ccusto_descricao,fornecedor.fantasia as fornecedor_descricao,fornecedor.razao,cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" &
                                           ",usuario.descricao as usuario_descricao,cast('' as varchar(200)) as relacao_pedidos,cast(0 as decimal(18,2)) as diferencapedido from cp_nota left join cp_ccusto on cp_nota.cod_ccusto=cp_ccusto.codigo" &
                                           " left join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo left join cp_grupo on cp_nota.cod_grupo=cp_grupo.codigo left join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo" &
                                           " left join usuario on cp_nota.cod_usuario=usuario.codigo where cp_nota.codigo=@pcodigo", "pcodigo", wn_codigo)
@@ -228,7 +228,7 @@ Partial Module WebServiceLocal
 
     ' Purchase orders linked to a bill.
     Public Function dsPagar_consulta_pedcompra(ByVal wn_registro As Integer, ByVal wn_codnota As String) As DataTable
-        Return a1_consulta(wn_registro, "select pedcompra.codigo,pedcompra.codigopedido,fornecedor.fantasia,pedcompra.dtemissao,pedcompra.dtentrega,formapagto.descricao as formapagto_descricao,pedcompra.vltotal,pedcompra.qtde" &
+        Return wsb_consulta(wn_registro, "retorno", "select pedcompra.codigo,pedcompra.codigopedido,fornecedor.fantasia,pedcompra.dtemissao,pedcompra.dtentrega,formapagto.descricao as formapagto_descricao,pedcompra.vltotal,pedcompra.qtde" &
                            ",pedcompra.recebido as qtdrecebida,pedcompra.saldo,pedcompra_status.descricao as status_descricao from cp_notapedido inner join pedcompra on cp_notapedido.cod_pedido=pedcompra.codigo" &
                            " left join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo left join formapagto on pedcompra.cod_formapagto=formapagto.codigo left join pedcompra_status on pedcompra.cod_status=pedcompra_status.codigo" &
                            " where cp_notapedido.cod_nota=@pnota order by pedcompra.codigopedido", "pnota", CInt(Val(wn_codnota)))
@@ -240,9 +240,9 @@ Partial Module WebServiceLocal
         Dim wo As New List(Of Object)({"pinicio", wd_dtinicio.Date, "pfinal", wd_dtfinal.Date, "pstatus", If(wn_tipo = 1, 1, 2)})
         Dim wc_data As String = If(wn_tipo = 2, "cp_titulo.dtpagamento", "cp_titulo.dtvencimento")
         Dim wc_chave As String = If(wl_fornecedor, "fornecedor.fantasia,cp_grupo.descricao,cp_subgrupo.descricao", "cp_grupo.descricao,cp_subgrupo.descricao,cp_nota.cod_subgrupo")
-        Return a1_consulta(wn_registro, "select sum(" & If(wn_tipo = 1, "cp_titulo.vloriginal", "cp_titulo.vlpago") & ") as valor," & If(wl_fornecedor, "fornecedor.fantasia,", "") & "cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" & If(wl_fornecedor, "", ",cp_nota.cod_subgrupo") &
+        Return wsb_consulta(wn_registro, "retorno", "select sum(" & If(wn_tipo = 1, "cp_titulo.vloriginal", "cp_titulo.vlpago") & ") as valor," & If(wl_fornecedor, "fornecedor.fantasia,", "") & "cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" & If(wl_fornecedor, "", ",cp_nota.cod_subgrupo") &
                            " from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo inner join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo inner join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo" &
-                           " where cp_titulo.cod_status=@pstatus and " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal" & a1_filtro_lista("cp_nota.cod_ccusto", tbCentros, "pcentro", wo) &
+                           " where cp_titulo.cod_status=@pstatus and " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal" & wsb_filtro_lista("cp_nota.cod_ccusto", tbCentros, "pcentro", wo) &
                            " group by " & wc_chave & " order by " & wc_chave, wo.ToArray)
     End Function
 

@@ -5,25 +5,25 @@ Partial Module WebServiceLocal
     ' 2 descontos, 3 descontos de funcionarios, 4 escritorio, 5 taxas de debito, 6 taxas de credito,
     ' 7 outras taxas, 8 descontos de cashback) and the cost of goods (mercadoria).
     Public Function dsDRE_configurar(ByVal wn_registro As Integer) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wc_dre() As String = {"RECEITA BRUTA", "DEDUÇÕES E CUSTOS", "DESPESAS"}
                                              For i As Integer = 0 To 2
-                                                 a1_cmd(cn, tr, "IF NOT EXISTS (select codigo from cp_grupodre where codigo=@pcodigo) insert into cp_grupodre (codigo,descricao,ordem) values (@pcodigo,@pdescricao,@pcodigo)", "pcodigo", i + 1, "pdescricao", wc_dre(i)).ExecuteNonQuery()
+                                                 wsb_exec(cm, "IF NOT EXISTS (select codigo from cp_grupodre where codigo=@pcodigo) insert into cp_grupodre (codigo,descricao,ordem) values (@pcodigo,@pdescricao,@pcodigo)", "pcodigo", i + 1, "pdescricao", wc_dre(i))
                                              Next
                                              Dim wc_grupos() As String = {"RECEITAS", "ABATIMENTOS", "RATEIO ESCRITÓRIO"}
                                              Dim wn_grupo(2) As Integer
                                              For i As Integer = 0 To 2
-                                                 a1_cmd(cn, tr, "insert into cp_grupo (descricao,cod_grupodre,ativo,ordem,mercadoria) values (@pdescricao,@pcod_grupodre,1,@pordem,'N')", "pdescricao", wc_grupos(i), "pcod_grupodre", i + 1, "pordem", i + 1).ExecuteNonQuery()
-                                                 wn_grupo(i) = a1_cmd(cn, tr, "select top 1 codigo from cp_grupo order by codigo desc").ExecuteScalar
+                                                 wsb_exec(cm, "insert into cp_grupo (descricao,cod_grupodre,ativo,ordem,mercadoria) values (@pdescricao,@pcod_grupodre,1,@pordem,'N')", "pdescricao", wc_grupos(i), "pcod_grupodre", i + 1, "pordem", i + 1)
+                                                 wn_grupo(i) = wsb_escalar(cm, "select top 1 codigo from cp_grupo order by codigo desc")
                                              Next
                                              Dim wo_sub(,) As Object = {{"VENDAS", 0, 1, False}, {"DESCONTOS CONCEDIDOS", 1, 2, False}, {"DESCONTOS FUNCIONÁRIOS", 1, 3, False}, {"DESCONTOS CASHBACK", 1, 8, False},
                                                                         {"TAXAS CARTÃO DÉBITO", 1, 5, False}, {"TAXAS CARTÃO CRÉDITO", 1, 6, False}, {"OUTRAS TAXAS", 1, 7, False}, {"CUSTO DAS MERCADORIAS", 1, 0, True}, {"RATEIO ESCRITÓRIO", 2, 4, False}}
                                              For i As Integer = 0 To wo_sub.GetLength(0) - 1
-                                                 a1_cmd(cn, tr, "insert into cp_subgrupo (descricao,cod_grupo,iddre,mercadoria,ativo,incidencia) values (@pdescricao,@pcod_grupo,@piddre,@pmercadoria,1,0)",
-                                                        "pdescricao", wo_sub(i, 0), "pcod_grupo", wn_grupo(wo_sub(i, 1)), "piddre", CStr(wo_sub(i, 2)), "pmercadoria", wo_sub(i, 3)).ExecuteNonQuery()
+                                                 wsb_exec(cm, "insert into cp_subgrupo (descricao,cod_grupo,iddre,mercadoria,ativo,incidencia) values (@pdescricao,@pcod_grupo,@piddre,@pmercadoria,1,0)",
+                                                        "pdescricao", wo_sub(i, 0), "pcod_grupo", wn_grupo(wo_sub(i, 1)), "piddre", CStr(wo_sub(i, 2)), "pmercadoria", wo_sub(i, 3))
                                              Next
-                                             Return wn_grupo(1)
-                                         End Function)
+                                             rr("codigo") = wn_grupo(1)
+                                         End Sub)
     End Function
 
     ' Rows of the report: lojas, matriz (the cost centre whose costs are shared out), ccusto, grupodre,
@@ -34,12 +34,12 @@ Partial Module WebServiceLocal
         For Each wc_col As String In wc_colunas.Split(","c)
             wc_campos &= ",cast(0 as decimal(18,2)) as " & wc_col
         Next
-        If Not a1_consulta_ds(wn_registro, ds, "lojas", "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "matriz", "select codigo,descricao from cp_ccusto where rateio=1 order by codigo") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "ccusto", "select * from cp_ccusto order by codigo") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "grupodre", "select codigo as codigo_grupoDRE,descricao as grupoDRE_descricao,codigo as codigo_gruporesultadoDRE,'RESULTADO - '+descricao as gruporesultadoDRE_descricao from cp_grupodre order by ordem,codigo") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "grupos", "select codigo as codigo_grupo,cod_grupodre as codigo_grupoDRE,descricao as grupo_descricao from cp_grupo where cod_grupodre is not null order by ordem,descricao") OrElse
-           Not a1_consulta_ds(wn_registro, ds, "subgrupos", "select cp_subgrupo.codigo as codigo_subgrupo,cp_subgrupo.cod_grupo as codigo_grupo,cp_subgrupo.descricao as subgrupo_descricao,cast(isnull(cp_subgrupo.iddre,'0') as int) as idDRE" &
+        If Not wsb_consulta_ds(wn_registro, ds, "lojas", "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "matriz", "select codigo,descricao from cp_ccusto where rateio=1 order by codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "ccusto", "select * from cp_ccusto order by codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "grupodre", "select codigo as codigo_grupoDRE,descricao as grupoDRE_descricao,codigo as codigo_gruporesultadoDRE,'RESULTADO - '+descricao as gruporesultadoDRE_descricao from cp_grupodre order by ordem,codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "grupos", "select codigo as codigo_grupo,cod_grupodre as codigo_grupoDRE,descricao as grupo_descricao from cp_grupo where cod_grupodre is not null order by ordem,descricao") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "subgrupos", "select cp_subgrupo.codigo as codigo_subgrupo,cp_subgrupo.cod_grupo as codigo_grupo,cp_subgrupo.descricao as subgrupo_descricao,cast(isnull(cp_subgrupo.iddre,'0') as int) as idDRE" &
                               ",cast(case when cp_subgrupo.mercadoria=1 then 1 else 0 end as bit) as mercadoria,cast('' as varchar(20)) as fonte,cast('' as varchar(20)) as incidencia" & wc_campos &
                               " from cp_subgrupo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo where cp_grupo.cod_grupodre is not null order by cp_subgrupo.cod_grupo,cp_subgrupo.descricao") Then
             Return New DataSet
@@ -77,20 +77,20 @@ Partial Module WebServiceLocal
         Dim wc_provisao As String = "select cp_provisaocab.cod_subgrupo as codigo_subgrupo,month(cp_provisaodet.dtvencimento) as mes,sum(cp_provisaodet.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_provisaodet inner join cp_provisaocab on cp_provisaodet.cod_nota=cp_provisaocab.codigo" &
             " inner join cp_subgrupo on cp_provisaocab.cod_subgrupo=cp_subgrupo.codigo where cp_provisaodet.dtvencimento>=@pinicio and cp_provisaodet.dtvencimento<=@pfinal and {0} group by cp_provisaocab.cod_subgrupo,month(cp_provisaodet.dtvencimento),cp_subgrupo.incidencia order by cp_provisaocab.cod_subgrupo"
         Dim wc_matriz As String = "@pmatriz<>0 and @ploja<>0 and {0}.cod_ccusto=@pmatriz"
-        If Not a1_consulta_ds(wn_registro, ds, "vendas", "select month(venda_cabec.dtvenda) as mes,sum(venda_cabec.vlliquido) as valorliquido" & wc_venda & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "desconto_geral", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "desconto_cliente", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)=0 and venda_cabec.cod_cashback is null" & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "desconto_cashback", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and venda_cabec.cod_cashback is not null" & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
+        If Not wsb_consulta_ds(wn_registro, ds, "vendas", "select month(venda_cabec.dtvenda) as mes,sum(venda_cabec.vlliquido) as valorliquido" & wc_venda & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_geral", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_cliente", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)=0 and venda_cabec.cod_cashback is null" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_cashback", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and venda_cabec.cod_cashback is not null" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)" & wc_mes, wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=3"), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=2"), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_financeiro.cod_grupo,0) not in (1,2,3)"), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "pagar", String.Format(wc_pagar, wc_centro), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "provisoes", String.Format(wc_provisao, wc_centro.Replace("cp_nota.", "cp_provisaocab.")), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "escritorio", String.Format(wc_pagar, String.Format(wc_matriz, "cp_nota")), wo) OrElse
-           Not a1_consulta_ds(wn_registro, ds, "escritorioprovisoes", String.Format(wc_provisao, String.Format(wc_matriz, "cp_provisaocab")), wo) Then
+           Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=3"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=2"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_financeiro.cod_grupo,0) not in (1,2,3)"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "pagar", String.Format(wc_pagar, wc_centro), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "provisoes", String.Format(wc_provisao, wc_centro.Replace("cp_nota.", "cp_provisaocab.")), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "escritorio", String.Format(wc_pagar, String.Format(wc_matriz, "cp_nota")), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "escritorioprovisoes", String.Format(wc_provisao, String.Format(wc_matriz, "cp_provisaocab")), wo) Then
             Return New DataSet
         End If
         Return ds

@@ -58,8 +58,10 @@ Partial Module WebServiceLocal
             Dim wt_tipo As SqlDbType = SqlDbType.VarChar
             If wo_valor Is Nothing Then wo_valor = DBNull.Value
             Select Case True
-                Case TypeOf wo_valor Is Integer, TypeOf wo_valor Is Short, TypeOf wo_valor Is Long
+                Case TypeOf wo_valor Is Integer, TypeOf wo_valor Is Short, TypeOf wo_valor Is Byte
                     wt_tipo = SqlDbType.Int
+                Case TypeOf wo_valor Is Long
+                    wt_tipo = SqlDbType.BigInt
                 Case TypeOf wo_valor Is Boolean
                     wt_tipo = SqlDbType.Bit
                 Case TypeOf wo_valor Is Date
@@ -69,6 +71,8 @@ Partial Module WebServiceLocal
                     wo_valor = CDec(wo_valor)
                 Case TypeOf wo_valor Is Byte()
                     wt_tipo = SqlDbType.Image
+                Case TypeOf wo_valor Is TimeSpan
+                    wt_tipo = SqlDbType.Time
             End Select
             cm.Parameters.Add(CStr(wo_parametros(i)), wt_tipo)
             cm.Parameters(CStr(wo_parametros(i))).Value = wo_valor
@@ -95,6 +99,9 @@ Partial Module WebServiceLocal
         Return tb
     End Function
 
+    ' Message of the last select that failed in wsb_consulta (the caller only sees an empty table).
+    Friend wsb_ultimo_erro As String = ""
+
     ' Reads one table on its own connection; on error the table comes back without columns.
     Private Function wsb_consulta(wn_registro As Integer, wc_tabela As String, wc_sql As String, ParamArray wo_parametros() As Object) As DataTable
         Dim cn As New SqlConnection
@@ -107,9 +114,29 @@ Partial Module WebServiceLocal
             Dim ad As New SqlDataAdapter(cm)
             ad.Fill(tb)
         Catch ex As Exception
+            wsb_ultimo_erro = ex.Message
             tb.Columns.Clear()
         End Try
         Return tb
+    End Function
+
+    ' Adds one select to a DataSet under the given name; False when it fails.
+    Private Function wsb_consulta_ds(ByVal wn_registro As Integer, ByVal ds As DataSet, ByVal wc_tabela As String, ByVal wc_sql As String, ByVal ParamArray wo_param() As Object) As Boolean
+        Dim tb As DataTable = wsb_consulta(wn_registro, wc_tabela, wc_sql, wo_param)
+        ds.Tables.Add(tb)
+        Return tb.Columns.Count > 0
+    End Function
+
+    ' " and campo in (@px0,@px1...)" for the codigo column of tb, its values added to wo_param; "" when tb is empty.
+    Private Function wsb_filtro_lista(ByVal wc_campo As String, ByVal tb As DataTable, ByVal wc_prefixo As String, ByVal wo_param As List(Of Object)) As String
+        If tb Is Nothing OrElse tb.Rows.Count = 0 Then Return ""
+        Dim wc_lista As String = ""
+        For i As Integer = 0 To tb.Rows.Count - 1
+            wc_lista &= If(i = 0, "", ",") & "@" & wc_prefixo & i
+            wo_param.Add(wc_prefixo & i)
+            wo_param.Add(tb.Rows(i)(0))
+        Next
+        Return " and " & wc_campo & " in (" & wc_lista & ")"
     End Function
 
     ' Queues the record for each store in tbLojas (codigo) in <tabela>_atualiza and bumps the store's comunica.
@@ -831,7 +858,11 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function frmConciliacao_carregaconciliacao_wbuy(ByVal wn_registro As Integer, ByVal wn_codarquivo As Integer, ByVal wn_codloja As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codadm As Integer) As DataSet
-        Return frmConciliacao_carregaconciliacao(wn_registro, wn_codarquivo, wn_codloja, wd_inicio, wd_final, wn_codadm)
+        Dim ds As DataSet = frmConciliacao_carregaconciliacao(wn_registro, wn_codarquivo, wn_codloja, wd_inicio, wd_final, wn_codadm)
+        If ds.Tables.Count = 0 Then Return ds
+        ds.Tables.Remove("venda_pagto")
+        ds.Tables.Add(wsb_consulta(wn_registro, "venda_pagto", "select codigo,descricao,cod_adm,cod_bandeiraconcilia,cod_grupo from venda_pagto"))
+        Return ds
     End Function
 
     ' For each file instalment (data, nsu, nparcela, cod_loja) the sale instalment it matches.
@@ -1434,7 +1465,7 @@ Partial Module WebServiceLocal
     ' Clears the purchase order links of the received invoice (xped) so it can be reconciled again.
     Public Function frmNFE_LimparConciliacao(ByVal wn_registro As Integer, ByVal wn_codigo As Integer) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
-                                           wsb_exec(cm, "update repositorio_nfe set xped='' where codigo=@pcodigo", "pcodigo", wn_codigo)
+                                           wsb_exec(cm, "update repositorio_nfe set xped='',cod_status=1,cod_lojaconcilia=null,cod_chavefornecedorendereco=null where codigo=@pcodigo", "pcodigo", wn_codigo)
                                        End Sub)
     End Function
 

@@ -25,11 +25,11 @@ Partial Module WebServiceLocal
             If wn_periodocompra = 1 Then wc_sql &= " and venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal"
             If wn_marca <> 0 Then wc_sql &= " and modelo.cod_marca=@pmarca"
             If wn_genero <> 0 Then wc_sql &= " and modelo.cod_genero=@pgenero"
-            If wn_categoria <> 0 Then wc_sql &= a1_filtro_lista("modelo.cod_categoria", tbCategoria, "pcategoria", wo)
+            If wn_categoria <> 0 Then wc_sql &= wsb_filtro_lista("modelo.cod_categoria", tbCategoria, "pcategoria", wo)
             If wn_tamanho <> 0 Then wc_sql &= " and produto.cod_tamanho=@ptamanho"
             wc_sql &= ")"
         End If
-        Return a1_consulta(wn_registro, wc_sql & " order by clientes.nome", wo.ToArray)
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by clientes.nome", wo.ToArray)
     End Function
 #End Region
 
@@ -48,11 +48,11 @@ Partial Module WebServiceLocal
 #Region "crediário"
     ' Takes the fee (TAC) out of a contract: the new total, and the new value of each instalment that is not the down payment.
     Public Function frmCredRetirarTAC(ByVal wn_registro As Integer, ByVal wn_codigocontrato As Integer, ByVal wn_valortotal As Single, ByVal wn_valorparcela As Single) As DataTable
-        Return a1_transacao(wn_registro, Function(cn, tr)
-                                             a1_cmd(cn, tr, "update cred_contrato set vltac=0,vltotal=@pvltotal where codigo=@pcodigo", "pvltotal", wn_valortotal, "pcodigo", wn_codigocontrato).ExecuteNonQuery()
-                                             a1_cmd(cn, tr, "update cred_parcela set valor=@pvalor where codcontrato=@pcodigo and isnull(tipoentrada,0)=0", "pvalor", wn_valorparcela, "pcodigo", wn_codigocontrato).ExecuteNonQuery()
-                                             Return wn_codigocontrato
-                                         End Function)
+        Return wsb_gravar(wn_registro, Sub(cm, rr)
+                                             wsb_exec(cm, "update cred_contrato set vltac=0,vltotal=@pvltotal where codigo=@pcodigo", "pvltotal", wn_valortotal, "pcodigo", wn_codigocontrato)
+                                             wsb_exec(cm, "update cred_parcela set valor=@pvalor where codcontrato=@pcodigo and isnull(tipoentrada,0)=0", "pvalor", wn_valorparcela, "pcodigo", wn_codigocontrato)
+                                             rr("codigo") = wn_codigocontrato
+                                         End Sub)
     End Function
 #End Region
 
@@ -66,13 +66,13 @@ Partial Module WebServiceLocal
         Dim wc_sql As String = c1_cnota_campos & " where isnull(cp_nota.cod_fornecedor,0)>=@pfor1 and isnull(cp_nota.cod_fornecedor,0)<=@pfor2 and isnull(cp_nota.cod_grupo,0)>=@pgrupo1 and isnull(cp_nota.cod_grupo,0)<=@pgrupo2" &
             " and cp_nota.dtemissao>=@pinicio and cp_nota.dtemissao<=@pfinal"
         If Trim(wc_nota) <> "" Then wc_sql &= " and cp_nota.nota=@pnota"
-        Return a1_consulta(wn_registro, wc_sql & " order by cp_nota.dtemissao,cp_nota.codigo", "pfor1", wn_codfor1, "pfor2", wn_codfor2, "pgrupo1", wn_codgrupo1, "pgrupo2", wn_codgrupo2,
+        Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by cp_nota.dtemissao,cp_nota.codigo", "pfor1", wn_codfor1, "pfor2", wn_codfor2, "pgrupo1", wn_codgrupo1, "pgrupo2", wn_codgrupo2,
                            "pinicio", wd_dtinicio.Date, "pfinal", wd_dtfinal.Date, "pnota", Trim(wc_nota))
     End Function
 
     ' Bills linked to the purchase order with this number.
     Public Function dsPagar_consulta_cnota_pedcompra(ByVal wn_registro As Integer, ByVal wc_codigopedido As String) As DataTable
-        Return a1_consulta(wn_registro, c1_cnota_campos & " where cp_nota.codigo in (select cp_notapedido.cod_nota from cp_notapedido inner join pedcompra on cp_notapedido.cod_pedido=pedcompra.codigo where pedcompra.codigopedido=@ppedido)" &
+        Return wsb_consulta(wn_registro, "retorno", c1_cnota_campos & " where cp_nota.codigo in (select cp_notapedido.cod_nota from cp_notapedido inner join pedcompra on cp_notapedido.cod_pedido=pedcompra.codigo where pedcompra.codigopedido=@ppedido)" &
                            " order by cp_nota.dtemissao,cp_nota.codigo", "ppedido", Trim(wc_codigopedido))
     End Function
 #End Region

@@ -17,96 +17,92 @@ Partial Class frmCDESC_MassaZenmetec
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.colitem = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colvalor = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtCodigos = New DevExpress.XtraEditors.MemoEdit()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
-        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.txtCodigos.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
         '
-        'colitem
+        'GroupControl1
         '
-        Me.colitem.Caption = "Item"
-        Me.colitem.FieldName = "item"
-        Me.colitem.Name = "colitem"
-        Me.colitem.Visible = True
-        Me.colitem.VisibleIndex = 0
-        Me.colitem.OptionsColumn.AllowEdit = False
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.txtCodigos)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(400, 330)
+        Me.GroupControl1.TabIndex = 0
+        Me.GroupControl1.Text = "Códigos dos clientes (IDCliente), um por linha"
         '
-        'colvalor
+        'txtCodigos
         '
-        Me.colvalor.Caption = "Valor"
-        Me.colvalor.FieldName = "valor"
-        Me.colvalor.Name = "colvalor"
-        Me.colvalor.Visible = True
-        Me.colvalor.VisibleIndex = 1
-        Me.colvalor.OptionsColumn.AllowEdit = False
+        Me.txtCodigos.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtCodigos.Location = New System.Drawing.Point(2, 22)
+        Me.txtCodigos.Name = "txtCodigos"
+        Me.txtCodigos.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodigos.Properties.Appearance.Options.UseFont = True
+        Me.txtCodigos.Size = New System.Drawing.Size(396, 306)
+        Me.txtCodigos.TabIndex = 0
         '
-        'GridControl1
+        'PanelControl2
         '
-        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.MainView = Me.GridView1
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(520, 250)
-        Me.GridControl1.TabIndex = 10
-        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
-        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colitem, Me.colvalor})
-        Me.GridView1.GridControl = Me.GridControl1
-        Me.GridView1.Name = "GridView1"
-        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 330)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(400, 50)
+        Me.PanelControl2.TabIndex = 1
         '
         'cmdCancela
         '
-        Me.cmdCancela.Location = New System.Drawing.Point(380, 8)
+        Me.cmdCancela.Location = New System.Drawing.Point(268, 8)
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(120, 34)
+        Me.cmdCancela.TabIndex = 1
         Me.cmdCancela.Text = "Cancelar"
         '
         'cmdConfirma
         '
-        Me.cmdConfirma.Location = New System.Drawing.Point(250, 8)
+        Me.cmdConfirma.Location = New System.Drawing.Point(138, 8)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(120, 34)
+        Me.cmdConfirma.TabIndex = 0
         Me.cmdConfirma.Text = "Confirmar"
-        '
-        'PanelControl2
-        '
-        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(520, 50)
-        Me.PanelControl2.TabIndex = 3
-        Me.PanelControl2.Controls.Add(Me.cmdCancela)
-        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         '
         'frmCDESC_MassaZenmetec
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(520, 340)
-        Me.Controls.Add(Me.GridControl1)
+        Me.ClientSize = New System.Drawing.Size(400, 380)
+        Me.Controls.Add(Me.GroupControl1)
         Me.Controls.Add(Me.PanelControl2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
         Me.Name = "frmCDESC_MassaZenmetec"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Filtro em Massa"
-        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Text = "Massa de Dados"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.txtCodigos.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
 
-    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colitem As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colvalor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtCodigos As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton

@@ -897,7 +897,7 @@ Public Class frmCO_Conciliar
                 Else
                     stConcilia.zenmetec_codcorreto = 20
                 End If
-                stConcilia.zenmetec_codlancado = stConcilia.zenmetec_codlancado = retorna_codpagto_financeiro()
+                stConcilia.zenmetec_codlancado = retorna_codpagto_financeiro()
                 stConcilia.zenmetec_descrcorreto = find_dataset(ds.Tables("venda_pagto"), "codigo", "descricao", stConcilia.zenmetec_codcorreto)
                 stConcilia.zenmetec_descrlancado = find_dataset(ds.Tables("venda_pagto"), "codigo", "descricao", stConcilia.zenmetec_codlancado)
             End If

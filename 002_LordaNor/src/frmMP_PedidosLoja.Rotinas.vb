@@ -1,6 +1,6 @@
 Partial Public Class frmMP_PedidosLoja
 
-    Function carregar_pedidos(wn_tipoconsulta As Integer, wn_codpedido As Integer) As Boolean
+    Function carregar_pedidos(wn_tipoconsulta As Integer, wn_codpedido As Integer, Optional wn_codgrupo As Integer = 0) As Boolean
 
         ' A loja escolhida filtra a consulta; 0 traz todas as lojas.
         Dim wn_codloja As Integer = 0
@@ -11,11 +11,11 @@ Partial Public Class frmMP_PedidosLoja
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                dsPedido = WebServiceLocal.frmMP_CarregaPedidosOpcoes(wn_wregcliente, wn_tipoconsulta, wn_codpedido, 0, data12(Today), data12(Today), 0, wn_codloja, 0)
+                dsPedido = WebServiceLocal.frmMP_CarregaPedidosOpcoes(wn_wregcliente, wn_tipoconsulta, wn_codpedido, wn_codgrupo, data12(Today), data12(Today), 0, wn_codloja, 0)
             Else
                 Dim wcl As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 wcl = criar_obj_web(0)
-                dsPedido = wcl.frmMP_CarregaPedidosOpcoes(wn_wregcliente, wn_tipoconsulta, wn_codpedido, 0, data12(Today), data12(Today), 0, wn_codloja, 0)
+                dsPedido = wcl.frmMP_CarregaPedidosOpcoes(wn_wregcliente, wn_tipoconsulta, wn_codpedido, wn_codgrupo, data12(Today), data12(Today), 0, wn_codloja, 0)
             End If
             fechar_aguardando()
 

@@ -60,9 +60,8 @@ Partial Public Class frmMP_PedidosLoja
     Public tbRelacaoProdutos As DataTable
     Public tbDanfeEtq As DataTable
     ''' <summary>
-    ''' Private, so only members of this class can reach this table. Like the public tables above,
-    ''' it holds Nothing until assigned.
+    ''' Private, so only members of this class can reach this table. carrega_dataset fills it.
     ''' </summary>
-    Private tbCanalAux As DataTable
+    Private tbCanalAux As New DataTable
 
 End Class

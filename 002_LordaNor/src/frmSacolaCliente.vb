@@ -51,14 +51,13 @@ Partial Public Class frmSacolaCliente
 
     ''' <summary>
     ''' This field is declared without WithEvents, so its events can be handled only through
-    ''' AddHandler, never through Handles. It stays Nothing until code assigns it.
+    ''' AddHandler, never through Handles.
     ''' </summary>
-    Private dsTabelas As DataSet
+    Private dsTabelas As New DataSet
     ''' <summary>
     ''' As a Public field, any code holding a reference to the form can read or replace this table.
-    ''' It is Nothing until assigned, so readers must handle Nothing. Replacing the reference does
-    ''' not rebind any control that was bound to the earlier table.
+    ''' Replacing the reference does not rebind any control that was bound to the earlier table.
     ''' </summary>
-    Public tbSacolas As DataTable
+    Public tbSacolas As New DataTable
 
 End Class

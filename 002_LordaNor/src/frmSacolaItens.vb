@@ -1,6 +1,9 @@
+''' <summary>
+''' Itens da sacola em foco em frmSacolaCliente: o que saiu e o que retornou de cada produto.
+''' </summary>
 Public Class frmSacolaItens
 
-    Dim tbItens As New DataTable
+    Public tbItens As New DataTable
 
     Private Sub frmSacolaItens_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Not carrega_dataset() Then
@@ -10,22 +13,26 @@ Public Class frmSacolaItens
     End Sub
 
     Function carrega_dataset() As Boolean
+        Dim wn_codsacola As Integer = frmSacolaCliente.tbSacolas.Rows(wn_linhadev(frmSacolaCliente.GridView1)).Item("codigo")
+        Dim wc_query As String = "select produto.codbarras,marca.descricao as descricao_marca,modelo.descricao as descricao_modelo,modelo_cor.cor_aux,tamanho.descricao as descricao_tamanho,sacola_item.qtdsaida,sacola_item.qtdretorno,sacola_item.precovenda from sacola_item inner join produto on sacola_item.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where sacola_item.cod_sacola=@pvalor order by modelo.descricao,modelo_cor.cor_aux,tamanho.ordem"
+
+        Me.Text = "Itens Enviados na Sacola " & wn_codsacola & " - " & frmSacolaCliente.tbSacolas.Rows(wn_linhadev(frmSacolaCliente.GridView1)).Item("nome").ToString
+
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                tbItens = WebServiceLocal.carrega_cadastro_padrao_int(wn_wregcliente, "sacola_cabec", "codigo", "codigo", frmSacolaCliente.tbSacolas.Rows(wn_linhadev(frmSacolaCliente.GridView1)).Item("codigo"))
+                tbItens = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, wc_query, wn_codsacola)
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
-                tbItens = ws.carrega_cadastro_padrao_int(wn_wregcliente, "sacola_cabec", "codigo", "codigo", frmSacolaCliente.tbSacolas.Rows(wn_linhadev(frmSacolaCliente.GridView1)).Item("codigo"))
+                tbItens = ws.carrega_cadastro_query_int(wn_wregcliente, wc_query, wn_codsacola)
             End If
             fechar_aguardando()
-            If tbItens.Columns.Count = 0 Then
+            If tb_Vazia(tbItens) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Return False
             End If
             GridControl1.DataSource = tbItens
-            GridView1.PopulateColumns()
             Return True
         Catch ex As Exception
             fechar_aguardando()

@@ -17,6 +17,7 @@ Partial Class rptCredAutorizacaoCompra01
         Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
         Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
         Me.lblClausula05 = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblDataContrato = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblLoja = New DevExpress.XtraReports.UI.XRLabel()
@@ -196,14 +197,15 @@ Partial Class rptCredAutorizacaoCompra01
         Me.XrBarCode1.Name = "XrBarCode1"
         Me.XrBarCode1.SizeF = New System.Drawing.SizeF(650!, 20!)
         Me.XrBarCode1.Text = ""
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCliente, Me.lblCompra, Me.lblContrato, Me.lblData, Me.lblEntrada, Me.lblParcelas, Me.lblPlano, Me.lblUsuario, Me.lblValorParcelas, Me.XrBarCode1})
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCliente, Me.lblCompra, Me.lblContrato, Me.lblData, Me.lblEntrada, Me.lblParcelas, Me.lblPlano, Me.lblUsuario, Me.lblValorParcelas, Me.XrBarCode1})
+        Me.ReportHeader.Name = "ReportHeader"
         Me.Detail.Name = "Detail"
         Me.Detail.HeightF = 834!
         Me.TopMargin.Name = "TopMargin"
         Me.TopMargin.HeightF = 30!
         Me.BottomMargin.Name = "BottomMargin"
         Me.BottomMargin.HeightF = 30!
-        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin})
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.ReportHeader})
         Me.Margins = New DevExpress.Drawing.DXMargins(50.0!, 50.0!, 30.0!, 30.0!)
         Me.Name = "rptCredAutorizacaoCompra01"
 
@@ -212,6 +214,7 @@ Partial Class rptCredAutorizacaoCompra01
     Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
     Friend WithEvents lblClausula05 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblDataContrato As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblLoja As DevExpress.XtraReports.UI.XRLabel

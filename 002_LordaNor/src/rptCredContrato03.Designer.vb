@@ -17,6 +17,16 @@ Partial Class rptCredContrato03
         Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
         Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.lblDescrparcela1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblVencimento1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblValor1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblDescrparcela2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblVencimento2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblValor2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblDescrparcela3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblVencimento3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblValor3 = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblClausula05 = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblDataContrato = New DevExpress.XtraReports.UI.XRLabel()
         Me.lblLoja = New DevExpress.XtraReports.UI.XRLabel()
@@ -186,14 +196,54 @@ Partial Class rptCredContrato03
         Me.xrtTac.Name = "xrtTac"
         Me.xrtTac.SizeF = New System.Drawing.SizeF(650!, 20!)
         Me.xrtTac.Text = ""
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCPF, Me.lblCliente, Me.xrtCompra, Me.xrtEntrada, Me.xrtJuros, Me.xrtSaldo, Me.xrtSaldoParcial, Me.xrtTac})
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.lblClausula05, Me.lblDataContrato, Me.lblLoja, Me.lblNumero, Me.lblPbairro, Me.lblPcep, Me.lblPcidade, Me.lblPcliente, Me.lblPcnpj, Me.lblPcpf, Me.lblPendereco, Me.lblPestado, Me.lblPextenso, Me.lblPnumero, Me.lblPpraca, Me.lblPrazao, Me.lblPrg, Me.lblPvalor, Me.lblRazaoLoja, Me.lblTextoContrato, Me.xrtCPF, Me.xrtCliente, Me.xrtEndereco, Me.xrtNascimento, Me.xrtRG, Me.lblCPF, Me.lblCliente, Me.xrtCompra, Me.xrtEntrada, Me.xrtJuros, Me.xrtSaldo, Me.xrtSaldoParcial, Me.xrtTac})
+        Me.lblDescrparcela1.LocationFloat = New DevExpress.Utils.PointFloat(0!, 0!)
+        Me.lblDescrparcela1.Name = "lblDescrparcela1"
+        Me.lblDescrparcela1.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblDescrparcela1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.descrparcela1")})
+        Me.lblVencimento1.LocationFloat = New DevExpress.Utils.PointFloat(72!, 0!)
+        Me.lblVencimento1.Name = "lblVencimento1"
+        Me.lblVencimento1.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblVencimento1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.vencimento1")})
+        Me.lblValor1.LocationFloat = New DevExpress.Utils.PointFloat(144!, 0!)
+        Me.lblValor1.Name = "lblValor1"
+        Me.lblValor1.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblValor1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.valor1")})
+        Me.lblDescrparcela2.LocationFloat = New DevExpress.Utils.PointFloat(216!, 0!)
+        Me.lblDescrparcela2.Name = "lblDescrparcela2"
+        Me.lblDescrparcela2.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblDescrparcela2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.descrparcela2")})
+        Me.lblVencimento2.LocationFloat = New DevExpress.Utils.PointFloat(288!, 0!)
+        Me.lblVencimento2.Name = "lblVencimento2"
+        Me.lblVencimento2.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblVencimento2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.vencimento2")})
+        Me.lblValor2.LocationFloat = New DevExpress.Utils.PointFloat(360!, 0!)
+        Me.lblValor2.Name = "lblValor2"
+        Me.lblValor2.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblValor2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.valor2")})
+        Me.lblDescrparcela3.LocationFloat = New DevExpress.Utils.PointFloat(432!, 0!)
+        Me.lblDescrparcela3.Name = "lblDescrparcela3"
+        Me.lblDescrparcela3.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblDescrparcela3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.descrparcela3")})
+        Me.lblVencimento3.LocationFloat = New DevExpress.Utils.PointFloat(504!, 0!)
+        Me.lblVencimento3.Name = "lblVencimento3"
+        Me.lblVencimento3.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblVencimento3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.vencimento3")})
+        Me.lblValor3.LocationFloat = New DevExpress.Utils.PointFloat(576!, 0!)
+        Me.lblValor3.Name = "lblValor3"
+        Me.lblValor3.SizeF = New System.Drawing.SizeF(72!, 20!)
+        Me.lblValor3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "carne03.valor3")})
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblDescrparcela1, Me.lblVencimento1, Me.lblValor1, Me.lblDescrparcela2, Me.lblVencimento2, Me.lblValor2, Me.lblDescrparcela3, Me.lblVencimento3, Me.lblValor3})
+        Me.ReportHeader.Name = "ReportHeader"
+        Me.ReportHeader.HeightF = 790!
         Me.Detail.Name = "Detail"
-        Me.Detail.HeightF = 790!
+        Me.Detail.HeightF = 30!
         Me.TopMargin.Name = "TopMargin"
         Me.TopMargin.HeightF = 30!
         Me.BottomMargin.Name = "BottomMargin"
         Me.BottomMargin.HeightF = 30!
-        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin})
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.ReportHeader})
+        Me.DataMember = "carne03"
         Me.Margins = New DevExpress.Drawing.DXMargins(50.0!, 50.0!, 30.0!, 30.0!)
         Me.Name = "rptCredContrato03"
 
@@ -202,6 +252,16 @@ Partial Class rptCredContrato03
     Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents lblDescrparcela1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVencimento1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblValor1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDescrparcela2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVencimento2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblValor2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDescrparcela3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblVencimento3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblValor3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblClausula05 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblDataContrato As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblLoja As DevExpress.XtraReports.UI.XRLabel

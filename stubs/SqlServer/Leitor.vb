@@ -123,8 +123,8 @@ Class Leitor
                             Dim n = Numero(tam)
                             Select Case tam
                                 Case 1 : v = CInt(n)
-                                Case 2 : v = CInt(CShort(n And &HFFFF))
-                                Case 4 : v = CInt(n And &HFFFFFFFFL) : If n > Integer.MaxValue Then v = CInt(n - &H100000000L)
+                                Case 2 : v = CInt(If(n > Short.MaxValue, n - &H10000L, n))
+                                Case 4 : v = CInt(If(n > Integer.MaxValue, n - &H100000000L, n))
                                 Case Else : v = n
                             End Select
                         Case &H68 : v = U8() <> 0

@@ -73,4 +73,21 @@ Public Class WebServiceLocalB1Tests
         Assert.Contains("7890000000017", tbRetorno.Rows(0)("mensagem").ToString)
     End Sub
 
+    <Fact>
+    Public Sub Parcela_paga_baixa_o_saldo_e_nao_e_paga_de_novo()
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_contrato (codcli,codloja,vltotal,vlsaldo) values (0,1,100,100)")
+        Dim wn_contrato As Integer = WebServiceLocal.carrega_cadastro_query(1, "select max(codigo) from cred_contrato").Rows(0)(0)
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_parcela (codcontrato,valor,codstatus) values (" & wn_contrato & ",60,1)")
+        Dim wn_parcela As Integer = WebServiceLocal.carrega_cadastro_query(1, "select max(codigo) from cred_parcela").Rows(0)(0)
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_parcela (codcontrato,valor,codstatus) values (" & wn_contrato & ",40,1)")
+
+        Dim tb As DataTable = WebServiceLocal.frmCredBaixarParcelaCrediario(1, wn_contrato, wn_parcela, Today, 0, 60, 1)
+        Assert.True(tb.Rows(0)("vf"), tb.Rows(0)("mensagem").ToString)
+        Assert.Equal(40D, CDec(WebServiceLocal.carrega_cadastro_query(1, "select vlsaldo from cred_contrato where codigo=" & wn_contrato).Rows(0)(0)))
+
+        Dim tbDeNovo As DataTable = WebServiceLocal.frmCredBaixarParcelaCrediario(1, wn_contrato, wn_parcela, Today, 0, 60, 1)
+        Assert.False(tbDeNovo.Rows(0)("vf"))
+        Assert.Contains("aberto", tbDeNovo.Rows(0)("mensagem").ToString)
+    End Sub
+
 End Class
