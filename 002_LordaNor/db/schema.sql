@@ -182,7 +182,14 @@ create table cb_cabec (
   dtvalidade date,
   vlemissao decimal(18,4),
   vlvenda decimal(18,4),
-  cod_tipo int
+  cod_tipo int,
+  codigocb varchar(20),
+  hremissao time,
+  celemissao varchar(15),
+  percentualmincabec decimal(18,4),
+  cashbackreativado bit,
+  vlemissaoinicial decimal(18,4),
+  cod_cupom int
 )
 GO
 create table cb_cupomdesconto (
@@ -194,7 +201,9 @@ create table cb_cupomdesconto (
   desconto decimal(18,4),
   descricao varchar(30),
   dtcriacao datetime,
-  validadedias int
+  validadedias int,
+  vlminimo decimal(18,4),
+  valorvariavel bit
 )
 GO
 create table cb_mensagem (
@@ -321,7 +330,8 @@ create table clientes (
   temporesidencia varchar(15),
   tipologradouro varchar(10),
   valoraluguel decimal(18,4),
-  exclusaolgpd bit
+  exclusaolgpd bit,
+  filtroextra bit
 )
 GO
 create table clientes_configura (
@@ -595,7 +605,8 @@ create table cp_ccusto (
 GO
 create table cp_contacorrente (
   codigo int primary key,
-  descricao varchar(100)
+  descricao varchar(100),
+  ativo bit
 )
 GO
 create table cp_contacorrenteconcilia (
@@ -667,11 +678,13 @@ create table cp_nota (
   obs varchar(100),
   vlbruto decimal(18,4),
   vldesconto decimal(18,4),
-  vlliquido decimal(18,4)
+  vlliquido decimal(18,4),
+  cod_funcpdfuncionario int
 )
 GO
 create table cp_notapedido (
-  cod_pedido int
+  cod_pedido int,
+  cod_nota int
 )
 GO
 create table cp_provisaocab (
@@ -977,7 +990,16 @@ create table defeito (
   cod_statuscontato int,
   cod_statuspagamento int,
   codcliente int,
-  valorcredito decimal(18,4)
+  valorcredito decimal(18,4),
+  dtemissao date,
+  dtsaida date,
+  cod_lojasaida int,
+  cod_lojauso int,
+  cod_origem int,
+  usuario_emissao int,
+  usuario_saida int,
+  motivo varchar(200),
+  analisecliente bit
 )
 GO
 create table defeito_agrupado (
@@ -1158,7 +1180,9 @@ create table evolucaopreco (
   cod_modelocor int,
   cod_tipo int,
   cod_usuario int,
-  dataaltera date
+  dataaltera date,
+  precocusto decimal(18,4),
+  precovenda decimal(18,4)
 )
 GO
 create table evolucaoprecotipo (
@@ -1289,7 +1313,8 @@ create table func_feriadocab (
 )
 GO
 create table func_feriadodet (
-  cod_cabec int
+  cod_cabec int,
+  cod_loja int
 )
 GO
 create table func_funcao (
@@ -1306,11 +1331,20 @@ create table func_horario (
 GO
 create table func_hrextra (
   codfunc int,
-  dthrextra datetime
+  dthrextra datetime,
+  hrm1 varchar(5),
+  hrm2 varchar(5),
+  hrt1 varchar(5),
+  hrt2 varchar(5),
+  minutos int,
+  coef decimal(18,4)
 )
 GO
 create table func_liberaimpressao (
-  cod_loja int
+  cod_loja int,
+  tiporecibo int,
+  mesref int,
+  anoref int
 )
 GO
 create table func_ocorrencias (
@@ -1587,7 +1621,10 @@ create table loja (
   ultimoretornodistribuicao varchar(100),
   ultnsu int,
   maxnsu int,
-  horaliberasefaz datetime
+  horaliberasefaz datetime,
+  nfcedetalhada bit,
+  lojaimpressaocontrato int,
+  dadospfx varchar(max), senhapfx varchar(100), senhapfxcrypto varchar(200)
 )
 GO
 create table loja_atualiza (
@@ -1699,7 +1736,10 @@ create table modelo_cor (
   eanok bit,
   pontos int,
   precocusto decimal(18,4),
-  precovenda decimal(18,4)
+  precovenda decimal(18,4),
+  precoatacado decimal(18,4),
+  precovendainicial decimal(18,4),
+  precoparcelado decimal(18,4)
 )
 GO
 create table modelo_cor_atualiza (
@@ -1775,7 +1815,8 @@ create table mp_autofilaestoque (
   codigo int identity(1,1) primary key,
   cod_produto int,
   skufilho varchar(100),
-  quatity int
+  quatity int,
+  datacriacao datetime
 )
 GO
 create table mp_autolojaatende (
@@ -1807,7 +1848,8 @@ create table mp_canal (
   naofazerpicking bit default 0,
   enviararquivoxml bit,
   descricaomp varchar(100),
-  existerastreio bit
+  existerastreio bit,
+  nometabelasku varchar(100)
 )
 GO
 create table mp_contacanal (
@@ -1959,7 +2001,8 @@ create table mp_parametros (
   usarmargemdif varchar(100),
   margempadrao decimal(18,4),
   margemdif decimal(18,4),
-  percentualdivergencia decimal(18,4)
+  percentualdivergencia decimal(18,4),
+  campo_originalid int
 )
 GO
 create table mp_pedido (
@@ -2019,7 +2062,8 @@ create table mp_pedido (
   vltotal decimal(18,4),
   cod_pedgerador int,
   conta_canal varchar(100),
-  transferenciamultipla bit
+  transferenciamultipla bit,
+  fibge int
 )
 GO
 create table mp_pedidoitem (
@@ -2505,7 +2549,8 @@ GO
 create table pedcompra_avisoloja (
   cod_loja int,
   fantasia varchar(100),
-  obs varchar(100)
+  obs varchar(100),
+  cod_pedcompra int
 )
 GO
 create table pedcompra_item (
@@ -2818,7 +2863,9 @@ create table repositorio_nfe (
   valorpis decimal(18,4),
   vdesc decimal(18,4),
   xmlrecebimento varchar(max),
-  xped varchar(100)
+  xped varchar(100),
+  cod_lojaconcilia int,
+  cod_chavefornecedorendereco int
 )
 GO
 create table repositorio_nfe_arquivomorto (
@@ -3098,7 +3145,8 @@ create table transferenciafull_status (
 GO
 create table unidade (
   codigo int primary key,
-  descricao varchar(100)
+  descricao varchar(100),
+  fracionado bit
 )
 GO
 create table usuario (
@@ -3139,11 +3187,25 @@ GO
 create table valepresente (
   dtvalidade date,
   liberacomp int,
-  liberaimp int
+  liberaimp int,
+  codigo int identity(1,1) primary key,
+  numero varchar(20),
+  cod_loja int,
+  cod_usuario int,
+  dtemissao date,
+  valorinicial decimal(18,4),
+  valorsaldo decimal(18,4)
 )
 GO
 create table valepresentehistorico (
-  codcancela varchar(100)
+  codcancela varchar(100),
+  codigo int identity(1,1) primary key,
+  cod_vale int,
+  cod_operacao int,
+  data datetime,
+  cod_loja int,
+  cod_usuario int,
+  valor decimal(18,4)
 )
 GO
 create table valepresenteoperacao (
@@ -3162,7 +3224,17 @@ create table valetroca (
   liberacomp int,
   liberaimp int,
   nomecliente varchar(100),
-  valor decimal(18,4)
+  valor decimal(18,4),
+  codigo int identity(1,1) primary key,
+  numero varchar(20),
+  cod_loja int,
+  pedido int,
+  dtemissao date,
+  cod_status int,
+  dtutiliza date,
+  cod_lojauso int,
+  valorusado decimal(18,4),
+  cod_usuario int
 )
 GO
 create table valetrocaparametros (
@@ -3192,14 +3264,31 @@ create table venda_cabec (
   tiposn bit,
   valemercadoria varchar(100),
   vldesconto decimal(18,4),
-  vlliquido decimal(18,4)
+  vlliquido decimal(18,4),
+  cod_cashback int
 )
 GO
 create table venda_cabecex (
   codigo int primary key,
   cod_loja int,
   dtvenda date,
-  tiposn bit
+  tiposn bit,
+  hrvenda time,
+  bccomissao decimal(18,4),
+  cod_tipo int,
+  cod_usuario int,
+  cod_vendedor int,
+  codcliente int,
+  cpfcnpj varchar(100),
+  estacao varchar(100),
+  pedido int,
+  valemercadoria varchar(100),
+  vldesconto decimal(18,4),
+  vlliquido decimal(18,4),
+  cod_funcionario int,
+  dtcancela date,
+  hrcancela time,
+  motivocancela varchar(100)
 )
 GO
 create table venda_caixa (
@@ -3244,7 +3333,14 @@ create table venda_financeiro (
 )
 GO
 create table venda_financeiroex (
-  cod_pagto int
+  cod_pagto int,
+  cod_origem int,
+  cod_loja int,
+  cod_grupo int,
+  data datetime,
+  valor decimal(18,4),
+  parcelas int,
+  nsu varchar(20)
 )
 GO
 create table venda_item (
@@ -3262,7 +3358,10 @@ create table venda_itemex (
   cod_produto int,
   cod_venda int,
   precoliquido decimal(18,4),
-  qtde int
+  qtde int,
+  cod_operacao int,
+  precocusto decimal(18,4),
+  desconto_v decimal(18,4)
 )
 GO
 create table venda_movimento (
@@ -3272,7 +3371,8 @@ create table venda_movimento (
   cod_subgrupo int,
   cod_tipo int,
   descricao varchar(100),
-  idmovimento varchar(100)
+  idmovimento varchar(100),
+  ativo bit
 )
 GO
 create table venda_movimento_atualiza (
@@ -3301,7 +3401,8 @@ create table venda_pagto (
   solicitansu bit,
   valor_total decimal(18,4),
   valor_totaldesconto decimal(18,4),
-  tabeladiferenciada bit
+  tabeladiferenciada bit,
+  ativo bit
 )
 GO
 create table venda_pagto_atualiza (
@@ -3368,7 +3469,8 @@ create table vendedor (
   cod_loja int,
   cod_tipo int,
   comissao decimal(18,4),
-  descricao varchar(15)
+  descricao varchar(15),
+  cod_grupo int
 )
 GO
 create table vendedor_grupo (
@@ -3417,238 +3519,197 @@ alter table retiradafull_item add constraint NVRI_RETIRADAFULLITEM_CABEC_RE_NVRF
 GO
 alter table retiradafull_item add constraint NVRI_RETIRADAFULLITEM_PRODUTO_RE_NVRF foreign key (cod_produto) references produto(codigo)
 GO
-
--- Columns and tables the WebServiceLocal functions of issue 8 (frm...) use.
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'vendedor_atualiza') BEGIN create table vendedor_atualiza (chave_atualiza int identity(1,1) primary key,cod_vendedor int,loja int,operacao varchar(100)) END
+create table vendedor_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_vendedor int,
+  loja int,
+  operacao varchar(100)
+)
+GO
+create table loja_pa (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table loja_tm (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table loja_pecas (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table loja_atendimentos (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table loja_ponta (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table loja_premio (
+  codigo int identity(1,1) primary key,
+  cod_loja int,
+  faixa decimal(18,4),
+  premio decimal(18,4),
+  premioespecial decimal(18,4)
+)
+GO
+create table pedido_cabec (
+  codigo int identity(1,1) primary key,
+  codigopedloja int,
+  cod_loja int,
+  data datetime,
+  horapedido varchar(8),
+  cliente varchar(60),
+  cod_vendedor int,
+  cod_status int,
+  cod_vendatipo int,
+  vltotalbruto decimal(18,4),
+  vldesconto decimal(18,4),
+  vltotal decimal(18,4),
+  datacancela datetime,
+  usuariocancela int,
+  valemercadoria varchar(100)
+)
+GO
+create table pedido_item (
+  codigo int identity(1,1) primary key,
+  cod_pedido int,
+  cod_produto int,
+  qtde int,
+  precopadrao decimal(18,4),
+  desconto_v decimal(18,4),
+  precoliquido decimal(18,4),
+  precototal decimal(18,4),
+  operacao varchar(10)
+)
+GO
+create table sacola_item (
+  codigo int identity(1,1) primary key,
+  cod_sacola int,
+  cod_produto int,
+  qtdsaida int,
+  qtdretorno int,
+  precovenda decimal(18,4)
+)
+GO
+create table mp_tipoentrega (
+  codigo int identity(1,1) primary key,
+  descricao_api varchar(100),
+  descricao_net varchar(100)
+)
+GO
+alter table acesso_botao_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_pa') BEGIN create table loja_pa (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table acesso_opcoes_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_tm') BEGIN create table loja_tm (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table categoria_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_pecas') BEGIN create table loja_pecas (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table loja_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_atendimentos') BEGIN create table loja_atendimentos (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table marca_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_ponta') BEGIN create table loja_ponta (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table modelo_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'loja_premio') BEGIN create table loja_premio (codigo int identity(1,1) primary key,cod_loja int,faixa decimal(18,4),premio decimal(18,4),premioespecial decimal(18,4)) END
+alter table modelo_cor_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'vendedor' AND COLUMN_NAME = 'cod_grupo') BEGIN alter table vendedor add cod_grupo int END
+alter table modelo_cor_fotos_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_pagto' AND COLUMN_NAME = 'ativo') BEGIN alter table venda_pagto add ativo bit END
+alter table pr_cabec_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_movimento' AND COLUMN_NAME = 'ativo') BEGIN alter table venda_movimento add ativo bit END
+alter table pr_cabecbrinde_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'unidade' AND COLUMN_NAME = 'fracionado') BEGIN alter table unidade add fracionado bit END
+alter table pr_itens_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'codigo') BEGIN alter table valepresente add codigo int identity(1,1) primary key END
+alter table pr_modelos_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'numero') BEGIN alter table valepresente add numero varchar(20) END
+alter table pr_modelosbrinde_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'cod_loja') BEGIN alter table valepresente add cod_loja int END
+alter table produto_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'cod_usuario') BEGIN alter table valepresente add cod_usuario int END
+alter table usuario_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'dtemissao') BEGIN alter table valepresente add dtemissao date END
+alter table venda_movimento_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'valorinicial') BEGIN alter table valepresente add valorinicial decimal(18,4) END
+alter table venda_pagto_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresente' AND COLUMN_NAME = 'valorsaldo') BEGIN alter table valepresente add valorsaldo decimal(18,4) END
+alter table vendedor_atualiza add deletar int
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'codigo') BEGIN alter table valepresentehistorico add codigo int identity(1,1) primary key END
+create table colecao_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_colecao int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'cod_vale') BEGIN alter table valepresentehistorico add cod_vale int END
+create table cor_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_cor int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'cod_operacao') BEGIN alter table valepresentehistorico add cod_operacao int END
+create table genero_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_genero int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'data') BEGIN alter table valepresentehistorico add data datetime END
+create table grupo_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_grupo int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'cod_loja') BEGIN alter table valepresentehistorico add cod_loja int END
+create table subcategoria_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_subcategoria int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'cod_usuario') BEGIN alter table valepresentehistorico add cod_usuario int END
+create table tamanho_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_tamanho int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valepresentehistorico' AND COLUMN_NAME = 'valor') BEGIN alter table valepresentehistorico add valor decimal(18,4) END
+create table unidade_atualiza (
+  chave_atualiza int identity(1,1) primary key,
+  cod_unidade int,
+  loja int,
+  operacao varchar(100),
+  deletar int
+)
 GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'codigo') BEGIN alter table valetroca add codigo int identity(1,1) primary key END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'numero') BEGIN alter table valetroca add numero varchar(20) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'cod_loja') BEGIN alter table valetroca add cod_loja int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'pedido') BEGIN alter table valetroca add pedido int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'dtemissao') BEGIN alter table valetroca add dtemissao date END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'cod_status') BEGIN alter table valetroca add cod_status int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'dtutiliza') BEGIN alter table valetroca add dtutiliza date END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'cod_lojauso') BEGIN alter table valetroca add cod_lojauso int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'valorusado') BEGIN alter table valetroca add valorusado decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'valetroca' AND COLUMN_NAME = 'cod_usuario') BEGIN alter table valetroca add cod_usuario int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'modelo_cor' AND COLUMN_NAME = 'precoatacado') BEGIN alter table modelo_cor add precoatacado decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'modelo_cor' AND COLUMN_NAME = 'precovendainicial') BEGIN alter table modelo_cor add precovendainicial decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'modelo_cor' AND COLUMN_NAME = 'precoparcelado') BEGIN alter table modelo_cor add precoparcelado decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'evolucaopreco' AND COLUMN_NAME = 'precocusto') BEGIN alter table evolucaopreco add precocusto decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'evolucaopreco' AND COLUMN_NAME = 'precovenda') BEGIN alter table evolucaopreco add precovenda decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_feriadodet' AND COLUMN_NAME = 'cod_loja') BEGIN alter table func_feriadodet add cod_loja int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'hrm1') BEGIN alter table func_hrextra add hrm1 varchar(5) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'hrm2') BEGIN alter table func_hrextra add hrm2 varchar(5) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'hrt1') BEGIN alter table func_hrextra add hrt1 varchar(5) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'hrt2') BEGIN alter table func_hrextra add hrt2 varchar(5) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'minutos') BEGIN alter table func_hrextra add minutos int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_hrextra' AND COLUMN_NAME = 'coef') BEGIN alter table func_hrextra add coef decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cp_nota' AND COLUMN_NAME = 'cod_funcpdfuncionario') BEGIN alter table cp_nota add cod_funcpdfuncionario int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_liberaimpressao' AND COLUMN_NAME = 'tiporecibo') BEGIN alter table func_liberaimpressao add tiporecibo int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_liberaimpressao' AND COLUMN_NAME = 'mesref') BEGIN alter table func_liberaimpressao add mesref int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'func_liberaimpressao' AND COLUMN_NAME = 'anoref') BEGIN alter table func_liberaimpressao add anoref int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'pedcompra_avisoloja' AND COLUMN_NAME = 'cod_pedcompra') BEGIN alter table pedcompra_avisoloja add cod_pedcompra int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cp_notapedido' AND COLUMN_NAME = 'cod_nota') BEGIN alter table cp_notapedido add cod_nota int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'loja' AND COLUMN_NAME = 'nfcedetalhada') BEGIN alter table loja add nfcedetalhada bit END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_autofilaestoque' AND COLUMN_NAME = 'datacriacao') BEGIN alter table mp_autofilaestoque add datacriacao datetime END
-GO
-
--- Columns and tables the WebServiceLocal functions of issue 8 (reports, cashback, sales and receiving) use.
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'codigocb') BEGIN alter table cb_cabec add codigocb varchar(20) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'hremissao') BEGIN alter table cb_cabec add hremissao time END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'celemissao') BEGIN alter table cb_cabec add celemissao varchar(15) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'percentualmincabec') BEGIN alter table cb_cabec add percentualmincabec decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'cashbackreativado') BEGIN alter table cb_cabec add cashbackreativado bit END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'vlemissaoinicial') BEGIN alter table cb_cabec add vlemissaoinicial decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cabec' AND COLUMN_NAME = 'cod_cupom') BEGIN alter table cb_cabec add cod_cupom int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cupomdesconto' AND COLUMN_NAME = 'vlminimo') BEGIN alter table cb_cupomdesconto add vlminimo decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cb_cupomdesconto' AND COLUMN_NAME = 'valorvariavel') BEGIN alter table cb_cupomdesconto add valorvariavel bit END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabec' AND COLUMN_NAME = 'cod_cashback') BEGIN alter table venda_cabec add cod_cashback int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'dtemissao') BEGIN alter table defeito add dtemissao date END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'dtsaida') BEGIN alter table defeito add dtsaida date END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'cod_lojasaida') BEGIN alter table defeito add cod_lojasaida int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'cod_lojauso') BEGIN alter table defeito add cod_lojauso int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'cod_origem') BEGIN alter table defeito add cod_origem int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'usuario_emissao') BEGIN alter table defeito add usuario_emissao int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'usuario_saida') BEGIN alter table defeito add usuario_saida int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'motivo') BEGIN alter table defeito add motivo varchar(200) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'defeito' AND COLUMN_NAME = 'analisecliente') BEGIN alter table defeito add analisecliente bit END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'modelo_cor' AND COLUMN_NAME = 'precovendainicial') BEGIN alter table modelo_cor add precovendainicial decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'hrvenda') BEGIN alter table venda_cabecex add hrvenda time END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'bccomissao') BEGIN alter table venda_cabecex add bccomissao decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'cod_tipo') BEGIN alter table venda_cabecex add cod_tipo int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'cod_usuario') BEGIN alter table venda_cabecex add cod_usuario int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'cod_vendedor') BEGIN alter table venda_cabecex add cod_vendedor int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'codcliente') BEGIN alter table venda_cabecex add codcliente int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'cpfcnpj') BEGIN alter table venda_cabecex add cpfcnpj varchar(100) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'estacao') BEGIN alter table venda_cabecex add estacao varchar(100) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'pedido') BEGIN alter table venda_cabecex add pedido int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'valemercadoria') BEGIN alter table venda_cabecex add valemercadoria varchar(100) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'vldesconto') BEGIN alter table venda_cabecex add vldesconto decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'vlliquido') BEGIN alter table venda_cabecex add vlliquido decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'cod_funcionario') BEGIN alter table venda_cabecex add cod_funcionario int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'dtcancela') BEGIN alter table venda_cabecex add dtcancela date END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'hrcancela') BEGIN alter table venda_cabecex add hrcancela time END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_cabecex' AND COLUMN_NAME = 'motivocancela') BEGIN alter table venda_cabecex add motivocancela varchar(100) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_itemex' AND COLUMN_NAME = 'cod_operacao') BEGIN alter table venda_itemex add cod_operacao int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_itemex' AND COLUMN_NAME = 'precocusto') BEGIN alter table venda_itemex add precocusto decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_itemex' AND COLUMN_NAME = 'desconto_v') BEGIN alter table venda_itemex add desconto_v decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'cod_origem') BEGIN alter table venda_financeiroex add cod_origem int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'cod_loja') BEGIN alter table venda_financeiroex add cod_loja int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'cod_grupo') BEGIN alter table venda_financeiroex add cod_grupo int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'data') BEGIN alter table venda_financeiroex add data datetime END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'valor') BEGIN alter table venda_financeiroex add valor decimal(18,4) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'parcelas') BEGIN alter table venda_financeiroex add parcelas int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'venda_financeiroex' AND COLUMN_NAME = 'nsu') BEGIN alter table venda_financeiroex add nsu varchar(20) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'pedido_cabec') BEGIN create table pedido_cabec (codigo int identity(1,1) primary key,codigopedloja int,cod_loja int,data datetime,horapedido varchar(8),cliente varchar(60),cod_vendedor int,cod_status int,cod_vendatipo int,vltotalbruto decimal(18,4),vldesconto decimal(18,4),vltotal decimal(18,4),datacancela datetime,usuariocancela int,valemercadoria varchar(100)) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'pedido_item') BEGIN create table pedido_item (codigo int identity(1,1) primary key,cod_pedido int,cod_produto int,qtde int,precopadrao decimal(18,4),desconto_v decimal(18,4),precoliquido decimal(18,4),precototal decimal(18,4),operacao varchar(10)) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_pedido' AND COLUMN_NAME = 'fibge') BEGIN alter table mp_pedido add fibge int END
-GO
--- store and supplier address of a reconciled XML (frmCompraXML_Conciliar, frmCompraXML)
-alter table repositorio_nfe add cod_lojaconcilia int, cod_chavefornecedorendereco int
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'sacola_item') BEGIN create table sacola_item (codigo int identity(1,1) primary key,cod_sacola int,cod_produto int,qtdsaida int,qtdretorno int,precovenda decimal(18,4)) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'clientes' AND COLUMN_NAME = 'filtroextra') BEGIN alter table clientes add filtroextra bit END
-GO
--- store whose data prints on the credit contracts (frmCredCarregaContratoCompleto)
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'loja' AND COLUMN_NAME = 'lojaimpressaocontrato') BEGIN alter table loja add lojaimpressaocontrato int END
-GO
--- active current accounts offered by the payables entry (frmNotasLancar filters ativo=1)
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'cp_contacorrente' AND COLUMN_NAME = 'ativo') BEGIN alter table cp_contacorrente add ativo bit END
-GO
--- marketplace orders screens (frmMP_Pedidos, frmMP_PedidosLoja): hub field of the order id, sku table per channel, delivery types
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_parametros' AND COLUMN_NAME = 'campo_originalid') BEGIN alter table mp_parametros add campo_originalid int END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'mp_canal' AND COLUMN_NAME = 'nometabelasku') BEGIN alter table mp_canal add nometabelasku varchar(100) END
-GO
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = 'mp_tipoentrega') BEGIN create table mp_tipoentrega (codigo int identity(1,1) primary key,descricao_api varchar(100),descricao_net varchar(100)) END
-GO
--- store's NF-e certificate (frmNFE_emissornovo saves it, frmNFE_VerDadosCertificado shows it)
-IF NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'loja' AND COLUMN_NAME = 'dadospfx') BEGIN alter table loja add dadospfx varchar(max), senhapfx varchar(100), senhapfxcrypto varchar(200) END
+alter table pr_cabecbrinde add dtinicio date
 GO

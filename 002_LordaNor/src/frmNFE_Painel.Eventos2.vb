@@ -78,4 +78,27 @@ Partial Public Class frmNFE_Painel
         botao_imprimir(GridControl1, GridView1, "Notas Fiscais Eletrônicas", True)
     End Sub
 
+    Private Sub cmdProvisoria_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdProvisoria.ItemClick
+        ' As Nova Nota, but operacao "X" saves the note without numbering (nota from 10000000).
+        stNFE.selecionar = True
+        stNFE.confirma = False
+        stNFE.emissorloja = "E"
+        stNFE.mostratodosemissores = False
+        frmNFE_emissorlista.ShowDialog()
+        If stNFE.confirma = False Then Exit Sub
+
+        stNFE.selecionar = True
+        stNFE.confirma = False
+        frmNFE_cfop.ShowDialog()
+        If stNFE.confirma = False Then Exit Sub
+
+        stNFE.operacao = "X"
+        stNFE.codnota = 0
+        stNFE.procedencia = "N"
+        stNFE.confirma = False
+        stNFE.numeronota = 0
+        frmNFE_Nota.ShowDialog()
+        If stNFE.confirma Then carrega_notacodigo(stNFE.codnota)
+    End Sub
+
 End Class

@@ -16,88 +16,70 @@ Partial Class frmNFE_TabVelmerex
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
-        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.colitem = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colvalor = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtTag = New DevExpress.XtraEditors.MemoEdit()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
-        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'colitem
+        'GroupControl1
         '
-        Me.colitem.Caption = "Item"
-        Me.colitem.FieldName = "item"
-        Me.colitem.Name = "colitem"
-        Me.colitem.Visible = True
-        Me.colitem.VisibleIndex = 0
-        Me.colitem.OptionsColumn.AllowEdit = False
+        Me.GroupControl1.Controls.Add(Me.txtTag)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(620, 350)
+        Me.GroupControl1.Text = "TAG de Envio"
         '
-        'colvalor
+        'txtTag
         '
-        Me.colvalor.Caption = "Valor"
-        Me.colvalor.FieldName = "valor"
-        Me.colvalor.Name = "colvalor"
-        Me.colvalor.Visible = True
-        Me.colvalor.VisibleIndex = 1
-        Me.colvalor.OptionsColumn.AllowEdit = False
-        '
-        'GridControl1
-        '
-        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.MainView = Me.GridView1
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(520, 250)
-        Me.GridControl1.TabIndex = 10
-        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
-        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colitem, Me.colvalor})
-        Me.GridView1.GridControl = Me.GridControl1
-        Me.GridView1.Name = "GridView1"
-        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.txtTag.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtTag.Name = "txtTag"
+        Me.txtTag.TabIndex = 0
         '
         'cmdCancela
         '
-        Me.cmdCancela.Location = New System.Drawing.Point(380, 8)
+        Me.cmdCancela.Location = New System.Drawing.Point(490, 8)
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(120, 34)
-        Me.cmdCancela.Text = "Sair"
+        Me.cmdCancela.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Location = New System.Drawing.Point(360, 8)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(120, 34)
+        Me.cmdConfirma.Text = "Confirma"
         '
         'PanelControl2
         '
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(520, 50)
-        Me.PanelControl2.TabIndex = 3
-        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Size = New System.Drawing.Size(620, 50)
         '
         'frmNFE_TabVelmerex
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(520, 340)
-        Me.Controls.Add(Me.GridControl1)
+        Me.ClientSize = New System.Drawing.Size(620, 400)
+        Me.Controls.Add(Me.GroupControl1)
         Me.Controls.Add(Me.PanelControl2)
         Me.Name = "frmNFE_TabVelmerex"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Tags"
-        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Text = "TAG Velmerex"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
 
-    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colitem As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colvalor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtTag As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -1,12 +1,19 @@
 Public Class frmNFE_TabVelmerex
 
-    Dim tbInfo As New DataTable
-
+    ''' <summary>
+    ''' The VELMEREX user types here a whole sending tag; on Confirma it is kept in
+    ''' stNFE.TAG_Velmerex and the emission sends it instead of the tag it builds.
+    ''' </summary>
     Private Sub frmNFE_TabVelmerex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        tbInfo.Columns.Add("item", GetType(String))
-        tbInfo.Columns.Add("valor", GetType(String))
-        tbInfo.Rows.Add("Tag", "<VELMEREX>")
-        GridControl1.DataSource = tbInfo
+        txtTag.Text = stNFE.TAG_Velmerex & ""
+    End Sub
+
+    Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
+        Dim wc_tag As String = txtTag.Text
+        ' The caller decides whether the line breaks typed in the box go with the tag.
+        If stNFE.wl_tiraentertag Then wc_tag = wc_tag.Replace(vbCr, "").Replace(vbLf, "")
+        stNFE.TAG_Velmerex = Trim(wc_tag)
+        Me.Dispose()
     End Sub
 
     Private Sub cmdCancela_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click

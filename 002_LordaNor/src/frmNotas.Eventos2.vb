@@ -152,4 +152,139 @@ Partial Public Class frmNotas
         End Try
     End Sub
 
+    Private Sub cmdNovo4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNovo4.ItemClick
+        verifica_nomes_pastas_digitais()
+        If stDigital.xmlpagar = "" Then stDigital.xmlpagar = "C:"
+        OpenFileDialog1.InitialDirectory = stDigital.xmlpagar
+        OpenFileDialog1.FileName = "*.XML"
+        OpenFileDialog1.ShowDialog()
+        ' The preset pattern left in FileName means no file was picked.
+        If OpenFileDialog1.FileName = "" Or OpenFileDialog1.FileName = "*.XML" Then Exit Sub
+        If UCase(System.IO.Path.GetExtension(OpenFileDialog1.FileName)) <> ".XML" Then
+            mensagem("Atenção!", "Tipo de Arquivo inválido.")
+            Exit Sub
+        End If
+        lancar_xml(OpenFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a supplier NF-e into dsXMLNF (cabec and dup, as frmNotasLancar reads them), finds the
+    ''' supplier by the issuer's CNPJ and opens the entry screen filled from the XML.
+    ''' </summary>
+    Function lancar_xml(wc_arquivo As String) As Boolean
+        Dim ds As New DataSet
+        Try
+            Dim configLeitura As New System.Xml.XmlReaderSettings
+            configLeitura.DtdProcessing = System.Xml.DtdProcessing.Prohibit
+            configLeitura.XmlResolver = Nothing
+            Using leitor As System.Xml.XmlReader = System.Xml.XmlReader.Create(wc_arquivo, configLeitura)
+                ds.ReadXml(leitor)
+            End Using
+        Catch ex As Exception
+            erro_comum(ex.Message)
+            Return False
+        End Try
+        For Each wc_tabela As String In {"infNFe", "ide", "emit", "dest", "ICMSTot"}
+            If Not ds.Tables.Contains(wc_tabela) Then
+                mensagem("Atenção!", "Arquivo não é um XML de NF-e válido.")
+                Return False
+            End If
+        Next
+        If Not ds.Tables("emit").Columns.Contains("CNPJ") Then
+            mensagem("Atenção!", "Emitente da NF-e não possui CNPJ.")
+            Return False
+        End If
+
+        Dim wc_cnpj As String = retorna_cnpj_padrao(ds.Tables("emit").Rows(0)("CNPJ"))
+        Dim wc_cnpjdestino As String = ""
+        If ds.Tables("dest").Columns.Contains("CNPJ") Then wc_cnpjdestino = retorna_cnpj_padrao(ds.Tables("dest").Rows(0)("CNPJ"))
+
+        Dim tabelas As New DataTable("tabelas")
+        Dim campos As New DataTable("campos")
+        Dim join As New DataTable("join")
+        Dim where As New DataTable("where")
+        Dim order As New DataTable("order")
+        Dim group As New DataTable("group")
+        tabelas_SELECT_criar(tabelas, campos, join, where, order, group)
+        tabelas_SELECT_inserirtabela(tabelas, "fornecedor_endereco", "fornecedor_endereco", 0)
+        tabelas_SELECT_inserircampos(campos, "fornecedor_endereco", "fornecedor_endereco.cod_fornecedor")
+        tabelas_SELECT_inserircampos(campos, "fornecedor_endereco", "fornecedor.fantasia")
+        tabelas_SELECT_inserirjoin(join, "fornecedor_endereco", "inner join fornecedor on fornecedor_endereco.cod_fornecedor=fornecedor.codigo")
+        tabelas_SELECT_inserirwhere(where, "fornecedor_endereco", "fornecedor_endereco.cnpj", "String", 0, Today, wc_cnpj, 0, False, "=")
+        tabelas_SELECT_inserirorder(order, "fornecedor_endereco", "fornecedor.fantasia")
+
+        Dim wn_centrocusto As Integer = 0
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tbBuscaFornecedor = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
+                wn_centrocusto = WebServiceLocal.dsPagar_XMLCentroCusto(wn_wregcliente, wc_cnpjdestino)
+            Else
+                Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                tbBuscaFornecedor = svc.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
+                wn_centrocusto = svc.dsPagar_XMLCentroCusto(wn_wregcliente, wc_cnpjdestino)
+            End If
+            fechar_aguardando()
+        Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
+            Return False
+        End Try
+
+        stFornecedor.confirma = False
+        Select Case tbBuscaFornecedor.Rows.Count
+            Case 0
+                mensagem("Atenção!", "Nenhum fornecedor cadastrado com o CNPJ " & wc_cnpj & ".")
+                Return False
+            Case 1
+                stFornecedor.confirma = True
+                stFornecedor.codigo = tbBuscaFornecedor.Rows(0)("cod_fornecedor")
+                stFornecedor.fantasia = tbBuscaFornecedor.Rows(0)("fantasia") & ""
+            Case Else
+                ' Several suppliers share the CNPJ: the user picks one.
+                frmSelecionaFornecedorXML.ShowDialog()
+        End Select
+        If Not stFornecedor.confirma Then Return False
+
+        Dim wc_chave As String = ds.Tables("infNFe").Rows(0)("Id") & ""
+        If Len(wc_chave) = 47 Then wc_chave = Mid(wc_chave, 4, 44)
+        dsXMLNF = New DataSet
+        With dsXMLNF.Tables.Add("cabec")
+            .Columns.Add("emissao", GetType(Date))
+            .Columns.Add("numeronota", GetType(String))
+            .Columns.Add("centrocusto", GetType(Integer))
+            .Columns.Add("valorbruto", GetType(Decimal))
+            .Columns.Add("desconto", GetType(Decimal))
+            .Columns.Add("valor", GetType(Decimal))
+            .Columns.Add("chave", GetType(String))
+            .Columns.Add("cnpj", GetType(String))
+            Dim drTot As DataRow = ds.Tables("ICMSTot").Rows(0)
+            .Rows.Add(CDate(Mid(ds.Tables("ide").Rows(0)("dhEmi"), 1, 10)), ds.Tables("ide").Rows(0)("nNF") & "", wn_centrocusto,
+                      CDec(Val(drTot("vProd"))), CDec(Val(drTot("vDesc"))), CDec(Val(drTot("vNF"))), wc_chave, wc_cnpj)
+        End With
+        With dsXMLNF.Tables.Add("dup")
+            .Columns.Add("duplicata", GetType(String))
+            .Columns.Add("vencimento", GetType(Date))
+            .Columns.Add("valor", GetType(Decimal))
+            .Columns.Add("cod_cc", GetType(Integer))
+            If ds.Tables.Contains("dup") Then
+                For Each dr As DataRow In ds.Tables("dup").Rows
+                    .Rows.Add(dr("nDup") & "", CDate(dr("dVenc")), CDec(Val(dr("vDup"))), 0)
+                Next
+            End If
+        End With
+
+        stPagarNota.codnota = 0
+        stPagarNota.codigofornecedor = stFornecedor.codigo
+        stPagarNota.leituraXML = True
+        stPagarNota.exibirsalvar = True
+        stPagarNota.nomeform = Me.Name
+        stPagarNota.confirma = False
+        frmNotasLancar.Dispose()
+        frmNotasLancar.ShowDialog()
+        stPagarNota.leituraXML = False
+        If stPagarNota.confirma And stPagarNota.codnota <> "0" Then carrega_lancamento(stPagarNota.codnota)
+        Return True
+    End Function
+
 End Class

@@ -19,32 +19,33 @@ Partial Class frmRepositorioNFE_Capturar
         Me.components = New System.ComponentModel.Container()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.colitem = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colvalor = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colarquivo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colsituacao = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'colitem
+        'colarquivo
         '
-        Me.colitem.Caption = "Item"
-        Me.colitem.FieldName = "item"
-        Me.colitem.Name = "colitem"
-        Me.colitem.Visible = True
-        Me.colitem.VisibleIndex = 0
-        Me.colitem.OptionsColumn.AllowEdit = False
+        Me.colarquivo.Caption = "Arquivo"
+        Me.colarquivo.FieldName = "arquivo"
+        Me.colarquivo.Name = "colarquivo"
+        Me.colarquivo.Visible = True
+        Me.colarquivo.VisibleIndex = 0
+        Me.colarquivo.OptionsColumn.AllowEdit = False
         '
-        'colvalor
+        'colsituacao
         '
-        Me.colvalor.Caption = "Valor"
-        Me.colvalor.FieldName = "valor"
-        Me.colvalor.Name = "colvalor"
-        Me.colvalor.Visible = True
-        Me.colvalor.VisibleIndex = 1
-        Me.colvalor.OptionsColumn.AllowEdit = False
+        Me.colsituacao.Caption = "Situação"
+        Me.colsituacao.FieldName = "situacao"
+        Me.colsituacao.Name = "colsituacao"
+        Me.colsituacao.Visible = True
+        Me.colsituacao.VisibleIndex = 1
+        Me.colsituacao.OptionsColumn.AllowEdit = False
         '
         'GridControl1
         '
@@ -57,7 +58,7 @@ Partial Class frmRepositorioNFE_Capturar
         '
         'GridView1
         '
-        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colitem, Me.colvalor})
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colarquivo, Me.colsituacao})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsView.ShowGroupPanel = False
@@ -69,6 +70,13 @@ Partial Class frmRepositorioNFE_Capturar
         Me.cmdCancela.Size = New System.Drawing.Size(120, 34)
         Me.cmdCancela.Text = "Sair"
         '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Location = New System.Drawing.Point(250, 8)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(120, 34)
+        Me.cmdConfirma.Text = "Capturar"
+        '
         'PanelControl2
         '
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -76,6 +84,7 @@ Partial Class frmRepositorioNFE_Capturar
         Me.PanelControl2.Size = New System.Drawing.Size(520, 50)
         Me.PanelControl2.TabIndex = 3
         Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         '
         'frmRepositorioNFE_Capturar
         '
@@ -96,8 +105,9 @@ Partial Class frmRepositorioNFE_Capturar
 
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents colitem As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colvalor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colarquivo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colsituacao As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
 End Class
