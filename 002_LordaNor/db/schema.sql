@@ -31,14 +31,16 @@ create table acesso_botao (
   botao int,
   guia int,
   opcao int,
-  tipoacesso int
+  tipoacesso int,
+  codigo int identity(1,1)
 )
 GO
 create table acesso_botao_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_acesso_botao int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table acesso_listabotoes (
@@ -72,14 +74,16 @@ create table acesso_opcoes (
   guia int,
   opcao int,
   tipoacesso int,
-  tipomaquina int
+  tipomaquina int,
+  codigo int identity(1,1)
 )
 GO
 create table acesso_opcoes_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_acesso_opcoes int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table acesso_personalizado (
@@ -134,12 +138,15 @@ create table auxcred (
 GO
 create table banca_cabec (
   codigo int primary key,
-  cod_loja int
+  cod_loja int,
+  descricao varchar(100)
 )
 GO
 create table banca_item (
   cod_banca int,
-  cod_produto int
+  cod_produto int,
+  precobruto decimal(18,4),
+  precoliquido decimal(18,4)
 )
 GO
 create table caixa_operacoes (
@@ -167,7 +174,8 @@ create table categoria_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_categoria int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table cb_cabec (
@@ -656,7 +664,8 @@ create table cp_grupodre (
 GO
 create table cp_localtitulo (
   codigo int primary key,
-  descricao varchar(100)
+  descricao varchar(100),
+  pendente bit default 0
 )
 GO
 create table cp_nota (
@@ -705,7 +714,8 @@ create table cp_provisaodet (
   cod_nota int,
   dtvencimento date,
   nparcela int,
-  vloriginal decimal(18,4)
+  vloriginal decimal(18,4),
+  codigo int identity(1,1)
 )
 GO
 create table cp_statustitulo (
@@ -1070,7 +1080,8 @@ create table desconto_aprovacao (
   solicitacao varchar(100),
   vldesconto decimal(18,4),
   vlliquido decimal(18,4),
-  vloriginal decimal(18,4)
+  vloriginal decimal(18,4),
+  pedidointeiro bit
 )
 GO
 create table desconto_itens (
@@ -1096,7 +1107,8 @@ create table digital_funcionario (
   cod_tipodoc int,
   codfunc int,
   extensao varchar(100),
-  obs varchar(100)
+  obs varchar(100),
+  codigo int identity(1,1)
 )
 GO
 create table digital_parametros (
@@ -1122,7 +1134,8 @@ GO
 create table drasalin_estoque (
   ano varchar(100),
   cod_loja int,
-  cod_produto int
+  cod_produto int,
+  qtd int
 )
 GO
 create table estoque (
@@ -1182,7 +1195,8 @@ create table evolucaopreco (
   cod_usuario int,
   dataaltera date,
   precocusto decimal(18,4),
-  precovenda decimal(18,4)
+  precovenda decimal(18,4),
+  codigo int identity(1,1)
 )
 GO
 create table evolucaoprecotipo (
@@ -1319,14 +1333,16 @@ create table func_feriadodet (
 GO
 create table func_funcao (
   codigo int primary key,
-  descricao varchar(100)
+  descricao varchar(100),
+  vendedor bit
 )
 GO
 create table func_horario (
   descricao varchar(100),
   linha1 varchar(100),
   linha2 varchar(100),
-  linha3 varchar(100)
+  linha3 varchar(100),
+  codigo int identity(1,1)
 )
 GO
 create table func_hrextra (
@@ -1344,7 +1360,8 @@ create table func_liberaimpressao (
   cod_loja int,
   tiporecibo int,
   mesref int,
-  anoref int
+  anoref int,
+  codigo int identity(1,1)
 )
 GO
 create table func_ocorrencias (
@@ -1352,7 +1369,8 @@ create table func_ocorrencias (
   codfunc int,
   descricao varchar(100),
   dtfinal date,
-  dtinicio date
+  dtinicio date,
+  chave int identity(1,1)
 )
 GO
 create table func_pd (
@@ -1381,7 +1399,8 @@ create table func_pdfuncionario (
   obs varchar(100),
   tiporecibo int,
   valor decimal(18,4),
-  vencimento date
+  vencimento date,
+  grupovm int
 )
 GO
 create table func_status (
@@ -1474,7 +1493,8 @@ create table inventario_online (
   descricao_modelo varchar(50),
   descricao_tamanho varchar(5),
   descricao_usuario varchar(15),
-  qtde int
+  qtde int,
+  codigo int identity(1,1)
 )
 GO
 create table licenca (
@@ -1494,7 +1514,8 @@ create table logs (
   cod_usuario int,
   data date,
   hora varchar(100),
-  ndocumento varchar(100)
+  ndocumento varchar(100),
+  codigo int identity(1,1)
 )
 GO
 create table logs_tipo (
@@ -1631,7 +1652,8 @@ create table loja_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_loja int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table loja_bloqueio_transferencia (
@@ -1662,7 +1684,8 @@ create table marca_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_marca int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table mensagem_erro (
@@ -1722,7 +1745,8 @@ create table modelo_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_modelo int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table modelo_cor (
@@ -1730,7 +1754,6 @@ create table modelo_cor (
   ativomp bit,
   cod_cor int,
   cod_modelo int,
-  cod_modelocor int,
   cor_aux varchar(100),
   dtrecebeult date,
   eanok bit,
@@ -1739,14 +1762,16 @@ create table modelo_cor (
   precovenda decimal(18,4),
   precoatacado decimal(18,4),
   precovendainicial decimal(18,4),
-  precoparcelado decimal(18,4)
+  precoparcelado decimal(18,4),
+  dtrecebepri date
 )
 GO
 create table modelo_cor_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_modelo_cor int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table modelo_cor_fotos (
@@ -1768,7 +1793,8 @@ create table modelo_cor_fotos_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_modelo_cor int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table mp_atrib01 (
@@ -1849,7 +1875,8 @@ create table mp_canal (
   enviararquivoxml bit,
   descricaomp varchar(100),
   existerastreio bit,
-  nometabelasku varchar(100)
+  nometabelasku varchar(100),
+  bloqueiofatura bit
 )
 GO
 create table mp_contacanal (
@@ -1873,7 +1900,7 @@ create table mp_contafull (
 )
 GO
 create table mp_filhoantigo (
-  codbarras int,
+  codbarras varchar(100),
   skuantigo varchar(100)
 )
 GO
@@ -2051,7 +2078,6 @@ create table mp_pedido (
   mov_usuario int,
   nao_automatizar bit,
   original_id varchar(100),
-  pedidoentrelojas varchar(100),
   picking_ok bit,
   vlapurarcomissao decimal(18,4),
   vlapurarfrete decimal(18,4),
@@ -2063,7 +2089,10 @@ create table mp_pedido (
   cod_pedgerador int,
   conta_canal varchar(100),
   transferenciamultipla bit,
-  fibge int
+  fibge int,
+  pedidoentrelojas bit,
+  vloutras decimal(18,4),
+  tipofatura varchar(1)
 )
 GO
 create table mp_pedidoitem (
@@ -2211,7 +2240,8 @@ create table nfe_cabec (
   tot_pis decimal(18,4),
   tot_produtos decimal(18,4),
   transp_indefinido bit,
-  voutras decimal(18,4)
+  voutras decimal(18,4),
+  geradaemloja bit
 )
 GO
 create table nfe_cabeclinks (
@@ -2326,7 +2356,7 @@ create table nfe_cfop (
 )
 GO
 create table nfe_cfopaproveitacredito (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   aliquota decimal(18,4),
   cod_cfop int,
   cod_loja int
@@ -2593,7 +2623,8 @@ create table pedcompra_recebecabec (
   valornf decimal(18,4),
   vicmsnota decimal(18,4),
   vicmspedido decimal(18,4),
-  xmlrecebimento varchar(max)
+  xmlrecebimento varchar(max),
+  cod_lojaestoque int
 )
 GO
 create table pedcompra_recebeitens (
@@ -2635,20 +2666,23 @@ create table pr_cabec_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_pr_cabec int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table pr_cabecbrinde (
   codigo int primary key,
   cod_status int,
-  dtfinal date
+  dtfinal date,
+  dtinicio date
 )
 GO
 create table pr_cabecbrinde_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_pr_cabecbrinde int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table pr_combocabec (
@@ -2723,7 +2757,8 @@ create table pr_itens_atualiza (
   cod_cabec int,
   cod_pr_itens int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table pr_lojas (
@@ -2750,7 +2785,8 @@ create table pr_modelos_atualiza (
   cod_cabec int,
   cod_pr_modelos int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table pr_modelosbrinde (
@@ -2767,7 +2803,8 @@ create table pr_modelosbrinde_atualiza (
   cod_cabec int,
   cod_pr_modelosbrinde int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table pr_qtdcategoria (
@@ -2839,7 +2876,8 @@ create table produto_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_produto int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table repositorio_nfe (
@@ -2961,8 +2999,7 @@ create table repositoriosat (
   tipo varchar(1),
   valorcupom decimal(18,4),
   valorcupomsat decimal(18,4),
-  valortotal decimal(18,4),
-  xmlsat varchar(100)
+  valortotal decimal(18,4)
 )
 GO
 create table repositoriosatxml (
@@ -3032,7 +3069,9 @@ create table script_atualiza (
 GO
 create table sp_cabec (
   codigo int primary key,
-  cod_status int
+  cod_status int,
+  cod_loja int,
+  datarecebe date
 )
 GO
 create table sp_itens (
@@ -3167,7 +3206,8 @@ create table usuario_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_usuario int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table usuario_representante (
@@ -3340,7 +3380,8 @@ create table venda_financeiroex (
   data datetime,
   valor decimal(18,4),
   parcelas int,
-  nsu varchar(20)
+  nsu varchar(20),
+  cod_tipo int
 )
 GO
 create table venda_item (
@@ -3379,7 +3420,8 @@ create table venda_movimento_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_venda_movimento int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table venda_pagto (
@@ -3401,15 +3443,16 @@ create table venda_pagto (
   solicitansu bit,
   valor_total decimal(18,4),
   valor_totaldesconto decimal(18,4),
-  tabeladiferenciada bit,
-  ativo bit
+  ativo bit,
+  tabeladiferenciada int
 )
 GO
 create table venda_pagto_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_venda_pagto int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table venda_pagtogrupo (
@@ -3460,7 +3503,8 @@ create table venda_parcelasstatus (
 GO
 create table venda_tipo (
   codigo int primary key,
-  descricao varchar(100)
+  descricao varchar(100),
+  tipovenda int
 )
 GO
 create table vendedor (
@@ -3470,7 +3514,8 @@ create table vendedor (
   cod_tipo int,
   comissao decimal(18,4),
   descricao varchar(15),
-  cod_grupo int
+  cod_grupo int,
+  cod_grupovendedor int
 )
 GO
 create table vendedor_grupo (
@@ -3523,7 +3568,8 @@ create table vendedor_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_vendedor int,
   loja int,
-  operacao varchar(100)
+  operacao varchar(100),
+  deletar int
 )
 GO
 create table loja_pa (
@@ -3619,42 +3665,6 @@ create table mp_tipoentrega (
   descricao_net varchar(100)
 )
 GO
-alter table acesso_botao_atualiza add deletar int
-GO
-alter table acesso_opcoes_atualiza add deletar int
-GO
-alter table categoria_atualiza add deletar int
-GO
-alter table loja_atualiza add deletar int
-GO
-alter table marca_atualiza add deletar int
-GO
-alter table modelo_atualiza add deletar int
-GO
-alter table modelo_cor_atualiza add deletar int
-GO
-alter table modelo_cor_fotos_atualiza add deletar int
-GO
-alter table pr_cabec_atualiza add deletar int
-GO
-alter table pr_cabecbrinde_atualiza add deletar int
-GO
-alter table pr_itens_atualiza add deletar int
-GO
-alter table pr_modelos_atualiza add deletar int
-GO
-alter table pr_modelosbrinde_atualiza add deletar int
-GO
-alter table produto_atualiza add deletar int
-GO
-alter table usuario_atualiza add deletar int
-GO
-alter table venda_movimento_atualiza add deletar int
-GO
-alter table venda_pagto_atualiza add deletar int
-GO
-alter table vendedor_atualiza add deletar int
-GO
 create table colecao_atualiza (
   chave_atualiza int identity(1,1) primary key,
   cod_colecao int,
@@ -3710,6 +3720,4 @@ create table unidade_atualiza (
   operacao varchar(100),
   deletar int
 )
-GO
-alter table pr_cabecbrinde add dtinicio date
 GO

@@ -25,11 +25,7 @@ Partial Public Class frmCredOpcoesImpressao
             .XrBarCode1.Text = dsTabelas.Tables("cred_contrato").Rows(0).Item("ncontrato")
         End With
 
-        If optVisualizar.EditValue = True Then
-            rpt1.ShowPreview()
-        Else
-            rpt1.Print()
-        End If
+        mostrar_relatorio(rpt1)
 
         Return True
     End Function
@@ -38,20 +34,8 @@ Partial Public Class frmCredOpcoesImpressao
     ''' Booklet slips for the marked installments, as imprimir_carnea01 does for an agreement.
     ''' </summary>
     Public Function imprimir_carne01() As Boolean
-
         Dim rpt As New rptCredCarne01
-        rpt.XrPictureBox1.Image = pctLogo710x355.Image
-        rpt.XrBarCode1.Text = dsTabelas.Tables("cred_contrato").Rows(0).Item("ncontrato")
-        rpt.DataSource = montar_carne01()
-        rpt.ShowPrintMarginsWarning = False
-
-        If optVisualizar.EditValue = True Then
-            rpt.ShowPreview()
-        Else
-            rpt.Print()
-        End If
-
-        Return True
+        Return imprimir_carne_marcadas(rpt, rpt.XrPictureBox1, rpt.XrBarCode1)
     End Function
 
     ''' <summary>
@@ -103,11 +87,7 @@ Partial Public Class frmCredOpcoesImpressao
         rpt.XrPictureBox1.Image = pctLogo710x355.Image
         rpt.DataSource = dsCarne
 
-        If optVisualizar.EditValue = True Then
-            rpt.ShowPreview()
-        Else
-            rpt.Print()
-        End If
+        mostrar_relatorio(rpt)
 
         Return True
     End Function
@@ -116,26 +96,15 @@ Partial Public Class frmCredOpcoesImpressao
     ''' The carne01 slips of model 01 on the model 03 layout.
     ''' </summary>
     Public Function imprimir_carne03() As Boolean
-
         Dim rpt As New rptCredCarne03
-        rpt.XrPictureBox1.Image = pctLogo710x355.Image
-        rpt.XrBarCode1.Text = dsTabelas.Tables("cred_contrato").Rows(0).Item("ncontrato")
-        rpt.DataSource = montar_carne01()
-        rpt.ShowPrintMarginsWarning = False
-
-        If optVisualizar.EditValue = True Then
-            rpt.ShowPreview()
-        Else
-            rpt.Print()
-        End If
-
-        Return True
+        Return imprimir_carne_marcadas(rpt, rpt.XrPictureBox1, rpt.XrBarCode1)
     End Function
 
     ''' <summary>
-    ''' One carne01 slip per marked installment, with the store and customer on each slip.
+    ''' One carne01 slip per marked installment, with the store and customer on each slip, under the
+    ''' logo and the contract's barcode of the model's layout.
     ''' </summary>
-    Private Function montar_carne01() As dsCrediarioImp
+    Private Function imprimir_carne_marcadas(rpt As XtraReport, foto As XRPictureBox, barra As XRLabel) As Boolean
         Dim dsCarne As New dsCrediarioImp
         Dim rData As DataRow = dsTabelas.Tables("loja").Rows(0)
         Dim stEnderecoLoja As String = Trim(Trim(rData("tipologradouro")) & " " & Trim(rData("logradouro")) & ", " & Trim(rData("numero")))
@@ -156,7 +125,13 @@ Partial Public Class frmCredOpcoesImpressao
                 nova("cpfcliente") = dsTabelas.Tables("clientes").Rows(0).Item("cpf")
             End With
         Next
-        Return dsCarne
+
+        foto.Image = pctLogo710x355.Image
+        barra.Text = dsTabelas.Tables("cred_contrato").Rows(0).Item("ncontrato")
+        rpt.DataSource = dsCarne
+        rpt.ShowPrintMarginsWarning = False
+        mostrar_relatorio(rpt)
+        Return True
     End Function
 
     ''' <summary>
@@ -168,7 +143,6 @@ Partial Public Class frmCredOpcoesImpressao
         With dsTabelas.Tables("loja").Rows(0)
             wl_complemento = "CNPJ: " & .Item("cnpj") & "   -   IE: " & .Item("ie") & "   -   Fone: " & .Item("fone")
         End With
-        Dim ds As New dsCrediarioImp
         Dim rpt As New rptCredContratoAcordo01
         rpt.ShowPrintMarginsWarning = False
         With rpt
@@ -197,28 +171,12 @@ Partial Public Class frmCredOpcoesImpressao
             .lblVence1.Text = Format(primeiro_vencimento(), "d")
             .lblCliente.Text = dsTabelas.Tables("clientes").Rows(0).Item("nome")
             .lblClienteTop.Text = "Cliente: " & dsTabelas.Tables("clientes").Rows(0).Item("nome")
-            If dsTabelas.Tables("clientes").Rows(0).Item("codpessoa") = 1 Then
-                .lblCPF.Text = dsTabelas.Tables("clientes").Rows(0).Item("cpf")
-            Else
-                .lblCPF.Text = dsTabelas.Tables("clientes").Rows(0).Item("cnpj")
-            End If
+            .lblCPF.Text = documento_cliente()
         End With
 
-        montar_parcelas_contrato(ds)
-        If ds.Tables("carne01").Rows.Count = 0 Then
-            rpt.GroupHeader1.Visible = False
-            rpt.Detail.Visible = False
-            rpt.GroupFooter1.Visible = False
-            rpt.lblTextoVence.Text = "Vencimento da Entrada:"
-            rpt.lblVence1.Text = "A VISTA"
-        End If
-        rpt.DataSource = ds
+        montar_parcelas_contrato(rpt, New Band() {rpt.GroupHeader1, rpt.Detail, rpt.GroupFooter1}, rpt.lblTextoVence, rpt.lblVence1)
 
-        If optVisualizar.EditValue = True Then
-            rpt.ShowPreview()
-        Else
-            rpt.Print()
-        End If
+        mostrar_relatorio(rpt)
         Return True
     End Function
 
@@ -227,7 +185,6 @@ Partial Public Class frmCredOpcoesImpressao
     ''' contracts it settles; two copies go to the printer.
     ''' </summary>
     Public Function imprimir_contratoa02() As Boolean
-        Dim ds As New dsCrediarioImp
         Dim rpt As New rptCredContratoAcordo02
         rpt.ShowPrintMarginsWarning = False
         With rpt
@@ -251,29 +208,12 @@ Partial Public Class frmCredOpcoesImpressao
             .lblVence1.Text = Format(primeiro_vencimento(), "d")
             .lblDataCompra.Text = Format(dsTabelas.Tables("cred_contrato").Rows(0).Item("dtemissao"), "d")
             .lblCliente.Text = dsTabelas.Tables("clientes").Rows(0).Item("nome")
-            If dsTabelas.Tables("clientes").Rows(0).Item("codpessoa") = 1 Then
-                .lblCPF.Text = dsTabelas.Tables("clientes").Rows(0).Item("cpf")
-            Else
-                .lblCPF.Text = dsTabelas.Tables("clientes").Rows(0).Item("cnpj")
-            End If
+            .lblCPF.Text = documento_cliente()
         End With
 
-        montar_parcelas_contrato(ds)
-        If ds.Tables("carne01").Rows.Count = 0 Then
-            rpt.GroupHeader1.Visible = False
-            rpt.Detail.Visible = False
-            rpt.GroupFooter1.Visible = False
-            rpt.lblTextoVence.Text = "Vencimento da Entrada:"
-            rpt.lblVence1.Text = "A VISTA"
-        End If
-        rpt.DataSource = ds
+        montar_parcelas_contrato(rpt, New Band() {rpt.GroupHeader1, rpt.Detail, rpt.GroupFooter1}, rpt.lblTextoVence, rpt.lblVence1)
 
-        If optVisualizar.EditValue = True Then
-            rpt.ShowPreview()
-        Else
-            rpt.Print()
-            rpt.Print()
-        End If
+        mostrar_relatorio(rpt, 2)
         Return True
     End Function
 
@@ -345,11 +285,7 @@ Partial Public Class frmCredOpcoesImpressao
             rpt1.xrtTac.Text = "R$ " & Format(rContrato("vltac"), "n2")
             rpt1.xrtSaldo.Text = "R$ " & Format(rContrato("vltotal"), "n2")
             rpt1.lblCliente.Text = rCliente("nome")
-            If rCliente("codpessoa") = 1 Then
-                rpt1.lblCPF.Text = rCliente("cpf")
-            Else
-                rpt1.lblCPF.Text = rCliente("cnpj")
-            End If
+            rpt1.lblCPF.Text = documento_cliente()
 
             onde = "LOOP PARCELA CONTRATO"
             ' Three installments to a carne03 row, in slots 1, 2 and 3.
@@ -372,11 +308,7 @@ Partial Public Class frmCredOpcoesImpressao
         End Try
 
         rpt1.DataSource = ds1
-        If optVisualizar.EditValue = True Then
-            rpt1.ShowPreview()
-        Else
-            rpt1.Print()
-        End If
+        mostrar_relatorio(rpt1)
         Return True
     End Function
 
@@ -401,6 +333,16 @@ Partial Public Class frmCredOpcoesImpressao
     End Sub
 
     ''' <summary>
+    ''' The customer's CPF when codpessoa is 1, the CNPJ otherwise.
+    ''' </summary>
+    Private Function documento_cliente() As String
+        With dsTabelas.Tables("clientes").Rows(0)
+            If .Item("codpessoa") = 1 Then Return .Item("cpf")
+            Return .Item("cnpj")
+        End With
+    End Function
+
+    ''' <summary>
     ''' Due date of installment 1; today when there is none.
     ''' </summary>
     Private Function primeiro_vencimento() As Date
@@ -411,9 +353,11 @@ Partial Public Class frmCredOpcoesImpressao
     End Function
 
     ''' <summary>
-    ''' One carne01 line per numbered installment, for the schedule printed inside the contract.
+    ''' One carne01 line per numbered installment, for the schedule printed inside the contract; with
+    ''' none the schedule's bands are hidden and the entry prints as a cash payment.
     ''' </summary>
-    Private Sub montar_parcelas_contrato(ds As dsCrediarioImp)
+    Private Sub montar_parcelas_contrato(rpt As XtraReport, bandas() As Band, lblTextoVence As XRLabel, lblVence1 As XRLabel)
+        Dim ds As New dsCrediarioImp
         For Each r As DataRow In dsTabelas.Tables("cred_parcela").Rows
             If r("nparcela") <> 0 Then
                 Dim nova As DataRow = ds.Tables("carne01").Rows.Add()
@@ -422,6 +366,27 @@ Partial Public Class frmCredOpcoesImpressao
                 nova("valor") = "R$ " + Format(r("valor"), "n2")
             End If
         Next
+        If ds.Tables("carne01").Rows.Count = 0 Then
+            For Each banda As Band In bandas
+                banda.Visible = False
+            Next
+            lblTextoVence.Text = "Vencimento da Entrada:"
+            lblVence1.Text = "A VISTA"
+        End If
+        rpt.DataSource = ds
+    End Sub
+
+    ''' <summary>
+    ''' Preview, or wn_copias copies straight to the printer.
+    ''' </summary>
+    Private Sub mostrar_relatorio(rpt As XtraReport, Optional wn_copias As Integer = 1)
+        If optVisualizar.EditValue = True Then
+            rpt.ShowPreview()
+        Else
+            For wn_copia As Integer = 1 To wn_copias
+                rpt.Print()
+            Next
+        End If
     End Sub
 
 End Class

@@ -6,12 +6,7 @@ Partial Public Class frmNFE_Nota
     ''' </summary>
     Public Function transfere_itens_editar() As Boolean
         DsNFE.nfe_itens.Rows.Clear()
-        For Each rw As DataRow In dsNota.Tables("nfe_itens").Rows
-            Dim rwi As DataRow = DsNFE.nfe_itens.NewRow
-            copiar_campos_item(rw, rwi)
-            DsNFE.nfe_itens.Rows.Add(rwi)
-        Next
-        DsNFE.nfe_itens.AcceptChanges()
+        acrescentar_itens(dsNota.Tables("nfe_itens"), DsNFE.nfe_itens)
         Return True
     End Function
 
@@ -21,18 +16,23 @@ Partial Public Class frmNFE_Nota
     Public Function transfere_itens() As Boolean
         Try
             dsNota.Tables("nfe_itens").Rows.Clear()
-            For Each rw As DataRow In DsNFE.nfe_itens.Rows
-                Dim rwi As DataRow = dsNota.Tables("nfe_itens").NewRow
-                copiar_campos_item(rw, rwi)
-                dsNota.Tables("nfe_itens").Rows.Add(rwi)
-            Next
-            dsNota.Tables("nfe_itens").AcceptChanges()
+            acrescentar_itens(DsNFE.nfe_itens, dsNota.Tables("nfe_itens"))
             Return True
         Catch ex As Exception
             erro_comum(ex.Message)
             Return False
         End Try
     End Function
+
+    ' Appends a copy of every item of tbOrigem to tbDestino.
+    Private Sub acrescentar_itens(tbOrigem As DataTable, tbDestino As DataTable)
+        For Each rw As DataRow In tbOrigem.Rows
+            Dim rwi As DataRow = tbDestino.NewRow
+            copiar_campos_item(rw, rwi)
+            tbDestino.Rows.Add(rwi)
+        Next
+        tbDestino.AcceptChanges()
+    End Sub
 
     ' Columns present in both rows, except the keys.
     Private Sub copiar_campos_item(rwOrigem As DataRow, rwDestino As DataRow)

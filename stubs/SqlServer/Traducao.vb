@@ -316,7 +316,7 @@ Module Traducao
                 Dim a = Argumentos(t, i + 2, j)
                 Select Case baixo
                     Case "isnull"
-                        r.Add("coalesce (") : r.AddRange(Trad(t, i + 2, j, ddl)) : r.Add(")")
+                        r.Add("isnull (") : r.AddRange(Trad(t, i + 2, j, ddl)) : r.Add(")")
                     Case "iif"
                         r.Add("( case when") : r.AddRange(Trad(t, a(0)(0), a(0)(1), ddl))
                         r.Add("then") : r.AddRange(Trad(t, a(1)(0), a(1)(1), ddl))

@@ -30,6 +30,9 @@ create operator tsql.<> (leftarg = boolean, rightarg = integer, function = tsql.
 create operator tsql.<> (leftarg = integer, rightarg = boolean, function = tsql.bit_ne, commutator = operator(tsql.<>), negator = operator(tsql.=));
 update pg_cast set castcontext = 'a'
  where (castsource, casttarget) in (('integer'::regtype, 'boolean'::regtype), ('boolean'::regtype, 'integer'::regtype));
+-- isnull(x, y) is coalesce; a bit column with a 0/1 default stays a bit
+create or replace function tsql.isnull(anycompatible, anycompatible) returns anycompatible language sql immutable as 'select coalesce($1, $2)';
+create or replace function tsql.isnull(boolean, integer) returns boolean language sql immutable as 'select coalesce($1, $2 <> 0)';
 
 -- getdate() and date arithmetic in days
 create or replace function tsql.getdate() returns timestamp language sql volatile as 'select clock_timestamp()::timestamp(3)';
@@ -94,5 +97,6 @@ create or replace function tsql.trunca(double precision) returns double precisio
 create or replace function tsql.trunca(integer) returns integer language sql immutable strict as 'select $1';
 create or replace function tsql.trunca(bigint) returns bigint language sql immutable strict as 'select $1';
 create or replace function tsql.trunca(boolean) returns boolean language sql immutable strict as 'select $1';
-create or replace function tsql.trunca(text) returns text language sql immutable strict as 'select $1';
-create or replace function tsql.trunca(citext) returns citext language sql immutable strict as 'select $1';
+-- and a blank string cast to int is 0
+create or replace function tsql.trunca(text) returns text language sql immutable strict as 'select case when btrim($1) = '''' then ''0'' else $1 end';
+create or replace function tsql.trunca(citext) returns citext language sql immutable strict as 'select case when btrim($1::text) = '''' then ''0'' else $1 end';

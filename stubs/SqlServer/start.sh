@@ -65,6 +65,9 @@ if [ "$(psqlpg -tAc "select count(*) from pg_database where datname = '$banco'")
   psqlpg -d "$banco" <"$aqui/preparo.sql" >/dev/null
   psqlpg -c "alter database $banco set search_path = public, tsql, ext" -c "alter database $banco set datestyle = 'ISO, DMY'"
   novo=1
+else
+  # a database made before: its functions are brought up to date (operators and casts it has stay)
+  psqlpg -d "$banco" -v ON_ERROR_STOP=0 <"$aqui/preparo.sql" >/dev/null 2>&1 || true
 fi
 if [ "$novo" = 1 ]; then
   # schema.sql first, then the other scripts (rows) in name order

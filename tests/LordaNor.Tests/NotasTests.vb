@@ -72,6 +72,8 @@ Public Class NotasTests
         End If
         If consulta("select codigo from nfe_cfop where codigo=5949").Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
             "values (5949, 'OUTRAS SAIDAS', 'OUTRAS SAIDAS', 0, 0, '41', '', 0, '53', 0, '07', 0, '07', 1, 0, '', '', '', '')")
+        ' Loja 1 as the issuer screen (frmNFE_emissornovo) saves it: NF-e name and tax regime.
+        consulta("update loja set razaonfe='LOJA 1', cod_regime=3 where codigo=1")
         Dim wc_operacao As String = ""
         Using frm As New frmNFE_Painel
             frm.Show()
