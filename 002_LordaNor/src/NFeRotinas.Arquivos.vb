@@ -1,5 +1,17 @@
 Partial Module NFeRotinas
 
+    ' An NF-e XML file read into a DataSet, with no DTD or outside resource (as frmCompraXML reads it).
+    Public Function ler_xml_nfe(ByVal wc_arquivo As String) As DataSet
+        Dim ds As New DataSet
+        Dim configLeitura As New System.Xml.XmlReaderSettings
+        configLeitura.DtdProcessing = System.Xml.DtdProcessing.Prohibit
+        configLeitura.XmlResolver = Nothing
+        Using leitor As System.Xml.XmlReader = System.Xml.XmlReader.Create(wc_arquivo, configLeitura)
+            ds.ReadXml(leitor)
+        End Using
+        Return ds
+    End Function
+
     ' Public address of a note's XML under the marketplace FTP host (mp_parametros.ftp_host).
     Public Function montar_link_publico_xml(ByVal wc_chaveacesso As String) As String
         Dim tbFtp As DataTable

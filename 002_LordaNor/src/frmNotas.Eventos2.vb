@@ -172,14 +172,9 @@ Partial Public Class frmNotas
     ''' supplier by the issuer's CNPJ and opens the entry screen filled from the XML.
     ''' </summary>
     Function lancar_xml(wc_arquivo As String) As Boolean
-        Dim ds As New DataSet
+        Dim ds As DataSet
         Try
-            Dim configLeitura As New System.Xml.XmlReaderSettings
-            configLeitura.DtdProcessing = System.Xml.DtdProcessing.Prohibit
-            configLeitura.XmlResolver = Nothing
-            Using leitor As System.Xml.XmlReader = System.Xml.XmlReader.Create(wc_arquivo, configLeitura)
-                ds.ReadXml(leitor)
-            End Using
+            ds = NFeRotinas.ler_xml_nfe(wc_arquivo)
         Catch ex As Exception
             erro_comum(ex.Message)
             Return False

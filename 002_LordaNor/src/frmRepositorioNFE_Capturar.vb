@@ -38,14 +38,9 @@ Public Class frmRepositorioNFE_Capturar
     End Sub
 
     Function capturar_arquivo(frmLeitura As frmCompraXML, wc_arquivo As String) As Boolean
-        Dim ds As New DataSet
+        Dim ds As DataSet
         Try
-            Dim configLeitura As New System.Xml.XmlReaderSettings
-            configLeitura.DtdProcessing = System.Xml.DtdProcessing.Prohibit
-            configLeitura.XmlResolver = Nothing
-            Using leitor As System.Xml.XmlReader = System.Xml.XmlReader.Create(wc_arquivo, configLeitura)
-                ds.ReadXml(leitor)
-            End Using
+            ds = NFeRotinas.ler_xml_nfe(wc_arquivo)
         Catch ex As Exception
             Return False
         End Try

@@ -3,7 +3,7 @@ Imports LordaNor
 
 Public Class EventosRestantesTests
 
-    Private Const wn_cfop As Integer = 95101
+    Private Const wn_cfop As Integer = 95102
 
     Public Sub New()
         System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")

@@ -4,6 +4,8 @@ Imports LordaNor
 Public Class WebServiceLocalD1Tests
 
     Public Sub New()
+        ' The order's fields come as text in the machine's format, day first.
+        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         VariaveisPublicas.wc_tipoacesso = "D"
         VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
     End Sub
