@@ -3352,11 +3352,9 @@ GO
 create table venda_financeiro (
   codigo int identity(1,1) primary key,
   cod_arquivo int,
-  cod_bandeiraconcilia int,
   cod_chaveoperacao int,
   cod_chavevenda int,
   cod_concilia int,
-  cod_grupo int,
   cod_loja int,
   cod_movimento int,
   cod_origem int,
@@ -3364,11 +3362,9 @@ create table venda_financeiro (
   cod_statusconcilia int,
   cod_tipo int,
   data datetime,
-  dc varchar(100),
   mediarecebimento decimal(18,4),
   nsu varchar(20),
   parcelas int,
-  pedido varchar(100),
   valor decimal(18,4)
 )
 GO
@@ -3376,7 +3372,6 @@ create table venda_financeiroex (
   cod_pagto int,
   cod_origem int,
   cod_loja int,
-  cod_grupo int,
   data datetime,
   valor decimal(18,4),
   parcelas int,

@@ -15,7 +15,7 @@ Partial Module WebServiceLocal
     Public Function dsCaixa_operacoes_venda(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer, ByVal wn_codgrupo As Integer) As DataTable
         Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.*" & a5_venda_campos & " from venda_cabec" & String.Format(a5_venda_join, "venda_cabec") &
                            " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja" &
-                           " and (@pgrupo=0 or exists (select 1 from venda_financeiro where venda_financeiro.cod_origem=venda_cabec.codigo and venda_financeiro.cod_grupo=@pgrupo)) order by venda_cabec.dtvenda,venda_cabec.hrvenda",
+                           " and (@pgrupo=0 or exists (select 1 from venda_financeiro inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where venda_financeiro.cod_origem=venda_cabec.codigo and venda_pagto.cod_grupo=@pgrupo)) order by venda_cabec.dtvenda,venda_cabec.hrvenda",
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio, "pgrupo", wn_codgrupo)
     End Function
 
@@ -24,13 +24,13 @@ Partial Module WebServiceLocal
         Dim wc_data As String = If(wn_tipo = 2, "venda_cabecex.dtcancela", "venda_cabecex.dtvenda")
         Return wsb_consulta(wn_registro, "retorno", "select venda_cabecex.*" & a5_venda_campos & " from venda_cabecex" & String.Format(a5_venda_join, "venda_cabecex") &
                            " where " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal and venda_cabecex.cod_loja=@ploja" &
-                           " and (@pgrupo=0 or exists (select 1 from venda_financeiroex where venda_financeiroex.cod_origem=venda_cabecex.codigo and venda_financeiroex.cod_grupo=@pgrupo)) order by " & wc_data,
+                           " and (@pgrupo=0 or exists (select 1 from venda_financeiroex inner join venda_pagto on venda_financeiroex.cod_pagto=venda_pagto.codigo where venda_financeiroex.cod_origem=venda_cabecex.codigo and venda_pagto.cod_grupo=@pgrupo)) order by " & wc_data,
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio, "pgrupo", wn_codgrupo)
     End Function
 
     ' One row per payment of the store's sales in the period.
     Public Function dsCaixa_operacoes_venda_pagamento(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_lojainicio As Integer) As DataTable
-        Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.*,venda_financeiro.cod_grupo,venda_financeiro.valor,venda_pagto.descricao as pagto_descricao" & a5_venda_campos &
+        Return wsb_consulta(wn_registro, "retorno", "select venda_cabec.*,venda_pagto.cod_grupo,venda_financeiro.valor,venda_pagto.descricao as pagto_descricao" & a5_venda_campos &
                            " from venda_financeiro inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo left join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" & String.Format(a5_venda_join, "venda_cabec") &
                            " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and venda_cabec.cod_loja=@ploja order by venda_cabec.dtvenda,venda_cabec.hrvenda",
                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_lojainicio)
@@ -50,7 +50,7 @@ Partial Module WebServiceLocal
                                                  wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@ploja and cod_produto=@pproduto", "pqtde", item("qtde"), "ploja", wn_codigoloja, "pproduto", item("cod_produto"))
                                              Next
                                              wsb_exec(cm, "insert into venda_itemex (cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v) select cod_venda,cod_produto,cod_operacao,qtde,precoliquido,precocusto,desconto_v from venda_item where cod_venda=@pcodigo", wo)
-                                             wsb_exec(cm, "insert into venda_financeiroex (cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu) select cod_origem,cod_loja,cod_pagto,cod_grupo,data,valor,parcelas,nsu from venda_financeiro where cod_origem=@pcodigo", wo)
+                                             wsb_exec(cm, "insert into venda_financeiroex (cod_origem,cod_loja,cod_pagto,data,valor,parcelas,nsu) select cod_origem,cod_loja,cod_pagto,data,valor,parcelas,nsu from venda_financeiro where cod_origem=@pcodigo", wo)
                                              wsb_exec(cm, "delete from venda_financeiro where cod_origem=@pcodigo", wo)
                                              wsb_exec(cm, "delete from venda_item where cod_venda=@pcodigo", wo)
                                              wsb_exec(cm, "delete from venda_cabec where codigo=@pcodigo", wo)

@@ -71,8 +71,8 @@ Partial Module WebServiceLocal
         Dim ds As New DataSet
         Dim wc_data As String = If(wn_tipodata = 2, "venda_cabec.dtvenda", If(wn_tipodata = 3, "venda_parcelas.dtpagamento", "venda_parcelas.vencimento"))
         If Not wsb_consulta_ds(wn_registro, ds, "detalhado", "select venda_parcelas.codigo,venda_cabec.codigo as codigovenda,venda_cabec.dtvenda,venda_cabec.cod_loja,venda_financeiro.codigo as codigofinanceiro,venda_financeiro.cod_pagto,venda_financeiro.valor as valorfinanceiro" &
-                              ",venda_financeiro.cod_grupo,venda_parcelas.vencimento,venda_parcelas.nparcela,venda_parcelas.qtdparcelas,venda_parcelas.valorbruto,venda_parcelas.taxa,venda_parcelas.valorliquido,venda_parcelas.cod_conta,venda_parcelas.nsu as NSU" &
-                              ",venda_parcelas.cod_status,venda_parcelas.dtpagamento from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo" &
+                              ",venda_pagto.cod_grupo,venda_parcelas.vencimento,venda_parcelas.nparcela,venda_parcelas.qtdparcelas,venda_parcelas.valorbruto,venda_parcelas.taxa,venda_parcelas.valorliquido,venda_parcelas.cod_conta,venda_parcelas.nsu as NSU" &
+                              ",venda_parcelas.cod_status,venda_parcelas.dtpagamento from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" &
                               " where " & wc_data & ">=@pinicio and " & wc_data & "<@pfinal and (venda_parcelas.cod_status=@pstatus or @pstatus<1 or @pstatus>3) order by venda_parcelas.vencimento",
                               "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pstatus", Math.Max(wn_status, 0)) Then
             Return New DataSet

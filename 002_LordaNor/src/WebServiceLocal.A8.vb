@@ -90,7 +90,7 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              For i As Integer = 0 To tbCodigos.Rows.Count - 1
                                                  wsb_exec(cm, "delete from venda_parcelas where cod_financeiro=@pcodigo", "pcodigo", tbCodigos.Rows(i)("codigo"))
-                                                 wsb_exec(cm, "update venda_financeiro set cod_grupo=1,cod_pagto=1,valor=@pvalor,parcelas=@pparcelas where codigo=@pcodigo",
+                                                 wsb_exec(cm, "update venda_financeiro set cod_pagto=1,valor=@pvalor,parcelas=@pparcelas where codigo=@pcodigo",
                                                         "pvalor", If(i = 0, wn_valortotal, 0), "pparcelas", If(i = 0, 1, 0), "pcodigo", tbCodigos.Rows(i)("codigo"))
                                              Next
                                              rr("codigo") = If(tbCodigos.Rows.Count > 0, tbCodigos.Rows(0)("codigo"), 0)
@@ -103,7 +103,7 @@ Partial Module WebServiceLocal
                                                    ByVal wn_codtipooperacao As Integer, ByVal wn_codvenda As Integer, ByVal wn_codoperacao As Integer, ByVal wl_existeformasemcomissao As Boolean) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wn_qtd As Integer = Math.Max(wn_parcelas, 1)
-                                             wsb_exec(cm, "update venda_financeiro set cod_pagto=@pcod_pagto,parcelas=@pparcelas,nsu=@pnsu,cod_grupo=(select cod_grupo from venda_pagto where codigo=@pcod_pagto) where codigo=@pcodigo",
+                                             wsb_exec(cm, "update venda_financeiro set cod_pagto=@pcod_pagto,parcelas=@pparcelas,nsu=@pnsu where codigo=@pcodigo",
                                                     "pcod_pagto", wn_codpagto, "pparcelas", wn_parcelas, "pnsu", wc_nsu & "", "pcodigo", wn_codfinanceiro)
                                              wsb_exec(cm, "delete from venda_parcelas where cod_financeiro=@pcodigo", "pcodigo", wn_codfinanceiro)
                                              Dim wn_taxa As Object = wsb_escalar(cm, "select taxa from venda_pagtoparcelasloja where cod_loja=@pcod_loja and cod_vendapagto=@pcod_pagto and qtdparcelas=@pqtd", "pcod_loja", wn_codigoloja, "pcod_pagto", wn_codpagto, "pqtd", wn_qtd)

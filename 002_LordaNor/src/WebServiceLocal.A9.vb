@@ -70,7 +70,7 @@ Partial Module WebServiceLocal
         Dim wc_venda As String = " from venda_cabec where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)"
         Dim wc_mes As String = " group by month(venda_cabec.dtvenda)"
         Dim wc_taxa As String = "select month(venda_cabec.dtvenda) as mes,sum(venda_parcelas.valorbruto-venda_parcelas.valorliquido) as valortaxa from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo" &
-            " inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0) and {0}" & wc_mes
+            " inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0) and {0}" & wc_mes
         Dim wc_centro As String = "(cp_nota.cod_ccusto=@pccusto or (@pccusto=0 and (@ploja=0 or cp_nota.cod_ccusto in (select codigo from cp_ccusto where cod_loja=@ploja))))"
         Dim wc_pagar As String = "select cp_nota.cod_subgrupo as codigo_subgrupo,month(cp_titulo.dtvencimento) as mes,sum(cp_titulo.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo" &
             " inner join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo where cp_titulo.dtvencimento>=@pinicio and cp_titulo.dtvencimento<=@pfinal and {0} group by cp_nota.cod_subgrupo,month(cp_titulo.dtvencimento),cp_subgrupo.incidencia order by cp_nota.cod_subgrupo"
@@ -84,9 +84,9 @@ Partial Module WebServiceLocal
            Not wsb_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)" & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=3"), wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_financeiro.cod_grupo=2"), wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_financeiro.cod_grupo,0) not in (1,2,3)"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_pagto.cod_grupo=3"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_pagto.cod_grupo=2"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_pagto.cod_grupo,0) not in (1,2,3)"), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "pagar", String.Format(wc_pagar, wc_centro), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "provisoes", String.Format(wc_provisao, wc_centro.Replace("cp_nota.", "cp_provisaocab.")), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "escritorio", String.Format(wc_pagar, String.Format(wc_matriz, "cp_nota")), wo) OrElse

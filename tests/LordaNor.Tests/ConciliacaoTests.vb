@@ -43,8 +43,8 @@ Public Class ConciliacaoTests
         For i = 0 To parcelasadm.Length - 1
             sql("insert into co_parcelas (cod_transacao,nparcela,dtvencimento,vlbruto,vlliquido) values (" & wn_transacao & "," & i + 1 & "," & dia(wd.AddDays(30 * (i + 1))) & "," & Str(parcelasadm(i)) & "," & Str(parcelasadm(i) * 0.98D) & ")")
         Next
-        sql("insert into venda_financeiro (cod_loja,cod_pagto,cod_grupo,cod_bandeiraconcilia,cod_tipo,cod_origem,data,nsu,valor,parcelas,cod_statusconcilia) values (1," &
-            wn_pagto & ",3,5,1,0," & dia(wd) & ",'" & wc_nsuloja & "'," & Str(wn_valor) & "," & parcelasloja.Length & ",1)")
+        sql("insert into venda_financeiro (cod_loja,cod_pagto,cod_tipo,cod_origem,data,nsu,valor,parcelas,cod_statusconcilia) values (1," &
+            wn_pagto & ",1,0," & dia(wd) & ",'" & wc_nsuloja & "'," & Str(wn_valor) & "," & parcelasloja.Length & ",1)")
         Dim wn_financeiro As Integer = ultimo_codigo("venda_financeiro")
         For i = 0 To parcelasloja.Length - 1
             sql("insert into venda_parcelas (cod_financeiro,cod_status,cod_tipooperacao,nparcela,qtdparcelas,vencimento,valorbruto,valorliquido) values (" & wn_financeiro & ",1,1," & i + 1 & "," & parcelasloja.Length & "," & dia(wd.AddDays(30 * (i + 1))) & "," & Str(parcelasloja(i)) & "," & Str(parcelasloja(i) * 0.98D) & ")")
