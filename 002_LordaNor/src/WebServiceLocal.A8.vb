@@ -64,12 +64,7 @@ Partial Module WebServiceLocal
                                                  If item("recebido") = 0 Then Continue For
                                                  wsb_exec(cm, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@pcod_recebecabec,@pcod_produto,@precebido,@pprecocusto,@pprecovenda)",
                                                         "pcod_recebecabec", wn_cabec, "pcod_produto", item("cod_produto"), "precebido", item("recebido"), "pprecocusto", item("precocusto_pedido"), "pprecovenda", item("precovenda_pedido"))
-                                                 Dim wo() As Object = {"pqtde", item("recebido"), "pcod_loja", wn_lojaestoque, "pcod_produto", item("cod_produto"), "pcod_modelo", item("cod_modelo")}
-                                                 If wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@pcod_loja and cod_produto=@pcod_produto", wo) = 0 Then
-                                                     wsb_exec(cm, "insert into estoque (cod_loja,cod_produto,cod_modelo,cod_marca,cod_categoria,qtde) select @pcod_loja,@pcod_produto,codigo,cod_marca,cod_categoria,@pqtde from modelo where codigo=@pcod_modelo", wo)
-                                                 End If
-                                                 wsb_exec(cm, "insert into estoquecc (dtmovimento,cod_loja,cod_produto,cod_modelo,cod_tipo,qtde,cod_relacao) values (@pdtmovimento,@pcod_loja,@pcod_produto,@pcod_modelo,1,@pqtde,@pcod_relacao)",
-                                                        "pdtmovimento", wd_datarecebeloja.Date, "pcod_loja", wn_lojaestoque, "pcod_produto", item("cod_produto"), "pcod_modelo", item("cod_modelo"), "pqtde", item("recebido"), "pcod_relacao", wn_cabec)
+                                                 wsb_entrada_estoque(cm, wn_lojaestoque, item("cod_produto"), item("cod_modelo"), item("recebido"), wd_datarecebeloja.Date, wn_cabec)
                                              Next
                                              For Each modelo As DataRow In tbModelos.Rows
                                                  wsb_exec(cm, "update modelo_cor set precovenda=@pprecovenda,precocusto=@pprecocusto,dtrecebeult=@pdtrecebeult where codigo=@pcodigo",

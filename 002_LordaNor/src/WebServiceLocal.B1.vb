@@ -1346,6 +1346,16 @@ Partial Module WebServiceLocal
         wsb_exec(cm, "update pedcompra set qtde=(select isnull(sum(qtde),0) from pedcompra_item where cod_pedcompra=@pcodigo),saldo=(select isnull(sum(saldo),0) from pedcompra_item where cod_pedcompra=@pcodigo),vltotal=(select isnull(sum(qtde*precocusto),0) from pedcompra_item where cod_pedcompra=@pcodigo) where codigo=@pcodigo", "pcodigo", wn_codigo)
     End Sub
 
+    ' Received goods into the store's stock, with their stock movement (type 1) tied to the receipt.
+    Private Sub wsb_entrada_estoque(cm As SqlCommand, wn_loja As Object, wn_produto As Object, wn_modelo As Object, wn_qtde As Object, wd_data As Date, wn_relacao As Object)
+        Dim wo() As Object = {"pqtde", wn_qtde, "pcod_loja", wn_loja, "pcod_produto", wn_produto, "pcod_modelo", wn_modelo}
+        If wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@pcod_loja and cod_produto=@pcod_produto", wo) = 0 Then
+            wsb_exec(cm, "insert into estoque (cod_loja,cod_produto,cod_modelo,cod_marca,cod_categoria,qtde) select @pcod_loja,@pcod_produto,codigo,cod_marca,cod_categoria,@pqtde from modelo where codigo=@pcod_modelo", wo)
+        End If
+        wsb_exec(cm, "insert into estoquecc (dtmovimento,cod_loja,cod_produto,cod_modelo,cod_tipo,qtde,cod_relacao) values (@pdtmovimento,@pcod_loja,@pcod_produto,@pcod_modelo,1,@pqtde,@pcod_relacao)",
+                 "pdtmovimento", wd_data, "pcod_loja", wn_loja, "pcod_produto", wn_produto, "pcod_modelo", wn_modelo, "pqtde", wn_qtde, "pcod_relacao", wn_relacao)
+    End Sub
+
     ' Saves the purchase order (tbPedcompra, one row; codigo 0 is new) and its items; codigo returns the order.
     Public Function frmPedidoCompra_salvar(ByVal wn_registro As Integer, ByVal tbPedcompra As DataTable, ByVal tbPedcompra_item As DataTable, ByVal tbModelo As DataTable, ByVal wn_coefbonificacao As Single) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)

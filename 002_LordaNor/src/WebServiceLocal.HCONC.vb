@@ -29,12 +29,7 @@ Partial Module WebServiceLocal
                                                    wsb_exec(cm, "update pedcompra_item set recebido=isnull(recebido,0)+@precebido,saldo=isnull(saldo,0)-@precebido,conciliadoxml=1 where codigo=@pcodigo", "precebido", CInt(dr("recebido")), "pcodigo", CInt(dr("codigo")))
                                                    wsb_exec(cm, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@pcod_recebecabec,@pcod_produto,@precebido,@pprecocusto,@pprecovenda)",
                                                             "pcod_recebecabec", wn_cabec, "pcod_produto", CInt(dr("cod_produto")), "precebido", CInt(dr("recebido")), "pprecocusto", dr("precocusto"), "pprecovenda", dr("precovenda"))
-                                                   Dim wo() As Object = {"pqtde", CInt(dr("recebido")), "pcod_loja", wn_codloja, "pcod_produto", CInt(dr("cod_produto")), "pcod_modelo", CInt(dr("cod_modelo"))}
-                                                   If wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@pcod_loja and cod_produto=@pcod_produto", wo) = 0 Then
-                                                       wsb_exec(cm, "insert into estoque (cod_loja,cod_produto,cod_modelo,cod_marca,cod_categoria,qtde) select @pcod_loja,@pcod_produto,codigo,cod_marca,cod_categoria,@pqtde from modelo where codigo=@pcod_modelo", wo)
-                                                   End If
-                                                   wsb_exec(cm, "insert into estoquecc (dtmovimento,cod_loja,cod_produto,cod_modelo,cod_tipo,qtde,cod_relacao) values (@pdtmovimento,@pcod_loja,@pcod_produto,@pcod_modelo,1,@pqtde,@pcod_relacao)",
-                                                            "pdtmovimento", Today, "pcod_loja", wn_codloja, "pcod_produto", CInt(dr("cod_produto")), "pcod_modelo", CInt(dr("cod_modelo")), "pqtde", CInt(dr("recebido")), "pcod_relacao", wn_cabec)
+                                                   wsb_entrada_estoque(cm, wn_codloja, CInt(dr("cod_produto")), CInt(dr("cod_modelo")), CInt(dr("recebido")), Today, wn_cabec)
                                                Next
                                                wsb_totaliza_pedcompra(cm, wn_pedido)
                                            Next
