@@ -12,13 +12,7 @@ Public Class frmAutorizacaoDesconto
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbdesconto_aprovacao_exibe = WebServiceLocal.carrega_cadastro_query(wn_wregcliente, "select desconto_aprovacao.*,loja.fantasia from desconto_aprovacao left join loja on desconto_aprovacao.cod_loja=loja.codigo order by desconto_aprovacao.data desc,desconto_aprovacao.codigo desc")
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbdesconto_aprovacao_exibe = ws.carrega_cadastro_query(wn_wregcliente, "select desconto_aprovacao.*,loja.fantasia from desconto_aprovacao left join loja on desconto_aprovacao.cod_loja=loja.codigo order by desconto_aprovacao.data desc,desconto_aprovacao.codigo desc")
-            End If
+            tbdesconto_aprovacao_exibe = consulta_query("select desconto_aprovacao.*,loja.fantasia from desconto_aprovacao left join loja on desconto_aprovacao.cod_loja=loja.codigo order by desconto_aprovacao.data desc,desconto_aprovacao.codigo desc")
             fechar_aguardando()
             If tbdesconto_aprovacao_exibe.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -12,13 +12,7 @@ Public Class frmBancas
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbBanca_cabec = WebServiceLocal.carrega_cadastro_query(wn_wregcliente, "select banca_cabec.codigo,banca_cabec.descricao,banca_cabec.cod_loja,loja.fantasia from banca_cabec left join loja on banca_cabec.cod_loja=loja.codigo order by banca_cabec.codigo desc")
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbBanca_cabec = ws.carrega_cadastro_query(wn_wregcliente, "select banca_cabec.codigo,banca_cabec.descricao,banca_cabec.cod_loja,loja.fantasia from banca_cabec left join loja on banca_cabec.cod_loja=loja.codigo order by banca_cabec.codigo desc")
-            End If
+            tbBanca_cabec = consulta_query("select banca_cabec.codigo,banca_cabec.descricao,banca_cabec.cod_loja,loja.fantasia from banca_cabec left join loja on banca_cabec.cod_loja=loja.codigo order by banca_cabec.codigo desc")
             fechar_aguardando()
             If tbBanca_cabec.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -14,13 +14,7 @@ Public Class frmDefeito
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbProduto = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, "select produto.codigo as cod_produto,produto.codbarras,modelo_cor.cod_cor,modelo_cor.cor_aux,modelo_cor.precocusto,modelo_cor.precovenda,tamanho.descricao as descricao_tamanho,modelo.descricao as descricao_modelo,marca.descricao as descricao_marca from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo.codigo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem", stModelo.cod_modelo)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbProduto = ws.carrega_cadastro_query_int(wn_wregcliente, "select produto.codigo as cod_produto,produto.codbarras,modelo_cor.cod_cor,modelo_cor.cor_aux,modelo_cor.precocusto,modelo_cor.precovenda,tamanho.descricao as descricao_tamanho,modelo.descricao as descricao_modelo,marca.descricao as descricao_marca from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo.codigo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem", stModelo.cod_modelo)
-            End If
+            tbProduto = consulta_query_int("select produto.codigo as cod_produto,produto.codbarras,modelo_cor.cod_cor,modelo_cor.cor_aux,modelo_cor.precocusto,modelo_cor.precovenda,tamanho.descricao as descricao_tamanho,modelo.descricao as descricao_modelo,marca.descricao as descricao_marca from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo.codigo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem", stModelo.cod_modelo)
             fechar_aguardando()
             If tb_Vazia(tbProduto) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

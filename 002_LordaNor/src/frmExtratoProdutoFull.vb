@@ -13,13 +13,7 @@ Public Class frmExtratoProdutoFull
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbDados = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, "select modelo_cor.cor_aux,tamanho.descricao as tamanho,loja.fantasia,estoque.qtde from estoque inner join produto on estoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo inner join loja on estoque.cod_loja=loja.codigo where estoque.cod_modelo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem,loja.fantasia", stModelo.cod_modelo)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbDados = ws.carrega_cadastro_query_int(wn_wregcliente, "select modelo_cor.cor_aux,tamanho.descricao as tamanho,loja.fantasia,estoque.qtde from estoque inner join produto on estoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo inner join loja on estoque.cod_loja=loja.codigo where estoque.cod_modelo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem,loja.fantasia", stModelo.cod_modelo)
-            End If
+            tbDados = consulta_query_int("select modelo_cor.cor_aux,tamanho.descricao as tamanho,loja.fantasia,estoque.qtde from estoque inner join produto on estoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo inner join loja on estoque.cod_loja=loja.codigo where estoque.cod_modelo=@pvalor order by modelo_cor.cor_aux,tamanho.ordem,loja.fantasia", stModelo.cod_modelo)
             fechar_aguardando()
             If tbDados.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

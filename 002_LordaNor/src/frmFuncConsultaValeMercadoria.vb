@@ -13,13 +13,7 @@ Public Class frmFuncConsultaValeMercadoria
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbDados = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, "select venda_cabec.dtvenda,venda_cabec.pedido,venda_cabec.vlliquido from venda_cabec where venda_cabec.cod_funcionario=@pvalor order by venda_cabec.dtvenda desc", stFuncionario.codigo)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbDados = ws.carrega_cadastro_query_int(wn_wregcliente, "select venda_cabec.dtvenda,venda_cabec.pedido,venda_cabec.vlliquido from venda_cabec where venda_cabec.cod_funcionario=@pvalor order by venda_cabec.dtvenda desc", stFuncionario.codigo)
-            End If
+            tbDados = consulta_query_int("select venda_cabec.dtvenda,venda_cabec.pedido,venda_cabec.vlliquido from venda_cabec where venda_cabec.cod_funcionario=@pvalor order by venda_cabec.dtvenda desc", stFuncionario.codigo)
             fechar_aguardando()
             If tbDados.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -20,13 +20,7 @@ Public Class frmSacolaItens
 
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbItens = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, wc_query, wn_codsacola)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbItens = ws.carrega_cadastro_query_int(wn_wregcliente, wc_query, wn_codsacola)
-            End If
+            tbItens = consulta_query_int(wc_query, wn_codsacola)
             fechar_aguardando()
             If tb_Vazia(tbItens) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -12,13 +12,7 @@ Public Class frmSelecionaTamanho
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbTamanho = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, "select distinct tamanho.codigo,tamanho.descricao,tamanho.ordem from produto inner join tamanho on produto.cod_tamanho=tamanho.codigo where produto.cod_modelo=@pvalor order by tamanho.ordem", stModelo.cod_modelo)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbTamanho = ws.carrega_cadastro_query_int(wn_wregcliente, "select distinct tamanho.codigo,tamanho.descricao,tamanho.ordem from produto inner join tamanho on produto.cod_tamanho=tamanho.codigo where produto.cod_modelo=@pvalor order by tamanho.ordem", stModelo.cod_modelo)
-            End If
+            tbTamanho = consulta_query_int("select distinct tamanho.codigo,tamanho.descricao,tamanho.ordem from produto inner join tamanho on produto.cod_tamanho=tamanho.codigo where produto.cod_modelo=@pvalor order by tamanho.ordem", stModelo.cod_modelo)
             fechar_aguardando()
             If tbTamanho.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

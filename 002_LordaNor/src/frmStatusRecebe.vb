@@ -13,13 +13,7 @@ Public Class frmStatusRecebe
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            If wc_tipoacesso = "D" Then
-                tbDados = WebServiceLocal.carrega_cadastro_query_int(wn_wregcliente, "select loja.fantasia,pedcompra_recebecabec.data,pedcompra_recebecabec.numeronf,pedcompra_recebecabec.qtdrecebida from pedcompra_recebecabec left join loja on pedcompra_recebecabec.cod_loja=loja.codigo where pedcompra_recebecabec.cod_pedcompra=@pvalor order by pedcompra_recebecabec.data", stPedido.codigo)
-            Else
-                Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws = criar_obj_web(0)
-                tbDados = ws.carrega_cadastro_query_int(wn_wregcliente, "select loja.fantasia,pedcompra_recebecabec.data,pedcompra_recebecabec.numeronf,pedcompra_recebecabec.qtdrecebida from pedcompra_recebecabec left join loja on pedcompra_recebecabec.cod_loja=loja.codigo where pedcompra_recebecabec.cod_pedcompra=@pvalor order by pedcompra_recebecabec.data", stPedido.codigo)
-            End If
+            tbDados = consulta_query_int("select loja.fantasia,pedcompra_recebecabec.data,pedcompra_recebecabec.numeronf,pedcompra_recebecabec.qtdrecebida from pedcompra_recebecabec left join loja on pedcompra_recebecabec.cod_loja=loja.codigo where pedcompra_recebecabec.cod_pedcompra=@pvalor order by pedcompra_recebecabec.data", stPedido.codigo)
             fechar_aguardando()
             If tbDados.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
