@@ -12,7 +12,7 @@ Public Class frmSelecionaTamanho
     Function carrega_dataset() As Boolean
         Try
             exibir_aguardando()
-            tbTamanho = consulta_query_int("select distinct tamanho.codigo,tamanho.descricao,tamanho.ordem from produto inner join tamanho on produto.cod_tamanho=tamanho.codigo where produto.cod_modelo=@pvalor order by tamanho.ordem", stModelo.cod_modelo)
+            tbTamanho = consulta_query_int("select distinct tamanho.codigo,tamanho.descricao,tamanho.ordem from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo_cor.cod_modelo=@pvalor order by tamanho.ordem", stModelo.cod_modelo)
             fechar_aguardando()
             If tbTamanho.Columns.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -326,4 +326,25 @@ Public Class FormsF3Tests
         Assert.Equal(1, sql("select count(*) as n from clientes where filtroextra=1 and codigo=" & wn_c).Rows(0)("n"))
     End Sub
 
+    <Fact>
+    Public Sub Tamanhos_do_modelo_listados_para_escolha()
+        Dim wn_modelo, wn_modelocor As Integer
+        novo_produto(wn_modelo, wn_modelocor, "40")
+        novo_produto(wn_modelo, wn_modelocor, "41")
+        stModelo.cod_modelo = wn_modelo
+        stTamanho.confirma = False
+        Dim frm As New frmSelecionaTamanho
+        Try
+            frm.Show()
+            Assert.Equal({"40", "41"}, CType(frm.GridControl1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("descricao").ToString).ToArray())
+            frm.GridView1.FocusedRowHandle = 1
+            frm.cmdConfirma.PerformClick()
+            Assert.True(stTamanho.confirma)
+            Assert.Equal("41", stTamanho.descricao)
+            Assert.Equal(2, stTamanho.qtdetamanhos)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 End Class
