@@ -2,17 +2,22 @@ Public Class frmDigitalPagar
 
     ' Os arquivos ficam na pasta digital com o nome começando pelo prefixo do registro.
     Dim tbArquivos As New DataTable
-    Dim wc_pasta As String
-    Dim wc_prefixo As String
+    Protected wc_pasta As String
+    Protected wc_prefixo As String
 
     Private Sub frmDigitalPagar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         verifica_nomes_pastas_digitais()
-        wc_pasta = If(stDigital.pagar_ou_funcionario = "P", stDigital.pasta_docpagar, If(stDigital.pagar_ou_funcionario = "F", stDigital.pasta_funcionarios, stDigital.pasta_crediario))
-        wc_prefixo = If(stDigital.pagar_ou_funcionario = "P", "P" & strzeron(stPagarNota.codnota, 10), If(stDigital.pagar_ou_funcionario = "F", "D" & strzeron(stFuncionario.codigo, 10), "C" & strzeron(stCliente.codigo, 10)))
+        definir_pasta()
         cmdIncluir.Visible = Not stDigital.so_exibir
         cmdExcluir.Visible = Not stDigital.so_exibir
         tbArquivos.Columns.Add("arquivo", GetType(String))
         listar_arquivos()
+    End Sub
+
+    ' Payables, staff or credit documents, by stDigital.pagar_ou_funcionario.
+    Protected Overridable Sub definir_pasta()
+        wc_pasta = If(stDigital.pagar_ou_funcionario = "P", stDigital.pasta_docpagar, If(stDigital.pagar_ou_funcionario = "F", stDigital.pasta_funcionarios, stDigital.pasta_crediario))
+        wc_prefixo = If(stDigital.pagar_ou_funcionario = "P", "P" & strzeron(stPagarNota.codnota, 10), If(stDigital.pagar_ou_funcionario = "F", "D" & strzeron(stFuncionario.codigo, 10), "C" & strzeron(stCliente.codigo, 10)))
     End Sub
 
     Sub listar_arquivos()
