@@ -13,6 +13,23 @@ Partial Public Class dsProduto
             MyBase.New
             Me.TableName = "alteracao_preco"
             Me.BeginInit
+            Me.Columns.Add("cod_modelocor", GetType(Integer))
+            Me.Columns.Add("cod_modelo", GetType(Integer))
+            Me.Columns.Add("descricao", GetType(String))
+            Me.Columns.Add("cod_marca", GetType(Integer))
+            Me.Columns.Add("cod_grupo", GetType(Integer))
+            Me.Columns.Add("cod_genero", GetType(Integer))
+            Me.Columns.Add("cod_categoria", GetType(Integer))
+            Me.Columns.Add("cor_aux", GetType(String))
+            Me.Columns.Add("precovenda", GetType(Decimal))
+            Me.Columns.Add("precocusto", GetType(Decimal))
+            Me.Columns.Add("precovendainicial", GetType(Decimal))
+            Me.Columns.Add("precoparcelado", GetType(Decimal))
+            Me.Columns.Add("markupatual", GetType(Decimal))
+            Me.Columns.Add("markupnovo", GetType(Decimal))
+            Me.Columns.Add("desconto", GetType(Decimal))
+            Me.Columns.Add("precocalculado", GetType(Decimal))
+            Me.Columns.Add("preconovo", GetType(Decimal))
             Me.EndInit
         End Sub
 

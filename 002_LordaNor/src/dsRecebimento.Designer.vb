@@ -71,6 +71,8 @@ Partial Public Class dsRecebimento
             Me.TableName = "modelos_ncm"
             Me.BeginInit
             Me.Columns.Add("codigo", GetType(Integer))
+            Me.Columns.Add("descricao", GetType(String))
+            Me.Columns.Add("ncm", GetType(String))
             Me.EndInit
         End Sub
 
@@ -172,6 +174,9 @@ Partial Public Class dsRecebimento
             Me.TableName = "receber_modelos"
             Me.BeginInit
             Me.Columns.Add("codigo", GetType(Integer))
+            Me.Columns.Add("precovenda", GetType(Decimal))
+            Me.Columns.Add("precocusto", GetType(Decimal))
+            Me.Columns.Add("qtdmodelocor", GetType(Integer))
             Me.EndInit
         End Sub
 
@@ -272,6 +277,13 @@ Partial Public Class dsRecebimento
             MyBase.New
             Me.TableName = "receber_itens"
             Me.BeginInit
+            Me.Columns.Add("codigo", GetType(Integer))
+            Me.Columns.Add("cod_produto", GetType(Integer))
+            Me.Columns.Add("recebido", GetType(Integer))
+            Me.Columns.Add("cod_modelo", GetType(Integer))
+            Me.Columns.Add("qtdepedida", GetType(Integer))
+            Me.Columns.Add("precocusto_pedido", GetType(Decimal))
+            Me.Columns.Add("precovenda_pedido", GetType(Decimal))
             Me.EndInit
         End Sub
 
