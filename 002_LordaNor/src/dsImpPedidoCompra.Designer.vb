@@ -15,8 +15,15 @@ Partial Public Class dsImpPedidoCompra
         MyBase.Tables.Add(New tamanhoDataTable)
         MyBase.Tables.Add(New pedido_itemDataTable)
         MyBase.Tables.Add(New pedido_item_lojaDataTable)
+        MyBase.Tables.Add(New cabecDataTable)
         Me.EndInit
     End Sub
+
+    Public ReadOnly Property cabec() As cabecDataTable
+        Get
+            Return CType(MyBase.Tables("cabec"), cabecDataTable)
+        End Get
+    End Property
 
     Public ReadOnly Property item() As itemDataTable
         Get
@@ -54,6 +61,114 @@ Partial Public Class dsImpPedidoCompra
         End Get
     End Property
 
+    Public Delegate Sub cabecRowChangeEventHandler(ByVal sender As Object, ByVal e As cabecRowChangeEvent)
+
+    Partial Public Class cabecDataTable
+        Inherits Global.System.Data.TypedTableBase(Of cabecRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "cabec"
+            Me.BeginInit
+            Me.Columns.Add("nomerede", GetType(String))
+            Me.Columns.Add("numero", GetType(String))
+            Me.Columns.Add("data", GetType(String))
+            Me.Columns.Add("fornecedor", GetType(String))
+            Me.Columns.Add("dtentrega", GetType(String))
+            Me.Columns.Add("formapagto", GetType(String))
+            Me.Columns.Add("bonificacao", GetType(String))
+            Me.Columns.Add("obs", GetType(String))
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As cabecRow
+            Get
+                Return CType(Me.Rows(index), cabecRow)
+            End Get
+        End Property
+
+        Public Event cabecRowChanging As cabecRowChangeEventHandler
+        Public Event cabecRowChanged As cabecRowChangeEventHandler
+        Public Event cabecRowDeleting As cabecRowChangeEventHandler
+        Public Event cabecRowDeleted As cabecRowChangeEventHandler
+
+        Public Function NewcabecRow() As cabecRow
+            Return CType(Me.NewRow, cabecRow)
+        End Function
+
+        Public Sub AddcabecRow(ByVal row As cabecRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New cabecRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(cabecRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent cabecRowChanging(Me, New cabecRowChangeEvent(CType(e.Row, cabecRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent cabecRowChanged(Me, New cabecRowChangeEvent(CType(e.Row, cabecRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent cabecRowDeleting(Me, New cabecRowChangeEvent(CType(e.Row, cabecRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent cabecRowDeleted(Me, New cabecRowChangeEvent(CType(e.Row, cabecRow), e.Action))
+        End Sub
+    End Class
+
+    Partial Public Class cabecRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class cabecRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As cabecRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As cabecRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As cabecRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
     Public Delegate Sub itemRowChangeEventHandler(ByVal sender As Object, ByVal e As itemRowChangeEvent)
 
     Partial Public Class itemDataTable
@@ -63,6 +178,17 @@ Partial Public Class dsImpPedidoCompra
             MyBase.New
             Me.TableName = "item"
             Me.BeginInit
+            Me.Columns.Add("modelo", GetType(String))
+            Me.Columns.Add("cor", GetType(String))
+            Me.Columns.Add("qtd", GetType(Integer))
+            Me.Columns.Add("precobruto", GetType(Decimal))
+            Me.Columns.Add("precocusto", GetType(Decimal))
+            Me.Columns.Add("precototal", GetType(Decimal))
+            Me.Columns.Add("mk", GetType(Decimal))
+            For wn_i As Integer = 1 To 20
+                Me.Columns.Add("n" & Format(wn_i, "00"), GetType(String))
+                Me.Columns.Add("q" & Format(wn_i, "00"), GetType(Integer))
+            Next
             Me.EndInit
         End Sub
 
@@ -163,8 +289,19 @@ Partial Public Class dsImpPedidoCompra
             MyBase.New
             Me.TableName = "item_loja"
             Me.BeginInit
-            Me.Columns.Add("loja", GetType(Integer))
+            Me.Columns.Add("loja", GetType(String))
+            Me.Columns.Add("cod_loja", GetType(Integer))
+            Me.Columns.Add("modelo", GetType(String))
+            Me.Columns.Add("cor", GetType(String))
+            Me.Columns.Add("qtd", GetType(Integer))
+            Me.Columns.Add("precobruto", GetType(Decimal))
+            Me.Columns.Add("precocusto", GetType(Decimal))
             Me.Columns.Add("precototal", GetType(Decimal))
+            Me.Columns.Add("totalloja", GetType(Decimal))
+            For wn_i As Integer = 1 To 20
+                Me.Columns.Add("n" & Format(wn_i, "00"), GetType(String))
+                Me.Columns.Add("q" & Format(wn_i, "00"), GetType(Integer))
+            Next
             Me.EndInit
         End Sub
 

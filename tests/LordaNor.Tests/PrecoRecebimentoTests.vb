@@ -66,6 +66,8 @@ Public Class PrecoRecebimentoTests
         If sql("select codigo from marca where codigo=1").Rows.Count = 0 Then sql("insert into marca (descricao) values ('MARCA TESTE')")
         If sql("select codigo from categoria where codigo=1").Rows.Count = 0 Then sql("insert into categoria (descricao) values ('CATEGORIA TESTE')")
         If sql("select codigo from tamanho where codigo=1").Rows.Count = 0 Then sql("insert into tamanho (descricao,ordem) values ('U','1')")
+        If sql("select codigo from genero where codigo=1").Rows.Count = 0 Then sql("insert into genero (codigo,descricao) values (1,'UNISSEX')")
+        If sql("select codigo from formapagto").Rows.Count = 0 Then sql("insert into formapagto (descricao,qtdevezes) values ('30 DIAS',1)")
         If sql("select codigo from fornecedor").Rows.Count = 0 Then sql("insert into fornecedor (razao,fantasia) values ('FORNECEDOR TESTE','FORNECEDOR TESTE')")
     End Sub
 
@@ -113,12 +115,9 @@ Public Class PrecoRecebimentoTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub Recebimento_de_pedido_de_dois_itens_grava_e_o_pedido_fica_recebido()
-        cadastros_basicos()
-        Dim wc_marca As String = Format(Now, "HHmmssfff")
-        Dim wn_cores As Integer() = {novo_modelo("TENIS " & wc_marca, 30D, 80D), novo_modelo("SANDALIA " & wc_marca, 20D, 60D)}
-        sql("insert into pedcompra (codigopedido,cod_fornecedor,cod_status,cod_statusrecebe,dtemissao,qtde,recebido,saldo) values ('R" & Mid(wc_marca, 1, 6) & "',(select min(codigo) from fornecedor),1,1,'2026-01-10',5,0,5)")
+    ' An order of store 1 with one size of each colour, 2 and 3 units; returns its code.
+    Private Function novo_pedido(wc_marca As String, wn_cores As Integer()) As Integer
+        sql("insert into pedcompra (codigopedido,cod_fornecedor,cod_formapagto,cod_status,cod_statusrecebe,dtemissao,dtentrega,desc1,desc2,desc3,desc4,desc5,vltotal,qtde,recebido,saldo) values ('R" & Mid(wc_marca, 1, 6) & "',(select min(codigo) from fornecedor),(select min(codigo) from formapagto),1,1,'2026-01-10','2026-02-10',0,0,0,0,0,125,5,0,5)")
         Dim wn_pedido As Integer = ultimo_codigo("pedcompra")
         Dim wn_qtde As Integer = 2
         For Each wn_cor As Integer In wn_cores
@@ -129,6 +128,15 @@ Public Class PrecoRecebimentoTests
                 wn_pedido & ",1," & wn_modelo & "," & wn_cor & "," & wn_produto & ",1," & wn_qtde & ",0," & wn_qtde & ",25,70)")
             wn_qtde += 1
         Next
+        Return wn_pedido
+    End Function
+
+    <Fact>
+    Public Sub Recebimento_de_pedido_de_dois_itens_grava_e_o_pedido_fica_recebido()
+        cadastros_basicos()
+        Dim wc_marca As String = Format(Now, "HHmmssfff")
+        Dim wn_cores As Integer() = {novo_modelo("TENIS " & wc_marca, 30D, 80D), novo_modelo("SANDALIA " & wc_marca, 20D, 60D)}
+        Dim wn_pedido As Integer = novo_pedido(wc_marca, wn_cores)
 
         ' What Receber Mercadoria of the orders screen sets before it opens the receipt.
         stLoja.codigo = 1
@@ -158,6 +166,30 @@ Public Class PrecoRecebimentoTests
         Assert.Equal(2, sql("select count(*) from pedcompra_recebeitens i inner join pedcompra_recebecabec c on i.cod_recebecabec=c.codigo where c.cod_pedcompra=" & wn_pedido).Rows(0)(0))
         ' The colour takes the prices of the order.
         Assert.Equal(70D, CDec(sql("select precovenda from modelo_cor where codigo=" & wn_cores(0)).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Impressao_do_pedido_lista_seus_dois_modelos()
+        cadastros_basicos()
+        Dim wc_marca As String = Format(Now, "HHmmssfff")
+        stPedido.codigo = novo_pedido(wc_marca, {novo_modelo("CHINELO " & wc_marca, 10D, 30D), novo_modelo("BOTA " & wc_marca, 100D, 250D)})
+        Dim frm = LordaNor.My.MyProject.Forms.frmImprimirPedido
+        frm.Show()
+        Dim tm = responder_dialogos()
+        Try
+            ' All stores, cost only, with totals, as the screen opens.
+            frm.SimpleButton1.PerformClick()
+        Finally
+            tm.Stop()
+        End Try
+        Assert.Empty(erros)
+        Dim previa = System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form).Last()
+        Dim wc_linhas As String() = previa.Controls.OfType(Of System.Windows.Forms.TextBox).Single().Lines
+        previa.Dispose()
+        frm.Dispose()
+        ' The preview lists one detail line for each model and colour of the order.
+        Assert.Equal("rptPedidoCompra", previa.Text)
+        Assert.Equal(2, wc_linhas.Count(Function(l) l.Contains("Todas Lojas")))
     End Sub
 
 End Class
