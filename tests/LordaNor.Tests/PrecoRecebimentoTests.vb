@@ -54,21 +54,30 @@ Public Class PrecoRecebimentoTests
         Return Nothing
     End Function
 
-    ' A model of brand and category 1 with one colour; returns the colour's code.
+    ' Codes of the brand, category, gender and size the models and orders use.
+    Private wn_marca, wn_categoria, wn_genero, wn_tamanho As Integer
+
+    ' A model with one colour; returns the colour's code.
     Private Function novo_modelo(wc_descricao As String, wn_custo As Decimal, wn_venda As Decimal) As Integer
-        sql("insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,ativo,ativomp) values ('" & wc_descricao & "',1,1,1,1,1,0)")
+        sql("insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,ativo,ativomp) values ('" & wc_descricao & "'," & wn_marca & ",1," & wn_genero & "," & wn_categoria & ",1,0)")
         Dim wn_modelo As Integer = ultimo_codigo("modelo")
         sql("insert into modelo_cor (cod_modelo,cod_cor,cor_aux,precocusto,precovenda,precovendainicial,precoparcelado) values (" & wn_modelo & ",1,'PRETO'," & Str(wn_custo) & "," & Str(wn_venda) & "," & Str(wn_venda) & "," & Str(wn_venda) & ")")
         Return ultimo_codigo("modelo_cor")
     End Function
 
+    ' The first row of a table, made when the table is empty.
+    Private Function primeiro_codigo(wc_tabela As String, wc_insert As String) As Integer
+        If sql("select codigo from " & wc_tabela).Rows.Count = 0 Then sql(wc_insert)
+        Return sql("select min(codigo) from " & wc_tabela).Rows(0)(0)
+    End Function
+
     Private Sub cadastros_basicos()
-        If sql("select codigo from marca where codigo=1").Rows.Count = 0 Then sql("insert into marca (descricao) values ('MARCA TESTE')")
-        If sql("select codigo from categoria where codigo=1").Rows.Count = 0 Then sql("insert into categoria (descricao) values ('CATEGORIA TESTE')")
-        If sql("select codigo from tamanho where codigo=1").Rows.Count = 0 Then sql("insert into tamanho (descricao,ordem) values ('U','1')")
-        If sql("select codigo from genero where codigo=1").Rows.Count = 0 Then sql("insert into genero (codigo,descricao) values (1,'UNISSEX')")
-        If sql("select codigo from formapagto").Rows.Count = 0 Then sql("insert into formapagto (descricao,qtdevezes) values ('30 DIAS',1)")
-        If sql("select codigo from fornecedor").Rows.Count = 0 Then sql("insert into fornecedor (razao,fantasia) values ('FORNECEDOR TESTE','FORNECEDOR TESTE')")
+        wn_marca = primeiro_codigo("marca", "insert into marca (descricao) values ('MARCA TESTE')")
+        wn_categoria = primeiro_codigo("categoria", "insert into categoria (descricao) values ('CATEGORIA TESTE')")
+        wn_genero = primeiro_codigo("genero", "insert into genero (codigo,descricao) values (1,'UNISSEX')")
+        wn_tamanho = primeiro_codigo("tamanho", "insert into tamanho (descricao,ordem) values ('U','1')")
+        primeiro_codigo("formapagto", "insert into formapagto (descricao,qtdevezes) values ('30 DIAS',1)")
+        primeiro_codigo("fornecedor", "insert into fornecedor (razao,fantasia) values ('FORNECEDOR TESTE','FORNECEDOR TESTE')")
     End Sub
 
     <Fact>
@@ -121,11 +130,11 @@ Public Class PrecoRecebimentoTests
         Dim wn_pedido As Integer = ultimo_codigo("pedcompra")
         Dim wn_qtde As Integer = 2
         For Each wn_cor As Integer In wn_cores
-            sql("insert into produto (cod_modelocor,cod_tamanho,codbarras,atribuido) values (" & wn_cor & ",1,'" & wn_cor & "',0)")
+            sql("insert into produto (cod_modelocor,cod_tamanho,codbarras,atribuido) values (" & wn_cor & "," & wn_tamanho & ",'" & wn_cor & "',0)")
             Dim wn_produto As Integer = ultimo_codigo("produto")
             Dim wn_modelo As Integer = sql("select cod_modelo from modelo_cor where codigo=" & wn_cor).Rows(0)(0)
             sql("insert into pedcompra_item (cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,cod_tamanho,qtde,recebido,saldo,precocusto,precovenda) values (" &
-                wn_pedido & ",1," & wn_modelo & "," & wn_cor & "," & wn_produto & ",1," & wn_qtde & ",0," & wn_qtde & ",25,70)")
+                wn_pedido & ",1," & wn_modelo & "," & wn_cor & "," & wn_produto & "," & wn_tamanho & "," & wn_qtde & ",0," & wn_qtde & ",25,70)")
             wn_qtde += 1
         Next
         Return wn_pedido
