@@ -17,20 +17,14 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
-        Private wCarregando As Boolean, wDescartar As Boolean
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
             Appearance.ApplyTo(Me)
-            wCarregando = True
             MyBase.OnLoad(e)
-            wCarregando = False
-            If wDescartar Then BeginInvoke(New MethodInvoker(AddressOf Dispose))
         End Sub
         ' Mono leaves the other windows disabled when a modal form is disposed without being closed.
-        ' Its ShowDialog still needs the window after Load, so a dialog disposed in its own Load goes once Load is done.
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing AndAlso Modal AndAlso wCarregando Then wDescartar = True : Return
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
         End Sub
