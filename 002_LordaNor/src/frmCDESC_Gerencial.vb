@@ -70,11 +70,11 @@ Public Class frmCDESC_Gerencial
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                tbGerencial = WebServiceLocal.CDESC_ConsultaGerencial(wn_wregcliente, dtini, dtfin, loja, stCashBack.codtipocupom)
+                tbGerencial = WebServiceLocal.CDESC_ConsultaGerencial(wn_wregcliente, dtini, dtfin, loja, stCashBack.codtipocashcupom)
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
-                tbGerencial = ws.CDESC_ConsultaGerencial(wn_wregcliente, dtini, dtfin, loja, stCashBack.codtipocupom)
+                tbGerencial = ws.CDESC_ConsultaGerencial(wn_wregcliente, dtini, dtfin, loja, stCashBack.codtipocashcupom)
             End If
 
             If tb_Vazia(tbGerencial) Then

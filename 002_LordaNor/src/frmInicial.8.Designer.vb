@@ -35,9 +35,6 @@ Partial Class frmInicial
         Me.BarButtonItem10.Caption = "Gerar Arquivo de Carga Total para Loja"
         Me.BarButtonItem10.Tag = 410110
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem10)
-        Me.BarButtonItem11.Caption = "Internet"
-        Me.BarButtonItem11.Tag = 410111
-        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem11)
         Me.BarButtonItem12.Caption = "Log de Transações"
         Me.BarButtonItem12.Tag = 410112
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem12)
@@ -53,9 +50,6 @@ Partial Class frmInicial
         Me.BarButtonItem16.Caption = "Status da Comunicação com Lojas"
         Me.BarButtonItem16.Tag = 410116
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem16)
-        Me.BarButtonItem17.Caption = "Status do Usuário"
-        Me.BarButtonItem17.Tag = 410117
-        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem17)
         Me.BarButtonItem18.Caption = "Tipo de Documento Digital"
         Me.BarButtonItem18.Tag = 410118
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem18)
@@ -70,9 +64,6 @@ Partial Class frmInicial
         Me.RibbonPageGroup13.ItemLinks.Add(Me.ribVELMEREX)
         Me.RibbonPage2.Text = "Cadastros"
         Me.RibbonPageGroup2.Text = "Cadastros"
-        Me.BarButtonItem22.Caption = "Atribuir Código de Barras"
-        Me.BarButtonItem22.Tag = 420101
-        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem22)
         Me.BarButtonItem23.Caption = "Cadastro de Grades"
         Me.BarButtonItem23.Tag = 420102
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem23)
@@ -100,6 +91,18 @@ Partial Class frmInicial
         Me.BarButtonItem31.Caption = "Unidade"
         Me.BarButtonItem31.Tag = 420110
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem31)
+        Me.BarButtonItem212.Caption = "Modelos"
+        Me.BarButtonItem212.Tag = 420111
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem212)
+        Me.BarButtonItem213.Caption = "Marcas"
+        Me.BarButtonItem213.Tag = 420112
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem213)
+        Me.BarButtonItem214.Caption = "Categorias"
+        Me.BarButtonItem214.Tag = 420113
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem214)
+        Me.BarButtonItem215.Caption = "Modelos e Fotos - Pasta Digital"
+        Me.BarButtonItem215.Tag = 420114
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem215)
         Me.RibbonPage3.Text = "Estoque"
         Me.RibbonPageGroup3.Text = "Estoque"
         Me.ribEstoqueDrasalin.Caption = "Estoque Anual Contábil"
@@ -120,6 +123,9 @@ Partial Class frmInicial
         Me.BarButtonItem36.Caption = "Transferências Pendentes"
         Me.BarButtonItem36.Tag = 430106
         Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem36)
+        Me.BarButtonItem216.Caption = "Atualização Geral de Preços"
+        Me.BarButtonItem216.Tag = 430107
+        Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem216)
         Me.RibbonPage3.Groups.Add(Me.RibbonPageGroup22)
         Me.RibbonPageGroup22.Text = "Defeitos"
         Me.BarButtonItem37.Caption = "Defeitos por Fornecedor"
@@ -133,9 +139,6 @@ Partial Class frmInicial
         Me.RibbonPageGroup22.ItemLinks.Add(Me.BarButtonItem39)
         Me.RibbonPage4.Text = "Compras"
         Me.RibbonPageGroup4.Text = "Compras"
-        Me.BarButtonItem40.Caption = "Agrupar Envios das Lojas por Fornecedor"
-        Me.BarButtonItem40.Tag = 440101
-        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem40)
         Me.BarButtonItem41.Caption = "Conciliar XML de Pedido de Compra"
         Me.BarButtonItem41.Tag = 440102
         Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem41)
@@ -148,6 +151,12 @@ Partial Class frmInicial
         Me.BarButtonItem44.Caption = "Recebimentos sem Pedido de Compra"
         Me.BarButtonItem44.Tag = 440105
         Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem44)
+        Me.BarButtonItem210.Caption = "Pedidos de Compra"
+        Me.BarButtonItem210.Tag = 440106
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem210)
+        Me.BarButtonItem211.Caption = "Fornecedores"
+        Me.BarButtonItem211.Tag = 440107
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem211)
         Me.RibbonPage5.Text = "Vendas"
         Me.RibbonPageGroup5.Text = "Vendas"
         Me.ribDraveVex01.Caption = "Acompanhamento de Vendas"
@@ -201,6 +210,15 @@ Partial Class frmInicial
         Me.ribVendasGrupoZenmetec.Caption = "Vendas por Grupo de Pagamento - Diário"
         Me.ribVendasGrupoZenmetec.Tag = 460117
         Me.RibbonPageGroup5.ItemLinks.Add(Me.ribVendasGrupoZenmetec)
+        Me.BarButtonItem219.Caption = "Listagem de Caixa"
+        Me.BarButtonItem219.Tag = 460118
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem219)
+        Me.BarButtonItem220.Caption = "Clientes"
+        Me.BarButtonItem220.Tag = 460119
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem220)
+        Me.BarButtonItem221.Caption = "Perfil de Compras do Cliente"
+        Me.BarButtonItem221.Tag = 460120
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem221)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup18)
         Me.RibbonPageGroup18.Text = "Cashback"
         Me.BarButtonItem60.Caption = "Efetividade do Cashback"
@@ -298,6 +316,12 @@ Partial Class frmInicial
         Me.BarButtonItem87.Caption = "Transferência entre Contas"
         Me.BarButtonItem87.Tag = 470111
         Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem87)
+        Me.BarButtonItem217.Caption = "Central de Lançamentos - Contas a Pagar"
+        Me.BarButtonItem217.Tag = 470112
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem217)
+        Me.BarButtonItem218.Caption = "Conta Corrente"
+        Me.BarButtonItem218.Tag = 470113
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem218)
         Me.RibbonPage6.Groups.Add(Me.ribConciliacao)
         Me.ribConciliacao.Text = "Conciliação"
         Me.BarButtonItem88.Caption = "Baixa de Parcelas por Arquivo"
@@ -417,6 +441,12 @@ Partial Class frmInicial
         Me.BarButtonItem125.Caption = "Transportadoras"
         Me.BarButtonItem125.Tag = 450108
         Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem125)
+        Me.BarButtonItem222.Caption = "Painel de Notas Fiscais"
+        Me.BarButtonItem222.Tag = 450109
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem222)
+        Me.BarButtonItem223.Caption = "Repositório NFe"
+        Me.BarButtonItem223.Tag = 450110
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem223)
         Me.RibbonPage8.Groups.Add(Me.RibbonPageGroup14)
         Me.RibbonPageGroup14.Text = "SAT / SPED"
         Me.BarButtonItem126.Caption = "Extrair Arquivos de Lote XML (SAT)"
@@ -511,6 +541,9 @@ Partial Class frmInicial
         Me.BarButtonItem154.Caption = "Vendas do Marketplace"
         Me.BarButtonItem154.Tag = 570125
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem154)
+        Me.BarButtonItem224.Caption = "Pedidos Marketplace - Loja"
+        Me.BarButtonItem224.Tag = 570126
+        Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem224)
         Me.RibbonPage9.Groups.Add(Me.grupoAvancado)
         Me.grupoAvancado.Text = "Avançado"
         Me.BarButtonItem155.Caption = "Atualização Geral de Estoque"
@@ -603,7 +636,7 @@ Partial Class frmInicial
         Me.BarButtonItem181.Caption = "Estoque Agrupado por Loja"
         Me.BarButtonItem181.Tag = 490202
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem181)
-        Me.BarButtonItem182.Caption = "Estoque Agrupado por Loja"
+        Me.BarButtonItem182.Caption = "Estoque Agrupado por Loja - Marca/Grupo"
         Me.BarButtonItem182.Tag = 490203
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem182)
         Me.BarButtonItem183.Caption = "Estoque Detalhado - Loja/Marca/Tamanho"
@@ -624,6 +657,12 @@ Partial Class frmInicial
         Me.BarButtonItem188.Caption = "Estoque por Numeração"
         Me.BarButtonItem188.Tag = 490209
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem188)
+        Me.BarButtonItem225.Caption = "Estoque Agrupado por Loja - Marca/Gênero"
+        Me.BarButtonItem225.Tag = 490210
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem225)
+        Me.BarButtonItem226.Caption = "Estoque Agrupado por Loja - Marca/Categoria"
+        Me.BarButtonItem226.Tag = 490211
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem226)
         Me.RibbonPage10.Groups.Add(Me.RibbonPageGroup16)
         Me.RibbonPageGroup16.Text = "Compras e Recebimentos"
         Me.BarButtonItem189.Caption = "Compras Detalhadas por Loja"

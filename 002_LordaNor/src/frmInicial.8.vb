@@ -40,10 +40,6 @@ Partial Public Class frmInicial
         frmGerarArquivoLoja.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem11_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem11.ItemClick
-        frmInternet.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem12_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem12.ItemClick
         frmLogVisualizar.ShowDialog()
     End Sub
@@ -64,16 +60,12 @@ Partial Public Class frmInicial
         frmStatusComunicacaoLojas.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem17_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem17.ItemClick
-        frmUsuariosStatus.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem18_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem18.ItemClick
         frmTipoDocDigital.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem20_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem20.ItemClick
-        frmUsuariosNovo.ShowDialog()
+        frmUsuarios.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem21_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem21.ItemClick
@@ -82,10 +74,6 @@ Partial Public Class frmInicial
 
     Private Sub ribVELMEREX_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribVELMEREX.ItemClick
         frmVelmerex.ShowDialog()
-    End Sub
-
-    Private Sub BarButtonItem22_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem22.ItemClick
-        frmAtribuirCodBarras.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem23_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem23.ItemClick
@@ -109,7 +97,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem28_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem28.ItemClick
-        frmFormasPagamentoCompraManutencao.ShowDialog()
+        frmFormasPagamentoCompra.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem29_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem29.ItemClick
@@ -122,6 +110,27 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem31_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem31.ItemClick
         frmUnidade.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem212_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem212.ItemClick
+        stModelo.botao_selecionar = False
+        stModelo.so_botao_selecionar = False
+        stModelo.cod_fornecedorfiltrar = 0
+        frmModelos.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem213_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem213.ItemClick
+        stMarca.seleciona = False
+        frmMarcas.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem214_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem214.ItemClick
+        stMarca.seleciona = False
+        frmCategorias.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem215_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem215.ItemClick
+        frmModelosFotos.ShowDialog()
     End Sub
 
     Private Sub ribEstoqueDrasalin_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribEstoqueDrasalin.ItemClick
@@ -148,6 +157,10 @@ Partial Public Class frmInicial
         frmTransferenciaAuto.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem216_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem216.ItemClick
+        frmAtualizacaoGeralPrecos.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem37_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem37.ItemClick
         frmDefeitosFornecedor.ShowDialog()
     End Sub
@@ -158,10 +171,6 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem39_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem39.ItemClick
         frmDefeitos.ShowDialog()
-    End Sub
-
-    Private Sub BarButtonItem40_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem40.ItemClick
-        frmAgruparEnvios.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem41_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem41.ItemClick
@@ -178,6 +187,19 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem44_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem44.ItemClick
         frmSP_Recebimentos.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem210_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem210.ItemClick
+        stPedido.somenteselecionar = False
+        frmPedidos.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem211_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem211.ItemClick
+        stFornecedor.mostrarelecionar = False
+        stFornecedor.somenteselecionar = False
+        stFornecedor.pedidocompra = False
+        stFornecedor.permitirindefinido = False
+        frmFornecedor.ShowDialog()
     End Sub
 
     Private Sub ribDraveVex01_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribDraveVex01.ItemClick
@@ -246,6 +268,19 @@ Partial Public Class frmInicial
 
     Private Sub ribVendasGrupoZenmetec_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribVendasGrupoZenmetec.ItemClick
         frmVendasGrupoPagtoZenmetec.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem219_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem219.ItemClick
+        frmListagemCaixa.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem220_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem220.ItemClick
+        stCliente.nomeform = "frmInicial"
+        frmClientesCadastro.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem221_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem221.ItemClick
+        frmClientesPerfil.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem60_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem60.ItemClick
@@ -364,6 +399,14 @@ Partial Public Class frmInicial
         frmContaCorrenteTransferencia.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem217_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem217.ItemClick
+        frmNotas.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem218_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem218.ItemClick
+        frmContaCorrente.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem88_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem88.ItemClick
         frmCO_BaixaParcelasArquivo.ShowDialog()
     End Sub
@@ -417,6 +460,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem102_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem102.ItemClick
+        stCrediario.tipoconsulta = "A"
         frmCredConsultaAbertoDetalhado.ShowDialog()
     End Sub
 
@@ -489,7 +533,10 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem120_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem120.ItemClick
-        frmNFE_emissor.ShowDialog()
+        stNFE.selecionar = False
+        stNFE.emissorloja = "E"
+        stNFE.mostratodosemissores = False
+        frmNFE_emissorlista.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem121_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem121.ItemClick
@@ -510,6 +557,14 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem125_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem125.ItemClick
         frmNFE_transportelista.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem222_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem222.ItemClick
+        frmNFE_Painel.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem223_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem223.ItemClick
+        frmRepositorioNFE.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem126_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem126.ItemClick
@@ -632,6 +687,10 @@ Partial Public Class frmInicial
         frmMP_GraficoVendas.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem224_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem224.ItemClick
+        frmMP_PedidosLoja.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem155_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem155.ItemClick
         frmMP_AutoAtualizarEstoque.ShowDialog()
     End Sub
@@ -745,6 +804,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem182_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem182.ItemClick
+        wn_auxvarint = 2
         frmCR_EstoqueEstatisticasGrupo.ShowDialog()
     End Sub
 
@@ -770,6 +830,16 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem188_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem188.ItemClick
         frmCR_EstoqueNumeracao.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem225_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem225.ItemClick
+        wn_auxvarint = 3
+        frmCR_EstoqueEstatisticasGrupo.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem226_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem226.ItemClick
+        wn_auxvarint = 4
+        frmCR_EstoqueEstatisticasGrupo.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem189_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem189.ItemClick
