@@ -233,6 +233,12 @@ Partial Class frmInicial
         Me.BarButtonItem62.Caption = "Parametros Cashback"
         Me.BarButtonItem62.Tag = 460204
         Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem62)
+        Me.BarButtonItem227.Caption = "Controle de Cashback"
+        Me.BarButtonItem227.Tag = 460205
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem227)
+        Me.BarButtonItem228.Caption = "Utilização de Cashback"
+        Me.BarButtonItem228.Tag = 460206
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem228)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup19)
         Me.RibbonPageGroup19.Text = "Cupom de Desconto"
         Me.BarButtonItem63.Caption = "Gerar Cupons de Desconto"
@@ -447,6 +453,9 @@ Partial Class frmInicial
         Me.BarButtonItem223.Caption = "Repositório NFe"
         Me.BarButtonItem223.Tag = 450110
         Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem223)
+        Me.BarButtonItem229.Caption = "Notas Pendentes de Emissão"
+        Me.BarButtonItem229.Tag = 450111
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem229)
         Me.RibbonPage8.Groups.Add(Me.RibbonPageGroup14)
         Me.RibbonPageGroup14.Text = "SAT / SPED"
         Me.BarButtonItem126.Caption = "Extrair Arquivos de Lote XML (SAT)"

@@ -299,6 +299,14 @@ Partial Public Class frmInicial
         frmCB_Parametros.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem227_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem227.ItemClick
+        frmCB_Administrar.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem228_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem228.ItemClick
+        frmCB_Gerencial.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem63_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem63.ItemClick
         frmCDESC_GerarCupom.ShowDialog()
     End Sub
@@ -565,6 +573,10 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem223_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem223.ItemClick
         frmRepositorioNFE.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem229_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem229.ItemClick
+        frmNFE_Painel_Pendentes.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem126_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem126.ItemClick
