@@ -38,6 +38,7 @@ Partial Class frmControleAcesso
         Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
         Me.navConfigurar = New DevExpress.XtraNavBar.NavBarItem()
         Me.navCopiarAcesso = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navOpcoes = New DevExpress.XtraNavBar.NavBarItem()
         Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -190,7 +191,7 @@ Partial Class frmControleAcesso
         Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
         Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
-        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navConfigurar, Me.navSair, Me.navCopiarAcesso})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navConfigurar, Me.navSair, Me.navCopiarAcesso, Me.navOpcoes})
         Me.NavBarControl1.Location = New System.Drawing.Point(2, 2)
         Me.NavBarControl1.Name = "NavBarControl1"
         Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 121
@@ -205,7 +206,7 @@ Partial Class frmControleAcesso
         Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Me.NavBarGroup1.Caption = "Home"
         Me.NavBarGroup1.Expanded = True
-        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navConfigurar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navCopiarAcesso), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navConfigurar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navOpcoes), New DevExpress.XtraNavBar.NavBarItemLink(Me.navCopiarAcesso), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
         Me.NavBarGroup1.Name = "NavBarGroup1"
         '
         'navConfigurar
@@ -225,6 +226,15 @@ Partial Class frmControleAcesso
         Me.navCopiarAcesso.ImageOptions.SvgImage = CType(resources.GetObject("navCopiarAcesso.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
         Me.navCopiarAcesso.Name = "navCopiarAcesso"
         Me.navCopiarAcesso.Tag = "600180020"
+        '
+        'navOpcoes
+        '
+        Me.navOpcoes.Appearance.Options.UseTextOptions = True
+        Me.navOpcoes.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navOpcoes.Caption = "Opções Bloqueadas"
+        Me.navOpcoes.ImageOptions.SvgImage = CType(resources.GetObject("navOpcoes.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navOpcoes.Name = "navOpcoes"
+        Me.navOpcoes.Tag = "600180030"
         '
         'navSair
         '
@@ -288,5 +298,6 @@ Partial Class frmControleAcesso
     Friend WithEvents navConfigurar As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents navCopiarAcesso As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navOpcoes As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
 End Class

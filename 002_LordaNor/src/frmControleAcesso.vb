@@ -83,6 +83,16 @@ Public Class frmControleAcesso
 
     End Sub
 
+    Private Sub navOpcoes_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navOpcoes.LinkClicked
+
+        If Not linha_valida(GridView1) Then
+            Exit Sub
+        End If
+
+        frmControleAcessoOpcao.ShowDialog()
+
+    End Sub
+
     Private Sub navCopiarAcesso_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCopiarAcesso.LinkClicked
 
         If Not linha_valida(GridView1) Then

@@ -116,6 +116,7 @@ Partial Public Class frmInicial
             ' would otherwise still point at the old ones.
             controleBindingSource.DataSource = tbControle
             ParametrosBindingSource.DataSource = tbParametros
+            stFormulario.TipoExportarGrid = tbParametros.Rows(0).Item("tipoexportargrid")
 
             ' CBool on a DBNull value throws, which reaches the Catch and makes loading fail.
             stDigital.fotosonline = CBool(tbDigital.Rows(0).Item("flagfotos"))
@@ -274,6 +275,8 @@ Partial Public Class frmInicial
     Function visual_login(wc_tipo As String) As Boolean
         Select Case wc_tipo
             Case "IN"
+                carregar_personalizado()
+
                 ' The VELMEREX entries appear only for a user whose description equals "VELMEREX".
                 If stUsuario.descricao = "VELMEREX" Then
                     ribVELMEREX.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -337,6 +340,42 @@ Partial Public Class frmInicial
         End Select
 
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Puts on the Personalizado page, in the menu's order, the ribbon items of the personal menu
+    ''' that the login loaded (dsAcesso "acesso_personalizado"; cod_acessoprincipal is the item's
+    ''' Tag). The page has 15 places, ribP01 to ribP15; each copies its item's caption and Tag, so
+    ''' the user's rights disable it as they disable the item.
+    ''' </summary>
+    Function carregar_personalizado() As Boolean
+        Dim ribP() As DevExpress.XtraBars.BarButtonItem = itens_personalizado()
+        Dim wn_item As Integer = 0
+        RibbonPageGroup42.ItemLinks.Clear()
+        For Each dr As DataRow In dsAcesso.Tables("acesso_personalizado").Rows
+            If wn_item > ribP.Length - 1 Then Exit For
+            Dim item As DevExpress.XtraBars.BarItem = item_ribbon_tag(dr.Item("cod_acessoprincipal"))
+            If item IsNot Nothing Then
+                ribP(wn_item).Caption = item.Caption
+                ribP(wn_item).Tag = item.Tag
+                RibbonPageGroup42.ItemLinks.Add(ribP(wn_item))
+                wn_item += 1
+            End If
+        Next
+        Return True
+    End Function
+
+    Function itens_personalizado() As DevExpress.XtraBars.BarButtonItem()
+        Return {ribP01, ribP02, ribP03, ribP04, ribP05, ribP06, ribP07, ribP08, ribP09, ribP10, ribP11, ribP12, ribP13, ribP14, ribP15}
+    End Function
+
+    ' The ribbon item (not one of the Personalizado page's) whose Tag is the given access code.
+    Function item_ribbon_tag(ByVal wo_tag As Object) As DevExpress.XtraBars.BarItem
+        Dim ribP() As DevExpress.XtraBars.BarButtonItem = itens_personalizado()
+        For Each item As DevExpress.XtraBars.BarItem In ribGeral.Items
+            If Array.IndexOf(ribP, item) < 0 AndAlso CStr(item.Tag) = CStr(wo_tag) Then Return item
+        Next
+        Return Nothing
     End Function
 
 #End Region

@@ -22,9 +22,16 @@ Partial Public Class frmInicial
         If stLogin.confirma Then
             visual_login("IN")
             Me.Text = "LordaNor - " & stUsuario.descricao
+            liberar_bloquear_botoes_ribbon(ribGeral)
         Else
             Me.Dispose()
         End If
+    End Sub
+
+    ' An item of the Personalizado page runs the ribbon item whose Tag it copied.
+    Private Sub ribP_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribP01.ItemClick, ribP02.ItemClick, ribP03.ItemClick, ribP04.ItemClick, ribP05.ItemClick, ribP06.ItemClick, ribP07.ItemClick, ribP08.ItemClick, ribP09.ItemClick, ribP10.ItemClick, ribP11.ItemClick, ribP12.ItemClick, ribP13.ItemClick, ribP14.ItemClick, ribP15.ItemClick
+        Dim item As DevExpress.XtraBars.BarItem = item_ribbon_tag(e.Item.Tag)
+        If item IsNot Nothing Then item.PerformClick()
     End Sub
 
     Private Sub BarButtonItem19_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem19.ItemClick

@@ -858,26 +858,26 @@ Partial Class frmInicial
         '
         'ChartControl1
         '
-        Me.ChartControl1.DataSource = Me.MpgraficoinicialBindingSource
+        Me.ChartControl1.DataSource = Me.MpgraficotarefasBindingSource
         Me.ChartControl1.Dock = System.Windows.Forms.DockStyle.Left
         Me.ChartControl1.Name = "ChartControl1"
         Series1.ArgumentDataMember = "descricao"
-        Series1.DataSource = Me.MpgraficoinicialBindingSource
+        Series1.DataSource = Me.MpgraficotarefasBindingSource
         Series1.Name = "Pedidos"
-        Series1.ValueDataMembersSerializable = "qtdtotal"
+        Series1.ValueDataMembersSerializable = "qtd"
         Me.ChartControl1.SeriesSerializable = New DevExpress.XtraCharts.Series() {Series1}
         Me.ChartControl1.Size = New System.Drawing.Size(598, 566)
         Me.ChartControl1.TabIndex = 1
         '
         'ChartControl2
         '
-        Me.ChartControl2.DataSource = Me.MpgraficotarefasBindingSource
+        Me.ChartControl2.DataSource = Me.MpgraficoinicialBindingSource
         Me.ChartControl2.Dock = System.Windows.Forms.DockStyle.Right
         Me.ChartControl2.Name = "ChartControl2"
         Series2.ArgumentDataMember = "descricao"
-        Series2.DataSource = Me.MpgraficotarefasBindingSource
+        Series2.DataSource = Me.MpgraficoinicialBindingSource
         Series2.Name = "Canais"
-        Series2.ValueDataMembersSerializable = "qtd"
+        Series2.ValueDataMembersSerializable = "qtdtotal"
         Me.ChartControl2.SeriesSerializable = New DevExpress.XtraCharts.Series() {Series2}
         Me.ChartControl2.Size = New System.Drawing.Size(598, 566)
         Me.ChartControl2.TabIndex = 2

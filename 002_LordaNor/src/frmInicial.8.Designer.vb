@@ -44,6 +44,9 @@ Partial Class frmInicial
         Me.BarButtonItem13.Caption = "Lojas"
         Me.BarButtonItem13.Tag = 410113
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem13)
+        Me.BarButtonItem240.Caption = "Menu Personalizado"
+        Me.BarButtonItem240.Tag = 410122
+        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem240)
         Me.BarButtonItem14.Caption = "Ocorrências Geral"
         Me.BarButtonItem14.Tag = 410114
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem14)

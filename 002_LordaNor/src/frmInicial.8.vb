@@ -52,6 +52,10 @@ Partial Public Class frmInicial
         frmLojas.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem240_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem240.ItemClick
+        frmMenuPersonalizado.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem14_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem14.ItemClick
         frmOcorrenciasGeral.ShowDialog()
     End Sub
