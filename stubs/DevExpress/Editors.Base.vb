@@ -17,17 +17,34 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
+        Private wCarregando As Boolean, wDescartar As Boolean
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
             Appearance.ApplyTo(Me)
-            MyBase.OnLoad(e)
+            wCarregando = True
+            Try
+                MyBase.OnLoad(e)
+            Finally
+                wCarregando = False
+            End Try
         End Sub
-        ' Mono leaves the other windows disabled when a modal form is disposed without being closed.
+        ' Mono leaves the other windows disabled when a modal form is disposed without being closed,
+        ' and ends the program when it is disposed during its Load: that one is closed, and disposed
+        ' once ShowDialog has returned.
         Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso wCarregando AndAlso Modal Then wDescartar = True : Close() : Return
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
         End Sub
+        Public Shadows Function ShowDialog() As DialogResult
+            Return ShowDialog(Nothing)
+        End Function
+        Public Shadows Function ShowDialog(owner As IWin32Window) As DialogResult
+            Dim r = MyBase.ShowDialog(owner)
+            If wDescartar Then Dispose()
+            Return r
+        End Function
     End Class
 
     ' Base of the stand-in controls: keeps an appearance and applies its font and colours.
