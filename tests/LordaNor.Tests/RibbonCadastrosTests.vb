@@ -145,4 +145,122 @@ Public Class RibbonCadastrosTests
         Assert.Equal(2, CInt(consulta("select cod_tipo from usuario where descricao='" & wc_nome & "'").Rows(0)("cod_tipo")))
     End Sub
 
+    ' Lookup rows a new database lacks (the start rows are another branch's work).
+    Private Sub tabelas_basicas()
+        For Each wc In {"marca", "categoria", "genero", "grupo", "colecao", "subcategoria", "cor", "formapagto", "pedcompra_status", "pedcompra_statusrecebe", "comprador"}
+            If consulta("select count(*) as n from " & wc).Rows(0)("n") = 0 Then
+                Select Case wc
+                    Case "marca", "categoria", "cor" : consulta("insert into " & wc & " (descricao) values ('BASICO')")
+                    Case Else : consulta("insert into " & wc & " (codigo, descricao) values (1, 'BASICO')")
+                End Select
+            End If
+        Next
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        If consulta("select count(*) as n from tamanho").Rows(0)("n") = 0 Then consulta("insert into tamanho (descricao, ordem) values ('38', '01')")
+        If consulta("select count(*) as n from grade").Rows(0)("n") = 0 Then
+            consulta("insert into grade (codigo, descricao, nome) values (1, 'GRADE 38', 'A')")
+            consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (1, " & consulta("select min(codigo) as c from tamanho").Rows(0)("c") & ", 1)")
+        End If
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN BASICO', 'FORN BASICO', 1)")
+    End Sub
+
+    <Fact>
+    Public Sub Modelo_escolhido_abre_EAN_e_codigo_proprio_na_lista_de_modelos()
+        tabelas_basicas()
+        Dim wn_marca As Integer = consulta("select min(codigo) as c from marca").Rows(0)("c")
+        consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO EAN', " & wn_marca & ", 1, 1, 1, 1, 1, '2026-12-01')")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        Dim wl_registro As Boolean = False
+        Dim wc_abertas As String = ""
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                Dim frm = CType(f, frmModelos)
+                                                wl_registro = frm.cmdNovoProduto.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And frm.cmdSelecionarProduto.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                                                frm.filtrar_codigo_produto(wn_modelo)
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdAtribuirEAN.PerformClick()
+                                                frm.cmdAtribuirCodigoProprio.PerformClick()
+                                            ElseIf TypeOf f Is frmAtribuirEAN Or TypeOf f Is frmAtribuirCodProprio Then
+                                                wc_abertas &= f.Name & ":" & stModelo.cod_modelo & ";"
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.Equal("frmAtribuirEAN:" & wn_modelo & ";frmAtribuirCodProprio:" & wn_modelo & ";", wc_abertas)
+    End Sub
+
+    ' The order screen itself then opens for the chosen supplier.
+    <Fact>
+    Public Sub Pedidos_de_compra_abrem_com_novo_pedido_que_pede_o_fornecedor()
+        tabelas_basicas()
+        Dim wl_registro As Boolean = False
+        Dim wl_fornecedor As Boolean = False
+        pela_ribbon("BarButtonItem210", Sub(f)
+                                            If TypeOf f Is frmPedidos Then
+                                                Dim frm = CType(f, frmPedidos)
+                                                wl_registro = frm.cmdNovoPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And frm.cmdSelecionarPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Never And frm.cmdImprimirPedido.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never
+                                                frm.cmdNovoPedido.PerformClick()
+                                            ElseIf TypeOf f Is frmFornecedor Then
+                                                wl_fornecedor = CType(f, frmFornecedor).navSelecionar.Visible And stFornecedor.pedidocompra
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.True(wl_fornecedor)
+    End Sub
+
+    <Fact>
+    Public Sub Nova_NFe_pelo_painel_abre_a_nota_para_inclusao()
+        If consulta("select codigo from nfe_status").Rows.Count = 0 Then
+            consulta("insert into nfe_status (codigo, descricao) values (2, 'PRONTA')")
+            consulta("insert into nfe_status (codigo, descricao) values (3, 'EMITIDA')")
+        End If
+        If consulta("select codigo from nfe_cfop where codigo=5949").Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
+            "values (5949, 'OUTRAS SAIDAS', 'OUTRAS SAIDAS', 0, 0, '41', '', 0, '53', 0, '07', 0, '07', 1, 0, '', '', '', '')")
+        ' Loja 1 as the issuer screen saves it: NF-e name and tax regime.
+        consulta("update loja set razaonfe='LOJA 1', cod_regime=3 where codigo=1")
+        Dim wc_nota As String = ""
+        pela_ribbon("BarButtonItem222", Sub(f)
+                                            If TypeOf f Is frmNFE_Painel Then
+                                                CType(f, frmNFE_Painel).cmdNovaNota.PerformClick()
+                                            ElseIf TypeOf f Is frmNFE_emissorlista Or TypeOf f Is frmNFE_cfop Then
+                                                ' The issuer and CFOP lists answered as if a row were chosen.
+                                                stNFE.codemissor = 1
+                                                stNFE.codcfop = 5949
+                                                stNFE.confirma = True
+                                            ElseIf TypeOf f Is frmNFE_Nota Then
+                                                wc_nota = stNFE.operacao & stNFE.codnota & stNFE.numeronota
+                                            End If
+                                        End Sub)
+        Assert.Equal("I00", wc_nota)
+    End Sub
+
+    <Fact>
+    Public Sub Novo_lancamento_de_contas_a_pagar_abre_pela_central()
+        If consulta("select codigo from cp_grupo").Rows.Count = 0 Then consulta("insert into cp_grupo (descricao, ativo) values ('GRUPO NOTAS', 1)")
+        If consulta("select codigo from status_geral").Rows.Count = 0 Then
+            consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
+            consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
+        End If
+        If consulta("select codigo from cp_ccusto").Rows.Count = 0 Then consulta("insert into cp_ccusto (codigo, descricao, ativo) values (1, 'GERAL', 1)")
+        Dim wc_lancamento As String = ""
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                CType(f, frmNotas).cmdNovo1.PerformClick()
+                                            ElseIf TypeOf f Is frmNotasLancar Then
+                                                wc_lancamento = stPagarNota.codnota & ":" & stPagarNota.nomeform
+                                            End If
+                                        End Sub)
+        Assert.Equal("0:frmNotas", wc_lancamento)
+    End Sub
+
+    ' The stock-by-store report groups by brand and group, gender or category, as each of its three ribbon items sets.
+    <Fact>
+    Public Sub Estoque_agrupado_por_loja_pelos_tres_agrupamentos()
+        tabelas_basicas()
+        Dim wc_titulos As String = ""
+        For Each wc_item In {"BarButtonItem182", "BarButtonItem225", "BarButtonItem226"}
+            pela_ribbon(wc_item, Sub(f) wc_titulos &= f.Text & ";")
+        Next
+        Assert.Equal("Estoque Agrupado por Loja - Marca/Grupo;Estoque Agrupado por Loja - Marca/Gênero;Estoque Agrupado por Loja - Marca/Categoria;", wc_titulos)
+    End Sub
+
 End Class
