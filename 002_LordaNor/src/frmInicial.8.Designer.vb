@@ -250,6 +250,21 @@ Partial Class frmInicial
         Me.BarButtonItem65.Caption = "Utilização de Cupom de Desconto"
         Me.BarButtonItem65.Tag = 460303
         Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem65)
+        Me.BarButtonItem230.Caption = "Gerar Cupons de Desconto em R$"
+        Me.BarButtonItem230.Tag = 460304
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem230)
+        Me.BarButtonItem231.Caption = "Parametros do Cupom de Desconto em R$"
+        Me.BarButtonItem231.Tag = 460305
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem231)
+        Me.BarButtonItem232.Caption = "Utilização de Cupom de Desconto em R$"
+        Me.BarButtonItem232.Tag = 460306
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem232)
+        Me.BarButtonItem233.Caption = "Controle de Cupom de Desconto"
+        Me.BarButtonItem233.Tag = 460307
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem233)
+        Me.BarButtonItem234.Caption = "Controle de Cupom de Desconto em R$"
+        Me.BarButtonItem234.Tag = 460308
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem234)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup20)
         Me.RibbonPageGroup20.Text = "Promoções"
         Me.BarButtonItem66.Caption = "Combo de Produtos"

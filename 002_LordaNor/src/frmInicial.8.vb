@@ -296,6 +296,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem62_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem62.ItemClick
+        stCashBack.codtipocashcupom = 1
         frmCB_Parametros.ShowDialog()
     End Sub
 
@@ -308,15 +309,43 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem63_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem63.ItemClick
+        stCashBack.codtipocashcupom = 2
         frmCDESC_GerarCupom.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem64_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem64.ItemClick
+        stCashBack.codtipocashcupom = 2
         frmCDESC_Parametros.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem65_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem65.ItemClick
+        stCashBack.codtipocashcupom = 2
         frmCDESC_Gerencial.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem230_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem230.ItemClick
+        stCashBack.codtipocashcupom = 3
+        frmCDESC_GerarCupom.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem231_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem231.ItemClick
+        stCashBack.codtipocashcupom = 3
+        frmCDESC_Parametros.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem232_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem232.ItemClick
+        stCashBack.codtipocashcupom = 3
+        frmCDESC_Gerencial.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem233_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem233.ItemClick
+        stCashBack.codtipocashcupom = 2
+        frmCDESC_Administrar.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem234_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem234.ItemClick
+        stCashBack.codtipocashcupom = 3
+        frmCDESC_Administrar.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem66_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem66.ItemClick

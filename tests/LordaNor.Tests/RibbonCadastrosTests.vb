@@ -263,4 +263,35 @@ Public Class RibbonCadastrosTests
         Assert.Equal("Estoque Agrupado por Loja - Marca/Grupo;Estoque Agrupado por Loja - Marca/Gênero;Estoque Agrupado por Loja - Marca/Categoria;", wc_titulos)
     End Sub
 
+    ' Each coupon item sets the coupon type its screens read: the usage report counts only the coupons of that type.
+    <Fact>
+    Public Sub Utilizacao_de_cupom_conta_os_cupons_do_tipo_do_item()
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        Dim wd_dia As Date = New Date(2026, 12, 10)
+        consulta("delete from cb_cabec where dtefetiva='2026-12-10'")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 10, 200, 2)")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 15, 300, 2)")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 50, 400, 3)")
+        Dim wc_qtde As String = ""
+        For Each wc_item In {"BarButtonItem65", "BarButtonItem232"}
+            pela_ribbon(wc_item, Sub(f)
+                                     Dim frm = CType(f, frmCDESC_Gerencial)
+                                     frm.dtInicio.DateTime = wd_dia
+                                     frm.dtFinal.DateTime = wd_dia
+                                     frm.SimpleButton5.PerformClick()
+                                     Dim tb = CType(frm.CbgerencialBindingSource.DataSource, DataTable)
+                                     wc_qtde &= tb.Rows(0)("qtde") & ";"
+                                 End Sub)
+        Next
+        Assert.Equal("2;1;", wc_qtde)
+    End Sub
+
+    <Fact>
+    Public Sub A_receber_detalhado_abre_como_a_receber()
+        If consulta("select codigo from cred_parametros").Rows.Count = 0 Then consulta("insert into cred_parametros (codigo, controlecheque) values (1, 0)")
+        Dim wc_titulo As String = ""
+        pela_ribbon("BarButtonItem102", Sub(f) wc_titulo = f.Text)
+        Assert.Equal("A Receber Detalhado", wc_titulo)
+    End Sub
+
 End Class
