@@ -1,0 +1,297 @@
+' Screens opened from the main window's ribbon in their register mode, and their main command, through their own code against the SQL Server stand-in.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class RibbonCadastrosTests
+
+    Public Sub New()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.cod_tipo = 1
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.wn_widthform = 1280
+        VariaveisPublicas.wn_heightform = 800
+    End Sub
+
+    Private Function consulta(wc_sql As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
+    End Function
+
+    ' True while a screen's Load is still running: its wait window pumps messages, and a screen closed then cannot be shown.
+    Private Function carregando() As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name = "OnLoad")
+    End Function
+
+    ' Clicks the ribbon item of the main window; every modal screen that opens goes once to wp_tela (which closes it),
+    ' the program's messages are answered Sim/Ok and their text kept in wl_mensagens.
+    Private wl_mensagens As New List(Of String)
+    Private wl_vistas As New List(Of Form)
+    Private wp_atual As Action(Of Form)
+
+    Private Sub pela_ribbon(wc_item As String, wp_tela As Action(Of Form))
+        wl_vistas.Clear()
+        wp_atual = wp_tela
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, AddressOf responder
+            tm.Start()
+            Using frm As New frmInicial
+                Dim wm = GetType(frmInicial).GetMethod(wc_item & "_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                wm.Invoke(frm, {Nothing, Nothing})
+            End Using
+        End Using
+    End Sub
+
+    Private Sub responder(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is frmConfirma Then
+                CType(f, frmConfirma).cmdSim.PerformClick()
+            ElseIf TypeOf f Is frmMensagem Then
+                wl_mensagens.Add(wc_mensagem_corpo)
+                CType(f, frmMensagem).cmdOk.PerformClick()
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not wl_vistas.Contains(f) AndAlso Not TypeOf f Is frmAguardando AndAlso Not carregando() Then
+                wl_vistas.Add(f)
+                ' Run from the message loop, so the timer goes on answering the dialogs the screen opens.
+                f.BeginInvoke(New Action(Sub()
+                                             wp_atual(f)
+                                             If Not f.IsDisposed Then f.Dispose()
+                                         End Sub))
+            End If
+        Next
+    End Sub
+
+    Private Function botao(pai As Control, wc_texto As String) As Button
+        For Each c As Control In pai.Controls
+            If TypeOf c Is Button AndAlso c.Text = wc_texto Then Return c
+            Dim b = botao(c, wc_texto)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub Fornecedor_incluido_pela_ribbon()
+        Dim wc_nome As String = "FORN RIBBON " & Format(Now, "HHmmssfff")
+        Dim wl_registro As Boolean = False
+        pela_ribbon("BarButtonItem211", Sub(f)
+                                            If TypeOf f Is frmFornecedor Then
+                                                Dim frm = CType(f, frmFornecedor)
+                                                wl_registro = frm.navIncluir.Visible And frm.navAlterar.Visible And Not frm.navSelecionar.Visible
+                                                botao(frm, "Incluir").PerformClick()
+                                            ElseIf TypeOf f Is frmFornecedorManutencao Then
+                                                Dim frm = CType(f, frmFornecedorManutencao)
+                                                frm.txtFantasia.Text = wc_nome
+                                                frm.cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.Equal(1, consulta("select codigo from fornecedor where fantasia='" & wc_nome & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Marca_incluida_pela_ribbon()
+        Dim wc_nome As String = "MARCA " & Format(Now, "HHmmssfff")
+        Dim wl_registro As Boolean = False
+        pela_ribbon("BarButtonItem213", Sub(f)
+                                            If TypeOf f Is frmMarcas Then
+                                                Dim frm = CType(f, frmMarcas)
+                                                wl_registro = frm.navIncluir.Visible And Not frm.navSelecionar.Visible
+                                                botao(frm, "Incluir").PerformClick()
+                                            ElseIf TypeOf f Is frmMarcasManutencao Then
+                                                CType(f, frmMarcasManutencao).txtDescricao.Text = wc_nome
+                                                CType(f, frmMarcasManutencao).cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.Equal(1, consulta("select codigo from marca where descricao='" & wc_nome & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Categoria_incluida_pela_ribbon()
+        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
+        Dim wc_nome As String = "CATEGORIA " & Format(Now, "HHmmssfff")
+        Dim wl_registro As Boolean = False
+        pela_ribbon("BarButtonItem214", Sub(f)
+                                            If TypeOf f Is frmCategorias Then
+                                                Dim frm = CType(f, frmCategorias)
+                                                wl_registro = frm.navIncluir.Visible And Not frm.navSelecionar.Visible
+                                                botao(frm, "Incluir").PerformClick()
+                                            ElseIf TypeOf f Is frmCategoriasManutencao Then
+                                                Dim frm = CType(f, frmCategoriasManutencao)
+                                                frm.txtDescricao.Text = wc_nome
+                                                frm.CalcEdit1.Value = 13.45
+                                                frm.txtNCM.Text = "64039990"
+                                                frm.cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.Equal("64039990", consulta("select ncmpadrao from categoria where descricao='" & wc_nome & "'").Rows(0)("ncmpadrao").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub Usuario_incluido_pela_lista_de_usuarios()
+        Dim wc_nome As String = "USU" & Format(Now, "HHmmssfff")
+        pela_ribbon("BarButtonItem20", Sub(f)
+                                           If TypeOf f Is frmUsuarios Then
+                                               botao(f, "Incluir").PerformClick()
+                                           ElseIf TypeOf f Is frmUsuariosNovo Then
+                                               Dim frm = CType(f, frmUsuariosNovo)
+                                               frm.txtNome.Text = wc_nome
+                                               frm.LookUpEdit1.EditValue = 2
+                                               frm.cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.Equal(2, CInt(consulta("select cod_tipo from usuario where descricao='" & wc_nome & "'").Rows(0)("cod_tipo")))
+    End Sub
+
+    ' Lookup rows a new database lacks (the start rows are another branch's work).
+    Private Sub tabelas_basicas()
+        For Each wc In {"marca", "categoria", "genero", "grupo", "colecao", "subcategoria", "cor", "formapagto", "pedcompra_status", "pedcompra_statusrecebe", "comprador"}
+            If consulta("select count(*) as n from " & wc).Rows(0)("n") = 0 Then
+                Select Case wc
+                    Case "marca", "categoria", "cor" : consulta("insert into " & wc & " (descricao) values ('BASICO')")
+                    Case Else : consulta("insert into " & wc & " (codigo, descricao) values (1, 'BASICO')")
+                End Select
+            End If
+        Next
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        If consulta("select count(*) as n from tamanho").Rows(0)("n") = 0 Then consulta("insert into tamanho (descricao, ordem) values ('38', '01')")
+        If consulta("select count(*) as n from grade").Rows(0)("n") = 0 Then
+            consulta("insert into grade (codigo, descricao, nome) values (1, 'GRADE 38', 'A')")
+            consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (1, " & consulta("select min(codigo) as c from tamanho").Rows(0)("c") & ", 1)")
+        End If
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN BASICO', 'FORN BASICO', 1)")
+    End Sub
+
+    <Fact>
+    Public Sub Modelo_escolhido_abre_EAN_e_codigo_proprio_na_lista_de_modelos()
+        tabelas_basicas()
+        Dim wn_marca As Integer = consulta("select min(codigo) as c from marca").Rows(0)("c")
+        consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO EAN', " & wn_marca & ", 1, 1, 1, 1, 1, '2026-12-01')")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        Dim wl_registro As Boolean = False
+        Dim wc_abertas As String = ""
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                Dim frm = CType(f, frmModelos)
+                                                wl_registro = frm.cmdNovoProduto.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And frm.cmdSelecionarProduto.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                                                frm.filtrar_codigo_produto(wn_modelo)
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdAtribuirEAN.PerformClick()
+                                                frm.cmdAtribuirCodigoProprio.PerformClick()
+                                            ElseIf TypeOf f Is frmAtribuirEAN Or TypeOf f Is frmAtribuirCodProprio Then
+                                                wc_abertas &= f.Name & ":" & stModelo.cod_modelo & ";"
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.Equal("frmAtribuirEAN:" & wn_modelo & ";frmAtribuirCodProprio:" & wn_modelo & ";", wc_abertas)
+    End Sub
+
+    ' The order screen itself then opens for the chosen supplier.
+    <Fact>
+    Public Sub Pedidos_de_compra_abrem_com_novo_pedido_que_pede_o_fornecedor()
+        tabelas_basicas()
+        Dim wl_registro As Boolean = False
+        Dim wl_fornecedor As Boolean = False
+        pela_ribbon("BarButtonItem210", Sub(f)
+                                            If TypeOf f Is frmPedidos Then
+                                                Dim frm = CType(f, frmPedidos)
+                                                wl_registro = frm.cmdNovoPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And frm.cmdSelecionarPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Never And frm.cmdImprimirPedido.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never
+                                                frm.cmdNovoPedido.PerformClick()
+                                            ElseIf TypeOf f Is frmFornecedor Then
+                                                wl_fornecedor = CType(f, frmFornecedor).navSelecionar.Visible And stFornecedor.pedidocompra
+                                            End If
+                                        End Sub)
+        Assert.True(wl_registro)
+        Assert.True(wl_fornecedor)
+    End Sub
+
+    <Fact>
+    Public Sub Nova_NFe_pelo_painel_abre_a_nota_para_inclusao()
+        If consulta("select codigo from nfe_status").Rows.Count = 0 Then
+            consulta("insert into nfe_status (codigo, descricao) values (2, 'PRONTA')")
+            consulta("insert into nfe_status (codigo, descricao) values (3, 'EMITIDA')")
+        End If
+        If consulta("select codigo from nfe_cfop where codigo=5949").Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
+            "values (5949, 'OUTRAS SAIDAS', 'OUTRAS SAIDAS', 0, 0, '41', '', 0, '53', 0, '07', 0, '07', 1, 0, '', '', '', '')")
+        ' Loja 1 as the issuer screen saves it: NF-e name and tax regime.
+        consulta("update loja set razaonfe='LOJA 1', cod_regime=3 where codigo=1")
+        Dim wc_nota As String = ""
+        pela_ribbon("BarButtonItem222", Sub(f)
+                                            If TypeOf f Is frmNFE_Painel Then
+                                                CType(f, frmNFE_Painel).cmdNovaNota.PerformClick()
+                                            ElseIf TypeOf f Is frmNFE_emissorlista Or TypeOf f Is frmNFE_cfop Then
+                                                ' The issuer and CFOP lists answered as if a row were chosen.
+                                                stNFE.codemissor = 1
+                                                stNFE.codcfop = 5949
+                                                stNFE.confirma = True
+                                            ElseIf TypeOf f Is frmNFE_Nota Then
+                                                wc_nota = stNFE.operacao & stNFE.codnota & stNFE.numeronota
+                                            End If
+                                        End Sub)
+        Assert.Equal("I00", wc_nota)
+    End Sub
+
+    <Fact>
+    Public Sub Novo_lancamento_de_contas_a_pagar_abre_pela_central()
+        If consulta("select codigo from cp_grupo").Rows.Count = 0 Then consulta("insert into cp_grupo (descricao, ativo) values ('GRUPO NOTAS', 1)")
+        If consulta("select codigo from status_geral").Rows.Count = 0 Then
+            consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
+            consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
+        End If
+        If consulta("select codigo from cp_ccusto").Rows.Count = 0 Then consulta("insert into cp_ccusto (codigo, descricao, ativo) values (1, 'GERAL', 1)")
+        Dim wc_lancamento As String = ""
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                CType(f, frmNotas).cmdNovo1.PerformClick()
+                                            ElseIf TypeOf f Is frmNotasLancar Then
+                                                wc_lancamento = stPagarNota.codnota & ":" & stPagarNota.nomeform
+                                            End If
+                                        End Sub)
+        Assert.Equal("0:frmNotas", wc_lancamento)
+    End Sub
+
+    ' The stock-by-store report groups by brand and group, gender or category, as each of its three ribbon items sets.
+    <Fact>
+    Public Sub Estoque_agrupado_por_loja_pelos_tres_agrupamentos()
+        tabelas_basicas()
+        Dim wc_titulos As String = ""
+        For Each wc_item In {"BarButtonItem182", "BarButtonItem225", "BarButtonItem226"}
+            pela_ribbon(wc_item, Sub(f) wc_titulos &= f.Text & ";")
+        Next
+        Assert.Equal("Estoque Agrupado por Loja - Marca/Grupo;Estoque Agrupado por Loja - Marca/Gênero;Estoque Agrupado por Loja - Marca/Categoria;", wc_titulos)
+    End Sub
+
+    ' Each coupon item sets the coupon type its screens read: the usage report counts only the coupons of that type.
+    <Fact>
+    Public Sub Utilizacao_de_cupom_conta_os_cupons_do_tipo_do_item()
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        Dim wd_dia As Date = New Date(2026, 12, 10)
+        consulta("delete from cb_cabec where dtefetiva='2026-12-10'")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 10, 200, 2)")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 15, 300, 2)")
+        consulta("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, dtefetiva, dtemissao, dtvalidade, vlemissao, vlvenda, cod_tipo) values (1, 1, 2, '2026-12-10', '2026-12-01', '2026-12-31', 50, 400, 3)")
+        Dim wc_qtde As String = ""
+        For Each wc_item In {"BarButtonItem65", "BarButtonItem232"}
+            pela_ribbon(wc_item, Sub(f)
+                                     Dim frm = CType(f, frmCDESC_Gerencial)
+                                     frm.dtInicio.DateTime = wd_dia
+                                     frm.dtFinal.DateTime = wd_dia
+                                     frm.SimpleButton5.PerformClick()
+                                     Dim tb = CType(frm.CbgerencialBindingSource.DataSource, DataTable)
+                                     wc_qtde &= tb.Rows(0)("qtde") & ";"
+                                 End Sub)
+        Next
+        Assert.Equal("2;1;", wc_qtde)
+    End Sub
+
+    <Fact>
+    Public Sub A_receber_detalhado_abre_como_a_receber()
+        If consulta("select codigo from cred_parametros").Rows.Count = 0 Then consulta("insert into cred_parametros (codigo, controlecheque) values (1, 0)")
+        Dim wc_titulo As String = ""
+        pela_ribbon("BarButtonItem102", Sub(f) wc_titulo = f.Text)
+        Assert.Equal("A Receber Detalhado", wc_titulo)
+    End Sub
+
+End Class
