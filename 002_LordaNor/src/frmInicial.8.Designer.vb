@@ -35,15 +35,15 @@ Partial Class frmInicial
         Me.BarButtonItem10.Caption = "Gerar Arquivo de Carga Total para Loja"
         Me.BarButtonItem10.Tag = 410110
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem10)
-        Me.BarButtonItem11.Caption = "Internet"
-        Me.BarButtonItem11.Tag = 410111
-        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem11)
         Me.BarButtonItem12.Caption = "Log de Transações"
         Me.BarButtonItem12.Tag = 410112
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem12)
         Me.BarButtonItem13.Caption = "Lojas"
         Me.BarButtonItem13.Tag = 410113
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem13)
+        Me.BarButtonItem240.Caption = "Menu Personalizado"
+        Me.BarButtonItem240.Tag = 410122
+        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem240)
         Me.BarButtonItem14.Caption = "Ocorrências Geral"
         Me.BarButtonItem14.Tag = 410114
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem14)
@@ -53,9 +53,6 @@ Partial Class frmInicial
         Me.BarButtonItem16.Caption = "Status da Comunicação com Lojas"
         Me.BarButtonItem16.Tag = 410116
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem16)
-        Me.BarButtonItem17.Caption = "Status do Usuário"
-        Me.BarButtonItem17.Tag = 410117
-        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem17)
         Me.BarButtonItem18.Caption = "Tipo de Documento Digital"
         Me.BarButtonItem18.Tag = 410118
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem18)
@@ -70,9 +67,6 @@ Partial Class frmInicial
         Me.RibbonPageGroup13.ItemLinks.Add(Me.ribVELMEREX)
         Me.RibbonPage2.Text = "Cadastros"
         Me.RibbonPageGroup2.Text = "Cadastros"
-        Me.BarButtonItem22.Caption = "Atribuir Código de Barras"
-        Me.BarButtonItem22.Tag = 420101
-        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem22)
         Me.BarButtonItem23.Caption = "Cadastro de Grades"
         Me.BarButtonItem23.Tag = 420102
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem23)
@@ -100,6 +94,18 @@ Partial Class frmInicial
         Me.BarButtonItem31.Caption = "Unidade"
         Me.BarButtonItem31.Tag = 420110
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem31)
+        Me.BarButtonItem212.Caption = "Modelos"
+        Me.BarButtonItem212.Tag = 420111
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem212)
+        Me.BarButtonItem213.Caption = "Marcas"
+        Me.BarButtonItem213.Tag = 420112
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem213)
+        Me.BarButtonItem214.Caption = "Categorias"
+        Me.BarButtonItem214.Tag = 420113
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem214)
+        Me.BarButtonItem215.Caption = "Modelos e Fotos - Pasta Digital"
+        Me.BarButtonItem215.Tag = 420114
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem215)
         Me.RibbonPage3.Text = "Estoque"
         Me.RibbonPageGroup3.Text = "Estoque"
         Me.ribEstoqueDrasalin.Caption = "Estoque Anual Contábil"
@@ -120,6 +126,9 @@ Partial Class frmInicial
         Me.BarButtonItem36.Caption = "Transferências Pendentes"
         Me.BarButtonItem36.Tag = 430106
         Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem36)
+        Me.BarButtonItem216.Caption = "Atualização Geral de Preços"
+        Me.BarButtonItem216.Tag = 430107
+        Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem216)
         Me.RibbonPage3.Groups.Add(Me.RibbonPageGroup22)
         Me.RibbonPageGroup22.Text = "Defeitos"
         Me.BarButtonItem37.Caption = "Defeitos por Fornecedor"
@@ -133,9 +142,6 @@ Partial Class frmInicial
         Me.RibbonPageGroup22.ItemLinks.Add(Me.BarButtonItem39)
         Me.RibbonPage4.Text = "Compras"
         Me.RibbonPageGroup4.Text = "Compras"
-        Me.BarButtonItem40.Caption = "Agrupar Envios das Lojas por Fornecedor"
-        Me.BarButtonItem40.Tag = 440101
-        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem40)
         Me.BarButtonItem41.Caption = "Conciliar XML de Pedido de Compra"
         Me.BarButtonItem41.Tag = 440102
         Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem41)
@@ -148,6 +154,12 @@ Partial Class frmInicial
         Me.BarButtonItem44.Caption = "Recebimentos sem Pedido de Compra"
         Me.BarButtonItem44.Tag = 440105
         Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem44)
+        Me.BarButtonItem210.Caption = "Pedidos de Compra"
+        Me.BarButtonItem210.Tag = 440106
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem210)
+        Me.BarButtonItem211.Caption = "Fornecedores"
+        Me.BarButtonItem211.Tag = 440107
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem211)
         Me.RibbonPage5.Text = "Vendas"
         Me.RibbonPageGroup5.Text = "Vendas"
         Me.ribDraveVex01.Caption = "Acompanhamento de Vendas"
@@ -201,6 +213,15 @@ Partial Class frmInicial
         Me.ribVendasGrupoZenmetec.Caption = "Vendas por Grupo de Pagamento - Diário"
         Me.ribVendasGrupoZenmetec.Tag = 460117
         Me.RibbonPageGroup5.ItemLinks.Add(Me.ribVendasGrupoZenmetec)
+        Me.BarButtonItem219.Caption = "Listagem de Caixa"
+        Me.BarButtonItem219.Tag = 460118
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem219)
+        Me.BarButtonItem220.Caption = "Clientes"
+        Me.BarButtonItem220.Tag = 460119
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem220)
+        Me.BarButtonItem221.Caption = "Perfil de Compras do Cliente"
+        Me.BarButtonItem221.Tag = 460120
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem221)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup18)
         Me.RibbonPageGroup18.Text = "Cashback"
         Me.BarButtonItem60.Caption = "Efetividade do Cashback"
@@ -215,6 +236,12 @@ Partial Class frmInicial
         Me.BarButtonItem62.Caption = "Parametros Cashback"
         Me.BarButtonItem62.Tag = 460204
         Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem62)
+        Me.BarButtonItem227.Caption = "Controle de Cashback"
+        Me.BarButtonItem227.Tag = 460205
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem227)
+        Me.BarButtonItem228.Caption = "Utilização de Cashback"
+        Me.BarButtonItem228.Tag = 460206
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem228)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup19)
         Me.RibbonPageGroup19.Text = "Cupom de Desconto"
         Me.BarButtonItem63.Caption = "Gerar Cupons de Desconto"
@@ -226,6 +253,21 @@ Partial Class frmInicial
         Me.BarButtonItem65.Caption = "Utilização de Cupom de Desconto"
         Me.BarButtonItem65.Tag = 460303
         Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem65)
+        Me.BarButtonItem230.Caption = "Gerar Cupons de Desconto em R$"
+        Me.BarButtonItem230.Tag = 460304
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem230)
+        Me.BarButtonItem231.Caption = "Parametros do Cupom de Desconto em R$"
+        Me.BarButtonItem231.Tag = 460305
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem231)
+        Me.BarButtonItem232.Caption = "Utilização de Cupom de Desconto em R$"
+        Me.BarButtonItem232.Tag = 460306
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem232)
+        Me.BarButtonItem233.Caption = "Controle de Cupom de Desconto"
+        Me.BarButtonItem233.Tag = 460307
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem233)
+        Me.BarButtonItem234.Caption = "Controle de Cupom de Desconto em R$"
+        Me.BarButtonItem234.Tag = 460308
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem234)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup20)
         Me.RibbonPageGroup20.Text = "Promoções"
         Me.BarButtonItem66.Caption = "Combo de Produtos"
@@ -298,6 +340,12 @@ Partial Class frmInicial
         Me.BarButtonItem87.Caption = "Transferência entre Contas"
         Me.BarButtonItem87.Tag = 470111
         Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem87)
+        Me.BarButtonItem217.Caption = "Central de Lançamentos - Contas a Pagar"
+        Me.BarButtonItem217.Tag = 470112
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem217)
+        Me.BarButtonItem218.Caption = "Conta Corrente"
+        Me.BarButtonItem218.Tag = 470113
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem218)
         Me.RibbonPage6.Groups.Add(Me.ribConciliacao)
         Me.ribConciliacao.Text = "Conciliação"
         Me.BarButtonItem88.Caption = "Baixa de Parcelas por Arquivo"
@@ -417,6 +465,15 @@ Partial Class frmInicial
         Me.BarButtonItem125.Caption = "Transportadoras"
         Me.BarButtonItem125.Tag = 450108
         Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem125)
+        Me.BarButtonItem222.Caption = "Painel de Notas Fiscais"
+        Me.BarButtonItem222.Tag = 450109
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem222)
+        Me.BarButtonItem223.Caption = "Repositório NFe"
+        Me.BarButtonItem223.Tag = 450110
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem223)
+        Me.BarButtonItem229.Caption = "Notas Pendentes de Emissão"
+        Me.BarButtonItem229.Tag = 450111
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem229)
         Me.RibbonPage8.Groups.Add(Me.RibbonPageGroup14)
         Me.RibbonPageGroup14.Text = "SAT / SPED"
         Me.BarButtonItem126.Caption = "Extrair Arquivos de Lote XML (SAT)"
@@ -511,6 +568,9 @@ Partial Class frmInicial
         Me.BarButtonItem154.Caption = "Vendas do Marketplace"
         Me.BarButtonItem154.Tag = 570125
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem154)
+        Me.BarButtonItem224.Caption = "Pedidos Marketplace - Loja"
+        Me.BarButtonItem224.Tag = 570126
+        Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem224)
         Me.RibbonPage9.Groups.Add(Me.grupoAvancado)
         Me.grupoAvancado.Text = "Avançado"
         Me.BarButtonItem155.Caption = "Atualização Geral de Estoque"
@@ -603,7 +663,7 @@ Partial Class frmInicial
         Me.BarButtonItem181.Caption = "Estoque Agrupado por Loja"
         Me.BarButtonItem181.Tag = 490202
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem181)
-        Me.BarButtonItem182.Caption = "Estoque Agrupado por Loja"
+        Me.BarButtonItem182.Caption = "Estoque Agrupado por Loja - Marca/Grupo"
         Me.BarButtonItem182.Tag = 490203
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem182)
         Me.BarButtonItem183.Caption = "Estoque Detalhado - Loja/Marca/Tamanho"
@@ -624,6 +684,12 @@ Partial Class frmInicial
         Me.BarButtonItem188.Caption = "Estoque por Numeração"
         Me.BarButtonItem188.Tag = 490209
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem188)
+        Me.BarButtonItem225.Caption = "Estoque Agrupado por Loja - Marca/Gênero"
+        Me.BarButtonItem225.Tag = 490210
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem225)
+        Me.BarButtonItem226.Caption = "Estoque Agrupado por Loja - Marca/Categoria"
+        Me.BarButtonItem226.Tag = 490211
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem226)
         Me.RibbonPage10.Groups.Add(Me.RibbonPageGroup16)
         Me.RibbonPageGroup16.Text = "Compras e Recebimentos"
         Me.BarButtonItem189.Caption = "Compras Detalhadas por Loja"
