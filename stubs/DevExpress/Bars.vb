@@ -332,6 +332,8 @@ Namespace DevExpress.XtraBars.Ribbon
             If IsDisposed Then Return
             Dim atual = SelectedPage
             wAbas.SuspendLayout()
+            ' Hidden while rebuilt: on Mono a paint of the tabs between Clear and Add (after a click on a ribbon button) throws and ends the program.
+            wAbas.Visible = False
             wAbas.TabPages.Clear()
             For Each p In Pages.Where(Function(x) x.Visible)
                 Dim aba As New TabPage(p.Text) With {.Tag = p}
@@ -349,6 +351,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 wAbas.TabPages.Add(aba)
             Next
             If atual IsNot Nothing Then SelectedPage = atual
+            wAbas.Visible = True
             wAbas.ResumeLayout()
         End Sub
         Private Function CriarBotao(item As BarItem) As Control
