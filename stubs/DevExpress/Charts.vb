@@ -254,7 +254,10 @@ Namespace DevExpress.XtraCharts
                 Return wo_fonte
             End Get
             Set(value As Object)
+                If TypeOf wo_fonte Is System.ComponentModel.IBindingList Then RemoveHandler CType(wo_fonte, System.ComponentModel.IBindingList).ListChanged, AddressOf FonteMudou
                 wo_fonte = value
+                ' Redrawn when the bound rows change, as the chart follows its data source.
+                If TypeOf wo_fonte Is System.ComponentModel.IBindingList Then AddHandler CType(wo_fonte, System.ComponentModel.IBindingList).ListChanged, AddressOf FonteMudou
                 Invalidate()
             End Set
         End Property
@@ -273,6 +276,10 @@ Namespace DevExpress.XtraCharts
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+
+        Private Sub FonteMudou(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+            Invalidate()
         End Sub
 
         Public Function CalcHitInfo(pt As Point, Optional considerarLegenda As Boolean = False) As ChartHitInfo
