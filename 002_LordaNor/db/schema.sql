@@ -2885,7 +2885,7 @@ create table repositorio_nfe (
   chaveacessonfe varchar(44),
   cnpj varchar(18),
   cnpjdestino varchar(18),
-  cod_status int,
+  cod_status int default 1,
   cod_tipomanifesto int,
   codpessoa int,
   cpf varchar(14),

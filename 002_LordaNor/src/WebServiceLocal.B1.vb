@@ -1431,7 +1431,7 @@ Partial Module WebServiceLocal
                                            Dim wn_codigo As Integer = wn_codigonota
                                            If wl_alteroucabecalho Or wn_codigo = 0 Then
                                                If tbCabecalho.Columns.Contains("codigo") Then tbCabecalho.Rows(0)("codigo") = wn_codigo
-                                               wn_codigo = wsb_salvar_linha(cm, "cp_nota", tbCabecalho.Rows(0))
+                                               wn_codigo = wsb_salvar_linha(cm, "cp_nota", tbCabecalho.Rows(0), If(wn_codigo = 0, New Object() {"dtlanca", Today}, New Object() {}))
                                            End If
                                            If wl_alteroutitulo Then
                                                For Each dr As DataRow In tbTituloExcluir.Rows
@@ -1442,7 +1442,7 @@ Partial Module WebServiceLocal
                                                Next
                                                For Each dr As DataRow In tbTituloIncluir.Rows
                                                    If tbTituloIncluir.Columns.Contains("codigo") Then dr("codigo") = 0
-                                                   Dim wn_titulo As Integer = wsb_salvar_linha(cm, "cp_titulo", dr, "cod_nota", wn_codigo)
+                                                   Dim wn_titulo As Integer = wsb_salvar_linha(cm, "cp_titulo", dr, "cod_nota", wn_codigo, "cod_status", 1)
                                                    If wl_baixar Then wsb_exec(cm, "update cp_titulo set dtpagamento=dtvencimento,dtbaixa=@phoje,vlpago=vloriginal,cod_status=2 where codigo=@pcodigo", "phoje", Today, "pcodigo", wn_titulo)
                                                Next
                                            End If

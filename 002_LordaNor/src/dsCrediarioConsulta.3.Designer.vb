@@ -679,18 +679,18 @@ Partial Public Class dsCrediarioConsulta
             Me.TableName = "geral_crediarioloja"
             Me.BeginInit
             Me.Columns.Add("codloja", GetType(Integer))
-            Me.Columns.Add("qtdcontratos", GetType(Integer))
-            Me.Columns.Add("qtdcontratosacordo", GetType(Integer))
-            Me.Columns.Add("valorcompra", GetType(Decimal))
-            Me.Columns.Add("valorentrada", GetType(Decimal))
-            Me.Columns.Add("valortotal", GetType(Decimal))
-            Me.Columns.Add("qtdparcvenc", GetType(Integer))
-            Me.Columns.Add("vlparcvenc", GetType(Decimal))
-            Me.Columns.Add("qtdparcvencpaga", GetType(Integer))
-            Me.Columns.Add("vlparcvencpaga", GetType(Decimal))
+            Me.Columns.Add("qtdcontratos", GetType(Integer)).DefaultValue = 0
+            Me.Columns.Add("qtdcontratosacordo", GetType(Integer)).DefaultValue = 0
+            Me.Columns.Add("valorcompra", GetType(Decimal)).DefaultValue = 0
+            Me.Columns.Add("valorentrada", GetType(Decimal)).DefaultValue = 0
+            Me.Columns.Add("valortotal", GetType(Decimal)).DefaultValue = 0
+            Me.Columns.Add("qtdparcvenc", GetType(Integer)).DefaultValue = 0
+            Me.Columns.Add("vlparcvenc", GetType(Decimal)).DefaultValue = 0
+            Me.Columns.Add("qtdparcvencpaga", GetType(Integer)).DefaultValue = 0
+            Me.Columns.Add("vlparcvencpaga", GetType(Decimal)).DefaultValue = 0
             Me.Columns.Add("inadimplencia", GetType(String))
-            Me.Columns.Add("qtdparcpaga", GetType(Integer))
-            Me.Columns.Add("vlparcpaga", GetType(Decimal))
+            Me.Columns.Add("qtdparcpaga", GetType(Integer)).DefaultValue = 0
+            Me.Columns.Add("vlparcpaga", GetType(Decimal)).DefaultValue = 0
             Me.EndInit
         End Sub
 
@@ -792,9 +792,9 @@ Partial Public Class dsCrediarioConsulta
             Me.TableName = "resumo_mensal"
             Me.BeginInit
             Me.Columns.Add("descricao", GetType(String))
-            Me.Columns.Add("aberto", GetType(String))
-            Me.Columns.Add("atrasado", GetType(String))
-            Me.Columns.Add("pago", GetType(String))
+            Me.Columns.Add("aberto", GetType(Decimal))
+            Me.Columns.Add("atrasado", GetType(Decimal))
+            Me.Columns.Add("pago", GetType(Decimal))
             Me.Columns.Add("total", GetType(Single))
             Me.Columns.Add("percentual", GetType(Decimal))
             Me.Columns.Add("mes", GetType(Integer))

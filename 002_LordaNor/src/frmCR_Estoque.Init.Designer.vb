@@ -200,8 +200,8 @@ Partial Class frmCR_Estoque
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descrição"
-        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.Caption = "Marca"
+        Me.coldescricao.FieldName = "marca_descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False
         Me.coldescricao.Visible = True
@@ -209,8 +209,8 @@ Partial Class frmCR_Estoque
         '
         'coldescricao1
         '
-        Me.coldescricao1.Caption = "Descricao1"
-        Me.coldescricao1.FieldName = "descricao1"
+        Me.coldescricao1.Caption = "Modelo"
+        Me.coldescricao1.FieldName = "modelo_descricao"
         Me.coldescricao1.Name = "coldescricao1"
         Me.coldescricao1.OptionsColumn.AllowEdit = False
         Me.coldescricao1.Visible = True
@@ -218,8 +218,8 @@ Partial Class frmCR_Estoque
         '
         'coldescricao2
         '
-        Me.coldescricao2.Caption = "Descricao2"
-        Me.coldescricao2.FieldName = "descricao2"
+        Me.coldescricao2.Caption = "Grupo"
+        Me.coldescricao2.FieldName = "grupo_descricao"
         Me.coldescricao2.Name = "coldescricao2"
         Me.coldescricao2.OptionsColumn.AllowEdit = False
         Me.coldescricao2.Visible = True
@@ -227,8 +227,8 @@ Partial Class frmCR_Estoque
         '
         'coldescricao3
         '
-        Me.coldescricao3.Caption = "Descricao3"
-        Me.coldescricao3.FieldName = "descricao3"
+        Me.coldescricao3.Caption = "Categoria"
+        Me.coldescricao3.FieldName = "categoria_descricao"
         Me.coldescricao3.Name = "coldescricao3"
         Me.coldescricao3.OptionsColumn.AllowEdit = False
         Me.coldescricao3.Visible = True
@@ -290,8 +290,11 @@ Partial Class frmCR_Estoque
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = "Unb datareceber"
-        Me.GridColumn2.FieldName = "unb_datareceber"
+        Me.GridColumn2.Caption = "Total Custo"
+        Me.GridColumn2.FieldName = "GridColumn2"
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn2", "{0:n2}")})
+        Me.GridColumn2.UnboundExpression = "[total_estoque] * [precocusto]"
+        Me.GridColumn2.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
         Me.GridColumn2.Visible = True
@@ -299,11 +302,13 @@ Partial Class frmCR_Estoque
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = "Unb valorcusto"
-        Me.GridColumn3.FieldName = "unb_valorcusto"
+        Me.GridColumn3.Caption = "Total Venda"
+        Me.GridColumn3.FieldName = "GridColumn3"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
-        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorcusto", "{0:n2}")})
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn3", "{0:n2}")})
+        Me.GridColumn3.UnboundExpression = "[total_estoque] * [precovenda]"
+        Me.GridColumn3.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn3.Visible = True
         Me.GridColumn3.VisibleIndex = 11
         '
@@ -363,14 +368,21 @@ Partial Class frmCR_Estoque
         'GridColumn5
         '
         Me.GridColumn5.Caption = ""
+        Me.GridColumn5.FieldName = "unb_datareceber"
         Me.GridColumn5.Name = "GridColumn5"
         Me.GridColumn5.OptionsColumn.AllowEdit = False
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 13
         '
         'GridColumn6
         '
-        Me.GridColumn6.Caption = ""
+        Me.GridColumn6.Caption = "Unb valorcusto"
+        Me.GridColumn6.FieldName = "unb_valorcusto"
         Me.GridColumn6.Name = "GridColumn6"
         Me.GridColumn6.OptionsColumn.AllowEdit = False
+        Me.GridColumn6.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorcusto", "{0:n2}")})
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 14
         '
         'GroupControl4
         '

@@ -472,7 +472,7 @@ Partial Class frmCredResumoMensal
         Me.NavBarGroup1.ControlContainer = Me.NavBarGroupControlContainer1
         Me.NavBarGroup1.Expanded = True
         Me.NavBarGroup1.GroupClientHeight = 583
-        Me.NavBarGroup1.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.PlainTextLink
+        Me.NavBarGroup1.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
         Me.NavBarGroup1.Name = "NavBarGroup1"
         '
         'NavBarGroupControlContainer1

@@ -1,5 +1,6 @@
 Imports DevExpress.XtraNavBar.ViewInfo
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmLojasSelecionar
     Inherits DevExpress.XtraEditors.XtraForm
 

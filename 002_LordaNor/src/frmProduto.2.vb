@@ -40,6 +40,7 @@ Partial Public Class frmProduto
                 tbModelo.Rows.Add()
 
                 With tbModelo.Rows(0)
+                    .Item("descricao") = ""
                     .Item("cod_marca") = 0
                     .Item("cod_grupo") = 0
                     .Item("cod_genero") = 0

@@ -27,6 +27,10 @@ Partial Class frmProvisoesLancarDuplo
         Me.txtObs = New DevExpress.XtraEditors.TextEdit()
         Me.lblCalcEdit3 = New DevExpress.XtraEditors.LabelControl()
         Me.CalcEdit3 = New DevExpress.XtraEditors.CalcEdit()
+        Me.lblCentroCusto = New DevExpress.XtraEditors.LabelControl()
+        Me.lookCentroCusto = New DevExpress.XtraEditors.LookUpEdit()
+        Me.lblSubgrupo = New DevExpress.XtraEditors.LabelControl()
+        Me.lookSubgrupo = New DevExpress.XtraEditors.LookUpEdit()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colnparcela = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -102,11 +106,41 @@ Partial Class frmProvisoesLancarDuplo
         Me.CalcEdit3.Properties.DisplayFormat.FormatString = "n2"
         Me.CalcEdit3.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         '
+        'lblCentroCusto
+        '
+        Me.lblCentroCusto.Location = New System.Drawing.Point(12, 79)
+        Me.lblCentroCusto.Name = "lblCentroCusto"
+        Me.lblCentroCusto.Text = "Centro de Custo"
+        '
+        'lookCentroCusto
+        '
+        Me.lookCentroCusto.Location = New System.Drawing.Point(150, 76)
+        Me.lookCentroCusto.Name = "lookCentroCusto"
+        Me.lookCentroCusto.Size = New System.Drawing.Size(300, 22)
+        Me.lookCentroCusto.TabIndex = 3
+        Me.lookCentroCusto.Properties.DisplayMember = "descricao"
+        Me.lookCentroCusto.Properties.ValueMember = "codigo"
+        '
+        'lblSubgrupo
+        '
+        Me.lblSubgrupo.Location = New System.Drawing.Point(12, 111)
+        Me.lblSubgrupo.Name = "lblSubgrupo"
+        Me.lblSubgrupo.Text = "Subgrupo"
+        '
+        'lookSubgrupo
+        '
+        Me.lookSubgrupo.Location = New System.Drawing.Point(150, 108)
+        Me.lookSubgrupo.Name = "lookSubgrupo"
+        Me.lookSubgrupo.Size = New System.Drawing.Size(300, 22)
+        Me.lookSubgrupo.TabIndex = 4
+        Me.lookSubgrupo.Properties.DisplayMember = "descricao"
+        Me.lookSubgrupo.Properties.ValueMember = "codigo"
+        '
         'PanelControl1
         '
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.Size = New System.Drawing.Size(640, 80)
+        Me.PanelControl1.Size = New System.Drawing.Size(640, 144)
         Me.PanelControl1.TabIndex = 2
         '
         'colnparcela
@@ -160,6 +194,10 @@ Partial Class frmProvisoesLancarDuplo
         Me.PanelControl1.Controls.Add(Me.txtObs)
         Me.PanelControl1.Controls.Add(Me.lblCalcEdit3)
         Me.PanelControl1.Controls.Add(Me.CalcEdit3)
+        Me.PanelControl1.Controls.Add(Me.lblCentroCusto)
+        Me.PanelControl1.Controls.Add(Me.lookCentroCusto)
+        Me.PanelControl1.Controls.Add(Me.lblSubgrupo)
+        Me.PanelControl1.Controls.Add(Me.lookSubgrupo)
         '
         'frmProvisoesLancarDuplo
         '
@@ -192,6 +230,10 @@ Partial Class frmProvisoesLancarDuplo
     Friend WithEvents txtObs As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lblCalcEdit3 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CalcEdit3 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblCentroCusto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookCentroCusto As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lblSubgrupo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookSubgrupo As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents colnparcela As DevExpress.XtraGrid.Columns.GridColumn

@@ -2,6 +2,8 @@ Public Class frmProvisoesLancarDuplo
 
     Public tbTitulo As New DataTable
     Dim tbCabecalho As New DataTable
+    Dim tbCentroCusto As New DataTable
+    Dim tbSubgrupo As New DataTable
 
     Private Sub frmProvisoesLancarDuplo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         navSalvar.Visible = stPagarNota.exibirsalvar
@@ -12,6 +14,10 @@ Public Class frmProvisoesLancarDuplo
         If tbCabecalho.Rows.Count > 0 Then
             txtObs.Text = tbCabecalho.Rows(0).Item("obs").ToString
             CalcEdit3.Value = tbCabecalho.Rows(0).Item("vlliquido")
+            lookCentroCusto.EditValue = tbCabecalho.Rows(0).Item("cod_ccusto")
+            lookSubgrupo.EditValue = tbCabecalho.Rows(0).Item("cod_subgrupo")
+        Else
+            tbCabecalho.Rows.Add()
         End If
     End Sub
 
@@ -27,10 +33,14 @@ Public Class frmProvisoesLancarDuplo
             End If
             If wc_tipoacesso = "D" Then
                 tbTitulo = WebServiceLocal.carrega_cadastro_padrao_int(wn_wregcliente, "cp_provisaodet", "nparcela", "cod_nota", Val(stPagarNota.codnota))
+                tbCentroCusto = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "cp_ccusto", "descricao")
+                tbSubgrupo = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "cp_subgrupo", "descricao")
             Else
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
                 tbTitulo = ws.carrega_cadastro_padrao_int(wn_wregcliente, "cp_provisaodet", "nparcela", "cod_nota", Val(stPagarNota.codnota))
+                tbCentroCusto = ws.carrega_cadastro_padrao(wn_wregcliente, "cp_ccusto", "descricao")
+                tbSubgrupo = ws.carrega_cadastro_padrao(wn_wregcliente, "cp_subgrupo", "descricao")
             End If
             fechar_aguardando()
             If tbCabecalho.Columns.Count = 0 Or tbTitulo.Columns.Count = 0 Then
@@ -38,6 +48,8 @@ Public Class frmProvisoesLancarDuplo
                 Return False
             End If
             GridControl1.DataSource = tbTitulo
+            lookCentroCusto.Properties.DataSource = tbCentroCusto
+            lookSubgrupo.Properties.DataSource = tbSubgrupo
             Return True
         Catch ex As Exception
             fechar_aguardando()
@@ -58,6 +70,14 @@ Public Class frmProvisoesLancarDuplo
             mensagem("Atenção!", "Informe as parcelas da provisão.")
             Exit Sub
         End If
+        If lookCentroCusto.EditValue = 0 Then
+            mensagem("Atenção!", "Selecione o CENTRO DE CUSTO.")
+            Exit Sub
+        End If
+        If lookSubgrupo.EditValue = 0 Then
+            mensagem("Atenção!", "Selecione o GRUPO/SUBGRUPO de conta.")
+            Exit Sub
+        End If
         If Not confirma("Salvar", "Confirma gravação da provisão ?") Then Exit Sub
         If salvar() Then Me.Dispose()
     End Sub
@@ -67,6 +87,9 @@ Public Class frmProvisoesLancarDuplo
         tbTitulo.TableName = "titulos"
         tbCabecalho.Rows(0).Item("vlliquido") = CalcEdit3.Value
         tbCabecalho.Rows(0).Item("qtdparcelas") = tbTitulo.Rows.Count
+        tbCabecalho.Rows(0).Item("cod_ccusto") = lookCentroCusto.EditValue
+        tbCabecalho.Rows(0).Item("cod_subgrupo") = lookSubgrupo.EditValue
+        tbCabecalho.Rows(0).Item("cod_grupo") = find_dataset_int(tbSubgrupo, "codigo", "cod_grupo", lookSubgrupo.EditValue)
         Dim wl_servidor As Boolean = True
         Dim tbRet As New DataTable
         Try
@@ -92,6 +115,8 @@ Public Class frmProvisoesLancarDuplo
             Return False
         End If
         wl_confirma = True
+        stPagarNota.confirma = True
+        stPagarNota.codnota = tbRet.Rows(0).Item("codigo")
         Return True
     End Function
 

@@ -18,7 +18,7 @@ Partial Class frmTitulo_Pagos
     Friend WithEvents colvloriginal As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colextra As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colvldesconto As DevExpress.XtraGrid.Columns.GridColumn
-    Public tbTitulo As DataTable
+    Public tbTitulo As New DataTable
     Friend WithEvents coldocumento As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colnota As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents coldtemissao As DevExpress.XtraGrid.Columns.GridColumn
@@ -134,5 +134,5 @@ Partial Class frmTitulo_Pagos
     Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents tilPrincipal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents ribG3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Dim tbUsuario As DataTable
+    Dim tbUsuario As New DataTable
 End Class
