@@ -323,7 +323,7 @@ Partial Module WebServiceLocal
 #End Region
 
 #Region "modelos"
-    ' The lookup tables of the models screen: marca, categoria, subcategoria, genero, colecao, grupo, cor, fornecedor, lojas.
+    ' The lookup tables of the models screens: marca, categoria, subcategoria, genero, colecao, grupo, cor, fornecedor, lojas, unidade, grade, tamanho.
     Public Function frmModelos_CarregaBasico(ByVal wn_registro As Integer, ByVal wn_tipo As Integer) As DataSet
         Dim ds As New DataSet
         Dim wc_consultas(,) As String = {{"marca", "select * from marca order by descricao"},
@@ -334,7 +334,10 @@ Partial Module WebServiceLocal
                                          {"grupo", "select * from grupo order by descricao"},
                                          {"cor", "select * from cor order by descricao"},
                                          {"fornecedor", "select * from fornecedor order by fantasia"},
-                                         {"lojas", "select * from loja where ativo=1 order by codigo"}}
+                                         {"lojas", "select * from loja where ativo=1 order by codigo"},
+                                         {"unidade", "select * from unidade order by descricao"},
+                                         {"grade", "select * from grade order by descricao"},
+                                         {"tamanho", "select * from tamanho order by ordem"}}
         For i As Integer = 0 To wc_consultas.GetLength(0) - 1
             Dim tb As DataTable = wsb_consulta(wn_registro, wc_consultas(i, 0), wc_consultas(i, 1))
             If tb.Columns.Count = 0 Then Return New DataSet

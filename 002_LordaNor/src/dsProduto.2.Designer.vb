@@ -832,7 +832,7 @@ Partial Public Class dsProduto
             Me.BeginInit
             Me.Columns.Add("cod_cor", GetType(Integer))
             Me.Columns.Add("descricao_coraux", GetType(String))
-            Me.Columns.Add("nova", GetType(String))
+            Me.Columns.Add("nova", GetType(Integer)).DefaultValue = 0
             Me.Columns.Add("cod_modelocor", GetType(Integer))
             Me.EndInit
         End Sub
@@ -1361,7 +1361,7 @@ Partial Public Class dsProduto
             Me.BeginInit
             Me.Columns.Add("descricao", GetType(String))
             Me.Columns.Add("ordem", GetType(Integer))
-            Me.Columns.Add("nova", GetType(String))
+            Me.Columns.Add("nova", GetType(Integer)).DefaultValue = 0
             Me.Columns.Add("cod_tamanho", GetType(Integer))
             Me.Columns.Add("codigo", GetType(Integer))
             Me.Columns.Add("cod_grade", GetType(Integer))

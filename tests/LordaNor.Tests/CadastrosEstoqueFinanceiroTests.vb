@@ -49,6 +49,12 @@ Public Class CadastrosEstoqueFinanceiroTests
         Next
     End Sub
 
+    ' Picks a value in a bound field and leaves it, so the value reaches the bound row.
+    Private Sub escolher(campo As DevExpress.XtraEditors.BaseEdit, valor As Object)
+        campo.EditValue = valor
+        campo.DataBindings(0).WriteValue()
+    End Sub
+
     Private Function consulta(wc_sql As String) As DataTable
         Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
     End Function
@@ -147,18 +153,20 @@ Public Class CadastrosEstoqueFinanceiroTests
                 Assert.Equal({"Informe a descrição do modelo."}, wl_mensagens)
 
                 frm.TextEdit1.Text = "MODELO NOVO " & wc_nome
-                frm.LookUpEdit1.EditValue = ultimo_codigo("marca")
-                frm.LookUpEdit2.EditValue = ultimo_codigo("grupo")
-                frm.LookUpEdit3.EditValue = ultimo_codigo("genero")
-                frm.LookUpEdit6.EditValue = ultimo_codigo("categoria")
+                escolher(frm.LookUpEdit1, ultimo_codigo("marca"))
+                escolher(frm.LookUpEdit2, ultimo_codigo("grupo"))
+                escolher(frm.LookUpEdit3, ultimo_codigo("genero"))
+                escolher(frm.LookUpEdit6, ultimo_codigo("categoria"))
                 frm.SimpleButton3.PerformClick()
-                frm.SimpleButton10.PerformClick()
                 frm.SimpleButton4.PerformClick()
                 frm.SimpleButton1.PerformClick()
             End Using
         End Using
+        Assert.Equal({"Informe a descrição do modelo."}, wl_mensagens)
         Assert.True(stProduto.confirma)
         Assert.Equal("MODELO NOVO " & wc_nome, consulta("select descricao from modelo where codigo=" & stProduto.cod_modelo).Rows(0)(0))
+        ' One colour in one size makes one product.
+        Assert.Equal(1, consulta("select produto.codigo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & stProduto.cod_modelo).Rows.Count)
     End Sub
 
     <Fact>
@@ -248,15 +256,25 @@ Public Class CadastrosEstoqueFinanceiroTests
         Dim wn_ccusto, wn_subgrupo, wn_local As Integer
         tabelas_contas_pagar(wn_ccusto, wn_subgrupo, wn_local)
         stPagarNota.codigofornecedor = inserir("insert into fornecedor (fantasia, razao) values ('FORN NOTAS', 'FORN NOTAS LTDA')", "fornecedor")
-        stPagarNota.codnota = 0
-        stPagarNota.exibirsalvar = True
-        stPagarNota.leituraXML = False
-        stPagarNota.nomeform = "frmNotas"
         Dim wc_nota As String = "NL" & unico()
         Dim wl_mensagens As New List(Of String)
-        Using frm = LordaNor.My.MyProject.Forms.frmNotasLancar
+        ' The bills screen opens the entry screen for a new bill, as its Novo item does.
+        Using frm = LordaNor.My.MyProject.Forms.frmNotas
             Using tm = responder_dialogos(wl_mensagens, Sub(f)
-                                                            If TypeOf f Is frmNotasLancarParcelamento Then
+                                                            If TypeOf f Is frmNotasLancar Then
+                                                                f.BeginInvoke(New Action(Sub()
+                                                                                             With CType(f, frmNotasLancar)
+                                                                                                 clicar(f, .navSalvar)
+                                                                                                 .TextEdit1.Text = wc_nota
+                                                                                                 .LookUpEdit1.EditValue = wn_ccusto
+                                                                                                 .SearchLookUpEdit1.EditValue = wn_subgrupo
+                                                                                                 .CalcEdit1.Value = 150
+                                                                                                 .CalcEdit3.Value = 150
+                                                                                                 clicar(f, .navIncluirParcelas)
+                                                                                                 clicar(f, .navSalvar)
+                                                                                             End With
+                                                                                         End Sub))
+                                                            ElseIf TypeOf f Is frmNotasLancarParcelamento Then
                                                                 With CType(f, frmNotasLancarParcelamento)
                                                                     .LookUpEdit1.EditValue = wn_local
                                                                     .cmdConfirma.PerformClick()
@@ -264,17 +282,10 @@ Public Class CadastrosEstoqueFinanceiroTests
                                                             End If
                                                         End Sub)
                 frm.Show()
-                clicar(frm, frm.navSalvar)
-                Assert.Equal("Selecione o CENTRO DE CUSTO.", wl_mensagens(0))
-                frm.TextEdit1.Text = wc_nota
-                frm.LookUpEdit1.EditValue = wn_ccusto
-                frm.SearchLookUpEdit1.EditValue = wn_subgrupo
-                frm.CalcEdit1.Value = 150
-                frm.CalcEdit3.Value = 150
-                clicar(frm, frm.navIncluirParcelas)
-                clicar(frm, frm.navSalvar)
+                frm.cmdNovo1.PerformClick()
             End Using
         End Using
+        Assert.Equal({"Selecione o CENTRO DE CUSTO."}, wl_mensagens)
         Dim tb As DataTable = consulta("select cp_titulo.cod_status, cp_nota.dtlanca from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo where cp_nota.nota='" & wc_nota & "'")
         Assert.Equal(1, tb.Rows.Count)
         Assert.Equal(1, CInt(tb.Rows(0)("cod_status")))
