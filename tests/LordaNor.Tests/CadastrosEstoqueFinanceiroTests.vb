@@ -173,6 +173,8 @@ Public Class CadastrosEstoqueFinanceiroTests
     Public Sub Relatorio_de_estoque_mostra_marca_modelo_grupo_e_categoria()
         Dim wc_nome As String = "EST" & unico()
         Dim wn_marca As Integer = modelo_com_estoque(wc_nome)
+        ' The screen opens on the first brand and the first supplier.
+        If consulta("select codigo from fornecedor").Rows.Count = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN ESTOQUE', 'FORN ESTOQUE LTDA')")
         Dim wl_mensagens As New List(Of String)
         Using tm = responder_dialogos(wl_mensagens)
             Using frm As New frmCR_Estoque
