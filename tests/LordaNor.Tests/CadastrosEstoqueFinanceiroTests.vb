@@ -122,7 +122,8 @@ Public Class CadastrosEstoqueFinanceiroTests
         End Using
         Assert.Empty(wl_mensagens)
         Assert.True(stLoja.confirma)
-        Assert.Equal(1, wn_loja)
+        Assert.Equal(stLoja.codigo, wn_loja)
+        Assert.True(wn_loja > 0)
     End Sub
 
     <Fact>
@@ -335,23 +336,26 @@ Public Class CadastrosEstoqueFinanceiroTests
         End Using
     End Sub
 
-    ' A contract of store 1 issued today with one instalment of 100 due this month, paid (status 3) or open.
-    Private Sub contrato_com_parcela(wl_paga As Boolean)
+    ' A contract of a new customer at the store issued today with one instalment of 100 due today, paid (status 3) or open.
+    Private Sub contrato_com_parcela(wn_loja As Integer, wl_paga As Boolean)
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
-        Dim wn_contrato As Integer = inserir("insert into cred_contrato (codcli, codloja, codplano, codstatus, dtemissao, ncontrato, qtdparcelas, tipoacordo, vlcompra, vlentrada, vltotal) values (1, 1, 1, 1, " & wc_hoje & ", 'R" & unico() & "', 1, 0, 100, 0, 100)", "cred_contrato")
+        Dim wn_cliente As Integer = inserir("insert into clientes (nome) values ('CLIENTE CREDIARIO')", "clientes")
+        Dim wn_contrato As Integer = inserir("insert into cred_contrato (codcli, codloja, codplano, codstatus, dtemissao, ncontrato, qtdparcelas, tipoacordo, vlcompra, vlentrada, vltotal) values (" & wn_cliente & ", " & wn_loja & ", 1, 1, " & wc_hoje & ", 'R" & unico() & "', 1, 0, 100, 0, 100)", "cred_contrato")
         consulta("insert into cred_parcela (codcontrato, codstatus, descrparcela, dtvencimento, dtpagamento, nparcela, valor, vlpago) values (" & wn_contrato & ", " & If(wl_paga, "3, '1/1', " & wc_hoje & ", " & wc_hoje & ", 1, 100, 100)", "1, '1/1', " & wc_hoje & ", null, 1, 100, 0)"))
     End Sub
 
     <Fact>
     Public Sub Resumo_mensal_do_crediario_soma_os_valores_do_mes()
-        consulta("delete from cred_parcela where dtvencimento>='" & Format(Rotinas.primeiro_dia(Today), "yyyy-MM-dd") & "'")
-        contrato_com_parcela(True)
-        contrato_com_parcela(True)
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo, ativoretaguarda) values ('LOJA CRED " & unico() & "', 1, 1)", "loja")
+        contrato_com_parcela(wn_loja, True)
+        contrato_com_parcela(wn_loja, True)
         Dim wl_mensagens As New List(Of String)
         Using tm = responder_dialogos(wl_mensagens)
             Using frm As New frmCredResumoMensal
                 frm.Show()
                 Assert.True(frm.SimpleButton5.Visible)
+                frm.optLoja.EditValue = 1
+                frm.cmbLoja.EditValue = wn_loja
                 frm.SimpleButton5.PerformClick()
                 Assert.Empty(wl_mensagens)
                 With frm.DsCrediarioConsulta.resumo_mensal.Rows(0)
@@ -364,8 +368,9 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Posicao_geral_por_loja_soma_contratos_e_parcelas()
-        contrato_com_parcela(True)
-        contrato_com_parcela(False)
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo, ativoretaguarda) values ('LOJA CRED " & unico() & "', 1, 1)", "loja")
+        contrato_com_parcela(wn_loja, True)
+        contrato_com_parcela(wn_loja, False)
         Dim wl_mensagens As New List(Of String)
         Using tm = responder_dialogos(wl_mensagens)
             Using frm As New frmCredGeralLoja
@@ -374,10 +379,11 @@ Public Class CadastrosEstoqueFinanceiroTests
                 frm.dtVence2.DateTime = Today
                 frm.SimpleButton5.PerformClick()
                 Assert.Empty(wl_mensagens)
-                Dim linhas = frm.DsCrediarioConsulta.geral_crediarioloja.Select("codloja=1")
+                Dim linhas = frm.DsCrediarioConsulta.geral_crediarioloja.Select("codloja=" & wn_loja)
                 Assert.Single(linhas)
-                Assert.True(CInt(linhas(0)("qtdcontratos")) >= 2)
-                Assert.True(CDec(linhas(0)("vlparcvencpaga")) >= 100D)
+                Assert.Equal(2, CInt(linhas(0)("qtdcontratos")))
+                Assert.Equal(200D, CDec(linhas(0)("vlparcvenc")))
+                Assert.Equal(100D, CDec(linhas(0)("vlparcvencpaga")))
             End Using
         End Using
     End Sub
