@@ -104,12 +104,15 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Novo_inventario_escolhe_a_loja_na_lista_de_lojas()
+        ' The start store is not yet active in the back office on a new database.
         consulta("update loja set ativoretaguarda=1 where codigo=1")
         Dim wl_mensagens As New List(Of String)
         Dim wn_loja As Integer = -1
+        Dim wn_escolhida As Integer = 0
         Using frm = LordaNor.My.MyProject.Forms.frmInventarios
             Using tm = responder_dialogos(wl_mensagens, Sub(f)
                                                             If TypeOf f Is frmLojasSelecionar Then
+                                                                wn_escolhida = CType(f, frmLojasSelecionar).tbLoja.Rows(0)("codigo")
                                                                 clicar(f, CType(f, frmLojasSelecionar).navSelecionar)
                                                             Else
                                                                 If TypeOf f Is frmInventario Then wn_loja = stLoja.codigo
@@ -122,8 +125,8 @@ Public Class CadastrosEstoqueFinanceiroTests
         End Using
         Assert.Empty(wl_mensagens)
         Assert.True(stLoja.confirma)
-        Assert.Equal(stLoja.codigo, wn_loja)
-        Assert.True(wn_loja > 0)
+        Assert.True(wn_escolhida > 0)
+        Assert.Equal(wn_escolhida, wn_loja)
     End Sub
 
     <Fact>
