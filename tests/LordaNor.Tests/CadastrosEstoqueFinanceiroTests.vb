@@ -200,12 +200,12 @@ Public Class CadastrosEstoqueFinanceiroTests
     <Fact>
     Public Sub XML_de_fornecedor_importado_fica_pendente_e_vai_para_a_conciliacao()
         Dim wc_chave As String = "35261112345678000195550010000" & unico().PadLeft(15, "0"c)
-        ' Supplier and store with this run's CNPJs, as the screen finds them before reconciling.
+        ' Supplier and store with this run's CNPJs, as the screen finds them before reconciling; the store stays out of the active ones.
         Dim wc_cnpjemit As String = "12" & unico() & "000"
         Dim wc_cnpjloja As String = "98" & unico() & "000"
         Dim wn_fornecedor As Integer = inserir("insert into fornecedor (fantasia, razao) values ('CALCADOS XML', 'CALCADOS XML LTDA')", "fornecedor")
         consulta("insert into fornecedor_endereco (cod_fornecedor, chave, cnpj, razao) values (" & wn_fornecedor & ", 1, '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjemit) & "', 'CALCADOS XML LTDA')")
-        consulta("insert into loja (fantasia, cnpj, ativo, ativoretaguarda) values ('LOJA XML', '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjloja) & "', 1, 1)")
+        consulta("insert into loja (fantasia, cnpj, ativo) values ('LOJA XML', '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjloja) & "', 0)")
         Dim arq As String = IO.Path.Combine(IO.Path.GetTempPath(), "nfe" & wc_chave & ".xml")
         IO.File.WriteAllText(arq,
             "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe""><NFe><infNFe Id=""NFe" & wc_chave & """ versao=""4.00"">" &
@@ -339,7 +339,7 @@ Public Class CadastrosEstoqueFinanceiroTests
         End Using
     End Sub
 
-    ' A contract of a new customer at the store issued today with one instalment of 100 due today, paid (status 3) or open.
+    ' A contract of a new customer at the store (an inactive one, so other screens' store lists stay as they are) issued today with one instalment of 100 due today, paid (status 3) or open.
     Private Sub contrato_com_parcela(wn_loja As Integer, wl_paga As Boolean)
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
         Dim wn_cliente As Integer = inserir("insert into clientes (nome) values ('CLIENTE CREDIARIO')", "clientes")
@@ -349,7 +349,7 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Resumo_mensal_do_crediario_soma_os_valores_do_mes()
-        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo, ativoretaguarda) values ('LOJA CRED " & unico() & "', 1, 1)", "loja")
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('LOJA CRED " & unico() & "', 0)", "loja")
         contrato_com_parcela(wn_loja, True)
         contrato_com_parcela(wn_loja, True)
         Dim wl_mensagens As New List(Of String)
@@ -371,7 +371,7 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Posicao_geral_por_loja_soma_contratos_e_parcelas()
-        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo, ativoretaguarda) values ('LOJA CRED " & unico() & "', 1, 1)", "loja")
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('LOJA CRED " & unico() & "', 0)", "loja")
         contrato_com_parcela(wn_loja, True)
         contrato_com_parcela(wn_loja, False)
         Dim wl_mensagens As New List(Of String)
