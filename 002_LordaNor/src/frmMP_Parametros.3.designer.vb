@@ -624,26 +624,26 @@ Partial Class frmMP_Parametros
     Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib08 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib08 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib07 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib07 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib06 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib06 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib05 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib05 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib04 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib04 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents cmbStatusD As DevExpress.XtraEditors.ImageComboBoxEdit
     Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib03 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib03 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents cmbStatusE As DevExpress.XtraEditors.ImageComboBoxEdit
     Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents txtAtrib02 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib02 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents cmbStatusG As DevExpress.XtraEditors.ImageComboBoxEdit
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
 
-    Friend WithEvents txtAtrib01 As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents txtAtrib01 As DevExpress.XtraEditors.TextEdit
 
     Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents cmbRegra As DevExpress.XtraEditors.ComboBoxEdit
@@ -740,7 +740,7 @@ Partial Class frmMP_Parametros
     Friend WithEvents GroupControl32 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents cmbCFOPDentro As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents fraExclusivoVelmerex As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents fraExclusivoVelmerex As DevExpress.XtraEditors.PanelControl
     Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents GroupControl42 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents optFonteEtiquetaPostagem As DevExpress.XtraEditors.RadioGroup

@@ -210,6 +210,112 @@ Partial Public Class frmMP_Parametros
         Return True
     End Function
 
+    ''' <summary>
+    ''' Each field with the mp_parametros column it is loaded from and saved to. A column the
+    ''' table lacks is skipped.
+    ''' </summary>
+    Function campos_parametros() As Dictionary(Of String, DevExpress.XtraEditors.BaseEdit)
+        Return New Dictionary(Of String, DevExpress.XtraEditors.BaseEdit) From {
+            {"nomeatrib01", txtAtrib01}, {"nomeatrib02", txtAtrib02}, {"nomeatrib03", txtAtrib03}, {"nomeatrib04", txtAtrib04},
+            {"nomeatrib05", txtAtrib05}, {"nomeatrib06", txtAtrib06}, {"nomeatrib07", txtAtrib07}, {"nomeatrib08", txtAtrib08},
+            {"ftp_host", txtFTP_host}, {"ftp_usuario", txtFTP_usuario}, {"ftp_senha", txtFTP_senha}, {"ftp_caminho", txtFTP_caminho},
+            {"ftp_imagem", txtFTP_imagem}, {"ftp_compactar", optCompactar},
+            {"pt_clientid", txtClientID}, {"pt_clientsecret", txtClientScret}, {"pt_apiuser", txtAPIUser}, {"pt_apisecret", txtAPISecret},
+            {"cod_lojavirtual", LookUpEdit1}, {"cod_formapagto", cmbFormaPagto},
+            {"cfopdentro", cmbCFOPDentro}, {"cfopdentrost", cmbCFOPDentrost}, {"cfopfora", cmbCFOPFora}, {"cfopforast", cmbCFOPForast},
+            {"cfopdentroe", cmbCFOPDentroE}, {"cfopforae", cmbCFOPForaE},
+            {"motivorecusa", optmotivorecusa}, {"lojarecusatransferencia", optlojarecusatransferencia}, {"exibirvalordanfe", optexibirvalordanfe},
+            {"lojaemitenfe", optLojaEmiteNFe}, {"tipoitemnfe", opttipoitemnfe}, {"verpdf", optverpdf}, {"itemdanfeetiqueta", optitemdanfeetiqueta},
+            {"FonteEtiquetaPostagem", optFonteEtiquetaPostagem}, {"hub_integracao", opthub_integracao}, {"mp_avancado", optmp_avancado},
+            {"dataregistrovenda", optdataregistrovenda}, {"consistenciapedidovenda", optconsistenciapedidovenda}, {"converter_kg", optconverter_kg},
+            {"igualarprecos", optigualarprecos}, {"padraodescricao", optPadraoDescricao}, {"skuantigo", optSkuAntigo},
+            {"carregarSI", optcarregarSI}, {"carregarINVOICED", optcarregarINVOICED}, {"tiposincronizacao", optTipoSincronizacao},
+            {"usarmargemdif", optMargemDiferenciada}, {"margemdif", spMargemDiferenciada}, {"margempadrao", SpinEdit1},
+            {"prazomanuseio", spManuseio}, {"percentualdivergencia", calpercentualdivergencia},
+            {"garantia", spGarantia}, {"garantiadescr", txtGarantia}, {"peso", spPeso}, {"altura", spAltura}, {"largura", spLargura}, {"comprimento", spComprimento}}
+    End Function
+
+    Private Sub frmMP_Parametros_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tbParametros = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "mp_parametros", "codigo")
+                tbLoja = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "loja", "fantasia")
+                tbCFOP = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "nfe_cfop", "codigo")
+                tbFormaPagto = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "venda_pagto", "descricao")
+            Else
+                Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                tbParametros = svc.carrega_cadastro_padrao(wn_wregcliente, "mp_parametros", "codigo")
+                tbLoja = svc.carrega_cadastro_padrao(wn_wregcliente, "loja", "fantasia")
+                tbCFOP = svc.carrega_cadastro_padrao(wn_wregcliente, "nfe_cfop", "codigo")
+                tbFormaPagto = svc.carrega_cadastro_padrao(wn_wregcliente, "venda_pagto", "descricao")
+            End If
+            fechar_aguardando()
+        Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
+            Me.Dispose()
+            Exit Sub
+        End Try
+        If tb_Vazia(tbParametros) Then
+            erro_comum("Não foi possível carregar tabelas do Servidor.")
+            Me.Dispose()
+            Exit Sub
+        End If
+        LojaBindingSource.DataSource = tbLoja
+        NfecfopBindingSource.DataSource = tbCFOP
+        VendapagtoBindingSource.DataSource = tbFormaPagto
+        For Each campo In campos_parametros()
+            If tbParametros.Columns.Contains(campo.Key) Then
+                If Not IsDBNull(tbParametros.Rows(0)(campo.Key)) Then campo.Value.EditValue = tbParametros.Rows(0)(campo.Key)
+            End If
+        Next
+    End Sub
+
+    Private Sub navSalvar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSalvar.LinkClicked
+        If Not consiste_campos() Then Exit Sub
+        Dim tbTabelas As New DataTable("tabelas")
+        Dim tbCampos As New DataTable("campos")
+        tabelas_IUD_criar(tbTabelas, tbCampos)
+        tabelas_IUD_inserirtabela(tbTabelas, "update", "mp_parametros", "codigo", tbParametros.Rows(0)("codigo"))
+        For Each campo In campos_parametros()
+            If tbParametros.Columns.Contains(campo.Key) Then
+                Dim valor As Object = campo.Value.EditValue
+                Select Case Type.GetTypeCode(tbParametros.Columns(campo.Key).DataType)
+                    Case TypeCode.Boolean
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Bit", 0, Today, "", 0, valor & "" = "S" OrElse valor & "" = "True")
+                    Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64, TypeCode.Byte
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Int", IIf(valor & "" = "", -123456789, Val(valor & "")), Today, "", 0, False)
+                    Case TypeCode.Decimal, TypeCode.Double, TypeCode.Single
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Decimal", 0, Today, "", Val(valor & ""), False)
+                    Case Else
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "String", 0, Today, valor & "", 0, False)
+                End Select
+            End If
+        Next
+
+        Dim tbRetorno As New DataTable
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tbRetorno = WebServiceLocal.atualizar_tabelas_padrao(wn_wregcliente, tbTabelas, tbCampos, "", "", 0)
+            Else
+                Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                tbRetorno = svc.atualizar_tabelas_padrao(wn_wregcliente, tbTabelas, tbCampos, "", "", 0)
+            End If
+            fechar_aguardando()
+        Catch ex As Exception
+            fechar_aguardando()
+            mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            Exit Sub
+        End Try
+        If tbRetorno.Rows(0)("vf") = False Then
+            erro_comum(tbRetorno.Rows(0)("mensagem"))
+            Exit Sub
+        End If
+        MyBase.Dispose()
+    End Sub
+
     Private Sub navCancelar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCancelar.LinkClicked
         If confirma("Sair", "Pode sair sem salvar ?") Then
             ' This closes the form and discards unsaved edits.

@@ -346,9 +346,9 @@ Partial Public Class frmNFE_Painel
             Exit Sub
         End If
 
-        ' stNFE carries the input and output of NFeEmitir. The fields copied back below come from
-        ' it after the call.
-        stNFE.codnota = tbNotas.Rows(wn_linhadev(GridView1))("codigo")
+        ' stNFE carries the input and output of NFeEmitir: the note's store, CFOP and transport go
+        ' in, and the fields copied back below come from it after the call.
+        nota_para_stNFE()
         stNFE.wl_visualizarINI = False
         ' Only the VELMEREX user is asked whether to view the emission parameters.
         If stUsuario.descricao = "VELMEREX" Then

@@ -9,6 +9,8 @@ Partial Public Class frmNFE_Painel
         With tbNotas.Rows(wn_linhadev(GridView1))
             stNFE.codnota = .Item("codigo")
             stNFE.codemissor = .Item("cod_emissor")
+            If Not IsDBNull(.Item("cod_cfop")) Then stNFE.codcfop = .Item("cod_cfop")
+            stNFE.codtransportadora = IIf(IsDBNull(.Item("cod_transportadora")) OrElse .Item("transp_indefinido") & "" = "True", 0, .Item("cod_transportadora"))
             stNFE.wc_imp_chaveacesso = .Item("chaveacesso") & ""
             stNFE.wl_novopadrao = IIf(IsDBNull(.Item("novopadrao")), False, .Item("novopadrao"))
         End With
