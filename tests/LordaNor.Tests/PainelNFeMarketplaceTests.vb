@@ -26,9 +26,9 @@ Public Class PainelNFeMarketplaceTests
     End Function
 
     ' Answers the dialogs while a command runs: Sim to questions, Emitir in the emission window
-    ' (closed once it has answered), the text of the correction letter or of the cancellation,
-    ' keeping the messages' text.
-    Private Function responder_dialogos(Optional wc_texto As String = "") As System.Windows.Forms.Timer
+    ' (closed once it has answered), the text of the correction letter or of the cancellation, the
+    ' number to void (serie 1), keeping the messages' text.
+    Private Function responder_dialogos(Optional wc_texto As String = "", Optional wn_numero As Integer = 0) As System.Windows.Forms.Timer
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
         Dim wo_vistas As New List(Of System.Windows.Forms.Form)
         AddHandler tm.Tick, Sub()
@@ -51,6 +51,14 @@ Public Class PainelNFeMarketplaceTests
                                         frm.BeginInvoke(New Action(Sub()
                                                                        CType(frm, frmNFE_CartaCorrecao).MemoEdit2.Text = wc_texto
                                                                        CType(frm, frmNFE_CartaCorrecao).SimpleButton1.PerformClick()
+                                                                       If Not frm.IsDisposed Then frm.Close()
+                                                                   End Sub))
+                                    ElseIf TypeOf frm Is frmNFE_Inutilizar Then
+                                        wo_vistas.Add(frm)
+                                        frm.BeginInvoke(New Action(Sub()
+                                                                       CType(frm, frmNFE_Inutilizar).spNota.Value = wn_numero
+                                                                       CType(frm, frmNFE_Inutilizar).spSerie.Value = 1
+                                                                       CType(frm, frmNFE_Inutilizar).SimpleButton1.PerformClick()
                                                                        If Not frm.IsDisposed Then frm.Close()
                                                                    End Sub))
                                     ElseIf TypeOf frm Is frmNFE_Cancelar Then
@@ -198,6 +206,32 @@ Public Class PainelNFeMarketplaceTests
         Assert.NotEqual(3, CInt(sql("select cod_status from nfe_cabec where codigo=" & wn_codnota).Rows(0)(0)))
     End Sub
 
+    ' A number of the focused note's store is voided by the authority (102) and kept as a voided
+    ' note; the same number again is refused by the authority, and no number by the screen.
+    <Fact>
+    Public Sub Inutilizacao_de_numero_da_loja()
+        Dim wn_codnota As Integer = nota_pronta()
+        Dim wn_loja As Integer = VariaveisPublicas.stNFE.codemissor
+        Using tm = responder_dialogos("", 0)
+            painel(wn_codnota).cmdInutilizar.PerformClick()
+        End Using
+        Assert.Contains("Informe o número a ser inutilizado.", wc_mensagens)
+
+        wc_mensagens.Clear()
+        Using tm = responder_dialogos("", 900)
+            painel(wn_codnota).cmdInutilizar.PerformClick()
+        End Using
+        Assert.Contains("Inutilizacao de numero homologado", wc_mensagens)
+        Assert.Equal(1, sql("select codigo from nfe_cabec where cod_cfop is null and nota=900 and serie=1 and cod_emissor=" & wn_loja).Rows.Count)
+
+        wc_mensagens.Clear()
+        Using tm = responder_dialogos("", 900)
+            painel(wn_codnota).cmdInutilizar.PerformClick()
+        End Using
+        Assert.Contains("Rejeicao: Ja existe pedido de Inutilizacao com a mesma faixa de inutilizacao", wc_mensagens)
+        Assert.Equal(1, sql("select codigo from nfe_cabec where nota=900 and serie=1 and cod_emissor=" & wn_loja).Rows.Count)
+    End Sub
+
     ' Clicks the button that shows a nav bar item, as the user does.
     Private Function clicar(pai As System.Windows.Forms.Control, item As DevExpress.XtraNavBar.NavBarItem) As Boolean
         For Each c As System.Windows.Forms.Control In pai.Controls
@@ -217,7 +251,7 @@ Public Class PainelNFeMarketplaceTests
     <Fact>
     Public Sub Credenciais_salvas_sincronizam_pedidos()
         sql("update parametros set marketplace=1")
-        sql("update mp_parametros set nomeatrib01='Atributo 1', pt_clientid=null, pt_clientsecret=null, pt_apiuser=null, pt_apisecret=null, cod_lojavirtual=1, campo_originalid=1, mp_avancado=0, skuantigo=0")
+        sql("update mp_parametros set nomeatrib01='Atributo 1', pt_clientid='', pt_clientsecret='', pt_apiuser='', pt_apisecret='', cod_lojavirtual=1, campo_originalid=1, mp_avancado=0, skuantigo=0")
         If sql("select codigo from mp_canal where codigo=71").Rows.Count = 0 Then
             sql("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (71, 'CANAL TESTE', 'canalteste', '')")
         End If
