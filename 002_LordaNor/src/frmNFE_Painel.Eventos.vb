@@ -11,6 +11,9 @@ Partial Public Class frmNFE_Painel
             stNFE.codemissor = .Item("cod_emissor")
             If Not IsDBNull(.Item("cod_cfop")) Then stNFE.codcfop = .Item("cod_cfop")
             stNFE.codtransportadora = IIf(IsDBNull(.Item("cod_transportadora")) OrElse .Item("transp_indefinido") & "" = "True", 0, .Item("cod_transportadora"))
+            stMarketPlace.nfe_auto_nota = .Item("nota")
+            stMarketPlace.nfe_auto_serie = .Item("serie")
+            stMarketPlace.nfe_auto_natop = .Item("natop") & ""
             stNFE.wc_imp_chaveacesso = .Item("chaveacesso") & ""
             stNFE.wl_novopadrao = IIf(IsDBNull(.Item("novopadrao")), False, .Item("novopadrao"))
         End With

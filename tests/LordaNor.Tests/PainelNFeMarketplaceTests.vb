@@ -98,7 +98,7 @@ Public Class PainelNFeMarketplaceTests
         Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "nfe_" & Guid.NewGuid().ToString("N"))
         sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ibgeuf, arquivoini) " &
             "values ('LOJA PAINEL', 'LOJA PAINEL LTDA', 1, 700, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 35, " &
-            "'[NFe]" & vbCrLf & "PathEvento=" & wc_pasta & vbCrLf & "[DFe]" & vbCrLf & "UF=SP')")
+            "'[NFe]" & vbCrLf & "PathEvento=" & wc_pasta & vbCrLf & "PathInu=" & wc_pasta & vbCrLf & "[DFe]" & vbCrLf & "UF=SP')")
         Dim wn_loja As Integer = sql("select max(codigo) as codigo from loja").Rows(0)("codigo")
         preparar_cfop()
         If sql("select codigo from a_estado where sigla='SP'").Rows.Count = 0 Then sql("insert into a_estado (codigo, sigla, descricao) values (9035, 'SP', 'SP')")
