@@ -150,7 +150,8 @@ Public Class PainelNFeMarketplaceTests
     End Function
 
     ' Emitir of the panel builds the note of the focused row's store and CFOP, though stNFE still
-    ' holds another store's (an earlier note's): the NF-e service authorizes it with code 100.
+    ' holds another store's (an earlier note's): the NF-e service authorizes it with code 100. An
+    ' emitted note is not sent again.
     <Fact>
     Public Sub Emitir_do_painel_autoriza_a_nota_da_linha()
         Dim wn_codnota As Integer = nota_pronta()
@@ -163,6 +164,12 @@ Public Class PainelNFeMarketplaceTests
         Assert.True(3 = CInt(cab("cod_status")), String.Join(" | ", wc_mensagens))
         Assert.Equal("100", cab("codigosefaz"))
         Assert.Equal(44, cab("chaveacesso").ToString().Length)
+
+        wc_mensagens.Clear()
+        Using tm = responder_dialogos()
+            painel(wn_codnota).cmdEmitirSEFAZ.PerformClick()
+        End Using
+        Assert.Contains("Apenas Notas Fiscais com Status de PRONTA podem ser emitidas.", wc_mensagens)
     End Sub
 
     ' The correction letter of an emitted note is registered by the authority (135) with its
