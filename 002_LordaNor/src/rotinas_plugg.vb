@@ -973,14 +973,14 @@ Module rotinas_plugg
                 ' because a cut ending at "}}" would stop inside an order at its first nested
                 ' object end.
                 ' conteudo_linha_entretexto gives the rest of the text when the end marker is missing,
-                ' so the cut between two markers is taken only when a second marker follows.
+                ' so each cut is taken only when its end marker follows.
                 wc_unicojson = ""
                 If InStr(conteudo_linha_apostexto(wc_json, "{""Order"":"), "{""Order"":") <> 0 Then wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "{""Order"":")
                 If wc_unicojson = "" Then
                     ' The last order has no marker after it, so it is cut up to "}}]}" (the end of
                     ' the array), or up to "}}" as a last resort. Either of these cuts gets one
                     ' "}" appended before parsing.
-                    wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "}}]}")
+                    If InStr(wc_json, "}}]}") <> 0 Then wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "}}]}")
                     If wc_unicojson <> "" Then
                         wc_unicojson = wc_unicojson & "}"
                     End If
