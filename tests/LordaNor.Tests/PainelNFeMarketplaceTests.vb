@@ -5,7 +5,7 @@ Imports LordaNor
 
 Public Class PainelNFeMarketplaceTests
 
-    Private Const wn_cfop As Integer = 95102
+    Private Const wn_cfop As Integer = 95116
     Private ReadOnly wc_mensagens As New List(Of String)
 
     Public Sub New()
