@@ -84,20 +84,20 @@ Public Class PainelNFeMarketplaceTests
         End Try
     End Sub
 
-    ' A CFOP of sale whose ICMS comes from the state table.
+    ' A CFOP of sale for the Simples regime.
     Private Sub preparar_cfop()
         If sql("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then
-            sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, ibptnormal, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
-                "values (" & wn_cfop & ", 'VENDA PAINEL', 'VENDA DE MERCADORIA', 0, 0, 1, 12, '00', '20', 0, '53', 1, '01', 3, '01', 1, 3, 1, 1, 0, 1, '', '', '', '')")
+            sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, s_icms_aliquota, s_icms_cst, s_icms_cstreducao, s_ipi_aliquota, s_ipi_cst, s_pis_aliquota, s_pis_cst, s_cofins_aliquota, s_cofins_cst, optbasesimplesicms, optbasesimplesipi, optbasesimplespis, optbasesimplescofins, ibptsimples, opticmstabelasimples, obs1simples, obs2simples, obs3simples, obs4simples) " &
+                "values (" & wn_cfop & ", 'VENDA PAINEL', 'VENDA DE MERCADORIA', 0, 0, 1, 0, '102', '102', 0, '99', 0, '99', 0, '99', 3, 3, 1, 1, 0, 0, '', '', '', '')")
         End If
     End Sub
 
-    ' A store of the normal regime with its address, in homologation, whose NF-e library keeps its
+    ' A store of the Simples regime with its address, in homologation, whose NF-e library keeps its
     ' answers in a folder of its own; a CFOP of sale; a note of that store saved by frmNFE_Nota.
     Private Function nota_pronta() As Integer
         Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "nfe_" & Guid.NewGuid().ToString("N"))
         sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ibgeuf, arquivoini) " &
-            "values ('LOJA PAINEL', 'LOJA PAINEL LTDA', 1, 700, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 35, " &
+            "values ('LOJA PAINEL', 'LOJA PAINEL LTDA', 1, 700, 1, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 35, " &
             "'[NFe]" & vbCrLf & "PathEvento=" & wc_pasta & vbCrLf & "PathInu=" & wc_pasta & vbCrLf & "[DFe]" & vbCrLf & "UF=SP')")
         Dim wn_loja As Integer = sql("select max(codigo) as codigo from loja").Rows(0)("codigo")
         preparar_cfop()
