@@ -61,6 +61,12 @@ insert into nfe_cabecxmltipo (codigo,descricao) values (5,'EMISSÃO PDF')
 GO
 insert into nfe_cabecxmltipo (codigo,descricao) values (6,'CCE PDF')
 GO
+insert into nfe_status (codigo,descricao) values (2,'PRONTA')
+GO
+insert into nfe_status (codigo,descricao) values (3,'EMITIDA')
+GO
+insert into nfe_status (codigo,descricao) values (4,'CANCELADA')
+GO
 insert into acesso_principal (codigo,descricao) values (450415,'NOTA FISCAL - NF-e EMITIDAS')
 GO
 insert into acesso_principal (codigo,descricao) values (570547,'MARKETPLACE - AVANÇADO - FULFILLMENT - RETIRADA FULFILLMENT')

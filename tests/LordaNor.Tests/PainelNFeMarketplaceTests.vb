@@ -103,7 +103,6 @@ Public Class PainelNFeMarketplaceTests
         preparar_cfop()
         If sql("select codigo from a_estado where sigla='SP'").Rows.Count = 0 Then sql("insert into a_estado (codigo, sigla, descricao) values (9035, 'SP', 'SP')")
         If sql("select codigo from nfe_estados where sigla='SP'").Rows.Count = 0 Then sql("insert into nfe_estados (codigo, sigla, icms) values (9035, 'SP', 18)")
-        If sql("select codigo from nfe_status").Rows.Count = 0 Then sql("insert into nfe_status (codigo, descricao) values (2, 'PRONTA'), (3, 'EMITIDA'), (4, 'CANCELADA')")
         If sql("select codigo from nfe_frete where codigo=9").Rows.Count = 0 Then sql("insert into nfe_frete (codigo, descricao) values (9, 'SEM FRETE')")
         sql("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
 
