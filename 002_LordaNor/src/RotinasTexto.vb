@@ -5,13 +5,13 @@ Module RotinasTexto
         Return InStr(wc_texto, wc_procura) <> 0
     End Function
 
-    ' Text between the first wc_inicio and the next wc_final after it; "" when wc_inicio is missing.
+    ' Text between the first wc_inicio and the next wc_final after it; "" when either is missing.
     Public Function conteudo_linha_entretexto(ByVal wc_texto As String, ByVal wc_inicio As String, ByVal wc_final As String) As String
         Dim wn_ini As Integer = InStr(wc_texto & "", wc_inicio)
         If wn_ini = 0 Then Return ""
         Dim wc_resto As String = Mid(wc_texto, wn_ini + Len(wc_inicio))
         Dim wn_fim As Integer = InStr(wc_resto, wc_final)
-        If wn_fim = 0 Then Return wc_resto
+        If wn_fim = 0 Then Return ""
         Return Mid(wc_resto, 1, wn_fim - 1)
     End Function
 

@@ -972,15 +972,12 @@ Module rotinas_plugg
                 ' every order except the last. The cut to the next marker has to be tried first,
                 ' because a cut ending at "}}" would stop inside an order at its first nested
                 ' object end.
-                ' conteudo_linha_entretexto gives the rest of the text when the end marker is missing,
-                ' so each cut is taken only when its end marker follows.
-                wc_unicojson = ""
-                If InStr(conteudo_linha_apostexto(wc_json, "{""Order"":"), "{""Order"":") <> 0 Then wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "{""Order"":")
+                wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "{""Order"":")
                 If wc_unicojson = "" Then
                     ' The last order has no marker after it, so it is cut up to "}}]}" (the end of
                     ' the array), or up to "}}" as a last resort. Either of these cuts gets one
                     ' "}" appended before parsing.
-                    If InStr(wc_json, "}}]}") <> 0 Then wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "}}]}")
+                    wc_unicojson = conteudo_linha_entretexto(wc_json, "{""Order"":", "}}]}")
                     If wc_unicojson <> "" Then
                         wc_unicojson = wc_unicojson & "}"
                     End If
