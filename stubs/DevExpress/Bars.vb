@@ -162,6 +162,10 @@ Namespace DevExpress.XtraBars.Ribbon
             Mudou?.Invoke()
             Return l
         End Function
+        Public Shadows Sub Clear()
+            MyBase.Clear()
+            Mudou?.Invoke()
+        End Sub
     End Class
     Public Class RibbonPageGroup
         Inherits Component
@@ -337,12 +341,14 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim aba As New TabPage(p.Text) With {.Tag = p}
                 Dim faixa As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each g In p.Groups.Where(Function(x) x.Visible)
-                    Dim caixa As New GroupBox With {.Text = g.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Enabled = g.Enabled, .Tag = g}
-                    Dim botoes As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False}
+                    ' Mono does not grow an auto-sized GroupBox to its children: the box takes the buttons' size.
+                    Dim caixa As New GroupBox With {.Text = g.Text, .Enabled = g.Enabled, .Tag = g}
+                    Dim botoes As New FlowLayoutPanel With {.Location = New Point(3, 16), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False}
                     For Each l In g.ItemLinks.Where(Function(x) x.Item IsNot Nothing AndAlso x.Item.Exibido)
                         botoes.Controls.Add(CriarBotao(l.Item))
                     Next
                     caixa.Controls.Add(botoes)
+                    caixa.Size = New Size(Math.Max(botoes.PreferredSize.Width, TextRenderer.MeasureText(g.Text, caixa.Font).Width + 12) + 6, botoes.PreferredSize.Height + 19)
                     faixa.Controls.Add(caixa)
                 Next
                 aba.Controls.Add(faixa)
