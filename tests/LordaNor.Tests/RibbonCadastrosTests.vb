@@ -145,30 +145,32 @@ Public Class RibbonCadastrosTests
         Assert.Equal(2, CInt(consulta("select cod_tipo from usuario where descricao='" & wc_nome & "'").Rows(0)("cod_tipo")))
     End Sub
 
-    ' Lookup rows a new database lacks (the start rows are another branch's work).
-    Private Sub tabelas_basicas()
-        For Each wc In {"marca", "categoria", "genero", "grupo", "colecao", "subcategoria", "cor", "formapagto", "pedcompra_status", "pedcompra_statusrecebe", "comprador"}
-            If consulta("select count(*) as n from " & wc).Rows(0)("n") = 0 Then
-                Select Case wc
-                    Case "marca", "categoria", "cor" : consulta("insert into " & wc & " (descricao) values ('BASICO')")
-                    Case Else : consulta("insert into " & wc & " (codigo, descricao) values (1, 'BASICO')")
-                End Select
-            End If
-        Next
-        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
-        If consulta("select count(*) as n from tamanho").Rows(0)("n") = 0 Then consulta("insert into tamanho (descricao, ordem) values ('38', '01')")
-        If consulta("select count(*) as n from grade").Rows(0)("n") = 0 Then
-            consulta("insert into grade (codigo, descricao, nome) values (1, 'GRADE 38', 'A')")
-            consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (1, " & consulta("select min(codigo) as c from tamanho").Rows(0)("c") & ", 1)")
+    ' Adds a lookup row to an empty table, with code 1 where the code is not an identity.
+    Private Sub linha_basica(wc_tabela As String, wc_campos As String, wc_valores As String)
+        If consulta("select count(*) as n from " & wc_tabela).Rows(0)("n") <> 0 Then Exit Sub
+        If consulta("select is_identity from information_schema.columns where table_name='" & wc_tabela & "' and column_name='codigo'").Rows(0)("is_identity").ToString <> "YES" Then
+            wc_campos = "codigo, " & wc_campos
+            wc_valores = "1, " & wc_valores
         End If
-        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN BASICO', 'FORN BASICO', 1)")
+        consulta("insert into " & wc_tabela & " (" & wc_campos & ") values (" & wc_valores & ")")
+    End Sub
+
+    ' Lookup rows a new database may lack.
+    Private Sub tabelas_basicas()
+        For Each wc In {"marca", "categoria", "genero", "grupo", "colecao", "subcategoria", "cor", "formapagto", "pedcompra_status", "pedcompra_statusrecebe", "comprador", "tamanho"}
+            linha_basica(wc, "descricao", "'BASICO'")
+        Next
+        linha_basica("fornecedor", "fantasia, razao, usarpedcompra", "'FORN BASICO', 'FORN BASICO', 1")
+        linha_basica("grade", "descricao, nome", "'GRADE BASICA', 'A'")
+        If consulta("select count(*) as n from gradetamanho").Rows(0)("n") = 0 Then consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (" & consulta("select min(codigo) as c from grade").Rows(0)("c") & ", " & consulta("select min(codigo) as c from tamanho").Rows(0)("c") & ", 1)")
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
     End Sub
 
     <Fact>
     Public Sub Modelo_escolhido_abre_EAN_e_codigo_proprio_na_lista_de_modelos()
         tabelas_basicas()
-        Dim wn_marca As Integer = consulta("select min(codigo) as c from marca").Rows(0)("c")
-        consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO EAN', " & wn_marca & ", 1, 1, 1, 1, 1, '2026-12-01')")
+        Dim wc_codigos As String = String.Join(", ", {"marca", "genero", "categoria", "grupo", "colecao", "subcategoria"}.Select(Function(t) consulta("select min(codigo) as c from " & t).Rows(0)("c").ToString))
+        consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO EAN', " & wc_codigos & ", '2026-12-01')")
         Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
         Dim wl_registro As Boolean = False
         Dim wc_abertas As String = ""
@@ -240,7 +242,7 @@ Public Class RibbonCadastrosTests
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
         End If
-        If consulta("select codigo from cp_ccusto").Rows.Count = 0 Then consulta("insert into cp_ccusto (codigo, descricao, ativo) values (1, 'GERAL', 1)")
+        linha_basica("cp_ccusto", "descricao, ativo", "'GERAL', 1")
         Dim wc_lancamento As String = ""
         pela_ribbon("BarButtonItem217", Sub(f)
                                             If TypeOf f Is frmNotas Then
@@ -288,7 +290,7 @@ Public Class RibbonCadastrosTests
 
     <Fact>
     Public Sub A_receber_detalhado_abre_como_a_receber()
-        If consulta("select codigo from cred_parametros").Rows.Count = 0 Then consulta("insert into cred_parametros (codigo, controlecheque) values (1, 0)")
+        linha_basica("cred_parametros", "controlecheque", "0")
         Dim wc_titulo As String = ""
         pela_ribbon("BarButtonItem102", Sub(f) wc_titulo = f.Text)
         Assert.Equal("A Receber Detalhado", wc_titulo)
