@@ -239,6 +239,9 @@ Partial Class frmInicial
         Me.BarButtonItem228.Caption = "Utilização de Cashback"
         Me.BarButtonItem228.Tag = 460206
         Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem228)
+        Me.BarButtonItem238.Caption = "Contato com o Cliente Cashback"
+        Me.BarButtonItem238.Tag = 460207
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem238)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup19)
         Me.RibbonPageGroup19.Text = "Cupom de Desconto"
         Me.BarButtonItem63.Caption = "Gerar Cupons de Desconto"
@@ -265,6 +268,9 @@ Partial Class frmInicial
         Me.BarButtonItem234.Caption = "Controle de Cupom de Desconto em R$"
         Me.BarButtonItem234.Tag = 460308
         Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem234)
+        Me.BarButtonItem239.Caption = "Contato com o Cliente Cupom de Desconto"
+        Me.BarButtonItem239.Tag = 460309
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem239)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup20)
         Me.RibbonPageGroup20.Text = "Promoções"
         Me.BarButtonItem66.Caption = "Combo de Produtos"
@@ -568,6 +574,9 @@ Partial Class frmInicial
         Me.BarButtonItem224.Caption = "Pedidos Marketplace - Loja"
         Me.BarButtonItem224.Tag = 570126
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem224)
+        Me.BarButtonItem235.Caption = "Retiradas Fulfillment"
+        Me.BarButtonItem235.Tag = 570127
+        Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem235)
         Me.RibbonPage9.Groups.Add(Me.grupoAvancado)
         Me.grupoAvancado.Text = "Avançado"
         Me.BarButtonItem155.Caption = "Atualização Geral de Estoque"
@@ -652,6 +661,9 @@ Partial Class frmInicial
         Me.BarButtonItem179.Caption = "Últimas Vendas de uma Referência/Modelo"
         Me.BarButtonItem179.Tag = 490120
         Me.RibbonPageGroup10.ItemLinks.Add(Me.BarButtonItem179)
+        Me.BarButtonItem236.Caption = "Agrupado Vendedor"
+        Me.BarButtonItem236.Tag = 490121
+        Me.RibbonPageGroup10.ItemLinks.Add(Me.BarButtonItem236)
         Me.RibbonPage10.Groups.Add(Me.RibbonPageGroup15)
         Me.RibbonPageGroup15.Text = "Estoque"
         Me.BarButtonItem180.Caption = "Estoque"
@@ -687,6 +699,9 @@ Partial Class frmInicial
         Me.BarButtonItem226.Caption = "Estoque Agrupado por Loja - Marca/Categoria"
         Me.BarButtonItem226.Tag = 490211
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem226)
+        Me.BarButtonItem237.Caption = "Estoque Passado Teórico - Modelo/Referência"
+        Me.BarButtonItem237.Tag = 490212
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem237)
         Me.RibbonPage10.Groups.Add(Me.RibbonPageGroup16)
         Me.RibbonPageGroup16.Text = "Compras e Recebimentos"
         Me.BarButtonItem189.Caption = "Compras Detalhadas por Loja"

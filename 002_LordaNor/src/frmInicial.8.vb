@@ -308,6 +308,11 @@ Partial Public Class frmInicial
         frmCB_Gerencial.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem238_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem238.ItemClick
+        stCashBack.codtipocashcupom = 1
+        frmCB_ContatoLoja.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem63_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem63.ItemClick
         stCashBack.codtipocashcupom = 2
         frmCDESC_GerarCupom.ShowDialog()
@@ -346,6 +351,11 @@ Partial Public Class frmInicial
     Private Sub BarButtonItem234_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem234.ItemClick
         stCashBack.codtipocashcupom = 3
         frmCDESC_Administrar.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem239_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem239.ItemClick
+        stCashBack.codtipocashcupom = 2
+        frmCB_ContatoLoja.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem66_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem66.ItemClick
@@ -732,6 +742,10 @@ Partial Public Class frmInicial
         frmMP_PedidosLoja.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem235_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem235.ItemClick
+        frmMP_RetiradasFull.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem155_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem155.ItemClick
         frmMP_AutoAtualizarEstoque.ShowDialog()
     End Sub
@@ -836,6 +850,10 @@ Partial Public Class frmInicial
         frmCR_VendasUltimasModelo.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem236_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem236.ItemClick
+        frmCR_AgrupadoVendedor.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem180_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem180.ItemClick
         frmCR_Estoque.ShowDialog()
     End Sub
@@ -881,6 +899,10 @@ Partial Public Class frmInicial
     Private Sub BarButtonItem226_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem226.ItemClick
         wn_auxvarint = 4
         frmCR_EstoqueEstatisticasGrupo.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem237_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem237.ItemClick
+        frmCR_EstoquePassadoModelo.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem189_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem189.ItemClick
