@@ -296,4 +296,14 @@ Public Class RibbonCadastrosTests
         Assert.Equal("A Receber Detalhado", wc_titulo)
     End Sub
 
+    <Fact>
+    Public Sub Contato_com_o_cliente_segue_o_tipo_do_item()
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        Dim wc_titulos As String = ""
+        For Each wc_item In {"BarButtonItem238", "BarButtonItem239"}
+            pela_ribbon(wc_item, Sub(f) wc_titulos &= f.Text & ";")
+        Next
+        Assert.Equal("Contato com o Cliente Cashback;Contato com o Cliente Cupom de Desconto;", wc_titulos)
+    End Sub
+
 End Class
