@@ -13,6 +13,7 @@ Public Class RibbonCadastrosTests
         VariaveisPublicas.stUsuario.codigo = 1
         VariaveisPublicas.wn_widthform = 1280
         VariaveisPublicas.wn_heightform = 800
+        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
     End Sub
 
     Private Function consulta(wc_sql As String) As DataTable
@@ -109,7 +110,6 @@ Public Class RibbonCadastrosTests
 
     <Fact>
     Public Sub Categoria_incluida_pela_ribbon()
-        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
         Dim wc_nome As String = "CATEGORIA " & Format(Now, "HHmmssfff")
         Dim wl_registro As Boolean = False
         pela_ribbon("BarButtonItem214", Sub(f)
@@ -210,16 +210,20 @@ Public Class RibbonCadastrosTests
     End Sub
 
     <Fact>
-    Public Sub Nova_NFe_pelo_painel_abre_a_nota_para_inclusao()
+    Public Sub Nova_NFe_feita_pelo_painel()
         If consulta("select codigo from nfe_status").Rows.Count = 0 Then
             consulta("insert into nfe_status (codigo, descricao) values (2, 'PRONTA')")
             consulta("insert into nfe_status (codigo, descricao) values (3, 'EMITIDA')")
         End If
         If consulta("select codigo from nfe_cfop where codigo=5949").Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
             "values (5949, 'OUTRAS SAIDAS', 'OUTRAS SAIDAS', 0, 0, '41', '', 0, '53', 0, '07', 0, '07', 1, 0, '', '', '', '')")
-        ' Loja 1 as the issuer screen saves it: NF-e name and tax regime.
-        consulta("update loja set razaonfe='LOJA 1', cod_regime=3 where codigo=1")
-        Dim wc_nota As String = ""
+        If consulta("select codigo from a_estado where sigla='SP'").Rows.Count = 0 Then consulta("insert into a_estado (codigo, sigla, descricao) values (9035, 'SP', 'SP')")
+        If consulta("select codigo from nfe_estados where sigla='SP'").Rows.Count = 0 Then consulta("insert into nfe_estados (codigo, sigla, icms) values (9035, 'SP', 18)")
+        If consulta("select codigo from nfe_frete where codigo=9").Rows.Count = 0 Then consulta("insert into nfe_frete (codigo, descricao) values (9, 'SEM FRETE')")
+        consulta("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
+        ' Loja 1 as the issuer screen saves it: NF-e name, series and tax regime.
+        consulta("update loja set ativo=1, ativoretaguarda=1, razaonfe='LOJA 1', serie=1, ultimanota=coalesce(ultimanota,0), cod_regime=3, ie='ISENTO', cnpj='11.222.333/0001-81' where codigo=1")
+        Dim wc_cliente As String = "CLIENTE PAINEL " & Format(Now, "HHmmssfff")
         pela_ribbon("BarButtonItem222", Sub(f)
                                             If TypeOf f Is frmNFE_Painel Then
                                                 CType(f, frmNFE_Painel).cmdNovaNota.PerformClick()
@@ -229,10 +233,33 @@ Public Class RibbonCadastrosTests
                                                 stNFE.codcfop = 5949
                                                 stNFE.confirma = True
                                             ElseIf TypeOf f Is frmNFE_Nota Then
-                                                wc_nota = stNFE.operacao & stNFE.codnota & stNFE.numeronota
+                                                Dim frm = CType(f, frmNFE_Nota)
+                                                frm.optPessoa.EditValue = 1
+                                                frm.txtRazao.Text = wc_cliente
+                                                frm.txtCPF.Text = "529.982.247-25"
+                                                frm.txtCEP.Text = "01001-000"
+                                                frm.txtLogradouro.Text = "PRACA DA SE"
+                                                frm.txtNumero.Text = "1"
+                                                frm.txtBairro.Text = "SE"
+                                                frm.txtCidade.Text = "SAO PAULO"
+                                                frm.SpinEdit1.EditValue = 3550308
+                                                frm.cmbEstado.EditValue = "SP"
+                                                Dim rw As DataRow = frm.DsNFE.nfe_itens.NewRow
+                                                rw("codigoproduto") = "111"
+                                                rw("descricaoproduto") = "PRODUTO 111"
+                                                rw("ncm") = "61091000"
+                                                rw("unidadeproduto") = "UN"
+                                                rw("qtd") = 2
+                                                rw("precobruto") = 100D
+                                                rw("desconto") = 0D
+                                                frm.DsNFE.nfe_itens.Rows.Add(rw)
+                                                frm.BarButtonItem1.PerformClick()
                                             End If
                                         End Sub)
-        Assert.Equal("I00", wc_nota)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Dim cab As DataTable = consulta("select tot_nota, cod_emissor from nfe_cabec where d_razaonfe='" & wc_cliente & "'")
+        Assert.Equal(1, cab.Rows.Count)
+        Assert.Equal(200D, CDec(cab.Rows(0)("tot_nota")))
     End Sub
 
     <Fact>
