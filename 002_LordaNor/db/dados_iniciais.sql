@@ -11,7 +11,7 @@ insert into mp_parametros (codigo,auto_codlojaprioridade,auto_confirmaprioridade
 values (1,NULL,0,0,0,0,0,0,0,0,0,0,0,0,NULL,NULL,NULL,NULL,NULL,NULL,30,0,0,0,'',0,'','','','','',0,0,'',0,0,0,'','','Atributo 1','Atributo 2','Atributo 3','Atributo 4','Atributo 5','Atributo 6','Atributo 7','Atributo 8','','','','',0,0,0,0,'',0,0,0)
 GO
 insert into loja (alteracaoprecofechacaixa,alteraprecotroca,atacado_combo,atacado_desconto,atacado_multiplos,atacado_qtdminimo,atacado_usar,atacado_vlminimo,ativo,ativoretaguarda,bairro,banca_autorizacao,bloqueiavenda,boavistaintegrado,boavistasenha,boavistausuario,cep,cfop,cfopst,chaveacesso,cidade,cidadeibge,clientetroca,cnpj,cod_regime,cod_tipomsg,cod_wa,codigocliente,codigoempresa,codigoibge,cofins_aliquota,cofins_aliquotast,cofins_cst,cofins_cstst,complemento,comunica,cpf,deposito,desconto,descontosupervisor,descontovaleautomatico,descontovaleautomaticopromo,descontovm,dias_alteracao,dias_cancelamento,dias_corrigirdata,dias_corrigirvalor,dias_excluirnota,dias_reabertura,dias_transferircaixa,diretorio_raiz,email,emitenfemp,estado,exibircasaloja,exibirfotopdv,fantasia,fantasiasped,fone,fonesmsdesconto1,fonesmsdesconto2,fonesmsmp1,fonesmsmp2,homologacao,icms_aliquota,icms_aliquotast,icms_cst,icms_cstst,ie,impressaogerencial,inventario_inicial,letra_raiz,logradouro,lojamovestoque,naogerarcomunicacao,nomeetiqueta,numero,obspedidovenda,obssacolacliente,obssat,ordemimpressaocupom,periodorelatorioloja,permitetrocadinheiro,pis_aliquota,pis_aliquotast,pis_cst,pis_cstst,prefixo_parcelamento,qtddiasmovimentocaixa,qtddiasrelatorio,razao,razaonfe,regime_tributario,rg,serie,siglaloja,subtitulo_pedido,tamanhomotivo,tamanhomotivovendaex,tipologradouro,titulo_pedido,ultimanota,usaestoquemp,usarcodigoean,versaoloja,vias_pedido,arquivoini,ativardistribuicao,ultimoretornodistribuicao,ultnsu,maxnsu)
-values (0,0,0,0,0,0,0,0,0,0,'','','',0,'','','','','','','',0,0,'',NULL,NULL,NULL,NULL,NULL,NULL,0,0,'','','',0,'',0,0,0,0,0,0,0,0,0,0,0,0,0,0,'',0,'','',0,'LOJA 1','','','','','','',1,0,0,'','','',0,0,'','','',0,'LOJA 1','','','','',0,0,0,0,0,'','','',0,0,'LOJA 1','','','',0,'L1','',0,0,'','',0,0,0,'',0,'',0,'',0,0)
+values (0,0,0,0,0,0,0,0,0,0,'','','',0,'','','','','','','',0,0,'',NULL,NULL,NULL,NULL,NULL,NULL,0,0,'','','',0,'',0,0,0,0,0,0,0,0,0,0,0,0,0,0,'',0,'','',0,'LOJA 1','','','','','','',1,0,0,'','','',0,0,'','','0',0,'LOJA 1','','','','',0,0,0,0,0,'','','',0,0,'LOJA 1','','','',0,'L1','',0,0,'','',0,0,0,'',0,'',0,'',0,0)
 GO
 insert into usuario_tipo (codigo,descricao,marcar) values (1,'ADMINISTRADOR',0)
 GO
@@ -60,6 +60,12 @@ GO
 insert into nfe_cabecxmltipo (codigo,descricao) values (5,'EMISSÃO PDF')
 GO
 insert into nfe_cabecxmltipo (codigo,descricao) values (6,'CCE PDF')
+GO
+insert into nfe_status (codigo,descricao) values (2,'PRONTA')
+GO
+insert into nfe_status (codigo,descricao) values (3,'EMITIDA')
+GO
+insert into nfe_status (codigo,descricao) values (4,'CANCELADA')
 GO
 insert into acesso_principal (codigo,descricao) values (450415,'NOTA FISCAL - NF-e EMITIDAS')
 GO

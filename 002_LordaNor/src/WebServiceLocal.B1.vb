@@ -323,7 +323,7 @@ Partial Module WebServiceLocal
 #End Region
 
 #Region "modelos"
-    ' The lookup tables of the models screen: marca, categoria, subcategoria, genero, colecao, grupo, cor, fornecedor, lojas.
+    ' The lookup tables of the models screens: marca, categoria, subcategoria, genero, colecao, grupo, cor, fornecedor, lojas, unidade, grade, tamanho.
     Public Function frmModelos_CarregaBasico(ByVal wn_registro As Integer, ByVal wn_tipo As Integer) As DataSet
         Dim ds As New DataSet
         Dim wc_consultas(,) As String = {{"marca", "select * from marca order by descricao"},
@@ -334,7 +334,10 @@ Partial Module WebServiceLocal
                                          {"grupo", "select * from grupo order by descricao"},
                                          {"cor", "select * from cor order by descricao"},
                                          {"fornecedor", "select * from fornecedor order by fantasia"},
-                                         {"lojas", "select * from loja where ativo=1 order by codigo"}}
+                                         {"lojas", "select * from loja where ativo=1 order by codigo"},
+                                         {"unidade", "select * from unidade order by descricao"},
+                                         {"grade", "select * from grade order by descricao"},
+                                         {"tamanho", "select * from tamanho order by ordem"}}
         For i As Integer = 0 To wc_consultas.GetLength(0) - 1
             Dim tb As DataTable = wsb_consulta(wn_registro, wc_consultas(i, 0), wc_consultas(i, 1))
             If tb.Columns.Count = 0 Then Return New DataSet
@@ -1431,7 +1434,7 @@ Partial Module WebServiceLocal
                                            Dim wn_codigo As Integer = wn_codigonota
                                            If wl_alteroucabecalho Or wn_codigo = 0 Then
                                                If tbCabecalho.Columns.Contains("codigo") Then tbCabecalho.Rows(0)("codigo") = wn_codigo
-                                               wn_codigo = wsb_salvar_linha(cm, "cp_nota", tbCabecalho.Rows(0))
+                                               wn_codigo = wsb_salvar_linha(cm, "cp_nota", tbCabecalho.Rows(0), If(wn_codigo = 0, New Object() {"dtlanca", Today}, New Object() {}))
                                            End If
                                            If wl_alteroutitulo Then
                                                For Each dr As DataRow In tbTituloExcluir.Rows
@@ -1442,7 +1445,7 @@ Partial Module WebServiceLocal
                                                Next
                                                For Each dr As DataRow In tbTituloIncluir.Rows
                                                    If tbTituloIncluir.Columns.Contains("codigo") Then dr("codigo") = 0
-                                                   Dim wn_titulo As Integer = wsb_salvar_linha(cm, "cp_titulo", dr, "cod_nota", wn_codigo)
+                                                   Dim wn_titulo As Integer = wsb_salvar_linha(cm, "cp_titulo", dr, "cod_nota", wn_codigo, "cod_status", 1)
                                                    If wl_baixar Then wsb_exec(cm, "update cp_titulo set dtpagamento=dtvencimento,dtbaixa=@phoje,vlpago=vloriginal,cod_status=2 where codigo=@pcodigo", "phoje", Today, "pcodigo", wn_titulo)
                                                Next
                                            End If
