@@ -190,6 +190,57 @@ Public Class RibbonCadastrosTests
         Assert.Equal("frmAtribuirEAN:" & wn_modelo & ";frmAtribuirCodProprio:" & wn_modelo & ";", wc_abertas)
     End Sub
 
+    Private Sub escolher(campo As DevExpress.XtraEditors.BaseEdit, valor As Object)
+        campo.EditValue = valor
+        campo.DataBindings(0).WriteValue()
+    End Sub
+
+    <Fact>
+    Public Sub Novo_modelo_com_duas_cores_salvo_pela_lista_de_modelos()
+        tabelas_basicas()
+        linha_basica("unidade", "descricao", "'PAR'")
+        If consulta("select count(*) as n from cor").Rows(0)("n") < 2 Then consulta("insert into cor (descricao) values ('BRANCO')")
+        Dim wn_cores = consulta("select codigo from cor order by codigo").Rows.Cast(Of DataRow).Take(2).Select(Function(r) r("codigo")).ToList()
+        Dim wn_tamanho As Integer = consulta("select min(codigo) as c from tamanho").Rows(0)("c")
+        Dim wc_nome As String = "MODELO RIBBON " & Format(Now, "HHmmssfff")
+        stProduto.cod_modelo = -1
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                CType(f, frmModelos).cmdNovoProduto.PerformClick()
+                                            ElseIf TypeOf f Is frmTamanhoEscolher Then
+                                                Dim rw As DataRow = VariaveisPublicas.tbTamanhoAux.NewRow
+                                                rw("codigo") = wn_tamanho
+                                                rw("descricao") = "38"
+                                                rw("ordem") = 1
+                                                VariaveisPublicas.tbTamanhoAux.Rows.Add(rw)
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                Dim frm = CType(f, frmProduto)
+                                                frm.TextEdit1.Text = wc_nome
+                                                escolher(frm.LookUpEdit1, consulta("select min(codigo) as c from marca").Rows(0)("c"))
+                                                escolher(frm.LookUpEdit2, consulta("select min(codigo) as c from grupo").Rows(0)("c"))
+                                                escolher(frm.LookUpEdit3, consulta("select min(codigo) as c from genero").Rows(0)("c"))
+                                                escolher(frm.LookUpEdit6, consulta("select min(codigo) as c from categoria").Rows(0)("c"))
+                                                For Each wn_cor In wn_cores
+                                                    If frm.fraCor2.Visible Then
+                                                        frm.cmbCor2.EditValue = wn_cor
+                                                        frm.txtCor2.Text = "FAB " & wn_cor
+                                                    Else
+                                                        frm.cmbCor.EditValue = wn_cor
+                                                        frm.txtCor.Text = "FAB " & wn_cor
+                                                    End If
+                                                    frm.SimpleButton3.PerformClick()
+                                                Next
+                                                frm.SimpleButton4.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(wc_nome, consulta("select descricao from modelo where codigo=" & stProduto.cod_modelo).Rows(0)("descricao").ToString)
+        ' Two colours in one size make two products.
+        Assert.Equal(2, consulta("select codigo from modelo_cor where cod_modelo=" & stProduto.cod_modelo).Rows.Count)
+        Assert.Equal(2, consulta("select produto.codigo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & stProduto.cod_modelo).Rows.Count)
+    End Sub
+
     ' The order screen itself then opens for the chosen supplier.
     <Fact>
     Public Sub Pedidos_de_compra_abrem_com_novo_pedido_que_pede_o_fornecedor()
