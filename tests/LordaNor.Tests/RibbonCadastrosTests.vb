@@ -313,23 +313,58 @@ Public Class RibbonCadastrosTests
         Assert.Equal(200D, CDec(cab.Rows(0)("tot_nota")))
     End Sub
 
+    Private Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
+        For Each c As Control In frm.Controls
+            If TypeOf c Is Button AndAlso TypeOf c.Tag Is DevExpress.XtraNavBar.NavBarItemLink AndAlso CType(c.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item Then
+                CType(c, Button).PerformClick()
+                Return
+            End If
+            clicar(c, item)
+        Next
+    End Sub
+
     <Fact>
-    Public Sub Novo_lancamento_de_contas_a_pagar_abre_pela_central()
-        If consulta("select codigo from cp_grupo").Rows.Count = 0 Then consulta("insert into cp_grupo (descricao, ativo) values ('GRUPO NOTAS', 1)")
+    Public Sub Conta_com_duas_parcelas_lancada_pela_central()
+        For Each st In {"1, 'ABERTO'", "2, 'PAGO'", "3, 'CANCELADO'"}
+            If consulta("select codigo from cp_statustitulo where codigo=" & st.Substring(0, 1)).Rows.Count = 0 Then consulta("insert into cp_statustitulo (codigo, descricao) values (" & st & ")")
+        Next
         If consulta("select codigo from status_geral").Rows.Count = 0 Then
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
         End If
+        linha_basica("cp_grupo", "descricao, ativo", "'GRUPO NOTAS', 1")
         linha_basica("cp_ccusto", "descricao, ativo", "'GERAL', 1")
-        Dim wc_lancamento As String = ""
+        linha_basica("cp_localtitulo", "descricao", "'CARTEIRA'")
+        linha_basica("cp_contacorrente", "descricao, ativo", "'CAIXA', 1")
+        linha_basica("cp_formapagto", "descricao", "'BOLETO'")
+        If consulta("select count(*) as n from cp_subgrupo").Rows(0)("n") = 0 Then consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('MERCADORIAS', " & consulta("select min(codigo) as c from cp_grupo").Rows(0)("c") & ", 1, 0, 0)")
+        tabelas_basicas()
+        stPagarNota.codigofornecedor = consulta("select min(codigo) as c from fornecedor").Rows(0)("c")
+        Dim wc_nota As String = "R" & Format(Now, "HHmmssfff")
         pela_ribbon("BarButtonItem217", Sub(f)
                                             If TypeOf f Is frmNotas Then
                                                 CType(f, frmNotas).cmdNovo1.PerformClick()
                                             ElseIf TypeOf f Is frmNotasLancar Then
-                                                wc_lancamento = stPagarNota.codnota & ":" & stPagarNota.nomeform
+                                                With CType(f, frmNotasLancar)
+                                                    .TextEdit1.Text = wc_nota
+                                                    .LookUpEdit1.EditValue = consulta("select min(codigo) as c from cp_ccusto").Rows(0)("c")
+                                                    .SearchLookUpEdit1.EditValue = consulta("select min(codigo) as c from cp_subgrupo").Rows(0)("c")
+                                                    .CalcEdit1.Value = 300
+                                                    .CalcEdit3.Value = 300
+                                                    clicar(f, .navIncluirParcelas)
+                                                    clicar(f, .navSalvar)
+                                                End With
+                                            ElseIf TypeOf f Is frmNotasLancarParcelamento Then
+                                                With CType(f, frmNotasLancarParcelamento)
+                                                    .SpinEdit1.Value = 2
+                                                    .LookUpEdit1.EditValue = consulta("select min(codigo) as c from cp_localtitulo").Rows(0)("c")
+                                                    .cmdConfirma.PerformClick()
+                                                End With
                                             End If
                                         End Sub)
-        Assert.Equal("0:frmNotas", wc_lancamento)
+        Dim tb As DataTable = consulta("select cp_titulo.vloriginal from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo where cp_nota.nota='" & wc_nota & "' order by cp_titulo.dtvencimento")
+        Assert.Equal(2, tb.Rows.Count)
+        Assert.Equal(300D, tb.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("vloriginal"))))
     End Sub
 
     ' The stock-by-store report groups by brand and group, gender or category, as each of its three ribbon items sets.
