@@ -2567,7 +2567,8 @@ create table pedcompra (
   tolerancia_minimo int,
   usuario int,
   vltotal decimal(18,4),
-  ordem_codigo int
+  ordem_codigo int,
+  oportunidade bit
 )
 GO
 create table pedcompra_aviso (

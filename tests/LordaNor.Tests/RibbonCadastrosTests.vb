@@ -241,23 +241,68 @@ Public Class RibbonCadastrosTests
         Assert.Equal(2, consulta("select produto.codigo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & stProduto.cod_modelo).Rows.Count)
     End Sub
 
-    ' The order screen itself then opens for the chosen supplier.
+    ' The order is saved with two items, then printed from the orders list.
     <Fact>
-    Public Sub Pedidos_de_compra_abrem_com_novo_pedido_que_pede_o_fornecedor()
+    Public Sub Pedido_de_compra_com_dois_itens_salvo_e_impresso()
         tabelas_basicas()
-        Dim wl_registro As Boolean = False
-        Dim wl_fornecedor As Boolean = False
+        Dim wn_forn As Integer = consulta("select min(codigo) as c from fornecedor where usarpedcompra=1").Rows(0)("c")
+        Dim wc_codigos As String = String.Join(", ", {"marca", "genero", "categoria", "grupo", "colecao", "subcategoria"}.Select(Function(t) consulta("select min(codigo) as c from " & t).Rows(0)("c").ToString))
+        consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO PEDIDO', " & wc_codigos & ", '2026-12-01')")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        Dim wn_cor As Integer = consulta("select min(codigo) as c from cor").Rows(0)("c")
+        Dim wn_tam As Integer = consulta("select min(codigo) as c from tamanho").Rows(0)("c")
+        Dim wn_produtos As New List(Of Integer)
+        For Each wc_cor In {"PRETO", "BRANCO"}
+            consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precocusto, precovenda) values (" & wn_modelo & ", " & wn_cor & ", '" & wc_cor & "', 40, 100)")
+            Dim wn_mc As Integer = consulta("select max(codigo) as c from modelo_cor").Rows(0)("c")
+            consulta("insert into produto (cod_modelocor, cod_tamanho) values (" & wn_mc & ", " & wn_tam & ")")
+            wn_produtos.Add(consulta("select max(codigo) as c from produto").Rows(0)("c"))
+        Next
+        Dim wc_pedido As String = "PC" & Format(Now, "HHmmssfff")
+        Dim wc_impresso As String = ""
         pela_ribbon("BarButtonItem210", Sub(f)
                                             If TypeOf f Is frmPedidos Then
                                                 Dim frm = CType(f, frmPedidos)
-                                                wl_registro = frm.cmdNovoPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And frm.cmdSelecionarPedido.Visibility = DevExpress.XtraBars.BarItemVisibility.Never And frm.cmdImprimirPedido.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never
                                                 frm.cmdNovoPedido.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdImprimirPedido.PerformClick()
                                             ElseIf TypeOf f Is frmFornecedor Then
-                                                wl_fornecedor = CType(f, frmFornecedor).navSelecionar.Visible And stFornecedor.pedidocompra
+                                                Dim frm = CType(f, frmFornecedor)
+                                                For k = 0 To frm.tbFornecedor.Rows.Count - 1
+                                                    If frm.tbFornecedor.Rows(k)("codigo") = wn_forn Then frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(k)
+                                                Next
+                                                botao(f, "Selecionar").PerformClick()
+                                            ElseIf TypeOf f Is frmPedidoCompra Then
+                                                Dim frm = CType(f, frmPedidoCompra)
+                                                frm.TextEdit1.Text = wc_pedido
+                                                frm.TextEdit1.DataBindings(0).WriteValue()
+                                                frm.LookUpEdit2.EditValue = consulta("select min(codigo) as c from comprador").Rows(0)("c")
+                                                frm.LookUpEdit2.DataBindings(0).WriteValue()
+                                                frm.DateEdit2.EditValue = Today.AddDays(10)
+                                                frm.DateEdit2.DataBindings(0).WriteValue()
+                                                If frm.fraTipo.Visible Then frm.cmbOportunidade.EditValue = 1
+                                                For Each wn_p In wn_produtos
+                                                    Dim rw As DataRow = frm.dsPedCompra.Tables("Pedcompra_item").NewRow
+                                                    rw("cod_loja") = 1 : rw("cod_produto") = wn_p : rw("cod_modelo") = wn_modelo : rw("cod_cor") = wn_cor : rw("cod_tamanho") = wn_tam
+                                                    rw("qtde") = 6 : rw("saldo") = 6 : rw("recebido") = 0 : rw("precocusto") = 40 : rw("precovenda") = 100
+                                                    frm.dsPedCompra.Tables("Pedcompra_item").Rows.Add(rw)
+                                                Next
+                                                clicar(f, frm.navSalvar)
+                                            ElseIf TypeOf f Is frmImprimirPedido Then
+                                                CType(f, frmImprimirPedido).SimpleButton1.PerformClick()
+                                                ' The order's report opens in its preview window.
+                                                For Each fp As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                    If fp.GetType() Is GetType(Form) Then
+                                                        wc_impresso &= fp.Text & ":" & stPedido.codigo
+                                                        fp.Close()
+                                                    End If
+                                                Next
                                             End If
                                         End Sub)
-        Assert.True(wl_registro)
-        Assert.True(wl_fornecedor)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Dim tb As DataTable = consulta("select pedcompra_item.qtde from pedcompra_item inner join pedcompra on pedcompra_item.cod_pedcompra=pedcompra.codigo where pedcompra.codigopedido='" & wc_pedido & "'")
+        Assert.Equal(2, tb.Rows.Count)
+        Assert.Equal("rptPedidoCompra:" & consulta("select codigo from pedcompra where codigopedido='" & wc_pedido & "'").Rows(0)("codigo"), wc_impresso)
     End Sub
 
     <Fact>
