@@ -312,6 +312,11 @@ Partial Public Class frmInicial
         frmCB_Gerencial.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem238_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem238.ItemClick
+        stCashBack.codtipocashcupom = 1
+        frmCB_ContatoLoja.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem63_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem63.ItemClick
         stCashBack.codtipocashcupom = 2
         frmCDESC_GerarCupom.ShowDialog()
@@ -350,6 +355,11 @@ Partial Public Class frmInicial
     Private Sub BarButtonItem234_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem234.ItemClick
         stCashBack.codtipocashcupom = 3
         frmCDESC_Administrar.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem239_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem239.ItemClick
+        stCashBack.codtipocashcupom = 2
+        frmCB_ContatoLoja.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem66_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem66.ItemClick
@@ -736,6 +746,10 @@ Partial Public Class frmInicial
         frmMP_PedidosLoja.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem235_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem235.ItemClick
+        frmMP_RetiradasFull.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem155_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem155.ItemClick
         frmMP_AutoAtualizarEstoque.ShowDialog()
     End Sub
@@ -840,6 +854,10 @@ Partial Public Class frmInicial
         frmCR_VendasUltimasModelo.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem236_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem236.ItemClick
+        frmCR_AgrupadoVendedor.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem180_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem180.ItemClick
         frmCR_Estoque.ShowDialog()
     End Sub
@@ -885,6 +903,10 @@ Partial Public Class frmInicial
     Private Sub BarButtonItem226_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem226.ItemClick
         wn_auxvarint = 4
         frmCR_EstoqueEstatisticasGrupo.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem237_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem237.ItemClick
+        frmCR_EstoquePassadoModelo.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem189_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem189.ItemClick
