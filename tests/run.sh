@@ -2,6 +2,8 @@
 # Builds everything, starts the database stand-in and runs the xunit tests under Mono.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+# the tests' own database and port: the program's database (lordanor, 1433) keeps only its own rows
+export LN_PG_BANCO=lordanor_testes LN_SQL_PORTA=1434
 dotnet build LordaNor.sln -c Release -v q -nologo
 # the NF-e library's native stand-in, beside LordaNor.exe and the tests
 bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48

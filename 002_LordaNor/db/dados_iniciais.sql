@@ -2,7 +2,7 @@
 -- computadores, controle and licenca stay empty and the store is not active (loja.ativo = 0).
 
 insert into parametros (codigo,alertatransferenciadias,alteracaoprecofechacaixa,alteraprecoauto,alteraprecotroca,baixa_retroativa,buscaclientenome,clientetroca,controle_pontos,customediaponderada,descontovaleautomatico,descontovaleautomaticopromo,descricaoitemnfe,descricaopadraoextrato,diascupomtroca,diavale,estoque_geral,exibirfotopdv,extensaovale,fase_reforma_tributaria,impcomprovantefunc,impressaogerencial,lancapagarconciliacao,link_atualizacao,manifestarauto,margem_modelocor,margem_recebimento,marketplace,maxparcelasvale,obspedidovenda,obssacolacliente,ordemimpressaocupom,pedcompra_usarultimocusto,qtddiasmovimentocaixa,qtddiasrelatorio,recebimentocompleto,restricao_consulta_loja,sistema_anterior,statusinicialpedcompra,stringcodigostef,tamanhomotivo,tamanhomotivovendaex,tcompramaximo,tcompraminimo,tipo_transferencia_auto,tipoexportargrid,tiporecebimentocompra,transfcaixamesmodia,usarcodigoean,versaoloja,versaoservidor,nomerede,nomeetiqueta,tipofotoproduto,produtofracionado,pesodiaweb)
-values (1,0,0,'',0,0,'',0,0,0,0,0,0,0,0,0,0,0,0,'',0,0,'','',0,0,0,0,0,'','',0,0,0,0,'',0,0,0,'',0,0,0,0,0,0,0,'',0,'','9.3.1','','',0,0,0)
+values (1,0,0,'',0,0,'',0,0,0,0,0,0,0,0,0,0,0,0,'0',0,0,'','',0,0,0,0,0,'','',0,0,0,0,'',0,0,0,'',0,0,0,0,0,1,0,'',0,'','9.3.1','','',0,0,0)
 GO
 insert into digital_parametros (codigo,flagfotos,flagpagar,flagfuncionarios,pastafotos,pastapagar,pastafuncionarios,pastacrediario,pastadigital)
 values (1,0,0,0,'','','','','')
@@ -11,7 +11,7 @@ insert into mp_parametros (codigo,auto_codlojaprioridade,auto_confirmaprioridade
 values (1,NULL,0,0,0,0,0,0,0,0,0,0,0,0,NULL,NULL,NULL,NULL,NULL,NULL,30,0,0,0,'',0,'','','','','',0,0,'',0,0,0,'','','Atributo 1','Atributo 2','Atributo 3','Atributo 4','Atributo 5','Atributo 6','Atributo 7','Atributo 8','','','','',0,0,0,0,'',0,0,0)
 GO
 insert into loja (alteracaoprecofechacaixa,alteraprecotroca,atacado_combo,atacado_desconto,atacado_multiplos,atacado_qtdminimo,atacado_usar,atacado_vlminimo,ativo,ativoretaguarda,bairro,banca_autorizacao,bloqueiavenda,boavistaintegrado,boavistasenha,boavistausuario,cep,cfop,cfopst,chaveacesso,cidade,cidadeibge,clientetroca,cnpj,cod_regime,cod_tipomsg,cod_wa,codigocliente,codigoempresa,codigoibge,cofins_aliquota,cofins_aliquotast,cofins_cst,cofins_cstst,complemento,comunica,cpf,deposito,desconto,descontosupervisor,descontovaleautomatico,descontovaleautomaticopromo,descontovm,dias_alteracao,dias_cancelamento,dias_corrigirdata,dias_corrigirvalor,dias_excluirnota,dias_reabertura,dias_transferircaixa,diretorio_raiz,email,emitenfemp,estado,exibircasaloja,exibirfotopdv,fantasia,fantasiasped,fone,fonesmsdesconto1,fonesmsdesconto2,fonesmsmp1,fonesmsmp2,homologacao,icms_aliquota,icms_aliquotast,icms_cst,icms_cstst,ie,impressaogerencial,inventario_inicial,letra_raiz,logradouro,lojamovestoque,naogerarcomunicacao,nomeetiqueta,numero,obspedidovenda,obssacolacliente,obssat,ordemimpressaocupom,periodorelatorioloja,permitetrocadinheiro,pis_aliquota,pis_aliquotast,pis_cst,pis_cstst,prefixo_parcelamento,qtddiasmovimentocaixa,qtddiasrelatorio,razao,razaonfe,regime_tributario,rg,serie,siglaloja,subtitulo_pedido,tamanhomotivo,tamanhomotivovendaex,tipologradouro,titulo_pedido,ultimanota,usaestoquemp,usarcodigoean,versaoloja,vias_pedido,arquivoini,ativardistribuicao,ultimoretornodistribuicao,ultnsu,maxnsu)
-values (0,0,0,0,0,0,0,0,0,0,'','','',0,'','','','','','','',0,0,'',NULL,NULL,NULL,NULL,NULL,NULL,0,0,'','','',0,'',0,0,0,0,0,0,0,0,0,0,0,0,0,0,'',0,'','',0,'LOJA 1','','','','','','',1,0,0,'','','',0,0,'','','',0,'LOJA 1','','','','',0,0,0,0,0,'','','',0,0,'LOJA 1','','','',0,'L1','',0,0,'','',0,0,0,'',0,'',0,'',0,0)
+values (0,0,0,0,0,0,0,0,0,1,'','','',0,'','','','','','','',0,0,'',NULL,NULL,NULL,NULL,NULL,NULL,0,0,'','','',0,'',0,0,0,0,0,0,0,0,0,0,0,0,0,0,'',0,'','',0,'LOJA 1','','','','','','',1,0,0,'','','',0,0,'','','',0,'LOJA 1','','','','',0,0,0,0,0,'','','',0,0,'LOJA 1','','','',0,'L1','',0,0,'','',0,0,0,'',0,'',0,'',0,0)
 GO
 insert into usuario_tipo (codigo,descricao,marcar) values (1,'ADMINISTRADOR',0)
 GO
@@ -70,4 +70,591 @@ GO
 insert into estoquecctipofull (codigo,descricao,operacao) values (7,'RETIRADA DO FULL','S')
 GO
 insert into estoquecctipo (codigo,descricao,operacao) values (25,'ENTRADA FULL->LOJA','E')
+GO
+-- Status and lookup rows the screens read (codes as the code names them).
+insert into transferencia_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into transferencia_status (codigo,descricao) values (2,'AUTORIZADO')
+GO
+insert into transferencia_status (codigo,descricao) values (3,'ENVIADO')
+GO
+insert into transferencia_status (codigo,descricao) values (4,'RECEBIDO')
+GO
+insert into cp_statustitulo (codigo,descricao) values (1,'ABERTO')
+GO
+insert into cp_statustitulo (codigo,descricao) values (2,'PAGO')
+GO
+insert into cp_statustitulo (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pedcompra_status (codigo,descricao) values (0,'PENDENTE')
+GO
+insert into pedcompra_status (codigo,descricao) values (1,'ABERTO')
+GO
+insert into pedcompra_status (codigo,descricao) values (2,'RECEBIDO')
+GO
+insert into pedcompra_status (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pedcompra_statusrecebe (codigo,descricao) values (1,'ABERTO')
+GO
+insert into pedcompra_statusrecebe (codigo,descricao) values (2,'PARCIAL')
+GO
+insert into pedcompra_statusrecebe (codigo,descricao) values (3,'RECEBIDO')
+GO
+insert into venda_caixastatus (codigo,descricao) values (0,'ABERTO')
+GO
+insert into venda_caixastatus (codigo,descricao) values (1,'FECHADO')
+GO
+insert into pr_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into pr_status (codigo,descricao) values (2,'AUTORIZADO')
+GO
+insert into pr_status (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pr_tipo (codigo,descricao) values (1,'DESCONTOS')
+GO
+insert into pr_tipo (codigo,descricao) values (2,'LISTA DE PRODUTOS')
+GO
+insert into valetrocastatus (codigo,descricao) values (1,'DISPONÍVEL')
+GO
+insert into valetrocastatus (codigo,descricao) values (2,'UTILIZADO')
+GO
+insert into valetrocastatus (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into valepresenteoperacao (codigo,descricao,tipo) values (1,'VENDA','C')
+GO
+insert into valepresenteoperacao (codigo,descricao,tipo) values (2,'RECARGA','C')
+GO
+insert into valepresenteoperacao (codigo,descricao,tipo) values (3,'UTILIZAÇÃO','D')
+GO
+insert into transferenciafull_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into transferenciafull_status (codigo,descricao) values (2,'EFETIVADA')
+GO
+insert into func_status (codigo,descricao) values (1,'CONTRATADO')
+GO
+insert into func_status (codigo,descricao) values (2,'DEMITIDO')
+GO
+insert into defeito_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into defeito_status (codigo,descricao) values (3,'ENVIADO')
+GO
+insert into defeito_status (codigo,descricao) values (4,'FINALIZADO')
+GO
+insert into defeito_status (codigo,descricao) values (6,'PARCIAL')
+GO
+insert into sacola_status (codigo,descricao) values (3,'EFETIVADA')
+GO
+insert into venda_pagtogrupo (codigo,avista,descricao,valor_total,valor_totaldesconto) values (1,1,'À VISTA',0,0)
+GO
+insert into venda_pagtogrupo (codigo,avista,descricao,valor_total,valor_totaldesconto) values (3,0,'CARTÃO CRÉDITO',0,0)
+GO
+insert into venda_pagtogrupo (codigo,avista,descricao,valor_total,valor_totaldesconto) values (4,0,'CARTÃO DÉBITO',0,0)
+GO
+insert into venda_pagtogrupoaux (codigo,descricao) values (1,'À VISTA')
+GO
+insert into venda_pagtogrupoaux (codigo,descricao) values (2,'CARTÃO')
+GO
+insert into venda_pagtogrupoaux (codigo,descricao) values (3,'OUTROS')
+GO
+insert into clientes_pessoa (codigo,descricao) values (1,'FÍSICA')
+GO
+insert into clientes_pessoa (codigo,descricao) values (2,'JURÍDICA')
+GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (1,'VENDA',1)
+GO
+insert into logs_tipo (codigo,ativo,rotina,descricao) values (31,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO SEM DIFERENÇAS')
+GO
+insert into logs_tipo (codigo,ativo,rotina,descricao) values (32,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO COM DIFERENÇAS')
+GO
+insert into logs_tipo (codigo,ativo,rotina,descricao) values (53,1,'CAIXA','CORREÇÃO DE PAGAMENTO DE VENDA')
+GO
+-- One plain row where the code names no value.
+insert into func_tipo (codigo,descricao) values (1,'GERAL')
+GO
+insert into func_escolaridade (codigo,descricao) values (1,'GERAL')
+GO
+insert into a_ecivil (codigo,descricao) values (1,'GERAL')
+GO
+insert into a_sexo (codigo,descricao) values (1,'GERAL')
+GO
+insert into clientes_ecivil (codigo,descricao) values (1,'GERAL')
+GO
+insert into cp_formapagto (codigo,descricao) values (1,'GERAL')
+GO
+insert into genero (codigo,descricao,mpdescricao) values (1,'GERAL','GERAL')
+GO
+insert into grupo (codigo,comissaogrupo,descricao,mpdescricao) values (1,0,'GERAL','GERAL')
+GO
+insert into marca (descricao) values ('GERAL')
+GO
+insert into categoria (descricao,pontos,tributos_aproximados) values ('GERAL',0,0)
+GO
+insert into clientes_grupo1 (codigo,descricao) values (1,'GERAL')
+GO
+insert into clientes_grupo2 (codigo,descricao) values (1,'GERAL')
+GO
+insert into tamanho (descricao,ordem) values ('UNICO','1')
+GO
+insert into subcategoria (descricao) values ('GERAL')
+GO
+insert into colecao (descricao) values ('GERAL')
+GO
+insert into comprador (descricao) values ('GERAL')
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)
+GO
+insert into venda_pagtocupom (codigo,descricao) values (1,'DINHEIRO')
+GO
+insert into cp_contacorrente (codigo,descricao,ativo) values (1,'CONTA CORRENTE',1)
+GO
+-- Parameter rows the screens read at Rows(0).
+insert into cb_parametros (codigo,arredondar,canalpadrao,considerarvendadesconto,cupommax,cupommin,cupomvalidade,diasvencidoreativa,enviosmslocal,liberausomesmodia,limite,limitemaximo,percentualmin,percentualminreativado,permiteparcial,permitirparafuncionario,utilizacaomultipla,validadedias,validadediasreativado,vlcashmin,vlvendamin,usuario,senha)
+values (1,1,1,'S',0,0,0,0,0,0,0,0,0,0,0,0,1,0,0,0,0,'','')
+GO
+insert into clientes_configura (codigo,codecivil,codgrupo1,codgrupo2,codsexo,descricaogrupo1,descricaogrupo2,diames,email,endereco,fonecelular,fonecom,foneres,nascimento,obs)
+values (1,'S','S','S','S','GRUPO 1','GRUPO 2','S','S','S','S','S','S','S','S')
+GO
+insert into valepresenteparametros (codigo,periodo,tipoperiodo) values (1,0,1)
+GO
+insert into valetrocaparametros (codigo,periodo,tipoperiodo) values (1,0,1)
+GO
+insert into defeito_texto (codigo,texto) values (1,'')
+GO
+insert into cred_parametros (acordodeacordo,alteravalorcaixa,alteravalormargem,alteravencecaixa,alteravencemargem,diasvalidadecel,facordoparcelado,fatrasoaberto,fidade,fimpautorizacao,fimpcarne,fimpcontrato,fmaioratraso,fmediaatraso,frenda,fvendeemacordo,imppagtolojaseparado,limite1c,limite1s,limite2c,limite2s,limitealteravencimento,maxparcela,maxvalor,minparcela,minvalor,modeloautorizacao,modeloautorizacaoa,modelocarne,modelocarnea,modelocontrato,modelocontratoa,modeloquitacaoa,tipoanalisecliente,tipocalculo,usarpreanalise,vacordoparcelado,validacaocelativa,validadeconsulta,vatrasoaberto,vidade,vldiasmulta,vliniciocontagem,vlmulta,vmaioratraso,vmediaatraso,vrenda,controlecheque)
+values (0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0)
+GO
+insert into mp_pickparametros (codigo,l_ativo,l_impressao,l_mudastatus,l_recusa,r_ativo,r_impressao,r_mudastatus,r_recusa) values (1,0,1,0,0,0,1,0,0)
+GO
+insert into nfce_parametros (codigo,baseini) values (1,'')
+GO
+-- Access control: one option per ribbon item (codigo = the item's Tag); each is its own menu principal.
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410101',410101,'SISTEMA - ADMINISTRAÇÃO - ACESSO CLIENTES VELMEREX',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410102',410102,'SISTEMA - ADMINISTRAÇÃO - ACESSO DEMONSTRATIVO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410103',410103,'SISTEMA - ADMINISTRAÇÃO - ADMINISTRAÇÃO DE OCORRÊNCIAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410104',410104,'SISTEMA - ADMINISTRAÇÃO - ARQUIVO DE CÓDIGOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410105',410105,'SISTEMA - ADMINISTRAÇÃO - CONFIGURAR LOG',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410106',410106,'SISTEMA - ADMINISTRAÇÃO - CONFIGURAÇÃO DAS PASTAS DIGITAIS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410107',410107,'SISTEMA - ADMINISTRAÇÃO - CONTROLE DE ACESSO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410108',410108,'SISTEMA - ADMINISTRAÇÃO - CONTROLE DE ACESSO LOJAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410109',410109,'SISTEMA - ADMINISTRAÇÃO - GERANCIAMENTO DE LICENÇAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410110',410110,'SISTEMA - ADMINISTRAÇÃO - GERAR ARQUIVO DE CARGA TOTAL PARA LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410111',410111,'SISTEMA - ADMINISTRAÇÃO - INTERNET',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410112',410112,'SISTEMA - ADMINISTRAÇÃO - LOG DE TRANSAÇÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410113',410113,'SISTEMA - ADMINISTRAÇÃO - LOJAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410114',410114,'SISTEMA - ADMINISTRAÇÃO - OCORRÊNCIAS GERAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410115',410115,'SISTEMA - ADMINISTRAÇÃO - OUTROS PARÂMETROS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410116',410116,'SISTEMA - ADMINISTRAÇÃO - STATUS DA COMUNICAÇÃO COM LOJAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410117',410117,'SISTEMA - ADMINISTRAÇÃO - STATUS DO USUÁRIO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410118',410118,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410119',410119,'SISTEMA - ADMINISTRAÇÃO - USUÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410120',410120,'SISTEMA - ADMINISTRAÇÃO - USUÁRIOS REPRESENTANTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410121',410121,'SISTEMA - ADMINISTRAÇÃO - VELMEREX',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420101',420101,'CADASTROS - ATRIBUIR CÓDIGO DE BARRAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420102',420102,'CADASTROS - CADASTRO DE GRADES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420103',420103,'CADASTROS - CADASTRO DE MOTORISTAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420104',420104,'CADASTROS - CONFIGURAÇÃO DE CAMPOS PARA CLIENTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420105',420105,'CADASTROS - FERIADOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420106',420106,'CADASTROS - FORMAS DE PAGAMENTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420107',420107,'CADASTROS - FORMAS DE PAGAMENTO PARA COMPRAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420108',420108,'CADASTROS - LINK PARA FOTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420109',420109,'CADASTROS - MODELOS E FOTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420110',420110,'CADASTROS - UNIDADE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430101',430101,'ESTOQUE - ESTOQUE ANUAL CONTÁBIL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430102',430102,'ESTOQUE - FILA DE ATUALIZAÇÃO DE ESTOQUE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430103',430103,'ESTOQUE - HISTÓRICO DE ALTERAÇÃO DE PREÇO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430104',430104,'ESTOQUE - INVENTÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430105',430105,'ESTOQUE - TRANSFERÊNCIAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430106',430106,'ESTOQUE - TRANSFERÊNCIAS PENDENTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430201',430201,'ESTOQUE - DEFEITOS - DEFEITOS POR FORNECEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430202',430202,'ESTOQUE - DEFEITOS - DEFEITOS POR FORNECEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430203',430203,'ESTOQUE - DEFEITOS - DEFEITOS POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440101',440101,'COMPRAS - AGRUPAR ENVIOS DAS LOJAS POR FORNECEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440102',440102,'COMPRAS - CONCILIAR XML DE PEDIDO DE COMPRA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440103',440103,'COMPRAS - NOTAS DE MERCADORIAS RECEBIDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440104',440104,'COMPRAS - OPEN',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440105',440105,'COMPRAS - RECEBIMENTOS SEM PEDIDO DE COMPRA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460101',460101,'VENDAS - ACOMPANHAMENTO DE VENDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460102',460102,'VENDAS - CADASTRO DE CLIENTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460103',460103,'VENDAS - DEMONSTRATIVO GRUPO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460104',460104,'VENDAS - DEMONSTRATIVO GRUPO/CATEGORIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460105',460105,'VENDAS - EFETIVIDADE DO CADASTRO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460106',460106,'VENDAS - GERENCIAL VENDAS CONSOLIDADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460107',460107,'VENDAS - MOVIMENTAÇÃO DE CAIXA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460108',460108,'VENDAS - OPERAÇÕES DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460109',460109,'VENDAS - OPERAÇÕES DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460110',460110,'VENDAS - OPERAÇÕES DE VENDA EXCLUÍDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460111',460111,'VENDAS - OPERAÇÕES DE VENDA POR FORMA DE PAGAMENTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460112',460112,'VENDAS - PEDIDOS/COMANDAS - ABERTO/CANCELADO/VALE TROCA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460113',460113,'VENDAS - PERFIL DE COMPRAS DO CLIENTE - FREQUÊNCIA E VALORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460114',460114,'VENDAS - SACOLA CLIENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460115',460115,'VENDAS - VALE PRESENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460116',460116,'VENDAS - VALE TROCA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460117',460117,'VENDAS - VENDAS POR GRUPO DE PAGAMENTO - DIÁRIO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460201',460201,'VENDAS - CASHBACK - EFETIVIDADE DO CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460202',460202,'VENDAS - CASHBACK - GERAR CRÉDITO CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460203',460203,'VENDAS - CASHBACK - INSTÂNCIAS DE WHATSAPP',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460204',460204,'VENDAS - CASHBACK - PARAMETROS CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460301',460301,'VENDAS - CUPOM DE DESCONTO - GERAR CUPONS DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460302',460302,'VENDAS - CUPOM DE DESCONTO - PARAMETROS DO CUPOM DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460303',460303,'VENDAS - CUPOM DE DESCONTO - UTILIZAÇÃO DE CUPOM DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460401',460401,'VENDAS - PROMOÇÕES - COMBO DE PRODUTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460402',460402,'VENDAS - PROMOÇÕES - PRODUTOS PONTUADOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460403',460403,'VENDAS - PROMOÇÕES - PROGRAMAÇÃO COM BRINDE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460404',460404,'VENDAS - PROMOÇÕES - PROGRAMAÇÃO DE PROMOÇÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460501',460501,'VENDAS - COMISSÕES E METAS - COMISSÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460502',460502,'VENDAS - COMISSÕES E METAS - COMISSÕES POR GRUPO DE VENDEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460503',460503,'VENDAS - COMISSÕES E METAS - COMISSÕES PRÊMIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460504',460504,'VENDAS - COMISSÕES E METAS - METAS DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460505',460505,'VENDAS - COMISSÕES E METAS - METAS DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460506',460506,'VENDAS - COMISSÕES E METAS - PREVISÃO DE COMISSÕES E PRÊMIOS - AGRUPADO POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460507',460507,'VENDAS - COMISSÕES E METAS - PREVISÃO DE COMISSÕES E PRÊMIOS - EVOLUÇÃO SEMESTRAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470101',470101,'FINANCEIRO - CONTAS A PAGAR - CENTRAL DE LANÇAMENTOS - PROVISÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470102',470102,'FINANCEIRO - CONTAS A PAGAR - CENTRO DE CUSTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470103',470103,'FINANCEIRO - CONTAS A PAGAR - CONTAS PAGAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470104',470104,'FINANCEIRO - CONTAS A PAGAR - CONTAS POR PERÍODO DE INCIDÊNCIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470105',470105,'FINANCEIRO - CONTAS A PAGAR - CONTAS À PAGAR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470106',470106,'FINANCEIRO - CONTAS A PAGAR - DESPESAS ACUMULADAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470107',470107,'FINANCEIRO - CONTAS A PAGAR - ENTRADAS E SAÍDAS AGRUPADO POR CONTA CORRENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470108',470108,'FINANCEIRO - CONTAS A PAGAR - GRUPO DE CONTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470109',470109,'FINANCEIRO - CONTAS A PAGAR - PAGAMENTOS POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470110',470110,'FINANCEIRO - CONTAS A PAGAR - SUBGRUPO DE CONTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470111',470111,'FINANCEIRO - CONTAS A PAGAR - TRANSFERÊNCIA ENTRE CONTAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470201',470201,'FINANCEIRO - CONTAS A PAGAR - BAIXA DE PARCELAS POR ARQUIVO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470202',470202,'FINANCEIRO - CONTAS A PAGAR - CONSULTA PARCELAS DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470203',470203,'FINANCEIRO - CONTAS A PAGAR - LANÇAMENTOS CONCILIADOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470204',470204,'FINANCEIRO - CONTAS A PAGAR - LANÇAMENTOS NÃO CONCILIADOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470301',470301,'FINANCEIRO - GERENCIAL - DRE COMPARATIVO POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470302',470302,'FINANCEIRO - GERENCIAL - DRE COMPARATIVO POR PERÍODO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470303',470303,'FINANCEIRO - GERENCIAL - DRE GERENCIAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470304',470304,'FINANCEIRO - GERENCIAL - GRÁFICO POR CENTRO DE CUSTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470305',470305,'FINANCEIRO - GERENCIAL - GRÁFICO POR GRUPO DE CONTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470306',470306,'FINANCEIRO - GERENCIAL - GRÁFICO POR SUBGRUPO DE CONTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470307',470307,'FINANCEIRO - GERENCIAL - PREVISÃO DE PAGAMENTO DE PEDIDO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470308',470308,'FINANCEIRO - GERENCIAL - PREVISÃO DE PAGAMENTO DE PEDIDOS - POR MÊS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470309',470309,'FINANCEIRO - GERENCIAL - PREVISÃO FINANCEIRA - RESUMO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480101',480101,'CREDIÁRIO - A RECEBER DETALHADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480102',480102,'CREDIÁRIO - AUMENTO DE LIMITE DE CRÉDITO POR QUITAÇÃO DE CONTRATOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480103',480103,'CREDIÁRIO - CONSULTA AGRUPADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480104',480104,'CREDIÁRIO - CONTRATOS EMITIDOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480105',480105,'CREDIÁRIO - FAIXAS DE DESCONTO PARA ACORDO A VISTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480106',480106,'CREDIÁRIO - FAIXAS DE DESCONTO PARA ACORDO PARCELADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480107',480107,'CREDIÁRIO - FAIXAS DE JUROS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480108',480108,'CREDIÁRIO - INTEGRAÇÃO BOA VISTA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480109',480109,'CREDIÁRIO - LIMITE DE CRÉDITO BASEADO NA RENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480110',480110,'CREDIÁRIO - LIMITES DE CRÉDITO POR FAIXA DE SCORE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480111',480111,'CREDIÁRIO - PARÂMETROS GERAIS DE CRÉDITO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480112',480112,'CREDIÁRIO - POSIÇÃO GERAL POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480113',480113,'CREDIÁRIO - POSIÇÃO GERAL POR PLANO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480114',480114,'CREDIÁRIO - PROTESTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480115',480115,'CREDIÁRIO - PRÉ ANÁLISE NOVO CLIENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480116',480116,'CREDIÁRIO - RESUMO MENSAL CREDIÁRIO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450101',450101,'NOTA FISCAL - NOTAS FISCAIS - AUTORIZADOS A RECEBER XML DA NF-E',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450102',450102,'NOTA FISCAL - NOTAS FISCAIS - CONFIGURAÇÕES DO ARQUIVO INI',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450103',450103,'NOTA FISCAL - NOTAS FISCAIS - EMISSORES DE NFE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450104',450104,'NOTA FISCAL - NOTAS FISCAIS - ENTRADAS DE TROCA GERAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450105',450105,'NOTA FISCAL - NOTAS FISCAIS - LOCALIZAR CHAVES DE ACESSO NFE POR PRODUTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450415',450415,'NOTA FISCAL - NOTAS FISCAIS - NF-E EMITIDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450107',450107,'NOTA FISCAL - NOTAS FISCAIS - REPOSITÓRIO NFE - ANTIGO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450108',450108,'NOTA FISCAL - NOTAS FISCAIS - TRANSPORTADORAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450201',450201,'NOTA FISCAL - SAT / SPED - EXTRAIR ARQUIVOS DE LOTE XML (SAT)',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450202',450202,'NOTA FISCAL - SAT / SPED - GERAR ARQUIVOS DE CONTINGÊNCIA DE CUPONS SAT',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450203',450203,'NOTA FISCAL - SAT / SPED - NFC-E EMITIDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450204',450204,'NOTA FISCAL - SAT / SPED - SPED FISCAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450205',450205,'NOTA FISCAL - SAT / SPED - SPED NOTAS EMITIDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570101',570101,'MARKETPLACE - ATUALIZAR ESTOQUE E PREÇOS MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570102',570102,'MARKETPLACE - CANAIS DE VENDA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570103',570103,'MARKETPLACE - COMPARAÇÃO DE PREÇOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570104',570104,'MARKETPLACE - COMUNICAÇÃO DE PRODUTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570105',570105,'MARKETPLACE - CONTAS NOS CANAIS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570106',570106,'MARKETPLACE - ESTOQUE FULFILLMENT',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570107',570107,'MARKETPLACE - FAIXAS DE FRETE - PEDIDOS RECEBA EM CASA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570108',570108,'MARKETPLACE - GRUPOS/MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570109',570109,'MARKETPLACE - GÊNEROS/MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570110',570110,'MARKETPLACE - LISTA DE PEDIDOS ENVIADOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570111',570111,'MARKETPLACE - LISTAGEM DE PRODUTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570112',570112,'MARKETPLACE - LISTAGEM GERAL DE SKU',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570113',570113,'MARKETPLACE - MOVIMENTAÇÃO DE PEDIDOS POR STATUS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570114',570114,'MARKETPLACE - NOTAS EMITIDAS MARKEPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570115',570115,'MARKETPLACE - PARAMETROS MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570116',570116,'MARKETPLACE - PARAMETROS PICKING',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570117',570117,'MARKETPLACE - PEDIDOS PARA PICKING',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570118',570118,'MARKETPLACE - POSIÇÃO DE PEDIDOS POR STATUS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570119',570119,'MARKETPLACE - PREÇO POR CANAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570120',570120,'MARKETPLACE - PRODUTOS MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570121',570121,'MARKETPLACE - REGRAS DE COMISSÕES E FRETE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570122',570122,'MARKETPLACE - RESULTADO DETALHADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570123',570123,'MARKETPLACE - RESULTADO POR CANAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570124',570124,'MARKETPLACE - USO NO MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570125',570125,'MARKETPLACE - VENDAS DO MARKETPLACE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570201',570201,'MARKETPLACE - ATUALIZAÇÃO GERAL DE ESTOQUE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570202',570202,'MARKETPLACE - COMUNICAÇÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570203',570203,'MARKETPLACE - CONTAS FULL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570204',570204,'MARKETPLACE - TIPOS DE ENTREGA PARA USO DE DECLARAÇÃO DE CONTEÚDO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570205',570205,'MARKETPLACE - TRANSFERÊNCIAS FULFILLMENT',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570301',570301,'MARKETPLACE - MANUTENÇÃO NAPP',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490101',490101,'RELATÓRIOS - VENDAS - AGRUPADO LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490102',490102,'RELATÓRIOS - VENDAS - ANÁLISE GRÁFICA DE VENDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490103',490103,'RELATÓRIOS - VENDAS - COMPARATIVO ANUAL DE VENDAS POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490104',490104,'RELATÓRIOS - VENDAS - EVOLUÇÃO DE VENDAS E ESTOQUE SEMESTRAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490105',490105,'RELATÓRIOS - VENDAS - GIRO DO PERÍODO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490106',490106,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490107',490107,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490108',490108,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE GRUPO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490109',490109,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE MARCA E CATEGORIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490110',490110,'RELATÓRIOS - VENDAS - HORÁRIO DE PICO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490111',490111,'RELATÓRIOS - VENDAS - MELHORES MARCAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490112',490112,'RELATÓRIOS - VENDAS - MELHORES MODELOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490113',490113,'RELATÓRIOS - VENDAS - MODELOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490114',490114,'RELATÓRIOS - VENDAS - VENDAS AGRUPADO  POR GRUPO DE VENDEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490115',490115,'RELATÓRIOS - VENDAS - VENDAS DETALHADAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490116',490116,'RELATÓRIOS - VENDAS - VENDAS DIÁRIAS POR LOJA/VENDEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490117',490117,'RELATÓRIOS - VENDAS - VENDAS MODELO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490118',490118,'RELATÓRIOS - VENDAS - VENDAS POR DIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490119',490119,'RELATÓRIOS - VENDAS - VENDAS POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490120',490120,'RELATÓRIOS - VENDAS - ÚLTIMAS VENDAS DE UMA REFERÊNCIA/MODELO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490201',490201,'RELATÓRIOS - ESTOQUE - ESTOQUE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490202',490202,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490203',490203,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490204',490204,'RELATÓRIOS - ESTOQUE - ESTOQUE DETALHADO - LOJA/MARCA/TAMANHO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490205',490205,'RELATÓRIOS - ESTOQUE - ESTOQUE DETALHADO LOJA/MARCA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490206',490206,'RELATÓRIOS - ESTOQUE - ESTOQUE E MOVIMENTAÇÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490207',490207,'RELATÓRIOS - ESTOQUE - ESTOQUE E VENDAS - SINTÉTICO/ANALÍTICO - GRUPO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490208',490208,'RELATÓRIOS - ESTOQUE - ESTOQUE PASSADO TEÓRICO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490209',490209,'RELATÓRIOS - ESTOQUE - ESTOQUE POR NUMERAÇÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490301',490301,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS DETALHADAS POR LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490302',490302,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS POR CATEGORIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490303',490303,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS X COTAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490304',490304,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - CONSULTA COMPRAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490305',490305,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - ESTOQUE/VENDAS/RECEBIMENTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490306',490306,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - GRÁFICO DE COMPRAS/COTAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490307',490307,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - POSIÇÃO DE PEDIDOS PENDENTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490308',490308,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - PREVISÃO DE RECEBIMENTO DETALHADO POR MODELO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490309',490309,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO AGRUPADO POR DIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490310',490310,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO DE PEDIDOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490311',490311,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO DETALHADO POR MODELO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500101',500101,'FUNCIONÁRIOS - ANIVERSARIANTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500102',500102,'FUNCIONÁRIOS - CADASTRO DE FUNCIONÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500103',500103,'FUNCIONÁRIOS - CADASTRO DE FUNÇÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500104',500104,'FUNCIONÁRIOS - CADASTRO DE HORÁRIO DE TRABALHO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500105',500105,'FUNCIONÁRIOS - LISTAGEM GERAL DE FUNCIONÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500201',500201,'FUNCIONÁRIOS - CONSULTA HORA EXTRA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500202',500202,'FUNCIONÁRIOS - IMPRESSÃO DE RECIBOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500203',500203,'FUNCIONÁRIOS - LANÇAMENTO DE HORA EXTRA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500204',500204,'FUNCIONÁRIOS - LIBERAR/BLOQUEAR RECIBOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500205',500205,'FUNCIONÁRIOS - PROVENTOS E DESCONTOS',1)
+GO
+insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
 GO

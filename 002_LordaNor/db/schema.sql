@@ -225,6 +225,7 @@ create table cb_mensagem (
 )
 GO
 create table cb_parametros (
+  codigo int primary key,
   arredondar int,
   canalpadrao int,
   considerarvendadesconto varchar(100),
@@ -272,7 +273,7 @@ create table cb_tipomensagem (
 )
 GO
 create table cb_wa (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   apikey varchar(100),
   descricao varchar(100),
   fonekey varchar(100)
@@ -343,6 +344,7 @@ create table clientes (
 )
 GO
 create table clientes_configura (
+  codigo int primary key,
   codecivil varchar(100),
   codgrupo1 varchar(100),
   codgrupo2 varchar(100),
@@ -1066,11 +1068,12 @@ create table defeito_statuspagamento (
 )
 GO
 create table defeito_texto (
+  codigo int primary key,
   texto varchar(100)
 )
 GO
 create table desconto_aprovacao (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   aprovacao varchar(100),
   cod_loja int,
   cod_produto int,
@@ -1124,7 +1127,7 @@ create table digital_parametros (
 )
 GO
 create table digital_tipodoc (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100),
   obrigatorio bit,
   tipo int,
@@ -1211,6 +1214,7 @@ create table formapagto (
 )
 GO
 create table formapagto_dias (
+  codigo int identity(1,1) primary key,
   cod_formapagto int,
   qtde int
 )
@@ -1332,7 +1336,7 @@ create table func_feriadodet (
 )
 GO
 create table func_funcao (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100),
   vendedor bit
 )
@@ -1374,7 +1378,7 @@ create table func_ocorrencias (
 )
 GO
 create table func_pd (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   cod_formapagto int,
   cod_local int,
   cod_subgrupo int,
@@ -1430,7 +1434,7 @@ create table genero (
 )
 GO
 create table grade (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100),
   nome varchar(100)
 )
@@ -1533,14 +1537,14 @@ create table loja (
   atacado_desconto bit,
   atacado_multiplos bit,
   atacado_qtdminimo int,
-  atacado_usar bit,
+  atacado_usar bit default 0,
   atacado_vlminimo decimal(18,4),
   ativo bit,
   ativoretaguarda bit,
   bairro varchar(40),
   banca_autorizacao varchar(1),
   bloqueiavenda varchar(1),
-  boavistaintegrado int,
+  boavistaintegrado int default 0,
   boavistasenha varchar(10),
   boavistausuario varchar(10),
   cep varchar(9),
@@ -1593,6 +1597,7 @@ create table loja (
   fonesmsmp1 varchar(100),
   fonesmsmp2 varchar(100),
   homologacao bit,
+  ibgeuf int,
   icms_aliquota decimal(18,4),
   icms_aliquotast decimal(18,4),
   icms_cst varchar(3),
@@ -1864,7 +1869,7 @@ create table mp_autolojatransfere (
 )
 GO
 create table mp_canal (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   auto_confirmadados bit,
   cod_lojaemissaonfe int,
   cod_regra int,
@@ -1876,11 +1881,12 @@ create table mp_canal (
   descricaomp varchar(100),
   existerastreio bit,
   nometabelasku varchar(100),
-  bloqueiofatura bit
+  bloqueiofatura bit,
+  canal_ativo bit default 1
 )
 GO
 create table mp_contacanal (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   automatizarsomenteprioridade bit,
   cod_canal int,
   cod_lojaemissaonfe int,
@@ -1890,7 +1896,7 @@ create table mp_contacanal (
 )
 GO
 create table mp_contafull (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   cod_canal int,
   cod_contacanal int,
   cod_regra int,
@@ -1901,6 +1907,7 @@ create table mp_contafull (
 GO
 create table mp_filhoantigo (
   codbarras varchar(100),
+  cod_modelo int,
   skuantigo varchar(100)
 )
 GO
@@ -1988,6 +1995,7 @@ create table mp_parametros (
   cod_lojavirtual int,
   computador_estoque int,
   computador_sincronizacao int,
+  consistenciapedidovenda bit default 0,
   diasbuscacancelamentofull int,
   enviosmspedidointerno bit,
   estoqueautomatico bit,
@@ -2114,6 +2122,7 @@ create table mp_pedidoitem (
 )
 GO
 create table mp_pickparametros (
+  codigo int primary key,
   l_ativo bit,
   l_impressao int,
   l_mudastatus bit,
@@ -2175,6 +2184,7 @@ create table napp_parametros (
 )
 GO
 create table nfce_parametros (
+  codigo int primary key,
   baseini varchar(100)
 )
 GO
@@ -2516,6 +2526,7 @@ create table parametros (
   obspedidovenda varchar(100),
   obssacolacliente varchar(100),
   ordemimpressaocupom int,
+  oportunidade_markup decimal(18,4) default 0,
   pedcompra_usarultimocusto bit,
   qtddiasmovimentocaixa int,
   qtddiasrelatorio int,
@@ -2854,6 +2865,11 @@ create table pr_status (
   descricao varchar(50)
 )
 GO
+create table pr_tipo (
+  codigo int primary key,
+  descricao varchar(50)
+)
+GO
 create table preco_loja (
   cod_loja int,
   cod_modelocor int,
@@ -2939,6 +2955,7 @@ create table repositorio_nfe_dup (
 )
 GO
 create table repositorio_nfe_emitente (
+  codigo int identity(1,1) primary key,
   bairro varchar(100),
   cep varchar(100),
   cidade varchar(100),
@@ -2953,6 +2970,7 @@ create table repositorio_nfe_emitente (
 )
 GO
 create table repositorio_nfe_info (
+  codigo int identity(1,1) primary key,
   cod_cabec int,
   infcpl varchar(100)
 )
@@ -3250,10 +3268,12 @@ create table valepresentehistorico (
 GO
 create table valepresenteoperacao (
   codigo int primary key,
-  descricao varchar(50)
+  descricao varchar(50),
+  tipo varchar(1)
 )
 GO
 create table valepresenteparametros (
+  codigo int primary key,
   periodo int,
   tipoperiodo int
 )
@@ -3278,8 +3298,14 @@ create table valetroca (
 )
 GO
 create table valetrocaparametros (
+  codigo int primary key,
   periodo int,
   tipoperiodo int
+)
+GO
+create table valetrocastatus (
+  codigo int primary key,
+  descricao varchar(50)
 )
 GO
 create table venda_cabec (
@@ -3450,12 +3476,22 @@ create table venda_pagto_atualiza (
   deletar int
 )
 GO
+create table venda_pagtocupom (
+  codigo int primary key,
+  descricao varchar(50)
+)
+GO
 create table venda_pagtogrupo (
   codigo int primary key,
-  avista varchar(100),
+  avista bit,
   descricao varchar(15),
   valor_total decimal(18,4),
   valor_totaldesconto decimal(18,4)
+)
+GO
+create table venda_pagtogrupoaux (
+  codigo int primary key,
+  descricao varchar(50)
 )
 GO
 create table venda_pagtoparcelas (

@@ -60,6 +60,7 @@ Public Class frmMP_AtualizarEstoque
             If tbLoja.Rows.Count = 0 Then
                 mensagem("Atenção!", "Não existem lojas com estoque configurado para uso no Marketplace.")
                 Me.Dispose()
+                Exit Sub
             End If
             SpinEdit1.Value = tbParametros.Rows(0).Item("margempadrao")
             wc_usarmargemdif = tbParametros.Rows(0).Item("usarmargemdif")

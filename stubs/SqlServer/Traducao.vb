@@ -293,10 +293,17 @@ Module Traducao
     Private Function Trad(t As List(Of Token), ini As Integer, fim As Integer, ddl As Boolean) As List(Of String)
         Dim r As New List(Of String)
         Dim limite As List(Of String) = Nothing
+        Dim ordem = False
         Dim i = ini
         While i < fim
             Dim tk = t(i)
             Dim baixo = tk.Baixo()
+            ' SQL Server sorts NULLs lowest: first ascending, last descending
+            If ordem AndAlso (tk.Eh(",", "union", "except", "intersect", "for", "option", "offset", "fetch")) Then
+                r.Add(If(r(r.Count - 1).ToLowerInvariant() = "desc", "nulls last", "nulls first"))
+                ordem = tk.Eh(",")
+            End If
+            If Not ddl AndAlso baixo = "by" AndAlso i > ini AndAlso t(i - 1).Eh("order") Then ordem = True
             If tk.Eh("(") Then
                 Dim j = Fecha(t, i)
                 r.Add("(")
@@ -413,6 +420,7 @@ Module Traducao
             End Select
             i += 1
         End While
+        If ordem Then r.Add(If(r(r.Count - 1).ToLowerInvariant() = "desc", "nulls last", "nulls first"))
         If limite IsNot Nothing Then
             r.Add("limit")
             r.AddRange(limite)
