@@ -9,6 +9,8 @@ Public Class BancoNovoTests
         VariaveisPublicas.wc_tipoacesso = "D"
         VariaveisPublicas.wn_wregcliente = wn_reg
         VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.stUsuario.cod_tipo = 1
     End Sub
 
     ' Closes the program's own dialogs while a screen loads or saves; the text of the last one stays in wc_mensagem_corpo.
