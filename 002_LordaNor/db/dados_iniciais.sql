@@ -227,7 +227,7 @@ insert into mp_pickparametros (codigo,l_ativo,l_impressao,l_mudastatus,l_recusa,
 GO
 insert into nfce_parametros (codigo,baseini) values (1,'')
 GO
--- Access control: one option per ribbon item (codigo = the item's Tag); each is its own menu principal.
+-- Access control: one option per ribbon item of frmInicial (codigo = the item's Tag, description = page - group - caption).
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410101',410101,'SISTEMA - ADMINISTRAÇÃO - ACESSO CLIENTES VELMEREX',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410102',410102,'SISTEMA - ADMINISTRAÇÃO - ACESSO DEMONSTRATIVO',1)
@@ -656,5 +656,6 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('5002
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500205',500205,'FUNCIONÁRIOS - PROVENTOS E DESCONTOS',1)
 GO
+-- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
 GO

@@ -105,18 +105,20 @@ Public Class BancoNovoTests
     <Fact>
     Public Sub Grupo_de_conta_novo_depois_de_grupo_sem_ordem()
         Dim wc_sufixo As String = Format(Now, "HHmmss")
-        Dim tb As DataTable = WebServiceLocal.frmCP_GrupoManutencao_UI(wn_reg, 0, "GRUPO A " & wc_sufixo, 1)
-        Assert.True(CBool(tb.Rows(0)("vf")), CStr(tb.Rows(0)("mensagem")))
-        Dim tbTabelas As New DataTable, tbCampos As New DataTable
-        Rotinas.tabelas_IUD_criar(tbTabelas, tbCampos)
-        Rotinas.tabelas_IUD_inserirtabela(tbTabelas, "insert", "cp_grupo", "", 0)
-        Rotinas.tabelas_IUD_inserircampo(tbCampos, "cp_grupo", "descricao", "String", 0, Today, "GRUPO SEM ORDEM " & wc_sufixo, 0, False)
-        Assert.True(CBool(WebServiceLocal.atualizar_tabelas_padrao(wn_reg, tbTabelas, tbCampos, "", "", 0).Rows(0)("vf")))
+        ' One group with ordem and one without, as other saves leave it.
+        For Each wn_ordem In {1, 0}
+            Dim tbTabelas As New DataTable, tbCampos As New DataTable
+            Rotinas.tabelas_IUD_criar(tbTabelas, tbCampos)
+            Rotinas.tabelas_IUD_inserirtabela(tbTabelas, "insert", "cp_grupo", "", 0)
+            Rotinas.tabelas_IUD_inserircampo(tbCampos, "cp_grupo", "descricao", "String", 0, Today, "GRUPO " & wn_ordem & " " & wc_sufixo, 0, False)
+            If wn_ordem > 0 Then Rotinas.tabelas_IUD_inserircampo(tbCampos, "cp_grupo", "ordem", "Int", wn_ordem, Today, "", 0, False)
+            Assert.True(CBool(WebServiceLocal.atualizar_tabelas_padrao(wn_reg, tbTabelas, tbCampos, "", "", 0).Rows(0)("vf")))
+        Next
+        Dim wn_maior As Integer = CInt(WebServiceLocal.carrega_cadastro_query(wn_reg, "select max(ordem) as ordem from cp_grupo").Rows(0)("ordem"))
 
-        tb = WebServiceLocal.frmCP_GrupoManutencao_UI(wn_reg, 0, "GRUPO B " & wc_sufixo, 1)
+        Dim tb As DataTable = WebServiceLocal.frmCP_GrupoManutencao_UI(wn_reg, 0, "GRUPO NOVO " & wc_sufixo, 1)
         Assert.True(CBool(tb.Rows(0)("vf")), CStr(tb.Rows(0)("mensagem")))
-        Dim ordem = Function(wc_nome As String) CInt(WebServiceLocal.carrega_cadastro_query(wn_reg, "select ordem from cp_grupo where descricao = '" & wc_nome & " " & wc_sufixo & "'").Rows(0)("ordem"))
-        Assert.Equal(ordem("GRUPO A") + 1, ordem("GRUPO B"))
+        Assert.Equal(wn_maior + 1, CInt(WebServiceLocal.carrega_cadastro_query(wn_reg, "select ordem from cp_grupo where descricao = 'GRUPO NOVO " & wc_sufixo & "'").Rows(0)("ordem")))
     End Sub
 
     ' Start values that the code converts: the tax reform phase of the NF-e and a store made by the program (Boa Vista flag, wholesale flag).
