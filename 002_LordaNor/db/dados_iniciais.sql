@@ -214,9 +214,9 @@ GO
 insert into clientes_configura (codigo,codecivil,codgrupo1,codgrupo2,codsexo,descricaogrupo1,descricaogrupo2,diames,email,endereco,fonecelular,fonecom,foneres,nascimento,obs)
 values (1,'S','S','S','S','GRUPO 1','GRUPO 2','S','S','S','S','S','S','S','S')
 GO
-insert into valepresenteparametros (codigo,periodo,tipoperiodo) values (1,0,1)
+insert into valepresenteparametros (codigo,periodo,tipoperiodo) values (1,1,1)
 GO
-insert into valetrocaparametros (codigo,periodo,tipoperiodo) values (1,0,1)
+insert into valetrocaparametros (codigo,periodo,tipoperiodo) values (1,1,1)
 GO
 insert into defeito_texto (codigo,texto) values (1,'')
 GO

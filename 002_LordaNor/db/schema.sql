@@ -1869,7 +1869,7 @@ create table mp_autolojatransfere (
 )
 GO
 create table mp_canal (
-  codigo int identity(1,1) primary key,
+  codigo int primary key,
   auto_confirmadados bit,
   cod_lojaemissaonfe int,
   cod_regra int,
