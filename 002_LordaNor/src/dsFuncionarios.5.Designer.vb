@@ -351,7 +351,7 @@ Partial Public Class dsFuncionarios
             MyBase.New
             Me.TableName = "acompanhamento_dravevex"
             Me.BeginInit
-            Me.Columns.Add("faixa", GetType(Decimal))
+            Me.Columns.Add("faixa", GetType(String))
             Me.Columns.Add("l01", GetType(String))
             Me.Columns.Add("l02", GetType(String))
             Me.Columns.Add("l03", GetType(String))
