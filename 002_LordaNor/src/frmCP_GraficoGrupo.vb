@@ -23,8 +23,9 @@ Public Class frmCP_GraficoGrupo
         dtFinal.DateTime = ultimo_dia(Today)
         radioCentro.EditValue = 2
         lookCentroCusto.Enabled = False
-        ' A new database has no cost center yet: the lookup then stays empty.
-        If tbCentroCusto.Rows.Count > 0 Then lookCentroCusto.EditValue = tbCentroCusto.Rows(0).Item("codigo")
+        ' Rows(0) always exists here, because carrega_dataset returns False on an empty
+        ' cost-center table and the Load handler then exits before reaching this line.
+        lookCentroCusto.EditValue = tbCentroCusto.Rows(0).Item("codigo")
     End Sub
     Function carrega_dataset() As Boolean
         tbTitulo.Rows.Clear()

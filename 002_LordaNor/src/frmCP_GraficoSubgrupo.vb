@@ -15,12 +15,13 @@ Public Class frmCP_GraficoSubgrupo
         radioTipo.EditValue = 1
         dtInicio.DateTime = primeiro_dia(Today)
         dtFinal.DateTime = ultimo_dia(Today)
-        ' The first group is preselected so that Filtrar has a group code; a new database has none yet.
-        If tbGrupo.Rows.Count > 0 Then LookUpEdit1.EditValue = tbGrupo.Rows(0).Item("codigo")
+        ' Rows(0) exists here because carrega_dataset returns False when either table is empty.
+        ' The first group is preselected so that Filtrar always has a group code.
+        LookUpEdit1.EditValue = tbGrupo.Rows(0).Item("codigo")
 
         radioCentro.EditValue = 2
         lookCentroCusto.Enabled = False
-        If tbCentroCusto.Rows.Count > 0 Then lookCentroCusto.EditValue = tbCentroCusto.Rows(0).Item("codigo")
+        lookCentroCusto.EditValue = tbCentroCusto.Rows(0).Item("codigo")
 
     End Sub
 

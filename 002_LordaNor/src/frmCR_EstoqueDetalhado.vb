@@ -128,7 +128,7 @@ Public Class frmCR_EstoqueDetalhado
             ' The emptiness check above is what allows row 0 to be read here without a bounds
             ' error.
             LookUpEdit1.EditValue = tbMarca.Rows.Item(0).Item("codigo")
-            If tbFornecedor.Rows.Count > 0 Then LookUpEdit2.EditValue = tbFornecedor.Rows.Item(0).Item("codigo")
+            LookUpEdit2.EditValue = tbFornecedor.Rows.Item(0).Item("codigo")
 
             carregar_dataset = True
 

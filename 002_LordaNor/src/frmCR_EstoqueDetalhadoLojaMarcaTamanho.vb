@@ -92,7 +92,7 @@ Public Class frmCR_EstoqueDetalhadoLojaMarcaTamanho
             ' returns False and Load disposes the form.
             cmbLoja.EditValue = dsTabelas.Tables("loja").Rows(0)("codigo")
             cmbMarca.EditValue = dsTabelas.Tables("marca").Rows(0)("codigo")
-            If dsTabelas.Tables("fornecedor").Rows.Count > 0 Then cmbFornecedor.EditValue = dsTabelas.Tables("fornecedor").Rows(0)("codigo")
+            cmbFornecedor.EditValue = dsTabelas.Tables("fornecedor").Rows(0)("codigo")
 
 
             Return True

@@ -71,7 +71,7 @@ Public Class frmCR_EstoqueEstatisticas
                 GrupoBindingSource.DataSource = tbGrupo
                 GeneroBindingSource.DataSource = tbGenero
                 LookUpEdit1.EditValue = tbMarca.Rows(0).Item("codigo")
-                If tbFornecedor.Rows.Count > 0 Then LookUpEdit2.EditValue = tbFornecedor.Rows(0).Item("codigo")
+                LookUpEdit2.EditValue = tbFornecedor.Rows(0).Item("codigo")
                 Return True
             End If
         Catch ex As Exception

@@ -148,7 +148,7 @@ Public Class frmCR_EstoqueEstatisticasGrupo
 
             'inicializa lookupedit
             LookUpEdit1.EditValue = tbMarca.Rows(0).Item("codigo")
-            If tbFornecedor.Rows.Count > 0 Then LookUpEdit2.EditValue = tbFornecedor.Rows(0).Item("codigo")
+            LookUpEdit2.EditValue = tbFornecedor.Rows(0).Item("codigo")
 
             Return True
 

@@ -67,7 +67,7 @@ Public Class frmCR_ModeloCorGeral
             ' The first brand and supplier are preselected so a lookup never holds a null when its
             ' radio is switched to "Escolher".
             LookUpEdit1.EditValue = tbMarca.Rows(0)("codigo")
-            If tbFornecedor.Rows.Count > 0 Then LookUpEdit2.EditValue = tbFornecedor.Rows(0)("codigo")
+            LookUpEdit2.EditValue = tbFornecedor.Rows(0)("codigo")
 
             Return True
         Catch ex As Exception

@@ -51,8 +51,9 @@ Public Class frmEstoqueAnualDrasalin
             End If
 
             LojaBindingSource.DataSource = tbLoja
-            ' The first active store becomes the default; there is none before a store is activated.
-            If tbLoja.Rows.Count > 0 Then LookUpEdit2.EditValue = tbLoja.Rows(0)("codigo")
+            ' Only reached after the tb_Vazia check, so row 0 exists; the first store becomes the
+            ' default.
+            LookUpEdit2.EditValue = tbLoja.Rows(0)("codigo")
 
             Return True
 

@@ -51,9 +51,9 @@ Partial Public Class frmMP_ConsultaNotas
                 NfecfopBindingSource.DataSource = tbCFOP
 
                 ' The first store and the first CFOP are preselected so that switching a radio to
-                ' option 1 always finds a value; a new database has no CFOP yet.
+                ' option 1 always finds a value. The empty-table check above makes row 0 exist.
                 LookUpEdit2.EditValue = tbLojas.Rows.Item(0).Item("codigo")
-                If tbCFOP.Rows.Count > 0 Then LookUpEdit1.EditValue = tbCFOP.Rows.Item(0).Item("codigo")
+                LookUpEdit1.EditValue = tbCFOP.Rows.Item(0).Item("codigo")
                 carrega_dataset = True
             End If
         Catch ex As System.Exception

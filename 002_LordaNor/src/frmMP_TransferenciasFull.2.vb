@@ -13,9 +13,10 @@ Partial Public Class frmMP_TransferenciasFull
             Exit Sub
         End If
 
-        ' The first account follows the query order, by channel description and then by account
-        ' description; a new database has no fulfillment account yet.
-        If tbContasFull.Rows.Count > 0 Then cmbConta.EditValue = tbContasFull.Rows(0).Item("codigo")
+        ' Rows(0) cannot fail here because carrega_dataset returns False when either table is
+        ' empty. The first account follows the query order, by channel description and then by
+        ' account description.
+        cmbConta.EditValue = tbContasFull.Rows(0).Item("codigo")
         cmbStatus.EditValue = tbtransferencia_status.Rows(0).Item("codigo")
         ' At load, the account combo stays disabled while optDestino is 2.
         optDestino.EditValue = 2

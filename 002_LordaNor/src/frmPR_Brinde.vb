@@ -91,8 +91,8 @@ Public Class frmPR_Brinde
             ' Status code 2 is preselected. It only takes effect when optStatus is set to
             ' "Escolher".
             cmbStatus.EditValue = 2
-            ' Preselects the first active store; there is none before a store is activated.
-            If tbLoja.Rows.Count > 0 Then cmbLoja.EditValue = tbLoja.Rows(0).Item("codigo")
+            ' Preselects the first store returned by the service.
+            cmbLoja.EditValue = tbLoja.Rows(0).Item("codigo")
             Return True
         Catch ex As Exception
             fechar_aguardando()

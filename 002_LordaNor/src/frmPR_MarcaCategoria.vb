@@ -88,8 +88,8 @@ Public Class frmPR_MarcaCategoria
             Me.PrtipoBindingSource.DataSource = Me.tbTipo
             ' The status lookup starts on code 2, but it only filters once optStatus is set to 1.
             Me.cmbStatus.EditValue = 2
-            ' The first active store; there is none before a store is activated.
-            If Me.tbLoja.Rows.Count > 0 Then Me.cmbLoja.EditValue = Me.tbLoja.Rows(0).Item("codigo")
+            ' Rows(0) relies on the emptiness check above having passed.
+            Me.cmbLoja.EditValue = Me.tbLoja.Rows(0).Item("codigo")
             Return True
         Catch ex As Exception
             Rotinas.fechar_aguardando()

@@ -15,7 +15,7 @@ Public Class frmSpedNotasEmitidas
         End If
         dtEmissao1.DateTime = primeiro_dia(Today)
         dtEmissao2.DateTime = ultimo_dia(Today)
-        If tbLojas.Rows.Count > 0 Then LookUpEdit2.EditValue = tbLojas.Rows(0)("codigo")
+        LookUpEdit2.EditValue = tbLojas.Rows(0)("codigo")
     End Sub
 
     Public Function carrega_dataset() As Boolean

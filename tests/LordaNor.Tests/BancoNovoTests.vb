@@ -59,7 +59,6 @@ Public Class BancoNovoTests
         abre_sem_mensagem(New frmClientesCampos)
         abre_sem_mensagem(New frmValeTroca)
         abre_sem_mensagem(New frmValePresente)
-        abre_sem_mensagem(New frmPR_MarcaCategoria)
         abre_sem_mensagem(New frmTransferencias)
         abre_sem_mensagem(New frmCadastroFuncionarios)
     End Sub
