@@ -254,8 +254,6 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4101
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410110',410110,'SISTEMA - ADMINISTRAÇÃO - GERAR ARQUIVO DE CARGA TOTAL PARA LOJA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410111',410111,'SISTEMA - ADMINISTRAÇÃO - INTERNET',1)
-GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410112',410112,'SISTEMA - ADMINISTRAÇÃO - LOG DE TRANSAÇÕES',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410113',410113,'SISTEMA - ADMINISTRAÇÃO - LOJAS',1)
@@ -266,8 +264,6 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4101
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410116',410116,'SISTEMA - ADMINISTRAÇÃO - STATUS DA COMUNICAÇÃO COM LOJAS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410117',410117,'SISTEMA - ADMINISTRAÇÃO - STATUS DO USUÁRIO',1)
-GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410118',410118,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410119',410119,'SISTEMA - ADMINISTRAÇÃO - USUÁRIOS',1)
@@ -275,8 +271,6 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410120',410120,'SISTEMA - ADMINISTRAÇÃO - USUÁRIOS REPRESENTANTES',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410121',410121,'SISTEMA - ADMINISTRAÇÃO - VELMEREX',1)
-GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420101',420101,'CADASTROS - ATRIBUIR CÓDIGO DE BARRAS',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420102',420102,'CADASTROS - CADASTRO DE GRADES',1)
 GO
@@ -313,8 +307,6 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430202',430202,'ESTOQUE - DEFEITOS - DEFEITOS POR FORNECEDOR',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430203',430203,'ESTOQUE - DEFEITOS - DEFEITOS POR LOJA',1)
-GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440101',440101,'COMPRAS - AGRUPAR ENVIOS DAS LOJAS POR FORNECEDOR',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440102',440102,'COMPRAS - CONCILIAR XML DE PEDIDO DE COMPRA',1)
 GO
@@ -416,13 +408,13 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4701
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470111',470111,'FINANCEIRO - CONTAS A PAGAR - TRANSFERÊNCIA ENTRE CONTAS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470201',470201,'FINANCEIRO - CONTAS A PAGAR - BAIXA DE PARCELAS POR ARQUIVO',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470201',470201,'FINANCEIRO - CONCILIAÇÃO - BAIXA DE PARCELAS POR ARQUIVO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470202',470202,'FINANCEIRO - CONTAS A PAGAR - CONSULTA PARCELAS DE VENDA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470202',470202,'FINANCEIRO - CONCILIAÇÃO - CONSULTA PARCELAS DE VENDA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470203',470203,'FINANCEIRO - CONTAS A PAGAR - LANÇAMENTOS CONCILIADOS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470203',470203,'FINANCEIRO - CONCILIAÇÃO - LANÇAMENTOS CONCILIADOS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470204',470204,'FINANCEIRO - CONTAS A PAGAR - LANÇAMENTOS NÃO CONCILIADOS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470204',470204,'FINANCEIRO - CONCILIAÇÃO - LANÇAMENTOS NÃO CONCILIADOS',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470301',470301,'FINANCEIRO - GERENCIAL - DRE COMPARATIVO POR LOJA',1)
 GO
@@ -550,17 +542,17 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('5701
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570125',570125,'MARKETPLACE - VENDAS DO MARKETPLACE',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570201',570201,'MARKETPLACE - ATUALIZAÇÃO GERAL DE ESTOQUE',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570201',570201,'MARKETPLACE - AVANÇADO - ATUALIZAÇÃO GERAL DE ESTOQUE',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570202',570202,'MARKETPLACE - COMUNICAÇÃO',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570202',570202,'MARKETPLACE - AVANÇADO - COMUNICAÇÃO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570203',570203,'MARKETPLACE - CONTAS FULL',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570203',570203,'MARKETPLACE - AVANÇADO - CONTAS FULL',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570204',570204,'MARKETPLACE - TIPOS DE ENTREGA PARA USO DE DECLARAÇÃO DE CONTEÚDO',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570204',570204,'MARKETPLACE - AVANÇADO - TIPOS DE ENTREGA PARA USO DE DECLARAÇÃO DE CONTEÚDO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570205',570205,'MARKETPLACE - TRANSFERÊNCIAS FULFILLMENT',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570205',570205,'MARKETPLACE - AVANÇADO - TRANSFERÊNCIAS FULFILLMENT',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570301',570301,'MARKETPLACE - MANUTENÇÃO NAPP',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570301',570301,'MARKETPLACE - NAPP - MANUTENÇÃO NAPP',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490101',490101,'RELATÓRIOS - VENDAS - AGRUPADO LOJA',1)
 GO
@@ -606,7 +598,7 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4902
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490202',490202,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490203',490203,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490203',490203,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/GRUPO',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490204',490204,'RELATÓRIOS - ESTOQUE - ESTOQUE DETALHADO - LOJA/MARCA/TAMANHO',1)
 GO
@@ -652,15 +644,77 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('5001
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500105',500105,'FUNCIONÁRIOS - LISTAGEM GERAL DE FUNCIONÁRIOS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500201',500201,'FUNCIONÁRIOS - CONSULTA HORA EXTRA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500201',500201,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - CONSULTA HORA EXTRA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500202',500202,'FUNCIONÁRIOS - IMPRESSÃO DE RECIBOS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500202',500202,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - IMPRESSÃO DE RECIBOS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500203',500203,'FUNCIONÁRIOS - LANÇAMENTO DE HORA EXTRA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500203',500203,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - LANÇAMENTO DE HORA EXTRA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500204',500204,'FUNCIONÁRIOS - LIBERAR/BLOQUEAR RECIBOS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500204',500204,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - LIBERAR/BLOQUEAR RECIBOS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500205',500205,'FUNCIONÁRIOS - PROVENTOS E DESCONTOS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500205',500205,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - PROVENTOS E DESCONTOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410122',410122,'SISTEMA - ADMINISTRAÇÃO - MENU PERSONALIZADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420111',420111,'CADASTROS - MODELOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420112',420112,'CADASTROS - MARCAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420113',420113,'CADASTROS - CATEGORIAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420114',420114,'CADASTROS - MODELOS E FOTOS - PASTA DIGITAL',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430107',430107,'ESTOQUE - ATUALIZAÇÃO GERAL DE PREÇOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440106',440106,'COMPRAS - PEDIDOS DE COMPRA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440107',440107,'COMPRAS - FORNECEDORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460118',460118,'VENDAS - LISTAGEM DE CAIXA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460119',460119,'VENDAS - CLIENTES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460120',460120,'VENDAS - PERFIL DE COMPRAS DO CLIENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460205',460205,'VENDAS - CASHBACK - CONTROLE DE CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460206',460206,'VENDAS - CASHBACK - UTILIZAÇÃO DE CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460207',460207,'VENDAS - CASHBACK - CONTATO COM O CLIENTE CASHBACK',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460304',460304,'VENDAS - CUPOM DE DESCONTO - GERAR CUPONS DE DESCONTO EM R$',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460305',460305,'VENDAS - CUPOM DE DESCONTO - PARAMETROS DO CUPOM DE DESCONTO EM R$',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460306',460306,'VENDAS - CUPOM DE DESCONTO - UTILIZAÇÃO DE CUPOM DE DESCONTO EM R$',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460307',460307,'VENDAS - CUPOM DE DESCONTO - CONTROLE DE CUPOM DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460308',460308,'VENDAS - CUPOM DE DESCONTO - CONTROLE DE CUPOM DE DESCONTO EM R$',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460309',460309,'VENDAS - CUPOM DE DESCONTO - CONTATO COM O CLIENTE CUPOM DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470112',470112,'FINANCEIRO - CONTAS A PAGAR - CENTRAL DE LANÇAMENTOS - CONTAS A PAGAR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470113',470113,'FINANCEIRO - CONTAS A PAGAR - CONTA CORRENTE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450109',450109,'NOTA FISCAL - NOTAS FISCAIS - PAINEL DE NOTAS FISCAIS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450110',450110,'NOTA FISCAL - NOTAS FISCAIS - REPOSITÓRIO NFE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450111',450111,'NOTA FISCAL - NOTAS FISCAIS - NOTAS PENDENTES DE EMISSÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570126',570126,'MARKETPLACE - PEDIDOS MARKETPLACE - LOJA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570127',570127,'MARKETPLACE - RETIRADAS FULFILLMENT',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490121',490121,'RELATÓRIOS - VENDAS - AGRUPADO VENDEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490210',490210,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/GÊNERO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490211',490211,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/CATEGORIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490212',490212,'RELATÓRIOS - ESTOQUE - ESTOQUE PASSADO TEÓRICO - MODELO/REFERÊNCIA',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
