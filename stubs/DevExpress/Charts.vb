@@ -295,7 +295,7 @@ Namespace DevExpress.XtraCharts
             Dim g = e.Graphics
             Dim y As Integer = 4
             For Each t In Titles.Where(Function(x) x.Visible)
-                Using f As Font = If(t.DXFont, New Font(Font.FontFamily, 12)), pincel As New SolidBrush(t.TextColor)
+                Using f As Font = If(t.DXFont IsNot Nothing, t.DXFont.ToFont(), New Font(Font.FontFamily, 12)), pincel As New SolidBrush(t.TextColor)
                     Dim tam = g.MeasureString(t.Text, f)
                     g.DrawString(t.Text, f, pincel, (Width - tam.Width) / 2, y)
                     y += CInt(tam.Height) + 4
