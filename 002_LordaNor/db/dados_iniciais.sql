@@ -706,7 +706,7 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4501
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570126',570126,'MARKETPLACE - PEDIDOS MARKETPLACE - LOJA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570127',570127,'MARKETPLACE - RETIRADAS FULFILLMENT',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570547',570547,'MARKETPLACE - RETIRADAS FULFILLMENT',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490121',490121,'RELATÓRIOS - VENDAS - AGRUPADO VENDEDOR',1)
 GO

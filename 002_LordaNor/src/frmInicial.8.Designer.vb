@@ -578,7 +578,7 @@ Partial Class frmInicial
         Me.BarButtonItem224.Tag = 570126
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem224)
         Me.BarButtonItem235.Caption = "Retiradas Fulfillment"
-        Me.BarButtonItem235.Tag = 570127
+        Me.BarButtonItem235.Tag = 570547
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem235)
         Me.RibbonPage9.Groups.Add(Me.grupoAvancado)
         Me.grupoAvancado.Text = "Avançado"
