@@ -17,8 +17,8 @@ Public Class CredImpressaoTests
     ' A contract of store 1 with its installments (nparcela 0 is the entry), under the given
     ' document models.
     Private Function novo_contrato(wc_ncontrato As String, wn_tipoacordo As Integer, wn_nparcelas() As Integer) As Integer
-        sql("delete from cred_parametros")
-        sql("insert into cred_parametros (fimpcontrato, fimpautorizacao, fimpcarne, modelocontrato, modeloautorizacao, modelocarne, modelocontratoa, modeloautorizacaoa, modelocarnea, vlmulta, vldiasmulta, vliniciocontagem) values (1, 1, 1, 1, 2, 1, 2, 1, 1, 2, 0, 0)")
+        ' The start row keeps its other settings (other screens read them).
+        sql("update cred_parametros set fimpcontrato=1, fimpautorizacao=1, fimpcarne=1, modelocontrato=1, modeloautorizacao=2, modelocarne=1, modelocontratoa=2, modeloautorizacaoa=1, modelocarnea=1, vlmulta=2, vldiasmulta=0, vliniciocontagem=0")
         sql("insert into clientes (nome, cpf, cnpj, codpessoa, rg_numero, tipologradouro, logradouro, numero, complemento, bairro, cidade, estado, cep) values ('CLIENTE " & wc_ncontrato & "', '111.222.333-44', '', 1, '1234567', 'Rua', 'das Flores', '10', '', 'Centro', 'Santos', 'SP', '11000-000')")
         Dim wn_cli As Integer = sql("select max(codigo) as codigo from clientes").Rows(0)("codigo")
         sql("insert into cred_planos (descricao, qtdparcelas) values ('PLANO " & wc_ncontrato & "', " & wn_nparcelas.Length & ")")

@@ -382,7 +382,9 @@ Public Class RibbonCadastrosTests
         linha_basica("cp_localtitulo", "descricao", "'CARTEIRA'")
         linha_basica("cp_contacorrente", "descricao, ativo", "'CAIXA', 1")
         linha_basica("cp_formapagto", "descricao", "'BOLETO'")
-        If consulta("select count(*) as n from cp_subgrupo").Rows(0)("n") = 0 Then consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('MERCADORIAS', " & consulta("select min(codigo) as c from cp_grupo").Rows(0)("c") & ", 1, 0, 0)")
+        ' A new bill is offered only active subgroups of active groups whose idDRE is 0 (other tests add others).
+        Dim wc_subgrupo As String = "select min(cp_subgrupo.codigo) as c from cp_subgrupo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo where cp_grupo.ativo=1 and cp_subgrupo.ativo=1 and cp_subgrupo.iddre=0"
+        If IsDBNull(consulta(wc_subgrupo).Rows(0)("c")) Then consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('MERCADORIAS', " & consulta("select min(codigo) as c from cp_grupo where ativo=1").Rows(0)("c") & ", 1, 0, 0)")
         tabelas_basicas()
         stPagarNota.codigofornecedor = consulta("select min(codigo) as c from fornecedor").Rows(0)("c")
         Dim wc_nota As String = "R" & Format(Now, "HHmmssfff")
@@ -393,7 +395,7 @@ Public Class RibbonCadastrosTests
                                                 With CType(f, frmNotasLancar)
                                                     .TextEdit1.Text = wc_nota
                                                     .LookUpEdit1.EditValue = consulta("select min(codigo) as c from cp_ccusto").Rows(0)("c")
-                                                    .SearchLookUpEdit1.EditValue = consulta("select min(codigo) as c from cp_subgrupo").Rows(0)("c")
+                                                    .SearchLookUpEdit1.EditValue = consulta(wc_subgrupo).Rows(0)("c")
                                                     .CalcEdit1.Value = 300
                                                     .CalcEdit3.Value = 300
                                                     clicar(f, .navIncluirParcelas)
