@@ -4,6 +4,7 @@
 Imports LordaNor
 
 Public Class PainelNFeMarketplaceTests
+    Implements IDisposable
 
     Private Const wn_cfop As Integer = 95116
     Private ReadOnly wc_mensagens As New List(Of String)
@@ -19,6 +20,13 @@ Public Class PainelNFeMarketplaceTests
         Dim wc_servicos As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090")
         VariaveisPublicas.wc_cnWebVelmerex = wc_servicos & "/admservicenv.asmx"
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", wc_servicos & "/invoicy/homologacao")
+    End Sub
+
+    ' The panel's default instance is closed after each test, so the ribbon can open it as a dialog.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In System.Windows.Forms.Application.OpenForms.OfType(Of frmNFE_Painel)().ToList()
+            frm.Close()
+        Next
     End Sub
 
     Private Function sql(wc As String) As DataTable
