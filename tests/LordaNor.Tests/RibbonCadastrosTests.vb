@@ -245,6 +245,8 @@ Public Class RibbonCadastrosTests
     <Fact>
     Public Sub Pedido_de_compra_com_dois_itens_salvo_e_impresso()
         tabelas_basicas()
+        ' Other tests add suppliers that don't take purchase orders.
+        If consulta("select count(*) as n from fornecedor where usarpedcompra=1").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN PEDIDO', 'FORN PEDIDO', 1)")
         Dim wn_forn As Integer = consulta("select min(codigo) as c from fornecedor where usarpedcompra=1").Rows(0)("c")
         Dim wc_codigos As String = String.Join(", ", {"marca", "genero", "categoria", "grupo", "colecao", "subcategoria"}.Select(Function(t) consulta("select min(codigo) as c from " & t).Rows(0)("c").ToString))
         consulta("insert into modelo (ativo, ativomp, descricao, cod_marca, cod_genero, cod_categoria, cod_grupo, cod_colecao, cod_subcategoria, dtcadastro) values (1, 0, 'MODELO PEDIDO', " & wc_codigos & ", '2026-12-01')")
@@ -386,7 +388,9 @@ Public Class RibbonCadastrosTests
         Dim wc_subgrupo As String = "select min(cp_subgrupo.codigo) as c from cp_subgrupo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo where cp_grupo.ativo=1 and cp_subgrupo.ativo=1 and cp_subgrupo.iddre=0"
         If IsDBNull(consulta(wc_subgrupo).Rows(0)("c")) Then consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('MERCADORIAS', " & consulta("select min(codigo) as c from cp_grupo where ativo=1").Rows(0)("c") & ", 1, 0, 0)")
         tabelas_basicas()
-        stPagarNota.codigofornecedor = consulta("select min(codigo) as c from fornecedor").Rows(0)("c")
+        ' A supplier of its own: another test's supplier may have open purchase orders, which the save then asks about.
+        consulta("insert into fornecedor (fantasia, razao) values ('FORN NOTAS', 'FORN NOTAS')")
+        stPagarNota.codigofornecedor = consulta("select max(codigo) as c from fornecedor").Rows(0)("c")
         Dim wc_nota As String = "R" & Format(Now, "HHmmssfff")
         pela_ribbon("BarButtonItem217", Sub(f)
                                             If TypeOf f Is frmNotas Then
