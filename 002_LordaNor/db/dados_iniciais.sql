@@ -187,6 +187,8 @@ insert into clientes_ecivil (codigo,descricao) values (1,'GERAL')
 GO
 insert into cp_formapagto (codigo,descricao) values (1,'GERAL')
 GO
+insert into cp_localtitulo (codigo,descricao) values (1,'GERAL')
+GO
 insert into genero (codigo,descricao,mpdescricao) values (1,'GERAL','GERAL')
 GO
 insert into grupo (codigo,comissaogrupo,descricao,mpdescricao) values (1,0,'GERAL','GERAL')

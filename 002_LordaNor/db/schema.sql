@@ -610,7 +610,7 @@ create table cp_ccusto (
   descricao varchar(100),
   rateio bit,
   vlrateio decimal(18,4),
-  ativo bit
+  ativo bit default 1
 )
 GO
 create table cp_contacorrente (
@@ -727,13 +727,13 @@ create table cp_statustitulo (
 GO
 create table cp_subgrupo (
   codigo int identity(1,1) primary key,
-  ativo bit,
+  ativo bit default 1,
   cod_grupo int,
   cod_subgrupodre int,
   descricao varchar(100),
-  iddre varchar(100),
+  iddre varchar(100) default '0',
   incidencia int,
-  mercadoria bit
+  mercadoria bit default 0
 )
 GO
 create table cp_subgrupodre (
