@@ -47,7 +47,7 @@ Public Class DataSetsTests
     Public Sub Contas_a_pagar_filtra_titulo_do_mes_no_grid()
         cadastro("status_geral", 0, "NAO")
         cadastro("status_geral", 1, "SIM")
-        cadastro("cp_localtitulo", 1, "CARTEIRA")
+        cadastro("cp_localtitulo", 1, "GERAL")
         cadastro("cp_contacorrente", 1, "CAIXA")
         gravar("insert into fornecedor (fantasia,razao) values (@p0,@p0)", "FORN DS")
         Dim wn_fornecedor = codigo("fornecedor")
@@ -72,7 +72,7 @@ Public Class DataSetsTests
             Dim wn_linha = linha(frm.GridView1, "titulo", wc_titulo)
             Assert.True(wn_linha >= 0)
             Assert.Equal("FORN DS", frm.GridView1.GetRowCellValue(wn_linha, "fornecedor_descricao"))
-            Assert.Equal("CARTEIRA", frm.GridView1.GetRowCellValue(wn_linha, "localtitulo_descricao"))
+            Assert.Equal("GERAL", frm.GridView1.GetRowCellValue(wn_linha, "localtitulo_descricao"))
             Assert.Equal(150D, CDec(frm.GridView1.GetRowCellValue(wn_linha, "vloriginal")))
         Finally
             frm.Dispose()
