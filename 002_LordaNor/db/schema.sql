@@ -2683,8 +2683,11 @@ create table pr_cabec_atualiza (
 )
 GO
 create table pr_cabecbrinde (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   cod_status int,
+  cod_usuario int,
+  descricao varchar(100),
+  dtcriacao smalldatetime,
   dtfinal date,
   dtinicio date
 )
@@ -2774,11 +2777,13 @@ create table pr_itens_atualiza (
 )
 GO
 create table pr_lojas (
+  codigo int identity(1,1) primary key,
   cod_cabec int,
   cod_loja int
 )
 GO
 create table pr_lojasbrinde (
+  codigo int identity(1,1) primary key,
   cod_cabec int,
   cod_loja int
 )

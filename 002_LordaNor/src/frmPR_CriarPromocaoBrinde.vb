@@ -24,14 +24,13 @@ Public Class frmPR_CriarPromocaoBrinde
         Dim mTabelasLocal As New DataTable("tabelas")
         Dim mCamposLocal As New DataTable("campos")
         tabelas_IUD_criar(mTabelasLocal, mCamposLocal)
-        tabelas_IUD_inserirtabela(mTabelasLocal, "insert", "pr_cabec", "", 0)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "descricao", "String", 0, Today, txtDescricao.Text, 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "dtinicio", "Date", 0, dtInicio.DateTime, "", 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "dtfinal", "Date", 0, dtFinal.DateTime, "", 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "dtcriacao", "Date", 0, Today, "", 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "cod_status", "Int", 1, Today, "", 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "cod_usuario", "Int", stUsuario.codigo, Today, "", 0, False)
-        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabec", "cod_tipo", "Int", 2, Today, "", 0, False)
+        tabelas_IUD_inserirtabela(mTabelasLocal, "insert", "pr_cabecbrinde", "", 0)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "descricao", "String", 0, Today, txtDescricao.Text, 0, False)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "dtinicio", "Date", 0, dtInicio.DateTime, "", 0, False)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "dtfinal", "Date", 0, dtFinal.DateTime, "", 0, False)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "dtcriacao", "Date", 0, Today, "", 0, False)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "cod_status", "Int", 1, Today, "", 0, False)
+        tabelas_IUD_inserircampo(mCamposLocal, "pr_cabecbrinde", "cod_usuario", "Int", stUsuario.codigo, Today, "", 0, False)
         Dim wl_servidor As Boolean = True
         Dim dt_resultado As New DataTable
         Try
