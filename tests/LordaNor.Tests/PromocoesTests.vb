@@ -1,0 +1,70 @@
+' Promotions (Programação de Promoções, Programação com Brinde): their screens' own save and authorization code against the SQL Server stand-in.
+Imports LordaNor
+
+Public Class PromocoesTests
+
+    Public Sub New()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.wn_widthform = 1280
+        VariaveisPublicas.wn_heightform = 800
+    End Sub
+
+    Private Function consulta(wc_sql As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
+    End Function
+
+    Private Function lojas() As DataTable
+        Dim tb As New DataTable("lojas")
+        tb.Columns.Add("cod_loja", GetType(Integer))
+        tb.Rows.Add(1)
+        Return tb
+    End Function
+
+    ' The stores saved with the discounts let the promotion be authorized.
+    <Fact>
+    Public Sub Promocao_com_descontos_e_loja_autorizada()
+        Dim wc_nome As String = "PROMO " & Format(Now, "HHmmssfff")
+        consulta("insert into pr_cabec (descricao, dtinicio, dtfinal, dtcriacao, cod_status, cod_usuario, cod_tipo) values ('" & wc_nome & "', '2026-12-01', '2026-12-31', '2026-12-01', 1, 1, 1)")
+        Dim wn_cabec As Integer = consulta("select codigo from pr_cabec where descricao='" & wc_nome & "'").Rows(0)("codigo")
+        Dim tbItens As New DataTable("itens")
+        tbItens.Columns.Add("cod_marca", GetType(Integer))
+        tbItens.Columns.Add("cod_categoria", GetType(Integer))
+        tbItens.Columns.Add("desconto", GetType(Single))
+        tbItens.Columns.Add("ordem", GetType(Integer))
+        tbItens.Rows.Add(DBNull.Value, DBNull.Value, 15, 1)
+        Assert.True(WebServiceLocal.frmPR_SalvarTipo1(2026570, wn_cabec, tbItens, lojas()).Rows(0)("vf"))
+        Using frm As New frmPR_MarcaCategoria
+            Assert.True(frm.Promocao_tem_conteudo(wn_cabec))
+        End Using
+        Assert.True(WebServiceLocal.frmPR_aprovarpromocao(2026570, wn_cabec).Rows(0)("vf"))
+        Assert.Equal(2, consulta("select cod_status from pr_cabec where codigo=" & wn_cabec).Rows(0)("cod_status"))
+    End Sub
+
+    ' A new gift promotion is listed by Programação com Brinde, not by Programação de Promoções; with its store it can be authorized.
+    <Fact>
+    Public Sub Promocao_com_brinde_nova_listada_e_com_loja()
+        Dim wc_nome As String = "BRINDE " & Format(Now, "HHmmssfff")
+        Using frm As New frmPR_CriarPromocaoBrinde
+            frm.txtDescricao.Text = wc_nome
+            frm.dtInicio.DateTime = Today
+            frm.dtFinal.DateTime = Today.AddDays(30)
+            Assert.True(frm.gravar())
+        End Using
+        Dim tb As DataTable = WebServiceLocal.frmPRBrinde_carregarpromocoes(2026570, True, 0, 0)
+        Dim wn_cabec As Integer = tb.Select("descricao='" & wc_nome & "'")(0)("codigo")
+        Assert.Equal(0, consulta("select codigo from pr_cabec where descricao='" & wc_nome & "'").Rows.Count)
+        Dim tbModelos As New DataTable("modelos")
+        For Each wc In {"cod_modelo", "precopadrao", "desconto_v", "precoliquido"}
+            tbModelos.Columns.Add(wc, If(wc = "cod_modelo", GetType(Integer), GetType(Single)))
+        Next
+        Assert.True(WebServiceLocal.frmPR_SalvarTipo2Brinde(2026570, wn_cabec, tbModelos, lojas()).Rows(0)("vf"))
+        Using frm As New frmPR_Brinde
+            Assert.True(frm.Promocao_tem_conteudo(wn_cabec))
+        End Using
+    End Sub
+
+End Class
