@@ -8,7 +8,7 @@ Partial Module WebServiceLocal
     End Function
 
     Public Function dsCadastros_loja_resumo_ativasretaguarda(ByVal wn_registro As Integer) As DataTable
-        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo")
+        Return wsb_consulta(wn_registro, "retorno", "select codigo,fantasia,siglaloja,prefixo_parcelamento from loja where ativoretaguarda=1 order by codigo")
     End Function
 
     Public Function dsCadastros_loja_resumo_todas(ByVal wn_registro As Integer) As DataTable
