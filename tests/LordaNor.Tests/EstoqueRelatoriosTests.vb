@@ -1,0 +1,150 @@
+' Stock reports opened from the main window's ribbon, on stock that the program's own screens made.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class EstoqueRelatoriosTests
+
+    Public Sub New()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.cod_tipo = 1
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.stUsuario.cod_loja = 0
+        VariaveisPublicas.wn_widthform = 1280
+        VariaveisPublicas.wn_heightform = 800
+    End Sub
+
+    Private Function consulta(wc_sql As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
+    End Function
+
+    Private Function primeiro(wc_tabela As String) As Object
+        If consulta("select count(*) as n from " & wc_tabela).Rows(0)("n") = 0 Then consulta("insert into " & wc_tabela & " (descricao) values ('BASICO')")
+        Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
+    End Function
+
+    Private Function carregando() As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name = "OnLoad")
+    End Function
+
+    ' Clicks the ribbon item; each modal screen that opens goes once to wp_tela, messages are answered and kept.
+    Private wl_mensagens As New List(Of String)
+    Private wl_vistas As New List(Of Form)
+    Private wp_atual As Action(Of Form)
+
+    Private Sub pela_ribbon(wc_item As String, wp_tela As Action(Of Form))
+        wl_vistas.Clear()
+        wp_atual = wp_tela
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, AddressOf responder
+            tm.Start()
+            Using frm As New frmInicial
+                GetType(frmInicial).GetMethod(wc_item & "_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+            End Using
+        End Using
+    End Sub
+
+    Private Sub responder(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is frmConfirma Then
+                CType(f, frmConfirma).cmdSim.PerformClick()
+            ElseIf TypeOf f Is frmMensagem Then
+                wl_mensagens.Add(wc_mensagem_corpo)
+                CType(f, frmMensagem).cmdOk.PerformClick()
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not wl_vistas.Contains(f) AndAlso Not TypeOf f Is frmAguardando AndAlso Not carregando() Then
+                wl_vistas.Add(f)
+                f.BeginInvoke(New Action(Sub()
+                                             wp_atual(f)
+                                             If Not f.IsDisposed Then f.Dispose()
+                                         End Sub))
+            End If
+        Next
+    End Sub
+
+    Private Sub escolher(campo As DevExpress.XtraEditors.BaseEdit, valor As Object)
+        campo.EditValue = valor
+        campo.DataBindings(0).WriteValue()
+    End Sub
+
+    Private Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
+        For Each c As Control In frm.Controls
+            If TypeOf c Is Button AndAlso TypeOf c.Tag Is DevExpress.XtraNavBar.NavBarItemLink AndAlso CType(c.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item Then
+                CType(c, Button).PerformClick()
+                Return
+            End If
+            clicar(c, item)
+        Next
+    End Sub
+
+    ' A model saved by its screen is picked for a count, and the count's stock is what the stock report lists.
+    <Fact>
+    Public Sub Modelo_novo_inventariado_aparece_no_relatorio_de_estoque()
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN ESTOQUE', 'FORN ESTOQUE')")
+        For Each wc In {"cor", "unidade", "grupo", "genero", "categoria", "subcategoria", "colecao", "tamanho"}
+            primeiro(wc)
+        Next
+        Dim wc_marca As String = "MARCA INV " & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        Dim wn_tamanho As Integer = primeiro("tamanho")
+        stProduto.cod_modelo = -1
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                CType(f, frmModelos).cmdNovoProduto.PerformClick()
+                                            ElseIf TypeOf f Is frmTamanhoEscolher Then
+                                                Dim rw As DataRow = VariaveisPublicas.tbTamanhoAux.NewRow
+                                                rw("codigo") = wn_tamanho
+                                                rw("descricao") = "UNICO"
+                                                rw("ordem") = 1
+                                                VariaveisPublicas.tbTamanhoAux.Rows.Add(rw)
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                Dim frm = CType(f, frmProduto)
+                                                frm.TextEdit1.Text = "MODELO INVENTARIO"
+                                                escolher(frm.LookUpEdit1, wn_marca)
+                                                escolher(frm.LookUpEdit2, primeiro("grupo"))
+                                                escolher(frm.LookUpEdit3, primeiro("genero"))
+                                                escolher(frm.LookUpEdit6, primeiro("categoria"))
+                                                frm.cmbCor.EditValue = primeiro("cor")
+                                                frm.txtCor.Text = "PRETO"
+                                                frm.SimpleButton3.PerformClick()
+                                                frm.SimpleButton4.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Dim wn_modelo As Integer = stProduto.cod_modelo
+        pela_ribbon("BarButtonItem34", Sub(f)
+                                           If TypeOf f Is frmInventarios Then
+                                               CType(f, frmInventarios).cmdNovoInventarioModelo.PerformClick()
+                                           ElseIf TypeOf f Is frmLojasSelecionar Then
+                                               clicar(f, CType(f, frmLojasSelecionar).navSelecionar)
+                                           ElseIf TypeOf f Is frmModelos Then
+                                               Dim frm = CType(f, frmModelos)
+                                               frm.filtrar_codigo_produto(wn_modelo)
+                                               frm.GridView1.FocusedRowHandle = 0
+                                               frm.cmdSelecionarProduto.PerformClick()
+                                           ElseIf TypeOf f Is frmInventarioUmModelo Then
+                                               Dim tb As DataTable = GetType(frmInventarioUmModelo).GetField("tbinventario_um_modelo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                               For Each r As DataRow In tb.Rows
+                                                   r("qtde_nova") = 7
+                                               Next
+                                               CType(f, frmInventarioUmModelo).SimpleButton1.PerformClick()
+                                           End If
+                                       End Sub)
+        Dim wc_lista As String = ""
+        pela_ribbon("BarButtonItem180", Sub(f)
+                                            If TypeOf f Is frmCR_Estoque Then
+                                                Dim frm = CType(f, frmCR_Estoque)
+                                                frm.LookUpEdit1.EditValue = wn_marca
+                                                frm.cmdFiltrar.PerformClick()
+                                                For Each r As DataRow In frm.tbestoque_por_marca.Rows
+                                                    wc_lista &= r("modelo_descricao").ToString & ":" & r("cor_aux").ToString & ":" & r("total_estoque").ToString & ";"
+                                                Next
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal("MODELO INVENTARIO:PRETO:7;", wc_lista)
+    End Sub
+
+End Class
