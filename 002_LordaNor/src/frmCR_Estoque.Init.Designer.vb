@@ -487,6 +487,9 @@ Partial Class frmCR_Estoque
         'cmbLoja
         '
         Me.cmbLoja.Dock = System.Windows.Forms.DockStyle.Top
+        Me.cmbLoja.Properties.DataSource = Me.LojaBindingSource
+        Me.cmbLoja.Properties.DisplayMember = "fantasia"
+        Me.cmbLoja.Properties.ValueMember = "codigo"
         Me.cmbLoja.Name = "cmbLoja"
         Me.cmbLoja.Size = New System.Drawing.Size(194, 24)
         '
@@ -619,7 +622,7 @@ Partial Class frmCR_Estoque
         '
         Me.LookUpEdit2.Dock = System.Windows.Forms.DockStyle.Top
         Me.LookUpEdit2.Properties.DataSource = Me.FornecedorBindingSource
-        Me.LookUpEdit2.Properties.DisplayMember = "descricao"
+        Me.LookUpEdit2.Properties.DisplayMember = "fantasia"
         Me.LookUpEdit2.Properties.DropDownRows = 15
         Me.LookUpEdit2.Properties.ValueMember = "codigo"
         Me.LookUpEdit2.Name = "LookUpEdit2"

@@ -767,10 +767,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property SeparatorChar As Char = ","c
         Private wFonteCarregada As Object
-        ' Fills Items from the data source when one is given.
+        ' Fills Items from the data source when one is given, again when a BindingSource gets another list.
         Friend Sub CarregarItens()
-            If DataSource Is Nothing OrElse DataSource Is wFonteCarregada Then Return
-            wFonteCarregada = DataSource
+            Dim fonte As Object = If(TypeOf DataSource Is System.Windows.Forms.BindingSource, CType(DataSource, System.Windows.Forms.BindingSource).List, DataSource)
+            If fonte Is Nothing OrElse fonte Is wFonteCarregada Then Return
+            wFonteCarregada = fonte
             wItens.Clear()
             For Each r In FonteDados.Linhas(DataSource)
                 wItens.Add(New CheckedListBoxItem(FonteDados.Campo(r, ValueMember), Convert.ToString(FonteDados.Campo(r, If(DisplayMember <> "", DisplayMember, ValueMember)))))
