@@ -147,4 +147,47 @@ Public Class EstoqueRelatoriosTests
         Assert.Equal("MODELO INVENTARIO:PRETO:7;", wc_lista)
     End Sub
 
+    ' The store picker lists the stores and the chosen one filters the stock; the supplier picker shows the supplier's name.
+    <Fact>
+    Public Sub Estoque_da_loja_escolhida_e_fornecedor_pelo_nome()
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN ESTOQUE', 'FORN ESTOQUE')")
+        Dim wc_fornecedor As String = consulta("select fantasia from fornecedor order by fantasia").Rows(0)("fantasia").ToString
+        Dim wc_marca As String = "MARCA LOJA " & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO LOJA', " & wn_marca & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ")")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux) values (" & wn_modelo & ", " & primeiro("cor") & ", 'PRETO')")
+        consulta("insert into produto (cod_modelocor, cod_tamanho) values (" & consulta("select max(codigo) as c from modelo_cor").Rows(0)("c") & ", " & primeiro("tamanho") & ")")
+        Dim wn_produto As Integer = consulta("select max(codigo) as c from produto").Rows(0)("c")
+        consulta("update loja set ativoretaguarda=1 where codigo=1")
+        consulta("insert into loja (fantasia, ativoretaguarda) values ('" & wc_marca & "', 1)")
+        Dim wn_loja2 As Integer = consulta("select codigo from loja where fantasia='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (1, " & wn_produto & ", " & wn_modelo & ", 4)")
+        consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (" & wn_loja2 & ", " & wn_produto & ", " & wn_modelo & ", 5)")
+        Dim wc_lojas As String = ""
+        Dim wc_lista As String = ""
+        Dim wc_nome As String = ""
+        pela_ribbon("BarButtonItem180", Sub(f)
+                                            If TypeOf f Is frmCR_Estoque Then
+                                                Dim frm = CType(f, frmCR_Estoque)
+                                                wc_nome = frm.LookUpEdit2.Text
+                                                frm.LookUpEdit1.EditValue = wn_marca
+                                                frm.optLoja.EditValue = 1
+                                                For Each it As DevExpress.XtraEditors.Controls.CheckedListBoxItem In frm.cmbLoja.Properties.Items
+                                                    wc_lojas &= it.Value.ToString & ";"
+                                                    If it.Value = 1 Then it.CheckState = CheckState.Checked
+                                                Next
+                                                frm.cmdFiltrar.PerformClick()
+                                                For Each r As DataRow In frm.tbestoque_por_marca.Rows
+                                                    wc_lista &= r("modelo_descricao").ToString & ":" & r("total_estoque").ToString & ";"
+                                                Next
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Contains(";" & wn_loja2 & ";", ";" & wc_lojas)
+        Assert.Equal("MODELO LOJA:4;", wc_lista)
+        Assert.Equal(wc_fornecedor, wc_nome)
+    End Sub
+
 End Class
