@@ -192,7 +192,7 @@ Public Class frmCR_EstoqueDetalhadoLojaMarcaTamanho
                 Call tabelas_SELECT_inserirwhere(tbwhere, "produto", "modelo.cod_marca", "Int", ncod_marca, Today, "", 0.0F, False, "=")
             Case 2 ' FORNECEDOR
                 ncod_marca = cmbFornecedor.EditValue
-                Call tabelas_SELECT_inserirwhere(tbwhere, "estoque", "marca.cod_fornecedorpadrao", "Int", ncod_marca, Today, "", 0.0F, False, "=")
+                Call tabelas_SELECT_inserirwhere(tbwhere, "produto", "marca.cod_fornecedorpadrao", "Int", ncod_marca, Today, "", 0.0F, False, "=")
         End Select
 
         ' The group list has to match the selected fields one for one, with tamanho.descricao

@@ -190,4 +190,35 @@ Public Class EstoqueRelatoriosTests
         Assert.Equal(wc_fornecedor, wc_nome)
     End Sub
 
+    ' The detailed report by size filters by the brand's default supplier.
+    <Fact>
+    Public Sub Estoque_por_tamanho_do_fornecedor_padrao_da_marca()
+        Dim wc_nome As String = "FORN TAMANHO " & Format(Now, "HHmmssfff")
+        consulta("insert into fornecedor (fantasia, razao) values ('" & wc_nome & "', '" & wc_nome & "')")
+        Dim wn_fornecedor As Integer = consulta("select codigo from fornecedor where fantasia='" & wc_nome & "'").Rows(0)("codigo")
+        consulta("insert into marca (descricao, cod_fornecedorpadrao) values ('" & wc_nome & "', " & wn_fornecedor & ")")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_nome & "'").Rows(0)("codigo")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO TAMANHO', " & wn_marca & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ")")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux) values (" & wn_modelo & ", " & primeiro("cor") & ", 'AZUL')")
+        consulta("insert into produto (cod_modelocor, cod_tamanho) values (" & consulta("select max(codigo) as c from modelo_cor").Rows(0)("c") & ", " & primeiro("tamanho") & ")")
+        consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (1, " & consulta("select max(codigo) as c from produto").Rows(0)("c") & ", " & wn_modelo & ", 3)")
+        Dim wc_lista As String = ""
+        pela_ribbon("BarButtonItem183", Sub(f)
+                                            If TypeOf f Is frmCR_EstoqueDetalhadoLojaMarcaTamanho Then
+                                                Dim frm = CType(f, frmCR_EstoqueDetalhadoLojaMarcaTamanho)
+                                                frm.optLoja.EditValue = 2
+                                                frm.optFiltro.EditValue = 2
+                                                frm.cmbFornecedor.EditValue = wn_fornecedor
+                                                frm.SimpleButton5.PerformClick()
+                                                Dim tb As DataTable = GetType(frmCR_EstoqueDetalhadoLojaMarcaTamanho).GetField("tbestoque_por_marca", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                                For Each r As DataRow In tb.Rows
+                                                    wc_lista &= r("descricao").ToString & ":" & r("cor_aux").ToString & ":" & r("qtd_estoque").ToString & ";"
+                                                Next
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal("MODELO TAMANHO:AZUL:3;", wc_lista)
+    End Sub
+
 End Class
