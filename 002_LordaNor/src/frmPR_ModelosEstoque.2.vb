@@ -219,15 +219,6 @@ Partial Public Class frmPR_ModelosEstoque
                 Exit Sub
             End If
 
-            ' The average markup is the GridColumn3 summary divided by the GridColumn2 summary.
-            ' For example, 1500 / 1000 shows 1.50 with two decimals. A zero divisor shows zero
-            ' instead of dividing.
-            If Me.GridView1.Columns.Item("GridColumn2").SummaryItem.SummaryValue = 0 Then
-                Me.lblMarkupMedio.Text = "0,00"
-            Else
-                Me.lblMarkupMedio.Text = Format((Me.GridView1.Columns.Item("GridColumn3").SummaryItem.SummaryValue / Me.GridView1.Columns.Item("GridColumn2").SummaryItem.SummaryValue), "n2")
-            End If
-
             Me.lblMarkupMedioEfetivo.Text = ""
 
             Select Case Me.optDetalhado.EditValue
@@ -257,6 +248,15 @@ Partial Public Class frmPR_ModelosEstoque
             ' changes.
             Me.tbestoque_por_marca.AcceptChanges()
             Me.EstoquegeralnovoBindingSource.DataSource = tbestoque_por_marca
+
+            ' The average markup is the GridColumn3 summary divided by the GridColumn2 summary.
+            ' For example, 1500 / 1000 shows 1.50 with two decimals. A zero divisor shows zero
+            ' instead of dividing.
+            If Me.GridView1.Columns.Item("GridColumn2").SummaryItem.SummaryValue = 0 Then
+                Me.lblMarkupMedio.Text = "0,00"
+            Else
+                Me.lblMarkupMedio.Text = Format((Me.GridView1.Columns.Item("GridColumn3").SummaryItem.SummaryValue / Me.GridView1.Columns.Item("GridColumn2").SummaryItem.SummaryValue), "n2")
+            End If
         Catch ex As Exception
             ' The waiting indicator is closed here too, because an exception before its normal
             ' close would skip that call.

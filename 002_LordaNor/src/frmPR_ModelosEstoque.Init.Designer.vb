@@ -221,25 +221,37 @@ Partial Class frmPR_ModelosEstoque
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = "Unb valorvenda"
-        Me.GridColumn2.FieldName = "unb_valorvenda"
+        Me.GridColumn2.Caption = "Custo Estoque"
+        Me.GridColumn2.FieldName = "GridColumn2"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
-        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorvenda", "{0:n2}")})
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn2", "{0:n2}")})
+        Me.GridColumn2.UnboundExpression = "[total_estoque] * [precocusto]"
+        Me.GridColumn2.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn2.Visible = True
-        Me.GridColumn2.VisibleIndex = 10
+        Me.GridColumn2.VisibleIndex = 11
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Venda Estoque"
+        Me.GridColumn3.FieldName = "GridColumn3"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn3", "{0:n2}")})
+        Me.GridColumn3.UnboundExpression = "[total_estoque] * [precovenda]"
+        Me.GridColumn3.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 12
         '
         'GridColumn4
         '
-        Me.GridColumn4.Caption = ""
+        Me.GridColumn4.Caption = "Unb valorvenda"
+        Me.GridColumn4.FieldName = "unb_valorvenda"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "unb_valorvenda", "{0:n2}")})
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 10
         '
         'LookUpEdit1
         '

@@ -67,4 +67,28 @@ Public Class PromocoesTests
         End Using
     End Sub
 
+    ' The gift list's model search shows the average markup of the stock: its sale value over its cost.
+    <Fact>
+    Public Sub Modelos_da_lista_mostram_markup_medio_do_estoque()
+        Dim wc_marca As String = "MARCA MARKUP " & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO MARKUP', " & wn_marca & ", 1, 1, 1)")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precocusto, precovenda) values (" & wn_modelo & ", 1, 'PRETO', 10, 25)")
+        consulta("insert into produto (cod_modelocor, cod_tamanho) values (" & consulta("select max(codigo) as c from modelo_cor").Rows(0)("c") & ", 1)")
+        consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (1, " & consulta("select max(codigo) as c from produto").Rows(0)("c") & ", " & wn_modelo & ", 2)")
+        VariaveisPublicas.stUsuario.cod_tipo = 1
+        Using tm As New Windows.Forms.Timer With {.Interval = 200}, frm As New frmPR_ModelosEstoque
+            AddHandler tm.Tick, Sub() Windows.Forms.Application.OpenForms.OfType(Of frmMensagem).ToList().ForEach(Sub(m) m.cmdOk.PerformClick())
+            tm.Start()
+            frm.Show()
+            frm.optMarca.EditValue = 1
+            frm.LookUpEdit1.EditValue = wn_marca
+            frm.optLoja.EditValue = 2
+            frm.SimpleButton5.PerformClick()
+            Assert.Equal("2,50", frm.lblMarkupMedio.Text)
+        End Using
+    End Sub
+
 End Class
