@@ -205,6 +205,8 @@ insert into subcategoria (descricao) values ('GERAL')
 GO
 insert into colecao (descricao) values ('GERAL')
 GO
+insert into cor (descricao) values ('GERAL')
+GO
 insert into comprador (descricao) values ('GERAL')
 GO
 insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)

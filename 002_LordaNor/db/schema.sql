@@ -1440,6 +1440,7 @@ create table grade (
 )
 GO
 create table gradetamanho (
+  codigo int identity(1,1) primary key,
   cod_grade int,
   cod_tamanho int,
   qtde int
@@ -1726,8 +1727,8 @@ create table metas_loja_vendedor (
 GO
 create table modelo (
   codigo int identity(1,1) primary key,
-  ativo bit,
-  ativomp bit,
+  ativo bit default 1,
+  ativomp bit default 0,
   cod_categoria int,
   cod_colecao int,
   cod_genero int,
