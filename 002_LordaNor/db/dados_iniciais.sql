@@ -193,7 +193,7 @@ insert into grupo (codigo,comissaogrupo,descricao,mpdescricao) values (1,0,'GERA
 GO
 insert into marca (descricao) values ('GERAL')
 GO
-insert into categoria (descricao,pontos,tributos_aproximados) values ('GERAL',0,0)
+insert into categoria (descricao,ncmpadrao,pontos,tributos_aproximados) values ('GERAL','',0,0)
 GO
 insert into clientes_grupo1 (codigo,descricao) values (1,'GERAL')
 GO

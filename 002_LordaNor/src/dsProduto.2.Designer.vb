@@ -2225,6 +2225,7 @@ Partial Public Class dsProduto
             Me.Columns.Add("cod_regimeentrada", GetType(Integer))
             Me.Columns.Add("grade_vitrine", GetType(String))
             Me.Columns.Add("ncm", GetType(String))
+            Me.Columns.Add("tributos_aproximados", GetType(Decimal))
             Me.Columns.Add("cod_cor", GetType(Integer))
             Me.Columns.Add("cor_aux", GetType(String))
             Me.Columns.Add("precocusto", GetType(Decimal))

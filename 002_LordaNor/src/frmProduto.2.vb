@@ -135,6 +135,7 @@ Partial Public Class frmProduto
                         tbComparaModelo.Rows(0)("cod_colecao") = .Item("cod_colecao")
                         tbComparaModelo.Rows(0)("cod_unidade") = .Item("cod_unidade")
                         tbComparaModelo.Rows(0)("tributos_aproximados") = .Item("tributos_aproximados")
+                        tbComparaModelo.Rows(0)("ncm") = .Item("ncm")
                         tbComparaModelo.Rows(0)("cod_regimeentrada") = .Item("cod_regimeentrada")
                         tbComparaModelo.Rows(0)("grade_vitrine") = .Item("grade_vitrine")
                     End With

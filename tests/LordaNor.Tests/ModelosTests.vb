@@ -1,0 +1,156 @@
+' Models: a new model saved through the models list with its grade and colour, listed by the models report, edited again; the shipped category edited.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class ModelosTests
+
+    Public Sub New()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.cod_tipo = 1
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.wn_widthform = 1280
+        VariaveisPublicas.wn_heightform = 800
+        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
+    End Sub
+
+    Private Function consulta(wc_sql As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
+    End Function
+
+    Private Function carregando() As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name = "OnLoad")
+    End Function
+
+    ' Clicks the ribbon item; each modal screen that opens goes once to wp_tela, messages are answered and kept.
+    Private wl_mensagens As New List(Of String)
+    Private wl_vistas As New List(Of Form)
+    Private wp_atual As Action(Of Form)
+
+    Private Sub pela_ribbon(wc_item As String, wp_tela As Action(Of Form))
+        wl_vistas.Clear()
+        wp_atual = wp_tela
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, AddressOf responder
+            tm.Start()
+            Using frm As New frmInicial
+                GetType(frmInicial).GetMethod(wc_item & "_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+            End Using
+        End Using
+    End Sub
+
+    Private Sub responder(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is frmConfirma Then
+                CType(f, frmConfirma).cmdSim.PerformClick()
+            ElseIf TypeOf f Is frmMensagem Then
+                wl_mensagens.Add(wc_mensagem_corpo)
+                CType(f, frmMensagem).cmdOk.PerformClick()
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not wl_vistas.Contains(f) AndAlso Not TypeOf f Is frmAguardando AndAlso Not carregando() Then
+                wl_vistas.Add(f)
+                f.BeginInvoke(New Action(Sub()
+                                             wp_atual(f)
+                                             If Not f.IsDisposed Then f.Dispose()
+                                         End Sub))
+            End If
+        Next
+    End Sub
+
+    Private Sub escolher(campo As DevExpress.XtraEditors.BaseEdit, valor As Object)
+        campo.EditValue = valor
+        campo.DataBindings(0).WriteValue()
+    End Sub
+
+    Private Function botao(pai As Control, wc_texto As String) As Button
+        For Each c As Control In pai.Controls
+            If TypeOf c Is Button AndAlso c.Text = wc_texto Then Return c
+            Dim b = botao(c, wc_texto)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    Private Function primeiro(wc_tabela As String) As Object
+        Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
+    End Function
+
+    ' The grade button fills the sizes from the grade, the model is saved active and the report lists it by its brand;
+    ' opened again and saved unchanged, it is saved with no error.
+    <Fact>
+    Public Sub Modelo_novo_com_grade_listado_no_relatorio_e_salvo_de_novo()
+        Dim wc_marca As String = "MOD" & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN MODELOS', 'FORN MODELOS')")
+        If consulta("select count(*) as n from unidade").Rows(0)("n") = 0 Then consulta("insert into unidade (codigo, descricao) values (1, 'PAR')")
+        consulta("insert into grade (descricao, nome) values ('UNICO', '" & wc_marca & "')")
+        Dim wn_grade As Integer = consulta("select codigo from grade where nome='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (" & wn_grade & ", " & primeiro("tamanho") & ", 1)")
+        stProduto.cod_modelo = -1
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                CType(f, frmModelos).cmdNovoProduto.PerformClick()
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                Dim frm = CType(f, frmProduto)
+                                                frm.TextEdit1.Text = "TENIS " & wc_marca
+                                                escolher(frm.LookUpEdit1, wn_marca)
+                                                escolher(frm.LookUpEdit2, primeiro("grupo"))
+                                                escolher(frm.LookUpEdit3, primeiro("genero"))
+                                                escolher(frm.LookUpEdit6, primeiro("categoria"))
+                                                frm.LookUpEdit8.EditValue = wn_grade
+                                                frm.cmdBotaoGrade.PerformClick()
+                                                frm.cmbCor.EditValue = primeiro("cor")
+                                                frm.txtCor.Text = "PRETO"
+                                                frm.SimpleButton3.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Dim wc_lista As String = ""
+        pela_ribbon("BarButtonItem172", Sub(f)
+                                            If TypeOf f Is frmCR_ModeloCorGeral Then
+                                                Dim frm = CType(f, frmCR_ModeloCorGeral)
+                                                frm.LookUpEdit1.EditValue = wn_marca
+                                                frm.SimpleButton5.PerformClick()
+                                                For Each r As DataRow In frm.tbModelo_cor_geral.Rows
+                                                    wc_lista &= r("modelo_descricao").ToString & ":" & r("cor_aux").ToString & ";"
+                                                Next
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal("TENIS " & wc_marca & ":PRETO;", wc_lista)
+
+        Dim wn_modelo As Integer = stProduto.cod_modelo
+        stProduto.confirma = False
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                Dim frm = CType(f, frmModelos)
+                                                frm.filtrar_codigo_produto(wn_modelo)
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdEditarProduto.PerformClick()
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                CType(f, frmProduto).SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.True(stProduto.confirma)
+    End Sub
+
+    ' The shipped category opens in its edit screen.
+    <Fact>
+    Public Sub Categoria_inicial_abre_para_alterar()
+        Dim wc_descricao As String = ""
+        pela_ribbon("BarButtonItem214", Sub(f)
+                                            If TypeOf f Is frmCategorias Then
+                                                Dim frm = CType(f, frmCategorias)
+                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbCategoria.Rows.IndexOf(frm.tbCategoria.Select("descricao='GERAL'")(0)))
+                                                botao(frm, "Alterar").PerformClick()
+                                            ElseIf TypeOf f Is frmCategoriasManutencao Then
+                                                wc_descricao = CType(f, frmCategoriasManutencao).txtDescricao.Text
+                                            End If
+                                        End Sub)
+        Assert.Equal("GERAL", wc_descricao)
+    End Sub
+
+End Class
