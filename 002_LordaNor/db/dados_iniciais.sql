@@ -183,6 +183,8 @@ insert into a_ecivil (codigo,descricao) values (1,'GERAL')
 GO
 insert into a_sexo (codigo,descricao) values (1,'GERAL')
 GO
+insert into apoioendereco (codigo,descricao) values (1,'GERAL')
+GO
 insert into clientes_ecivil (codigo,descricao) values (1,'GERAL')
 GO
 insert into cp_formapagto (codigo,descricao) values (1,'GERAL')
