@@ -1240,7 +1240,7 @@ GO
 create table fornecedor_endereco (
   bairro varchar(100),
   cep varchar(100),
-  chave int identity(1,1) primary key,
+  chave int identity(1,1),
   cidade varchar(100),
   cidadeibge int,
   cnpj varchar(100),
