@@ -1,4 +1,4 @@
-' Models: a new model saved through the models list with its grade and colour, listed by the models report, edited again; the shipped category edited.
+' Models: a new model saved through the models list with its grade and colour, listed by the models report, its price seen there, edited again; the shipped category edited.
 Imports System.Windows.Forms
 Imports LordaNor
 
@@ -77,7 +77,7 @@ Public Class ModelosTests
     End Function
 
     ' The grade button fills the sizes from the grade, the model is saved active and the report lists it by its brand;
-    ' opened again and saved unchanged, it is saved with no error.
+    ' its price screen, opened from the report, is left unchanged; the model opened again and saved unchanged saves with no error.
     <Fact>
     Public Sub Modelo_novo_com_grade_listado_no_relatorio_e_salvo_de_novo()
         Dim wc_marca As String = "MOD" & Format(Now, "HHmmssfff")
@@ -116,10 +116,15 @@ Public Class ModelosTests
                                                 For Each r As DataRow In frm.tbModelo_cor_geral.Rows
                                                     wc_lista &= r("modelo_descricao").ToString & ":" & r("cor_aux").ToString & ";"
                                                 Next
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                botao(frm, "Preço Venda").PerformClick()
+                                            ElseIf TypeOf f Is frmConsultaPreco Then
+                                                botao(f, "Sair sem Alterar").PerformClick()
                                             End If
                                         End Sub)
         Assert.Equal("", String.Join(";", wl_mensagens))
         Assert.Equal("TENIS " & wc_marca & ":PRETO;", wc_lista)
+        Assert.Equal(0D, CDec(consulta("select precovenda from modelo_cor where cod_modelo=" & stProduto.cod_modelo).Rows(0)("precovenda")))
 
         Dim wn_modelo As Integer = stProduto.cod_modelo
         stProduto.confirma = False
