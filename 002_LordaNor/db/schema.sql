@@ -1240,7 +1240,7 @@ GO
 create table fornecedor_endereco (
   bairro varchar(100),
   cep varchar(100),
-  chave int,
+  chave int identity(1,1),
   cidade varchar(100),
   cidadeibge int,
   cnpj varchar(100),
@@ -1440,6 +1440,7 @@ create table grade (
 )
 GO
 create table gradetamanho (
+  codigo int identity(1,1) primary key,
   cod_grade int,
   cod_tamanho int,
   qtde int
@@ -1763,8 +1764,8 @@ create table modelo_cor (
   dtrecebeult date,
   eanok bit,
   pontos int,
-  precocusto decimal(18,4),
-  precovenda decimal(18,4),
+  precocusto decimal(18,4) default 0,
+  precovenda decimal(18,4) default 0,
   precoatacado decimal(18,4),
   precovendainicial decimal(18,4),
   precoparcelado decimal(18,4),
