@@ -67,6 +67,12 @@ insert into nfe_status (codigo,descricao) values (3,'EMITIDA')
 GO
 insert into nfe_status (codigo,descricao) values (4,'CANCELADA')
 GO
+insert into nfe_regime (codigo,descricao) values (1,'SIMPLES')
+GO
+insert into nfe_regime (codigo,descricao) values (2,'SUBLIMITE')
+GO
+insert into nfe_regime (codigo,descricao) values (3,'NORMAL')
+GO
 insert into acesso_principal (codigo,descricao) values (450415,'NOTA FISCAL - NF-e EMITIDAS')
 GO
 insert into acesso_principal (codigo,descricao) values (570547,'MARKETPLACE - AVANÇADO - FULFILLMENT - RETIRADA FULFILLMENT')
@@ -703,6 +709,8 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450110',450110,'NOTA FISCAL - NOTAS FISCAIS - REPOSITÓRIO NFE',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450111',450111,'NOTA FISCAL - NOTAS FISCAIS - NOTAS PENDENTES DE EMISSÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('450112',450112,'NOTA FISCAL - NOTAS FISCAIS - CFOP',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570126',570126,'MARKETPLACE - PEDIDOS MARKETPLACE - LOJA',1)
 GO

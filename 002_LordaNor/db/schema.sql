@@ -1648,9 +1648,9 @@ create table loja (
   ultnsu int,
   maxnsu int,
   horaliberasefaz datetime,
-  nfcedetalhada bit,
+  nfcedetalhada bit default 0,
   lojaimpressaocontrato int,
-  dadospfx varchar(max), senhapfx varchar(100), senhapfxcrypto varchar(200)
+  dadospfx varchar(max), senhapfx varchar(100), senhapfxcrypto varchar(200), idcsc varchar(100) default '', csc varchar(100) default '', linkqrcode varchar(200) default ''
 )
 GO
 create table loja_atualiza (
@@ -2334,6 +2334,7 @@ create table nfe_cfop (
   optbasesubpis int,
   opticmstabelanormal int,
   opticmstabelasimples int,
+  opticmstabelasub int,
   reduzpiscofins bit,
   s_cbenef varchar(15) default '',
   s_cofins_aliquota decimal(18,4),

@@ -1494,6 +1494,8 @@ Partial Module WebServiceLocal
     Public Function frmNFE_AtualizarEmissor(ByVal wn_registro As Integer, ByVal tbLoja As DataTable, ByVal tbDetalhe As DataTable) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim wn_codloja As Integer = wsb_salvar_linha(cm, "loja", tbLoja.Rows(0))
+                                           ' regime_tributario (read by the SPED screens) follows the chosen regime: 'N' for the normal regime (3), 'S' for the Simples.
+                                           wsb_exec(cm, "update loja set regime_tributario=case when cod_regime=3 then 'N' else 'S' end where codigo=@pcodigo", "pcodigo", wn_codloja)
                                            wsb_exec(cm, "delete from nfe_emissordetalhado where cod_loja=@pcod_loja", "pcod_loja", wn_codloja)
                                            For Each dr As DataRow In tbDetalhe.Rows
                                                wsb_exec(cm, "insert into nfe_emissordetalhado (cod_loja,estacao,cod_lojaesquema) values (@pcod_loja,@pestacao,@pcod_lojaesquema)", "pcod_loja", wn_codloja, "pestacao", dr("estacao"), "pcod_lojaesquema", dr("cod_lojaesquema"))

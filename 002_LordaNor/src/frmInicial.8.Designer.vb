@@ -480,6 +480,9 @@ Partial Class frmInicial
         Me.BarButtonItem229.Caption = "Notas Pendentes de Emissão"
         Me.BarButtonItem229.Tag = 450111
         Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem229)
+        Me.BarButtonItem317.Caption = "CFOP"
+        Me.BarButtonItem317.Tag = 450112
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem317)
         Me.RibbonPage8.Groups.Add(Me.RibbonPageGroup14)
         Me.RibbonPageGroup14.Text = "SAT / SPED"
         Me.BarButtonItem126.Caption = "Extrair Arquivos de Lote XML (SAT)"

@@ -622,6 +622,11 @@ Partial Public Class frmInicial
         frmNFE_Painel_Pendentes.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem317_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem317.ItemClick
+        stNFE.selecionar = False
+        frmNFE_cfop.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem126_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem126.ItemClick
         frmLoteXML.ShowDialog()
     End Sub

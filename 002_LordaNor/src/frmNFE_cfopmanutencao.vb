@@ -27,7 +27,7 @@ Partial Public Class frmNFE_cfopmanutencao
     End Function
 
 
-    Private Sub frmNFE_cfopmanutencao_Load(sender As Object, e As EventArgs)
+    Private Sub frmNFE_cfopmanutencao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This must run before either branch sets cmbFinalidade, so the lookup already holds the
         ' rows whose codigo the editor value has to match.
         criar_finalidades()
