@@ -1233,7 +1233,7 @@ Partial Module WebServiceLocal
 
     ' Table notas: the NF-e issued in the period, by issuer and CFOP (0 means all).
     Public Function frmMP_CarregarNotasEmitidas(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_emissor As Integer, ByVal wn_cfop As Integer) As DataSet
-        Dim wc_sql As String = "select nfe_cabec.*,cast(0 as decimal(18,2)) as adif,cast(0 as decimal(18,2)) as ainterestadual,cast(0 as decimal(18,2)) as ainterna,cast(0 as decimal(18,2)) as valorfcp from nfe_cabec where dtemissao>=@pinicio and dtemissao<@pfinal"
+        Dim wc_sql As String = "select nfe_cabec.*,cast(0 as decimal(18,2)) as adif,cast(0 as decimal(18,2)) as ainterestadual,cast(0 as decimal(18,2)) as ainterna,cast(0 as decimal(18,2)) as valorfcp,cast(0 as decimal(18,2)) as valorinterfcp,cast(0 as decimal(18,2)) as valordif from nfe_cabec where dtemissao>=@pinicio and dtemissao<@pfinal"
         If wn_emissor <> 0 Then wc_sql &= " and cod_emissor=@pemissor"
         If wn_cfop <> 0 Then wc_sql &= " and cod_cfop=@pcfop"
         Return wsb_conjunto(wn_registro, {"notas", wc_sql & " order by dtemissao"}, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pemissor", wn_emissor, "pcfop", wn_cfop)

@@ -1,4 +1,4 @@
-' The fiscal registers that the SPED and marketplace note screens read (CFOP, the issuer's tax regime), made through their own screens from the ribbon against the SQL Server stand-in.
+' The fiscal registers that the SPED and marketplace note screens read (CFOP, the issuer's tax regime), made through their own screens from the ribbon, and the marketplace notes list, against the SQL Server stand-in.
 Imports System.Windows.Forms
 Imports LordaNor
 
@@ -144,5 +144,24 @@ Public Class CadastrosFiscaisTests
         tbdetalhe.Columns.Add("cod_lojaesquema", GetType(Integer))
         Assert.True(CBool(WebServiceLocal.frmNFE_AtualizarEmissor(wn_wregcliente, tb, tbdetalhe).Rows(0)("vf")))
         Assert.Equal("S", consulta("select regime_tributario from loja where codigo=" & wn_loja).Rows(0)(0))
+    End Sub
+
+    ' The marketplace notes list works out each note's rate difference and poverty fund from its state's ICMS rates.
+    <Fact>
+    Public Sub Notas_do_marketplace_com_a_diferenca_de_aliquota()
+        Dim wn_cfop As Integer = 6108
+        If consulta("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza) values (" & wn_cfop & ", 'VENDA NAO CONTRIBUINTE', 'VENDA')")
+        If consulta("select codigo from nfe_estados where sigla='MG'").Rows.Count = 0 Then consulta("insert into nfe_estados (codigo, sigla, icms, icmslocal, icmsinter, fcp) values (9031, 'MG', 18, 18, 12, 2)")
+        Dim wc_cliente As String = "CLIENTE MP " & Format(Now, "HHmmssfff")
+        consulta("insert into nfe_cabec (nota, cod_status, cod_emissor, cod_cfop, tot_nota, dtemissao, d_estado, d_codpessoa, d_razaonfe) values (1, 3, 1, " & wn_cfop & ", 1000, '" & Format(Today, "yyyy-MM-dd") & "', 'MG', 1, '" & wc_cliente & "')")
+        Using frm As New frmMP_ConsultaNotas
+            frm.Show()
+            frm.radioCFOP.EditValue = 1
+            frm.LookUpEdit1.EditValue = wn_cfop
+            Assert.True(frm.filtrar_notas())
+            Dim lin = CType(frm.NfecabecBindingSource.DataSource, DataTable).Select("d_razaonfe='" & wc_cliente & "'")
+            Assert.Equal(60D, CDec(lin(0)("valorinterfcp")))
+            Assert.Equal(80D, CDec(lin(0)("valordif")))
+        End Using
     End Sub
 End Class
