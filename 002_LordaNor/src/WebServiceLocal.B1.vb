@@ -1233,7 +1233,7 @@ Partial Module WebServiceLocal
 
     ' Table notas: the NF-e issued in the period, by issuer and CFOP (0 means all).
     Public Function frmMP_CarregarNotasEmitidas(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_emissor As Integer, ByVal wn_cfop As Integer) As DataSet
-        Dim wc_sql As String = "select nfe_cabec.*,cast(0 as decimal(18,2)) as adif,cast(0 as decimal(18,2)) as ainterestadual,cast(0 as decimal(18,2)) as ainterna,cast(0 as decimal(18,2)) as valorfcp from nfe_cabec where dtemissao>=@pinicio and dtemissao<@pfinal"
+        Dim wc_sql As String = "select nfe_cabec.*,cast(0 as decimal(18,2)) as adif,cast(0 as decimal(18,2)) as ainterestadual,cast(0 as decimal(18,2)) as ainterna,cast(0 as decimal(18,2)) as valorfcp,cast(0 as decimal(18,2)) as valorinterfcp,cast(0 as decimal(18,2)) as valordif from nfe_cabec where dtemissao>=@pinicio and dtemissao<@pfinal"
         If wn_emissor <> 0 Then wc_sql &= " and cod_emissor=@pemissor"
         If wn_cfop <> 0 Then wc_sql &= " and cod_cfop=@pcfop"
         Return wsb_conjunto(wn_registro, {"notas", wc_sql & " order by dtemissao"}, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pemissor", wn_emissor, "pcfop", wn_cfop)
@@ -1494,6 +1494,8 @@ Partial Module WebServiceLocal
     Public Function frmNFE_AtualizarEmissor(ByVal wn_registro As Integer, ByVal tbLoja As DataTable, ByVal tbDetalhe As DataTable) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim wn_codloja As Integer = wsb_salvar_linha(cm, "loja", tbLoja.Rows(0))
+                                           ' regime_tributario (read by the SPED screens) follows the chosen regime: 'N' for the normal regime (3), 'S' for the Simples.
+                                           wsb_exec(cm, "update loja set regime_tributario=case when cod_regime=3 then 'N' else 'S' end where codigo=@pcodigo", "pcodigo", wn_codloja)
                                            wsb_exec(cm, "delete from nfe_emissordetalhado where cod_loja=@pcod_loja", "pcod_loja", wn_codloja)
                                            For Each dr As DataRow In tbDetalhe.Rows
                                                wsb_exec(cm, "insert into nfe_emissordetalhado (cod_loja,estacao,cod_lojaesquema) values (@pcod_loja,@pestacao,@pcod_lojaesquema)", "pcod_loja", wn_codloja, "pestacao", dr("estacao"), "pcod_lojaesquema", dr("cod_lojaesquema"))
