@@ -3,71 +3,7 @@ Imports System.Windows.Forms
 Imports LordaNor
 
 Public Class CadastrosFiscaisTests
-
-    Public Sub New()
-        System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        VariaveisPublicas.wc_tipoacesso = "D"
-        VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
-        VariaveisPublicas.stUsuario.cod_tipo = 1
-        VariaveisPublicas.stUsuario.codigo = 1
-        VariaveisPublicas.stUsuario.cod_loja = 0
-        VariaveisPublicas.wn_widthform = 1280
-        VariaveisPublicas.wn_heightform = 800
-    End Sub
-
-    Private Function consulta(wc_sql As String) As DataTable
-        Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
-    End Function
-
-    Private Function carregando() As Boolean
-        Return New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name = "OnLoad")
-    End Function
-
-    ' Clicks the ribbon item of the main window; every modal screen that opens goes once to wp_tela (which closes it),
-    ' the program's messages are answered Sim/Ok and their text kept in wl_mensagens.
-    Private wl_mensagens As New List(Of String)
-    Private wl_vistas As New List(Of Form)
-    Private wp_atual As Action(Of Form)
-
-    Private Sub pela_ribbon(wc_item As String, wp_tela As Action(Of Form))
-        wl_vistas.Clear()
-        wp_atual = wp_tela
-        Using tm As New Timer With {.Interval = 100}
-            AddHandler tm.Tick, AddressOf responder
-            tm.Start()
-            Using frm As New frmInicial
-                Dim wm = GetType(frmInicial).GetMethod(wc_item & "_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                wm.Invoke(frm, {Nothing, Nothing})
-            End Using
-        End Using
-    End Sub
-
-    Private Sub responder(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If TypeOf f Is frmConfirma Then
-                CType(f, frmConfirma).cmdSim.PerformClick()
-            ElseIf TypeOf f Is frmMensagem Then
-                wl_mensagens.Add(wc_mensagem_corpo)
-                CType(f, frmMensagem).cmdOk.PerformClick()
-            ElseIf f.Modal AndAlso f.Visible AndAlso Not wl_vistas.Contains(f) AndAlso Not TypeOf f Is frmAguardando AndAlso Not carregando() Then
-                wl_vistas.Add(f)
-                f.BeginInvoke(New Action(Sub()
-                                             wp_atual(f)
-                                             If Not f.IsDisposed Then f.Dispose()
-                                         End Sub))
-            End If
-        Next
-    End Sub
-
-    Private Function botao(pai As Control, wc_texto As String) As Button
-        For Each c As Control In pai.Controls
-            If TypeOf c Is Button AndAlso c.Text = wc_texto Then Return c
-            Dim b = botao(c, wc_texto)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
+    Inherits TesteRibbon
 
     ' The CFOP item opens the register in its register mode; a new CFOP starts from the screen's defaults and is stored.
     <Fact>
