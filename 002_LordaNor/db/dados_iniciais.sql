@@ -243,6 +243,22 @@ values (0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,
 GO
 insert into mp_pickparametros (codigo,l_ativo,l_impressao,l_mudastatus,l_recusa,r_ativo,r_impressao,r_mudastatus,r_recusa) values (1,0,1,0,0,0,1,0,0)
 GO
+insert into mp_atrib01 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib02 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib03 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib04 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib05 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib06 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib07 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
+insert into mp_atrib08 (codigo,descricao) values (1,'NÃO DEFINIDO')
+GO
 insert into nfce_parametros (codigo,baseini) values (1,'')
 GO
 -- Access control: one option per ribbon item of frmInicial (codigo = the item's Tag, description = page - group - caption).

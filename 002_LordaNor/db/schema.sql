@@ -1757,12 +1757,12 @@ create table modelo_atualiza (
 GO
 create table modelo_cor (
   codigo int identity(1,1) primary key,
-  ativomp bit,
+  ativomp bit default 0,
   cod_cor int,
   cod_modelo int,
   cor_aux varchar(100),
   dtrecebeult date,
-  eanok bit,
+  eanok bit default 0,
   pontos int,
   precocusto decimal(18,4) default 0,
   precovenda decimal(18,4) default 0,
@@ -1952,7 +1952,7 @@ create table mp_modelo (
   peso int,
   produtomp varchar(90),
   skuantigo varchar(100),
-  usarskuantigo bit,
+  usarskuantigo bit default 0,
   bloqueioeditar bit
 )
 GO
@@ -2008,6 +2008,13 @@ create table mp_parametros (
   ftp_senha varchar(100),
   ftp_usuario varchar(100),
   itemdanfeetiqueta varchar(100),
+  padraodescricao int,
+  garantia int,
+  garantiadescr varchar(100),
+  comprimento decimal(18,4),
+  largura decimal(18,4),
+  altura decimal(18,4),
+  peso decimal(18,4),
   margemdiferenciadalojas int,
   margempadraolojas int,
   msgsmspedidointerno varchar(100),

@@ -66,9 +66,9 @@ Partial Public Class frmMP_ProdutosManutencao
     ''' </summary>
     Public dsProduto As DataSet
     ''' <summary>
-    ''' This table stays Nothing until assigned, so any read before then must allow for Nothing.
+    ''' The photo links of the listing; Load adds its column on the first opening.
     ''' </summary>
-    Private tbLinksPai As DataTable
+    Private tbLinksPai As New DataTable
     ''' <summary>
     ''' As an Integer field this starts at 0 until code assigns it.
     ''' </summary>
