@@ -1881,7 +1881,7 @@ create table mp_canal (
   enviararquivoxml bit,
   descricaomp varchar(100),
   existerastreio bit,
-  nometabelasku varchar(100),
+  nometabelasku varchar(100) default '',
   bloqueiofatura bit,
   canal_ativo bit default 1
 )
@@ -2899,7 +2899,7 @@ create table produto (
   codbarras varchar(100),
   codean varchar(20),
   codproprio varchar(20),
-  estoquemp int,
+  estoquemp int default 0,
   sku varchar(100)
 )
 GO
