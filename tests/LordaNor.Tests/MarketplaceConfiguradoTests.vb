@@ -1,0 +1,126 @@
+' Marketplace screens once configured: a product listed through the marketplace product screen shows in
+' Listagem Geral de SKU and in Atualizar Estoque; a channel made in Canais de Venda lets Pedidos
+' Marketplace - Loja open. Through the ribbon and the screens' own handlers, against the SQL Server stand-in.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class MarketplaceConfiguradoTests
+    Inherits TesteRibbon
+
+    Private Function primeiro(wc_tabela As String) As Object
+        Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
+    End Function
+
+    Private Sub clicar(pai As Control, item As DevExpress.XtraNavBar.NavBarItem)
+        For Each c As Control In pai.Controls
+            Dim link = TryCast(c.Tag, DevExpress.XtraNavBar.NavBarItemLink)
+            If TypeOf c Is Button AndAlso link IsNot Nothing AndAlso link.Item Is item Then CType(c, Button).PerformClick() : Exit Sub
+            clicar(c, item)
+        Next
+    End Sub
+
+    ' A new model with its colour, listed through Listagem de Produtos and the product screen (which opens
+    ' on a new listing), is in Listagem Geral de SKU with its model as parent SKU; with 3 pairs in stock,
+    ' Atualizar Estoque lists it to send, nothing having been sent before.
+    <Fact>
+    Public Sub Produto_anunciado_no_SKU_e_no_estoque_a_enviar()
+        ' The marketplace parameters as Parametros Marketplace saves them, the shipped store virtual and using stock.
+        consulta("update mp_parametros set cod_lojavirtual=" & primeiro("loja") & ", padraodescricao=3, garantia=0, garantiadescr='', comprimento=0, largura=0, altura=0, peso=0, margempadrao=0, usarmargemdif='N', margemdif=0, igualarprecos=0")
+        consulta("update loja set ativo=1, usaestoquemp=1 where codigo=" & primeiro("loja"))
+        Dim wc_marca As String = "MP" & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN MP', 'FORN MP')")
+        If consulta("select count(*) as n from unidade").Rows(0)("n") = 0 Then consulta("insert into unidade (codigo, descricao) values (1, 'PAR')")
+        consulta("insert into grade (descricao, nome) values ('UNICO', '" & wc_marca & "')")
+        Dim wn_grade As Integer = consulta("select codigo from grade where nome='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into gradetamanho (cod_grade, cod_tamanho, qtde) values (" & wn_grade & ", " & primeiro("tamanho") & ", 1)")
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                CType(f, frmModelos).cmdNovoProduto.PerformClick()
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                Dim frm = CType(f, frmProduto)
+                                                frm.TextEdit1.Text = "TENIS " & wc_marca
+                                                escolher(frm.LookUpEdit1, wn_marca)
+                                                escolher(frm.LookUpEdit2, primeiro("grupo"))
+                                                escolher(frm.LookUpEdit3, primeiro("genero"))
+                                                escolher(frm.LookUpEdit6, primeiro("categoria"))
+                                                frm.LookUpEdit8.EditValue = wn_grade
+                                                frm.cmdBotaoGrade.PerformClick()
+                                                frm.cmbCor.EditValue = primeiro("cor")
+                                                frm.txtCor.Text = "PRETO"
+                                                frm.SimpleButton3.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Dim wn_modelo As Integer = stProduto.cod_modelo
+
+        pela_ribbon("BarButtonItem140", Sub(f)
+                                            If TypeOf f Is frmMP_Estoque Then
+                                                Dim frm = CType(f, frmMP_Estoque)
+                                                frm.LookUpEdit1.EditValue = wn_marca
+                                                frm.optEAN.EditValue = 3
+                                                frm.SimpleButton5.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                clicar(frm, frm.navIncluirEditar)
+                                            ElseIf TypeOf f Is frmMP_ProdutosManutencao Then
+                                                Dim frm = CType(f, frmMP_ProdutosManutencao)
+                                                frm.SimpleButton4.PerformClick()
+                                                clicar(frm, frm.navSalvar)
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal("TENIS " & wc_marca, consulta("select produtomp from mp_modelo where cod_modelo=" & wn_modelo).Rows(0)(0).ToString, ignoreCase:=True)
+
+        Dim wc_sku As String = ""
+        pela_ribbon("BarButtonItem141", Sub(f)
+                                            Dim tb As DataTable = CType(CType(f, frmMP_ProdutosAtrelamentoGeral).AtrelamentoprodutosBindingSource.DataSource, DataTable)
+                                            wc_sku = String.Join(";", tb.Select("cod_modelo=" & wn_modelo).Select(Function(r) r("sku_pai").ToString))
+                                        End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal(wn_modelo.ToString, wc_sku)
+
+        Dim wn_produto As Integer = consulta("select produto.codigo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & wn_modelo).Rows(0)(0)
+        consulta("insert into estoque (cod_loja, cod_produto, qtde) values (" & primeiro("loja") & ", " & wn_produto & ", 3)")
+        Dim wn_diferenca As Object = Nothing
+        pela_ribbon("BarButtonItem131", Sub(f)
+                                            Dim frm = CType(f, frmMP_AtualizarEstoque)
+                                            frm.SimpleButton1.PerformClick()
+                                            Dim tb As DataTable = CType(frm.AtualizarestoqueBindingSource.DataSource, DataTable)
+                                            wn_diferenca = tb.Select("codigo=" & wn_produto)(0)("qtddiferenca")
+                                        End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal(-3, CInt(wn_diferenca))
+    End Sub
+
+    ' A channel included in Canais de Venda (by the VELMEREX user) has no SKU table name, which
+    ' Pedidos Marketplace - Loja takes as "items": the screen opens and lists.
+    <Fact>
+    Public Sub Canal_incluido_abre_pedidos_da_loja()
+        consulta("update mp_parametros set cod_lojavirtual=" & primeiro("loja") & ", mp_avancado=0")
+        Dim wn_canal As Integer = consulta("select isnull(max(codigo),0)+1 as c from mp_canal").Rows(0)("c")
+        stUsuario.descricao = "VELMEREX"
+        pela_ribbon("BarButtonItem132", Sub(f)
+                                            If TypeOf f Is frmMP_Canal Then
+                                                clicar(f, CType(f, frmMP_Canal).navIncluir)
+                                            ElseIf TypeOf f Is frmMP_CanalIncluir Then
+                                                Dim frm = CType(f, frmMP_CanalIncluir)
+                                                frm.spinCodigo.Value = wn_canal
+                                                frm.txtDescricao.Text = "CANAL " & wn_canal
+                                                frm.txtDescricaoMP.Text = "canal" & wn_canal
+                                                frm.cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        stUsuario.descricao = "ADMIN"
+        Assert.Equal(1, consulta("select count(*) from mp_canal where codigo=" & wn_canal).Rows(0)(0))
+
+        Dim wl_aberta As Boolean = False
+        pela_ribbon("BarButtonItem224", Sub(f)
+                                            wl_aberta = TypeOf f Is frmMP_PedidosLoja
+                                            CType(f, frmMP_PedidosLoja).SimpleButton5.PerformClick()
+                                        End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.True(wl_aberta)
+    End Sub
+
+End Class
