@@ -2045,7 +2045,7 @@ create table mp_parametros (
   margempadrao decimal(18,4),
   margemdif decimal(18,4),
   percentualdivergencia decimal(18,4),
-  campo_originalid int
+  campo_originalid int default 1
 )
 GO
 create table mp_pedido (

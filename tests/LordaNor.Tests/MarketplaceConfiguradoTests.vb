@@ -94,7 +94,8 @@ Public Class MarketplaceConfiguradoTests
     End Sub
 
     ' A channel included in Canais de Venda (by the VELMEREX user) has no SKU table name, which
-    ' Pedidos Marketplace - Loja takes as "items": the screen opens and lists.
+    ' Pedidos Marketplace - Loja takes as "items": the screen opens and lists; the orders screen opens
+    ' with the shipped way of reading the order id.
     <Fact>
     Public Sub Canal_incluido_abre_pedidos_da_loja()
         consulta("update mp_parametros set cod_lojavirtual=" & primeiro("loja") & ", mp_avancado=0")
@@ -121,6 +122,21 @@ Public Class MarketplaceConfiguradoTests
                                         End Sub)
         Assert.Equal("", String.Join(" | ", wl_mensagens))
         Assert.True(wl_aberta)
+
+        consulta("update mp_parametros set campo_originalid=default")
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of frmMensagem)().ToList()
+                                        wl_mensagens.Add(wc_mensagem_corpo)
+                                        f.cmdOk.PerformClick()
+                                    Next
+                                End Sub
+            tm.Start()
+            Using frm As New frmMP_Pedidos
+                frm.Show()
+            End Using
+        End Using
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
     End Sub
 
 End Class
