@@ -259,6 +259,12 @@ insert into mp_atrib07 (codigo,descricao) values (1,'NÃO DEFINIDO')
 GO
 insert into mp_atrib08 (codigo,descricao) values (1,'NÃO DEFINIDO')
 GO
+insert into repositorio_nfe_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into repositorio_nfe_status (codigo,descricao) values (2,'CONCILIADO')
+GO
+insert into repositorio_nfe_status (codigo,descricao) values (5,'RECEBIDO')
+GO
 insert into nfce_parametros (codigo,baseini) values (1,'')
 GO
 -- Access control: one option per ribbon item of frmInicial (codigo = the item's Tag, description = page - group - caption).

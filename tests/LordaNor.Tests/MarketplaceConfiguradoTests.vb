@@ -1,6 +1,6 @@
 ' Marketplace screens once configured: a product listed through the marketplace product screen shows in
 ' Listagem Geral de SKU and in Atualizar Estoque; a channel made in Canais de Venda lets Pedidos
-' Marketplace - Loja open. Through the ribbon and the screens' own handlers, against the SQL Server stand-in.
+' Marketplace - Loja open; Conciliar XML de Pedido de Compra lists its statuses. Through the ribbon and the screens' own handlers, against the SQL Server stand-in.
 Imports System.Windows.Forms
 Imports LordaNor
 
@@ -137,6 +137,20 @@ Public Class MarketplaceConfiguradoTests
             End Using
         End Using
         Assert.Equal("", String.Join(" | ", wl_mensagens))
+    End Sub
+
+    ' With receiving set to XML reconciliation (Outros Parâmetros), Conciliar XML de Pedido de Compra opens
+    ' on the pending XMLs, its status list naming the statuses the screen checks.
+    <Fact>
+    Public Sub Conciliar_XML_abre_com_os_status()
+        consulta("update parametros set recebimentocompleto='C'")
+        Dim wc_status As String = ""
+        pela_ribbon("BarButtonItem41", Sub(f)
+                                           Dim frm = CType(f, frmCompraXML)
+                                           wc_status = String.Join(";", CType(frm.RepositorionfestatusBindingSource.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("codigo") & "=" & r("descricao")))
+                                       End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal("1=PENDENTE;2=CONCILIADO;5=RECEBIDO", wc_status)
     End Sub
 
 End Class
