@@ -243,21 +243,21 @@ values (0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,
 GO
 insert into mp_pickparametros (codigo,l_ativo,l_impressao,l_mudastatus,l_recusa,r_ativo,r_impressao,r_mudastatus,r_recusa) values (1,0,1,0,0,0,1,0,0)
 GO
-insert into mp_atrib01 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib01 (descricao) values ('')
 GO
-insert into mp_atrib02 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib02 (descricao) values ('')
 GO
-insert into mp_atrib03 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib03 (descricao) values ('')
 GO
-insert into mp_atrib04 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib04 (descricao) values ('')
 GO
-insert into mp_atrib05 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib05 (descricao) values ('')
 GO
-insert into mp_atrib06 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib06 (descricao) values ('')
 GO
-insert into mp_atrib07 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib07 (descricao) values ('')
 GO
-insert into mp_atrib08 (codigo,descricao) values (1,'NÃO DEFINIDO')
+insert into mp_atrib08 (descricao) values ('')
 GO
 insert into repositorio_nfe_status (codigo,descricao) values (1,'PENDENTE')
 GO

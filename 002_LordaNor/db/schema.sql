@@ -1804,42 +1804,42 @@ create table modelo_cor_fotos_atualiza (
 )
 GO
 create table mp_atrib01 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib02 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib03 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib04 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib05 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib06 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib07 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table mp_atrib08 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO

@@ -998,4 +998,10 @@ Partial Public Class frmInicial
         frmCadastroPD.ShowDialog()
     End Sub
 
+    ' The marketplace attributes that the parameters name (captions set at login): the generic register of mp_atrib01-08; code 1, the empty attribute, stays.
+    Private Sub ribatrib_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribatrib01.ItemClick, ribatrib02.ItemClick, ribatrib03.ItemClick, ribatrib04.ItemClick, ribatrib05.ItemClick, ribatrib06.ItemClick, ribatrib07.ItemClick, ribatrib08.ItemClick
+        Dim wn_atrib As Integer = Array.IndexOf({ribatrib01, ribatrib02, ribatrib03, ribatrib04, ribatrib05, ribatrib06, ribatrib07, ribatrib08}, e.Item) + 1
+        chamar_cadastro_padrao("mp_atrib0" & wn_atrib, "codigo", "descricao", "descricao", "", e.Item.Caption, 100, False, False, False, False, True)
+    End Sub
+
 End Class

@@ -153,4 +153,24 @@ Public Class MarketplaceConfiguradoTests
         Assert.Equal("1=PENDENTE;2=CONCILIADO;5=RECEBIDO", wc_status)
     End Sub
 
+    ' An attribute named in the marketplace parameters opens its register from the ribbon, titled with its name, and a value is added.
+    <Fact>
+    Public Sub Atributo_nomeado_cadastrado_pela_ribbon()
+        consulta("update mp_parametros set nomeatrib01='TECIDO'")
+        Dim wc_valor As String = "LINHO " & Format(Now, "HHmmssfff")
+        Dim wc_titulo As String = ""
+        pela_ribbon("ribatrib01", Sub(f)
+                                      If TypeOf f Is frmCadastroPadrao Then
+                                          wc_titulo = f.Text
+                                          clicar(f, CType(f, frmCadastroPadrao).navIncluir)
+                                      ElseIf TypeOf f Is frmCadastroPadraoManutencao Then
+                                          CType(f, frmCadastroPadraoManutencao).txtDescricao.Text = wc_valor
+                                          CType(f, frmCadastroPadraoManutencao).cmdConfirma.PerformClick()
+                                      End If
+                                  End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal("TECIDO", wc_titulo)
+        Assert.Equal(1, consulta("select count(*) as n from mp_atrib01 where descricao='" & wc_valor & "'").Rows(0)("n"))
+    End Sub
+
 End Class

@@ -39,8 +39,7 @@ Public MustInherit Class TesteRibbon
             AddHandler tm.Tick, AddressOf responder
             tm.Start()
             Using frm As New frmInicial
-                Dim wm = GetType(frmInicial).GetMethod(wc_item & "_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                wm.Invoke(frm, {Nothing, Nothing})
+                CType(GetType(frmInicial).GetProperty(wc_item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
             End Using
         End Using
     End Sub
