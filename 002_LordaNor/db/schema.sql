@@ -3455,7 +3455,7 @@ create table venda_movimento_atualiza (
 GO
 create table venda_pagto (
   codigo int identity(1,1) primary key,
-  cashback decimal(18,4),
+  cashback decimal(18,4) default 0,
   cod_adm int,
   cod_bandeiraconcilia int,
   cod_grupo int,
