@@ -282,7 +282,7 @@ GO
 create table clientes (
   codigo int identity(1,1) primary key,
   bairro varchar(40),
-  bloqueiosms bit,
+  bloqueiosms bit default 0,
   celvalidado bit,
   cep varchar(9),
   cidade varchar(40),

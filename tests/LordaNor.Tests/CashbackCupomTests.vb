@@ -18,6 +18,10 @@ Public Class CashbackCupomTests
         frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
     End Sub
 
+    Private Function ctl(frm As Form, wc_nome As String) As Object
+        Return frm.GetType().GetProperty(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+
     <Fact>
     Public Sub Credito_cashback_gerado_para_venda_do_cliente_e_enviado_por_sms()
         ' The SMS account has no screen in the program; the sale, its payment and the customer come from the tills.
@@ -80,6 +84,67 @@ Public Class CashbackCupomTests
         Dim tbCb As DataTable = consulta("select cod_status,vlemissao from cb_cabec where cod_cliente=" & wn_cliente)
         Assert.Equal(1, tbCb.Rows.Count)
         Assert.Equal(10D, CDec(tbCb.Rows(0)("vlemissao")))
+    End Sub
+
+    ' Controle de Cashback and Controle de Cupom de Desconto list the open credits of their kind (status filter); a coupon is sent again with a message made in its parameters screen.
+    <Fact>
+    Public Sub Controles_listam_cashback_e_cupom_em_aberto()
+        gravar("update cb_parametros set usuario='LORDANOR',senha='1234',limite=100,limitemaximo=200")
+        VariaveisPublicas.stSMS.sms_api = True
+        pela_ribbon("BarButtonItem64", Sub(f)
+                                           If TypeOf f Is frmCDESC_Parametros Then
+                                               nav(f, "navNovoTexto")
+                                           ElseIf TypeOf f Is frmCDESC_MensagemManutencao Then
+                                               Dim frm = CType(f, frmCDESC_MensagemManutencao)
+                                               frm.txtDescricao.Text = "LEMBRETE CUPOM"
+                                               frm.txtTexto.Text = "CBNOME seu cupom de CBVALOR, codigo CBCODIGO, vale ate CBVALIDADE"
+                                               frm.cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        ' The customer as its screen saves it (bloqueiosms left out).
+        gravar("insert into clientes (nome,fonecelular) values ('CLIENTE CTRL','11933334444')")
+        Dim wn_cliente As Integer = consulta("select max(codigo) from clientes").Rows(0)(0)
+        ' The credits as Gerar Crédito Cashback and Gerar Cupom record them.
+        Dim tbVendas As New DataTable("vendas")
+        tbVendas.Columns.Add("codigo", GetType(Integer))
+        Assert.True(WebServiceLocal.CB_RegistrarLordaNor(1, wn_cliente, "111111", "11933334444", 7.5F, 1, 1, 1, 30, 1, tbVendas).Rows(0)("vf"))
+        Assert.True(WebServiceLocal.CDESC_RegistrarLordaNor(1, wn_cliente, "222222", "11933334444", 10, 2, 1, 1, 30, 1, 0).Rows(0)("vf"))
+        Assert.True(WebServiceLocal.CDESC_RegistrarLordaNor(1, wn_cliente, "333333", "11933334444", 25, 3, 1, 1, 30, 1, 0).Rows(0)("vf"))
+
+        Dim wl_codigos As New List(Of String)
+        Dim wc_retorno As String = ""
+        For Each wc_item As String In {"BarButtonItem227", "BarButtonItem233", "BarButtonItem234"}
+            pela_ribbon(wc_item, Sub(f)
+                                     If TypeOf f Is frmCB_Administrar Or TypeOf f Is frmCDESC_Administrar Then
+                                         Try
+                                             ctl(f, "opTipoFiltro").EditValue = 1
+                                             For Each wc_opcao As String In {"optEmissao", "optValidade", "optDias", "optComprasPeriodo"}
+                                                 ctl(f, wc_opcao).EditValue = 2
+                                             Next
+                                             ctl(f, "optStatus").EditValue = 1
+                                             ctl(f, "cmbStatus").EditValue = 1
+                                             ctl(f, "SimpleButton8").PerformClick()
+                                             For Each r As DataRow In CType(ctl(f, "CbadministrarBindingSource").DataSource, DataTable).Select("cod_cliente=" & wn_cliente)
+                                                 wl_codigos.Add(r("codigocb").ToString)
+                                                 If wc_item = "BarButtonItem233" Then
+                                                     r("ok") = True
+                                                     nav(f, "cmdEnviarSMS")
+                                                     wc_retorno = r("retorno").ToString
+                                                 End If
+                                             Next
+                                         Catch ex As Exception
+                                             wl_mensagens.Add(If(ex.InnerException, ex).ToString)
+                                         End Try
+                                     ElseIf TypeOf f Is frmCB_SelecionarTexto Then
+                                         CType(f, frmCB_SelecionarTexto).cmdConfirma.PerformClick()
+                                     End If
+                                 End Sub)
+        Next
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal("111111;222222;333333", String.Join(";", wl_codigos))
+        Assert.Equal("000", wc_retorno)
+        ' One message when the coupon was recorded, one for the reminder.
+        Assert.Equal(2, consulta("select count(*) from cb_mensagem inner join cb_cabec on cb_mensagem.cod_cabec=cb_cabec.codigo where cb_cabec.codigocb='222222' and cb_cabec.cod_cliente=" & wn_cliente).Rows(0)(0))
     End Sub
 
 End Class
