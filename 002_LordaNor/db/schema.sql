@@ -282,7 +282,7 @@ GO
 create table clientes (
   codigo int identity(1,1) primary key,
   bairro varchar(40),
-  bloqueiosms bit,
+  bloqueiosms bit default 0,
   celvalidado bit,
   cep varchar(9),
   cidade varchar(40),
@@ -3462,7 +3462,7 @@ create table venda_movimento_atualiza (
 GO
 create table venda_pagto (
   codigo int identity(1,1) primary key,
-  cashback decimal(18,4),
+  cashback decimal(18,4) default 0,
   cod_adm int,
   cod_bandeiraconcilia int,
   cod_grupo int,
