@@ -733,3 +733,72 @@ GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
 GO
+
+-- Estados (sigla, nome, código IBGE da UF) e alíquotas por estado (zeradas até o usuário informar).
+insert into a_estado (codigo,sigla,descricao,codigoufibge) values
+(1,'AC','Acre',12),
+(2,'AL','Alagoas',27),
+(3,'AM','Amazonas',13),
+(4,'AP','Amapá',16),
+(5,'BA','Bahia',29),
+(6,'CE','Ceará',23),
+(7,'DF','Distrito Federal',53),
+(8,'ES','Espírito Santo',32),
+(9,'GO','Goiás',52),
+(10,'MA','Maranhão',21),
+(11,'MG','Minas Gerais',31),
+(12,'MS','Mato Grosso do Sul',50),
+(13,'MT','Mato Grosso',51),
+(14,'PA','Pará',15),
+(15,'PB','Paraíba',25),
+(16,'PE','Pernambuco',26),
+(17,'PI','Piauí',22),
+(18,'PR','Paraná',41),
+(19,'RJ','Rio de Janeiro',33),
+(20,'RN','Rio Grande do Norte',24),
+(21,'RO','Rondônia',11),
+(22,'RR','Roraima',14),
+(23,'RS','Rio Grande do Sul',43),
+(24,'SC','Santa Catarina',42),
+(25,'SE','Sergipe',28),
+(26,'SP','São Paulo',35),
+(27,'TO','Tocantins',17)
+GO
+insert into nfe_estados (codigo,sigla,icms,icmslocal,icmsinter,ainterna,ainterestadual,adif,fcp,valorfcp,valorinterfcp,valordif,icmsdevolucao) values
+(1,'AC',0,0,0,0,0,0,0,0,0,0,0),
+(2,'AL',0,0,0,0,0,0,0,0,0,0,0),
+(3,'AM',0,0,0,0,0,0,0,0,0,0,0),
+(4,'AP',0,0,0,0,0,0,0,0,0,0,0),
+(5,'BA',0,0,0,0,0,0,0,0,0,0,0),
+(6,'CE',0,0,0,0,0,0,0,0,0,0,0),
+(7,'DF',0,0,0,0,0,0,0,0,0,0,0),
+(8,'ES',0,0,0,0,0,0,0,0,0,0,0),
+(9,'GO',0,0,0,0,0,0,0,0,0,0,0),
+(10,'MA',0,0,0,0,0,0,0,0,0,0,0),
+(11,'MG',0,0,0,0,0,0,0,0,0,0,0),
+(12,'MS',0,0,0,0,0,0,0,0,0,0,0),
+(13,'MT',0,0,0,0,0,0,0,0,0,0,0),
+(14,'PA',0,0,0,0,0,0,0,0,0,0,0),
+(15,'PB',0,0,0,0,0,0,0,0,0,0,0),
+(16,'PE',0,0,0,0,0,0,0,0,0,0,0),
+(17,'PI',0,0,0,0,0,0,0,0,0,0,0),
+(18,'PR',0,0,0,0,0,0,0,0,0,0,0),
+(19,'RJ',0,0,0,0,0,0,0,0,0,0,0),
+(20,'RN',0,0,0,0,0,0,0,0,0,0,0),
+(21,'RO',0,0,0,0,0,0,0,0,0,0,0),
+(22,'RR',0,0,0,0,0,0,0,0,0,0,0),
+(23,'RS',0,0,0,0,0,0,0,0,0,0,0),
+(24,'SC',0,0,0,0,0,0,0,0,0,0,0),
+(25,'SE',0,0,0,0,0,0,0,0,0,0,0),
+(26,'SP',0,0,0,0,0,0,0,0,0,0,0),
+(27,'TO',0,0,0,0,0,0,0,0,0,0,0)
+GO
+-- Modalidade do frete: o código vai como modFrete no XML da NF-e.
+insert into nfe_frete (codigo,descricao) values
+(0,'Por conta do remetente (CIF)'),
+(1,'Por conta do destinatário (FOB)'),
+(2,'Por conta de terceiros'),
+(3,'Transporte próprio do remetente'),
+(4,'Transporte próprio do destinatário'),
+(9,'Sem ocorrência de transporte')
+GO

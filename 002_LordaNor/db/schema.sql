@@ -14,7 +14,8 @@ GO
 create table a_estado (
   codigo int primary key,
   sigla varchar(2),
-  descricao varchar(50)
+  descricao varchar(50),
+  codigoufibge int
 )
 GO
 create table a_fone (
@@ -1990,7 +1991,11 @@ create table mp_parametros (
   auto_redirecinar_recusas bit,
   canallojas int,
   cancelamentofullautomatico bit default 0,
+  cfopdentro int,
+  cfopdentrost int,
   cfopdentroe varchar(100),
+  cfopfora int,
+  cfopforast int,
   cfopforae varchar(100),
   cod_formapagto int,
   cod_lojavirtual int,
@@ -2413,7 +2418,8 @@ create table nfe_estados (
   fcp decimal(18,4),
   valorfcp decimal(18,4),
   valorinterfcp decimal(18,4),
-  valordif decimal(18,4)
+  valordif decimal(18,4),
+  icmsdevolucao decimal(18,4)
 )
 GO
 create table nfe_frete (
