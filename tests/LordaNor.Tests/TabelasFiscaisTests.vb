@@ -40,11 +40,11 @@ Public Class TabelasFiscaisTests
     ' Salvar of frmMP_Parametros stores the four sale CFOPs and the screen shows them again.
     <Fact>
     Public Sub Parametros_marketplace_gravam_as_CFOPs_de_venda()
-        For Each wn In {95102, 95405, 96102, 96404}
+        For Each wn In {93102, 93405, 94102, 94404}
             If sql("select codigo from nfe_cfop where codigo=" & wn).Rows.Count = 0 Then sql("insert into nfe_cfop (codigo, descricao, natureza) values (" & wn & ", 'CFOP " & wn & "', 'VENDA')")
         Next
         If sql("select codigo from venda_pagto").Rows.Count = 0 Then sql("insert into venda_pagto (descricao) values ('MARKETPLACE')")
-        sql("update mp_parametros set nomeatrib01='A1', nomeatrib02='A2', nomeatrib03='A3', nomeatrib04='A4', nomeatrib05='A5', nomeatrib06='A6', nomeatrib07='A7', nomeatrib08='A8', cod_lojavirtual=1, cfopdentroe='95102', cfopforae='96102'")
+        sql("update mp_parametros set nomeatrib01='A1', nomeatrib02='A2', nomeatrib03='A3', nomeatrib04='A4', nomeatrib05='A5', nomeatrib06='A6', nomeatrib07='A7', nomeatrib08='A8', cod_lojavirtual=1, cfopdentroe='93102', cfopforae='94102'")
         sql("update mp_parametros set cod_formapagto=(select min(codigo) from venda_pagto)")
 
         Using tm As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -57,19 +57,19 @@ Public Class TabelasFiscaisTests
             tm.Start()
             Using frm As New frmMP_Parametros
                 frm.Show()
-                frm.cmbCFOPDentro.EditValue = 95102
-                frm.cmbCFOPDentrost.EditValue = 95405
-                frm.cmbCFOPFora.EditValue = 96102
-                frm.cmbCFOPForast.EditValue = 96404
+                frm.cmbCFOPDentro.EditValue = 93102
+                frm.cmbCFOPDentrost.EditValue = 93405
+                frm.cmbCFOPFora.EditValue = 94102
+                frm.cmbCFOPForast.EditValue = 94404
                 System.Windows.Forms.Application.DoEvents()
                 frm.GetType().GetMethod("navSalvar_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {frm.navSalvar, Nothing})
                 Assert.True(frm.IsDisposed, String.Join(" | ", wc_mensagens))
             End Using
             Dim par As DataRow = sql("select cfopdentro, cfopdentrost, cfopfora, cfopforast from mp_parametros").Rows(0)
-            Assert.Equal({95102, 95405, 96102, 96404}, {CInt(par("cfopdentro")), CInt(par("cfopdentrost")), CInt(par("cfopfora")), CInt(par("cfopforast"))})
+            Assert.Equal({93102, 93405, 94102, 94404}, {CInt(par("cfopdentro")), CInt(par("cfopdentrost")), CInt(par("cfopfora")), CInt(par("cfopforast"))})
             Using frm As New frmMP_Parametros
                 frm.Show()
-                Assert.Equal(96404, CInt(frm.cmbCFOPForast.EditValue))
+                Assert.Equal(94404, CInt(frm.cmbCFOPForast.EditValue))
             End Using
         End Using
     End Sub
