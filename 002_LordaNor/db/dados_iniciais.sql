@@ -756,7 +756,7 @@ GO
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
 GO
 
--- Estados (sigla, nome, código IBGE da UF) e alíquotas por estado (zeradas até o usuário informar).
+-- The states (abbreviation, name, IBGE code) and their rates, 0 until the user sets them.
 insert into a_estado (codigo,sigla,descricao,codigoufibge) values
 (1,'AC','Acre',12),
 (2,'AL','Alagoas',27),

@@ -87,7 +87,7 @@ Public Class CadastrosFiscaisTests
     Public Sub Notas_do_marketplace_com_a_diferenca_de_aliquota()
         Dim wn_cfop As Integer = 6108
         If consulta("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then consulta("insert into nfe_cfop (codigo, descricao, natureza) values (" & wn_cfop & ", 'VENDA NAO CONTRIBUINTE', 'VENDA')")
-        If consulta("select codigo from nfe_estados where sigla='MG'").Rows.Count = 0 Then consulta("insert into nfe_estados (codigo, sigla, icms, icmslocal, icmsinter, fcp) values (9031, 'MG', 18, 18, 12, 2)")
+        consulta("update nfe_estados set icms=18, icmslocal=18, icmsinter=12, fcp=2 where sigla='MG'")
         Dim wc_cliente As String = "CLIENTE MP " & Format(Now, "HHmmssfff")
         consulta("insert into nfe_cabec (nota, cod_status, cod_emissor, cod_cfop, tot_nota, dtemissao, d_estado, d_codpessoa, d_razaonfe) values (1, 3, 1, " & wn_cfop & ", 1000, '" & Format(Today, "yyyy-MM-dd") & "', 'MG', 1, '" & wc_cliente & "')")
         Using frm As New frmMP_ConsultaNotas

@@ -37,14 +37,8 @@ Public Class NFENotaTests
                 "values (" & wn_cfop & ", 'VENDA TESTE', 'VENDA DE MERCADORIA', 0, 12, '00', '20', 0, '53', 1, '01', 3, '01', 1, 1, 'OBS UM', '', ' OBS TRES ', '')")
         End If
         For Each wc_uf As String In {"SP", "RJ"}
-            If sql("select codigo from a_estado where sigla='" & wc_uf & "'").Rows.Count = 0 Then
-                sql("insert into a_estado (codigo, sigla, descricao) values (" & If(wc_uf = "SP", 9035, 9033) & ", '" & wc_uf & "', '" & wc_uf & "')")
-            End If
-            If sql("select codigo from nfe_estados where sigla='" & wc_uf & "'").Rows.Count = 0 Then
-                sql("insert into nfe_estados (codigo, sigla, icms) values (" & If(wc_uf = "SP", 9035, 9033) & ", '" & wc_uf & "', " & If(wc_uf = "SP", 18, 20) & ")")
-            End If
+            sql("update nfe_estados set icms=" & If(wc_uf = "SP", 18, 20) & " where sigla='" & wc_uf & "'")
         Next
-        If sql("select codigo from nfe_frete where codigo=9").Rows.Count = 0 Then sql("insert into nfe_frete (codigo, descricao) values (9, 'SEM FRETE')")
         If sql("select descricaoitemnfe from parametros").Rows.Count = 0 Then sql("insert into parametros (descricaoitemnfe) values (1)")
         sql("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
         Return sql("select max(codigo) as codigo from loja").Rows(0)("codigo")
