@@ -17,6 +17,9 @@ insert into usuario_tipo (codigo,descricao,marcar) values (1,'ADMINISTRADOR',0)
 GO
 insert into usuario_tipo (codigo,descricao,marcar) values (2,'USUÁRIO',0)
 GO
+-- Types above 40 are store users (frmUsuariosNovo gives them a store).
+insert into usuario_tipo (codigo,descricao,marcar) values (50,'USUÁRIO LOJA',0)
+GO
 -- ADMIN: password as Senhas.criptografa(senha, strzeron(codigo, 4)) stores it for codigo 1.
 insert into usuario (descricao,cod_tipo,senha,ativo,cod_loja,ativoloja,ativoweb,ativowebloja,cod_lojaweb,webrestrita)
 values ('ADMIN',1,'2IQx6SiC6Ps=',1,NULL,0,0,0,NULL,0)
