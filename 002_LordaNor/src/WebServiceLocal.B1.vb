@@ -721,14 +721,14 @@ Partial Module WebServiceLocal
         Dim tbDet As New DataTable("rptReciboDet")
         For Each dr As DataRow In tbListaFuncionarios.Rows
             Dim tb1 As DataTable = wsb_consulta(wn_registro, "rptReciboCab", "select codigo as codfunc,nome,cpf,tipologradouro,logradouro,numero,bairro,cidade,estado,cep,'' as mesano,'' as endereco,cast(0 as decimal(18,2)) as totc,cast(0 as decimal(18,2)) as totd,cast(0 as decimal(18,2)) as liquido from func_cadastro where codigo=@pcodigo", "pcodigo", CInt(dr("codfunc")))
-            Dim tb2 As DataTable = wsb_consulta(wn_registro, "rptReciboDet", "select func_pdfuncionario.codfunc,func_pd.descricao,func_pd.pd,isnull(func_pd.idfolha,0) as idFolha,func_pdfuncionario.valor,cast(0 as decimal(18,2)) as valord,cast(0 as decimal(18,2)) as valorc from func_pdfuncionario inner join func_pd on func_pdfuncionario.cod_pd=func_pd.codigo where func_pdfuncionario.codfunc=@pcodigo and func_pdfuncionario.tiporecibo=@ptiporecibo and func_pdfuncionario.mesref=@pmes and func_pdfuncionario.anoref=@pano order by func_pd.pd desc,func_pd.descricao",
+            Dim tb2 As DataTable = wsb_consulta(wn_registro, "rptReciboDet", "select func_pdfuncionario.codfunc,func_pd.descricao as descricaopd,isnull(func_pdfuncionario.obs,'') as obs,cast('' as varchar(100)) as descricao,func_pd.pd,isnull(func_pd.idfolha,0) as idFolha,func_pdfuncionario.valor,cast(0 as decimal(18,2)) as valord,cast(0 as decimal(18,2)) as valorc from func_pdfuncionario inner join func_pd on func_pdfuncionario.cod_pd=func_pd.codigo where func_pdfuncionario.codfunc=@pcodigo and func_pdfuncionario.tiporecibo=@ptiporecibo and func_pdfuncionario.mesref=@pmes and func_pdfuncionario.anoref=@pano order by func_pd.pd desc,func_pd.descricao",
                                                    "pcodigo", CInt(dr("codfunc")), "ptiporecibo", wn_tiporecibo, "pmes", wn_mes, "pano", wn_ano)
             If tb1.Columns.Count = 0 Or tb2.Columns.Count = 0 Then Return ds
             tbCab.Merge(tb1)
             tbDet.Merge(tb2)
         Next
         If tbCab.Columns.Count = 0 Then tbCab = wsb_consulta(wn_registro, "rptReciboCab", "select codigo as codfunc,nome,cpf,tipologradouro,logradouro,numero,bairro,cidade,estado,cep,'' as mesano,'' as endereco,cast(0 as decimal(18,2)) as totc,cast(0 as decimal(18,2)) as totd,cast(0 as decimal(18,2)) as liquido from func_cadastro where 1=0")
-        If tbDet.Columns.Count = 0 Then tbDet = wsb_consulta(wn_registro, "rptReciboDet", "select codfunc,'' as descricao,'' as pd,0 as idFolha,valor,cast(0 as decimal(18,2)) as valord,cast(0 as decimal(18,2)) as valorc from func_pdfuncionario where 1=0")
+        If tbDet.Columns.Count = 0 Then tbDet = wsb_consulta(wn_registro, "rptReciboDet", "select codfunc,'' as descricaopd,'' as obs,'' as descricao,'' as pd,0 as idFolha,valor,cast(0 as decimal(18,2)) as valord,cast(0 as decimal(18,2)) as valorc from func_pdfuncionario where 1=0")
         If tbCab.Columns.Count = 0 Or tbDet.Columns.Count = 0 Then Return ds
         ds.Tables.Add(tbCab)
         ds.Tables.Add(tbDet)

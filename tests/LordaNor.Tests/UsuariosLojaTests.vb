@@ -34,4 +34,27 @@ Public Class UsuariosLojaTests
         Assert.True(IsDBNull(tb.Rows(0)("cod_loja")))
     End Sub
 
+    ' Impressão de Recibos (a store user's print of the payslips released to its store) reaches the payslip screen.
+    <Fact>
+    Public Sub Recibos_da_loja_impressos_pelo_usuario_de_loja()
+        Dim wn_mes = CInt(mes_padrao_combo()), wn_ano = CInt(ano_padrao_combo())
+        consulta("insert into func_pd (descricao,pd,idfolha) values ('SALARIO LOJA','P',1)")
+        consulta("insert into func_cadastro (nome,cod_lojatrabalho) values ('FUNC LOJA',1)")
+        consulta("insert into func_pdfuncionario (codfunc,cod_pd,tiporecibo,mesref,anoref,valor,obs) select (select max(codigo) from func_cadastro),max(codigo),1," & wn_mes & "," & wn_ano & ",1500,'' from func_pd")
+        consulta("delete from func_liberaimpressao")
+        consulta("insert into func_liberaimpressao (cod_loja,tiporecibo,mesref,anoref) values (1,1," & wn_mes & "," & wn_ano & ")")
+        VariaveisPublicas.stUsuario.cod_tipo = 50
+        VariaveisPublicas.stUsuario.cod_loja = 1
+        Dim wc_descricao As String = ""
+        pela_ribbon("BarButtonItem206", Sub(f)
+                                            If TypeOf f Is frmFolhaImpressaoLoja Then
+                                                botao(f, "Impressão Recibo").PerformClick()
+                                            ElseIf TypeOf f Is frmFolhaImpressaoRecibos Then
+                                                Dim dsRel As DataSet = f.GetType().GetField("dsRel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                                wc_descricao = dsRel.Tables("rptReciboDet").Rows(0)("descricao")
+                                            End If
+                                        End Sub)
+        Assert.Equal("SALARIO LOJA", wc_descricao)
+    End Sub
+
 End Class
