@@ -40,7 +40,7 @@ Public Class UsuariosLojaTests
         Dim wn_mes = CInt(mes_padrao_combo()), wn_ano = CInt(ano_padrao_combo())
         consulta("insert into func_pd (descricao,pd,idfolha) values ('SALARIO LOJA','P',1)")
         consulta("insert into func_cadastro (nome,cod_lojatrabalho) values ('FUNC LOJA',1)")
-        consulta("insert into func_pdfuncionario (codfunc,cod_pd,tiporecibo,mesref,anoref,valor,obs) select (select max(codigo) from func_cadastro),max(codigo),1," & wn_mes & "," & wn_ano & ",1500,'' from func_pd")
+        consulta("insert into func_pdfuncionario (codfunc,cod_pd,tiporecibo,mesref,anoref,valor,obs) select (select max(codigo) from func_cadastro where nome='FUNC LOJA'),max(codigo),1," & wn_mes & "," & wn_ano & ",1500,'' from func_pd where descricao='SALARIO LOJA'")
         consulta("delete from func_liberaimpressao")
         consulta("insert into func_liberaimpressao (cod_loja,tiporecibo,mesref,anoref) values (1,1," & wn_mes & "," & wn_ano & ")")
         VariaveisPublicas.stUsuario.cod_tipo = 50
