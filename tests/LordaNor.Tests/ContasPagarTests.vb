@@ -16,6 +16,8 @@ Public Class ContasPagarTests
     <Fact>
     Public Sub Conta_nova_oferece_centro_de_custo_e_subgrupo_gravados_pelas_telas()
         Dim wc_sufixo As String = Format(Now, "HHmmssfff")
+        ' Groups that other tests insert with SQL have no order, which the program's own saves always give.
+        WebServiceLocal.carrega_cadastro_query(wn_reg, "update cp_grupo set ordem=codigo where ordem is null")
         Assert.True(CBool(WebServiceLocal.frmCP_CentroCustoManutencao_UINovo(wn_reg, 0, "CC " & wc_sufixo, 1, False, 0, 0).Rows(0)("vf")))
         Assert.True(CBool(WebServiceLocal.frmCP_GrupoManutencao_UI(wn_reg, 0, "GRUPO " & wc_sufixo, 0).Rows(0)("vf")))
         Dim wn_grupo As Integer = WebServiceLocal.carrega_cadastro_padrao_string(wn_reg, "cp_grupo", "codigo", "descricao", "GRUPO " & wc_sufixo).Rows(0)("codigo")
