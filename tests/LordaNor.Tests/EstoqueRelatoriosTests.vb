@@ -24,7 +24,9 @@ Public Class EstoqueRelatoriosTests
     <Fact>
     Public Sub Modelo_novo_inventariado_aparece_no_relatorio_de_estoque()
         If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN ESTOQUE', 'FORN ESTOQUE')")
-        For Each wc In {"cor", "unidade", "grupo", "genero", "categoria", "subcategoria", "colecao", "tamanho"}
+        ' A unit's code is given by its save, as Unidade's own screen does.
+        If consulta("select count(*) as n from unidade").Rows(0)("n") = 0 Then consulta("insert into unidade (codigo, descricao) values (1, 'PAR')")
+        For Each wc In {"cor", "grupo", "genero", "categoria", "subcategoria", "colecao", "tamanho"}
             primeiro(wc)
         Next
         Dim wc_marca As String = "MARCA INV " & Format(Now, "HHmmssfff")
