@@ -313,8 +313,8 @@ Public Class RibbonCadastrosTests
         linha_basica("cp_localtitulo", "descricao", "'CARTEIRA'")
         linha_basica("cp_contacorrente", "descricao, ativo", "'CAIXA', 1")
         linha_basica("cp_formapagto", "descricao", "'BOLETO'")
-        ' A new bill is offered only active subgroups of active groups whose idDRE is 0 (other tests add others).
-        Dim wc_subgrupo As String = "select min(cp_subgrupo.codigo) as c from cp_subgrupo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo where cp_grupo.ativo=1 and cp_subgrupo.ativo=1 and cp_subgrupo.iddre=0"
+        ' A new bill is offered only active subgroups of active groups whose idDRE is 0 (other tests add others, some with no incidence, which the subgroup screen always saves).
+        Dim wc_subgrupo As String = "select min(cp_subgrupo.codigo) as c from cp_subgrupo inner join cp_grupo on cp_subgrupo.cod_grupo=cp_grupo.codigo where cp_grupo.ativo=1 and cp_subgrupo.ativo=1 and cp_subgrupo.iddre=0 and cp_subgrupo.incidencia is not null"
         If IsDBNull(consulta(wc_subgrupo).Rows(0)("c")) Then consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('MERCADORIAS', " & consulta("select min(codigo) as c from cp_grupo where ativo=1").Rows(0)("c") & ", 1, 0, 0)")
         tabelas_basicas()
         ' A supplier of its own: another test's supplier may have open purchase orders, which the save then asks about.
@@ -343,7 +343,7 @@ Public Class RibbonCadastrosTests
                                             End If
                                         End Sub)
         Dim tb As DataTable = consulta("select cp_titulo.vloriginal from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo where cp_nota.nota='" & wc_nota & "' order by cp_titulo.dtvencimento")
-        Assert.Equal(2, tb.Rows.Count)
+        Assert.True(tb.Rows.Count = 2, String.Join(";", wl_mensagens))
         Assert.Equal(300D, tb.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("vloriginal"))))
     End Sub
 

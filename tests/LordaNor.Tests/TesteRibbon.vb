@@ -54,8 +54,13 @@ Public MustInherit Class TesteRibbon
             ElseIf f.Modal AndAlso f.Visible AndAlso Not wl_vistas.Contains(f) AndAlso Not TypeOf f Is frmAguardando AndAlso Not carregando() Then
                 wl_vistas.Add(f)
                 ' Run from the message loop, so the timer goes on answering the dialogs the screen opens.
+                ' A screen whose handling throws is closed all the same, and the error kept as a message.
                 f.BeginInvoke(New Action(Sub()
-                                             wp_atual(f)
+                                             Try
+                                                 wp_atual(f)
+                                             Catch ex As Exception
+                                                 wl_mensagens.Add(ex.ToString())
+                                             End Try
                                              If Not f.IsDisposed Then f.Dispose()
                                          End Sub))
             End If
