@@ -10,16 +10,6 @@ Public Class EstoqueRelatoriosTests
         Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
     End Function
 
-    Private Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
-        For Each c As Control In frm.Controls
-            If TypeOf c Is Button AndAlso TypeOf c.Tag Is DevExpress.XtraNavBar.NavBarItemLink AndAlso CType(c.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item Then
-                CType(c, Button).PerformClick()
-                Return
-            End If
-            clicar(c, item)
-        Next
-    End Sub
-
     ' A model saved by its screen is picked for a count, and the count's stock is what the stock report lists.
     <Fact>
     Public Sub Modelo_novo_inventariado_aparece_no_relatorio_de_estoque()

@@ -11,14 +11,6 @@ Public Class MarketplaceConfiguradoTests
         Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
     End Function
 
-    Private Sub clicar(pai As Control, item As DevExpress.XtraNavBar.NavBarItem)
-        For Each c As Control In pai.Controls
-            Dim link = TryCast(c.Tag, DevExpress.XtraNavBar.NavBarItemLink)
-            If TypeOf c Is Button AndAlso link IsNot Nothing AndAlso link.Item Is item Then CType(c, Button).PerformClick() : Exit Sub
-            clicar(c, item)
-        Next
-    End Sub
-
     ' A new model with its colour, listed through Listagem de Produtos and the product screen (which opens
     ' on a new listing), is in Listagem Geral de SKU with its model as parent SKU; with 3 pairs in stock,
     ' Atualizar Estoque lists it to send, nothing having been sent before.

@@ -289,16 +289,6 @@ Public Class RibbonCadastrosTests
         Assert.Equal(200D, CDec(cab.Rows(0)("tot_nota")))
     End Sub
 
-    Private Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
-        For Each c As Control In frm.Controls
-            If TypeOf c Is Button AndAlso TypeOf c.Tag Is DevExpress.XtraNavBar.NavBarItemLink AndAlso CType(c.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item Then
-                CType(c, Button).PerformClick()
-                Return
-            End If
-            clicar(c, item)
-        Next
-    End Sub
-
     <Fact>
     Public Sub Conta_com_duas_parcelas_lancada_pela_central()
         For Each st In {"1, 'ABERTO'", "2, 'PAGO'", "3, 'CANCELADO'"}

@@ -81,4 +81,15 @@ Public MustInherit Class TesteRibbon
         Return Nothing
     End Function
 
+    ' Clicks the navigation item's button on the screen.
+    Protected Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
+        For Each c As Control In frm.Controls
+            If TypeOf c Is Button AndAlso TypeOf c.Tag Is DevExpress.XtraNavBar.NavBarItemLink AndAlso CType(c.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item Then
+                CType(c, Button).PerformClick()
+                Return
+            End If
+            clicar(c, item)
+        Next
+    End Sub
+
 End Class
