@@ -1,9 +1,9 @@
 #!/usr/bin/env bash
-# Builds everything, starts the database stand-in and runs the xunit tests under Mono.
+# Builds everything, starts the database stand-in and runs the xunit tests under Mono (arguments go to the runner, e.g. -class LordaNor.Tests.X).
 set -euo pipefail
 cd "$(dirname "$0")/.."
-# the tests' own database and port: the program's database (lordanor, 1433) keeps only its own rows
-export LN_PG_BANCO=lordanor_testes LN_SQL_PORTA=1434
+# the tests' own database and ports: the program's database (lordanor, 1433) and its SOAP service (8092) keep only their own rows
+export LN_PG_BANCO=${LN_TESTES_BANCO:-lordanor_testes} LN_SQL_PORTA=${LN_TESTES_PORTA:-1434} LN_RETAGUARDA_PORTA=${LN_TESTES_RETAGUARDA_PORTA:-8093}
 dotnet build LordaNor.sln -c Release -v q -nologo
 # the NF-e library's native stand-in, beside LordaNor.exe and the tests
 bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48
@@ -16,7 +16,7 @@ done
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none | tee /tmp/xunit-lordanor.log
+MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
 rc=${PIPESTATUS[0]}
 set -e
 line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
