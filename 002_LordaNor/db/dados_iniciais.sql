@@ -159,6 +159,18 @@ insert into defeito_status (codigo,descricao) values (6,'PARCIAL')
 GO
 insert into sacola_status (codigo,descricao) values (3,'EFETIVADA')
 GO
+-- Card files: the acquirers determina_administradora names, file types and statuses, transaction statuses,
+-- and the card brands of Cielo's extract (its published brand table, read at columns 12-14 of a sale line).
+insert into co_adm (codigo,descricao) values (1,'CIELO'),(2,'CREDSYSTEM'),(3,'SOROCRED'),(4,'GETNET'),(5,'REDE'),(6,'SIPAG')
+GO
+insert into co_tipoarquivo (codigo,descricao) values (1,'TRANSAÇÃO'),(2,'TRANS. CSV'),(3,'PIX')
+GO
+insert into co_statusarquivo (codigo,descricao) values (1,'LIDO'),(2,'PARCIAL'),(3,'CONCILIADO')
+GO
+insert into co_statustransacao (codigo,descricao) values (1,'NÃO CONCILIADO'),(2,'CONCILIADO'),(3,'INCOMPATÍVEL'),(4,'DENTRO TOLERÂNCIA')
+GO
+insert into co_bandeira (cod_adm,cod_bandeira,descricao) values (1,1,'VISA'),(1,2,'MASTERCARD'),(1,6,'SOROCRED'),(1,7,'ELO'),(1,9,'DINERS'),(1,11,'AGIPLAN'),(1,15,'BANESCARD'),(1,23,'CABAL'),(1,29,'CREDSYSTEM'),(1,35,'ESPLANADA'),(1,64,'CREDZ')
+GO
 insert into venda_pagtogrupo (codigo,avista,descricao,valor_total,valor_totaldesconto) values (1,1,'À VISTA',0,0)
 GO
 insert into venda_pagtogrupo (codigo,avista,descricao,valor_total,valor_totaldesconto) values (3,0,'CARTÃO CRÉDITO',0,0)
@@ -238,6 +250,8 @@ GO
 insert into valepresenteparametros (codigo,periodo,tipoperiodo) values (1,1,1)
 GO
 insert into valetrocaparametros (codigo,periodo,tipoperiodo) values (1,1,1)
+GO
+insert into co_tolerancia (codigo,valor,dias,valor02,dias02,valor03,dias03) values (1,0.05,2,0.05,2,0.05,2)
 GO
 insert into defeito_texto (codigo,texto) values (1,'')
 GO
@@ -754,6 +768,8 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490211',490211,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/CATEGORIA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490212',490212,'RELATÓRIOS - ESTOQUE - ESTOQUE PASSADO TEÓRICO - MODELO/REFERÊNCIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470205',470205,'FINANCEIRO - CONCILIAÇÃO - LEITURA DE ARQUIVO',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)

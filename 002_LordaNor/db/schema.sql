@@ -498,12 +498,15 @@ create table co_bandeira (
   codigo int identity(1,1) primary key,
   cod_adm int,
   cod_bandeira int,
-  descricao varchar(15)
+  descricao varchar(15),
+  cod_bandeiraletra varchar(100) default ''
 )
 GO
 create table co_bandeiraletradc (
   codigo int primary key,
-  descricao varchar(50)
+  descricao varchar(50),
+  cod_bandeiraletra varchar(100) default '',
+  dc varchar(1)
 )
 GO
 create table co_parcelas (

@@ -366,6 +366,9 @@ Partial Class frmInicial
         Me.BarButtonItem91.Caption = "Lançamentos não Conciliados"
         Me.BarButtonItem91.Tag = 470204
         Me.ribConciliacao.ItemLinks.Add(Me.BarButtonItem91)
+        Me.BarButtonItem305.Caption = "Leitura de Arquivo"
+        Me.BarButtonItem305.Tag = 470205
+        Me.ribConciliacao.ItemLinks.Add(Me.BarButtonItem305)
         Me.RibbonPage6.Groups.Add(Me.RibbonPageGroup17)
         Me.RibbonPageGroup17.Text = "Gerencial"
         Me.BarButtonItem92.Caption = "DRE Comparativo por Loja"

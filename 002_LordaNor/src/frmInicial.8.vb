@@ -474,6 +474,10 @@ Partial Public Class frmInicial
         frmCO_NaoConciliados.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem305_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem305.ItemClick
+        frmCO_LeituraArquivo.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem92_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem92.ItemClick
         frmDRELojas.ShowDialog()
     End Sub
