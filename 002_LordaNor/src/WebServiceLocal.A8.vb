@@ -125,7 +125,8 @@ Partial Module WebServiceLocal
     End Function
 
     ' Credit bureau (Boa Vista/ACSP) queries: the request goes to the address of the application setting
-    ' BoaVistaEndereco with the CPF and the store's bureau login; the answer text comes back in mensagem.
+    ' BoaVistaEndereco (else LN_BOAVISTA_URL, else the stand-in on this machine) with the CPF and the
+    ' store's bureau login; the answer text comes back in mensagem.
     Public Function BoaVistaConsultaScore(ByVal wc_cpf As String, ByVal wc_usuario As String, ByVal wc_senha As String) As DataTable
         Return a8_boavista("score", wc_cpf, wc_usuario, wc_senha)
     End Function
@@ -139,7 +140,7 @@ Partial Module WebServiceLocal
         dtb.Rows.Add()
         dtb.Rows(0)("vf") = False
         dtb.Rows(0)("codigo") = 0
-        Dim wc_endereco As String = System.Configuration.ConfigurationManager.AppSettings("BoaVistaEndereco")
+        Dim wc_endereco As String = If(System.Configuration.ConfigurationManager.AppSettings("BoaVistaEndereco"), If(Environment.GetEnvironmentVariable("LN_BOAVISTA_URL"), "http://127.0.0.1:8090/boavista"))
         If String.IsNullOrEmpty(wc_endereco) Then
             dtb.Rows(0)("mensagem") = "Endereço da consulta Boa Vista não configurado."
             Return dtb

@@ -31,11 +31,17 @@ Namespace DevExpress.XtraEditors
         End Sub
         ' Mono leaves the other windows disabled when a modal form is disposed without being closed,
         ' and ends the program when it is disposed during its Load: that one is closed, and disposed
-        ' once ShowDialog has returned.
+        ' once ShowDialog has returned. A form shown without ShowDialog (the main window in
+        ' Application.Run) closed during its Load is disposed once Mono has finished showing it.
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso wCarregando AndAlso Modal Then wDescartar = True : Close() : Return
+            If disposing AndAlso wCarregando Then wDescartar = True : Return
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
+        End Sub
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            MyBase.SetVisibleCore(value)
+            If wDescartar AndAlso Not Modal AndAlso Not wCarregando Then Dispose()
         End Sub
         Public Shadows Function ShowDialog() As DialogResult
             Return ShowDialog(Nothing)

@@ -1,5 +1,6 @@
 ' Stands in for the outside SOAP services the program calls: one HTTP listener on 127.0.0.1 serving
-' the licence and NCM service, the postcode service and the NF-e issuing service (SOAP 1.1).
+' the licence and NCM service, the postcode service and the NF-e issuing service (SOAP 1.1), and the
+' credit bureau (plain text, BoaVista.vb).
 Imports System.Net
 
 Module Programa
@@ -27,6 +28,10 @@ Module Programa
             If ctx.Request.HttpMethod = "GET" Then
                 wc_resposta = InvoiCy.documento_guardado(wc_caminho)
                 If wc_resposta Is Nothing Then wn_status = 404 : wc_resposta = ""
+            ElseIf wc_caminho = "/boavista" Then
+                Using leitor As New StreamReader(ctx.Request.InputStream, Encoding.UTF8)
+                    wc_resposta = BoaVista.atender(leitor.ReadToEnd())
+                End Using
             Else
                 Dim wo_pedido As New XmlDocument()
                 Using leitor As New StreamReader(ctx.Request.InputStream, Encoding.UTF8)
@@ -50,7 +55,7 @@ Module Programa
         End Try
         Dim wb As Byte() = Encoding.UTF8.GetBytes(wc_resposta)
         ctx.Response.StatusCode = wn_status
-        ctx.Response.ContentType = "text/xml; charset=utf-8"
+        ctx.Response.ContentType = If(wc_caminho = "/boavista", "text/plain", "text/xml") & "; charset=utf-8"
         ctx.Response.ContentLength64 = wb.Length
         ctx.Response.OutputStream.Write(wb, 0, wb.Length)
         ctx.Response.Close()

@@ -1,9 +1,9 @@
 #!/usr/bin/env bash
-# Stands in for the outside SOAP services (licence and NCM, postcode, NF-e issuing): builds and starts
+# Stands in for the outside services (licence and NCM, postcode, NF-e issuing, credit bureau): builds and starts
 # stubs/Servicos on 127.0.0.1:$LN_SERVICOS_PORTA (8090) in the background.
 # Usage: bash stubs/Servicos/start.sh [--parar]
 # Addresses: http://127.0.0.1:PORT/admservicenv.asmx (licence, NCM), /dne/service.asmx (postcode),
-# /invoicy/producao and /invoicy/homologacao (NF-e issuing).
+# /invoicy/producao and /invoicy/homologacao (NF-e issuing), /boavista (credit bureau).
 set -euo pipefail
 aqui="$(cd "$(dirname "$0")" && pwd)"
 porta="${LN_SERVICOS_PORTA:-8090}"
