@@ -15,7 +15,8 @@ values (0,0,0,0,0,0,0,0,0,1,'','','',0,'','','','','','','',0,0,'',NULL,NULL,NUL
 GO
 insert into usuario_tipo (codigo,descricao,marcar) values (1,'ADMINISTRADOR',0)
 GO
-insert into usuario_tipo (codigo,descricao,marcar) values (2,'USUÁRIO',0)
+-- Back-office types are 20-40 (Controle de Acesso lists 20-60).
+insert into usuario_tipo (codigo,descricao,marcar) values (20,'USUÁRIO',0)
 GO
 -- Types above 40 are store users (frmUsuariosNovo gives them a store).
 insert into usuario_tipo (codigo,descricao,marcar) values (50,'USUÁRIO LOJA',0)
@@ -177,6 +178,15 @@ insert into clientes_pessoa (codigo,descricao) values (2,'JURÍDICA')
 GO
 insert into venda_tipo (codigo,descricao,tipovenda) values (1,'VENDA',1)
 GO
+-- Seller type 3 is the house seller (the commission reports leave it out unless asked).
+insert into vendedor_tipo (codigo,descricao) values (1,'VENDEDOR')
+GO
+insert into vendedor_tipo (codigo,descricao) values (3,'CASA')
+GO
+insert into evolucaoprecotipo (codigo,descricao) values (1,'PREÇO DE VENDA')
+GO
+insert into evolucaoprecotipo (codigo,descricao) values (2,'PREÇO DE CUSTO')
+GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (31,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO SEM DIFERENÇAS')
 GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (32,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO COM DIFERENÇAS')
@@ -185,6 +195,8 @@ insert into logs_tipo (codigo,ativo,rotina,descricao) values (53,1,'CAIXA','CORR
 GO
 -- One plain row where the code names no value.
 insert into func_tipo (codigo,descricao) values (1,'GERAL')
+GO
+insert into func_tipoocorrencia (codigo,descricao) values (1,'GERAL')
 GO
 insert into func_escolaridade (codigo,descricao) values (1,'GERAL')
 GO
@@ -228,9 +240,22 @@ insert into venda_pagtocupom (codigo,descricao) values (1,'DINHEIRO')
 GO
 insert into cp_contacorrente (codigo,descricao,ativo) values (1,'CONTA CORRENTE',1)
 GO
+insert into cp_contacorrente (codigo,descricao,ativo) values (2,'CONTA CORRENTE 2',1)
+GO
+-- The DRE groups as dsDRE_configurar writes them; a new subgroup takes DRE subgroup 1, the office's is 2.
+insert into cp_grupodre (codigo,descricao,ordem) values (1,'RECEITA BRUTA',1)
+GO
+insert into cp_grupodre (codigo,descricao,ordem) values (2,'DEDUÇÕES E CUSTOS',2)
+GO
+insert into cp_grupodre (codigo,descricao,ordem) values (3,'DESPESAS',3)
+GO
+insert into cp_subgrupodre (codigo,descricao) values (1,'LOJAS')
+GO
+insert into cp_subgrupodre (codigo,descricao) values (2,'ESCRITÓRIO')
+GO
 -- Parameter rows the screens read at Rows(0).
 insert into cb_parametros (codigo,arredondar,canalpadrao,considerarvendadesconto,cupommax,cupommin,cupomvalidade,diasvencidoreativa,enviosmslocal,liberausomesmodia,limite,limitemaximo,percentualmin,percentualminreativado,permiteparcial,permitirparafuncionario,utilizacaomultipla,validadedias,validadediasreativado,vlcashmin,vlvendamin,usuario,senha)
-values (1,1,1,'S',0,0,0,0,0,0,0,0,0,0,0,0,1,0,0,0,0,'','')
+values (1,1,1,'S',0,0,0,0,0,0,0,0,0,0,0,0,1,0,0,0,0,'LORDANOR','LORDANOR')
 GO
 insert into clientes_configura (codigo,codecivil,codgrupo1,codgrupo2,codsexo,descricaogrupo1,descricaogrupo2,diames,email,endereco,fonecelular,fonecom,foneres,nascimento,obs)
 values (1,'S','S','S','S','GRUPO 1','GRUPO 2','S','S','S','S','S','S','S','S')

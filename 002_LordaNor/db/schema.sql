@@ -340,7 +340,7 @@ create table clientes (
   temporesidencia varchar(15),
   tipologradouro varchar(10),
   valoraluguel decimal(18,4),
-  exclusaolgpd bit,
+  exclusaolgpd bit default 0,
   filtroextra bit
 )
 GO
@@ -1144,7 +1144,6 @@ create table drasalin_estoque (
 GO
 create table estoque (
   codigo int identity(1,1) primary key,
-  cod_categoria int,
   cod_loja int,
   cod_marca int,
   cod_modelo int,
@@ -1339,7 +1338,7 @@ GO
 create table func_funcao (
   codigo int identity(1,1) primary key,
   descricao varchar(100),
-  vendedor bit
+  vendedor bit default 0
 )
 GO
 create table func_horario (
@@ -1542,7 +1541,7 @@ create table loja (
   atacado_usar bit default 0,
   atacado_vlminimo decimal(18,4),
   ativo bit,
-  ativoretaguarda bit,
+  ativoretaguarda bit default 1,
   bairro varchar(40),
   banca_autorizacao varchar(1),
   bloqueiavenda varchar(1),
@@ -1606,11 +1605,11 @@ create table loja (
   icms_cstst varchar(100),
   ie varchar(20),
   impressaogerencial bit,
-  inventario_inicial bit,
+  inventario_inicial int default 1,
   letra_raiz varchar(100),
   logo image,
   logradouro varchar(60),
-  lojamovestoque varchar(100),
+  lojamovestoque int default 0,
   naogerarcomunicacao bit,
   nomeetiqueta varchar(10),
   numero varchar(10),
@@ -1639,7 +1638,7 @@ create table loja (
   tipologradouro varchar(10),
   titulo_pedido varchar(20),
   ultimanota int,
-  usaestoquemp bit,
+  usaestoquemp bit default 0,
   usarcodigoean int,
   versaoloja varchar(10),
   vias_pedido int,
@@ -2050,7 +2049,19 @@ create table mp_parametros (
   margempadrao decimal(18,4),
   margemdif decimal(18,4),
   percentualdivergencia decimal(18,4),
-  campo_originalid int default 1
+  campo_originalid int default 1,
+  motivorecusa bit default 0,
+  lojarecusatransferencia bit default 0,
+  lojaemitenfe varchar(1) default 'N',
+  verpdf varchar(1) default 'N',
+  fonteetiquetapostagem int default 1,
+  hub_integracao int default 1,
+  dataregistrovenda int default 1,
+  converter_kg bit default 0,
+  carregarsi bit default 0,
+  carregarinvoiced bit default 0,
+  tiposincronizacao int default 1,
+  prazomanuseio int default 0
 )
 GO
 create table mp_pedido (
@@ -2099,7 +2110,7 @@ create table mp_pedido (
   mov_usuario int,
   nao_automatizar bit,
   original_id varchar(100),
-  picking_ok bit,
+  picking_ok bit default 0,
   vlapurarcomissao decimal(18,4),
   vlapurarfrete decimal(18,4),
   vlapurartaxaitem decimal(18,4),
@@ -2113,7 +2124,9 @@ create table mp_pedido (
   fibge int,
   pedidoentrelojas bit,
   vloutras decimal(18,4),
-  tipofatura varchar(1)
+  tipofatura varchar(1),
+  operacao varchar(1) default 'V',
+  nfeliberada varchar(1)
 )
 GO
 create table mp_pedidoitem (
@@ -2594,7 +2607,8 @@ create table pedcompra (
   usuario int,
   vltotal decimal(18,4),
   ordem_codigo int,
-  oportunidade bit
+  oportunidade bit,
+  oportunidade_ok bit default 0
 )
 GO
 create table pedcompra_aviso (
@@ -3254,7 +3268,7 @@ create table usuario_representante (
   ativo bit,
   descricao varchar(15),
   senha varchar(50),
-  verprecovenda bit
+  verprecovenda bit default 0
 )
 GO
 create table usuario_tipo (

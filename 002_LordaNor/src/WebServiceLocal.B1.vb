@@ -1329,6 +1329,8 @@ Partial Module WebServiceLocal
         Next
         Dim wn_codigo As Integer = 0
         If dr.Table.Columns.Contains("codigo") AndAlso Not IsDBNull(dr("codigo")) Then wn_codigo = CInt(dr("codigo"))
+        ' A new row leaves out its empty fields, so the table's defaults fill them.
+        If wn_codigo = 0 Then wo_valores = wo_valores.Where(Function(kv) Not IsDBNull(kv.Value)).ToDictionary(Function(kv) kv.Key, Function(kv) kv.Value)
         Dim wo_par As New List(Of Object)
         For Each k As String In wo_valores.Keys
             wo_par.Add("p" & k)
@@ -1353,7 +1355,7 @@ Partial Module WebServiceLocal
     Private Sub wsb_entrada_estoque(cm As SqlCommand, wn_loja As Object, wn_produto As Object, wn_modelo As Object, wn_qtde As Object, wd_data As Date, wn_relacao As Object)
         Dim wo() As Object = {"pqtde", wn_qtde, "pcod_loja", wn_loja, "pcod_produto", wn_produto, "pcod_modelo", wn_modelo}
         If wsb_exec(cm, "update estoque set qtde=qtde+@pqtde where cod_loja=@pcod_loja and cod_produto=@pcod_produto", wo) = 0 Then
-            wsb_exec(cm, "insert into estoque (cod_loja,cod_produto,cod_modelo,cod_marca,cod_categoria,qtde) select @pcod_loja,@pcod_produto,codigo,cod_marca,cod_categoria,@pqtde from modelo where codigo=@pcod_modelo", wo)
+            wsb_exec(cm, "insert into estoque (cod_loja,cod_produto,cod_modelo,cod_marca,qtde) select @pcod_loja,@pcod_produto,codigo,cod_marca,@pqtde from modelo where codigo=@pcod_modelo", wo)
         End If
         wsb_exec(cm, "insert into estoquecc (dtmovimento,cod_loja,cod_produto,cod_modelo,cod_tipo,qtde,cod_relacao) values (@pdtmovimento,@pcod_loja,@pcod_produto,@pcod_modelo,1,@pqtde,@pcod_relacao)",
                  "pdtmovimento", wd_data, "pcod_loja", wn_loja, "pcod_produto", wn_produto, "pcod_modelo", wn_modelo, "pqtde", wn_qtde, "pcod_relacao", wn_relacao)

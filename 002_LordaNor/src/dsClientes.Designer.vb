@@ -1395,6 +1395,7 @@ Partial Public Class dsClientes
             Me.Columns.Add("bairro", GetType(String))
             Me.Columns.Add("cidade", GetType(String))
             Me.Columns.Add("estado", GetType(String))
+            Me.Columns.Add("cidadeibge", GetType(Integer))
             Me.EndInit
         End Sub
 
