@@ -301,7 +301,7 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4101
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410116',410116,'SISTEMA - ADMINISTRAÇÃO - STATUS DA COMUNICAÇÃO COM LOJAS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410118',410118,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410118',410118,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL CONTAS À PAGAR',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410119',410119,'SISTEMA - ADMINISTRAÇÃO - USUÁRIOS',1)
 GO
@@ -341,8 +341,6 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4301
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430201',430201,'ESTOQUE - DEFEITOS - DEFEITOS POR FORNECEDOR',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430202',430202,'ESTOQUE - DEFEITOS - DEFEITOS POR FORNECEDOR',1)
-GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('430203',430203,'ESTOQUE - DEFEITOS - DEFEITOS POR LOJA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('440102',440102,'COMPRAS - CONCILIAR XML DE PEDIDO DE COMPRA',1)
@@ -368,8 +366,6 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460107',460107,'VENDAS - MOVIMENTAÇÃO DE CAIXA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460108',460108,'VENDAS - OPERAÇÕES DE VENDA',1)
-GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460109',460109,'VENDAS - OPERAÇÕES DE VENDA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460110',460110,'VENDAS - OPERAÇÕES DE VENDA EXCLUÍDAS',1)
 GO
@@ -415,9 +411,9 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4605
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460503',460503,'VENDAS - COMISSÕES E METAS - COMISSÕES PRÊMIOS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460504',460504,'VENDAS - COMISSÕES E METAS - METAS DE VENDA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460504',460504,'VENDAS - COMISSÕES E METAS - METAS DE VENDA POR LOJA',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460505',460505,'VENDAS - COMISSÕES E METAS - METAS DE VENDA',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460505',460505,'VENDAS - COMISSÕES E METAS - METAS DE VENDA POR VENDEDOR',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460506',460506,'VENDAS - COMISSÕES E METAS - PREVISÃO DE COMISSÕES E PRÊMIOS - AGRUPADO POR LOJA',1)
 GO
@@ -442,8 +438,6 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470109',470109,'FINANCEIRO - CONTAS A PAGAR - PAGAMENTOS POR LOJA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470110',470110,'FINANCEIRO - CONTAS A PAGAR - SUBGRUPO DE CONTA',1)
-GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470111',470111,'FINANCEIRO - CONTAS A PAGAR - TRANSFERÊNCIA ENTRE CONTAS',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470201',470201,'FINANCEIRO - CONCILIAÇÃO - BAIXA DE PARCELAS POR ARQUIVO',1)
 GO
@@ -601,9 +595,9 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4901
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490105',490105,'RELATÓRIOS - VENDAS - GIRO DO PERÍODO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490106',490106,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490106',490106,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE GÊNERO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490107',490107,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490107',490107,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE LOJA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490108',490108,'RELATÓRIOS - VENDAS - GRÁFICOS DE VENDAS/ESTOQUE GRUPO',1)
 GO
@@ -754,6 +748,46 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490211',490211,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/CATEGORIA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490212',490212,'RELATÓRIOS - ESTOQUE - ESTOQUE PASSADO TEÓRICO - MODELO/REFERÊNCIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410123',410123,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL FUNCIONÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('410124',410124,'SISTEMA - ADMINISTRAÇÃO - TIPO DE DOCUMENTO DIGITAL CREDIÁRIO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420115',420115,'CADASTROS - CADASTROS - GRUPOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420116',420116,'CADASTROS - CADASTROS - GÊNEROS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420117',420117,'CADASTROS - CADASTROS - COLEÇÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420118',420118,'CADASTROS - CADASTROS - SUBCATEGORIAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420119',420119,'CADASTROS - CADASTROS - CORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420120',420120,'CADASTROS - CADASTROS - TAMANHOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460121',460121,'VENDAS - AUTORIZAÇÃO DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460122',460122,'VENDAS - CADASTRAR AUTORIZAÇÃO DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460208',460208,'VENDAS - CASHBACK - TIPO DE ENVIO DE SMS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460405',460405,'VENDAS - PROMOÇÕES - BANCAS DE PROMOÇÃO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460508',460508,'VENDAS - COMISSÕES E METAS - COMISSÕES POR VENDEDOR',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('470114',470114,'FINANCEIRO - CONTAS A PAGAR - PROVISÕES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570127',570127,'MARKETPLACE - ATRIBUIR REGRAS DE COMISSÃO E FRETE',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('570206',570206,'MARKETPLACE - AVANÇADO - CONFIGURAÇÃO DE MARKETPLACE AVANÇADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490213',490213,'RELATÓRIOS - ESTOQUE - ESTOQUE VENDAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490312',490312,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS DETALHADAS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490313',490313,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO DETALHADO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500206',500206,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - DESPESAS COM FUNCIONÁRIOS',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)

@@ -1024,7 +1024,7 @@ create table defeito_agrupado (
   cod_status int,
   dtemissao date,
   qtde_pares int,
-  tratativa varchar(100),
+  tratativa varchar(100) default '',
   usuario_emissao int
 )
 GO
@@ -1132,7 +1132,7 @@ create table digital_tipodoc (
   descricao varchar(100),
   obrigatorio bit,
   tipo int,
-  tipofoto varchar(100)
+  tipofoto varchar(100) default '0'
 )
 GO
 create table drasalin_estoque (
@@ -1429,9 +1429,9 @@ create table func_tipopd (
 )
 GO
 create table genero (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100),
-  mpdescricao varchar(100)
+  mpdescricao varchar(100) default ''
 )
 GO
 create table grade (
@@ -1448,10 +1448,10 @@ create table gradetamanho (
 )
 GO
 create table grupo (
-  codigo int primary key,
-  comissaogrupo decimal(18,4),
+  codigo int identity(1,1) primary key,
+  comissaogrupo decimal(18,4) default 0,
   descricao varchar(100),
-  mpdescricao varchar(100)
+  mpdescricao varchar(100) default ''
 )
 GO
 create table inventario (
@@ -3139,7 +3139,7 @@ GO
 create table tamanho (
   codigo int identity(1,1) primary key,
   descricao varchar(5),
-  ordem varchar(100)
+  ordem int
 )
 GO
 create table transferencia (

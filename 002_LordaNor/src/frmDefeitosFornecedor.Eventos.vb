@@ -201,18 +201,7 @@ Partial Public Class frmDefeitosFornecedor
 
     Private Sub cmdTratativa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdTratativa.ItemClick
         If Not linha_valida(GridView1) Then Exit Sub
-        Dim dr As DataRow = tbDefeito_agrupado.Rows(wn_linhadev(GridView1))
-        Dim wc_tratativa As String = Trim(InputBox("Tratativa do envio nº " & dr.Item("codigo"), "Editar Tratativa", dr.Item("tratativa") & ""))
-        If Len(wc_tratativa) > 100 Then wc_tratativa = Mid(wc_tratativa, 1, 100)
-
-        Dim tbPrincipal As New DataTable("tabelas")
-        Dim tbCampo As New DataTable("campos")
-        tabelas_IUD_criar(tbPrincipal, tbCampo)
-        tabelas_IUD_inserirtabela(tbPrincipal, "update", "defeito_agrupado", "codigo", dr.Item("codigo"))
-        tabelas_IUD_inserircampo(tbCampo, "defeito_agrupado", "tratativa", "String", 0, Today, wc_tratativa, 0, False)
-        If Not gravar_defeito_agrupado(tbPrincipal, tbCampo) Then Exit Sub
-        dr.Item("tratativa") = wc_tratativa
-        dr.AcceptChanges()
+        frmDefeitoTratativa.ShowDialog()
     End Sub
 
     Private Sub cmdSalvaLayout1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSalvaLayout1.ItemClick

@@ -53,9 +53,15 @@ Partial Class frmInicial
         Me.BarButtonItem16.Caption = "Status da Comunicação com Lojas"
         Me.BarButtonItem16.Tag = 410116
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem16)
-        Me.BarButtonItem18.Caption = "Tipo de Documento Digital"
+        Me.BarButtonItem18.Caption = "Tipo de Documento Digital Contas à Pagar"
         Me.BarButtonItem18.Tag = 410118
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem18)
+        Me.BarButtonItem301.Caption = "Tipo de Documento Digital Funcionários"
+        Me.BarButtonItem301.Tag = 410123
+        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem301)
+        Me.BarButtonItem302.Caption = "Tipo de Documento Digital Crediário"
+        Me.BarButtonItem302.Tag = 410124
+        Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem302)
         Me.BarButtonItem20.Caption = "Usuários"
         Me.BarButtonItem20.Tag = 410119
         Me.RibbonPageGroup13.ItemLinks.Add(Me.BarButtonItem20)
@@ -106,6 +112,24 @@ Partial Class frmInicial
         Me.BarButtonItem215.Caption = "Modelos e Fotos - Pasta Digital"
         Me.BarButtonItem215.Tag = 420114
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem215)
+        Me.BarButtonItem303.Caption = "Grupos"
+        Me.BarButtonItem303.Tag = 420115
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem303)
+        Me.BarButtonItem304.Caption = "Gêneros"
+        Me.BarButtonItem304.Tag = 420116
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem304)
+        Me.BarButtonItem305.Caption = "Coleções"
+        Me.BarButtonItem305.Tag = 420117
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem305)
+        Me.BarButtonItem306.Caption = "Subcategorias"
+        Me.BarButtonItem306.Tag = 420118
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem306)
+        Me.BarButtonItem307.Caption = "Cores"
+        Me.BarButtonItem307.Tag = 420119
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem307)
+        Me.BarButtonItem308.Caption = "Tamanhos"
+        Me.BarButtonItem308.Tag = 420120
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem308)
         Me.RibbonPage3.Text = "Estoque"
         Me.RibbonPageGroup3.Text = "Estoque"
         Me.ribEstoqueDrasalin.Caption = "Estoque Anual Contábil"
@@ -134,9 +158,6 @@ Partial Class frmInicial
         Me.BarButtonItem37.Caption = "Defeitos por Fornecedor"
         Me.BarButtonItem37.Tag = 430201
         Me.RibbonPageGroup22.ItemLinks.Add(Me.BarButtonItem37)
-        Me.BarButtonItem38.Caption = "Defeitos por Fornecedor"
-        Me.BarButtonItem38.Tag = 430202
-        Me.RibbonPageGroup22.ItemLinks.Add(Me.BarButtonItem38)
         Me.BarButtonItem39.Caption = "Defeitos por Loja"
         Me.BarButtonItem39.Tag = 430203
         Me.RibbonPageGroup22.ItemLinks.Add(Me.BarButtonItem39)
@@ -186,9 +207,6 @@ Partial Class frmInicial
         Me.BarButtonItem51.Caption = "Operações de Venda"
         Me.BarButtonItem51.Tag = 460108
         Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem51)
-        Me.BarButtonItem52.Caption = "Operações de Venda"
-        Me.BarButtonItem52.Tag = 460109
-        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem52)
         Me.BarButtonItem53.Caption = "Operações de Venda Excluídas"
         Me.BarButtonItem53.Tag = 460110
         Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem53)
@@ -222,6 +240,12 @@ Partial Class frmInicial
         Me.BarButtonItem221.Caption = "Perfil de Compras do Cliente"
         Me.BarButtonItem221.Tag = 460120
         Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem221)
+        Me.BarButtonItem309.Caption = "Autorização de Desconto"
+        Me.BarButtonItem309.Tag = 460121
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem309)
+        Me.BarButtonItem310.Caption = "Cadastrar Autorização de Desconto"
+        Me.BarButtonItem310.Tag = 460122
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem310)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup18)
         Me.RibbonPageGroup18.Text = "Cashback"
         Me.BarButtonItem60.Caption = "Efetividade do Cashback"
@@ -245,6 +269,9 @@ Partial Class frmInicial
         Me.BarButtonItem238.Caption = "Contato com o Cliente Cashback"
         Me.BarButtonItem238.Tag = 460207
         Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem238)
+        Me.BarButtonItem311.Caption = "Tipo de Envio de SMS"
+        Me.BarButtonItem311.Tag = 460208
+        Me.RibbonPageGroup18.ItemLinks.Add(Me.BarButtonItem311)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup19)
         Me.RibbonPageGroup19.Text = "Cupom de Desconto"
         Me.BarButtonItem63.Caption = "Gerar Cupons de Desconto"
@@ -288,6 +315,9 @@ Partial Class frmInicial
         Me.BarButtonItem69.Caption = "Programação de Promoções"
         Me.BarButtonItem69.Tag = 460404
         Me.RibbonPageGroup20.ItemLinks.Add(Me.BarButtonItem69)
+        Me.BarButtonItem312.Caption = "Bancas de Promoção"
+        Me.BarButtonItem312.Tag = 460405
+        Me.RibbonPageGroup20.ItemLinks.Add(Me.BarButtonItem312)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup21)
         Me.RibbonPageGroup21.Text = "Comissões e Metas"
         Me.BarButtonItem70.Caption = "Comissões"
@@ -299,10 +329,10 @@ Partial Class frmInicial
         Me.BarButtonItem72.Caption = "Comissões Prêmios"
         Me.BarButtonItem72.Tag = 460503
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem72)
-        Me.BarButtonItem73.Caption = "Metas de Venda"
+        Me.BarButtonItem73.Caption = "Metas de Venda por Loja"
         Me.BarButtonItem73.Tag = 460504
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem73)
-        Me.BarButtonItem74.Caption = "Metas de Venda"
+        Me.BarButtonItem74.Caption = "Metas de Venda por Vendedor"
         Me.BarButtonItem74.Tag = 460505
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem74)
         Me.BarButtonItem75.Caption = "Previsão de Comissões e Prêmios - Agrupado por Loja"
@@ -311,6 +341,9 @@ Partial Class frmInicial
         Me.BarButtonItem76.Caption = "Previsão de Comissões e Prêmios - Evolução Semestral"
         Me.BarButtonItem76.Tag = 460507
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem76)
+        Me.BarButtonItem313.Caption = "Comissões por Vendedor"
+        Me.BarButtonItem313.Tag = 460508
+        Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem313)
         Me.RibbonPage6.Text = "Financeiro"
         Me.RibbonPageGroup6.Text = "Contas a Pagar"
         Me.BarButtonItem77.Caption = "Central de Lançamentos - Provisões"
@@ -343,15 +376,15 @@ Partial Class frmInicial
         Me.BarButtonItem86.Caption = "SubGrupo de Conta"
         Me.BarButtonItem86.Tag = 470110
         Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem86)
-        Me.BarButtonItem87.Caption = "Transferência entre Contas"
-        Me.BarButtonItem87.Tag = 470111
-        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem87)
         Me.BarButtonItem217.Caption = "Central de Lançamentos - Contas a Pagar"
         Me.BarButtonItem217.Tag = 470112
         Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem217)
         Me.BarButtonItem218.Caption = "Conta Corrente"
         Me.BarButtonItem218.Tag = 470113
         Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem218)
+        Me.BarButtonItem314.Caption = "Provisões"
+        Me.BarButtonItem314.Tag = 470114
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem314)
         Me.RibbonPage6.Groups.Add(Me.ribConciliacao)
         Me.ribConciliacao.Text = "Conciliação"
         Me.BarButtonItem88.Caption = "Baixa de Parcelas por Arquivo"
@@ -583,6 +616,10 @@ Partial Class frmInicial
         Me.BarButtonItem235.Caption = "Retiradas Fulfillment"
         Me.BarButtonItem235.Tag = 570547
         Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem235)
+        Me.BarButtonItem315.Caption = "Atribuir Regras de Comissão e Frete"
+        Me.BarButtonItem315.Tag = 570127
+        Me.RibbonPageGroup9.ItemLinks.Add(Me.BarButtonItem315)
+        Me.RibbonPageGroup9.ItemLinks.Add(Me.ribAtributos)
         Me.RibbonPage9.Groups.Add(Me.grupoAvancado)
         Me.grupoAvancado.Text = "Avançado"
         Me.BarButtonItem155.Caption = "Atualização Geral de Estoque"
@@ -600,6 +637,9 @@ Partial Class frmInicial
         Me.BarButtonItem159.Caption = "Transferências Fulfillment"
         Me.BarButtonItem159.Tag = 570205
         Me.grupoAvancado.ItemLinks.Add(Me.BarButtonItem159)
+        Me.BarButtonItem316.Caption = "Configuração de Marketplace Avançado"
+        Me.BarButtonItem316.Tag = 570206
+        Me.grupoAvancado.ItemLinks.Add(Me.BarButtonItem316)
         Me.RibbonPage9.Groups.Add(Me.groupNapp)
         Me.groupNapp.Text = "Napp"
         Me.ribNapp.Caption = "Manutenção Napp"
@@ -622,10 +662,10 @@ Partial Class frmInicial
         Me.BarButtonItem164.Caption = "Giro do Período"
         Me.BarButtonItem164.Tag = 490105
         Me.RibbonPageGroup10.ItemLinks.Add(Me.BarButtonItem164)
-        Me.BarButtonItem165.Caption = "Gráficos de Vendas/Estoque"
+        Me.BarButtonItem165.Caption = "Gráficos de Vendas/Estoque Gênero"
         Me.BarButtonItem165.Tag = 490106
         Me.RibbonPageGroup10.ItemLinks.Add(Me.BarButtonItem165)
-        Me.BarButtonItem166.Caption = "Gráficos de Vendas/Estoque"
+        Me.BarButtonItem166.Caption = "Gráficos de Vendas/Estoque Loja"
         Me.BarButtonItem166.Tag = 490107
         Me.RibbonPageGroup10.ItemLinks.Add(Me.BarButtonItem166)
         Me.BarButtonItem167.Caption = "Gráficos de Vendas/Estoque Grupo"
@@ -708,6 +748,9 @@ Partial Class frmInicial
         Me.BarButtonItem237.Caption = "Estoque Passado Teórico - Modelo/Referência"
         Me.BarButtonItem237.Tag = 490212
         Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem237)
+        Me.BarButtonItem318.Caption = "Estoque Vendas"
+        Me.BarButtonItem318.Tag = 490213
+        Me.RibbonPageGroup15.ItemLinks.Add(Me.BarButtonItem318)
         Me.RibbonPage10.Groups.Add(Me.RibbonPageGroup16)
         Me.RibbonPageGroup16.Text = "Compras e Recebimentos"
         Me.BarButtonItem189.Caption = "Compras Detalhadas por Loja"
@@ -743,6 +786,12 @@ Partial Class frmInicial
         Me.BarButtonItem199.Caption = "Recebimento Detalhado por Modelo"
         Me.BarButtonItem199.Tag = 490311
         Me.RibbonPageGroup16.ItemLinks.Add(Me.BarButtonItem199)
+        Me.BarButtonItem319.Caption = "Compras Detalhadas"
+        Me.BarButtonItem319.Tag = 490312
+        Me.RibbonPageGroup16.ItemLinks.Add(Me.BarButtonItem319)
+        Me.BarButtonItem320.Caption = "Recebimento Detalhado"
+        Me.BarButtonItem320.Tag = 490313
+        Me.RibbonPageGroup16.ItemLinks.Add(Me.BarButtonItem320)
         Me.RibbonPage11.Text = "Funcionários"
         Me.RibbonPageGroup11.Text = "Funcionários"
         Me.BarButtonItem200.Caption = "Aniversariantes"
@@ -777,6 +826,9 @@ Partial Class frmInicial
         Me.BarButtonItem209.Caption = "Proventos e Descontos"
         Me.BarButtonItem209.Tag = 500205
         Me.ribfolhaPagamento.ItemLinks.Add(Me.BarButtonItem209)
+        Me.BarButtonItem321.Caption = "Despesas com Funcionários"
+        Me.BarButtonItem321.Tag = 500206
+        Me.ribfolhaPagamento.ItemLinks.Add(Me.BarButtonItem321)
     End Sub
 
 End Class

@@ -65,6 +65,17 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem18_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem18.ItemClick
+        stDigital.tipo = 1
+        frmTipoDocDigital.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem301_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem301.ItemClick
+        stDigital.tipo = 2
+        frmTipoDocDigital.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem302_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem302.ItemClick
+        stDigital.tipo = 3
         frmTipoDocDigital.ShowDialog()
     End Sub
 
@@ -104,7 +115,17 @@ Partial Public Class frmInicial
         frmFormasPagamentoCompra.ShowDialog()
     End Sub
 
+    ' frmLinkFotosCor edits the links of one colour of a model: the model is chosen first, then its colour.
     Private Sub BarButtonItem29_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem29.ItemClick
+        stModelo.confirma = False
+        stModelo.botao_selecionar = True
+        stModelo.so_botao_selecionar = True
+        stModelo.cod_fornecedorfiltrar = 0
+        frmModelos.ShowDialog()
+        If Not stModelo.confirma Then Exit Sub
+        stModeloCor.confirma = False
+        frmLinkFotosSelecionarCor.ShowDialog()
+        If Not stModeloCor.confirma Then Exit Sub
         frmLinkFotosCor.ShowDialog()
     End Sub
 
@@ -137,6 +158,31 @@ Partial Public Class frmInicial
         frmModelosFotos.ShowDialog()
     End Sub
 
+    ' The basic tables of the models: the generic register, as the Atributos items open it; code 1, the start row, stays.
+    Private Sub BarButtonItem303_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem303.ItemClick
+        chamar_cadastro_padrao("grupo", "codigo", "descricao", "descricao", "", "Grupos", 100, False, True, False)
+    End Sub
+
+    Private Sub BarButtonItem304_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem304.ItemClick
+        chamar_cadastro_padrao("genero", "codigo", "descricao", "descricao", "", "Gêneros", 100, False, True, False)
+    End Sub
+
+    Private Sub BarButtonItem305_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem305.ItemClick
+        chamar_cadastro_padrao("colecao", "codigo", "descricao", "descricao", "", "Coleções", 50, False, True, False)
+    End Sub
+
+    Private Sub BarButtonItem306_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem306.ItemClick
+        chamar_cadastro_padrao("subcategoria", "codigo", "descricao", "descricao", "", "Subcategorias", 50, False, True, False)
+    End Sub
+
+    Private Sub BarButtonItem307_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem307.ItemClick
+        chamar_cadastro_padrao("cor", "codigo", "descricao", "descricao", "", "Cores", 100, False, True, False)
+    End Sub
+
+    Private Sub BarButtonItem308_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem308.ItemClick
+        chamar_cadastro_padrao("tamanho", "codigo", "descricao", "ordem", "", "Tamanhos", 5, True, True, False)
+    End Sub
+
     Private Sub ribEstoqueDrasalin_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribEstoqueDrasalin.ItemClick
         frmEstoqueAnualDrasalin.ShowDialog()
     End Sub
@@ -167,10 +213,6 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem37_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem37.ItemClick
         frmDefeitosFornecedor.ShowDialog()
-    End Sub
-
-    Private Sub BarButtonItem38_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem38.ItemClick
-        frmDefeitosFornecedorNFE.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem39_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem39.ItemClick
@@ -238,10 +280,6 @@ Partial Public Class frmInicial
         frmOperacoesVenda.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem52_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem52.ItemClick
-        frmOperacoesVendaNFE.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem53_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem53.ItemClick
         frmOperacoesVendaEX.ShowDialog()
     End Sub
@@ -285,6 +323,14 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem221_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem221.ItemClick
         frmClientesPerfil.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem309_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem309.ItemClick
+        frmAutorizacaoDesconto.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem310_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem310.ItemClick
+        frmAutorizacaoDescontoCadastrar.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem60_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem60.ItemClick
@@ -378,6 +424,14 @@ Partial Public Class frmInicial
         frmPR_MarcaCategoria.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem312_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem312.ItemClick
+        frmBancas.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem311_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem311.ItemClick
+        frmSMSLocal.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem70_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem70.ItemClick
         frmComissoesCalculos.ShowDialog()
     End Sub
@@ -404,6 +458,10 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem76_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem76.ItemClick
         frmComissoesPremiosEvolucao.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem313_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem313.ItemClick
+        frmComissoes.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem77_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem77.ItemClick
@@ -446,16 +504,16 @@ Partial Public Class frmInicial
         frmCP_SubgrupoConta.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem87_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem87.ItemClick
-        frmContaCorrenteTransferencia.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem217_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem217.ItemClick
         frmNotas.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem218_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem218.ItemClick
         frmContaCorrente.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem314_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem314.ItemClick
+        frmProvisoes_Pagar.ShowDialog()
     End Sub
 
     Private Sub BarButtonItem88_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem88.ItemClick
@@ -755,6 +813,10 @@ Partial Public Class frmInicial
         frmMP_RetiradasFull.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem315_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem315.ItemClick
+        frmMP_ComissoesFreteAtribuir.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem155_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem155.ItemClick
         frmMP_AutoAtualizarEstoque.ShowDialog()
     End Sub
@@ -773,6 +835,10 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem159_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem159.ItemClick
         frmMP_TransferenciasFull.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem316_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem316.ItemClick
+        frmConfiguraAutomatizacao.ShowDialog()
     End Sub
 
     Private Sub ribNapp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribNapp.ItemClick
@@ -914,6 +980,10 @@ Partial Public Class frmInicial
         frmCR_EstoquePassadoModelo.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem318_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem318.ItemClick
+        frmCR_EstoqueVendas.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem189_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem189.ItemClick
         frmCR_CompraDetalhadaLoja.ShowDialog()
     End Sub
@@ -958,6 +1028,14 @@ Partial Public Class frmInicial
         frmCR_Recebimento_Detalhado_Modelo.ShowDialog()
     End Sub
 
+    Private Sub BarButtonItem319_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem319.ItemClick
+        frmCR_Compras_Detalhado.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem320_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem320.ItemClick
+        frmCR_Recebimento_Detalhado.ShowDialog()
+    End Sub
+
     Private Sub BarButtonItem200_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem200.ItemClick
         frmFuncAniversario.ShowDialog()
     End Sub
@@ -996,6 +1074,10 @@ Partial Public Class frmInicial
 
     Private Sub BarButtonItem209_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem209.ItemClick
         frmCadastroPD.ShowDialog()
+    End Sub
+
+    Private Sub BarButtonItem321_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem321.ItemClick
+        frmGraficoDespesasFuncionarios.ShowDialog()
     End Sub
 
     ' The marketplace attributes that the parameters name (captions set at login): the generic register of mp_atrib01-08; code 1, the empty attribute, stays.
