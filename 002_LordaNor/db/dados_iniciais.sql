@@ -783,7 +783,7 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('5702
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490213',490213,'RELATÓRIOS - ESTOQUE - ESTOQUE VENDAS',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490312',490312,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS DETALHADAS',1)
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490312',490312,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - COMPRAS DETALHADO',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490313',490313,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO DETALHADO',1)
 GO

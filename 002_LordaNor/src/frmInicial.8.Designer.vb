@@ -786,7 +786,7 @@ Partial Class frmInicial
         Me.BarButtonItem199.Caption = "Recebimento Detalhado por Modelo"
         Me.BarButtonItem199.Tag = 490311
         Me.RibbonPageGroup16.ItemLinks.Add(Me.BarButtonItem199)
-        Me.BarButtonItem319.Caption = "Compras Detalhadas"
+        Me.BarButtonItem319.Caption = "Compras Detalhado"
         Me.BarButtonItem319.Tag = 490312
         Me.RibbonPageGroup16.ItemLinks.Add(Me.BarButtonItem319)
         Me.BarButtonItem320.Caption = "Recebimento Detalhado"
