@@ -66,17 +66,30 @@ Public Class TelasUnidasTests
     End Sub
 
     <Fact>
-    Public Sub Compras_detalhado_pelo_seu_item()
-        Dim wl_filtrou As Boolean = False
+    Public Sub Compras_detalhado_pelo_seu_item_e_os_recebimentos_do_modelo()
+        ' An order of one product, as the purchase order's save leaves it.
+        consulta("insert into marca (descricao) values ('MARCA CD')")
+        consulta("insert into modelo (descricao,cod_marca,cod_genero,cod_grupo,ativo) values ('MODELO CD',(select max(codigo) from marca),1,1,1)")
+        consulta("insert into modelo_cor (cod_modelo,cor_aux,precocusto,precovenda) values ((select max(codigo) from modelo),'AZUL',40,100)")
+        consulta("insert into produto (cod_modelocor,cod_tamanho,codbarras) values ((select max(codigo) from modelo_cor),1,'CD1')")
+        consulta("insert into fornecedor (fantasia,razao) values ('FORN CD','FORN CD')")
+        consulta("insert into pedcompra (codigopedido,cod_fornecedor,dtemissao,dtentrega,cod_formapagto) values ('PCD',(select max(codigo) from fornecedor),'" & Format(Today, "yyyy-MM-dd") & "','" & Format(Today, "yyyy-MM-dd") & "',0)")
+        consulta("insert into pedcompra_item (cod_pedcompra,cod_loja,cod_produto,qtde,precocusto,precovenda) values ((select max(codigo) from pedcompra),1,(select max(codigo) from produto),6,40,100)")
+        Dim wc_recebimentos As String = ""
         pela_ribbon("BarButtonItem319", Sub(f)
                                             If TypeOf f Is frmCR_Compras_Detalhado Then
                                                 Dim frm = CType(f, frmCR_Compras_Detalhado)
                                                 frm.SimpleButton5.PerformClick()
-                                                wl_filtrou = frm.GridControl1.DataSource IsNot Nothing
+                                                For wn_h As Integer = 0 To frm.GridView1.RowCount - 1
+                                                    If frm.GridView1.GetRowCellValue(wn_h, "codigopedido") & "" = "PCD" Then frm.GridView1.FocusedRowHandle = wn_h
+                                                Next
+                                                clicar(frm, frm.navRecebimento)
+                                            ElseIf TypeOf f Is frmEstoqueRecebimentos Then
+                                                wc_recebimentos = CType(f, frmEstoqueRecebimentos).LabelControl1.Text
                                             End If
                                         End Sub)
         Assert.Empty(wl_mensagens)
-        Assert.True(wl_filtrou)
+        Assert.Equal("MARCA CD MODELO CD", wc_recebimentos)
     End Sub
 
     <Fact>
