@@ -177,6 +177,24 @@ insert into clientes_pessoa (codigo,descricao) values (2,'JURÍDICA')
 GO
 insert into venda_tipo (codigo,descricao,tipovenda) values (1,'VENDA',1)
 GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (4,'SUPRIMENTO',0)
+GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (5,'RECEBIMENTO',0)
+GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (6,'PAGAMENTO',0)
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (1,'ABERTO')
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (2,'PAGO')
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pedido_status (codigo,descricao) values (1,'ABERTO')
+GO
+insert into pedido_status (codigo,descricao) values (2,'CANCELADO')
+GO
+insert into pedido_status (codigo,descricao) values (3,'VALE TROCA')
+GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (31,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO SEM DIFERENÇAS')
 GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (32,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO COM DIFERENÇAS')
@@ -754,6 +772,10 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490211',490211,'RELATÓRIOS - ESTOQUE - ESTOQUE AGRUPADO POR LOJA - MARCA/CATEGORIA',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490212',490212,'RELATÓRIOS - ESTOQUE - ESTOQUE PASSADO TEÓRICO - MODELO/REFERÊNCIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460508',460508,'VENDAS - COMISSÕES E METAS - VENDEDORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460509',460509,'VENDAS - COMISSÕES E METAS - GRUPOS DE VENDEDORES',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)

@@ -3412,6 +3412,7 @@ create table venda_financeiro (
   mediarecebimento decimal(18,4),
   nsu varchar(20),
   parcelas int,
+  tef bit default 0,
   valor decimal(18,4)
 )
 GO
@@ -3474,18 +3475,18 @@ create table venda_pagto (
   cod_grupo int,
   cod_sistematef int,
   cod_tef varchar(100),
-  controleativo bit,
+  controleativo bit default 0,
   descontoacumulado bit,
   descontoforma decimal(18,4),
   descricao varchar(31),
   descricao_cupom varchar(100),
   idpagto varchar(100),
   pagacomissao varchar(100),
-  periodicidade int,
+  periodicidade int default 30,
   solicitansu bit,
   valor_total decimal(18,4),
   valor_totaldesconto decimal(18,4),
-  ativo bit,
+  ativo bit default 1,
   tabeladiferenciada int
 )
 GO
@@ -3535,7 +3536,7 @@ create table venda_parcelas (
   cod_conta int,
   cod_financeiro int,
   cod_operacao int,
-  cod_status int,
+  cod_status int default 1,
   cod_tipooperacao int,
   cod_venda int,
   dtpagamento smalldatetime,
@@ -3687,7 +3688,8 @@ create table pedido_cabec (
   vltotal decimal(18,4),
   datacancela datetime,
   usuariocancela int,
-  valemercadoria varchar(100)
+  valemercadoria varchar(100),
+  motivocancela varchar(100)
 )
 GO
 create table pedido_item (

@@ -105,7 +105,7 @@ Partial Module WebServiceLocal
                                        "(select isnull(sum(estoque.qtde),0) from estoque where estoque.cod_modelo=modelo.codigo and (estoque.cod_loja=@ploja or @ploja=0))")
         Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select top (@ptop) marca.descricao as marca_descricao,modelo.descricao as modelo_descricao,genero.descricao as genero_descricao,categoria.descricao as categoria_descricao" &
                                           If(wl_cor, ",modelo_cor.cor_aux,modelo_cor.precovenda,modelo_cor.precocusto,modelo_cor.dtrecebeult", ",cast('' as varchar(100)) as cor_aux,max(modelo_cor.precovenda) as precovenda,max(modelo_cor.precocusto) as precocusto,max(modelo_cor.dtrecebeult) as dtrecebeult") &
-                                          ",modelo.codigo as codigo_modelo," & a2_somas & "," & wc_estoque & " as total_estoque,CAST(0 AS int) as dias_acabar,cast('' as varchar(7)) as mesano" & a2_venda_modelo &
+                                          ",modelo.codigo as codigo_modelo," & a2_somas & "," & wc_estoque & " as total_estoque,CAST(0 AS int) as dias_acabar,CAST(0 AS int) as numerolinha" & a2_venda_modelo &
                                           " inner join marca on modelo.cod_marca=marca.codigo left join genero on modelo.cod_genero=genero.codigo left join categoria on modelo.cod_categoria=categoria.codigo" &
                                           " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0) and (modelo.cod_marca=@pmarca or @pmarca=0)" &
                                           " group by " & wc_grupo & " order by " & If(wn_tipoordem = 1, "sum(venda_item.qtde) desc", "sum(venda_item.precoliquido*venda_item.qtde) desc"),
@@ -114,7 +114,6 @@ Partial Module WebServiceLocal
         Dim wn_dias As Integer = Math.Max(1, (wd_final.Date - wd_inicio.Date).Days + 1)
         For Each lin As DataRow In tb.Rows
             If lin("total_qtde") > 0 Then lin("dias_acabar") = CInt(lin("total_estoque") / (lin("total_qtde") / wn_dias))
-            If Not IsDBNull(lin("dtrecebeult")) Then lin("mesano") = Format(CDate(lin("dtrecebeult")), "MM/yyyy")
         Next
         Return tb
     End Function

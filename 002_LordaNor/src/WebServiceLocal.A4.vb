@@ -98,8 +98,8 @@ Partial Module WebServiceLocal
     Public Function dsCR_agrupado_grupo_vendedor(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_cod_marca As Integer, ByVal wn_codtipo As Integer, ByVal wc_grupo As String, ByVal tbGrupos As DataTable, ByVal wc_genero As String, ByVal tbGeneros As DataTable,
                                                  ByVal wc_categoria As String, ByVal tbCategorias As DataTable) As DataTable
         Return a4_agrupado(wn_registro, wd_inicio, wd_final, wn_cod_marca, wn_codtipo, 0, wc_grupo, tbGrupos, wc_genero, tbGeneros, wc_categoria, tbCategorias, "", New List(Of Object),
-                           "vendedor.cod_grupo as cod_grupovendedor,vendedor_grupo.descricao", " inner join vendedor on venda_cabec.cod_vendedor=vendedor.codigo left join vendedor_grupo on vendedor.cod_grupo=vendedor_grupo.codigo",
-                           "vendedor.cod_grupo,vendedor_grupo.descricao")
+                           "vendedor.cod_grupovendedor,vendedor_grupo.descricao", " inner join vendedor on venda_cabec.cod_vendedor=vendedor.codigo left join vendedor_grupo on vendedor.cod_grupovendedor=vendedor_grupo.codigo",
+                           "vendedor.cod_grupovendedor,vendedor_grupo.descricao")
     End Function
 #End Region
 

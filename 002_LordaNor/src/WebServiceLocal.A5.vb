@@ -67,9 +67,9 @@ Partial Module WebServiceLocal
         If Not wsb_consulta_ds(wn_registro, ds, "pedido_cabec", "select pedido_cabec.* from pedido_cabec" & wc_where & " order by pedido_cabec.data", wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "pedido_item", "select pedido_item.* from pedido_item inner join pedido_cabec on pedido_item.cod_pedido=pedido_cabec.codigo" & wc_where, wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "pedido_produto", "select pedido_item.*,pedido_cabec.codigopedloja,pedido_cabec.data,pedido_cabec.cod_vendedor,pedido_cabec.cod_status,pedido_cabec.cod_vendatipo,marca.descricao as marca_descricao" &
-                              ",modelo.descricao as modelo_descricao,modelo.cod_unidade,modelo_cor.cor_aux,tamanho.descricao as tamanho_descricao,categoria.descricao as categoria_descricao" &
+                              ",modelo.descricao as modelo_descricao,modelo.cod_unidade,modelo_cor.cor_aux,tamanho.descricao as tamanho_descricao,categoria.descricao as categoria_descricao,loja.fantasia" &
                               " from pedido_item inner join pedido_cabec on pedido_item.cod_pedido=pedido_cabec.codigo" & String.Format(a3_produto_modelo, "pedido_item") &
-                              " left join marca on modelo.cod_marca=marca.codigo left join tamanho on produto.cod_tamanho=tamanho.codigo left join categoria on modelo.cod_categoria=categoria.codigo" & wc_where, wo) Then
+                              " left join marca on modelo.cod_marca=marca.codigo left join tamanho on produto.cod_tamanho=tamanho.codigo left join categoria on modelo.cod_categoria=categoria.codigo left join loja on pedido_cabec.cod_loja=loja.codigo" & wc_where, wo) Then
             Return New DataSet
         End If
         Return ds

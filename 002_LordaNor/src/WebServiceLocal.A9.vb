@@ -61,8 +61,8 @@ Partial Module WebServiceLocal
         Return a9_iniciais(wn_registro, "periodo1,periodo2,TOTAL")
     End Function
 
-    ' Values of the period per month (mes): vendas, descontos, custo, taxas (debito: payment group 3,
-    ' credito: group 2, outros), the bills due per subgroup (pagar) and the provisions of the store's
+    ' Values of the period per month (mes): vendas, descontos, custo, taxas (debito: payment group 4,
+    ' credito: group 3, outros), the bills due per subgroup (pagar) and the provisions of the store's
     ' cost centres (or of wn_codccusto), and those of the office centre wn_codccustomatriz (escritorio...).
     Public Function dsDRE_carregar_valores(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codloja As Integer, ByVal wn_codccusto As Integer, ByVal wn_codccustomatriz As Integer) As DataSet
         Dim ds As New DataSet
@@ -84,9 +84,9 @@ Partial Module WebServiceLocal
            Not wsb_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)" & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_pagto.cod_grupo=3"), wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_pagto.cod_grupo=2"), wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_pagto.cod_grupo,0) not in (1,2,3)"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_pagto.cod_grupo=4"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_pagto.cod_grupo=3"), wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "outros", String.Format(wc_taxa, "isnull(venda_pagto.cod_grupo,0) not in (1,3,4)"), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "pagar", String.Format(wc_pagar, wc_centro), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "provisoes", String.Format(wc_provisao, wc_centro.Replace("cp_nota.", "cp_provisaocab.")), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "escritorio", String.Format(wc_pagar, String.Format(wc_matriz, "cp_nota")), wo) OrElse

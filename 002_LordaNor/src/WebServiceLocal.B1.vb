@@ -173,7 +173,7 @@ Partial Module WebServiceLocal
 
     Public Function frmVendedoresGrupoAtualiza(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wn_codgrupo As Integer) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
-                                           wsb_exec(cm, "update vendedor set cod_grupo=@pcod_grupo where codigo=@pcodigo", "pcod_grupo", If(wn_codgrupo = 0, CObj(DBNull.Value), wn_codgrupo), "pcodigo", wn_codigo)
+                                           wsb_exec(cm, "update vendedor set cod_grupovendedor=@pcod_grupo where codigo=@pcodigo", "pcod_grupo", If(wn_codgrupo = 0, CObj(DBNull.Value), wn_codgrupo), "pcodigo", wn_codigo)
                                        End Sub)
     End Function
 
@@ -1528,32 +1528,21 @@ Partial Module WebServiceLocal
                                        End Sub)
     End Function
 
-    ' Sales (venda_total) and stock (qtde_total) in total and for the chosen marca/categoria/grupo/genero/loja (0 means any),
-    ' the chosen part under the names grupo_venda, grupo_estoque, genero_venda, genero_estoque, marca_... and categoria_....
+    ' Sales (venda_total) and stock (qtde_total) of all stores (venda_total, estoque_total) and of each chosen part alone
+    ' (0 means not chosen): grupo_, genero_, marca_, categoria_, marcacategoria_ (both) and loja_ with _venda and _estoque.
     Public Function frmCR_GraficoComparativo_Filtrar(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_marca As Integer, ByVal wn_categoria As Integer, ByVal wn_grupo As Integer, ByVal wn_genero As Integer, ByVal wn_loja As Integer) As DataSet
-        Dim wc_filtro As String = ""
-        If wn_marca <> 0 Then wc_filtro &= " and modelo.cod_marca=@pmarca"
-        If wn_categoria <> 0 Then wc_filtro &= " and modelo.cod_categoria=@pcategoria"
-        If wn_grupo <> 0 Then wc_filtro &= " and modelo.cod_grupo=@pgrupo"
-        If wn_genero <> 0 Then wc_filtro &= " and modelo.cod_genero=@pgenero"
         Dim wc_venda As String = "select isnull(sum(venda_item.qtde*venda_item.precoliquido),0) as venda_total from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo inner join produto on venda_item.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<@pfinal"
         Dim wc_estoque As String = "select isnull(sum(estoque.qtde),0) as qtde_total from estoque inner join modelo on estoque.cod_modelo=modelo.codigo where estoque.qtde>0"
-        If wn_loja <> 0 Then
-            wc_venda &= " and venda_cabec.cod_loja=@ploja"
-            wc_estoque &= " and estoque.cod_loja=@ploja"
-        End If
-        Dim ds As DataSet = wsb_conjunto(wn_registro, {"venda_total", wc_venda, "estoque_total", wc_estoque, "filtro_venda", wc_venda & wc_filtro, "filtro_estoque", wc_estoque & wc_filtro},
-                                         "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "ploja", wn_loja, "pmarca", wn_marca, "pcategoria", wn_categoria, "pgrupo", wn_grupo, "pgenero", wn_genero)
-        If ds.Tables.Count = 0 Then Return ds
-        For Each wc_nome As String In {"grupo", "genero", "marca", "categoria"}
-            Dim tbVenda As DataTable = ds.Tables("filtro_venda").Copy
-            Dim tbEstoque As DataTable = ds.Tables("filtro_estoque").Copy
-            tbVenda.TableName = wc_nome & "_venda"
-            tbEstoque.TableName = wc_nome & "_estoque"
-            ds.Tables.Add(tbVenda)
-            ds.Tables.Add(tbEstoque)
-        Next
-        Return ds
+        Dim wc_consultas As New List(Of String)({"venda_total", wc_venda, "estoque_total", wc_estoque})
+        Dim parte = Sub(wc_nome As String, wc_filtrovenda As String, wc_filtroestoque As String) wc_consultas.AddRange({wc_nome & "_venda", wc_venda & wc_filtrovenda, wc_nome & "_estoque", wc_estoque & wc_filtroestoque})
+        If wn_grupo <> 0 Then parte("grupo", " and modelo.cod_grupo=@pgrupo", " and modelo.cod_grupo=@pgrupo")
+        If wn_genero <> 0 Then parte("genero", " and modelo.cod_genero=@pgenero", " and modelo.cod_genero=@pgenero")
+        If wn_marca <> 0 Then parte("marca", " and modelo.cod_marca=@pmarca", " and modelo.cod_marca=@pmarca")
+        If wn_categoria <> 0 Then parte("categoria", " and modelo.cod_categoria=@pcategoria", " and modelo.cod_categoria=@pcategoria")
+        If wn_marca <> 0 AndAlso wn_categoria <> 0 Then parte("marcacategoria", " and modelo.cod_marca=@pmarca and modelo.cod_categoria=@pcategoria", " and modelo.cod_marca=@pmarca and modelo.cod_categoria=@pcategoria")
+        If wn_loja <> 0 Then parte("loja", " and venda_cabec.cod_loja=@ploja", " and estoque.cod_loja=@ploja")
+        Return wsb_conjunto(wn_registro, wc_consultas.ToArray,
+                            "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "ploja", wn_loja, "pmarca", wn_marca, "pcategoria", wn_categoria, "pgrupo", wn_grupo, "pgenero", wn_genero)
     End Function
 #End Region
 

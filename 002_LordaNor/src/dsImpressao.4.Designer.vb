@@ -9,7 +9,9 @@ Partial Public Class dsImpressao
         Me.BeginInit
         Me.DataSetName = "dsImpressao"
         Me.Namespace = "http://tempuri.org/dsImpressao.xsd"
+        MyBase.Tables.Add(New caixa_cabecDataTable)
         MyBase.Tables.Add(New caixa_cartoesDataTable)
+        MyBase.Tables.Add(New caixa_dinheiroDataTable)
         MyBase.Tables.Add(New caixa_formasDataTable)
         MyBase.Tables.Add(New caixa_gruposDataTable)
         MyBase.Tables.Add(New caixa_outrasoperacoesDataTable)
@@ -74,6 +76,31 @@ Partial Public Class dsImpressao
             Return CType(MyBase.Tables("relatorio_faltas"), relatorio_faltasDataTable)
         End Get
     End Property
+
+    ' Register closing report: the header and cash lines impressao_caixa fills before the preview.
+    Public Class caixa_cabecDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            MyBase.New("caixa_cabec")
+            For Each wc_coluna As String In {"sigla", "estacao", "hrabre", "hrfecha", "status", "usuario", "datahora"}
+                Me.Columns.Add(wc_coluna, GetType(String))
+            Next
+            Me.Columns.Add("dtabre", GetType(Date))
+            Me.Columns.Add("dtfecha", GetType(Date))
+        End Sub
+    End Class
+
+    Public Class caixa_dinheiroDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            MyBase.New("caixa_dinheiro")
+            Me.Columns.Add("descricao", GetType(String))
+            Me.Columns.Add("qtd", GetType(Integer))
+            Me.Columns.Add("valor", GetType(Decimal))
+        End Sub
+    End Class
 
     Public Delegate Sub caixa_cartoesRowChangeEventHandler(ByVal sender As Object, ByVal e As caixa_cartoesRowChangeEvent)
 

@@ -311,6 +311,12 @@ Partial Class frmInicial
         Me.BarButtonItem76.Caption = "Previsão de Comissões e Prêmios - Evolução Semestral"
         Me.BarButtonItem76.Tag = 460507
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem76)
+        Me.BarButtonItem327.Caption = "Vendedores"
+        Me.BarButtonItem327.Tag = 460508
+        Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem327)
+        Me.BarButtonItem328.Caption = "Grupos de Vendedores"
+        Me.BarButtonItem328.Tag = 460509
+        Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem328)
         Me.RibbonPage6.Text = "Financeiro"
         Me.RibbonPageGroup6.Text = "Contas a Pagar"
         Me.BarButtonItem77.Caption = "Central de Lançamentos - Provisões"

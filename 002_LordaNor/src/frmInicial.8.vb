@@ -1004,4 +1004,15 @@ Partial Public Class frmInicial
         chamar_cadastro_padrao("mp_atrib0" & wn_atrib, "codigo", "descricao", "descricao", "", e.Item.Caption, 100, False, False, False, False, True)
     End Sub
 
+    ' The sellers' register (Novo Vendedor, Atribuir Grupo...), which the sale and employee screens open only to pick one.
+    Private Sub BarButtonItem327_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem327.ItemClick
+        stFuncionario.so_selecionar = False
+        frmVendedores.ShowDialog()
+    End Sub
+
+    ' The seller groups that Atribuir Grupo and the group reports list: the generic register of vendedor_grupo.
+    Private Sub BarButtonItem328_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem328.ItemClick
+        chamar_cadastro_padrao("vendedor_grupo", "codigo", "descricao", "descricao", "", e.Item.Caption, 20, False, False)
+    End Sub
+
 End Class
