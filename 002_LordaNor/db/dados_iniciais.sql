@@ -199,6 +199,24 @@ insert into evolucaoprecotipo (codigo,descricao) values (1,'PREÇO DE VENDA')
 GO
 insert into evolucaoprecotipo (codigo,descricao) values (2,'PREÇO DE CUSTO')
 GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (4,'SUPRIMENTO',0)
+GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (5,'RECEBIMENTO',0)
+GO
+insert into venda_tipo (codigo,descricao,tipovenda) values (6,'PAGAMENTO',0)
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (1,'ABERTO')
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (2,'PAGO')
+GO
+insert into venda_parcelasstatus (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pedido_status (codigo,descricao) values (1,'ABERTO')
+GO
+insert into pedido_status (codigo,descricao) values (2,'CANCELADO')
+GO
+insert into pedido_status (codigo,descricao) values (3,'VALE TROCA')
+GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (31,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO SEM DIFERENÇAS')
 GO
 insert into logs_tipo (codigo,ativo,rotina,descricao) values (32,1,'INVENTÁRIO','INVENTÁRIO EFETIVADO COM DIFERENÇAS')
@@ -829,6 +847,10 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('490313',490313,'RELATÓRIOS - COMPRAS E RECEBIMENTOS - RECEBIMENTO DETALHADO',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('500206',500206,'FUNCIONÁRIOS - FOLHA DE PAGAMENTO - DESPESAS COM FUNCIONÁRIOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460509',460509,'VENDAS - COMISSÕES E METAS - VENDEDORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460510',460510,'VENDAS - COMISSÕES E METAS - GRUPOS DE VENDEDORES',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)

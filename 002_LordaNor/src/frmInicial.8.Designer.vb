@@ -344,6 +344,12 @@ Partial Class frmInicial
         Me.BarButtonItem313.Caption = "Comissões por Vendedor"
         Me.BarButtonItem313.Tag = 460508
         Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem313)
+        Me.BarButtonItem327.Caption = "Vendedores"
+        Me.BarButtonItem327.Tag = 460509
+        Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem327)
+        Me.BarButtonItem328.Caption = "Grupos de Vendedores"
+        Me.BarButtonItem328.Tag = 460510
+        Me.RibbonPageGroup21.ItemLinks.Add(Me.BarButtonItem328)
         Me.RibbonPage6.Text = "Financeiro"
         Me.RibbonPageGroup6.Text = "Contas a Pagar"
         Me.BarButtonItem77.Caption = "Central de Lançamentos - Provisões"
@@ -399,9 +405,9 @@ Partial Class frmInicial
         Me.BarButtonItem91.Caption = "Lançamentos não Conciliados"
         Me.BarButtonItem91.Tag = 470204
         Me.ribConciliacao.ItemLinks.Add(Me.BarButtonItem91)
-        Me.BarButtonItem305.Caption = "Leitura de Arquivo"
-        Me.BarButtonItem305.Tag = 470205
-        Me.ribConciliacao.ItemLinks.Add(Me.BarButtonItem305)
+        Me.BarButtonItem326.Caption = "Leitura de Arquivo"
+        Me.BarButtonItem326.Tag = 470205
+        Me.ribConciliacao.ItemLinks.Add(Me.BarButtonItem326)
         Me.RibbonPage6.Groups.Add(Me.RibbonPageGroup17)
         Me.RibbonPageGroup17.Text = "Gerencial"
         Me.BarButtonItem92.Caption = "DRE Comparativo por Loja"

@@ -532,7 +532,7 @@ Partial Public Class frmInicial
         frmCO_NaoConciliados.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem305_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem305.ItemClick
+    Private Sub BarButtonItem326_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem326.ItemClick
         frmCO_LeituraArquivo.ShowDialog()
     End Sub
 
@@ -1099,6 +1099,17 @@ Partial Public Class frmInicial
     Private Sub ribatrib_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribatrib01.ItemClick, ribatrib02.ItemClick, ribatrib03.ItemClick, ribatrib04.ItemClick, ribatrib05.ItemClick, ribatrib06.ItemClick, ribatrib07.ItemClick, ribatrib08.ItemClick
         Dim wn_atrib As Integer = Array.IndexOf({ribatrib01, ribatrib02, ribatrib03, ribatrib04, ribatrib05, ribatrib06, ribatrib07, ribatrib08}, e.Item) + 1
         chamar_cadastro_padrao("mp_atrib0" & wn_atrib, "codigo", "descricao", "descricao", "", e.Item.Caption, 100, False, False, False, False, True)
+    End Sub
+
+    ' The sellers' register (Novo Vendedor, Atribuir Grupo...), which the sale and employee screens open only to pick one.
+    Private Sub BarButtonItem327_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem327.ItemClick
+        stFuncionario.so_selecionar = False
+        frmVendedores.ShowDialog()
+    End Sub
+
+    ' The seller groups that Atribuir Grupo and the group reports list: the generic register of vendedor_grupo.
+    Private Sub BarButtonItem328_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem328.ItemClick
+        chamar_cadastro_padrao("vendedor_grupo", "codigo", "descricao", "descricao", "", e.Item.Caption, 20, False, False)
     End Sub
 
 End Class

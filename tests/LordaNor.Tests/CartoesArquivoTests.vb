@@ -26,7 +26,7 @@ Public Class CartoesArquivoTests
 
     ' Opens the screen from the ribbon and runs wp_ler on it; the file dialog gets wc_escolhido typed and Open clicked.
     Private Sub na_tela(wp_ler As Action(Of frmCO_LeituraArquivo))
-        pela_ribbon("BarButtonItem305", Sub(f)
+        pela_ribbon("BarButtonItem326", Sub(f)
                                             If TypeOf f Is frmCO_LeituraArquivo Then
                                                 wp_ler(CType(f, frmCO_LeituraArquivo))
                                             Else
