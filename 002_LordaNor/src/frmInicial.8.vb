@@ -630,17 +630,13 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem116_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem116.ItemClick
-        ' The pre-analysis takes the CPF of a customer not yet registered.
+        ' The pre-analysis takes the CPF as the customers screen asks for one.
         stCliente.exibirpessoa = False
         stCliente.confirmacpfcnpj = False
         stCliente.codigo = 0
         stCliente.tituloconfirmacpfcnpj = "CPF do Cliente"
         frmCPFClienteCrediario.ShowDialog()
         If stCliente.confirmacpfcnpj = False Then Exit Sub
-        If stCliente.codigo <> 0 Then
-            mensagem("Atenção!", "Cliente já cadastrado.")
-            Exit Sub
-        End If
         frmCredPreAnaliseBoaVista.ShowDialog()
     End Sub
 
