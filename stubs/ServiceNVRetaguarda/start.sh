@@ -12,6 +12,7 @@ atende() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 
 if [ "${1:-}" = "--parar" ]; then
   if [ -f "$saida/retaguarda.$porta.pid" ]; then kill "$(cat "$saida/retaguarda.$porta.pid")" 2>/dev/null || true; rm -f "$saida/retaguarda.$porta.pid"; fi
+  for _ in $(seq 50); do atende "$porta" || break; sleep 0.1; done
   exit 0
 fi
 if atende "$porta"; then echo "ServiceNVRetaguarda stand-in already answers on 127.0.0.1:$porta"; exit 0; fi
