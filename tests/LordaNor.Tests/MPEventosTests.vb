@@ -187,7 +187,7 @@ Public Class MPEventosTests
         Using wc As New Net.WebClient
             wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
             wc.Headers.Add("Content-Type", "application/json")
-            wc_idplugg = CStr(Newtonsoft.Json.Linq.JObject.Parse(wc.UploadString("http://127.0.0.1:8091/plugg/orders", wc_json))("Order")("id"))
+            wc_idplugg = CStr(Newtonsoft.Json.Linq.JObject.Parse(wc.UploadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/orders", wc_json))("Order")("id"))
         End Using
 
         Using frm As New frmMP_Pedidos, tm = responder_dialogos()
@@ -228,7 +228,7 @@ Public Class MPEventosTests
         Dim produto As Newtonsoft.Json.Linq.JToken
         Using wc As New Net.WebClient
             wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
-            produto = Newtonsoft.Json.Linq.JObject.Parse(wc.DownloadString("http://127.0.0.1:8091/plugg/skus/" & wn_modelo))("Product")
+            produto = Newtonsoft.Json.Linq.JObject.Parse(wc.DownloadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/skus/" & wn_modelo))("Product")
         End Using
         Assert.Equal(99.9, CDbl(produto("price")), 2)
         Assert.Equal(89.9, CDbl(produto("special_price")), 2)
