@@ -171,6 +171,8 @@ insert into venda_pagtogrupoaux (codigo,descricao) values (2,'CARTÃO')
 GO
 insert into venda_pagtogrupoaux (codigo,descricao) values (3,'OUTROS')
 GO
+insert into venda_pagtogrupoaux (codigo,descricao) values (4,'FUNCIONÁRIOS')
+GO
 insert into clientes_pessoa (codigo,descricao) values (1,'FÍSICA')
 GO
 insert into clientes_pessoa (codigo,descricao) values (2,'JURÍDICA')

@@ -158,32 +158,35 @@ Partial Module WebServiceLocal
     End Function
 
     ' Sales per store with their averages, sellers, payment split (à vista: group 1, cartão: groups 3 and 4,
-    ' others) and staff purchases (principal), and the average days of each payment split (somamedia).
+    ' others) and staff purchases (principal), with each split's share (participa) and average days (...por),
+    ' and the average days of each payment split over all stores (somamedia).
     Public Function dsConsultas_Garroria(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date) As DataSet
         Dim ds As New DataSet
         Dim wo() As Object = {"pinicio", wd_inicio.Date, "pfinal", wd_final.Date}
         Dim wc_periodo As String = " venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal"
-        Dim wc_pagto As String = "isnull((select sum(venda_financeiro.valor) from venda_financeiro inner join venda_cabec vc on venda_financeiro.cod_origem=vc.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where vc.cod_loja=venda_cabec.cod_loja and vc.dtvenda>=@pinicio and vc.dtvenda<=@pfinal and {0}),0)"
+        Dim wc_pagto As String = "isnull((select sum(venda_financeiro.valor) from venda_financeiro inner join venda_cabec vc on venda_financeiro.cod_origem=vc.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where venda_financeiro.cod_tipo<=3 and vc.cod_loja=venda_cabec.cod_loja and vc.dtvenda>=@pinicio and vc.dtvenda<=@pfinal and {0}),0)"
+        Dim wc_prazo As String = wc_pagto.Replace("sum(venda_financeiro.valor)", "sum(venda_financeiro.valor*datediff(day,vc.dtvenda,venda_financeiro.data))/nullif(sum(venda_financeiro.valor),0)")
         If Not wsb_consulta_ds(wn_registro, ds, "principal", "select venda_cabec.cod_loja,sum(venda_cabec.vlliquido) as valor_total,count(*) as qtde_vendas" &
                               ",isnull((select sum(venda_item.qtde) from venda_item inner join venda_cabec vc on venda_item.cod_venda=vc.codigo where vc.cod_loja=venda_cabec.cod_loja and vc.dtvenda>=@pinicio and vc.dtvenda<=@pfinal),0) as qtde_total" &
                               ",count(distinct venda_cabec.cod_vendedor) as vendedores," & String.Format(wc_pagto, "venda_pagto.cod_grupo=1") & " as avistavalor," & String.Format(wc_pagto, "venda_pagto.cod_grupo in (3,4)") & " as cartaovalor" &
                               "," & String.Format(wc_pagto, "isnull(venda_pagto.cod_grupo,0) not in (1,3,4)") & " as outrosvalor,sum(case when venda_cabec.cod_funcionario>0 then venda_cabec.vlliquido else 0 end) as funcionarios" &
                               ",cast(0 as decimal(18,2)) as mediapeca,cast(0 as decimal(18,2)) as vendaatende,cast(0 as decimal(18,2)) as qtdatende,cast(0 as decimal(18,2)) as vendavendedor,cast(0 as decimal(18,2)) as qtdvendedor,cast(0 as decimal(18,2)) as atendimentovendedor" &
-                              ",cast(0 as decimal(18,2)) as avistapor,cast(0 as decimal(18,2)) as cartaopor,cast(0 as decimal(18,2)) as outrospor,cast(0 as decimal(18,2)) as funcionariospor,cast(0 as decimal(18,2)) as extra,cast(0 as decimal(18,2)) as extrapor" &
+                              "," & String.Format(wc_prazo, "venda_pagto.cod_grupo=1") & " as avistapor," & String.Format(wc_prazo, "venda_pagto.cod_grupo in (3,4)") & " as cartaopor," & String.Format(wc_prazo, "isnull(venda_pagto.cod_grupo,0) not in (1,3,4)") & " as outrospor" &
+                              ",cast(0 as decimal(18,2)) as funcionariospor,cast(0 as decimal(18,2)) as extra,cast(0 as decimal(18,2)) as extrapor" &
                               ",cast(0 as decimal(18,2)) as participa1,cast(0 as decimal(18,2)) as participa2,cast(0 as decimal(18,2)) as participa3,cast(0 as decimal(18,2)) as participa4,cast(0 as decimal(18,2)) as participa5,cast(0 as decimal(18,2)) as prazogeral" &
                               " from venda_cabec where" & wc_periodo & " group by venda_cabec.cod_loja order by venda_cabec.cod_loja", wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "somamedia", "select case when venda_pagto.cod_grupo=1 then 1 when venda_pagto.cod_grupo in (3,4) then 2 else 3 end as codaux" &
                               ",isnull(sum(venda_financeiro.valor*datediff(day,venda_cabec.dtvenda,venda_financeiro.data))/nullif(sum(venda_financeiro.valor),0),0) as mediadias" &
-                              " from venda_financeiro inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where" & wc_periodo &
+                              " from venda_financeiro inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where venda_financeiro.cod_tipo<=3 and" & wc_periodo &
                               " group by case when venda_pagto.cod_grupo=1 then 1 when venda_pagto.cod_grupo in (3,4) then 2 else 3 end", wo) Then
             Return New DataSet
         End If
         For Each lin As DataRow In ds.Tables("principal").Rows
             If lin("valor_total") <> 0 Then
-                lin("avistapor") = Math.Round(lin("avistavalor") * 100 / lin("valor_total"), 2)
-                lin("cartaopor") = Math.Round(lin("cartaovalor") * 100 / lin("valor_total"), 2)
-                lin("outrospor") = Math.Round(lin("outrosvalor") * 100 / lin("valor_total"), 2)
-                lin("funcionariospor") = Math.Round(lin("funcionarios") * 100 / lin("valor_total"), 2)
+                lin("participa1") = Math.Round(lin("avistavalor") * 100 / lin("valor_total"), 2)
+                lin("participa2") = Math.Round(lin("cartaovalor") * 100 / lin("valor_total"), 2)
+                lin("participa3") = Math.Round(lin("outrosvalor") * 100 / lin("valor_total"), 2)
+                lin("participa4") = Math.Round(lin("funcionarios") * 100 / lin("valor_total"), 2)
             End If
         Next
         Return ds
