@@ -19,7 +19,7 @@ set +e
 MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
 rc=${PIPESTATUS[0]}
 set -e
-line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
+line=$(grep -a -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
