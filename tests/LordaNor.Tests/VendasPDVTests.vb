@@ -52,7 +52,7 @@ Public Class VendasPDVTests
         wn_modelo = novo("insert into modelo (descricao, cod_marca, cod_categoria, cod_grupo, cod_genero) values (@p0, @p1, @p2, (select min(codigo) from grupo), (select min(codigo) from genero))", "modelo", "MODELO " & wc, wn_marca, wn_categoria)
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precovenda, precocusto, dtrecebeult) values (@p0, (select min(codigo) from cor), 'PRETO', 100, 40, @p1)", "modelo_cor", wn_modelo, wd_dia.AddDays(-10))
         Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, cod_tamanho) values (@p0, (select min(codigo) from tamanho))", "produto", wn_cor)
-        sql("insert into estoque (cod_loja, cod_produto, cod_modelo, cod_marca, cod_categoria, qtde) values (@p0, @p1, @p2, @p3, @p4, 6)", wn_loja, wn_produto, wn_modelo, wn_marca, wn_categoria)
+        sql("insert into estoque (cod_loja, cod_produto, cod_modelo, cod_marca, qtde) values (@p0, @p1, @p2, @p3, 6)", wn_loja, wn_produto, wn_modelo, wn_marca)
         wn_vendedor = novo("insert into vendedor (descricao, cod_loja, ativo, comissao, cod_tipo) values (@p0, @p1, 1, 0, 1)", "vendedor", "VEND " & Right(wc, 6), wn_loja)
         wn_credito = forma("CRED " & wc, 3)
         wn_dinheiro = forma("DIN " & wc, 1)
