@@ -26,6 +26,8 @@ Public Class CartoesArquivoTests
 
     ' Opens the screen from the ribbon and runs wp_ler on it; the file dialog gets wc_escolhido typed and Open clicked.
     Private Sub na_tela(wp_ler As Action(Of frmCO_LeituraArquivo))
+        ' The file dialog leaves the current folder at the file's; the other tests need the program's.
+        Dim wc_pasta = Environment.CurrentDirectory
         pela_ribbon("BarButtonItem305", Sub(f)
                                             If TypeOf f Is frmCO_LeituraArquivo Then
                                                 wp_ler(CType(f, frmCO_LeituraArquivo))
@@ -36,6 +38,7 @@ Public Class CartoesArquivoTests
                                                 todos(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                                             End If
                                         End Sub)
+        Environment.CurrentDirectory = wc_pasta
     End Sub
 
     Private Function todos(c As Control) As List(Of Control)
