@@ -224,6 +224,52 @@ insert into comprador (descricao) values ('GERAL')
 GO
 insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)
 GO
+-- Credit status codes as the credit screens and services set them.
+insert into cred_status (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into cred_status (codigo,descricao) values (2,'ABERTO')
+GO
+insert into cred_status (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into cred_status (codigo,descricao) values (4,'LIQUIDADO')
+GO
+insert into cred_status (codigo,descricao) values (5,'ACORDO')
+GO
+insert into cred_statusparcela (codigo,descricao) values (1,'ABERTA')
+GO
+insert into cred_statusparcela (codigo,descricao) values (2,'PAGA')
+GO
+insert into cred_statusparcela (codigo,descricao) values (3,'BAIXADA')
+GO
+insert into cred_statusparcela (codigo,descricao) values (4,'ACORDO')
+GO
+insert into clientes_statuscrediario (codigo,descricao) values (1,'LIBERADO')
+GO
+insert into clientes_statuscrediario (codigo,descricao) values (2,'BLOQUEIO')
+GO
+insert into clientes_statuscrediario (codigo,descricao) values (3,'CONSULTAR')
+GO
+insert into cred_origem (codigo,descricao) values (1,'MANUAL')
+GO
+insert into cred_origem (codigo,descricao) values (2,'BOA VISTA ONLINE')
+GO
+insert into cred_origem (codigo,descricao) values (3,'BOA VISTA TERMINAL')
+GO
+insert into cred_origem (codigo,descricao) values (4,'RENDA')
+GO
+insert into cred_origem (codigo,descricao) values (5,'PARÂMETROS')
+GO
+-- The plainest plans: no interest, no TAC, first instalment a month after the sale.
+insert into cred_planos (codstatus,coefprimeiraparcela,descricao,incidetac1,incidetac2,jurosnovo,jurosrenova,qtdparcelas,tementrada,usartac1,usartac2,vlentrada1,vlentrada2,vltac1,vltac2)
+values (1,0,'3X COM ENTRADA',1,1,0,0,3,'S','N','N',10,10,0,0)
+GO
+insert into cred_planos (codstatus,coefprimeiraparcela,descricao,incidetac1,incidetac2,jurosnovo,jurosrenova,qtdparcelas,tementrada,usartac1,usartac2,vlentrada1,vlentrada2,vltac1,vltac2)
+values (1,0,'3X SEM ENTRADA',1,1,0,0,3,'N','N','N',0,0,0,0)
+GO
+insert into cred_planosacordo (codstatus,descricao,jurosnovo,qtdparcelas,tementrada,usartac1,vlentrada1,vltac1) values (1,'ACORDO 3X COM ENTRADA',0,3,'S','N',10,0)
+GO
+insert into cred_planosacordo (codstatus,descricao,jurosnovo,qtdparcelas,tementrada,usartac1,vlentrada1,vltac1) values (1,'ACORDO 3X SEM ENTRADA',0,3,'N','N',0,0)
+GO
 insert into venda_pagtocupom (codigo,descricao) values (1,'DINHEIRO')
 GO
 insert into cp_contacorrente (codigo,descricao,ativo) values (1,'CONTA CORRENTE',1)

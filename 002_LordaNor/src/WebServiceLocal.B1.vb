@@ -935,8 +935,8 @@ Partial Module WebServiceLocal
         Dim wc_consultas(,) As String = {
             {"contratopadrao", "select " & g & ",count(*) as qtdcontratos,sum(vlcompra) as valorcompra,sum(vlentrada) as valorentrada,sum(vltotal) as valortotal from cred_contrato where isnull(tipoacordo,0)=0 and dtemissao>=@pinicio and dtemissao<@pfinal group by " & g},
             {"contratoacordo", "select " & g & ",count(*) as qtdacordos,sum(vlcompra) as valorcompra,sum(vlentrada) as valorentrada,sum(vltotal) as valortotal from cred_contrato where isnull(tipoacordo,0)<>0 and dtemissao>=@pinicio and dtemissao<@pfinal group by " & g},
-            {"parcelavenc", "select " & g & ",count(*) as qtdparcvenc,sum(cred_parcela.valor) as vlparcvenc from cred_parcela inner join cred_contrato on cred_parcela.codcontrato=cred_contrato.codigo where cred_parcela.dtvencimento>=@pinicio and cred_parcela.dtvencimento<@pfinal group by " & g},
-            {"parcelavencpaga", "select " & g & ",count(*) as qtdparcvencpagas,sum(cred_parcela.vlpago) as vlparcvencpagas from cred_parcela inner join cred_contrato on cred_parcela.codcontrato=cred_contrato.codigo where cred_parcela.codstatus=3 and cred_parcela.dtvencimento>=@pinicio and cred_parcela.dtvencimento<@pfinal group by " & g},
+            {"parcelavenc", "select " & g & ",count(*) as qtdparcvenc,sum(cred_parcela.valor) as vlparcvenc from cred_parcela inner join cred_contrato on cred_parcela.codcontrato=cred_contrato.codigo where isnull(cred_parcela.tipoentrada,0)=0 and cred_parcela.dtvencimento>=@pinicio and cred_parcela.dtvencimento<@pfinal group by " & g},
+            {"parcelavencpaga", "select " & g & ",count(*) as qtdparcvencpagas,sum(cred_parcela.vlpago) as vlparcvencpagas from cred_parcela inner join cred_contrato on cred_parcela.codcontrato=cred_contrato.codigo where isnull(cred_parcela.tipoentrada,0)=0 and cred_parcela.codstatus=3 and cred_parcela.dtvencimento>=@pinicio and cred_parcela.dtvencimento<@pfinal group by " & g},
             {"parcelapaga", "select " & g & ",count(*) as qtdparcpagas,sum(cred_parcela.vlpago) as vlparcpagas from cred_parcela inner join cred_contrato on cred_parcela.codcontrato=cred_contrato.codigo where cred_parcela.codstatus=3 and cred_parcela.dtpagamento>=@pinicio and cred_parcela.dtpagamento<@pfinal group by " & g}}
         For i As Integer = 0 To wc_consultas.GetLength(0) - 1
             Dim tb As DataTable = wsb_consulta(wn_registro, wc_consultas(i, 0), wc_consultas(i, 1), "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1))
@@ -954,7 +954,7 @@ Partial Module WebServiceLocal
         Return wsb_posicao_crediario(wn_registro, "codplano", wd_inicio, wd_final)
     End Function
 
-    ' Pays one instalment (status 3) and brings the contract balance to what is still open.
+    ' Pays one instalment (status 3) and brings the contract balance to what is still open; with none open the contract is settled (4).
     Public Function frmCredBaixarParcelaCrediario(ByVal wn_registro As Integer, ByVal wn_codigocontrato As Integer, ByVal wn_codigoparcela As Integer, ByVal wd_data As Date, ByVal wn_vljuros As Single, ByVal wn_vlpago As Single, ByVal wn_codlojapagto As Integer) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            If wsb_exec(cm, "update cred_parcela set codstatus=3,dtpagamento=@pdtpagamento,hrpagamento=@phrpagamento,vljuros=@pvljuros,vlpago=@pvlpago,codlojapagto=@pcodlojapagto where codigo=@pcodigo and codcontrato=@pcodcontrato and codstatus=1",
@@ -962,6 +962,7 @@ Partial Module WebServiceLocal
                                                Throw New Exception("Parcela não está em aberto.")
                                            End If
                                            wsb_exec(cm, "update cred_contrato set vlsaldo=(select isnull(sum(valor),0) from cred_parcela where codcontrato=@pcodigo and codstatus=1) where codigo=@pcodigo", "pcodigo", wn_codigocontrato)
+                                           wsb_exec(cm, "update cred_contrato set codstatus=4 where codigo=@pcodigo and not exists (select codigo from cred_parcela where codcontrato=@pcodigo and codstatus=1)", "pcodigo", wn_codigocontrato)
                                        End Sub)
     End Function
 

@@ -65,7 +65,7 @@ Partial Class frmCredAnaliseCredito
     Friend WithEvents fraPlanos As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
-    Public dsTabelas As System.Data.DataSet
+    Public dsTabelas As New System.Data.DataSet
     Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
     Private wn_limitec As Single
     Private wn_limites As Single

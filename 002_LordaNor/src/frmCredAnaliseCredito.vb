@@ -77,7 +77,7 @@ Partial Public Class frmCredAnaliseCredito
         Rotinas.inserir_pedido_select(tb, "", "datahoje", "GETDATE() as hoje", "", 0, "", 0, "", "", "")
         Rotinas.inserir_pedido_select(tb, "digital_tipodoc", "digital_tipodoc", "*", "tipo", 3, "", 0, "codigo", "", "")
 
-        Rotinas.inserir_pedido_select(tb, "digital_crediario", "digital_crediario", "*", "codcli", stCliente.codigo, "", 0, "codigo", "", "")
+        Rotinas.inserir_pedido_select(tb, "digital_crediario", "digital_crediario", "*", "cod_cliente", stCliente.codigo, "", 0, "codigo", "", "")
 
         ' dsTabelas must already hold a DataSet here, because this call sits outside the Try. The
         ' object is then replaced by the one the server returns.

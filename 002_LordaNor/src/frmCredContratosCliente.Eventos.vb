@@ -5,12 +5,17 @@ Partial Public Class frmCredContratosCliente
         carregar_layout_grid(GridView3, Me.Name & "2")
         Me.Text = "Contratos - " & stCliente.nome
         dtBaseCalculo.DateTime = wd_datadehoje
+        ' The protest states of frmCrediarioProtesto.
+        DsCrediarioImp.auxprotesto.Rows.Clear()
+        DsCrediarioImp.auxprotesto.Rows.Add("SEM PROTESTO", 1)
+        DsCrediarioImp.auxprotesto.Rows.Add("PROTESTADO - BLOQUEADO", 2)
+        DsCrediarioImp.auxprotesto.Rows.Add("PROTESTADO - LIBERADO", 3)
         If Not carregar_contratos() Then Me.Dispose()
     End Sub
 
     ''' <summary>
-    ''' Loads the customer's contracts with their open and paid instalments; days late are counted
-    ''' up to the base date on screen.
+    ''' Loads the customer's contracts with their open and paid instalments; days late of the open
+    ''' ones are counted up to the base date on screen.
     ''' </summary>
     Function carregar_contratos() As Boolean
         Try
@@ -32,12 +37,7 @@ Partial Public Class frmCredContratosCliente
             Return False
         End If
 
-        Dim wd_base As Date = data_sem_hora(dtBaseCalculo.DateTime)
-        For Each rw As DataRow In dsTabelas.Tables("cred_parcelaaberto").Rows
-            Dim wn_dias As Integer = DateDiff(DateInterval.Day, CDate(rw("dtvencimento")).Date, wd_base)
-            rw("diasatraso") = IIf(wn_dias > 0, wn_dias, 0)
-        Next
-        dsTabelas.Tables("cred_parcelaaberto").AcceptChanges()
+        calcular_parcelas_abertas()
 
         CredstatusparcelaBindingSource.DataSource = dsTabelas.Tables("cred_statusparcela")
         CredparcelaBindingSource.DataSource = dsTabelas.Tables("cred_parcelaaberto")
@@ -155,7 +155,7 @@ Partial Public Class frmCredContratosCliente
         excluir_layout_grid(Me.Name & "2", True)
     End Sub
 
-    Private Sub cmdSair1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSair1.ItemClick
+    Private Sub cmdSair1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSair1.ItemClick, cmdSair2.ItemClick
         Me.Dispose()
     End Sub
 

@@ -1,6 +1,6 @@
 Partial Public Class frmCredContratosCliente
 
-    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick
+    Private Sub cmdImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdImprimir.ItemClick, cmdImprimir2.ItemClick
         ' The print options of the contract of the focused instalment.
         If Not linha_valida(GridView2) Then Exit Sub
         stCrediario.codigo = dsTabelas.Tables("cred_parcelaaberto").Rows(wn_linhadev(GridView2))("codcontrato")

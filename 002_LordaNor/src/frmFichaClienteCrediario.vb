@@ -58,7 +58,7 @@ Partial Class frmFichaClienteCrediario
     Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
 
     'Variaveis para mandar sms de validação
-    Public dsTabelas As DataSet
+    Public dsTabelas As New DataSet
     ''' <summary>
     ''' Dim at class level makes this a Private field. A Date field starts as Date.MinValue (1
     ''' January 0001) until code assigns it, so any comparison or elapsed-time check made before the

@@ -8,7 +8,7 @@ Partial Public Class frmFichaClienteCrediario
     ''' The form is sized before the dataset loads, so sizing also happens when loading fails and
     ''' the form is disposed.
     ''' </summary>
-    Private Sub frmFichaClienteCrediario_Load(sender As Object, e As EventArgs)
+    Private Sub frmFichaClienteCrediario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' These two fields are reset on every load, before the data is read.
         wd_nowvalidasms = Now()

@@ -520,6 +520,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem104_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem104.ItemClick
+        stCrediario.tipoconsulta = "A"
         frmCredConsultaAgrupado.ShowDialog()
     End Sub
 
