@@ -596,8 +596,6 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4801
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480113',480113,'CREDIÁRIO - POSIÇÃO GERAL POR PLANO',1)
 GO
-insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480114',480114,'CREDIÁRIO - PROTESTO',1)
-GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480115',480115,'CREDIÁRIO - PRÉ ANÁLISE NOVO CLIENTE',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('480116',480116,'CREDIÁRIO - RESUMO MENSAL CREDIÁRIO',1)

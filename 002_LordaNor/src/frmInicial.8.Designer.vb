@@ -478,9 +478,6 @@ Partial Class frmInicial
         Me.BarButtonItem114.Caption = "Posição Geral por Plano"
         Me.BarButtonItem114.Tag = 480113
         Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem114)
-        Me.BarButtonItem115.Caption = "Protesto"
-        Me.BarButtonItem115.Tag = 480114
-        Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem115)
         Me.BarButtonItem116.Caption = "Pré Análise Novo Cliente"
         Me.BarButtonItem116.Tag = 480115
         Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem116)

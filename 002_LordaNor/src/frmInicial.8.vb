@@ -626,10 +626,6 @@ Partial Public Class frmInicial
         frmCredGeralPlano.ShowDialog()
     End Sub
 
-    Private Sub BarButtonItem115_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem115.ItemClick
-        frmCrediarioProtesto.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem116_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem116.ItemClick
         ' The pre-analysis takes the CPF as the customers screen asks for one.
         stCliente.exibirpessoa = False
