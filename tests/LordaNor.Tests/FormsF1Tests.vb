@@ -27,7 +27,7 @@ Public Class FormsF1Tests
         Dim tbLojas As New DataTable("lojas")
         tbLojas.Columns.Add("codigo", GetType(Integer))
         Dim wc_nome As String = "F1U" & Format(Now, "HHmmss")
-        Dim tbRet As DataTable = WebServiceLocal.frmUsuarioNovo_Gravar_I(2026570, wc_nome, 2, 0, tbLojas)
+        Dim tbRet As DataTable = WebServiceLocal.frmUsuarioNovo_Gravar_I(2026570, wc_nome, 20, 0, tbLojas)
         Assert.True(tbRet.Rows(0)("vf"), tbRet.Rows(0)("mensagem").ToString)
 
         Dim frm As New frmUsuarios

@@ -59,7 +59,7 @@ Public Class InicioTests
     Public Sub Usuario_inativo_recusado_mesmo_com_senha_certa()
         autorizar_computador()
         Dim wc_nome As String = "INATIVO" & Format(Now, "HHmmss")
-        sql("insert into usuario (descricao,cod_tipo,senha,ativo,cod_loja,ativoloja,ativoweb,ativowebloja,cod_lojaweb,webrestrita) values ('" & wc_nome & "',2,'',0,NULL,0,0,0,NULL,0)")
+        sql("insert into usuario (descricao,cod_tipo,senha,ativo,cod_loja,ativoloja,ativoweb,ativowebloja,cod_lojaweb,webrestrita) values ('" & wc_nome & "',20,'',0,NULL,0,0,0,NULL,0)")
         Dim wn_codigo As Integer = sql("select codigo from usuario where descricao='" & wc_nome & "'").Rows(0)(0)
         sql("update usuario set senha='" & Senhas.criptografa("9999", strzeron(wn_codigo, 4)) & "' where codigo=" & wn_codigo)
 

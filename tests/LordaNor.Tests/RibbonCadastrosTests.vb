@@ -72,11 +72,11 @@ Public Class RibbonCadastrosTests
                                            ElseIf TypeOf f Is frmUsuariosNovo Then
                                                Dim frm = CType(f, frmUsuariosNovo)
                                                frm.txtNome.Text = wc_nome
-                                               frm.LookUpEdit1.EditValue = 2
+                                               frm.LookUpEdit1.EditValue = 20
                                                frm.cmdConfirma.PerformClick()
                                            End If
                                        End Sub)
-        Assert.Equal(2, CInt(consulta("select cod_tipo from usuario where descricao='" & wc_nome & "'").Rows(0)("cod_tipo")))
+        Assert.Equal(20, CInt(consulta("select cod_tipo from usuario where descricao='" & wc_nome & "'").Rows(0)("cod_tipo")))
     End Sub
 
     ' Adds a lookup row to an empty table, with code 1 where the code is not an identity.

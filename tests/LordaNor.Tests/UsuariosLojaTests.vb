@@ -23,14 +23,14 @@ Public Class UsuariosLojaTests
                                                    frm.txtNome.Text = wc_nome
                                                    frm.LookUpEdit1.EditValue = 50
                                                Else
-                                                   frm.LookUpEdit1.EditValue = 2
+                                                   frm.LookUpEdit1.EditValue = 20
                                                End If
                                                frm.cmdConfirma.PerformClick()
                                            End If
                                        End Sub)
         Assert.Empty(wl_mensagens.Where(Function(m) Not m.Contains("senha inicial 123")))
         Dim tb = consulta("select cod_tipo, cod_loja from usuario where descricao='" & wc_nome & "'")
-        Assert.Equal(2, CInt(tb.Rows(0)("cod_tipo")))
+        Assert.Equal(20, CInt(tb.Rows(0)("cod_tipo")))
         Assert.True(IsDBNull(tb.Rows(0)("cod_loja")))
     End Sub
 
