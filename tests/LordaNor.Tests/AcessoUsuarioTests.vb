@@ -155,7 +155,7 @@ Public Class AcessoUsuarioTests
         Dim ini As frmInicial = iniciar(wc_usuario & "/9999")
         Try
             Dim wo_itens = ini.RibbonPageGroup42.ItemLinks.Select(Function(l) l.Item).ToList()
-            Assert.Equal({"Lojas", "Tipo de Documento Digital"}, wo_itens.Select(Function(i) i.Caption).ToArray())
+            Assert.Equal({"Lojas", "Tipo de Documento Digital Contas à Pagar"}, wo_itens.Select(Function(i) i.Caption).ToArray())
 
             For Each item In wo_itens
                 item.PerformClick()
