@@ -44,6 +44,30 @@ Public Class TelasUnidasTests
     End Sub
 
     <Fact>
+    Public Sub Link_para_fotos_da_cor_escolhida_do_modelo_escolhido()
+        consulta("insert into fornecedor (fantasia,razao) values ('FORN LF','FORN LF')")
+        consulta("insert into marca (descricao) values ('MARCA LF')")
+        consulta("insert into modelo (descricao,cod_marca,cod_genero,cod_grupo,cod_categoria,ativo) values ('MODELO LF',(select max(codigo) from marca),1,1,1,1)")
+        Dim wn_modelo As Integer = CInt(consulta("select max(codigo) as c from modelo").Rows(0)("c"))
+        consulta("insert into modelo_cor (cod_modelo,cor_aux,precocusto,precovenda) values (" & wn_modelo & ",'VERDE',40,100)")
+        Dim wn_cor As Integer = 0
+        pela_ribbon("BarButtonItem29", Sub(f)
+                                           If TypeOf f Is frmModelos Then
+                                               Dim frm = CType(f, frmModelos)
+                                               frm.filtrar_codigo_produto(wn_modelo)
+                                               frm.GridView1.FocusedRowHandle = 0
+                                               frm.cmdSelecionarProduto.PerformClick()
+                                           ElseIf TypeOf f Is frmLinkFotosSelecionarCor Then
+                                               clicar(f, CType(f, frmLinkFotosSelecionarCor).navSelecionar)
+                                           ElseIf TypeOf f Is frmLinkFotosCor Then
+                                               wn_cor = stModeloCor.cod_modelocor
+                                           End If
+                                       End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(CInt(consulta("select codigo from modelo_cor where cor_aux='VERDE' and cod_modelo=" & wn_modelo).Rows(0)("codigo")), wn_cor)
+    End Sub
+
+    <Fact>
     Public Sub Tamanhos_de_uma_grade_pelo_cadastro_padrao()
         Dim wn_tamanho As Integer = 30
         pela_ribbon("BarButtonItem308", Sub(f)
