@@ -39,7 +39,7 @@ Public Class frmCredFaixaScoreManutencao
     End Sub
 
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
-        If SpinEdit1.EditValue < 0 Or SpinEdit1.EditValue < 0 Then
+        If SpinEdit1.EditValue < 0 Or SpinEdit2.EditValue < 0 Then
             mensagem("Atenção!", "Valoes não podem ser negativos.")
             Exit Sub
         End If

@@ -1,14 +1,18 @@
 Public Class frmCrediarioFone
 
+    ' Customer phone rows hold "fone"/"codtipofone", supplier rows "telefone"/"codtipotelefone".
+    Dim wc_fone As String
+
     Private Sub frmCrediarioFone_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        wc_fone = If(stFoneLinha.Table.Columns.Contains("telefone"), "telefone", "fone")
         spinTipo.Visible = stFone.mostrartipo
         If stFone.operacao = "I" Then
             spinTipo.Value = 1
             txtFone.Text = ""
             txtObs.Text = ""
         Else
-            spinTipo.Value = If(IsDBNull(stFoneLinha.Item("codtipofone")), 1, stFoneLinha.Item("codtipofone"))
-            txtFone.Text = stFoneLinha.Item("fone").ToString
+            spinTipo.Value = If(IsDBNull(stFoneLinha.Item("codtipo" & wc_fone)), 1, stFoneLinha.Item("codtipo" & wc_fone))
+            txtFone.Text = stFoneLinha.Item(wc_fone).ToString
             txtObs.Text = stFoneLinha.Item("obs").ToString
         End If
     End Sub
@@ -20,8 +24,8 @@ Public Class frmCrediarioFone
             txtFone.Focus()
             Exit Sub
         End If
-        stFoneLinha.Item("codtipofone") = spinTipo.Value
-        stFoneLinha.Item("fone") = txtFone.Text
+        stFoneLinha.Item("codtipo" & wc_fone) = spinTipo.Value
+        stFoneLinha.Item(wc_fone) = txtFone.Text
         stFoneLinha.Item("obs") = Trim(txtObs.Text)
         stFone.confirma = True
         Me.Dispose()

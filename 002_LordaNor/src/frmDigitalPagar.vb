@@ -20,6 +20,10 @@ Public Class frmDigitalPagar
         wc_prefixo = If(stDigital.pagar_ou_funcionario = "P", "P" & strzeron(stPagarNota.codnota, 10), If(stDigital.pagar_ou_funcionario = "F", "D" & strzeron(stFuncionario.codigo, 10), "C" & strzeron(stCliente.codigo, 10)))
     End Sub
 
+    ' After a file is added or removed: the screens that keep a table of the files record it here.
+    Protected Overridable Sub registrar_arquivos()
+    End Sub
+
     Sub listar_arquivos()
         tbArquivos.Rows.Clear()
         If wc_pasta <> "" AndAlso System.IO.Directory.Exists(wc_pasta) Then
@@ -60,6 +64,7 @@ Public Class frmDigitalPagar
         Loop While System.IO.File.Exists(wc_destino)
         System.IO.File.Copy(dlg.FileName, wc_destino)
         listar_arquivos()
+        registrar_arquivos()
     End Sub
 
     Private Sub cmdExcluir_Click(sender As Object, e As EventArgs) Handles cmdExcluir.Click
@@ -68,6 +73,7 @@ Public Class frmDigitalPagar
         PictureEdit1.Image = Nothing
         System.IO.File.Delete(System.IO.Path.Combine(wc_pasta, tbArquivos.Rows(wn_linhadev(GridView1)).Item("arquivo")))
         listar_arquivos()
+        registrar_arquivos()
     End Sub
 
     Private Sub cmdCancela_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click

@@ -75,7 +75,7 @@ Partial Class frmFichaFuncionario
     Friend WithEvents FunccadastroBindingSource As BindingSource
     Friend WithEvents DsFuncionarios As dsFuncionarios
     Friend WithEvents LojaBindingSource As BindingSource
-    Public ds As DataSet
+    Public ds As New DataSet
     Friend WithEvents DsCadastros As dsCadastros
     Friend WithEvents FunctipoBindingSource As BindingSource
     Friend WithEvents FunchorarioBindingSource As BindingSource

@@ -5,7 +5,7 @@ Partial Public Class frmFichaFuncionario
     ''' Order matters: the employee dataset must load before anything is bound, and a failed load
     ''' disposes the form before any binding or photo step runs.
     ''' </summary>
-    Private Sub frmFichaFuncionario_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmFichaFuncionario_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         fraBotoes.Visible = stFuncionario.verbotoes
 
         ' The overtime section is shown only for these client registrations; every other

@@ -50,6 +50,10 @@ Partial Class frmFornecedorManutencao
         Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdEndAlterar = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdEndIncluir = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdFoneIncluir = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdFoneAlterar = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdEmailIncluir = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdEmailAlterar = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtFantasia.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtRazao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -104,7 +108,7 @@ Partial Class frmFornecedorManutencao
         Me.optPessoa.Name = "optPessoa"
         Me.optPessoa.Size = New System.Drawing.Size(260, 32)
         Me.optPessoa.TabIndex = 3
-        Me.optPessoa.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Jurídica"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Física")})
+        Me.optPessoa.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Jurídica"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Física")})
         '
         'lbltxtContato
         '
@@ -306,11 +310,39 @@ Partial Class frmFornecedorManutencao
         Me.cmdEndIncluir.Size = New System.Drawing.Size(120, 34)
         Me.cmdEndIncluir.Text = "Incluir Endereço"
         '
+        'cmdFoneIncluir
+        '
+        Me.cmdFoneIncluir.Location = New System.Drawing.Point(110, 48)
+        Me.cmdFoneIncluir.Name = "cmdFoneIncluir"
+        Me.cmdFoneIncluir.Size = New System.Drawing.Size(120, 34)
+        Me.cmdFoneIncluir.Text = "Incluir Telefone"
+        '
+        'cmdFoneAlterar
+        '
+        Me.cmdFoneAlterar.Location = New System.Drawing.Point(240, 48)
+        Me.cmdFoneAlterar.Name = "cmdFoneAlterar"
+        Me.cmdFoneAlterar.Size = New System.Drawing.Size(120, 34)
+        Me.cmdFoneAlterar.Text = "Alterar Telefone"
+        '
+        'cmdEmailIncluir
+        '
+        Me.cmdEmailIncluir.Location = New System.Drawing.Point(370, 48)
+        Me.cmdEmailIncluir.Name = "cmdEmailIncluir"
+        Me.cmdEmailIncluir.Size = New System.Drawing.Size(120, 34)
+        Me.cmdEmailIncluir.Text = "Incluir E-mail"
+        '
+        'cmdEmailAlterar
+        '
+        Me.cmdEmailAlterar.Location = New System.Drawing.Point(500, 48)
+        Me.cmdEmailAlterar.Name = "cmdEmailAlterar"
+        Me.cmdEmailAlterar.Size = New System.Drawing.Size(120, 34)
+        Me.cmdEmailAlterar.Text = "Alterar E-mail"
+        '
         'PanelControl2
         '
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(640, 50)
+        Me.PanelControl2.Size = New System.Drawing.Size(640, 90)
         Me.PanelControl2.TabIndex = 3
         Me.PanelControl1.Controls.Add(Me.lbltxtFantasia)
         Me.PanelControl1.Controls.Add(Me.txtFantasia)
@@ -328,12 +360,16 @@ Partial Class frmFornecedorManutencao
         Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         Me.PanelControl2.Controls.Add(Me.cmdEndAlterar)
         Me.PanelControl2.Controls.Add(Me.cmdEndIncluir)
+        Me.PanelControl2.Controls.Add(Me.cmdFoneIncluir)
+        Me.PanelControl2.Controls.Add(Me.cmdFoneAlterar)
+        Me.PanelControl2.Controls.Add(Me.cmdEmailIncluir)
+        Me.PanelControl2.Controls.Add(Me.cmdEmailAlterar)
         '
         'frmFornecedorManutencao
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(640, 560)
+        Me.ClientSize = New System.Drawing.Size(640, 600)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.GridControl2)
         Me.Controls.Add(Me.GridControl3)
@@ -393,4 +429,8 @@ Partial Class frmFornecedorManutencao
     Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdEndAlterar As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdEndIncluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFoneIncluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFoneAlterar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEmailIncluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEmailAlterar As DevExpress.XtraEditors.SimpleButton
 End Class

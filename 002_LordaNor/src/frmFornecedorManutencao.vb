@@ -105,6 +105,44 @@ Public Class frmFornecedorManutencao
         GridControl1.RefreshDataSource()
     End Sub
 
+    Private Sub cmdFoneIncluir_Click(sender As Object, e As EventArgs) Handles cmdFoneIncluir.Click
+        stFone.operacao = "I"
+        stFone.confirma = False
+        stFone.mostrartipo = True
+        stFoneLinha = tbFone.NewRow
+        frmCrediarioFone.ShowDialog()
+        If stFone.confirma Then tbFone.Rows.Add(stFoneLinha)
+    End Sub
+
+    Private Sub cmdFoneAlterar_Click(sender As Object, e As EventArgs) Handles cmdFoneAlterar.Click
+        If Not linha_valida(GridView2) Then Exit Sub
+        stFone.operacao = "A"
+        stFone.confirma = False
+        stFone.mostrartipo = True
+        stFoneLinha = tbFone.Rows(wn_linhadev(GridView2))
+        frmCrediarioFone.ShowDialog()
+        GridControl2.RefreshDataSource()
+    End Sub
+
+    Private Sub cmdEmailIncluir_Click(sender As Object, e As EventArgs) Handles cmdEmailIncluir.Click
+        stInternet.operacao = "I"
+        stInternet.confirma = False
+        stInternet.mostrartipo = True
+        stInternetLinha = tbEmail.NewRow
+        frmInternet.ShowDialog()
+        If stInternet.confirma Then tbEmail.Rows.Add(stInternetLinha)
+    End Sub
+
+    Private Sub cmdEmailAlterar_Click(sender As Object, e As EventArgs) Handles cmdEmailAlterar.Click
+        If Not linha_valida(GridView3) Then Exit Sub
+        stInternet.operacao = "A"
+        stInternet.confirma = False
+        stInternet.mostrartipo = True
+        stInternetLinha = tbEmail.Rows(wn_linhadev(GridView3))
+        frmInternet.ShowDialog()
+        GridControl3.RefreshDataSource()
+    End Sub
+
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
         txtFantasia.Text = Trim(txtFantasia.Text)
         txtRazao.Text = Trim(txtRazao.Text)

@@ -130,8 +130,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'coldescricao
         '
-        Me.coldescricao.Caption = "Descrição"
-        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.Caption = "Marca"
+        Me.coldescricao.FieldName = "marca_descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.OptionsColumn.AllowEdit = False
         Me.coldescricao.Visible = True
@@ -139,8 +139,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'coldescricao1
         '
-        Me.coldescricao1.Caption = "Descricao1"
-        Me.coldescricao1.FieldName = "descricao1"
+        Me.coldescricao1.Caption = "Modelo"
+        Me.coldescricao1.FieldName = "modelo_descricao"
         Me.coldescricao1.Name = "coldescricao1"
         Me.coldescricao1.OptionsColumn.AllowEdit = False
         Me.coldescricao1.Visible = True
@@ -148,8 +148,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'coldescricao2
         '
-        Me.coldescricao2.Caption = "Descricao2"
-        Me.coldescricao2.FieldName = "descricao2"
+        Me.coldescricao2.Caption = "Grupo"
+        Me.coldescricao2.FieldName = "grupo_descricao"
         Me.coldescricao2.Name = "coldescricao2"
         Me.coldescricao2.OptionsColumn.AllowEdit = False
         Me.coldescricao2.Visible = True
@@ -157,8 +157,8 @@ Partial Class frmPR_ModelosEstoque
         '
         'coldescricao3
         '
-        Me.coldescricao3.Caption = "Descricao3"
-        Me.coldescricao3.FieldName = "descricao3"
+        Me.coldescricao3.Caption = "Categoria"
+        Me.coldescricao3.FieldName = "categoria_descricao"
         Me.coldescricao3.Name = "coldescricao3"
         Me.coldescricao3.OptionsColumn.AllowEdit = False
         Me.coldescricao3.Visible = True

@@ -90,6 +90,10 @@ Public Class frmProvisoesLancarDuplo
         tbCabecalho.Rows(0).Item("cod_ccusto") = lookCentroCusto.EditValue
         tbCabecalho.Rows(0).Item("cod_subgrupo") = lookSubgrupo.EditValue
         tbCabecalho.Rows(0).Item("cod_grupo") = find_dataset_int(tbSubgrupo, "codigo", "cod_grupo", lookSubgrupo.EditValue)
+        tbCabecalho.Rows(0).Item("obs") = Trim(txtObs.Text)
+        If tbCabecalho.Rows(0).Item("tipodc").ToString = "" Then tbCabecalho.Rows(0).Item("tipodc") = "D"
+        tbCabecalho.Rows(0).Item("dtprimeirovencimento") = tbTitulo.Compute("min(dtvencimento)", "")
+        tbCabecalho.Rows(0).Item("dtultimovencimento") = tbTitulo.Compute("max(dtvencimento)", "")
         Dim wl_servidor As Boolean = True
         Dim tbRet As New DataTable
         Try

@@ -17,7 +17,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
-        Private wCarregando As Boolean, wDescartar As Boolean
+        Private wCarregando As Boolean
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
@@ -31,9 +31,12 @@ Namespace DevExpress.XtraEditors
         End Sub
         ' Mono leaves the other windows disabled when a modal form is disposed without being closed,
         ' and ends the program when it is disposed during its Load: that one is closed, and disposed
-        ' once ShowDialog has returned.
+        ' once ShowDialog has returned. The program ends its screens by disposing them, so that its
+        ' default instances (My.Forms) are made anew; a screen closed otherwise (the window's X) is
+        ' disposed the same way when ShowDialog returns, or the next ShowDialog (which raises Load
+        ' again, as .NET does) would load the old instance a second time.
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing AndAlso wCarregando AndAlso Modal Then wDescartar = True : Close() : Return
+            If disposing AndAlso wCarregando AndAlso Modal Then Close() : Return
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
         End Sub
@@ -42,7 +45,7 @@ Namespace DevExpress.XtraEditors
         End Function
         Public Shadows Function ShowDialog(owner As IWin32Window) As DialogResult
             Dim r = MyBase.ShowDialog(owner)
-            If wDescartar Then Dispose()
+            If Not IsDisposed Then Dispose()
             Return r
         End Function
     End Class

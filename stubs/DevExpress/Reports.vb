@@ -45,6 +45,23 @@ Namespace DevExpress.XtraReports.UI
         Public Property DataMember As String
         Public Property FormatString As String
     End Class
+    Public Enum SummaryRunning
+        None
+        Group
+        Page
+        Report
+    End Enum
+    Public Enum SummaryFunc
+        Sum
+    End Enum
+    Public Class XRSummary
+        Public Sub New(running As SummaryRunning, func As SummaryFunc, formatString As String)
+            Me.Running = running : Me.Func = func : Me.FormatString = formatString
+        End Sub
+        Public Property Running As SummaryRunning
+        Public Property Func As SummaryFunc
+        Public Property FormatString As String
+    End Class
     Public Class XRBindingCollection
         Inherits List(Of XRBinding)
     End Class
@@ -73,6 +90,7 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property StylePriority As New StylePriority
         Public ReadOnly Property Controls As New XRControlCollection
         Public ReadOnly Property DataBindings As New XRBindingCollection
+        Public Property Summary As XRSummary
         Public Property HeightF As Single
             Get
                 Return SizeF.Height
@@ -85,14 +103,29 @@ Namespace DevExpress.XtraReports.UI
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
+        ' A disposed control leaves its band, as the report's own controls do.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            Visible = False
+            MyBase.Dispose(disposing)
+        End Sub
 
-        ' The control's text for one data row: the bound column (formatted) or the fixed text.
+        ' The control's text for one data row: the bound column (formatted) or the fixed text;
+        ' a column of another table of the DataSet is read from that table's first row, a summary sums the column.
         Friend Function TextoPara(linha As DataRow) As String
             Dim b = DataBindings.FirstOrDefault(Function(x) x.PropertyName = "Text")
             If b Is Nothing OrElse linha Is Nothing Then Return Text
             Dim coluna = b.DataMember.Substring(b.DataMember.LastIndexOf("."c) + 1)
+            Dim tabela = b.DataMember.Substring(0, Math.Max(b.DataMember.LastIndexOf("."c), 0))
+            If tabela <> "" AndAlso tabela <> linha.Table.TableName AndAlso linha.Table.DataSet IsNot Nothing AndAlso linha.Table.DataSet.Tables.Contains(tabela) Then
+                If linha.Table.DataSet.Tables(tabela).Rows.Count = 0 Then Return ""
+                linha = linha.Table.DataSet.Tables(tabela).Rows(0)
+            End If
             If Not linha.Table.Columns.Contains(coluna) Then Return Text
             Dim valor = linha(coluna)
+            If Summary IsNot Nothing AndAlso Summary.Running <> SummaryRunning.None Then
+                valor = linha.Table.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso r(coluna) IsNot DBNull.Value).Sum(Function(r) Convert.ToDecimal(r(coluna)))
+                If Not String.IsNullOrEmpty(Summary.FormatString) Then Return String.Format(Summary.FormatString, valor)
+            End If
             If valor Is DBNull.Value Then Return ""
             If String.IsNullOrEmpty(b.FormatString) Then Return Convert.ToString(valor)
             Return String.Format(b.FormatString, valor)
