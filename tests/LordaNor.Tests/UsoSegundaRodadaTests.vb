@@ -231,4 +231,57 @@ Public Class UsoSegundaRodadaTests
         Next
     End Sub
 
+    ' A photo added to a model through Modelos e Fotos makes its "Tem Foto" SIM.
+    <Fact>
+    Public Sub Modelo_com_foto_incluida_tem_foto()
+        Dim wc_marca As String = "FOTO " & Format(Now, "HHmmssfff")
+        modelo_com_estoque(wc_marca, 1)
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), wc_marca.Replace(" ", ""))
+        IO.Directory.CreateDirectory(wc_pasta)
+        Dim wc_foto As String = IO.Path.Combine(IO.Path.GetTempPath(), wc_marca.Replace(" ", "") & ".png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(wc_foto, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim wc_temfoto As String = ""
+        Try
+            pela_ribbon("BarButtonItem6", Sub(f)
+                                              If TypeOf f Is frmPastaDigital Then
+                                                  escolher(CType(f, frmPastaDigital).ButtonEdit1, wc_pasta)
+                                                  CType(f, frmPastaDigital).cmdSalvar.PerformClick()
+                                              End If
+                                          End Sub)
+            pela_ribbon("BarButtonItem215", Sub(f)
+                                                If TypeOf f Is frmModelosFotos Then
+                                                    Dim frm = CType(f, frmModelosFotos)
+                                                    frm.LookUpEdit1.EditValue = wn_marca
+                                                    frm.SimpleButton5.PerformClick()
+                                                    frm.GridView1.FocusedRowHandle = 0
+                                                    clicar(frm, frm.navFotos)
+                                                    frm.SimpleButton5.PerformClick()
+                                                    wc_temfoto = frm.GridView1.GetRowCellValue(0, "temfoto").ToString
+                                                ElseIf TypeOf f Is frmDigitalFotos Then
+                                                    CType(f, frmDigitalFotos).cmdIncluir.PerformClick()
+                                                ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
+                                                    ' The file dialog: the file's name typed and Open pressed.
+                                                    Dim wl_todos As New List(Of Control)
+                                                    Dim wp_juntar As Action(Of Control) = Sub(c)
+                                                                                              wl_todos.Add(c)
+                                                                                              For Each c2 As Control In c.Controls
+                                                                                                  wp_juntar(c2)
+                                                                                              Next
+                                                                                          End Sub
+                                                    wp_juntar(f)
+                                                    wl_todos.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = wc_foto
+                                                    wl_todos.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                End If
+                                            End Sub)
+        Finally
+            IO.File.Delete(IO.Path.Combine(CurDir(), "pastadigital.xml"))
+        End Try
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal("SIM", wc_temfoto)
+        Assert.Equal(1, IO.Directory.GetFiles(wc_pasta).Length)
+    End Sub
+
 End Class
