@@ -198,7 +198,7 @@ Public Class PrecoRecebimentoTests
         frm.Dispose()
         ' The preview lists one detail line for each model and colour of the order.
         Assert.Equal("rptPedidoCompra", previa.Text)
-        Assert.Equal(2, wc_linhas.Count(Function(l) l.Contains("Todas Lojas")))
+        Assert.Equal(2, wc_linhas.Count(Function(l) l.Contains("CHINELO " & wc_marca) OrElse l.Contains("BOTA " & wc_marca)))
     End Sub
 
 End Class

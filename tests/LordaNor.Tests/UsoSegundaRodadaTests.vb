@@ -74,26 +74,12 @@ Public Class UsoSegundaRodadaTests
         Assert.Equal("compras@fornecedor.com.br", consulta("select internet from fornecedor_email where cod_fornecedor=" & wc_codigo).Rows(0)(0).ToString)
     End Sub
 
-    ' The purchase order printout and the Faltas report list the rows their screens fill.
+    ' The Faltas report lists the rows its screen fills (the order printout: PrecoRecebimentoTests).
     <Fact>
-    Public Sub Pedido_impresso_e_relatorio_de_faltas_listam_suas_linhas()
-        Dim wc_marca As String = "IMP " & Format(Now, "HHmmssfff")
+    Public Sub Relatorio_de_faltas_lista_suas_linhas()
+        Dim wc_marca As String = "FALTA " & Format(Now, "HHmmssfff")
         Dim wn_modelo As Integer = modelo_com_estoque(wc_marca, 6)
         consulta("update loja set ativo=1")
-        consulta("insert into fornecedor (fantasia, razao) values ('" & wc_marca & "', 'RAZAO " & wc_marca & "')")
-        consulta("insert into formapagto (descricao) values ('30 DIAS')")
-        consulta("insert into pedcompra (codigopedido, cod_fornecedor, cod_formapagto, cod_status, dtemissao, dtentrega, desc1, desc2, desc3, desc4, desc5, vltotal, qtde, saldo, obs) values ('" & wc_marca & "', (select max(codigo) from fornecedor), (select max(codigo) from formapagto), 1, '2026-01-10', '2026-02-10', 0, 0, 0, 0, 0, 200, 5, 5, 'ENTREGA RAPIDA')")
-        consulta("insert into pedcompra_item (cod_pedcompra, cod_loja, cod_produto, cod_modelo, cod_modelocor, qtde, saldo, precocustobruto, precocusto, precovenda) values ((select max(codigo) from pedcompra), 1, (select max(codigo) from produto), " & wn_modelo & ", (select max(codigo) from modelo_cor), 5, 5, 40, 40, 100)")
-        stPedido.codigo = consulta("select max(codigo) as c from pedcompra").Rows(0)("c")
-        Dim frm As New frmImprimirPedido
-        frm.Show()
-        frm.SimpleButton1.PerformClick()
-        frm.Dispose()
-        Dim wc_pedido As String = visualizacao("rptPedidoCompra")
-        Assert.Contains("RAZAO " & wc_marca, wc_pedido)
-        Assert.Contains("ENTREGA RAPIDA", wc_pedido)
-        Assert.Contains("MOD " & wc_marca, wc_pedido)
-        Assert.Contains("200,00", wc_pedido)
         Dim wc_faltas As String = ""
         pela_ribbon("BarButtonItem212", Sub(f)
                                             If TypeOf f Is frmModelos Then
