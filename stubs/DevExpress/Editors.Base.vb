@@ -31,10 +31,14 @@ Namespace DevExpress.XtraEditors
         End Sub
         ' Mono leaves the other windows disabled when a modal form is disposed without being closed,
         ' and ends the program when it is disposed during its Load: that one is closed, and disposed
-        ' once ShowDialog has returned. A form shown without ShowDialog (the main window in
-        ' Application.Run) closed during its Load is disposed once Mono has finished showing it.
+        ' once ShowDialog has returned. The program ends its screens by disposing them, so that its
+        ' default instances (My.Forms) are made anew; a screen closed otherwise (the window's X) is
+        ' disposed the same way when ShowDialog returns, or the next ShowDialog (which raises Load
+        ' again, as .NET does) would load the old instance a second time. A form shown without
+        ' ShowDialog (the main window in Application.Run) closed during its Load is disposed once
+        ' Mono has finished showing it.
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing AndAlso wCarregando AndAlso Modal Then wDescartar = True : Close() : Return
+            If disposing AndAlso wCarregando AndAlso Modal Then Close() : Return
             If disposing AndAlso wCarregando Then wDescartar = True : Return
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
@@ -48,7 +52,7 @@ Namespace DevExpress.XtraEditors
         End Function
         Public Shadows Function ShowDialog(owner As IWin32Window) As DialogResult
             Dim r = MyBase.ShowDialog(owner)
-            If wDescartar Then Dispose()
+            If Not IsDisposed Then Dispose()
             Return r
         End Function
     End Class
