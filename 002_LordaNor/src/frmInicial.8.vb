@@ -45,6 +45,7 @@ Partial Public Class frmInicial
     End Sub
 
     Private Sub BarButtonItem13_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem13.ItemClick
+        stLoja.selecionar = False
         frmLojas.ShowDialog()
     End Sub
 
