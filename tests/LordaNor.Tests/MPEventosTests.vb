@@ -42,7 +42,8 @@ Public Class MPEventosTests
                                             .cmdConfirma.PerformClick()
                                         End With
                                     End If
-                                    If TypeOf frm Is frmTransferenciaEstoque Or TypeOf frm Is frmMP_ProdutosPedidoImagens Then
+                                    ' a screen is closed once its Load is over (the wait window it shows while loading is gone)
+                                    If (TypeOf frm Is frmTransferenciaEstoque Or TypeOf frm Is frmMP_ProdutosPedidoImagens) AndAlso Not System.Windows.Forms.Application.OpenForms.OfType(Of frmAguardando).Any() Then
                                         If Not wo_telas.Contains(frm) Then wo_telas.Add(frm)
                                         frm.Close()
                                     End If
