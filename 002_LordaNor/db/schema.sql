@@ -2099,7 +2099,7 @@ create table mp_pedido (
   mov_usuario int,
   nao_automatizar bit,
   original_id varchar(100),
-  picking_ok bit,
+  picking_ok bit default 0,
   vlapurarcomissao decimal(18,4),
   vlapurarfrete decimal(18,4),
   vlapurartaxaitem decimal(18,4),
@@ -2113,7 +2113,8 @@ create table mp_pedido (
   fibge int,
   pedidoentrelojas bit,
   vloutras decimal(18,4),
-  tipofatura varchar(1)
+  tipofatura varchar(1),
+  descrtipoentrega varchar(100)
 )
 GO
 create table mp_pedidoitem (

@@ -45,16 +45,37 @@ Module NFeRotinas
         End Try
     End Function
 
-    ' Keeps each note's XML (wc_xml) in the XML folder, as wc_nomearquivo or <chave>-nfe.xml, and with
-    ' wl_visualizar opens its public link (wc_link) or the file.
+    ' Prints each note's DANFE to PDF through the NF-e library, from its XML (wc_xml, else the file at
+    ' its public link wc_link), with the store's configuration text (wc_arquivoini); the PDF goes to
+    ' the folder wc_nomearquivo, else to the configured one, and with wl_visualizar it is opened.
     Public Function impressao_danfe(ByVal tbXML As DataTable, ByVal wc_arquivoini As String, ByVal wc_nomearquivo As String, ByVal wl_visualizar As Boolean) As Boolean
         Try
-            IO.Directory.CreateDirectory(CurDir() & "\XML")
+            If Not ACBr_Inicializar("on", wc_arquivoini, 55, True, "") Then Return False
+            If wc_nomearquivo <> "" AndAlso Not ABCr_GravarValor("DANFE", "PathPDF", wc_nomearquivo) Then Return False
             For Each lin As DataRow In tbXML.Rows
-                Dim wc_arquivo As String = CurDir() & "\XML\" & If(wc_nomearquivo <> "", wc_nomearquivo, Trim(lin("wc_chaveacesso") & "") & "-nfe.xml")
-                IO.File.WriteAllText(wc_arquivo, lin("wc_xml") & "")
-                If wl_visualizar Then Process.Start(If(Trim(lin("wc_link") & "") <> "", Trim(lin("wc_link") & ""), wc_arquivo))
+                Dim wc_xml As String = lin("wc_xml") & ""
+                If Trim(wc_xml) = "" Then wc_xml = LerXmlDaInternet(lin("wc_link") & "")
+                Dim sb As New System.Text.StringBuilder(1024)
+                Dim wn_tamanho As Integer = 1024
+                Dim wn_ret As Integer = ACbrClasse.NFE_LimparLista()
+                If wn_ret = 0 Then wn_ret = ACbrClasse.NFE_CarregarXML(wc_xml)
+                If wn_ret = 0 Then wn_ret = ACbrClasse.NFE_ImprimirPDF()
+                ACbrClasse.NFE_UltimoRetorno(sb, wn_tamanho)
+                Dim wc_retorno As String = ACBr_Resposta(sb, wn_tamanho)
+                If wn_ret <> 0 Then
+                    erro_comum(wc_retorno)
+                    Return False
+                End If
+                If wl_visualizar Then
+                    Try
+                        Process.Start(wc_retorno)
+                    Catch ex As Exception
+                        ' No PDF viewer on this computer: the file is where the library saved it.
+                        mensagem("DANFE", "PDF gravado em " & wc_retorno)
+                    End Try
+                End If
             Next
+            ACBr_Finalizar("on", False)
             Return True
         Catch ex As Exception
             erro_comum(ex.Message)

@@ -1217,10 +1217,28 @@ Partial Module WebServiceLocal
                                        End Sub)
     End Function
 
+    ' The order with the items found in the catalogue (each with its product, photo and a bipado count of 0), its channel
+    ' and store names, and the invoice label lines (danfe_etiqueta and mp_parametros, as frmMP_CarregarDanfeEtiqueta gives them).
     Public Function frmMP_CarregaPedidoPicking(ByVal wn_registro As Integer, ByVal wn_codpedido As Integer) As DataSet
-        Return wsb_conjunto(wn_registro, {"mp_pedido", "select * from mp_pedido where codigo=@pcod_pedido",
-                                          "mp_pedidoitem", "select * from mp_pedidoitem where cod_pedido=@pcod_pedido order by codigo",
-                                          "total_itens", "select isnull(sum(qtd),0) as qtd_total from mp_pedidoitem where cod_pedido=@pcod_pedido"}, "pcod_pedido", wn_codpedido)
+        Dim ds As DataSet = wsb_conjunto(wn_registro, {"mp_pedido", "select * from mp_pedido where codigo=@pcod_pedido",
+                                          "mp_pedidoitem", "select mp_pedidoitem.*,mp_pedidoitem.descricao as descricao_item,isnull(produto.codbarras,'') as codbarras,isnull(produto.codean,'') as codEAN,isnull(produto.codproprio,'') as codproprio," &
+                                              "modelo.descricao as descricao_modelo,marca.descricao as descricao_marca,isnull(genero.descricao,'') as descricao_genero,isnull(categoria.descricao,'') as descricao_categoria," &
+                                              "isnull((select max(cormp) from mp_modelo_cor where cod_modelocor=produto.cod_modelocor),'') as cormp,isnull((select max(linkimg01) from modelo_cor_fotos where cod_modelocor=produto.cod_modelocor),'') as linkfoto,cast(0 as int) as bipado " &
+                                              "from mp_pedidoitem inner join produto on mp_pedidoitem.cod_produto=produto.codigo inner join modelo on mp_pedidoitem.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo " &
+                                              "left join genero on modelo.cod_genero=genero.codigo left join categoria on modelo.cod_categoria=categoria.codigo where mp_pedidoitem.cod_pedido=@pcod_pedido order by mp_pedidoitem.codigo",
+                                          "total_itens", "select isnull(sum(qtd),0) as qtd_total from mp_pedidoitem where cod_pedido=@pcod_pedido",
+                                          "mp_canal", "select codigo,descricao from mp_canal",
+                                          "loja", "select codigo,fantasia from loja",
+                                          "notas", "select cod_notavenda as codigo from mp_pedido where codigo=@pcod_pedido and cod_notavenda is not null"}, "pcod_pedido", wn_codpedido)
+        If ds.Tables.Count = 0 Then Return ds
+        Dim dsDanfe As DataSet = frmMP_CarregarDanfeEtiqueta(wn_registro, 0, ds.Tables("notas"))
+        If dsDanfe.Tables.Count = 0 Then Return New DataSet
+        For Each wc_tabela As String In {"danfe_etiqueta", "mp_parametros"}
+            Dim tb As DataTable = dsDanfe.Tables(wc_tabela)
+            dsDanfe.Tables.Remove(tb)
+            ds.Tables.Add(tb)
+        Next
+        Return ds
     End Function
 
     ' The order with its items, channel and issuing store, for the NF-e screen.

@@ -133,10 +133,12 @@ Public Class frmNFE_Danfe
             wc_linkpdf = Rotinas.find_dataset(tbLink, "cod_tipo", "link", 5)
             wc_linkxml = Rotinas.find_dataset(tbLink, "cod_tipo", "link", 1)
 
+            Rotinas.fechar_aguardando()
             Return True
 
         Catch ex As Exception
 
+            Rotinas.fechar_aguardando()
             Return False
         End Try
 

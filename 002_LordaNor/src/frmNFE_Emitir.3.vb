@@ -361,6 +361,7 @@ Partial Public Class frmNFE_Emitir
     Public Function preencher_gravar_retorno(wl_entradarotina As Boolean) As String
         Dim wc_erro As String = ""
         Dim wc_base64 As String = ""
+        Dim wc_xml As String = ""
         Try
 
             ' Cleared first so values from an earlier note never carry over when a tag is missing.
@@ -396,6 +397,7 @@ Partial Public Class frmNFE_Emitir
                 stNFE.linkpdf = lblPDF.Text
                 stNFE.linkxml = lblXML.Text
                 wc_base64 = conteudo_linha_entretexto(txtRetDocumento.Text, "<DocXMLBase64>", "</DocXMLBase64>")
+                wc_xml = Encoding.UTF8.GetString(Convert.FromBase64String(wc_base64))
                 lblEmissao.Text = conteudo_linha_entretexto(txtRetDocumento.Text, "<DocDhAut>", "</DocDhAut>")
                 ' Takes characters 1-4 as year, 6-7 as month and 9-10 as day, and rebuilds them
                 ' day-first. CDate parses with the current culture, so this expects a
@@ -476,9 +478,12 @@ Partial Public Class frmNFE_Emitir
         Dim wl_conexao As Boolean = True
         Dim dt_retorno As New DataTable
         Dim dt_retmp As New DataTable
+        Dim dt_retxml As New DataTable
         If wc_tipoacesso = "D" Then
             Try
                 dt_retorno = WebServiceLocal.atualizar_tabelas_padrao(wn_wregcliente, tb_tabelas, tb_campos, "", "", 0)
+                ' The authorized XML and its link, where the DANFE screens read them (tipo 1, emission).
+                If stNFE.codstatus = 3 Then dt_retxml = WebServiceLocal.frmNFE_NotaSalvar_InclusaoXML(wn_wregcliente, stNFE.codnota, wc_xml, stNFE.linkxml, stNFE.dataemissao, 1, 0)
                 If wl_notamp Then
                     dt_retmp = WebServiceLocal.frmMP_AlteraStatusNFeEmitidaCompleta(wn_wregcliente, wn_codmp, wn_statux)
                 End If
@@ -490,6 +495,7 @@ Partial Public Class frmNFE_Emitir
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
                 dt_retorno = ws.atualizar_tabelas_padrao(wn_wregcliente, tb_tabelas, tb_campos, "", "", 0)
+                If stNFE.codstatus = 3 Then dt_retxml = ws.frmNFE_NotaSalvar_InclusaoXML(wn_wregcliente, stNFE.codnota, wc_xml, stNFE.linkxml, stNFE.dataemissao, 1, 0)
                 If wl_notamp Then
                     dt_retmp = ws.frmMP_AlteraStatusNFeEmitidaCompleta(wn_wregcliente, wn_codmp, wn_statux)
                 End If
@@ -505,6 +511,9 @@ Partial Public Class frmNFE_Emitir
         If dt_retorno.Rows(0).Item("vf") = False Then
             wc_erro = dt_retorno.Rows(0).Item("mensagem")
             Return wc_erro
+        End If
+        If stNFE.codstatus = 3 AndAlso dt_retxml.Rows(0).Item("vf") = False Then
+            Return dt_retxml.Rows(0).Item("mensagem")
         End If
 
         If wl_notamp Then

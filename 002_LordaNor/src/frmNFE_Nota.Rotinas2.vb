@@ -246,12 +246,15 @@ Partial Public Class frmNFE_Nota
     End Function
 
     ''' <summary>
-    ''' Puts the destination state's ICMS rate on every item. With wl_perguntar the user confirms
+    ''' With the recipient's state known, opens the items for editing and puts the state's ICMS rate on
+    ''' the items added from now on and on every item there is. With wl_perguntar the user confirms
     ''' first; nothing is asked when no item would change.
     ''' </summary>
     Public Function troca_estado(wc_estado As String, wl_perguntar As Boolean) As Boolean
-        If DsNFE.nfe_itens.Rows.Count = 0 Then Return True
         Dim wn_aliquota As Decimal = aliquota_icms_estado(Trim(wc_estado & ""))
+        XtraTabPage3.Enabled = True
+        DsNFE.nfe_itens.P_icms_aliquotaColumn.DefaultValue = wn_aliquota
+        If DsNFE.nfe_itens.Rows.Count = 0 Then Return True
         If DsNFE.nfe_itens.Select("P_icms_aliquota is null or P_icms_aliquota<>" & Str(wn_aliquota)).Length = 0 Then Return True
         If wl_perguntar Then
             If Not confirma("Estado", "Aplicar " & Format(wn_aliquota, "0.00") & "% de ICMS (" & wc_estado & ") em todos os itens ?") Then Return False

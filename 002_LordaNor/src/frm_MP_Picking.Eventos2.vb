@@ -8,7 +8,7 @@ Partial Public Class frm_MP_Picking
         ' The store refuses the order and it is sent back for another store to take it.
         stMarketPlace.codpedido = frmMP_ListaPicking.dsPedido.Tables("mp_pedido").Rows(frmMP_ListaPicking.wn_linhapedidoemprocesso)("codigo")
         stMarketPlace.codnovostatus = 3
-        stMarketPlace.nomeform = Me.Name
+        stMarketPlace.nomeform = "frmMP_Pedidos_3"
         frmMP_PedidoLojaAtendimento.ShowDialog()
         Me.Dispose()
     End Sub

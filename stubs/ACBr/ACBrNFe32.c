@@ -6,7 +6,7 @@
    accepted one is saved as its XML file in a YYYYMM folder under the configured folder (NFe
    PathEvento / PathInu, else PathSalvar, else the configuration file's folder), and the answer
    carries its status, protocol (computed from the key or the numbers) and file. DF-e
-   distribution is empty.
+   distribution is empty. A loaded NF-e XML is printed as a plain one-page PDF of its data.
    Build: cc -shared -fPIC -o libACBrNFe32.so ACBrNFe32.c */
 #include <stdio.h>
 #include <stdlib.h>
@@ -440,4 +440,171 @@ intptr_t NFE_DistribuicaoDFePorUltNSU(int AcUFAutor, const char *eCNPJCPF, const
     char texto[512];
     snprintf(texto, sizeof texto, "[DistribuicaoDFe]\nCStat=137\nXMotivo=Nenhum documento localizado\nultNSU=%s\nmaxNSU=%s\n", eUltNSU, eUltNSU);
     return responder(texto, sResposta, esTamanho);
+}
+
+/* The NF-e documents loaded by NFE_CarregarXML, which NFE_ImprimirPDF prints. */
+#define MAXNOTAS 32
+static char *notas[MAXNOTAS];
+static int nnotas = 0;
+
+intptr_t NFE_LimparLista(void) {
+    for (int i = 0; i < nnotas; i++) free(notas[i]);
+    nnotas = 0;
+    return 0;
+}
+
+/* The XML text itself, or the file it names. */
+intptr_t NFE_CarregarXML(const char *eArquivoOuXML) {
+    const char *p = eArquivoOuXML ? eArquivoOuXML : "";
+    char *texto = NULL;
+    while (isspace((unsigned char)*p)) p++;
+    if (*p == '<') texto = strdup(p);
+    else {
+        char nome[1024];
+        caminho(nome, sizeof nome, p);
+        FILE *f = fopen(nome, "rb");
+        if (f) {
+            fseek(f, 0, SEEK_END);
+            long n = ftell(f);
+            fseek(f, 0, SEEK_SET);
+            texto = calloc(n + 1, 1);
+            if (fread(texto, 1, n, f) != (size_t)n) texto[0] = 0;
+            fclose(f);
+        }
+    }
+    if (!texto || !strstr(texto, "<nNF>")) {
+        free(texto);
+        guardar("Arquivo ou XML da NF-e invalido.");
+        return -1;
+    }
+    if (nnotas == MAXNOTAS) { free(texto); guardar("Lista de NF-e cheia."); return -1; }
+    notas[nnotas++] = texto;
+    guardar("");
+    return 0;
+}
+
+/* The text of the first of the tags named (alternatives split by '|') between inicio and fim. */
+static void tag_xml(const char *inicio, const char *fim, const char *nomes, char *destino, size_t n) {
+    char lista[256], abre[80], fecha[80];
+    destino[0] = 0;
+    snprintf(lista, sizeof lista, "%s", nomes);
+    for (char *nome = strtok(lista, "|"); nome; nome = strtok(NULL, "|")) {
+        snprintf(abre, sizeof abre, "<%s>", nome);
+        snprintf(fecha, sizeof fecha, "</%s>", nome);
+        const char *a = strstr(inicio, abre);
+        if (!a || (fim && a >= fim)) continue;
+        a += strlen(abre);
+        const char *b = strstr(a, fecha);
+        if (!b || (fim && b > fim)) continue;
+        snprintf(destino, n, "%.*s", (int)(b - a), a);
+        return;
+    }
+}
+
+/* The part of xml inside <nome>...</nome>; NULL when missing. */
+static const char *bloco(const char *xml, const char *nome, const char **fim) {
+    char abre[80], fecha[80];
+    snprintf(abre, sizeof abre, "<%s>", nome);
+    snprintf(fecha, sizeof fecha, "</%s>", nome);
+    const char *a = strstr(xml, abre);
+    if (!a) return NULL;
+    *fim = strstr(a, fecha);
+    return *fim ? a : NULL;
+}
+
+/* One line of the page: UTF-8 turned into the PDF font's Latin-1, and ( ) \ escaped. */
+static void linha_pdf(char *conteudo, size_t n, const char *texto) {
+    size_t l = strlen(conteudo);
+    l += snprintf(conteudo + l, n - l, "(");
+    for (const unsigned char *p = (const unsigned char *)texto; *p && l + 8 < n; p++) {
+        unsigned c = *p;
+        if ((c == 0xC2 || c == 0xC3) && p[1]) { c = (c == 0xC3 ? 0x40 : 0) + *++p; }
+        else if (c >= 0x80) c = '?';
+        if (c == '(' || c == ')' || c == '\\') l += snprintf(conteudo + l, n - l, "\\%c", c);
+        else if (c >= 0x80) l += snprintf(conteudo + l, n - l, "\\%03o", c);
+        else conteudo[l++] = (char)c, conteudo[l] = 0;
+    }
+    snprintf(conteudo + l, n - l, ") Tj T*\n");
+}
+
+/* Each loaded note's DANFE as a one-page PDF named <access key>-nfe.pdf in the folder of DANFE
+   PathPDF, else NFe PathSalvar, else the configuration file's; the last answer is its path. */
+intptr_t NFE_ImprimirPDF(void) {
+    if (!nnotas) { guardar("Nenhuma NF-e carregada."); return -1; }
+    for (int i = 0; i < nnotas; i++) {
+        const char *xml = notas[i], *fim = NULL, *b;
+        char chave[64], v[512], v2[512], texto[1024], pasta[1024], nome[1200];
+        static char conteudo[65536];
+        conteudo[0] = 0;
+        tag_xml(xml, NULL, "chNFe", chave, sizeof chave);
+        if (!chave[0]) {
+            const char *id = strstr(xml, "Id=\"NFe");
+            if (id) snprintf(chave, sizeof chave, "%.44s", id + 7);
+        }
+        if (!chave[0]) { guardar("XML sem chave de acesso."); return -1; }
+        strcat(conteudo, "BT /F1 10 Tf 40 800 Td 14 TL\n");
+        linha_pdf(conteudo, sizeof conteudo, "DANFE - Documento Auxiliar da Nota Fiscal Eletronica");
+        snprintf(texto, sizeof texto, "Chave de acesso: %s", chave);
+        linha_pdf(conteudo, sizeof conteudo, texto);
+        tag_xml(xml, NULL, "nNF", v, sizeof v); tag_xml(xml, NULL, "serie", v2, sizeof v2);
+        snprintf(texto, sizeof texto, "Numero: %s  Serie: %s", v, v2);
+        linha_pdf(conteudo, sizeof conteudo, texto);
+        tag_xml(xml, NULL, "dhEmi", v, sizeof v); tag_xml(xml, NULL, "natOp", v2, sizeof v2);
+        snprintf(texto, sizeof texto, "Emissao: %s  Natureza da operacao: %s", v, v2);
+        linha_pdf(conteudo, sizeof conteudo, texto);
+        tag_xml(xml, NULL, "nProt", v, sizeof v);
+        snprintf(texto, sizeof texto, "Protocolo de autorizacao: %s", v);
+        linha_pdf(conteudo, sizeof conteudo, texto);
+        if ((b = bloco(xml, "emit", &fim))) {
+            tag_xml(b, fim, "xNome", v, sizeof v); tag_xml(b, fim, "CNPJ_emit|CNPJ|CPF", v2, sizeof v2);
+            snprintf(texto, sizeof texto, "Emitente: %s  CNPJ: %s", v, v2);
+            linha_pdf(conteudo, sizeof conteudo, texto);
+        }
+        if ((b = bloco(xml, "dest", &fim))) {
+            tag_xml(b, fim, "xNome_dest|xNome", v, sizeof v); tag_xml(b, fim, "CNPJ_dest|CPF_dest|CNPJ|CPF", v2, sizeof v2);
+            snprintf(texto, sizeof texto, "Destinatario: %s  CNPJ/CPF: %s", v, v2);
+            linha_pdf(conteudo, sizeof conteudo, texto);
+        }
+        linha_pdf(conteudo, sizeof conteudo, "Produtos: codigo / descricao / quantidade / valor unitario / valor total");
+        for (const char *p = xml; (b = bloco(p, "prod", &fim)); p = fim) {
+            char c[64], q[64], u[64], t[64];
+            tag_xml(b, fim, "cProd", c, sizeof c); tag_xml(b, fim, "xProd", v, sizeof v);
+            tag_xml(b, fim, "qCOM|qCom", q, sizeof q); tag_xml(b, fim, "vUnCOM|vUnCom", u, sizeof u); tag_xml(b, fim, "vProd", t, sizeof t);
+            snprintf(texto, sizeof texto, "%s / %s / %s / %s / %s", c, v, q, u, t);
+            linha_pdf(conteudo, sizeof conteudo, texto);
+        }
+        tag_xml(xml, NULL, "vNF", v, sizeof v);
+        snprintf(texto, sizeof texto, "Valor total da nota: %s", v);
+        linha_pdf(conteudo, sizeof conteudo, texto);
+        strcat(conteudo, "ET\n");
+
+        const char *p = valor("DANFE", "PathPDF");
+        if (!p[0]) p = valor("NFe", "PathSalvar");
+        if (p[0]) snprintf(pasta, sizeof pasta, "%s", p);
+        else {
+            snprintf(pasta, sizeof pasta, "%s", arquivo);
+            char *barra = strrchr(pasta, '/');
+            if (barra) *barra = 0; else strcpy(pasta, ".");
+        }
+        size_t l = strlen(pasta);
+        while (l > 1 && (pasta[l - 1] == '\\' || pasta[l - 1] == '/')) pasta[--l] = 0;
+        snprintf(nome, sizeof nome, "%s\\%s-nfe.pdf", pasta, chave);
+
+        /* A plain PDF: catalog, pages, page, font and the text, with their offsets. */
+        static char pdf[70000];
+        long off[6];
+        int n = sprintf(pdf, "%%PDF-1.4\n");
+        off[1] = n; n += sprintf(pdf + n, "1 0 obj << /Type /Catalog /Pages 2 0 R >> endobj\n");
+        off[2] = n; n += sprintf(pdf + n, "2 0 obj << /Type /Pages /Kids [3 0 R] /Count 1 >> endobj\n");
+        off[3] = n; n += sprintf(pdf + n, "3 0 obj << /Type /Page /Parent 2 0 R /MediaBox [0 0 595 842] /Resources << /Font << /F1 4 0 R >> >> /Contents 5 0 R >> endobj\n");
+        off[4] = n; n += sprintf(pdf + n, "4 0 obj << /Type /Font /Subtype /Type1 /BaseFont /Helvetica /Encoding /WinAnsiEncoding >> endobj\n");
+        off[5] = n; n += sprintf(pdf + n, "5 0 obj << /Length %d >> stream\n%sendstream endobj\n", (int)strlen(conteudo), conteudo);
+        long xref = n;
+        n += sprintf(pdf + n, "xref\n0 6\n0000000000 65535 f \n");
+        for (int k = 1; k <= 5; k++) n += sprintf(pdf + n, "%010ld 00000 n \n", off[k]);
+        sprintf(pdf + n, "trailer << /Size 6 /Root 1 0 R >>\nstartxref\n%ld\n%%%%EOF\n", xref);
+        if (!salvar(nome, pdf)) { guardar("Nao foi possivel gravar o PDF do DANFE."); return -1; }
+        guardar(nome);
+    }
+    return 0;
 }

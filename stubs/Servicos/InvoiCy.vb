@@ -1,5 +1,5 @@
 ' Stands in for the NF-e issuing service (recepcao, Execute): authorizes each NF-e it receives
-' (code 100, access key and links to the stored XML), answers queries and events for the notes it
+' (code 100, access key and links to the authorized XML: the document with its protocol), answers queries and events for the notes it
 ' holds, and answers 117 for what it does not know.
 Module InvoiCy
     Private Const wc_ns As String = "InvoiCy"
@@ -44,8 +44,11 @@ Module InvoiCy
         Select Case raiz.Name
             Case "Envio"
                 If campo(raiz, "nNF") = "" OrElse campo(raiz, "CNPJ_emit") = "" Then Return Nothing
-                Dim wo_nota As New Nota With {.xml = wc_documento, .chave = chave_acesso(raiz),
-                                               .dhaut = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss") & "-03:00"}
+                Dim wo_nota As New Nota With {.chave = chave_acesso(raiz), .dhaut = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss") & "-03:00"}
+                ' The authorized XML: the document with the authority's protocol.
+                wo_nota.xml = "<nfeProc>" & raiz.OuterXml & "<protNFe><infProt><chNFe>" & wo_nota.chave & "</chNFe><dhRecbto>" & wo_nota.dhaut &
+                              "</dhRecbto><nProt>1" & wo_nota.chave.Substring(0, 2) & wo_nota.chave.Substring(wo_nota.chave.Length - 12) & "</nProt><cStat>100</cStat>" &
+                              "<xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>"
                 notas(wo_nota.chave) = wo_nota
                 chaves(indice(campo(raiz, "CNPJ_emit"), campo(raiz, "serie"), campo(raiz, "nNF"))) = wo_nota.chave
                 Return wo_nota
