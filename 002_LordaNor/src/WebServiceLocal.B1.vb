@@ -1257,14 +1257,14 @@ Partial Module WebServiceLocal
         Return wsb_conjunto(wn_registro, {"notas", wc_sql & " order by dtemissao"}, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pemissor", wn_emissor, "pcfop", wn_cfop)
     End Function
 
-    ' Stock of the products (cod_produto) in every store: cod_loja, cod_produto, qtde.
+    ' Stock of the products (cod_produto) in every store: cod_loja, cod_produto, qtdtotal.
     Public Function frmMP_EstoqueParaPedido(ByVal wn_registro As Integer, ByVal tbProdutos As DataTable) As DataTable
-        Return wsb_por_produto(wn_registro, tbProdutos, "select cod_loja,cod_produto,qtde from estoque where cod_produto=@pcod_produto and qtde>0")
+        Return wsb_por_produto(wn_registro, tbProdutos, "select cod_loja,cod_produto,qtde as qtdtotal from estoque where cod_produto=@pcod_produto and qtde>0")
     End Function
 
-    ' Quantities of the products already reserved in transfers not received yet: cod_loja (sending store), cod_produto, qtde.
+    ' Quantities of the products already reserved in transfers not received yet: cod_loja (sending store), cod_produto, qtdtotal.
     Public Function frmMP_EstoqueParaPedidoPendente(ByVal wn_registro As Integer, ByVal tbProdutos As DataTable) As DataTable
-        Return wsb_por_produto(wn_registro, tbProdutos, "select transferencia.cod_lojasaida as cod_loja,transferencia_item.cod_produto,sum(transferencia_item.qtde) as qtde from transferencia_item inner join transferencia on transferencia_item.cod_transferencia=transferencia.codigo where transferencia_item.cod_produto=@pcod_produto and transferencia.cod_status=1 group by transferencia.cod_lojasaida,transferencia_item.cod_produto")
+        Return wsb_por_produto(wn_registro, tbProdutos, "select transferencia.cod_lojasaida as cod_loja,transferencia_item.cod_produto,sum(transferencia_item.qtde) as qtdtotal from transferencia_item inner join transferencia on transferencia_item.cod_transferencia=transferencia.codigo where transferencia_item.cod_produto=@pcod_produto and transferencia.cod_status=1 group by transferencia.cod_lojasaida,transferencia_item.cod_produto")
     End Function
 
     Private Function wsb_por_produto(wn_registro As Integer, tbProdutos As DataTable, wc_sql As String) As DataTable
