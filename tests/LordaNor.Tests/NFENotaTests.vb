@@ -271,4 +271,35 @@ Public Class NFENotaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Destinatario_escolhido_abre_os_itens_e_da_a_aliquota_do_estado_aos_novos()
+        Dim wn_loja As Integer = preparar_loja(700)
+        Dim wc As String = "DESTINO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
+        sql("insert into nfe_destino (codpessoa, razaonfe, cnpj, ie, cpf, rg, cep, tipologradouro, logradouro, numero, complemento, bairro, cidade, estado, cidadeibge, email) " &
+            "values (1, '" & wc & "', '', '', '529.982.247-25', '', '20010-000', 'RUA', 'PRIMEIRO DE MARCO', '1', '', 'CENTRO', 'RIO DE JANEIRO', 'RJ', 3304557, '')")
+        Using tm = responder_dialogos(), tl As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler tl.Tick, Sub()
+                                    For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form).ToList()
+                                        If TypeOf f Is frmNFE_destinolista AndAlso CType(f, frmNFE_destinolista).tbDestino.Rows.Count > 0 Then
+                                            With CType(f, frmNFE_destinolista)
+                                                .GridView1.FocusedRowHandle = .GridView1.GetRowHandle(.tbDestino.Rows.IndexOf(.tbDestino.Select("razaonfe='" & wc & "'")(0)))
+                                                GetType(frmNFE_destinolista).GetMethod("navSelecionar_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, Nothing})
+                                            End With
+                                        End If
+                                    Next
+                                End Sub
+            tl.Start()
+            Dim frm As frmNFE_Nota = abrir_nota_nova(wn_loja)
+            Assert.False(frm.XtraTabPage3.Enabled)
+            frm.BarButtonItem5.PerformClick()
+            Assert.True(frm.XtraTabPage3.Enabled)
+            incluir_item(frm, "333", "61091000", 1, 100D, 0D)
+            frm.DsNFE.nfe_itens.Rows(0)("precobruto") = 150D
+            frm.BarButtonItem1.PerformClick()
+        End Using
+        Assert.True(VariaveisPublicas.stNFE.confirma)
+        ' Rio's 20% on the changed price.
+        Assert.Equal(30D, CDec(sql("select tot_icms from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota).Rows(0)("tot_icms")))
+    End Sub
+
 End Class
