@@ -2134,7 +2134,8 @@ create table mp_pedido (
   vloutras decimal(18,4),
   tipofatura varchar(1),
   operacao varchar(1) default 'V',
-  nfeliberada varchar(1)
+  nfeliberada varchar(1),
+  descrtipoentrega varchar(100)
 )
 GO
 create table mp_pedidoitem (
