@@ -62,7 +62,7 @@ Public Class PickingDanfeTests
         Using cl As New Net.WebClient
             cl.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
             cl.Headers.Add("Content-Type", "application/json")
-            wc_id = CStr(Newtonsoft.Json.Linq.JObject.Parse(cl.UploadString("http://127.0.0.1:" & Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA") & "/plugg/orders", wc_json))("Order")("id"))
+            wc_id = CStr(Newtonsoft.Json.Linq.JObject.Parse(cl.UploadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/orders", wc_json))("Order")("id"))
         End Using
         Using frm As New frmMP_Pedidos, tm = responder(Sub(f)
                                                        If TypeOf f Is frmMP_PegaIDPlugg Then
@@ -119,7 +119,7 @@ Public Class PickingDanfeTests
     <Fact>
     Public Sub DANFE_da_nota_emitida_gravado_em_PDF_pelo_Painel()
         Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "danfe" & Guid.NewGuid().ToString("N"))
-        Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA") & "/invoicy/homologacao")
+        Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
         consulta("insert into loja (fantasia, cnpj, homologacao, cod_regime, chaveacesso, codigoempresa, arquivoini) values ('LOJA DANFE', '11222333000181', 1, 1, 'CHAVE-LOJA', 77, '[DANFE]" & vbLf & "PathPDF=" & wc_pasta & vbLf & "PathLogo=')")
         Dim wn_loja As Integer = consulta("select max(codigo) as codigo from loja").Rows(0)("codigo")
         Dim wn_nota As Integer = New Random().Next(10000, 99999)
