@@ -99,7 +99,7 @@ Public Class EventosTests
         Dim wc_dia As String = "'" & Format(Today.AddDays(-10), "yyyy-MM-dd") & "'"
         WebServiceLocal.carrega_cadastro_query(1, "insert into clientes (nome) values ('CLIENTE EVENTOS')")
         Dim wn_cliente As Integer = ultimo_codigo("clientes")
-        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_contrato (codcli, codloja, codstatus, codusuario, dtemissao, ncontrato, qtdparcelas, vltotal) values (" & wn_cliente & ", 1, 1, " & ultimo_codigo("usuario") & ", " & wc_dia & ", 'EVT1', 1, 100)")
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_contrato (codcli, codloja, codplano, codstatus, codusuario, dtemissao, ncontrato, qtdparcelas, vlcompra, vlentrada, vltotal) values (" & wn_cliente & ", 1, 2, 1, " & ultimo_codigo("usuario") & ", " & wc_dia & ", 'EVT1', 1, 100, 0, 100)")
         WebServiceLocal.carrega_cadastro_query(1, "insert into cred_parcela (codcontrato, codstatus, descrparcela, dtvencimento, nparcela, valor) values (" & ultimo_codigo("cred_contrato") & ", 1, '1/1', " & wc_dia & ", 1, 100)")
         VariaveisPublicas.stCliente.codigo = wn_cliente
         VariaveisPublicas.stCliente.nome = "CLIENTE EVENTOS"

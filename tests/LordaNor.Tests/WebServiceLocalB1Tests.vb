@@ -75,7 +75,7 @@ Public Class WebServiceLocalB1Tests
 
     <Fact>
     Public Sub Parcela_paga_baixa_o_saldo_e_nao_e_paga_de_novo()
-        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_contrato (codcli,codloja,vltotal,vlsaldo) values (0,1,100,100)")
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cred_contrato (codcli,codloja,codplano,vltotal,vlsaldo) values (0,1,2,100,100)")
         Dim wn_contrato As Integer = WebServiceLocal.carrega_cadastro_query(1, "select max(codigo) from cred_contrato").Rows(0)(0)
         WebServiceLocal.carrega_cadastro_query(1, "insert into cred_parcela (codcontrato,valor,codstatus) values (" & wn_contrato & ",60,1)")
         Dim wn_parcela As Integer = WebServiceLocal.carrega_cadastro_query(1, "select max(codigo) from cred_parcela").Rows(0)(0)
