@@ -112,7 +112,9 @@ Public Class CadastrosEstoqueFinanceiroTests
         Using frm = LordaNor.My.MyProject.Forms.frmInventarios
             Using tm = responder_dialogos(wl_mensagens, Sub(f)
                                                             If TypeOf f Is frmLojasSelecionar Then
-                                                                wn_escolhida = CType(f, frmLojasSelecionar).tbLoja.Rows(0)("codigo")
+                                                                Dim frm_loja = CType(f, frmLojasSelecionar)
+                                                                frm_loja.GridView1.FocusedRowHandle = frm_loja.tbLoja.Rows.IndexOf(frm_loja.tbLoja.Select("codigo=1")(0))
+                                                                wn_escolhida = 1
                                                                 clicar(f, CType(f, frmLojasSelecionar).navSelecionar)
                                                             Else
                                                                 If TypeOf f Is frmInventario Then wn_loja = stLoja.codigo

@@ -52,7 +52,9 @@ Public Class EstoqueRelatoriosTests
                                            If TypeOf f Is frmInventarios Then
                                                CType(f, frmInventarios).cmdNovoInventarioModelo.PerformClick()
                                            ElseIf TypeOf f Is frmLojasSelecionar Then
-                                               clicar(f, CType(f, frmLojasSelecionar).navSelecionar)
+                                               Dim frm = CType(f, frmLojasSelecionar)
+                                               frm.GridView1.FocusedRowHandle = frm.tbLoja.Rows.IndexOf(frm.tbLoja.Select("codigo=1")(0))
+                                               clicar(f, frm.navSelecionar)
                                            ElseIf TypeOf f Is frmModelos Then
                                                Dim frm = CType(f, frmModelos)
                                                frm.filtrar_codigo_produto(wn_modelo)
