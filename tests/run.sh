@@ -16,8 +16,13 @@ done
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
-rc=${PIPESTATUS[0]}
+# Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then
+for vez in 1 2; do
+  MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
+  rc=${PIPESTATUS[0]}
+  grep -a -q "=== TEST EXECUTION SUMMARY ===" /tmp/xunit-lordanor.log && break
+  echo "run.sh: the runner ended without its summary (exit $rc)"
+done
 set -e
 line=$(grep -a -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")

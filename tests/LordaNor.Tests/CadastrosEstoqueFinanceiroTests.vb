@@ -351,7 +351,7 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Resumo_mensal_do_crediario_soma_os_valores_do_mes()
-        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('LOJA CRED " & unico() & "', 0)", "loja")
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('CRED " & Right(unico(), 7) & "', 0)", "loja")
         contrato_com_parcela(wn_loja, True)
         contrato_com_parcela(wn_loja, True)
         Dim wl_mensagens As New List(Of String)
@@ -373,7 +373,7 @@ Public Class CadastrosEstoqueFinanceiroTests
 
     <Fact>
     Public Sub Posicao_geral_por_loja_soma_contratos_e_parcelas()
-        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('LOJA CRED " & unico() & "', 0)", "loja")
+        Dim wn_loja As Integer = inserir("insert into loja (fantasia, ativo) values ('CRED " & Right(unico(), 7) & "', 0)", "loja")
         contrato_com_parcela(wn_loja, True)
         contrato_com_parcela(wn_loja, False)
         Dim wl_mensagens As New List(Of String)

@@ -97,8 +97,10 @@ Public Class EstoqueRelatoriosTests
         consulta("insert into produto (cod_modelocor, cod_tamanho) values (" & consulta("select max(codigo) as c from modelo_cor").Rows(0)("c") & ", " & primeiro("tamanho") & ")")
         Dim wn_produto As Integer = consulta("select max(codigo) as c from produto").Rows(0)("c")
         consulta("update loja set ativoretaguarda=1 where codigo=1")
-        consulta("insert into loja (fantasia, ativoretaguarda) values ('" & wc_marca & "', 1)")
-        Dim wn_loja2 As Integer = consulta("select codigo from loja where fantasia='" & wc_marca & "'").Rows(0)("codigo")
+        ' a store's name has at most 12 characters, as the store screen takes it
+        Dim wc_loja As String = "LJ" & Right(wc_marca, 9)
+        consulta("insert into loja (fantasia, ativoretaguarda) values ('" & wc_loja & "', 1)")
+        Dim wn_loja2 As Integer = consulta("select codigo from loja where fantasia='" & wc_loja & "'").Rows(0)("codigo")
         consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (1, " & wn_produto & ", " & wn_modelo & ", 4)")
         consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (" & wn_loja2 & ", " & wn_produto & ", " & wn_modelo & ", 5)")
         Dim wc_lojas As String = ""

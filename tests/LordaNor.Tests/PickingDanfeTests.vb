@@ -35,7 +35,7 @@ Public Class PickingDanfeTests
         If consulta("select codigo from mp_canal where codigo=71").Rows.Count = 0 Then consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (71, 'CANAL TESTE', 'canalteste', '')")
         Dim wc As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
         consulta("update loja set ativo=1")
-        consulta("insert into loja (fantasia, ativo) values ('LOJA " & wc & "', 1)")
+        consulta("insert into loja (fantasia, ativo) values ('LJ" & wc & "', 1)")
         Dim wn_loja2 As Integer = consulta("select max(codigo) as codigo from loja").Rows(0)("codigo")
         consulta("insert into marca (descricao) values ('MARCA " & wc & "')")
         consulta("insert into modelo (descricao, cod_marca) select 'MODELO " & wc & "', max(codigo) from marca")

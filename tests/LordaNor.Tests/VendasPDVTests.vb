@@ -45,7 +45,7 @@ Public Class VendasPDVTests
     Private wc_loja As String
     Private Sub lojaComVendas(wd_dia As Date)
         Dim wc As String = Format(Now, "HHmmssfff")
-        wc_loja = "LOJA PDV " & wc
+        wc_loja = "PDV " & Right(wc, 8)
         wn_loja = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", wc_loja)
         wn_marca = novo("insert into marca (descricao) values (@p0)", "marca", "MARCA " & wc)
         wn_categoria = novo("insert into categoria (descricao) values (@p0)", "categoria", "CAT " & wc)
