@@ -44,8 +44,8 @@ Public Class VendasPDVTests
     Private wn_loja, wn_marca, wn_categoria, wn_modelo, wn_vendedor, wn_caixa, wn_credito, wn_dinheiro, wn_venda1, wn_venda2 As Integer
     Private wc_loja As String
     Private Sub lojaComVendas(wd_dia As Date)
-        Dim wc As String = Format(Now, "HHmmssfff")
-        wc_loja = "PDV " & Right(wc, 8)
+        Dim wc As String = Format(Now, "HHmmssff")
+        wc_loja = "PDV " & wc
         wn_loja = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", wc_loja)
         wn_marca = novo("insert into marca (descricao) values (@p0)", "marca", "MARCA " & wc)
         wn_categoria = novo("insert into categoria (descricao) values (@p0)", "categoria", "CAT " & wc)
@@ -116,7 +116,7 @@ Public Class VendasPDVTests
                                             End If
                                         End Sub)
         Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
-        Assert.Equal("1 MODELO " & wc_loja.Substring(9) & " 3 300 6 " & retorna_mes_ano(wd_dia.AddDays(-10), True, True), wc_melhores)
+        Assert.Equal("1 MODELO " & wc_loja.Substring(4) & " 3 300 6 " & retorna_mes_ano(wd_dia.AddDays(-10), True, True), wc_melhores)
         Assert.Equal(Format(wn_total, "n2") & " 300,00 6", wc_loja_grafico)
         Assert.Equal("300,00 300,00 300,00 6", wc_marca)
     End Sub
