@@ -16,9 +16,11 @@ done
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-# Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then
+# Mono's file dialog opens where its last run left it ($HOME/.mono): the tests run with a home of their own.
+# Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then, on a new database
 for vez in 1 2; do
-  MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
+  [ "$vez" = 1 ] || bash stubs/SqlServer/start.sh --recriar
+  HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
   rc=${PIPESTATUS[0]}
   grep -a -q "=== TEST EXECUTION SUMMARY ===" /tmp/xunit-lordanor.log && break
   echo "run.sh: the runner ended without its summary (exit $rc)"

@@ -61,6 +61,7 @@ Public Class BancoNovoLinhasTests
                                                frm.cmdConfirma.PerformClick()
                                            End If
                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
         Assert.Equal(1, consulta("select codigo from cp_grupo where cod_grupodre=1 and descricao='" & wc_nome & "'").Rows.Count)
     End Sub
 

@@ -32,23 +32,11 @@ Public Class CartoesArquivoTests
                                             If TypeOf f Is frmCO_LeituraArquivo Then
                                                 wp_ler(CType(f, frmCO_LeituraArquivo))
                                             Else
-                                                For Each c As Control In todos(f)
-                                                    If TypeOf c Is ComboBox Then c.Text = wc_escolhido
-                                                Next
-                                                todos(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                abrir_arquivo(f, wc_escolhido)
                                             End If
                                         End Sub)
         Environment.CurrentDirectory = wc_pasta
     End Sub
-
-    Private Function todos(c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each x As Control In c.Controls
-            l.Add(x)
-            l.AddRange(todos(x))
-        Next
-        Return l
-    End Function
 
     Private Sub ler(frm As frmCO_LeituraArquivo, wc_caminho As String)
         wc_escolhido = wc_caminho

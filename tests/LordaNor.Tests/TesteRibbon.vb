@@ -81,6 +81,27 @@ Public MustInherit Class TesteRibbon
         Return Nothing
     End Function
 
+    Protected Function todos(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(todos(x))
+        Next
+        Return l
+    End Function
+
+    ' Chooses a file in Mono's file dialog: its full path typed as the file's name and Open pressed, once the dialog
+    ' has listed its folder (it lists it from a thread of its own, whose call back fails the run if the dialog is gone).
+    Protected Sub abrir_arquivo(dialogo As Form, wc_caminho As String)
+        Dim wd_limite = Now.AddSeconds(20)
+        While Not todos(dialogo).OfType(Of ListView).Any(Function(l) l.Items.Count > 0) AndAlso Now < wd_limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        todos(dialogo).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = wc_caminho
+        todos(dialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
     ' Clicks the navigation item's button on the screen.
     Protected Sub clicar(frm As Control, item As DevExpress.XtraNavBar.NavBarItem)
         For Each c As Control In frm.Controls

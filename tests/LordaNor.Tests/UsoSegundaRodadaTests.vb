@@ -249,17 +249,7 @@ Public Class UsoSegundaRodadaTests
                                                 ElseIf TypeOf f Is frmDigitalFotos Then
                                                     CType(f, frmDigitalFotos).cmdIncluir.PerformClick()
                                                 ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
-                                                    ' The file dialog: the file's name typed and Open pressed.
-                                                    Dim wl_todos As New List(Of Control)
-                                                    Dim wp_juntar As Action(Of Control) = Sub(c)
-                                                                                              wl_todos.Add(c)
-                                                                                              For Each c2 As Control In c.Controls
-                                                                                                  wp_juntar(c2)
-                                                                                              Next
-                                                                                          End Sub
-                                                    wp_juntar(f)
-                                                    wl_todos.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = wc_foto
-                                                    wl_todos.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                    abrir_arquivo(f, wc_foto)
                                                 End If
                                             End Sub)
         Finally
