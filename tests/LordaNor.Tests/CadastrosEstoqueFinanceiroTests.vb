@@ -94,7 +94,7 @@ Public Class CadastrosEstoqueFinanceiroTests
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
             consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
         End If
-        Dim wn_grupo As Integer = inserir("insert into cp_grupo (descricao, ativo) values ('GRUPO CP', 1)", "cp_grupo")
+        Dim wn_grupo As Integer = inserir("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO CP', 1, (select isnull(max(ordem),0)+1 from cp_grupo))", "cp_grupo")
         wn_subgrupo = inserir("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB CP', " & wn_grupo & ", 1, 0, 0)", "cp_subgrupo")
         wn_ccusto = inserir("insert into cp_ccusto (descricao, ativo) values ('CC CP', 1)", "cp_ccusto")
         wn_local = inserir("insert into cp_localtitulo (codigo, descricao) select isnull(max(codigo),0)+1, 'CARTEIRA' from cp_localtitulo", "cp_localtitulo")

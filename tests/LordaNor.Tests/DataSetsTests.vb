@@ -53,7 +53,7 @@ Public Class DataSetsTests
         Dim wn_fornecedor = codigo("fornecedor")
         gravar("insert into cp_ccusto (descricao,ativo) values (@p0,1)", "CCUSTO DS")
         Dim wn_ccusto = codigo("cp_ccusto")
-        gravar("insert into cp_grupo (descricao,ativo) values (@p0,1)", "GRUPO DS")
+        gravar("insert into cp_grupo (descricao,ativo,ordem) values (@p0,1,(select isnull(max(ordem),0)+1 from cp_grupo))", "GRUPO DS")
         Dim wn_grupo = codigo("cp_grupo")
         gravar("insert into cp_subgrupo (descricao,cod_grupo,ativo,incidencia) values (@p0,@p1,1,0)", "SUBGRUPO DS", wn_grupo)
         Dim wn_subgrupo = codigo("cp_subgrupo")

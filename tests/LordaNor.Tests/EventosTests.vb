@@ -33,7 +33,7 @@ Public Class EventosTests
 
     Private Function nova_provisao(wc_obs As String) As Integer
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
-        WebServiceLocal.carrega_cadastro_query(1, "insert into cp_grupo (descricao, ativo) values ('GRUPO EVENTOS', 1)")
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO EVENTOS', 1, (select isnull(max(ordem),0)+1 from cp_grupo))")
         Dim wn_grupo As Integer = ultimo_codigo("cp_grupo")
         WebServiceLocal.carrega_cadastro_query(1, "insert into cp_subgrupo (descricao, cod_grupo, ativo) values ('SUB EVENTOS', " & wn_grupo & ", 1)")
         Dim wn_subgrupo As Integer = ultimo_codigo("cp_subgrupo")

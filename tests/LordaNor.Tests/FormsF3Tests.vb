@@ -126,7 +126,7 @@ Public Class FormsF3Tests
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
         sql("insert into fornecedor (fantasia,razao) values ('FORN F3','FORN F3')")
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
-        sql("insert into cp_grupo (descricao,ativo) values ('GRUPO F3',1)")
+        sql("insert into cp_grupo (descricao,ativo,ordem) values ('GRUPO F3',1,(select isnull(max(ordem),0)+1 from cp_grupo))")
         Dim wn_grupo As Integer = ultimo_codigo("cp_grupo")
         sql("insert into cp_subgrupo (descricao,cod_grupo,ativo) values ('SUB F3'," & wn_grupo & ",1)")
         Dim wn_subgrupo As Integer = ultimo_codigo("cp_subgrupo")
