@@ -15,18 +15,19 @@ for s in stubs/*/start.sh; do
 done
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+log=$(mktemp)
 set +e
 # Mono's file dialog opens where its last run left it ($HOME/.mono): the tests run with a home of their own.
 # Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then, on a new database
 for vez in 1 2; do
   [ "$vez" = 1 ] || bash stubs/SqlServer/start.sh --recriar
-  HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee /tmp/xunit-lordanor.log
+  HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee "$log"
   rc=${PIPESTATUS[0]}
-  grep -a -q "=== TEST EXECUTION SUMMARY ===" /tmp/xunit-lordanor.log && break
+  grep -a -q "=== TEST EXECUTION SUMMARY ===" "$log" && break
   echo "run.sh: the runner ended without its summary (exit $rc)"
 done
 set -e
-line=$(grep -a -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/xunit-lordanor.log | tail -1)
+line=$(grep -a -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
