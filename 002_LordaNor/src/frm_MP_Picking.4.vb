@@ -351,6 +351,7 @@ Partial Public Class frm_MP_Picking
             ' Focus returns on every Enter, even a blank one, so scanning can continue without a
             ' click.
             txtProduto.Focus()
+            If lblbipadotot.Text = lblqtdtot.Text Then finalizar_picking()
         End If
     End Sub
 End Class

@@ -2,9 +2,11 @@ Partial Public Class frm_MP_Picking
 
     Private Sub PictureBox_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click, PictureBox2.Click, PictureBox3.Click, PictureBox4.Click, PictureBox5.Click,
                                                                            PictureBox6.Click, PictureBox7.Click, PictureBox8.Click, PictureBox9.Click, PictureBox10.Click
-        ' Opens the product photo at full size.
-        Dim wc_link As String = Trim(CType(sender, PictureBox).ImageLocation & "")
-        If wc_link <> "" Then Process.Start(wc_link)
+        ' Opens the product photo at full size in the photo viewer, which reads this screen's picture.
+        stMarketPlace.indicefoto = CInt(CType(sender, PictureBox).Name.Substring(10))
+        stMarketPlace.linkfoto = Trim(CType(sender, PictureBox).ImageLocation & "")
+        wc_nomeform = Me.Name
+        If stMarketPlace.linkfoto <> "" Then frmMP_FotosCorVerFoto.ShowDialog()
     End Sub
 
     Private Sub cmdAbandonar_Click(sender As Object, e As EventArgs) Handles cmdAbandonar.Click

@@ -9,8 +9,9 @@ Partial Public Class frm_MP_Picking
         stMarketPlace.codpedido = frmMP_ListaPicking.dsPedido.Tables("mp_pedido").Rows(frmMP_ListaPicking.wn_linhapedidoemprocesso)("codigo")
         stMarketPlace.codnovostatus = 3
         stMarketPlace.nomeform = "frmMP_Pedidos_3"
+        stPicking.confirmaredirecionamento = False
         frmMP_PedidoLojaAtendimento.ShowDialog()
-        Me.Dispose()
+        If stPicking.confirmaredirecionamento Then Me.Dispose()
     End Sub
 
 End Class

@@ -30,6 +30,39 @@ Partial Public Class frm_MP_Picking
         Return False
     End Function
 
+    ' Every unit read: the order leaves the picking list (picking_ok) and, where the parameters ask, goes to ENVIADO.
+    Function finalizar_picking() As Boolean
+        Dim tbatualiza As New DataTable("tabelas")
+        Dim fdatualiza As New DataTable("campos")
+        tabelas_IUD_criar(tbatualiza, fdatualiza)
+        tabelas_IUD_inserirtabela(tbatualiza, "update", "mp_pedido", "codigo", stMarketPlace.codpedido)
+        tabelas_IUD_inserircampo(fdatualiza, "mp_pedido", "picking_ok", "Bit", 0, Today, "", 0, True)
+        Dim tbPedidos As DataTable = dsTabelas.Tables("mp_pedido").DefaultView.ToTable(False, "codigo")
+        Dim tb As DataTable
+        Try
+            exibir_aguardando()
+            If wc_tipoacesso = "D" Then
+                tb = WebServiceLocal.atualizar_tabelas_padrao(wn_wregcliente, tbatualiza, fdatualiza, "", "", 0)
+                If tb.Rows(0)("vf") = True And wl_mudastatus Then tb = WebServiceLocal.frmMP_Auto_StatusEnviadoLote(wn_wregcliente, stUsuario.codigo, tbPedidos)
+            Else
+                Dim Service1 As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                tb = Service1.atualizar_tabelas_padrao(wn_wregcliente, tbatualiza, fdatualiza, "", "", 0)
+                If tb.Rows(0)("vf") = True And wl_mudastatus Then tb = Service1.frmMP_Auto_StatusEnviadoLote(wn_wregcliente, stUsuario.codigo, tbPedidos)
+            End If
+            fechar_aguardando()
+        Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
+            Return False
+        End Try
+        If tb.Rows(0)("vf") = False Then
+            erro_comum(tb.Rows(0)("mensagem"))
+            Return False
+        End If
+        Me.Dispose()
+        Return True
+    End Function
+
     Public Function preencher_linhas_auxiliares() As Boolean
         Dim wn As Integer
         Dim ws As String

@@ -31,7 +31,7 @@ Public Class PickingDanfeTests
     <Fact>
     Public Sub Pedido_separado_item_a_item_deixado_pendente_e_redirecionado()
         consulta("update mp_parametros set cod_lojavirtual=1, campo_originalid=1, mp_avancado=0, skuantigo=0")
-        consulta("update mp_pickparametros set r_recusa=1")
+        consulta("update mp_pickparametros set r_recusa=1, r_mudastatus=1")
         If consulta("select codigo from mp_canal where codigo=71").Rows.Count = 0 Then consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (71, 'CANAL TESTE', 'canalteste', '')")
         Dim wc As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
         consulta("update loja set ativo=1")
@@ -42,6 +42,9 @@ Public Class PickingDanfeTests
         consulta("insert into cor (descricao) values ('AZUL')")
         consulta("insert into tamanho (descricao) values ('M')")
         consulta("insert into modelo_cor (cod_modelo, cod_cor) select max(modelo.codigo), max(cor.codigo) from modelo, cor")
+        Dim wc_foto As String = IO.Path.Combine(IO.Path.GetTempPath(), "foto" & wc & ".png")
+        Using bmp As New Drawing.Bitmap(8, 8) : bmp.Save(wc_foto) : End Using
+        consulta("insert into modelo_cor_fotos (cod_modelocor, linkimg01) select max(codigo), '" & wc_foto & "' from modelo_cor")
         For Each wc_sku As String In {"A", "B"}
             consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras, codean, codproprio) select max(modelo_cor.codigo), max(tamanho.codigo), '" & wc & wc_sku & "', '789" & wc & wc_sku & "', 'P" & wc_sku & "' from modelo_cor, tamanho")
             consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) select " & wn_loja2 & ", max(produto.codigo), max(modelo_cor.cod_modelo), 5 from produto, modelo_cor where modelo_cor.codigo=produto.cod_modelocor")
@@ -80,28 +83,32 @@ Public Class PickingDanfeTests
         Dim wn_pedido As Integer = consulta("select codigo from mp_pedido where idplugg='" & wc_id & "'").Rows(0)("codigo")
 
         Dim wn_vez As Integer = 0
+        Dim wl_foto As Boolean = False
         Dim wc_bipados As String = ""
         pela_ribbon("BarButtonItem146", Sub(f)
                                             If TypeOf f Is frmMP_ListaPicking Then
                                                 Dim lista As frmMP_ListaPicking = f
-                                                For wn_v As Integer = 1 To 2
+                                                For wn_v As Integer = 1 To 3
                                                     lista.GridView1.FocusedRowHandle = lista.GridView1.GetRowHandle(lista.dsPedido.Tables("mp_pedido").Rows.IndexOf(lista.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido)(0)))
                                                     lista.cmdIniciar.PerformClick()
                                                 Next
                                             ElseIf TypeOf f Is frm_MP_Picking Then
                                                 Dim pk As frm_MP_Picking = f
                                                 wn_vez += 1
-                                                If wn_vez = 1 Then
+                                                If wn_vez = 2 Then
+                                                    pk.cmdRedireciona.PerformClick()
+                                                Else
                                                     Assert.Equal("EXPRESSA", pk.lblTipoEntrega.Text.ToUpper)
-                                                    For Each wc_cod As String In {"789" & wc & "A", "P" & "B", wc & "B"}
+                                                    ' Left pending after one unit; then every unit read, which ends the picking.
+                                                    For Each wc_cod As String In If(wn_vez = 1, {"789" & wc & "A"}, {"789" & wc & "A", "P" & "B", wc & "B"})
+                                                        wc_bipados &= pk.lblbipadotot.Text
                                                         pk.txtProduto.Text = wc_cod
                                                         evento(pk.txtProduto, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
-                                                        wc_bipados &= pk.lblbipadotot.Text
                                                     Next
-                                                    pk.cmdPendente.PerformClick()
-                                                Else
-                                                    pk.cmdRedireciona.PerformClick()
+                                                    If wn_vez = 1 Then evento(pk.PictureBox1, "OnClick", EventArgs.Empty) : pk.cmdPendente.PerformClick()
                                                 End If
+                                            ElseIf TypeOf f Is frmMP_FotosCorVerFoto Then
+                                                wl_foto = CType(f, frmMP_FotosCorVerFoto).PictureBox1.Image IsNot Nothing
                                             ElseIf TypeOf f Is frmMP_PedidoLojaAtendimento Then
                                                 Dim at As frmMP_PedidoLojaAtendimento = f
                                                 at.GridView1.FocusedRowHandle = at.GridView1.GetRowHandle(at.tbLoja.Rows.IndexOf(at.tbLoja.Select("codigo=" & wn_loja2)(0)))
@@ -109,11 +116,13 @@ Public Class PickingDanfeTests
                                             End If
                                         End Sub)
         Assert.Empty(wl_mensagens)
-        Assert.Equal("123", wc_bipados)
-        Assert.Equal(2, wn_vez)
-        Dim ped As DataRow = consulta("select cod_loja, picking_ok from mp_pedido where codigo=" & wn_pedido).Rows(0)
+        Assert.Equal("0012", wc_bipados)
+        Assert.Equal(3, wn_vez)
+        Assert.True(wl_foto)
+        Dim ped As DataRow = consulta("select cod_loja, picking_ok, cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)
         Assert.Equal(wn_loja2, ped("cod_loja"))
-        Assert.False(ped("picking_ok"))
+        Assert.True(ped("picking_ok"))
+        Assert.Equal(19, ped("cod_status"))
     End Sub
 
     <Fact>
