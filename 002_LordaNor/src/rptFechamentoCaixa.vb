@@ -3,4 +3,20 @@
 ''' </summary>
 Public Class rptFechamentoCaixa
 
+    ' One part of the closing: its title, then description, quantity and value of each row of the table
+    ' frmListagemCaixaImprimeFechamento (or impressao_caixa) fills.
+    Private Function secao(wc_titulo As String, wc_tabela As String) As DevExpress.XtraReports.UI.DetailReportBand
+        Dim banda As New DevExpress.XtraReports.UI.DetailReportBand With {.Name = wc_tabela, .DataMember = wc_tabela}
+        Dim cabec As New DevExpress.XtraReports.UI.ReportHeaderBand
+        cabec.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = wc_titulo, .LocationFloat = New DevExpress.Utils.PointFloat(0!, 10!), .SizeF = New System.Drawing.SizeF(650!, 20!)})
+        Dim linha As New DevExpress.XtraReports.UI.DetailBand
+        For Each wc_campo As String In {"descricao", "qtd", "valor"}
+            Dim lbl As New DevExpress.XtraReports.UI.XRLabel With {.LocationFloat = New DevExpress.Utils.PointFloat(If(wc_campo = "descricao", 0!, If(wc_campo = "qtd", 400.0!, 500.0!)), 0!), .SizeF = New System.Drawing.SizeF(If(wc_campo = "descricao", 400.0!, 100.0!), 20!)}
+            lbl.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, wc_tabela & "." & wc_campo, If(wc_campo = "valor", "{0:n2}", "")))
+            linha.Controls.Add(lbl)
+        Next
+        banda.Bands.AddRange({cabec, linha})
+        Return banda
+    End Function
+
 End Class

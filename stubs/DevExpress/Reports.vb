@@ -223,6 +223,10 @@ Namespace DevExpress.XtraReports.UI
     Public Class DetailBand
         Inherits Band
     End Class
+    ' A detail report: its bands listed over the rows of its DataMember table (of the report's DataSource when it has none).
+    Public Class DetailReportBand
+        Inherits XtraReport
+    End Class
     Public Class BandCollection
         Inherits List(Of Band)
     End Class
@@ -301,10 +305,14 @@ Namespace DevExpress.XtraReports.UI
             Dim tb = Tabela()
             Dim linhasDados As List(Of DataRow) = If(tb Is Nothing, New List(Of DataRow), tb.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).ToList())
             Dim primeira = linhasDados.FirstOrDefault()
-            Dim ordem = {GetType(ReportHeaderBand), GetType(PageHeaderBand), GetType(GroupHeaderBand), GetType(DetailBand), GetType(GroupFooterBand), GetType(ReportFooterBand)}
+            Dim ordem = {GetType(ReportHeaderBand), GetType(PageHeaderBand), GetType(GroupHeaderBand), GetType(DetailBand), GetType(DetailReportBand), GetType(GroupFooterBand), GetType(ReportFooterBand)}
             For Each tipo In ordem
                 For Each b In Bands.Where(Function(x) x.GetType() Is tipo AndAlso x.Visible)
-                    If tipo Is GetType(DetailBand) Then
+                    If tipo Is GetType(DetailReportBand) Then
+                        Dim dr = DirectCast(b, DetailReportBand)
+                        If dr.DataSource Is Nothing Then dr.DataSource = DataSource
+                        saida.AddRange(dr.Linhas())
+                    ElseIf tipo Is GetType(DetailBand) Then
                         For Each r In linhasDados
                             ListarBanda(b, r, saida)
                         Next

@@ -154,16 +154,16 @@ Public Class VendasPDVTests
                                                 frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbCaixaDia.Rows.IndexOf(frm.tbCaixaDia.Select("codigo=" & wn_caixa)(0)))
                                                 nav(frm, "navFechamento")
                                                 Dim prev = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = "rptFechamentoCaixa")
-                                                wc_relatorio = If(prev Is Nothing, "", "ok")
+                                                wc_relatorio = If(prev Is Nothing, "", prev.Controls(0).Text)
                                                 If prev IsNot Nothing Then prev.Dispose()
                                             ElseIf TypeOf f Is frmConfirmaOpcoes Then
                                                 CType(f, frmConfirmaOpcoes).cmdBotao1.PerformClick()
                                             End If
                                         End Sub)
-        Dim ds As DataSet = WebServiceLocal.frmListagemCaixaImprimeFechamento(1, wn_caixa)
-        Assert.Equal("ok", wc_relatorio)
-        Assert.Equal("VENDA 2 300", ds.Tables("caixa_venda").Rows(0)("descricao") & " " & ds.Tables("caixa_venda").Rows(0)("qtd") & " " & CInt(ds.Tables("caixa_venda").Rows(0)("valor")))
-        Assert.True(ds.Tables.Contains("caixa_cabec") AndAlso ds.Tables.Contains("caixa_dinheiro"))
+        ' The preview lists the register's header and its totals: 2 sales of 300, 100 of them in cash.
+        Assert.Contains(wc_loja & "   CAIXA01", wc_relatorio)
+        Assert.Contains("VENDA   2   300,00", wc_relatorio)
+        Assert.Contains("DIN " & wc_loja.Substring(4) & "   1   100,00", wc_relatorio)
 
         ' The movement's screen offers the active expense subgroups, as the bill groups' screens save them.
         Dim wn_grupo As Integer = novo("insert into cp_grupo (descricao, ativo, ordem) values ('DESPESAS', 1, (select isnull(max(ordem),0)+1 from cp_grupo))", "cp_grupo")
