@@ -817,9 +817,9 @@ Partial Module WebServiceLocal
                  "pcod_loja", wn_codigoloja, "plicenca", wc_licenca, "pcod_tipo", wo_codtipo, "pserie", Senhas.criptografa(wc_licenca, "6971"))
     End Sub
 
-    ' wn_data 1 filters by the file date, otherwise by the reading date; wn_adm 0 means every card administrator.
+    ' wn_data 1 filters by the reading date (the screen's Leitura), otherwise by the file date; wn_adm 0 means every card administrator.
     Public Function frmConciliacao_carrega_arquivos(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_data As Integer, ByVal wn_adm As Integer) As DataTable
-        Dim wc_campo As String = If(wn_data = 1, "dtarquivo", "dtleitura")
+        Dim wc_campo As String = If(wn_data = 1, "dtleitura", "dtarquivo")
         Dim wc_sql As String = "select * from co_arquivo where " & wc_campo & ">=@pinicio and " & wc_campo & "<@pfinal"
         If wn_adm <> 0 Then wc_sql &= " and cod_adm=@pcod_adm"
         Return wsb_consulta(wn_registro, "co_arquivo", wc_sql & " order by " & wc_campo & " desc", "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1), "pcod_adm", wn_adm)

@@ -836,7 +836,8 @@ Public Class frmCO_Conciliar
                             If wn_diferenca <= wn_tolerancia Then blnTolerancia = True
                         End If
                     Else
-                        If .Item("cod_bandeira") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia") Then
+                        ' A payment form with no brand (no screen sets cod_bandeiraconcilia) is matched by the user on D/C and value.
+                        If IsDBNull(ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia")) OrElse .Item("cod_bandeira") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia") Then
                             If .Item("dc") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("dc") Then
                                 blnCompativel = True
                                 wn_diferenca = .Item("vltransacao") - ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("valor")
@@ -968,7 +969,7 @@ Public Class frmCO_Conciliar
         With ds.Tables("co_transacao").Rows(wn_linhaadm)
             If .Item("cod_loja") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_loja") Then
                 If .Item("dtemissao") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("data") Then
-                    If .Item("cod_bandeira") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia") Then
+                    If IsDBNull(ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia")) OrElse .Item("cod_bandeira") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("cod_bandeiraconcilia") Then
                         If .Item("dc") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("dc") Then
                             If .Item("vltransacao") = ds.Tables("venda_financeiro").Rows(wn_linhafinanceiro)("valor") Then
                                 vf = True

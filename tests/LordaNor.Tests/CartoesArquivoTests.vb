@@ -116,4 +116,44 @@ Public Class CartoesArquivoTests
         Assert.Equal(#1/8/2027#, CDate(tbP.Rows(1)("dtvencimento")))
     End Sub
 
+    ' A card sale of the store, as the point-of-sale program writes it, on a payment form saved without a brand (no screen
+    ' sets one): the file read today is listed by Filtrar (reading date) and the sale is reconciled by hand with its transaction.
+    <Fact>
+    Public Sub Venda_de_forma_sem_bandeira_conciliada_a_mao_com_o_arquivo_lido_hoje()
+        codigo_loja(1, "1234567890")
+        consulta("insert into venda_pagto (descricao,cod_adm,cod_grupo,controleativo) values ('CARTAO SB',1,3,1)")
+        consulta("insert into venda_financeiro (cod_loja,cod_pagto,cod_tipo,cod_origem,data,nsu,valor,parcelas,cod_statusconcilia) values (1,(select max(codigo) from venda_pagto),1,0,'2026-11-09','88102',300,3,1)")
+        Dim wn_financeiro As Integer = consulta("select max(codigo) from venda_financeiro").Rows(0)(0)
+        For i = 1 To 3
+            consulta("insert into venda_parcelas (cod_financeiro,cod_status,cod_tipooperacao,nparcela,qtdparcelas,vencimento,valorbruto,valorliquido) values (" & wn_financeiro & ",1,1," & i & ",3,'2026-12-09',100,100)")
+        Next
+        Dim wc_caminho = amostra("CIELO03_AMOSTRA.TXT", "CIELO03_")
+        Dim wl_listado As Boolean = False
+        Dim wc_pasta = Environment.CurrentDirectory
+        pela_ribbon("BarButtonItem326", Sub(f)
+                                            If TypeOf f Is frmCO_LeituraArquivo Then
+                                                Dim frm = CType(f, frmCO_LeituraArquivo)
+                                                ler(frm, wc_caminho)
+                                                frm.SimpleButton5.PerformClick()
+                                                Dim wr = arquivo(frm, wc_caminho)
+                                                wl_listado = wr IsNot Nothing
+                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbArquivos.Rows.IndexOf(wr))
+                                                clicar(frm, frm.navConciliar)
+                                            ElseIf TypeOf f Is frmCO_Conciliar Then
+                                                Dim frm = CType(f, frmCO_Conciliar)
+                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.ds.Tables("co_transacao").Rows.IndexOf(frm.ds.Tables("co_transacao").Select("nsu='000102'")(0)))
+                                                frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(frm.ds.Tables("venda_financeiro").Rows.IndexOf(frm.ds.Tables("venda_financeiro").Select("codigo=" & wn_financeiro)(0)))
+                                                clicar(frm, frm.navConciliaIndividual)
+                                            ElseIf TypeOf f Is frmCO_VerParcela Then
+                                                CType(f, frmCO_VerParcela).cmdConfirma.PerformClick()
+                                            Else
+                                                abrir_arquivo(f, wc_escolhido)
+                                            End If
+                                        End Sub)
+        Environment.CurrentDirectory = wc_pasta
+        Assert.Empty(wl_mensagens.Where(Function(m) m.Contains("Exception")))
+        Assert.True(wl_listado)
+        Assert.Equal(2, CInt(consulta("select cod_statusconcilia from venda_financeiro where codigo=" & wn_financeiro).Rows(0)(0)))
+    End Sub
+
 End Class
