@@ -2033,7 +2033,7 @@ create table mp_parametros (
   pedidosentrelojas bit,
   programa_atualizacao datetime,
   sincro_estoque_ativo bit,
-  sincro_estoque_data date,
+  sincro_estoque_data datetime,
   sincro_pedido_ativo bit,
   sincro_pedido_data varchar(100),
   tipoitemnfe varchar(100),

@@ -131,4 +131,11 @@ Public Class TelasUnidasTests
         End Using
     End Sub
 
+    ' The stock timer's update stamps the last synchronisation with its time, which the timer's checks compare by minutes.
+    <Fact>
+    Public Sub Sincronizacao_de_estoque_guarda_a_hora()
+        Assert.True(automatizacao_estoque.atualizar_data_estoque_marketplace())
+        Assert.True(CDate(consulta("select sincro_estoque_data from mp_parametros").Rows(0)(0)) > Now.AddMinutes(-5))
+    End Sub
+
 End Class
