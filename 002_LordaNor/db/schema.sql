@@ -324,7 +324,7 @@ create table clientes (
   nascimento datetime,
   naturalcidade varchar(40),
   naturalestado varchar(2),
-  negativado int,
+  negativado int default 0,
   nome varchar(60),
   nomeamigo varchar(100),
   nomeconjuge varchar(60),

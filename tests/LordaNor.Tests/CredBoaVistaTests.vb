@@ -39,6 +39,8 @@ Public Class CredBoaVistaTests
         Assert.Equal({"Cliente com restrição.."}, wl_mensagens)
         Dim tb = consulta("select c.codigo, a.restricao, a.score, a.limitec from cred_analise a join clientes c on c.codigo=a.codcli where c.cpf in " & wc_cpfs & " order by a.codigo")
         Assert.Equal({"0 750 1500", "1 0 0"}, tb.Rows.Cast(Of DataRow).Select(Function(r) r("restricao") & " " & r("score") & " " & CInt(r("limitec"))).ToArray())
+        ' The customers it saves open in the ficha, which reads negativado (the save leaves it to the column's default).
+        Assert.Equal(0, CInt(consulta("select count(*) from clientes where negativado is null and cpf in " & wc_cpfs).Rows(0)(0)))
 
         ' The customer's credit analysis runs the same queries on the customer's CPF and the stores' login.
         Using frm As New frmCredAnaliseCredito, tm As New System.Windows.Forms.Timer With {.Interval = 100}
