@@ -24,13 +24,16 @@ Public Class CartoesArquivoTests
         Assert.True(WebServiceLocal.frmConciliacao_CodigosEstabelecimentos(2026570, 1, tb).Rows(0)("vf"))
     End Sub
 
-    ' Opens the screen from the ribbon and runs wp_ler on it; the file dialog gets wc_escolhido typed and Open clicked.
-    Private Sub na_tela(wp_ler As Action(Of frmCO_LeituraArquivo))
+    ' Opens the screen from the ribbon and runs wp_ler on it, and wp_outra on the program's other screens it opens;
+    ' the file dialog gets wc_escolhido typed and Open clicked.
+    Private Sub na_tela(wp_ler As Action(Of frmCO_LeituraArquivo), Optional wp_outra As Action(Of Form) = Nothing)
         ' The file dialog leaves the current folder at the file's; the other tests need the program's.
         Dim wc_pasta = Environment.CurrentDirectory
         pela_ribbon("BarButtonItem326", Sub(f)
                                             If TypeOf f Is frmCO_LeituraArquivo Then
                                                 wp_ler(CType(f, frmCO_LeituraArquivo))
+                                            ElseIf wp_outra IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
+                                                wp_outra(f)
                                             Else
                                                 abrir_arquivo(f, wc_escolhido)
                                             End If
@@ -129,28 +132,26 @@ Public Class CartoesArquivoTests
         Next
         Dim wc_caminho = amostra("CIELO03_AMOSTRA.TXT", "CIELO03_")
         Dim wl_listado As Boolean = False
-        Dim wc_pasta = Environment.CurrentDirectory
-        pela_ribbon("BarButtonItem326", Sub(f)
-                                            If TypeOf f Is frmCO_LeituraArquivo Then
-                                                Dim frm = CType(f, frmCO_LeituraArquivo)
-                                                ler(frm, wc_caminho)
-                                                frm.SimpleButton5.PerformClick()
-                                                Dim wr = arquivo(frm, wc_caminho)
-                                                wl_listado = wr IsNot Nothing
-                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbArquivos.Rows.IndexOf(wr))
-                                                clicar(frm, frm.navConciliar)
-                                            ElseIf TypeOf f Is frmCO_Conciliar Then
-                                                Dim frm = CType(f, frmCO_Conciliar)
-                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.ds.Tables("co_transacao").Rows.IndexOf(frm.ds.Tables("co_transacao").Select("nsu='000102'")(0)))
-                                                frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(frm.ds.Tables("venda_financeiro").Rows.IndexOf(frm.ds.Tables("venda_financeiro").Select("codigo=" & wn_financeiro)(0)))
-                                                clicar(frm, frm.navConciliaIndividual)
-                                            ElseIf TypeOf f Is frmCO_VerParcela Then
-                                                CType(f, frmCO_VerParcela).cmdConfirma.PerformClick()
-                                            Else
-                                                abrir_arquivo(f, wc_escolhido)
-                                            End If
-                                        End Sub)
-        Environment.CurrentDirectory = wc_pasta
+        na_tela(Sub(frm)
+                    ler(frm, wc_caminho)
+                    frm.SimpleButton5.PerformClick()
+                    Dim wr = arquivo(frm, wc_caminho)
+                    wl_listado = wr IsNot Nothing
+                    frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbArquivos.Rows.IndexOf(wr))
+                    clicar(frm, frm.navConciliar)
+                End Sub,
+                Sub(f)
+                    If TypeOf f Is frmCO_Conciliar Then
+                        Dim frm = CType(f, frmCO_Conciliar)
+                        frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.ds.Tables("co_transacao").Rows.IndexOf(frm.ds.Tables("co_transacao").Select("nsu='000102'")(0)))
+                        frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(frm.ds.Tables("venda_financeiro").Rows.IndexOf(frm.ds.Tables("venda_financeiro").Select("codigo=" & wn_financeiro)(0)))
+                        clicar(frm, frm.navConciliaIndividual)
+                    ElseIf TypeOf f Is frmCO_VerParcela Then
+                        CType(f, frmCO_VerParcela).cmdConfirma.PerformClick()
+                    Else
+                        Throw New InvalidOperationException(f.Name)
+                    End If
+                End Sub)
         Assert.Empty(wl_mensagens.Where(Function(m) m.Contains("Exception")))
         Assert.True(wl_listado)
         Assert.Equal(2, CInt(consulta("select cod_statusconcilia from venda_financeiro where codigo=" & wn_financeiro).Rows(0)(0)))
