@@ -10,9 +10,10 @@ Public Class rptFechamentoCaixa
         Dim cabec As New DevExpress.XtraReports.UI.ReportHeaderBand
         cabec.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = wc_titulo, .LocationFloat = New DevExpress.Utils.PointFloat(0!, 10!), .SizeF = New System.Drawing.SizeF(650!, 20!)})
         Dim linha As New DevExpress.XtraReports.UI.DetailBand
-        For Each wc_campo As String In {"descricao", "qtd", "valor"}
-            Dim lbl As New DevExpress.XtraReports.UI.XRLabel With {.LocationFloat = New DevExpress.Utils.PointFloat(If(wc_campo = "descricao", 0!, If(wc_campo = "qtd", 400.0!, 500.0!)), 0!), .SizeF = New System.Drawing.SizeF(If(wc_campo = "descricao", 400.0!, 100.0!), 20!)}
-            lbl.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, wc_tabela & "." & wc_campo, If(wc_campo = "valor", "{0:n2}", "")))
+        ' Field, left and width of each column.
+        For Each wc_campo As String() In {({"descricao", "0", "400"}), ({"qtd", "400", "100"}), ({"valor", "500", "100"})}
+            Dim lbl As New DevExpress.XtraReports.UI.XRLabel With {.LocationFloat = New DevExpress.Utils.PointFloat(CSng(wc_campo(1)), 0!), .SizeF = New System.Drawing.SizeF(CSng(wc_campo(2)), 20!)}
+            lbl.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, wc_tabela & "." & wc_campo(0), If(wc_campo(0) = "valor", "{0:n2}", "")))
             linha.Controls.Add(lbl)
         Next
         banda.Bands.AddRange({cabec, linha})
