@@ -898,6 +898,10 @@ insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('4605
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460510',460510,'VENDAS - COMISSÕES E METAS - GRUPOS DE VENDEDORES',1)
 GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460310',460310,'VENDAS - CUPOM DE DESCONTO - CUPONS DE DESCONTO',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460311',460311,'VENDAS - CUPOM DE DESCONTO - CUPONS DE DESCONTO EM R$',1)
+GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)
 GO

@@ -211,8 +211,8 @@ create table cb_cupomdesconto (
   descricao varchar(30),
   dtcriacao datetime,
   validadedias int,
-  vlminimo decimal(18,4),
-  valorvariavel bit
+  compraminima decimal(18,4),
+  cupomreais bit
 )
 GO
 create table cb_mensagem (
@@ -229,6 +229,7 @@ create table cb_parametros (
   codigo int primary key,
   arredondar int,
   canalpadrao int,
+  coeficientecupomreais decimal(18,4) default 1,
   considerarvendadesconto varchar(100),
   cupommax decimal(18,4),
   cupommin decimal(18,4),

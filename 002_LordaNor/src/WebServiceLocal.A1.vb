@@ -179,7 +179,7 @@ Partial Module WebServiceLocal
         Dim wp() As Object = wo.ToArray
         If Not wsb_consulta_ds(wn_registro, ds, "vendas", "select venda_cabec.codigo,venda_cabec.codcliente,venda_cabec.cod_loja,venda_cabec.dtvenda,venda_cabec.vlliquido,cast(0 as decimal(18,2)) as valorcashback from venda_cabec" & wc_where & " order by venda_cabec.dtvenda,venda_cabec.codigo", wp) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "financeiro", "select venda_financeiro.cod_origem,venda_financeiro.valor,isnull(venda_pagto.cashback,0) as cashback from venda_financeiro inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo" &
-                              " where venda_financeiro.cod_origem in (select venda_cabec.codigo from venda_cabec" & wc_where & ")", wp) OrElse
+                              " where venda_financeiro.cod_tipo<=3 and venda_financeiro.cod_origem in (select venda_cabec.codigo from venda_cabec" & wc_where & ")", wp) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "clientes", "select clientes.codigo as codcliente,clientes.nome,clientes.fonecelular,cast(0 as bit) as ok,cast(0 as decimal(18,2)) as valorcashback,0 as cod_lojacb,cast('' as varchar(200)) as retorno,cast('' as varchar(500)) as mensagem,cast('' as varchar(500)) as errodetalhe" &
                               " from clientes where clientes.codigo in (select venda_cabec.codcliente from venda_cabec" & wc_where & ") order by clientes.nome", wp) Then
             Return New DataSet
@@ -192,10 +192,10 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wo() As Object = {"pdescricao", wc_descricao, "pcod_marca", wn_marca, "pcod_categoria", wn_categoria, "pcod_tipomsg", wn_codmsg, "pdesconto", wn_desconto, "pvalidadedias", wn_validade, "pvlminimo", wn_vlminimo, "pvalorvariavel", wl_valorvariavel, "pcodigo", wn_codigo, "pdtcriacao", Today}
                                              If wn_codigo = 0 Then
-                                                 wsb_exec(cm, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,vlminimo,valorvariavel,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao)", wo)
+                                                 wsb_exec(cm, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,compraminima,cupomreais,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao)", wo)
                                                  rr("codigo") = wsb_escalar(cm, "select top 1 codigo from cb_cupomdesconto order by codigo desc")
                                              Else
-                                                 wsb_exec(cm, "update cb_cupomdesconto set descricao=@pdescricao,cod_marca=@pcod_marca,cod_categoria=@pcod_categoria,cod_tipomsg=@pcod_tipomsg,desconto=@pdesconto,validadedias=@pvalidadedias,vlminimo=@pvlminimo,valorvariavel=@pvalorvariavel where codigo=@pcodigo", wo)
+                                                 wsb_exec(cm, "update cb_cupomdesconto set descricao=@pdescricao,cod_marca=@pcod_marca,cod_categoria=@pcod_categoria,cod_tipomsg=@pcod_tipomsg,desconto=@pdesconto,validadedias=@pvalidadedias,compraminima=@pvlminimo,cupomreais=@pvalorvariavel where codigo=@pcodigo", wo)
                                                  rr("codigo") = wn_codigo
                                              End If
                                          End Sub)
@@ -211,7 +211,7 @@ Partial Module WebServiceLocal
                                      ByVal wn_periodocompra As Integer, ByVal wn_marca As Integer, ByVal wn_genero As Integer, ByVal wn_categoria As Integer, ByVal wn_tamanho As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date,
                                      ByVal wn_periodocadastro As Integer, ByVal wd_iniciocadastro As Date, ByVal wd_finalcadastro As Date, ByVal wn_loja As Integer,
                                      ByVal wn_semcompra As Integer, ByVal wd_iniciosemcompra As Date, ByVal wd_finalsemcompra As Date, ByVal wn_recompra As Integer, ByVal wd_iniciorecompra As Date, ByVal wd_finalrecompra As Date) As DataTable
-        Dim wc_sql As String = "select clientes.codigo,clientes.codigo as codcliente,clientes.nome,clientes.fonecelular,cast(0 as bit) as ok,cast('' as varchar(200)) as retorno,cast('' as varchar(500)) as mensagem,cast('' as varchar(500)) as errodetalhe" &
+        Dim wc_sql As String = "select clientes.codigo,clientes.codigo as codcliente,clientes.nome,clientes.fonecelular,isnull(clientes.cod_lojacadastro,0) as cod_lojacb,cast(0 as bit) as ok,cast('' as varchar(200)) as retorno,cast('' as varchar(500)) as mensagem,cast('' as varchar(500)) as errodetalhe" &
             " from clientes where isnull(clientes.fonecelular,'')<>''"
         If wn_pessoa <> 0 Then wc_sql &= " and clientes.codpessoa=@ppessoa"
         If wn_sexo <> 0 Then wc_sql &= " and clientes.codsexo=@psexo"

@@ -98,7 +98,7 @@ Partial Module WebServiceLocal
                                                    ByVal wn_codtipooperacao As Integer, ByVal wn_codvenda As Integer, ByVal wn_codoperacao As Integer, ByVal wl_existeformasemcomissao As Boolean) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wn_qtd As Integer = Math.Max(wn_parcelas, 1)
-                                             wsb_exec(cm, "update venda_financeiro set cod_pagto=@pcod_pagto,parcelas=@pparcelas,nsu=@pnsu where codigo=@pcodigo",
+                                             wsb_exec(cm, "update venda_financeiro set cod_pagto=@pcod_pagto,parcelas=@pparcelas,nsu=@pnsu,tef=0 where codigo=@pcodigo",
                                                     "pcod_pagto", wn_codpagto, "pparcelas", wn_parcelas, "pnsu", wc_nsu & "", "pcodigo", wn_codfinanceiro)
                                              wsb_exec(cm, "delete from venda_parcelas where cod_financeiro=@pcodigo", "pcodigo", wn_codfinanceiro)
                                              Dim wn_taxa As Object = wsb_escalar(cm, "select taxa from venda_pagtoparcelasloja where cod_loja=@pcod_loja and cod_vendapagto=@pcod_pagto and qtdparcelas=@pqtd", "pcod_loja", wn_codigoloja, "pcod_pagto", wn_codpagto, "pqtd", wn_qtd)

@@ -63,26 +63,27 @@ Partial Module WebServiceLocal
 
     ' Values of the period per month (mes): vendas, descontos, custo, taxas (debito: payment group 4,
     ' credito: group 3, outros), the bills due per subgroup (pagar) and the provisions of the store's
-    ' cost centres (or of wn_codccusto), and those of the office centre wn_codccustomatriz (escritorio...).
+    ' cost centres (or of wn_codccusto), and those of the office centre wn_codccustomatriz (escritorio...);
+    ' all but vendas come negative, as the reports' subtotals add each group into the results.
     Public Function dsDRE_carregar_valores(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codloja As Integer, ByVal wn_codccusto As Integer, ByVal wn_codccustomatriz As Integer) As DataSet
         Dim ds As New DataSet
         Dim wo() As Object = {"pinicio", wd_inicio.Date, "pfinal", wd_final.Date, "ploja", wn_codloja, "pccusto", wn_codccusto, "pmatriz", wn_codccustomatriz}
         Dim wc_venda As String = " from venda_cabec where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)"
         Dim wc_mes As String = " group by month(venda_cabec.dtvenda)"
-        Dim wc_taxa As String = "select month(venda_cabec.dtvenda) as mes,sum(venda_parcelas.valorbruto-venda_parcelas.valorliquido) as valortaxa from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo" &
+        Dim wc_taxa As String = "select month(venda_cabec.dtvenda) as mes,-sum(venda_parcelas.valorbruto-venda_parcelas.valorliquido) as valortaxa from venda_parcelas inner join venda_financeiro on venda_parcelas.cod_financeiro=venda_financeiro.codigo" &
             " inner join venda_cabec on venda_financeiro.cod_origem=venda_cabec.codigo inner join venda_pagto on venda_financeiro.cod_pagto=venda_pagto.codigo where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0) and {0}" & wc_mes
         Dim wc_centro As String = "(cp_nota.cod_ccusto=@pccusto or (@pccusto=0 and (@ploja=0 or cp_nota.cod_ccusto in (select codigo from cp_ccusto where cod_loja=@ploja))))"
-        Dim wc_pagar As String = "select cp_nota.cod_subgrupo as codigo_subgrupo,month(cp_titulo.dtvencimento) as mes,sum(cp_titulo.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo" &
+        Dim wc_pagar As String = "select cp_nota.cod_subgrupo as codigo_subgrupo,month(cp_titulo.dtvencimento) as mes,-sum(cp_titulo.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_titulo inner join cp_nota on cp_titulo.cod_nota=cp_nota.codigo" &
             " inner join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo where cp_titulo.dtvencimento>=@pinicio and cp_titulo.dtvencimento<=@pfinal and {0} group by cp_nota.cod_subgrupo,month(cp_titulo.dtvencimento),cp_subgrupo.incidencia order by cp_nota.cod_subgrupo"
-        Dim wc_provisao As String = "select cp_provisaocab.cod_subgrupo as codigo_subgrupo,month(cp_provisaodet.dtvencimento) as mes,sum(cp_provisaodet.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_provisaodet inner join cp_provisaocab on cp_provisaodet.cod_nota=cp_provisaocab.codigo" &
+        Dim wc_provisao As String = "select cp_provisaocab.cod_subgrupo as codigo_subgrupo,month(cp_provisaodet.dtvencimento) as mes,-sum(cp_provisaodet.vloriginal) as valor,isnull(cp_subgrupo.incidencia,0) as incidencia from cp_provisaodet inner join cp_provisaocab on cp_provisaodet.cod_nota=cp_provisaocab.codigo" &
             " inner join cp_subgrupo on cp_provisaocab.cod_subgrupo=cp_subgrupo.codigo where cp_provisaodet.dtvencimento>=@pinicio and cp_provisaodet.dtvencimento<=@pfinal and {0} group by cp_provisaocab.cod_subgrupo,month(cp_provisaodet.dtvencimento),cp_subgrupo.incidencia order by cp_provisaocab.cod_subgrupo"
         Dim wc_matriz As String = "@pmatriz<>0 and @ploja<>0 and {0}.cod_ccusto=@pmatriz"
         If Not wsb_consulta_ds(wn_registro, ds, "vendas", "select month(venda_cabec.dtvenda) as mes,sum(venda_cabec.vlliquido) as valorliquido" & wc_venda & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "desconto_geral", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "desconto_cliente", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)=0 and venda_cabec.cod_cashback is null" & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "desconto_cashback", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and venda_cabec.cod_cashback is not null" & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_geral", "select month(venda_cabec.dtvenda) as mes,-sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_cliente", "select month(venda_cabec.dtvenda) as mes,-sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)=0 and isnull(venda_cabec.pagocashback,'0')='0'" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_cashback", "select month(venda_cabec.dtvenda) as mes,-sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.pagocashback,'0')<>'0'" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "desconto_funcionario", "select month(venda_cabec.dtvenda) as mes,-sum(isnull(venda_cabec.vldesconto,0)) as valordesconto" & wc_venda & " and isnull(venda_cabec.cod_funcionario,0)<>0" & wc_mes, wo) OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "custo", "select month(venda_cabec.dtvenda) as mes,-sum(venda_item.qtde*venda_item.precocusto) as valorcusto from venda_item inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
                               " where venda_cabec.dtvenda>=@pinicio and venda_cabec.dtvenda<=@pfinal and (venda_cabec.cod_loja=@ploja or @ploja=0)" & wc_mes, wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "debito", String.Format(wc_taxa, "venda_pagto.cod_grupo=4"), wo) OrElse
            Not wsb_consulta_ds(wn_registro, ds, "credito", String.Format(wc_taxa, "venda_pagto.cod_grupo=3"), wo) OrElse

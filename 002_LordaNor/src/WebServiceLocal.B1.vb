@@ -827,7 +827,7 @@ Partial Module WebServiceLocal
 
     ' Transactions of the file by store, in the given status (1 pending, 2 reconciled).
     Public Function frmConciliacao_carrega_detalhes_loja(ByVal wn_registro As Integer, ByVal wn_codarquivo As Integer, ByVal wn_codstatus As Integer) As DataTable
-        Return wsb_consulta(wn_registro, "detalhes", "select co_transacao.cod_loja,count(co_transacao.codigo) as qtd,sum(co_transacao.vltransacao) as vltransacao,sum(co_transacao.vlliquido) as vlliquido from co_transacao where co_transacao.cod_arquivo=@pcod_arquivo and co_transacao.cod_status=@pcod_status group by co_transacao.cod_loja order by co_transacao.cod_loja",
+        Return wsb_consulta(wn_registro, "detalhes", "select co_transacao.cod_loja,count(co_transacao.codigo) as total,sum(co_transacao.vltransacao) as vltransacao,sum(co_transacao.vlliquido) as vlliquido from co_transacao where co_transacao.cod_arquivo=@pcod_arquivo and co_transacao.cod_status=@pcod_status group by co_transacao.cod_loja order by co_transacao.cod_loja",
                             "pcod_arquivo", wn_codarquivo, "pcod_status", wn_codstatus)
     End Function
 

@@ -129,7 +129,7 @@ Partial Public Class frmCO_LeituraArquivo
                         .Item("vlbruto") = wn_valor_bruto
                         .Item("vltaxa") = wn_valor_taxa
                         .Item("vlliquido") = Math.Round(wn_valor_bruto - wn_valor_taxa, 2)
-                        .Item("taxa") = Me.tbTransacao.Rows(wn_transacao)("taxa")
+                        .Item("taxa") = If(wn_valor_bruto = 0, 0, Math.Round(wn_valor_taxa / wn_valor_bruto * 100, 2))
                         .Item("dtvencimento") = Rotinas.data_concilia_getnetextrato(Mid(wc_linha, 123, 8))
                     End With
                 End With

@@ -301,6 +301,12 @@ Partial Class frmInicial
         Me.BarButtonItem239.Caption = "Contato com o Cliente Cupom de Desconto"
         Me.BarButtonItem239.Tag = 460309
         Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem239)
+        Me.BarButtonItem287.Caption = "Cupons de Desconto"
+        Me.BarButtonItem287.Tag = 460310
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem287)
+        Me.BarButtonItem288.Caption = "Cupons de Desconto em R$"
+        Me.BarButtonItem288.Tag = 460311
+        Me.RibbonPageGroup19.ItemLinks.Add(Me.BarButtonItem288)
         Me.RibbonPage5.Groups.Add(Me.RibbonPageGroup20)
         Me.RibbonPageGroup20.Text = "Promoções"
         Me.BarButtonItem66.Caption = "Combo de Produtos"
