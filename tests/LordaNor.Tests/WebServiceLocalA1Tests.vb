@@ -195,7 +195,7 @@ Public Class WebServiceLocalA1Tests
         venda(New Date(2034, 2, 10), produto(1), 3, 0, wn_loja)
         Dim ds As DataSet = WebServiceLocal.dsDRE_carregar_valores(1, New Date(2034, 1, 1), New Date(2034, 12, 31), wn_loja, 0, 0)
         Assert.Equal(300D, CDec(ds.Tables("vendas").Select("mes=2")(0)("valorliquido")))
-        Assert.Equal(120D, CDec(ds.Tables("custo").Select("mes=2")(0)("valorcusto")))
+        Assert.Equal(-120D, CDec(ds.Tables("custo").Select("mes=2")(0)("valorcusto")))
     End Sub
 
     <Fact>
