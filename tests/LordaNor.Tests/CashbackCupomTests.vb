@@ -36,7 +36,7 @@ Public Class CashbackCupomTests
         Dim wn_cliente As Integer = consulta("select max(codigo) from clientes").Rows(0)(0)
         gravar("insert into venda_cabec (cod_loja,dtvenda,hrvenda,vlliquido,vldesconto,codcliente,cod_tipo,bccomissao) values (1,'" & Format(Today.AddDays(-1), "yyyy-MM-dd") & "','10:15:00',200,0," & wn_cliente & ",0,0)")
         Dim wn_venda As Integer = consulta("select max(codigo) from venda_cabec").Rows(0)(0)
-        gravar("insert into venda_financeiro (cod_origem,cod_pagto,valor) values (" & wn_venda & "," & wn_pagto & ",200)")
+        gravar("insert into venda_financeiro (cod_origem,cod_tipo,cod_pagto,valor) values (" & wn_venda & ",1," & wn_pagto & ",200)")
 
         ' Parameters: SMS limits, 5% on the payment form and the first-contact message (made initial by the support user).
         VariaveisPublicas.stUsuario.descricao = "VELMEREX"
