@@ -212,9 +212,9 @@ Partial Module WebServiceLocal
     ' One bill with its descriptions and linked purchase orders.
     Public Function dsPagar_consulta_cnota_codigo(ByVal wn_registro As Integer, ByVal wn_codigo As Integer) As DataTable
         Dim tb As DataTable = wsb_consulta(wn_registro, "retorno", "select cp_nota.*,cp_ccusto.descricao as ccusto_descricao,fornecedor.fantasia as fornecedor_descricao,fornecedor.razao,cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" &
-                                          ",usuario.descricao as usuario_descricao,cast('' as varchar(200)) as relacao_pedidos,cast(0 as decimal(18,2)) as diferencapedido from cp_nota left join cp_ccusto on cp_nota.cod_ccusto=cp_ccusto.codigo" &
+                                          ",usuario.descricao as usuario_descricao,fornecedor_endereco.cnpj,cast('' as varchar(200)) as relacao_pedidos,cast(0 as decimal(18,2)) as diferencapedido from cp_nota left join cp_ccusto on cp_nota.cod_ccusto=cp_ccusto.codigo" &
                                           " left join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo left join cp_grupo on cp_nota.cod_grupo=cp_grupo.codigo left join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo" &
-                                          " left join usuario on cp_nota.cod_usuario=usuario.codigo where cp_nota.codigo=@pcodigo", "pcodigo", wn_codigo)
+                                          " left join usuario on cp_nota.cod_usuario=usuario.codigo left join fornecedor_endereco on cp_nota.chavecnpj=fornecedor_endereco.chave where cp_nota.codigo=@pcodigo", "pcodigo", wn_codigo)
         If tb.Rows.Count = 0 Then Return tb
         Dim tbPedidos As DataTable = dsPagar_consulta_pedcompra(wn_registro, wn_codigo)
         Dim wn_total As Decimal = 0

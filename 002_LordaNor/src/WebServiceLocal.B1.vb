@@ -1454,7 +1454,9 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim wn_codigo As Integer = wn_codigonota
                                            If wl_alteroucabecalho Or wn_codigo = 0 Then
-                                               If tbCabecalho.Columns.Contains("codigo") Then tbCabecalho.Rows(0)("codigo") = wn_codigo
+                                               ' The entry screen's header has no codigo: an edited bill is changed in place by the code it was opened with.
+                                               If Not tbCabecalho.Columns.Contains("codigo") Then tbCabecalho.Columns.Add("codigo", GetType(Integer))
+                                               tbCabecalho.Rows(0)("codigo") = wn_codigo
                                                wn_codigo = wsb_salvar_linha(cm, "cp_nota", tbCabecalho.Rows(0), If(wn_codigo = 0, New Object() {"dtlanca", Today}, New Object() {}))
                                            End If
                                            If wl_alteroutitulo Then
@@ -1462,6 +1464,8 @@ Partial Module WebServiceLocal
                                                    wsb_exec(cm, "delete from cp_titulo where codigo=@pcodigo", "pcodigo", dr("codigo"))
                                                Next
                                                For Each dr As DataRow In tbTituloAlterar.Rows
+                                                   ' A new instalment (codigo 0) also listed as changed is stored once, from tbTituloIncluir.
+                                                   If CInt(dr("codigo")) = 0 Then Continue For
                                                    wsb_salvar_linha(cm, "cp_titulo", dr, "cod_nota", wn_codigo)
                                                Next
                                                For Each dr As DataRow In tbTituloIncluir.Rows

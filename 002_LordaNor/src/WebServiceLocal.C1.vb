@@ -58,8 +58,10 @@ Partial Module WebServiceLocal
 
 #Region "contas a pagar"
     Private Const c1_cnota_campos As String = "select cp_nota.*,cp_ccusto.descricao as ccusto_descricao,fornecedor.fantasia as fornecedor_descricao,fornecedor.razao,cp_grupo.descricao as grupo_descricao,cp_subgrupo.descricao as subgrupo_descricao" &
-        ",usuario.descricao as usuario_descricao from cp_nota left join cp_ccusto on cp_nota.cod_ccusto=cp_ccusto.codigo left join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo" &
-        " left join cp_grupo on cp_nota.cod_grupo=cp_grupo.codigo left join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo left join usuario on cp_nota.cod_usuario=usuario.codigo"
+        ",usuario.descricao as usuario_descricao,fornecedor_endereco.cnpj,(select string_agg(pedcompra.codigopedido,@psepara) from cp_notapedido inner join pedcompra on cp_notapedido.cod_pedido=pedcompra.codigo" &
+        " where cp_notapedido.cod_nota=cp_nota.codigo) as relacao_pedidos from cp_nota left join cp_ccusto on cp_nota.cod_ccusto=cp_ccusto.codigo left join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo" &
+        " left join cp_grupo on cp_nota.cod_grupo=cp_grupo.codigo left join cp_subgrupo on cp_nota.cod_subgrupo=cp_subgrupo.codigo left join usuario on cp_nota.cod_usuario=usuario.codigo" &
+        " left join fornecedor_endereco on cp_nota.chavecnpj=fornecedor_endereco.chave"
 
     ' Bills by number (blank: any), supplier range, group range and issue period.
     Public Function dsPagar_consulta_cnota_filtros(ByVal wn_registro As Integer, ByVal wc_nota As String, ByVal wn_codfor1 As Integer, ByVal wn_codfor2 As Integer, ByVal wn_codgrupo1 As Integer, ByVal wn_codgrupo2 As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date) As DataTable
@@ -67,13 +69,13 @@ Partial Module WebServiceLocal
             " and cp_nota.dtemissao>=@pinicio and cp_nota.dtemissao<=@pfinal"
         If Trim(wc_nota) <> "" Then wc_sql &= " and cp_nota.nota=@pnota"
         Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by cp_nota.dtemissao,cp_nota.codigo", "pfor1", wn_codfor1, "pfor2", wn_codfor2, "pgrupo1", wn_codgrupo1, "pgrupo2", wn_codgrupo2,
-                           "pinicio", wd_dtinicio.Date, "pfinal", wd_dtfinal.Date, "pnota", Trim(wc_nota))
+                           "pinicio", wd_dtinicio.Date, "pfinal", wd_dtfinal.Date, "pnota", Trim(wc_nota), "psepara", vbCrLf)
     End Function
 
     ' Bills linked to the purchase order with this number.
     Public Function dsPagar_consulta_cnota_pedcompra(ByVal wn_registro As Integer, ByVal wc_codigopedido As String) As DataTable
         Return wsb_consulta(wn_registro, "retorno", c1_cnota_campos & " where cp_nota.codigo in (select cp_notapedido.cod_nota from cp_notapedido inner join pedcompra on cp_notapedido.cod_pedido=pedcompra.codigo where pedcompra.codigopedido=@ppedido)" &
-                           " order by cp_nota.dtemissao,cp_nota.codigo", "ppedido", Trim(wc_codigopedido))
+                           " order by cp_nota.dtemissao,cp_nota.codigo", "ppedido", Trim(wc_codigopedido), "psepara", vbCrLf)
     End Function
 #End Region
 

@@ -63,16 +63,25 @@ Partial Public Class frmNotas
     End Sub
 
     Private Sub cmdNovo2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNovo2.ItemClick
-        abrir_lancamento(0, 2)
+        abrir_parcela_unica(2)
     End Sub
 
     Private Sub cmdNovo3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNovo3.ItemClick
-        ' A single paid instalment: the supplier is chosen first, then the paid entry is typed.
+        abrir_parcela_unica(3)
+    End Sub
+
+    ''' <summary>
+    ''' A single instalment: the supplier is chosen first, then the entry is typed in frmNotasLancarPaga,
+    ''' which leaves it open (opção 2, Parcela Única em Aberto) or pays it (opção 3, Parcela Única Paga).
+    ''' </summary>
+    Sub abrir_parcela_unica(wn_opcao As Integer)
         stFornecedor.confirma = False
+        stFornecedor.mostrarelecionar = True
         stFornecedor.somenteselecionar = True
         stFornecedor.nomeform = Me.Name
         frmFornecedor.ShowDialog()
         If Not stFornecedor.confirma Then Exit Sub
+        stPagarNota.opcao_lancamento = wn_opcao
         stPagarNota.confirma = False
         frmNotasLancarPaga.Dispose()
         frmNotasLancarPaga.ShowDialog()
@@ -81,6 +90,16 @@ Partial Public Class frmNotas
     Private Sub cmdNovo5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNovo5.ItemClick
         frmCP_InformarChaveRepositorio.Dispose()
         frmCP_InformarChaveRepositorio.ShowDialog()
+        If stPagarNota.xml <> "ok" Then Exit Sub
+        ' The note found by its key goes on to the entry screen as an XML note does; the repository keeps its net value, discount and due dates.
+        Dim tbDup As DataTable = tabela_duplicatas()
+        For Each dr As DataRow In tbRepositorioDup.Rows
+            tbDup.Rows.Add(dr("ndup") & "", CDate(dr("dvenc")), CDec(dr("vdup")), 0)
+        Next
+        With tbRepositorioCabec.Rows(0)
+            Dim wn_desconto As Decimal = If(IsDBNull(.Item("vdesc")), 0D, CDec(.Item("vdesc")))
+            lancar_nota(.Item("cnpj") & "", .Item("cnpjdestino") & "", CDate(.Item("emissaonf")).Date, .Item("numeronf") & "", CDec(.Item("valornf")) + wn_desconto, wn_desconto, CDec(.Item("valornf")), .Item("chaveacessonfe") & "", tbDup)
+        End With
     End Sub
 
     Private Sub cmdEditarLancamento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdEditarLancamento.ItemClick
@@ -107,7 +126,7 @@ Partial Public Class frmNotas
             erro_comum("Não foi possível verificar a configuração da Pasta Digital")
             Exit Sub
         End If
-        If stDigital.pasta_fotos = "" Then
+        If stDigital.pasta_docpagar = "" Then
             mensagem("Atenção!", "Para utilizar o arquivo digital de Contas à Pagar, faça a configuração da PASTA DIGITAL no grupo MANUTENÇÃO.")
             Exit Sub
         End If
@@ -168,8 +187,7 @@ Partial Public Class frmNotas
     End Sub
 
     ''' <summary>
-    ''' Reads a supplier NF-e into dsXMLNF (cabec and dup, as frmNotasLancar reads them), finds the
-    ''' supplier by the issuer's CNPJ and opens the entry screen filled from the XML.
+    ''' Reads a supplier NF-e file and hands its header, totals and instalments to lancar_nota.
     ''' </summary>
     Function lancar_xml(wc_arquivo As String) As Boolean
         Dim ds As DataSet
@@ -193,7 +211,34 @@ Partial Public Class frmNotas
         Dim wc_cnpj As String = retorna_cnpj_padrao(ds.Tables("emit").Rows(0)("CNPJ"))
         Dim wc_cnpjdestino As String = ""
         If ds.Tables("dest").Columns.Contains("CNPJ") Then wc_cnpjdestino = retorna_cnpj_padrao(ds.Tables("dest").Rows(0)("CNPJ"))
+        Dim wc_chave As String = ds.Tables("infNFe").Rows(0)("Id") & ""
+        If Len(wc_chave) = 47 Then wc_chave = Mid(wc_chave, 4, 44)
+        Dim tbDup As DataTable = tabela_duplicatas()
+        If ds.Tables.Contains("dup") Then
+            For Each dr As DataRow In ds.Tables("dup").Rows
+                tbDup.Rows.Add(dr("nDup") & "", CDate(dr("dVenc")), CDec(Val(dr("vDup"))), 0)
+            Next
+        End If
+        Dim drTot As DataRow = ds.Tables("ICMSTot").Rows(0)
+        Return lancar_nota(wc_cnpj, wc_cnpjdestino, CDate(Mid(ds.Tables("ide").Rows(0)("dhEmi"), 1, 10)), ds.Tables("ide").Rows(0)("nNF") & "",
+                           CDec(Val(drTot("vProd"))), CDec(Val(drTot("vDesc"))), CDec(Val(drTot("vNF"))), wc_chave, tbDup)
+    End Function
 
+    ' The instalments (dup) of a supplier note, as frmNotasLancar reads them.
+    Function tabela_duplicatas() As DataTable
+        Dim tb As New DataTable("dup")
+        tb.Columns.Add("duplicata", GetType(String))
+        tb.Columns.Add("vencimento", GetType(Date))
+        tb.Columns.Add("valor", GetType(Decimal))
+        tb.Columns.Add("cod_cc", GetType(Integer))
+        Return tb
+    End Function
+
+    ''' <summary>
+    ''' Finds the supplier by the issuer's CNPJ, fills dsXMLNF (cabec and dup) and opens the entry screen
+    ''' filled from the note, read from its XML file or from the NF-e repository.
+    ''' </summary>
+    Function lancar_nota(wc_cnpj As String, wc_cnpjdestino As String, wd_emissao As Date, wc_numero As String, wn_bruto As Decimal, wn_desconto As Decimal, wn_valor As Decimal, wc_chave As String, tbDup As DataTable) As Boolean
         Dim tabelas As New DataTable("tabelas")
         Dim campos As New DataTable("campos")
         Dim join As New DataTable("join")
@@ -241,8 +286,6 @@ Partial Public Class frmNotas
         End Select
         If Not stFornecedor.confirma Then Return False
 
-        Dim wc_chave As String = ds.Tables("infNFe").Rows(0)("Id") & ""
-        If Len(wc_chave) = 47 Then wc_chave = Mid(wc_chave, 4, 44)
         dsXMLNF = New DataSet
         With dsXMLNF.Tables.Add("cabec")
             .Columns.Add("emissao", GetType(Date))
@@ -253,21 +296,9 @@ Partial Public Class frmNotas
             .Columns.Add("valor", GetType(Decimal))
             .Columns.Add("chave", GetType(String))
             .Columns.Add("cnpj", GetType(String))
-            Dim drTot As DataRow = ds.Tables("ICMSTot").Rows(0)
-            .Rows.Add(CDate(Mid(ds.Tables("ide").Rows(0)("dhEmi"), 1, 10)), ds.Tables("ide").Rows(0)("nNF") & "", wn_centrocusto,
-                      CDec(Val(drTot("vProd"))), CDec(Val(drTot("vDesc"))), CDec(Val(drTot("vNF"))), wc_chave, wc_cnpj)
+            .Rows.Add(wd_emissao, wc_numero, wn_centrocusto, wn_bruto, wn_desconto, wn_valor, wc_chave, wc_cnpj)
         End With
-        With dsXMLNF.Tables.Add("dup")
-            .Columns.Add("duplicata", GetType(String))
-            .Columns.Add("vencimento", GetType(Date))
-            .Columns.Add("valor", GetType(Decimal))
-            .Columns.Add("cod_cc", GetType(Integer))
-            If ds.Tables.Contains("dup") Then
-                For Each dr As DataRow In ds.Tables("dup").Rows
-                    .Rows.Add(dr("nDup") & "", CDate(dr("dVenc")), CDec(Val(dr("vDup"))), 0)
-                Next
-            End If
-        End With
+        dsXMLNF.Tables.Add(tbDup)
 
         stPagarNota.codnota = 0
         stPagarNota.codigofornecedor = stFornecedor.codigo

@@ -13,6 +13,8 @@ Public Class frmNotasLancarPaga
         If carrega_dataset() = False Then Dispose() : Exit Sub
 
         LabelControl3.Text = stFornecedor.fantasia
+        ' Parcela Única em Aberto (opcao_lancamento 2) saves the instalment open, due on the date given.
+        If stPagarNota.opcao_lancamento = 2 Then Text = "Lançar Parcela Única em Aberto" : GroupControl6.Text = "Data do Vencimento" : GroupControl1.Text = "Valor"
         DateEdit1.DateTime = Today
         ' 0 is the "nothing selected" value that cmdConfirma_Click rejects.
         SearchLookUpEdit1.EditValue = 0
@@ -286,7 +288,7 @@ Public Class frmNotasLancarPaga
         If wc_tipoacesso = "D" Then
             Try
                 exibir_aguardando()
-                tbRetorno = WebServiceLocal.frmNotasLancar_Salvar(wn_wregcliente, 0, True, True, False, tbCabecalhoNota, tbTituloIncluir, tbTituloAlterar, tbTituloExcluir, tbPedidosIncluir, True)
+                tbRetorno = WebServiceLocal.frmNotasLancar_Salvar(wn_wregcliente, 0, True, True, False, tbCabecalhoNota, tbTituloIncluir, tbTituloAlterar, tbTituloExcluir, tbPedidosIncluir, stPagarNota.opcao_lancamento <> 2)
             Catch ex As Exception
                 ' Any exception is reported as a connection failure and its message is dropped,
                 ' including errors raised inside the save.
@@ -299,7 +301,7 @@ Public Class frmNotasLancarPaga
                 exibir_aguardando()
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
-                tbRetorno = ws.frmNotasLancar_Salvar(wn_wregcliente, 0, True, True, False, tbCabecalhoNota, tbTituloIncluir, tbTituloAlterar, tbTituloExcluir, tbPedidosIncluir, True)
+                tbRetorno = ws.frmNotasLancar_Salvar(wn_wregcliente, 0, True, True, False, tbCabecalhoNota, tbTituloIncluir, tbTituloAlterar, tbTituloExcluir, tbPedidosIncluir, stPagarNota.opcao_lancamento <> 2)
             Catch ex As Exception
                 gravou = False
             Finally
