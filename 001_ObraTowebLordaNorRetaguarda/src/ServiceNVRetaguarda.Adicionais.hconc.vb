@@ -22,8 +22,8 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/frmNFE_SalvarConciliacaoXML", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function frmNFE_SalvarConciliacaoXML(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wn_codloja As Integer, ByVal wn_chavefornecedor As Integer, ByVal wn_usuario As Integer, ByVal tbItens As System.Data.DataTable) As System.Data.DataTable
-        Dim results() As Object = Me.Invoke("frmNFE_SalvarConciliacaoXML", New Object() {wn_registro, wn_codigo, wn_codloja, wn_chavefornecedor, wn_usuario, tbItens})
+    Public Function frmNFE_SalvarConciliacaoXML(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wn_codloja As Integer, ByVal wn_chavefornecedor As Integer, ByVal wn_usuario As Integer, ByVal tbItens As System.Data.DataTable, ByVal wl_lancarpagar As Boolean, ByVal wc_obs As String) As System.Data.DataTable
+        Dim results() As Object = Me.Invoke("frmNFE_SalvarConciliacaoXML", New Object() {wn_registro, wn_codigo, wn_codloja, wn_chavefornecedor, wn_usuario, tbItens, wl_lancarpagar, wc_obs})
         Return CType(results(0),System.Data.DataTable)
     End Function
 End Class

@@ -369,15 +369,16 @@ Partial Module WebServiceLocal
                                            wsb_atualiza_lojas(cm, "modelo", wn_codigo, "D", tblojas)
                                        End Sub)
     End Function
-    ' Shortage report of the models in tbModelo (codigo): tables modelos (per colour), tamanhos (of each model) and estoque
+    ' Shortage report of the models in tbModelo (codigo): tables modelos (per colour; per model when wn_tipo is 2, Agrupar), tamanhos (of each model) and estoque
     ' (codmodelo, codmodelocor, codtamanho, quantidade) in the store (0 all stores); wn_negativos 0 counts negative stock as zero.
     Public Function frmModelos_CarregaRelatorioFaltasNovo(ByVal wn_registro As Integer, ByVal wn_tipo As Integer, ByVal wn_negativos As Integer, ByVal wn_codloja As Integer, ByVal tbModelo As DataTable) As DataSet
         Dim ds As New DataSet
+        Dim wl_agrupar As Boolean = (wn_tipo = 2)
         Dim wc_qtde As String = If(wn_negativos = 0, "sum(case when estoque.qtde>0 then estoque.qtde else 0 end)", "sum(estoque.qtde)")
         Dim wc_consultas() As String = {
-            "modelos", "select modelo.codigo as codmodelo,modelo_cor.codigo as codmodelocor,modelo_cor.cor_aux,modelo.descricao as descricao_modelo,marca.descricao as descricao_marca,categoria.descricao as descricao_categoria,genero.descricao as descricao_genero from modelo inner join modelo_cor on modelo_cor.cod_modelo=modelo.codigo left join marca on modelo.cod_marca=marca.codigo left join categoria on modelo.cod_categoria=categoria.codigo left join genero on modelo.cod_genero=genero.codigo where modelo.codigo=@pcod_modelo order by modelo_cor.cor_aux",
+            "modelos", "select " & If(wl_agrupar, "distinct modelo.codigo as codmodelo,0 as codmodelocor,'' as cor_aux", "modelo.codigo as codmodelo,modelo_cor.codigo as codmodelocor,modelo_cor.cor_aux") & ",modelo.descricao as descricao_modelo,marca.descricao as descricao_marca,categoria.descricao as descricao_categoria,genero.descricao as descricao_genero from modelo inner join modelo_cor on modelo_cor.cod_modelo=modelo.codigo left join marca on modelo.cod_marca=marca.codigo left join categoria on modelo.cod_categoria=categoria.codigo left join genero on modelo.cod_genero=genero.codigo where modelo.codigo=@pcod_modelo" & If(wl_agrupar, "", " order by modelo_cor.cor_aux"),
             "tamanhos", "select distinct modelo_cor.cod_modelo as codmodelo,tamanho.codigo as codtamanho,tamanho.descricao as descricao_tamanho,tamanho.ordem from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo_cor.cod_modelo=@pcod_modelo order by tamanho.ordem",
-            "estoque", "select modelo_cor.cod_modelo as codmodelo,modelo_cor.codigo as codmodelocor,produto.cod_tamanho as codtamanho," & wc_qtde & " as quantidade from estoque inner join produto on estoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=@pcod_modelo and (@pcod_loja=0 or estoque.cod_loja=@pcod_loja) group by modelo_cor.cod_modelo,modelo_cor.codigo,produto.cod_tamanho"}
+            "estoque", "select modelo_cor.cod_modelo as codmodelo," & If(wl_agrupar, "0", "modelo_cor.codigo") & " as codmodelocor,produto.cod_tamanho as codtamanho," & wc_qtde & " as quantidade from estoque inner join produto on estoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=@pcod_modelo and (@pcod_loja=0 or estoque.cod_loja=@pcod_loja) group by modelo_cor.cod_modelo," & If(wl_agrupar, "", "modelo_cor.codigo,") & "produto.cod_tamanho"}
         For i As Integer = 0 To wc_consultas.Length - 2 Step 2
             Dim tb As DataTable = wsb_consulta(wn_registro, wc_consultas(i), wc_consultas(i + 1).Replace("where modelo.codigo=@pcod_modelo", "where 1=0").Replace("where modelo_cor.cod_modelo=@pcod_modelo", "where 1=0"), "pcod_modelo", 0, "pcod_loja", wn_codloja)
             If tb.Columns.Count = 0 Then Return New DataSet
@@ -762,9 +763,14 @@ Partial Module WebServiceLocal
         Dim ds As New DataSet
         Dim tbFunc As DataTable = wsb_consulta(wn_registro, "func_cadastro", "select * from func_cadastro where codigo=@pcodigo", "pcodigo", wn_codigo)
         Dim tbConta As DataTable = wsb_consulta(wn_registro, "cp_contacorrente", "select * from cp_contacorrente order by descricao")
-        If tbFunc.Columns.Count = 0 Or tbConta.Columns.Count = 0 Then Return ds
+        ' The employee's seller and photo, which the sheet shows.
+        Dim tbVendedor As DataTable = wsb_consulta(wn_registro, "func_vendedor", "select vendedor.codigo,vendedor.descricao from vendedor inner join func_cadastro on func_cadastro.cod_vendedor=vendedor.codigo where func_cadastro.codigo=@pcodigo", "pcodigo", wn_codigo)
+        Dim tbFoto As DataTable = wsb_consulta(wn_registro, "func_foto", "select digital_funcionario.codigo,digital_funcionario.extensao from digital_funcionario inner join digital_tipodoc on digital_funcionario.cod_tipodoc=digital_tipodoc.codigo where digital_funcionario.codfunc=@pcodigo and digital_tipodoc.tipofoto='1' and digital_tipodoc.tipo=2 order by digital_funcionario.codigo", "pcodigo", wn_codigo)
+        If tbFunc.Columns.Count = 0 Or tbConta.Columns.Count = 0 Or tbVendedor.Columns.Count = 0 Or tbFoto.Columns.Count = 0 Then Return ds
         ds.Tables.Add(tbFunc)
         ds.Tables.Add(tbConta)
+        ds.Tables.Add(tbVendedor)
+        ds.Tables.Add(tbFoto)
         Return ds
     End Function
 

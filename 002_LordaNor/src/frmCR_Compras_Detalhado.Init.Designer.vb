@@ -86,6 +86,28 @@ Partial Class frmCR_Compras_Detalhado
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemLookUpEdit2, Me.RepositoryItemLookUpEdit3})
+        '
+        'RepositoryItemLookUpEdit1
+        '
+        Me.RepositoryItemLookUpEdit1.DataSource = Me.CompradorBindingSource
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        '
+        'RepositoryItemLookUpEdit2
+        '
+        Me.RepositoryItemLookUpEdit2.DataSource = Me.FormapagtoBindingSource
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit2.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
+        '
+        'RepositoryItemLookUpEdit3
+        '
+        Me.RepositoryItemLookUpEdit3.DataSource = Me.LojaBindingSource
+        Me.RepositoryItemLookUpEdit3.DisplayMember = "fantasia"
+        Me.RepositoryItemLookUpEdit3.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit3.Name = "RepositoryItemLookUpEdit3"
         '
         'GridView1
         '
@@ -246,8 +268,9 @@ Partial Class frmCR_Compras_Detalhado
         '
         'colfantasia
         '
-        Me.colfantasia.Caption = "Fantasia"
-        Me.colfantasia.FieldName = "fantasia"
+        Me.colfantasia.Caption = "Loja"
+        Me.colfantasia.ColumnEdit = Me.RepositoryItemLookUpEdit3
+        Me.colfantasia.FieldName = "cod_loja"
         Me.colfantasia.Name = "colfantasia"
         Me.colfantasia.OptionsColumn.AllowEdit = False
         Me.colfantasia.Visible = True
@@ -310,9 +333,12 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = ""
+        Me.GridColumn1.Caption = "Código"
+        Me.GridColumn1.FieldName = "codigo_modelo"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 7
         '
         'PanelControl3
         '
@@ -351,21 +377,31 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Gênero"
+        Me.GridColumn2.FieldName = "genero_descricao"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 8
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Grupo"
+        Me.GridColumn3.FieldName = "grupo_descricao"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 9
         '
         'GridColumn6
         '
-        Me.GridColumn6.Caption = ""
+        Me.GridColumn6.Caption = "Comprador"
+        Me.GridColumn6.ColumnEdit = Me.RepositoryItemLookUpEdit1
+        Me.GridColumn6.FieldName = "cod_comprador"
         Me.GridColumn6.Name = "GridColumn6"
         Me.GridColumn6.OptionsColumn.AllowEdit = False
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 10
         '
         'DsCompra
         '
@@ -374,70 +410,127 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GridColumn7
         '
-        Me.GridColumn7.Caption = ""
+        Me.GridColumn7.Caption = "Preço Venda"
+        Me.GridColumn7.DisplayFormat.FormatString = "n2"
+        Me.GridColumn7.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn7.FieldName = "precovenda"
         Me.GridColumn7.Name = "GridColumn7"
         Me.GridColumn7.OptionsColumn.AllowEdit = False
+        Me.GridColumn7.Visible = True
+        Me.GridColumn7.VisibleIndex = 11
         '
         'GridColumn8
         '
-        Me.GridColumn8.Caption = ""
+        Me.GridColumn8.Caption = "Markup"
+        Me.GridColumn8.DisplayFormat.FormatString = "n2"
+        Me.GridColumn8.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn8.FieldName = "markup"
         Me.GridColumn8.Name = "GridColumn8"
         Me.GridColumn8.OptionsColumn.AllowEdit = False
+        Me.GridColumn8.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Custom, "markup", "{0:n2}")})
+        Me.GridColumn8.Visible = True
+        Me.GridColumn8.VisibleIndex = 12
         '
         'GridColumn9
         '
-        Me.GridColumn9.Caption = ""
+        Me.GridColumn9.Caption = "Entrega"
+        Me.GridColumn9.FieldName = "dtentrega"
         Me.GridColumn9.Name = "GridColumn9"
         Me.GridColumn9.OptionsColumn.AllowEdit = False
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 13
         '
         'GridColumn10
         '
-        Me.GridColumn10.Caption = ""
+        Me.GridColumn10.Caption = "ICMS Compra"
+        Me.GridColumn10.DisplayFormat.FormatString = "n2"
+        Me.GridColumn10.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn10.FieldName = "picmscompra"
         Me.GridColumn10.Name = "GridColumn10"
         Me.GridColumn10.OptionsColumn.AllowEdit = False
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 14
         '
         'GridColumn11
         '
-        Me.GridColumn11.Caption = ""
+        Me.GridColumn11.Caption = "Custo Total"
+        Me.GridColumn11.DisplayFormat.FormatString = "n2"
+        Me.GridColumn11.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn11.FieldName = "GridColumn11"
         Me.GridColumn11.Name = "GridColumn11"
         Me.GridColumn11.OptionsColumn.AllowEdit = False
+        Me.GridColumn11.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn11", "{0:n2}")})
+        Me.GridColumn11.UnboundExpression = "[qtde_total] * [precocusto]"
+        Me.GridColumn11.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
+        Me.GridColumn11.Visible = True
+        Me.GridColumn11.VisibleIndex = 15
         '
         'GridColumn12
         '
-        Me.GridColumn12.Caption = ""
+        Me.GridColumn12.Caption = "Forma Pagto"
+        Me.GridColumn12.ColumnEdit = Me.RepositoryItemLookUpEdit2
+        Me.GridColumn12.FieldName = "cod_formapagto"
         Me.GridColumn12.Name = "GridColumn12"
         Me.GridColumn12.OptionsColumn.AllowEdit = False
+        Me.GridColumn12.Visible = True
+        Me.GridColumn12.VisibleIndex = 16
         '
         'GridColumn13
         '
-        Me.GridColumn13.Caption = ""
+        Me.GridColumn13.Caption = "Prazo Médio"
+        Me.GridColumn13.DisplayFormat.FormatString = "n2"
+        Me.GridColumn13.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn13.FieldName = "mediarecebimento"
         Me.GridColumn13.Name = "GridColumn13"
         Me.GridColumn13.OptionsColumn.AllowEdit = False
+        Me.GridColumn13.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Custom, "mediarecebimento", "{0:n2}")})
+        Me.GridColumn13.Visible = True
+        Me.GridColumn13.VisibleIndex = 17
         '
         'optData
         '
         Me.optData.Dock = System.Windows.Forms.DockStyle.Top
         Me.optData.Name = "optData"
-        Me.optData.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Sim"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Não")})
+        Me.optData.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Emissão"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Entrega")})
         Me.optData.Size = New System.Drawing.Size(200, 32)
         '
         'GridColumn4
         '
-        Me.GridColumn4.Caption = ""
+        Me.GridColumn4.Caption = "Venda Total"
+        Me.GridColumn4.DisplayFormat.FormatString = "n2"
+        Me.GridColumn4.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn4.FieldName = "GridColumn4"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn4", "{0:n2}")})
+        Me.GridColumn4.UnboundExpression = "[qtde_total] * [precovenda]"
+        Me.GridColumn4.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 18
         '
         'GridColumn5
         '
-        Me.GridColumn5.Caption = ""
+        Me.GridColumn5.Caption = "Recebido"
+        Me.GridColumn5.DisplayFormat.FormatString = "n0"
+        Me.GridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn5.FieldName = "qtdrecebida"
         Me.GridColumn5.Name = "GridColumn5"
         Me.GridColumn5.OptionsColumn.AllowEdit = False
+        Me.GridColumn5.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtdrecebida", "{0:n0}")})
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 19
         '
         'GridColumn14
         '
-        Me.GridColumn14.Caption = ""
+        Me.GridColumn14.Caption = "Custo Recebido"
+        Me.GridColumn14.DisplayFormat.FormatString = "n2"
+        Me.GridColumn14.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn14.FieldName = "custorecebido"
         Me.GridColumn14.Name = "GridColumn14"
         Me.GridColumn14.OptionsColumn.AllowEdit = False
+        Me.GridColumn14.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "custorecebido", "{0:n2}")})
+        Me.GridColumn14.Visible = True
+        Me.GridColumn14.VisibleIndex = 20
         '
         'navRecebimento
         '
@@ -446,21 +539,41 @@ Partial Class frmCR_Compras_Detalhado
         '
         'GridColumn15
         '
-        Me.GridColumn15.Caption = ""
+        Me.GridColumn15.Caption = "Cancelado"
+        Me.GridColumn15.DisplayFormat.FormatString = "n0"
+        Me.GridColumn15.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn15.FieldName = "qtdcancelada"
         Me.GridColumn15.Name = "GridColumn15"
         Me.GridColumn15.OptionsColumn.AllowEdit = False
+        Me.GridColumn15.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtdcancelada", "{0:n0}")})
+        Me.GridColumn15.Visible = True
+        Me.GridColumn15.VisibleIndex = 21
         '
         'GridColumn16
         '
-        Me.GridColumn16.Caption = ""
+        Me.GridColumn16.Caption = "Saldo"
+        Me.GridColumn16.DisplayFormat.FormatString = "n0"
+        Me.GridColumn16.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn16.FieldName = "qtdsaldo"
         Me.GridColumn16.Name = "GridColumn16"
         Me.GridColumn16.OptionsColumn.AllowEdit = False
+        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtdsaldo", "{0:n0}")})
+        Me.GridColumn16.Visible = True
+        Me.GridColumn16.VisibleIndex = 22
         '
         'GridColumn17
         '
-        Me.GridColumn17.Caption = ""
+        Me.GridColumn17.Caption = "Saldo Custo"
+        Me.GridColumn17.DisplayFormat.FormatString = "n2"
+        Me.GridColumn17.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn17.FieldName = "GridColumn17"
         Me.GridColumn17.Name = "GridColumn17"
         Me.GridColumn17.OptionsColumn.AllowEdit = False
+        Me.GridColumn17.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn17", "{0:n2}")})
+        Me.GridColumn17.UnboundExpression = "[qtdsaldo] * [precocusto]"
+        Me.GridColumn17.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
+        Me.GridColumn17.Visible = True
+        Me.GridColumn17.VisibleIndex = 23
         '
         'NavBarControl2
         '

@@ -249,10 +249,10 @@ Partial Public Class frmCompraXML_Conciliar
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                tb = WebServiceLocal.frmNFE_SalvarConciliacaoXML(wn_wregcliente, stRepositorioXML.codigo, stRepositorioXML.codigolojadestino, stRepositorioXML.codigofornecedorendereco, stUsuario.codigo, tbItens)
+                tb = WebServiceLocal.frmNFE_SalvarConciliacaoXML(wn_wregcliente, stRepositorioXML.codigo, stRepositorioXML.codigolojadestino, stRepositorioXML.codigofornecedorendereco, stUsuario.codigo, tbItens, optLancarContasPagar.EditValue = True, lblObsConta.Text)
             Else
                 Dim ws As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
-                tb = ws.frmNFE_SalvarConciliacaoXML(wn_wregcliente, stRepositorioXML.codigo, stRepositorioXML.codigolojadestino, stRepositorioXML.codigofornecedorendereco, stUsuario.codigo, tbItens)
+                tb = ws.frmNFE_SalvarConciliacaoXML(wn_wregcliente, stRepositorioXML.codigo, stRepositorioXML.codigolojadestino, stRepositorioXML.codigofornecedorendereco, stUsuario.codigo, tbItens, optLancarContasPagar.EditValue = True, lblObsConta.Text)
             End If
             fechar_aguardando()
         Catch ex As Exception

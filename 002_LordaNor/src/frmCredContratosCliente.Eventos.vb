@@ -106,7 +106,7 @@ Partial Public Class frmCredContratosCliente
         If Not gravar_alteracao(tbPrincipal, tbCampo) Then Exit Sub
         rw("liberamulta") = stCrediario.liberamulta
         rw("liberajuros") = stCrediario.liberajuros
-        rw.AcceptChanges()
+        calcular_parcelas_abertas()
     End Sub
 
     Private Sub cmdBarItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdBarItem5.ItemClick

@@ -164,6 +164,7 @@ Partial Public Class frmDefeitosFornecedor
             stFornecedor.codigo = .Item("cod_fornecedor")
             stFornecedor.fantasia = find_dataset(tbFornecedor, "codigo", "fantasia", .Item("cod_fornecedor"))
             wn_cnpjfornecedor = IIf(IsDBNull(.Item("chavecnpjfornecedor")), 0, .Item("chavecnpjfornecedor"))
+            stFornecedor.chavecnpjfornecedor = wn_cnpjfornecedor
         End With
         Return True
     End Function
