@@ -5,6 +5,10 @@ Module Inicio
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
 
+        ' As pastas da pasta atual em que o programa grava (layouts e XML, arquivos de fotos e etiquetas a enviar).
+        Directory.CreateDirectory(CurDir() & "\XML")
+        Directory.CreateDirectory(CurDir() & "\tempdigital")
+
         ' Sem parametros.xml na pasta atual, a janela de conexão da parte 001 grava o arquivo primeiro.
         If Not File.Exists(CurDir() & "\parametros.xml") Then
             Dim frmConexao As New ObraTo.frmInicial
