@@ -684,7 +684,7 @@ create table cp_nota (
   cod_fornecedor int,
   cod_grupo int,
   cod_pedido int,
-  cod_statusconferencia int,
+  cod_statusconferencia int default 0,
   cod_subgrupo int,
   cod_usuario int,
   dtemissao date,
@@ -3479,7 +3479,7 @@ create table venda_movimento (
   cod_tipo int,
   descricao varchar(100),
   idmovimento varchar(100),
-  ativo bit
+  ativo bit default 1
 )
 GO
 create table venda_movimento_atualiza (

@@ -44,4 +44,69 @@ Public Class BancoNovoTerceiraRodadaTests
         End Try
     End Sub
 
+    ' Defaults: a bill launched in Central de Lançamentos is marked Conferido Retaguarda once listed again, and a new
+    ' cash movement type is listed and switched off in its Status screen.
+    <Fact>
+    Public Sub Conta_nova_conferida_e_tipo_de_movimento_novo_desativado()
+        consulta("update loja set ativo=1 where codigo=1")
+        consulta("insert into cp_grupo (descricao, ativo) values ('GRUPO CONFERE', 1)")
+        consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB CONFERE', (select max(codigo) from cp_grupo), 1, 0, 0)")
+        consulta("insert into cp_ccusto (descricao, ativo) values ('CC CONFERE', 1)")
+        consulta("insert into fornecedor (fantasia, razao) values ('FORN CONFERE', 'FORN CONFERE')")
+        stPagarNota.codigofornecedor = consulta("select max(codigo) as c from fornecedor").Rows(0)("c")
+        Dim wc_nota As String = "C" & Format(Now, "HHmmssfff")
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                CType(f, frmNotas).cmdNovo1.PerformClick()
+                                            ElseIf TypeOf f Is frmNotasLancar Then
+                                                With CType(f, frmNotasLancar)
+                                                    .TextEdit1.Text = wc_nota
+                                                    .LookUpEdit1.EditValue = consulta("select max(codigo) as c from cp_ccusto").Rows(0)("c")
+                                                    .SearchLookUpEdit1.EditValue = consulta("select max(codigo) as c from cp_subgrupo").Rows(0)("c")
+                                                    .CalcEdit1.Value = 80
+                                                    .CalcEdit3.Value = 80
+                                                    clicar(f, .navIncluirParcelas)
+                                                    clicar(f, .navSalvar)
+                                                End With
+                                            ElseIf TypeOf f Is frmNotasLancarParcelamento Then
+                                                With CType(f, frmNotasLancarParcelamento)
+                                                    .SpinEdit1.Value = 1
+                                                    .LookUpEdit1.EditValue = 1
+                                                    .cmdConfirma.PerformClick()
+                                                End With
+                                            End If
+                                        End Sub)
+        Dim wn_nota As Integer = consulta("select codigo from cp_nota where nota='" & wc_nota & "'").Rows(0)("codigo")
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                Dim frm = CType(f, frmNotas)
+                                                frm.txtLancamento.Text = wn_nota.ToString
+                                                frm.SimpleButton2.PerformClick()
+                                                frm.GridView1.SelectAll()
+                                                frm.cmdConferidoRetaguarda.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal(1, CInt(consulta("select cod_statusconferencia from cp_nota where codigo=" & wn_nota).Rows(0)(0)))
+
+        Dim wc_mov As String = "SANGRIA " & Format(Now, "HHmmss")
+        pela_ribbon("BarButtonItem50", Sub(f)
+                                           If TypeOf f Is frmVendaMovimento Then
+                                               Dim frm = CType(f, frmVendaMovimento)
+                                               clicar(frm, frm.navNovoTipo)
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbvenda_movimento.Rows.IndexOf(frm.tbvenda_movimento.Select("descricao='" & wc_mov & "'")(0)))
+                                               clicar(frm, frm.navStatus)
+                                           ElseIf TypeOf f Is frmVendaMovimentoManutencao Then
+                                               Dim frm = CType(f, frmVendaMovimentoManutencao)
+                                               frm.txtDescricao.Text = wc_mov
+                                               frm.LookUpEdit2.EditValue = 4
+                                               frm.cmdConfirma.PerformClick()
+                                           ElseIf TypeOf f Is frmVendaMovimentoStatus Then
+                                               CType(f, frmVendaMovimentoStatus).RadioGroup1.EditValue = False
+                                               CType(f, frmVendaMovimentoStatus).cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens.Where(Function(m) Not m.Contains("sucesso"))))
+        Assert.False(CBool(consulta("select ativo from venda_movimento where descricao='" & wc_mov & "'").Rows(0)(0)))
+    End Sub
+
 End Class
