@@ -109,4 +109,61 @@ Public Class BancoNovoTerceiraRodadaTests
         Assert.False(CBool(consulta("select ativo from venda_movimento where descricao='" & wc_mov & "'").Rows(0)(0)))
     End Sub
 
+    Private Function cpf() As String
+        Dim d As New List(Of Integer)
+        Dim r As New Random
+        For i = 1 To 9 : d.Add(r.Next(10)) : Next
+        For n = 0 To 1
+            Dim s As Integer = 0
+            For i = 0 To d.Count - 1 : s += d(i) * (d.Count + 1 - i) : Next
+            d.Add(If(s Mod 11 < 2, 0, 11 - s Mod 11))
+        Next
+        Dim c As String = String.Join("", d)
+        Return c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
+    End Function
+
+    ' A column written: a customer saved in Clientes shows its registration date there and counts as new in
+    ' Efetividade do Cashback for a sale of the same day (the sale as the store's point of sale writes it).
+    <Fact>
+    Public Sub Cliente_novo_tem_data_de_cadastro_e_conta_como_novo()
+        Dim wc_cpf As String = cpf()
+        pela_ribbon("BarButtonItem220", Sub(f)
+                                            If TypeOf f Is frmClientesCadastro Then
+                                                clicar(f, CType(f, frmClientesCadastro).navIncluir)
+                                            ElseIf TypeOf f Is frmCadastroCliente Then
+                                                Dim frm = CType(f, frmCadastroCliente)
+                                                frm.txtCPF.Text = wc_cpf
+                                                frm.cmdAvancar.PerformClick()
+                                                frm.txtNome.Text = "CLIENTE NOVO " & wc_cpf
+                                                Application.DoEvents()
+                                                clicar(frm, frm.navSalvar)
+                                            End If
+                                        End Sub)
+        Dim wo_data As Object = Nothing
+        pela_ribbon("BarButtonItem220", Sub(f)
+                                            If TypeOf f Is frmClientesCadastro Then
+                                                Dim frm = CType(f, frmClientesCadastro)
+                                                frm.txtCPF.Text = wc_cpf
+                                                frm.SimpleButton1.PerformClick()
+                                                wo_data = frm.tbClientes.Rows(0)("datacadastroincial")
+                                            End If
+                                        End Sub)
+        Assert.True(wo_data IsNot Nothing, String.Join(";", wl_mensagens))
+        Assert.Equal(Today, CDate(wo_data).Date)
+
+        Dim wn_cliente As Integer = consulta("select codigo from clientes where cpf='" & wc_cpf & "'").Rows(0)("codigo")
+        consulta("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values ('LOJA " & wc_cpf & "', 'LOJA', 1, 1, 0)")
+        Dim wn_loja As Integer = consulta("select max(codigo) as c from loja").Rows(0)("c")
+        consulta("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, codcliente) values (" & wn_loja & ", 1, 1, '" & Format(Today, "yyyy-MM-dd") & "', '10:00', 'CAIXA01', 100, 0, " & wn_cliente & ")")
+        Dim wn_novos As Integer = -1
+        pela_ribbon("BarButtonItem60", Sub(f)
+                                           If TypeOf f Is frmCB_EfetividadeCashback Then
+                                               Dim frm = CType(f, frmCB_EfetividadeCashback)
+                                               frm.SimpleButton5.PerformClick()
+                                               wn_novos = frm.tbCadastro.Select("cod_loja=" & wn_loja)(0)("qtdnovo")
+                                           End If
+                                       End Sub)
+        Assert.Equal(1, wn_novos)
+    End Sub
+
 End Class
