@@ -308,7 +308,7 @@ create table clientes (
   cpt varchar(12),
   cptserie varchar(10),
   datacadastro datetime,
-  datacadastroincial datetime,
+  datacadastroincial datetime default getdate(),
   dataultimocontato date,
   diames varchar(5),
   dtcelvalidacao datetime,

@@ -560,8 +560,8 @@ Partial Module WebServiceLocal
                                                wo_par.Add(dr(dc))
                                            Next
                                            If wn_codigo = 0 Then
-                                               wo_par.AddRange({"pcod_lojacadastro", wn_codigoloja, "pcod_usuariocadastro", wn_codusuario, "pdatacadastro", Now, "pdatacadastroincial", Now})
-                                               wsb_exec(cm, "insert into clientes (cod_lojacadastro,cod_usuariocadastro,datacadastro,datacadastroincial" & wc_campos & ") values (@pcod_lojacadastro,@pcod_usuariocadastro,@pdatacadastro,@pdatacadastroincial" & wc_valores & ")", wo_par.ToArray)
+                                               wo_par.AddRange({"pcod_lojacadastro", wn_codigoloja, "pcod_usuariocadastro", wn_codusuario, "pdatacadastro", Now})
+                                               wsb_exec(cm, "insert into clientes (cod_lojacadastro,cod_usuariocadastro,datacadastro" & wc_campos & ") values (@pcod_lojacadastro,@pcod_usuariocadastro,@pdatacadastro" & wc_valores & ")", wo_par.ToArray)
                                                wn_codigo = wsb_escalar(cm, "select top 1 codigo from clientes order by codigo desc")
                                            Else
                                                wo_par.AddRange({"pcodigo", wn_codigo})
