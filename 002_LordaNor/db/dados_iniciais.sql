@@ -256,6 +256,11 @@ insert into clientes_grupo1 (codigo,descricao) values (1,'GERAL')
 GO
 insert into clientes_grupo2 (codigo,descricao) values (1,'GERAL')
 GO
+-- the credit form refuses code 1 as not informed and asks the rent for code 3
+insert into clientes_tiporesidencia (codigo,descricao) values (1,'GERAL')
+GO
+insert into clientes_tiporesidencia (codigo,descricao) values (3,'ALUGADO')
+GO
 insert into tamanho (descricao,ordem) values ('UNICO','1')
 GO
 insert into subcategoria (descricao) values ('GERAL')
@@ -897,6 +902,16 @@ GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460509',460509,'VENDAS - COMISSÕES E METAS - VENDEDORES',1)
 GO
 insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('460510',460510,'VENDAS - COMISSÕES E METAS - GRUPOS DE VENDEDORES',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420121',420121,'CADASTROS - CADASTROS - SEXOS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420122',420122,'CADASTROS - CADASTROS - ESTADOS CIVIS',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420123',420123,'CADASTROS - CADASTROS - TIPOS DE RESIDÊNCIA',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420124',420124,'CADASTROS - CADASTROS - GRUPOS DE CLIENTES 1',1)
+GO
+insert into acesso_opcao (codigo,cod_principal,descricao,permitir) values ('420125',420125,'CADASTROS - CADASTROS - GRUPOS DE CLIENTES 2',1)
 GO
 -- The options' menu principals (a new ribbon item's option goes above this line).
 insert into acesso_principal (codigo,descricao,permitir) select cod_principal,descricao,1 from acesso_opcao where cod_principal not in (select codigo from acesso_principal)

@@ -24,7 +24,7 @@ create table a_fone (
 )
 GO
 create table a_sexo (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -296,8 +296,8 @@ create table clientes (
   cod_usuariocadastro int,
   codcelvalidado int,
   codecivil int,
-  codgrupo1 int,
-  codgrupo2 int,
+  codgrupo1 int default 1,
+  codgrupo2 int default 1,
   codpessoa int,
   codsexo int,
   complemento varchar(20),
@@ -363,7 +363,7 @@ create table clientes_configura (
 )
 GO
 create table clientes_ecivil (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -398,12 +398,12 @@ create table clientes_fones (
 )
 GO
 create table clientes_grupo1 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table clientes_grupo2 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -455,7 +455,7 @@ create table clientes_tiporenda (
 )
 GO
 create table clientes_tiporesidencia (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO

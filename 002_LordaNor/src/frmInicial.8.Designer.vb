@@ -130,6 +130,21 @@ Partial Class frmInicial
         Me.BarButtonItem308.Caption = "Tamanhos"
         Me.BarButtonItem308.Tag = 420120
         Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem308)
+        Me.BarButtonItem322.Caption = "Sexos"
+        Me.BarButtonItem322.Tag = 420121
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem322)
+        Me.BarButtonItem323.Caption = "Estados Civis"
+        Me.BarButtonItem323.Tag = 420122
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem323)
+        Me.BarButtonItem324.Caption = "Tipos de Residência"
+        Me.BarButtonItem324.Tag = 420123
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem324)
+        Me.BarButtonItem325.Caption = "Grupos de Clientes 1"
+        Me.BarButtonItem325.Tag = 420124
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem325)
+        Me.BarButtonItem329.Caption = "Grupos de Clientes 2"
+        Me.BarButtonItem329.Tag = 420125
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem329)
         Me.RibbonPage3.Text = "Estoque"
         Me.RibbonPageGroup3.Text = "Estoque"
         Me.ribEstoqueDrasalin.Caption = "Estoque Anual Contábil"

@@ -184,6 +184,12 @@ Partial Public Class frmInicial
         chamar_cadastro_padrao("tamanho", "codigo", "descricao", "ordem", "", "Tamanhos", 5, True, True, False)
     End Sub
 
+    ' The customers' tables that the customer, credit and profile screens pick from: the generic register; code 1, GERAL (not informed), stays.
+    Private Sub ribClientesTabelas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem322.ItemClick, BarButtonItem323.ItemClick, BarButtonItem324.ItemClick, BarButtonItem325.ItemClick, BarButtonItem329.ItemClick
+        Dim wn_item As Integer = Array.IndexOf({BarButtonItem322, BarButtonItem323, BarButtonItem324, BarButtonItem325, BarButtonItem329}, e.Item)
+        chamar_cadastro_padrao({"a_sexo", "clientes_ecivil", "clientes_tiporesidencia", "clientes_grupo1", "clientes_grupo2"}(wn_item), "codigo", "descricao", "descricao", "", e.Item.Caption, 100, False, False, False)
+    End Sub
+
     Private Sub ribEstoqueDrasalin_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ribEstoqueDrasalin.ItemClick
         frmEstoqueAnualDrasalin.ShowDialog()
     End Sub

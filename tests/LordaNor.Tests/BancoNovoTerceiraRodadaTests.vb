@@ -1,5 +1,5 @@
-' A new run folder and a new database (third round): the folders the start makes, column defaults, a column the
-' customer save writes, and the customers' lookup tables in the generic register, reached from the main window's ribbon.
+' A new run folder and a new database (third round): the folders the start makes, column defaults, and the customers'
+' lookup tables in the generic register, reached from the main window's ribbon.
 Imports System.Windows.Forms
 Imports LordaNor
 
@@ -122,7 +122,7 @@ Public Class BancoNovoTerceiraRodadaTests
         Return c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
     End Function
 
-    ' A column written: a customer saved in Clientes shows its registration date there and counts as new in
+    ' A default: a customer saved in Clientes shows its registration date there and counts as new in
     ' Efetividade do Cashback for a sale of the same day (the sale as the store's point of sale writes it).
     <Fact>
     Public Sub Cliente_novo_tem_data_de_cadastro_e_conta_como_novo()
@@ -164,6 +164,79 @@ Public Class BancoNovoTerceiraRodadaTests
                                            End If
                                        End Sub)
         Assert.Equal(1, wn_novos)
+    End Sub
+
+    ' A register: the customers' tables open in the generic register from Cadastros; a credit customer is saved with
+    ' the sex and civil status made there while Parâmetros de Crédito asks for them (type 2), and the customer profile
+    ' finds it by that sex and, once its group is chosen, by that group.
+    <Fact>
+    Public Sub Tabelas_de_clientes_no_cadastro_padrao()
+        Dim wc_sufixo As String = Format(Now, "HHmmssfff")
+        Dim wn_codigos As New List(Of Integer)
+        For Each wc_item In {"BarButtonItem322", "BarButtonItem323", "BarButtonItem325"}
+            pela_ribbon(wc_item, Sub(f)
+                                     If TypeOf f Is frmCadastroPadrao Then
+                                         clicar(f, CType(f, frmCadastroPadrao).navIncluir)
+                                     ElseIf TypeOf f Is frmCadastroPadraoManutencao Then
+                                         CType(f, frmCadastroPadraoManutencao).txtDescricao.Text = "ITEM " & wc_sufixo
+                                         CType(f, frmCadastroPadraoManutencao).cmdConfirma.PerformClick()
+                                     End If
+                                 End Sub)
+            wn_codigos.Add(stFormulario.codigo)
+        Next
+        Assert.Equal({"a_sexo", "clientes_ecivil", "clientes_grupo1"}.Select(Function(t) CInt(consulta("select codigo from " & t & " where descricao='ITEM " & wc_sufixo & "'").Rows(0)(0))), wn_codigos)
+
+        pela_ribbon("BarButtonItem112", Sub(f)
+                                            If TypeOf f Is frmCredParametros Then
+                                                escolher(CType(f, frmCredParametros).optConsisteCampos, 2)
+                                                clicar(f, CType(f, frmCredParametros).navSalvar)
+                                            End If
+                                        End Sub)
+        consulta("update loja set deposito=1 where codigo=1")
+        Dim wc_cpf As String = cpf()
+        pela_ribbon("BarButtonItem45", Sub(f)
+                                           Select Case True
+                                               Case TypeOf f Is frmClientesCrediario
+                                                   CType(f, frmClientesCrediario).cmdIncluir.PerformClick()
+                                               Case TypeOf f Is frmCPFClienteCrediario
+                                                   CType(f, frmCPFClienteCrediario).txtCPF.Text = wc_cpf
+                                                   CType(f, frmCPFClienteCrediario).SimpleButton1.PerformClick()
+                                               Case TypeOf f Is frmFichaClienteCrediario
+                                                   Dim frm = CType(f, frmFichaClienteCrediario)
+                                                   With frm.dsTabelas.Tables("clientes").Rows(0)
+                                                       .Item("nome") = "CLIENTE " & wc_cpf : .Item("rg_numero") = "1234567" : .Item("nascimento") = New Date(1990, 5, 4)
+                                                       .Item("cep") = "01310-100" : .Item("tipologradouro") = "AV" : .Item("logradouro") = "PAULISTA" : .Item("numero") = "1000"
+                                                       .Item("bairro") = "BELA VISTA" : .Item("cidade") = "SAO PAULO" : .Item("estado") = "SP" : .Item("fonecelular") = "(11)98765-4321"
+                                                   End With
+                                                   escolher(frm.LookUpEdit8, wn_codigos(0))
+                                                   escolher(frm.LookUpEdit6, wn_codigos(1))
+                                                   clicar(frm, frm.navSalvar)
+                                           End Select
+                                       End Sub)
+        Assert.True(consulta("select codigo from clientes where cpf='" & wc_cpf & "' and codsexo=" & wn_codigos(0) & " and codecivil=" & wn_codigos(1)).Rows.Count = 1, String.Join(";", wl_mensagens))
+
+        Dim wc_achados As String = ""
+        pela_ribbon("BarButtonItem221", Sub(f)
+                                            If TypeOf f Is frmClientesPerfil Then
+                                                Dim frm = CType(f, frmClientesPerfil)
+                                                frm.rSexo.Checked = True
+                                                frm.cSexo.EditValue = wn_codigos(0)
+                                                frm.SimpleButton1.PerformClick()
+                                                wc_achados &= String.Join(",", frm.tbClientes.Rows.Cast(Of DataRow).Select(Function(r) r("cpf"))) & ";"
+                                                clicar(frm, frm.navAlterar)
+                                                frm.rSexo.Checked = False
+                                                frm.rGrupo1.Checked = True
+                                                frm.cGrupo1.EditValue = wn_codigos(2)
+                                                frm.SimpleButton1.PerformClick()
+                                                wc_achados &= String.Join(",", frm.tbClientes.Rows.Cast(Of DataRow).Select(Function(r) r("cpf")))
+                                            ElseIf TypeOf f Is frmCadastroCliente Then
+                                                Dim frm = CType(f, frmCadastroCliente)
+                                                frm.cmbGrupo1.EditValue = wn_codigos(2)
+                                                Application.DoEvents()
+                                                clicar(frm, frm.navSalvar)
+                                            End If
+                                        End Sub)
+        Assert.True(wc_cpf & ";" & wc_cpf = wc_achados, wc_achados & " " & String.Join(";", wl_mensagens))
     End Sub
 
 End Class
