@@ -24,7 +24,7 @@ create table a_fone (
 )
 GO
 create table a_sexo (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -297,8 +297,8 @@ create table clientes (
   cod_usuariocadastro int,
   codcelvalidado int,
   codecivil int,
-  codgrupo1 int,
-  codgrupo2 int,
+  codgrupo1 int default 1,
+  codgrupo2 int default 1,
   codpessoa int,
   codsexo int,
   complemento varchar(20),
@@ -309,7 +309,7 @@ create table clientes (
   cpt varchar(12),
   cptserie varchar(10),
   datacadastro datetime,
-  datacadastroincial datetime,
+  datacadastroincial datetime default getdate(),
   dataultimocontato date,
   diames varchar(5),
   dtcelvalidacao datetime,
@@ -364,7 +364,7 @@ create table clientes_configura (
 )
 GO
 create table clientes_ecivil (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -399,12 +399,12 @@ create table clientes_fones (
 )
 GO
 create table clientes_grupo1 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
 create table clientes_grupo2 (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -456,7 +456,7 @@ create table clientes_tiporenda (
 )
 GO
 create table clientes_tiporesidencia (
-  codigo int primary key,
+  codigo int identity(1,1) primary key,
   descricao varchar(100)
 )
 GO
@@ -685,7 +685,7 @@ create table cp_nota (
   cod_fornecedor int,
   cod_grupo int,
   cod_pedido int,
-  cod_statusconferencia int,
+  cod_statusconferencia int default 0,
   cod_subgrupo int,
   cod_usuario int,
   dtemissao date,
@@ -3480,7 +3480,7 @@ create table venda_movimento (
   cod_tipo int,
   descricao varchar(100),
   idmovimento varchar(100),
-  ativo bit
+  ativo bit default 1
 )
 GO
 create table venda_movimento_atualiza (
