@@ -230,6 +230,9 @@ insert into func_tipo (codigo,descricao) values (1,'GERAL')
 GO
 insert into func_tipoocorrencia (codigo,descricao) values (1,'GERAL')
 GO
+-- The seller function that Cadastro de Funções keeps unchanged (no screen writes vendedor): its employees are linked to a seller.
+insert into func_funcao (descricao,vendedor) values ('VENDEDOR',1)
+GO
 insert into func_escolaridade (codigo,descricao) values (1,'GERAL')
 GO
 insert into a_ecivil (codigo,descricao) values (1,'GERAL')

@@ -153,8 +153,8 @@ Public Class ComprasFuncionariosTests
         Dim wc As String = unico()
         consulta("insert into vendedor (descricao, cod_loja, ativo) values ('V" & Right(wc, 8) & "', 1, 1)")
         If consulta("select count(*) as n from func_horario").Rows(0)("n") = 0 Then consulta("insert into func_horario (descricao) values ('COMERCIAL')")
-        consulta("insert into func_funcao (descricao, vendedor) values ('F" & wc & "', 1)")
-        consulta("insert into func_cadastro (nome, cod_funcao, cod_vendedor, cod_lojatrabalho, cod_lojaregistro, cod_horario, cod_status, cod_tipo, salario) values ('FUNC " & wc & "', " & ultimo("func_funcao") & ", " & ultimo("vendedor") & ", 1, 1, " & ultimo("func_horario") & ", 1, 1, 1500)")
+        ' The seller function ships as a start row (no screen writes func_funcao.vendedor).
+        consulta("insert into func_cadastro (nome, cod_funcao, cod_vendedor, cod_lojatrabalho, cod_lojaregistro, cod_horario, cod_status, cod_tipo, salario) values ('FUNC " & wc & "', " & consulta("select codigo from func_funcao where vendedor=1").Rows(0)(0) & ", " & ultimo("vendedor") & ", 1, 1, " & ultimo("func_horario") & ", 1, 1, 1500)")
         Dim wn_func As Integer = ultimo("func_cadastro")
         Dim wc_vendedor As String = Nothing
         pela_ribbon("BarButtonItem201", Sub(f)
