@@ -49,9 +49,9 @@ Public Class BancoNovoTerceiraRodadaTests
     <Fact>
     Public Sub Conta_nova_conferida_e_tipo_de_movimento_novo_desativado()
         consulta("update loja set ativo=1 where codigo=1")
-        consulta("insert into cp_grupo (descricao, ativo) values ('GRUPO CONFERE', 1)")
+        consulta("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO CONFERE', 1, (select isnull(max(ordem),0)+1 from cp_grupo))")
         consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB CONFERE', (select max(codigo) from cp_grupo), 1, 0, 0)")
-        consulta("insert into cp_ccusto (descricao, ativo) values ('CC CONFERE', 1)")
+        consulta("insert into cp_ccusto (descricao, ativo, cod_loja) values ('CC CONFERE', 1, 1)")
         consulta("insert into fornecedor (fantasia, razao) values ('FORN CONFERE', 'FORN CONFERE')")
         stPagarNota.codigofornecedor = consulta("select max(codigo) as c from fornecedor").Rows(0)("c")
         Dim wc_nota As String = "C" & Format(Now, "HHmmssfff")

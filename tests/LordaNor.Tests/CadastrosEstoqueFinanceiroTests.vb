@@ -96,7 +96,7 @@ Public Class CadastrosEstoqueFinanceiroTests
         End If
         Dim wn_grupo As Integer = inserir("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO CP', 1, (select isnull(max(ordem),0)+1 from cp_grupo))", "cp_grupo")
         wn_subgrupo = inserir("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB CP', " & wn_grupo & ", 1, 0, 0)", "cp_subgrupo")
-        wn_ccusto = inserir("insert into cp_ccusto (descricao, ativo) values ('CC CP', 1)", "cp_ccusto")
+        wn_ccusto = inserir("insert into cp_ccusto (descricao, ativo, cod_loja) values ('CC CP', 1, 1)", "cp_ccusto")
         wn_local = inserir("insert into cp_localtitulo (codigo, descricao) select isnull(max(codigo),0)+1, 'CARTEIRA' from cp_localtitulo", "cp_localtitulo")
         If consulta("select codigo from cp_contacorrente").Rows.Count = 0 Then consulta("insert into cp_contacorrente (codigo, descricao, ativo) values (1, 'CAIXA', 1)")
         If consulta("select codigo from cp_formapagto").Rows.Count = 0 Then consulta("insert into cp_formapagto (codigo, descricao) values (1, 'BOLETO')")
@@ -206,7 +206,7 @@ Public Class CadastrosEstoqueFinanceiroTests
         Dim wc_cnpjemit As String = "12" & unico() & "000"
         Dim wc_cnpjloja As String = "98" & unico() & "000"
         Dim wn_fornecedor As Integer = inserir("insert into fornecedor (fantasia, razao) values ('CALCADOS XML', 'CALCADOS XML LTDA')", "fornecedor")
-        consulta("insert into fornecedor_endereco (cod_fornecedor, chave, cnpj, razao) values (" & wn_fornecedor & ", 1, '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjemit) & "', 'CALCADOS XML LTDA')")
+        consulta("insert into fornecedor_endereco (cod_fornecedor, cnpj, razao) values (" & wn_fornecedor & ", '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjemit) & "', 'CALCADOS XML LTDA')")
         consulta("insert into loja (fantasia, cnpj, ativo) values ('LOJA XML', '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpjloja) & "', 0)")
         Dim arq As String = IO.Path.Combine(IO.Path.GetTempPath(), "nfe" & wc_chave & ".xml")
         IO.File.WriteAllText(arq,

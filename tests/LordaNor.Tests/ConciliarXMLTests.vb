@@ -48,7 +48,7 @@ Public Class ConciliarXMLTests
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
         sql("insert into fornecedor (fantasia) values ('FORN " & wc_cnpj & "')")
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
-        sql("insert into fornecedor_endereco (chave, cod_fornecedor, cnpj) values (" & wn_fornecedor & ", " & wn_fornecedor & ", '" & wc_cnpj & "')")
+        sql("insert into fornecedor_endereco (cod_fornecedor, cnpj) values (" & wn_fornecedor & ", '" & wc_cnpj & "')")
         sql("insert into loja (fantasia, cnpj, ativo) values ('LJ" & Right(wc_cnpj, 8) & "', 'D" & wc_cnpj & "', 1)")
         Dim wn_loja As Integer = ultimo_codigo("loja")
         sql("insert into modelo (descricao, ncm, cod_marca, cod_categoria) values ('MOD " & wc_cnpj & "', '64039990', 1, 1)")

@@ -51,7 +51,7 @@ Public Class DataSetsTests
         cadastro("cp_contacorrente", 1, "CAIXA")
         gravar("insert into fornecedor (fantasia,razao) values (@p0,@p0)", "FORN DS")
         Dim wn_fornecedor = codigo("fornecedor")
-        gravar("insert into cp_ccusto (descricao,ativo) values (@p0,1)", "CCUSTO DS")
+        gravar("insert into cp_ccusto (descricao,ativo,cod_loja) values (@p0,1,1)", "CCUSTO DS")
         Dim wn_ccusto = codigo("cp_ccusto")
         gravar("insert into cp_grupo (descricao,ativo,ordem) values (@p0,1,(select isnull(max(ordem),0)+1 from cp_grupo))", "GRUPO DS")
         Dim wn_grupo = codigo("cp_grupo")

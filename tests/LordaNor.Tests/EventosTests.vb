@@ -37,7 +37,7 @@ Public Class EventosTests
         Dim wn_grupo As Integer = ultimo_codigo("cp_grupo")
         WebServiceLocal.carrega_cadastro_query(1, "insert into cp_subgrupo (descricao, cod_grupo, ativo) values ('SUB EVENTOS', " & wn_grupo & ", 1)")
         Dim wn_subgrupo As Integer = ultimo_codigo("cp_subgrupo")
-        WebServiceLocal.carrega_cadastro_query(1, "insert into cp_ccusto (descricao, ativo) values ('CC EVENTOS', 1)")
+        WebServiceLocal.carrega_cadastro_query(1, "insert into cp_ccusto (descricao, ativo, cod_loja) values ('CC EVENTOS', 1, 1)")
         Dim wn_ccusto As Integer = ultimo_codigo("cp_ccusto")
         WebServiceLocal.carrega_cadastro_query(1, "insert into cp_provisaocab (cod_ccusto, cod_grupo, cod_subgrupo, dtlanca, vlliquido, obs, tipodc, qtdparcelas, dtprimeirovencimento, dtultimovencimento) values (" &
                                                wn_ccusto & ", " & wn_grupo & ", " & wn_subgrupo & ", " & wc_hoje & ", 120, '" & wc_obs & "', 'D', 1, " & wc_hoje & ", " & wc_hoje & ")")

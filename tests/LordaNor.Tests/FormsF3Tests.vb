@@ -130,7 +130,7 @@ Public Class FormsF3Tests
         Dim wn_grupo As Integer = ultimo_codigo("cp_grupo")
         sql("insert into cp_subgrupo (descricao,cod_grupo,ativo) values ('SUB F3'," & wn_grupo & ",1)")
         Dim wn_subgrupo As Integer = ultimo_codigo("cp_subgrupo")
-        sql("insert into cp_ccusto (descricao,ativo) values ('CC F3',1)")
+        sql("insert into cp_ccusto (descricao,ativo,cod_loja) values ('CC F3',1,1)")
         Dim wn_ccusto As Integer = ultimo_codigo("cp_ccusto")
         If sql("select codigo from cp_localtitulo where codigo=97").Rows.Count = 0 Then sql("insert into cp_localtitulo (codigo,descricao) values (97,'LOCAL F3')")
         sql("insert into cp_nota (nota,cod_fornecedor,cod_grupo,cod_subgrupo,cod_ccusto,dtemissao,vlliquido) values ('NF3'," & wn_fornecedor & "," & wn_grupo & "," & wn_subgrupo & "," & wn_ccusto & "," & wc_hoje & ",300)")

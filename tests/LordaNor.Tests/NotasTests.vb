@@ -116,7 +116,7 @@ Public Class NotasTests
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
         Dim wc_cnpj As String = "12" & Format(Now, "HHmmssfff") & "000"
         Dim wc_cnpjformatado As String = RotinasNFE.retorna_cnpj_padrao(wc_cnpj)
-        consulta("insert into fornecedor_endereco (cod_fornecedor, chave, cnpj, razao) values (" & wn_fornecedor & ", 1, '" & wc_cnpjformatado & "', 'CALCADOS TESTE LTDA')")
+        consulta("insert into fornecedor_endereco (cod_fornecedor, cnpj, razao) values (" & wn_fornecedor & ", '" & wc_cnpjformatado & "', 'CALCADOS TESTE LTDA')")
         Dim arq As String = xml_nfe(chave_nova(), wc_cnpj, wc_cnpjloja)
 
         Dim wl_xml As Boolean = False
