@@ -1959,9 +1959,9 @@ create table mp_modelo (
   modelo_ativo bit,
   peso int,
   produtomp varchar(90),
-  skuantigo varchar(100),
+  skuantigo varchar(100) default '',
   usarskuantigo bit default 0,
-  bloqueioeditar bit
+  bloqueioeditar bit default 0
 )
 GO
 create table mp_modelo_cor (
@@ -2012,15 +2012,15 @@ create table mp_parametros (
   diasbuscacancelamentofull int,
   enviosmspedidointerno bit,
   estoqueautomatico bit,
-  exibirvalordanfe bit,
+  exibirvalordanfe varchar(1) default 'N',
   ftp_caminho varchar(100),
   ftp_compactar bit,
   ftp_host varchar(100),
   ftp_imagem varchar(100),
   ftp_senha varchar(100),
   ftp_usuario varchar(100),
-  itemdanfeetiqueta varchar(100),
-  padraodescricao int,
+  itemdanfeetiqueta bit default 0,
+  padraodescricao int default 1,
   garantia int,
   garantiadescr varchar(100),
   comprimento decimal(18,4),
@@ -2128,14 +2128,16 @@ create table mp_pedido (
   vltotal decimal(18,4),
   cod_pedgerador int,
   conta_canal varchar(100),
-  transferenciamultipla bit,
+  transferenciamultipla bit default 0,
   fibge int,
   pedidoentrelojas bit,
   vloutras decimal(18,4),
   tipofatura varchar(1),
   operacao varchar(1) default 'V',
   nfeliberada varchar(1),
-  descrtipoentrega varchar(100)
+  descrtipoentrega varchar(100),
+  cnpj varchar(18),
+  ie varchar(20)
 )
 GO
 create table mp_pedidoitem (

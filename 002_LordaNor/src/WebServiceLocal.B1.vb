@@ -1316,20 +1316,22 @@ Partial Module WebServiceLocal
                                        End Sub)
     End Function
 
-    ' Saves the checked data of the order (tbPai, one row with codigo); with wl_apenasdados the status stays.
+    ' Saves the checked data of the order (tbPai, one row with codigo); without wl_apenasdados the order moves
+    ' from cod_statusde to cod_statuspara, recorded in the history by cod_usuario (columns of the history, not of mp_pedido).
     Public Function frmMP_ValidarDadosPedido(ByVal wn_registro As Integer, ByVal wl_apenasdados As Boolean, ByVal tbPai As DataTable) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim dr As DataRow = tbPai.Rows(0)
                                            Dim wo_par As New List(Of Object)
                                            Dim wc_set As String = ""
                                            For Each dc As DataColumn In tbPai.Columns
-                                               If dc.ColumnName.ToLower = "codigo" Or (wl_apenasdados And dc.ColumnName.ToLower = "cod_status") Then Continue For
+                                               If {"codigo", "cod_status", "cod_usuario", "cod_statusde", "cod_statuspara"}.Contains(dc.ColumnName.ToLower) Then Continue For
                                                wc_set &= "," & dc.ColumnName & "=@p" & dc.ColumnName
                                                wo_par.Add("p" & dc.ColumnName)
                                                wo_par.Add(dr(dc))
                                            Next
                                            wo_par.AddRange({"pcodigo_pedido", dr("codigo")})
                                            If wc_set <> "" Then wsb_exec(cm, "update mp_pedido set " & wc_set.Substring(1) & " where codigo=@pcodigo_pedido", wo_par.ToArray)
+                                           If Not wl_apenasdados AndAlso tbPai.Columns.Contains("cod_statuspara") Then wsb_mp_muda_status(cm, dr("codigo"), dr("cod_statusde"), dr("cod_statuspara"), dr("cod_usuario"), "")
                                            rr("codigo") = dr("codigo")
                                        End Sub)
     End Function

@@ -285,9 +285,9 @@ Partial Public Class frmMP_Parametros
                     Case TypeCode.Boolean
                         tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Bit", 0, Today, "", 0, valor & "" = "S" OrElse valor & "" = "True")
                     Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64, TypeCode.Byte
-                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Int", IIf(valor & "" = "", -123456789, Val(valor & "")), Today, "", 0, False)
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Int", IIf(valor & "" = "", -123456789, valor), Today, "", 0, False)
                     Case TypeCode.Decimal, TypeCode.Double, TypeCode.Single
-                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Decimal", 0, Today, "", Val(valor & ""), False)
+                        tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "Decimal", 0, Today, "", IIf(valor & "" = "", 0, valor), False)
                     Case Else
                         tabelas_IUD_inserircampo(tbCampos, "mp_parametros", campo.Key, "String", 0, Today, valor & "", 0, False)
                 End Select

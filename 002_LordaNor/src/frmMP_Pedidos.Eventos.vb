@@ -29,11 +29,14 @@ Partial Public Class frmMP_Pedidos
 
     Private Sub cmdCorrigirDados_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdCorrigirDados.ItemClick
         If Not pedido_para_stMarketPlace() Then Exit Sub
-        ' Only the data is corrected; the order keeps its status.
-        stMarketPlace.tipovalidacaodados = 2
+        ' An order still without treatment (status 1) is validated: it moves to 2 and the automation goes on;
+        ' any other order only has its data corrected and keeps its status.
+        stMarketPlace.tipovalidacaodados = If(stMarketPlace.codstatusatual = 1, 1, 2)
         stMarketPlace.confirmapedido = False
+        Dim wn_linha As Integer = wn_linhadev(GridView1)
         frmMP_PedidoValidarDados.Dispose()
         frmMP_PedidoValidarDados.ShowDialog()
+        If stMarketPlace.confirmapedido Then alterar_linha_do_pedido(wn_linha)
     End Sub
 
     Private Sub cmdNotaFiscal_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNotaFiscal.ItemClick
@@ -49,6 +52,7 @@ Partial Public Class frmMP_Pedidos
         End If
         stMarketPlace.codpedido = rowPedido.Item("codigo")
         stMarketPlace.codigonotavenda = rowPedido.Item("cod_notavenda")
+        stNFE.notamarketplaceVE = "V"
         frmMP_Danfe.ShowDialog()
     End Sub
 

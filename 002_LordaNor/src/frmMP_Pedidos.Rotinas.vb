@@ -3,9 +3,16 @@ Partial Public Class frmMP_Pedidos
     Sub gerenciamento_do_pedido()
         If Not pedido_para_stMarketPlace() Then Exit Sub
         Dim wn_linha As Integer = wn_linhadev(GridView1)
-        wc_nomeform = "frmMP_Pedidos"
-        frmMP_LojaAceitarRecusar.Dispose()
-        frmMP_LojaAceitarRecusar.ShowDialog()
+        If IsDBNull(dsPedido.Tables("mp_pedido").Rows(wn_linha)("cod_loja")) Then
+            ' An order with no store yet goes to the choice of the store that serves it.
+            stMarketPlace.nomeform = Me.Name & "_1"
+            frmMP_PedidoLojaAtendimento.Dispose()
+            frmMP_PedidoLojaAtendimento.ShowDialog()
+        Else
+            wc_nomeform = "frmMP_Pedidos"
+            frmMP_LojaAceitarRecusar.Dispose()
+            frmMP_LojaAceitarRecusar.ShowDialog()
+        End If
         alterar_linha_do_pedido(wn_linha)
     End Sub
 

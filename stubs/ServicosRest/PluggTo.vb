@@ -56,8 +56,9 @@ Module PluggTo
                 If wc_id = "" Then
                     responder(ctx, 200, lista("Order", filtrar_pedidos(ctx.Request.QueryString)))
                 Else
+                    ' One order is answered as a list of one, the form the program's reader (cut by the "{""Order"":" markers) takes.
                     Dim pedido As JObject = pedidos.FirstOrDefault(Function(p) CStr(p("id")) = wc_id)
-                    If pedido Is Nothing Then responder(ctx, 404, erro("Order not found")) Else responder(ctx, 200, New JObject From {{"Order", pedido}})
+                    If pedido Is Nothing Then responder(ctx, 404, erro("Order not found")) Else responder(ctx, 200, lista("Order", New List(Of JObject) From {pedido}))
                 End If
             Case "orders:PUT"
                 Dim pedido As JObject = pedidos.FirstOrDefault(Function(p) CStr(p("id")) = wc_id)
