@@ -6,7 +6,7 @@ Partial Public Class frmMP_ProdutosManutencao
     End Sub
 
     Private Sub navCancelar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCancelar.LinkClicked
-        If confirma("Sair", "Pode sair sem salvar ?") Then Me.Dispose()
+        If confirma("Sair", "Pode sair sem salvar ?") Then Me.Close()
     End Sub
 
     Private Sub navSalvar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSalvar.LinkClicked
@@ -86,7 +86,7 @@ Partial Public Class frmMP_ProdutosManutencao
         End If
 
         stMarketPlace.confirma = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 End Class

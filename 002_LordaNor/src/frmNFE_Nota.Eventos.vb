@@ -41,9 +41,11 @@ Partial Public Class frmNFE_Nota
     End Sub
 
     Private Sub GridControl1_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles GridControl1.ProcessGridKey
-        ' Delete removes the selected rows; RowDeleting asks first.
+        ' Delete removes the selected rows; RowDeleting asks first. The rows go at once (the save writes
+        ' every row of the table again), so no deleted row stays for the checks and the save to read.
         If e.KeyData = Keys.Delete Then
             GridView1.DeleteSelectedRows()
+            DsNFE.nfe_itens.AcceptChanges()
             e.Handled = True
         End If
     End Sub
@@ -51,6 +53,7 @@ Partial Public Class frmNFE_Nota
     Private Sub GridControl2_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles GridControl2.ProcessGridKey
         If e.KeyData = Keys.Delete Then
             GridView2.DeleteSelectedRows()
+            dsNota.Tables("nfe_ref").AcceptChanges()
             e.Handled = True
         End If
     End Sub

@@ -65,6 +65,8 @@ Partial Public Class frmNFE_Painel
             Exit Sub
         End If
         frmNFE_EditarValoresLivre.ShowDialog()
+        ' The editing screen tells no confirmation: the note's row is read again either way.
+        carrega_notacodigo(stNFE.codnota)
     End Sub
 
     Private Sub cmdOcorrencias_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdOcorrencias.ItemClick

@@ -40,7 +40,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso wCarregando AndAlso Modal Then Close() : Return
             If disposing AndAlso wCarregando Then wDescartar = True : Return
-            If disposing AndAlso Modal AndAlso Visible Then Close()
+            If disposing AndAlso Modal AndAlso Visible Then
+                Close()
+                If Not Visible Then Return
+            End If
             MyBase.Dispose(disposing)
         End Sub
         Protected Overrides Sub SetVisibleCore(value As Boolean)
@@ -109,6 +112,11 @@ Namespace DevExpress.XtraEditors
                 AddHandler wInner.MouseDown, Sub(s, e) OnMouseDown(e)
                 AddHandler wInner.MouseUp, Sub(s, e) OnMouseUp(e)
                 AddHandler wInner.Validated, Sub(s, e) GravarVinculos()
+                ' The editor loses the focus when its box does.
+                AddHandler wInner.LostFocus, Sub(s, e)
+                                                 Confirmar()
+                                                 OnLostFocus(e)
+                                             End Sub
                 AddHandler wInner.Leave, Sub(s, e)
                                              Confirmar()
                                              RefreshDisplay()
@@ -224,9 +232,20 @@ Namespace DevExpress.XtraEditors
             MyBase.OnHandleCreated(e)
             ApplyProperties()
         End Sub
+        Private wPassandoFoco As Boolean
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
-            If wInner IsNot Nothing AndAlso wInner.CanFocus Then wInner.Focus()
+            If wInner Is Nothing OrElse Not wInner.CanFocus Then Return
+            wPassandoFoco = True
+            Try
+                wInner.Focus()
+            Finally
+                wPassandoFoco = False
+            End Try
+        End Sub
+        ' Handing the focus on to its own box is not leaving the editor.
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            If Not wPassandoFoco Then MyBase.OnLostFocus(e)
         End Sub
         Protected Overrides Sub OnEnabledChanged(e As EventArgs)
             MyBase.OnEnabledChanged(e)
@@ -323,8 +342,41 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Private Sub inner_TextChanged(sender As Object, e As EventArgs)
-            If wAtualizando OrElse Not Properties.ConverteAoDigitar Then Return
+            If wAtualizando Then Return
+            AplicarMascara()
+            If Not Properties.ConverteAoDigitar Then Return
             Confirmar()
+        End Sub
+        ' A RegEx mask of single characters and fixed literals ("\d\d\d\d\d\-\d\d\d"): the typed characters
+        ' take their places and the literals between them are filled in, as the mask does while typing.
+        Private Sub AplicarMascara()
+            If Properties.Mask.MaskType <> Mask.MaskType.RegEx OrElse Caixa Is Nothing Then Return
+            Dim posicoes = Properties.Mask.Posicoes()
+            If posicoes Is Nothing Then Return
+            Dim texto = Caixa.Text, saida As New Text.StringBuilder, i = 0
+            For Each p In posicoes
+                If i >= texto.Length Then Exit For
+                If p.Literal IsNot Nothing Then
+                    saida.Append(p.Literal)
+                    If texto(i) = p.Literal Then i += 1
+                Else
+                    While i < texto.Length AndAlso Not p.Classe.IsMatch(texto(i))
+                        i += 1
+                    End While
+                    If i >= texto.Length Then Exit For
+                    saida.Append(texto(i))
+                    i += 1
+                End If
+            Next
+            Dim t = saida.ToString().TrimEnd()
+            If t = texto Then Return
+            wAtualizando = True
+            Try
+                Caixa.Text = t
+                Caixa.SelectionStart = t.Length
+            Finally
+                wAtualizando = False
+            End Try
         End Sub
         Protected Overrides Sub Confirmar()
             If Caixa Is Nothing OrElse Caixa.ReadOnly OrElse wInner.Text = DisplayText Then Return

@@ -349,6 +349,32 @@ Namespace DevExpress.XtraEditors.Mask
                 Return MaskType = MaskType.DateTime OrElse MaskType = MaskType.DateTimeAdvancingCaret OrElse MaskType = MaskType.DateOnly
             End Get
         End Property
+        ' One place of a RegEx mask: a fixed character, or a class that one typed character must match.
+        Friend Class Posicao
+            Public Literal As Char?
+            Public Classe As Text.RegularExpressions.Regex
+        End Class
+        ' The places of a mask made only of single characters (\d, [A-Z0-9], with {n}) and literals;
+        ' Nothing for any other expression (groups, alternatives, optional parts).
+        Friend Function Posicoes() As List(Of Posicao)
+            Dim l As New List(Of Posicao)
+            Dim m = Text.RegularExpressions.Regex.Match(EditMask, "\G(?:(\\[dDwW]|\[[^\]]+\])(?:\{(\d+)\})?|\\([^dDwWsSbB])|([^\\\[\](){}|?*+^$.]))")
+            Dim fim = 0
+            While m.Success AndAlso m.Length > 0
+                If m.Groups(1).Success Then
+                    Dim classe As New Text.RegularExpressions.Regex("^" & m.Groups(1).Value & "$")
+                    For n = 1 To If(m.Groups(2).Success, CInt(m.Groups(2).Value), 1)
+                        l.Add(New Posicao With {.Classe = classe})
+                    Next
+                Else
+                    l.Add(New Posicao With {.Literal = If(m.Groups(3).Success, m.Groups(3).Value, m.Groups(4).Value)(0)})
+                End If
+                fim = m.Index + m.Length
+                m = m.NextMatch()
+            End While
+            If fim <> EditMask.Length OrElse l.Count = 0 Then Return Nothing
+            Return l
+        End Function
     End Class
     ' Settings given by name, as the designer writes them: "mask", "MaskManagerType", "useAdvancingCaret"...
     Public Class MaskSettings

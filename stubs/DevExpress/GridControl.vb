@@ -560,7 +560,9 @@ Namespace DevExpress.XtraGrid.Columns
             Add(c)
             Return c
         End Function
+        ' A column already in the view is not added again.
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
+            If Contains(item) Then Return
             MyBase.InsertItem(index, item)
             item.View = wView
             wView?.ColunasMudaram()

@@ -1,0 +1,206 @@
+' The NF-e note and panel, and the marketplace product screen, used as a user does: dialogs opened from
+' dialogs, the Delete key, leaving a masked field, Edição Livre.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class NFeNotaUsoTests
+    Implements IDisposable
+
+    Private Const wn_cfop As Integer = 95102
+    Private ReadOnly wc_mensagens As New List(Of String)
+    Private ReadOnly wo_vistas As New List(Of Form)
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.cod_tipo = 1
+        VariaveisPublicas.stUsuario.codigo = 1
+        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.OfType(Of frmNFE_Painel)().ToList()
+            frm.Close()
+        Next
+    End Sub
+
+    Private Function sql(wc As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc)
+    End Function
+
+    ' Answers Sim and Ok; each other screen of the given type, once shown and loaded, goes once to its action (run from the message loop).
+    Private Function responder(Optional wo_acoes As Dictionary(Of Type, Action(Of Form)) = Nothing) As Timer
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    If TypeOf f Is frmConfirma Then CType(f, frmConfirma).cmdSim.PerformClick()
+                                    If TypeOf f Is frmMensagem Then
+                                        wc_mensagens.Add(VariaveisPublicas.wc_mensagem_corpo)
+                                        CType(f, frmMensagem).cmdOk.PerformClick()
+                                    End If
+                                    If wo_acoes Is Nothing OrElse Not wo_acoes.ContainsKey(f.GetType()) OrElse Not f.Visible OrElse wo_vistas.Contains(f) Then Continue For
+                                    If Application.OpenForms.OfType(Of frmAguardando).Any() OrElse Application.OpenForms.OfType(Of frmMensagem).Any() Then Continue For
+                                    wo_vistas.Add(f)
+                                    Dim wp As Action(Of Form) = wo_acoes(f.GetType())
+                                    f.BeginInvoke(New Action(Sub()
+                                                                 Try
+                                                                     wp(f)
+                                                                 Catch ex As Exception
+                                                                     wc_mensagens.Add(ex.ToString())
+                                                                 End Try
+                                                             End Sub))
+                                Next
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
+    Private Sub invocar(frm As Form, wc_metodo As String, ParamArray args As Object())
+        frm.GetType().GetMethod(wc_metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, args)
+    End Sub
+
+    ' A store of regime 3 and a CFOP of sale; a new note of that store.
+    Private Function nova_nota() As frmNFE_Nota
+        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj) values ('LOJA USO', 'LOJA USO LTDA', 1, 300, 3, 'ISENTO', '11.222.333/0001-81')")
+        If sql("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then
+            sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
+                "values (" & wn_cfop & ", 'VENDA USO', 'VENDA DE MERCADORIA', 0, 12, '00', '20', 0, '53', 1, '01', 3, '01', 1, 1, '', '', '', '')")
+        End If
+        sql("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
+        VariaveisPublicas.stNFE = New VariaveisPublicas.StructureNFE
+        VariaveisPublicas.stNFE.procedencia = "N"
+        VariaveisPublicas.stNFE.operacao = "I"
+        VariaveisPublicas.stNFE.codemissor = sql("select max(codigo) from loja").Rows(0)(0)
+        VariaveisPublicas.stNFE.codcfop = wn_cfop
+        Return New frmNFE_Nota
+    End Function
+
+    Private Sub preencher(frm As frmNFE_Nota, ParamArray wc_codigos As String())
+        frm.optPessoa.EditValue = 1
+        frm.txtRazao.Text = "CLIENTE USO"
+        frm.txtCPF.Text = "529.982.247-25"
+        frm.txtCEP.Text = "01001-000"
+        frm.txtLogradouro.Text = "PRACA DA SE"
+        frm.txtNumero.Text = "1"
+        frm.txtBairro.Text = "SE"
+        frm.txtCidade.Text = "SAO PAULO"
+        frm.SpinEdit1.EditValue = 3550308
+        For Each wc In wc_codigos
+            Dim rw As DataRow = frm.DsNFE.nfe_itens.NewRow
+            rw("codigoproduto") = wc
+            rw("descricaoproduto") = "PRODUTO " & wc
+            rw("ncm") = "61091000"
+            rw("unidadeproduto") = "UN"
+            rw("qtd") = 1
+            rw("precobruto") = 40D
+            rw("desconto") = 0D
+            frm.DsNFE.nfe_itens.Rows.Add(rw)
+        Next
+        ' The state takes the items in (troca_estado accepts them), as items picked from inside the note are.
+        frm.cmbEstado.EditValue = "SP"
+    End Sub
+
+    ' A carrier chosen in a dialog opened from the note (itself a dialog): the note is usable after, and its
+    ' Sair ends it and gives its owner back.
+    <Fact>
+    Public Sub Dialogo_aberto_do_dialogo_devolve_a_nota_e_o_dono()
+        sql("insert into nfe_transportadora (razaonfe) values ('TRANSPORTADORA USO')")
+        Dim dono As New Form With {.ShowInTaskbar = False}
+        dono.Show()
+        Dim wc_transportadora As String = ""
+        Dim acoes As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmNFE_Nota), Sub(f)
+                                       Dim n = CType(f, frmNFE_Nota)
+                                       n.cmdBuscarTransportadora.PerformClick()
+                                       wc_transportadora = n.lblTransportadora.Text
+                                       If n.Enabled Then n.cmdSair1.PerformClick()
+                                   End Sub},
+            {GetType(frmNFE_transportelista), Sub(f)
+                                                  Dim l = CType(f, frmNFE_transportelista)
+                                                  l.GridView1.FocusedRowHandle = l.tbTransporte.Rows.IndexOf(l.tbTransporte.Select("razaonfe='TRANSPORTADORA USO'")(0))
+                                                  invocar(l, "navSelecionar_LinkClicked", Nothing, Nothing)
+                                              End Sub}}
+        Using tm = responder(acoes)
+            nova_nota().ShowDialog(dono)
+        End Using
+        Assert.True(dono.Enabled, String.Join(" | ", wc_mensagens))
+        dono.Dispose()
+        Assert.Equal("TRANSPORTADORA USO", wc_transportadora)
+    End Sub
+
+    ' An item deleted with the Delete key leaves the others to be checked and saved.
+    <Fact>
+    Public Sub Item_apagado_com_Delete_e_nota_salva()
+        Using tm = responder(), frm As frmNFE_Nota = nova_nota()
+            frm.Show()
+            preencher(frm, "801", "802")
+            frm.GridView1.FocusedRowHandle = 0
+            invocar(frm, "GridControl1_ProcessGridKey", frm.GridControl1, New KeyEventArgs(Keys.Delete))
+            frm.BarButtonItem1.PerformClick()
+        End Using
+        Assert.True(VariaveisPublicas.stNFE.confirma, String.Join(" | ", wc_mensagens))
+        Dim itens = sql("select codigoproduto from nfe_itens where cod_cabec=" & VariaveisPublicas.stNFE.codnota)
+        Assert.Equal({"802"}, itens.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    ' Digits typed in the CPF box take its mask; leaving the field marks an invalid CPF, and a valid one clears it.
+    <Fact>
+    Public Sub Cpf_digitado_e_conferido_ao_sair_do_campo()
+        Using tm = responder(), frm As frmNFE_Nota = nova_nota()
+            frm.Show()
+            frm.optPessoa.EditValue = 1
+            Dim caixa As TextBox = todos(frm.txtCPF).OfType(Of TextBox).First()
+            For Each wc As String In {"52998224726", "52998224725"}
+                caixa.Focus()
+                caixa.Text = ""
+                For Each c As Char In wc
+                    caixa.SelectedText = c
+                Next
+                frm.txtRazao.Focus()
+                Application.DoEvents()
+                If wc.EndsWith("6") Then
+                    Assert.Equal("529.982.247-26", frm.txtCPF.Text)
+                    Assert.Equal("CPF inválido", frm.fraCPF.Text)
+                Else
+                    Assert.Equal("CPF", frm.fraCPF.Text)
+                End If
+            Next
+        End Using
+    End Sub
+
+    Private Function todos(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(todos(x))
+        Next
+        Return l
+    End Function
+
+    ' Edição Livre: the total changed there is the one the panel shows after.
+    <Fact>
+    Public Sub Total_do_painel_depois_da_edicao_livre()
+        Using tm = responder(), frm As frmNFE_Nota = nova_nota()
+            frm.Show()
+            preencher(frm, "951")
+            frm.BarButtonItem1.PerformClick()
+        End Using
+        Dim wn_codnota As Integer = VariaveisPublicas.stNFE.codnota
+        Dim acoes As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmNFE_EditarValoresLivre), Sub(f)
+                                                     CType(f.GetType().GetField("tbCabec", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DataTable).Rows(0)("tot_nota") = 55.5D
+                                                     invocar(f, "navSalvar_LinkClicked", Nothing, Nothing)
+                                                 End Sub}}
+        Dim painel As frmNFE_Painel = LordaNor.My.MyProject.Forms.frmNFE_Painel
+        Using tm = responder(acoes)
+            painel.Show()
+            Assert.True(painel.carrega_notacodigo(wn_codnota))
+            painel.GridView1.FocusedRowHandle = 0
+            painel.cmdEditarLivre.PerformClick()
+        End Using
+        Assert.Equal(55.5D, CDec(painel.tbNotas.Rows(0)("tot_nota")))
+    End Sub
+
+End Class
