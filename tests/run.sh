@@ -4,6 +4,8 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 # the tests' own database and ports: the program's database (lordanor, 1433) and its SOAP service (8092) keep only their own rows
 export LN_PG_BANCO=${LN_TESTES_BANCO:-lordanor_testes} LN_SQL_PORTA=${LN_TESTES_PORTA:-1434} LN_RETAGUARDA_PORTA=${LN_TESTES_RETAGUARDA_PORTA:-8093}
+# the program reads the hub's address, which the tests' hub stand-in answers on LN_SERVICOSREST_PORTA
+export LN_PLUGG_URL=${LN_PLUGG_URL:-http://127.0.0.1:${LN_SERVICOSREST_PORTA:-8091}/plugg}
 dotnet build LordaNor.sln -c Release -v q -nologo
 # the NF-e library's native stand-in, beside LordaNor.exe and the tests
 bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48
