@@ -186,6 +186,8 @@ Public Class BancoNovoTerceiraRodadaTests
         Next
         Assert.Equal({"a_sexo", "clientes_ecivil", "clientes_grupo1"}.Select(Function(t) CInt(consulta("select codigo from " & t & " where descricao='ITEM " & wc_sufixo & "'").Rows(0)(0))), wn_codigos)
 
+        ' The other credit tests run without required fields: the parameter goes back once the customer is saved.
+        Dim wo_tipoanalise As Object = consulta("select tipoanalisecliente from cred_parametros").Rows(0)(0)
         pela_ribbon("BarButtonItem112", Sub(f)
                                             If TypeOf f Is frmCredParametros Then
                                                 escolher(CType(f, frmCredParametros).optConsisteCampos, 2)
@@ -213,6 +215,7 @@ Public Class BancoNovoTerceiraRodadaTests
                                                    clicar(frm, frm.navSalvar)
                                            End Select
                                        End Sub)
+        consulta("update cred_parametros set tipoanalisecliente=" & If(IsDBNull(wo_tipoanalise), "null", wo_tipoanalise))
         Assert.True(consulta("select codigo from clientes where cpf='" & wc_cpf & "' and codsexo=" & wn_codigos(0) & " and codecivil=" & wn_codigos(1)).Rows.Count = 1, String.Join(";", wl_mensagens))
 
         Dim wc_achados As String = ""

@@ -46,7 +46,7 @@ Public Class ComprasFuncionariosTests
         Dim wl_produtos As New List(Of Integer)
         Dim wn_modelo As Integer = modelo_duas_cores("CONC" & wc, wl_produtos)
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
-        consulta("insert into pedcompra (codigopedido, cod_fornecedor, cod_status, cod_statusrecebe, dtemissao, dtentrega, qtde, saldo) values ('P" & Right(wc, 8) & "', " & wn_fornecedor & ", 1, 1, " & wc_hoje & ", " & wc_hoje & ", 10, 10)")
+        consulta("insert into pedcompra (codigopedido, cod_fornecedor, cod_status, cod_statusrecebe, dtemissao, dtentrega, qtde, saldo, cod_formapagto) values ('P" & Right(wc, 8) & "', " & wn_fornecedor & ", 1, 1, " & wc_hoje & ", " & wc_hoje & ", 10, 10, 0)")
         Dim wn_pedido As Integer = ultimo("pedcompra")
         consulta("insert into pedcompra_item (cod_pedcompra, cod_loja, cod_produto, cod_modelo, precocusto, precocustobruto, precovenda, qtde, recebido, saldo, conciliadoxml) values (" & wn_pedido & ", " & wn_loja & ", " & wl_produtos(0) & ", " & wn_modelo & ", 50, 50, 120, 10, 0, 10, 0)")
         consulta("insert into repositorio_nfe (chaveacessonfe, cnpj, cnpjdestino, cod_status, emissaonf, numeronf, serienf, valornf) values ('CH" & wc & "', 'C" & wc & "', 'D" & wc & "', 1, " & wc_hoje & ", 4321, '1', 500)")

@@ -57,7 +57,7 @@ Public Class ConciliarXMLTests
         sql("insert into tamanho (descricao, ordem) values ('38', '1')")
         sql("insert into produto (cod_modelocor, cod_tamanho, codEAN) values (" & ultimo_codigo("modelo_cor") & ", " & ultimo_codigo("tamanho") & ", '789" & wc_cnpj & "')")
         Dim wn_produto As Integer = ultimo_codigo("produto")
-        sql("insert into pedcompra (codigopedido, cod_fornecedor, cod_status, dtemissao, dtentrega, qtde, saldo) values ('P" & Right(wc_cnpj, 8) & "', " & wn_fornecedor & ", 1, " & wc_hoje & ", " & wc_hoje & ", 10, 10)")
+        sql("insert into pedcompra (codigopedido, cod_fornecedor, cod_status, dtemissao, dtentrega, qtde, saldo, cod_formapagto) values ('P" & Right(wc_cnpj, 8) & "', " & wn_fornecedor & ", 1, " & wc_hoje & ", " & wc_hoje & ", 10, 10, 0)")
         sql("insert into pedcompra_item (cod_pedcompra, cod_loja, cod_produto, cod_modelo, precocusto, precocustobruto, precovenda, qtde, recebido, saldo, conciliadoxml) values (" &
             ultimo_codigo("pedcompra") & ", " & wn_loja & ", " & wn_produto & ", " & wn_modelo & ", 50, 50, 120, 10, 0, 10, 0)")
         sql("insert into repositorio_nfe (chaveacessonfe, cnpj, cnpjdestino, cod_status, emissaonf, numeronf, serienf, valornf) values ('CH" & wc_cnpj & "', '" & wc_cnpj & "', 'D" & wc_cnpj & "', 1, " & wc_hoje & ", 4321, '1', 500)")
