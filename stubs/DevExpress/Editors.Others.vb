@@ -189,8 +189,10 @@ Namespace DevExpress.XtraEditors
             End Select
             RefreshDisplay()
         End Sub
-        ' Downloads the picture at the address and shows it when it arrives.
+        ' Downloads the picture at the address and shows it when it arrives; as with a failed load, an address that is
+        ' not one (an empty link) shows no picture instead of throwing.
         Public Sub LoadAsync(url As String)
+            If Not Uri.IsWellFormedUriString(url, UriKind.Absolute) Then EditValue = Nothing : Return
             Dim wc As New Net.WebClient
             AddHandler wc.DownloadDataCompleted, Sub(s, e)
                                                      If e.Error Is Nothing AndAlso Not e.Cancelled Then EditValue = e.Result

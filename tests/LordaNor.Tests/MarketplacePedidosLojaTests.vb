@@ -74,7 +74,7 @@ Public Class MarketplacePedidosLojaTests
 
     ' A model with one colour and product whose bar code is the hub's sku, 5 pairs in store 1.
     Private Function novo_produto(wc_sku As String) As Integer
-        consulta("insert into modelo (descricao) values ('MODELO " & wc_sku & "')")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO " & wc_sku & "', 1, 1, 1, 1)")
         consulta("insert into modelo_cor (cod_modelo, cor_aux) values (" & ultimo("modelo") & ", 'AZUL')")
         consulta("insert into produto (cod_modelocor, codbarras) values (" & ultimo("modelo_cor") & ", '" & wc_sku & "')")
         consulta("insert into estoque (cod_loja, cod_produto, cod_modelo, qtde) values (1, " & ultimo("produto") & ", " & ultimo("modelo") & ", 5)")
@@ -143,7 +143,8 @@ Public Class MarketplacePedidosLojaTests
     End Sub
 
     ' A new order pulled from the hub, its data confirmed by Corrigir Dados (status 2, in the history), goes to store 1
-    ' through Gerenciar (the store's choice) and is listed by that store under Aguardando Loja.
+    ' through Gerenciar (the store's choice) and is listed by that store under Aguardando Loja; the store accepts it
+    ' through its Gerenciar (the item without photo links no longer throws), checks it (Conferido) and finds it under Emitir NF-e.
     <Fact>
     Public Sub Pedido_do_hub_corrigido_e_direcionado_aparece_na_loja()
         Dim wc_sku As String = "LJ" & Format(Now, "HHmmssfff")
@@ -173,15 +174,32 @@ Public Class MarketplacePedidosLojaTests
         Assert.Equal(4, CInt(tb.Rows(0)("cod_status")))
         Assert.Equal(2, consulta("select cod_statuspara from mp_statuspedidohistorico where cod_statusde=1 and cod_pedido=" & wn_pedido).Rows(0)(0))
 
-        Dim wl_listado As Boolean = False
+        Dim wl_listado As Boolean = False, wl_emitir As Boolean = False
         pela_ribbon("BarButtonItem224", Sub(f)
+                                            If TypeOf f Is frmMP_LojaAceitarRecusar Then
+                                                clicar(f, CType(f, frmMP_LojaAceitarRecusar).navSelecionar)
+                                                Exit Sub
+                                            End If
                                             Dim frm = CType(f, frmMP_PedidosLoja)
                                             frm.optLoja.EditValue = 1
                                             frm.cmbLoja.EditValue = 1
                                             frm.cmdAguardandoLoja.PerformClick()
-                                            wl_listado = frm.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido).Length = 1
+                                            Dim rw = frm.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido)
+                                            wl_listado = rw.Length = 1
+                                            If Not wl_listado Then Exit Sub
+                                            frm.GridView1.ClearSelection()
+                                            frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.dsPedido.Tables("mp_pedido").Rows.IndexOf(rw(0)))
+                                            frm.cmdGerenciar.PerformClick()
+                                            frm.cmdConferidoLoja.PerformClick()
+                                            frm.cmdEmitirNFe.PerformClick()
+                                            wl_emitir = frm.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido).Length = 1
                                         End Sub)
         Assert.True(wl_listado, String.Join(" | ", wl_mensagens))
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        tb = consulta("select cod_status, conferidoloja from mp_pedido where codigo=" & wn_pedido)
+        Assert.Equal(6, CInt(tb.Rows(0)("cod_status")))
+        Assert.True(CBool(tb.Rows(0)("conferidoloja")))
+        Assert.True(wl_emitir)
     End Sub
 
     ' Puxar Pedido por ID reads the hub's answer for one order, and Etiqueta Postagem then offers the order's label.
