@@ -486,6 +486,29 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             AtualizarRodape()
         End Sub
+        ' A row typed in the new item row, added to the DataSource.
+        Friend Function IncluirLinha(valores As Dictionary(Of String, Object)) As Boolean
+            Dim fonte = TryCast(wLista, IBindingList)
+            If fonte Is Nothing OrElse Not fonte.AllowNew Then Return False
+            Dim props = ListBindingHelper.GetListItemProperties(wLista)
+            Dim item = fonte.AddNew()
+            Try
+                For Each kv In valores
+                    Dim p = props.Find(kv.Key, True)
+                    If p Is Nothing OrElse p.IsReadOnly Then Continue For
+                    Dim tipo = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                    p.SetValue(item, If(TypeOf kv.Value Is String AndAlso tipo IsNot GetType(String) AndAlso tipo IsNot GetType(Object), Convert.ChangeType(kv.Value, tipo, Globalization.CultureInfo.CurrentCulture), kv.Value))
+                Next
+                TryCast(item, IEditableObject)?.EndEdit()
+                TryCast(wLista, BindingSource)?.EndEdit()
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentException
+                TryCast(item, IEditableObject)?.CancelEdit()
+                TryCast(wLista, BindingSource)?.CancelEdit()
+                Return False
+            End Try
+            AtualizarRodape()
+            Return True
+        End Function
         Public Sub DeleteSelectedRows()
             For Each h In GetSelectedRows().OrderByDescending(Function(i) i)
                 DeleteRow(h)

@@ -30,6 +30,7 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly Tabela As New DataGridView
         Friend ReadOnly Rodape As New Label
         Friend ReadOnly Filtros As New Panel With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
+        Friend ReadOnly NovaLinha As New DataGridView With {.Visible = False, .ColumnHeadersVisible = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False, .ScrollBars = ScrollBars.None, .RowHeadersWidth = 24, .BackgroundColor = SystemColors.Window}
         Private wFonte As Object, wMembro As String = "", wView As BaseView, wIniciando As Boolean
 
         Public Sub New()
@@ -46,10 +47,14 @@ Namespace DevExpress.XtraGrid
             Rodape.TextAlign = ContentAlignment.MiddleLeft
             Rodape.Visible = False
             Controls.Add(Tabela)
+            Controls.Add(NovaLinha)
             Controls.Add(Rodape)
             Controls.Add(Filtros)
             AddHandler Tabela.Scroll, Sub() PosicionarFiltros()
             AddHandler Tabela.ColumnWidthChanged, Sub() PosicionarFiltros()
+            AddHandler Tabela.Scroll, Sub() PosicionarNovaLinha()
+            AddHandler Tabela.ColumnWidthChanged, Sub() PosicionarNovaLinha()
+            AddHandler NovaLinha.Leave, Sub() GravarNovaLinha()
             AddHandler Tabela.ColumnDisplayIndexChanged, Sub() PosicionarFiltros()
             AddHandler Tabela.RowHeadersWidthChanged, Sub() PosicionarFiltros()
             AddHandler Tabela.Click, Sub(s, e) OnClick(e)
@@ -136,6 +141,50 @@ Namespace DevExpress.XtraGrid
                 caixa.Visible = r.Width > 0
                 caixa.SetBounds(r.X, 1, r.Width, 22)
             Next
+        End Sub
+
+        ' The new item row (NewItemRowPosition): an empty row over or under the table; what is typed in it
+        ' becomes a row of the DataSource once the row is left (or the grid validated), and nothing before.
+        Friend Sub MontarNovaLinha(posicao As XtraGrid.Views.Grid.NewItemRowPosition)
+            NovaLinha.Columns.Clear()
+            NovaLinha.Visible = posicao <> XtraGrid.Views.Grid.NewItemRowPosition.None
+            If Not NovaLinha.Visible Then Return
+            NovaLinha.Dock = If(posicao = XtraGrid.Views.Grid.NewItemRowPosition.Top, DockStyle.Top, DockStyle.Bottom)
+            NovaLinha.RowHeadersVisible = Tabela.RowHeadersVisible
+            NovaLinha.RowHeadersWidth = Tabela.RowHeadersWidth
+            NovaLinha.RowTemplate.Height = Tabela.RowTemplate.Height
+            For Each dc As DataGridViewColumn In Tabela.Columns
+                Dim n As DataGridViewColumn = If(TypeOf dc Is DataGridViewCheckBoxColumn, New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
+                n.Name = dc.Name : n.Tag = dc.DataPropertyName : n.Width = dc.Width : n.ReadOnly = dc.ReadOnly
+                n.DefaultCellStyle = dc.DefaultCellStyle.Clone()
+                NovaLinha.Columns.Add(n)
+            Next
+            If NovaLinha.Columns.Count > 0 Then NovaLinha.Rows.Add()
+            NovaLinha.Height = NovaLinha.RowTemplate.Height + 3
+        End Sub
+        Private Sub PosicionarNovaLinha()
+            If Not NovaLinha.Visible OrElse NovaLinha.Columns.Count <> Tabela.Columns.Count Then Return
+            For i = 0 To Tabela.Columns.Count - 1
+                NovaLinha.Columns(i).Width = Tabela.Columns(i).Width
+            Next
+            NovaLinha.HorizontalScrollingOffset = Tabela.HorizontalScrollingOffset
+        End Sub
+        Private Sub GravarNovaLinha()
+            If Not NovaLinha.Visible OrElse NovaLinha.Rows.Count = 0 OrElse TypeOf wView IsNot ColumnView Then Return
+            NovaLinha.EndEdit()
+            Dim valores As New Dictionary(Of String, Object)
+            For Each c As DataGridViewCell In NovaLinha.Rows(0).Cells
+                Dim campo = CStr(NovaLinha.Columns(c.ColumnIndex).Tag)
+                If campo <> "" AndAlso c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso c.Value.ToString() <> "" Then valores(campo) = c.Value
+            Next
+            If valores.Count = 0 OrElse Not CType(wView, ColumnView).IncluirLinha(valores) Then Return
+            For Each c As DataGridViewCell In NovaLinha.Rows(0).Cells
+                c.Value = Nothing
+            Next
+        End Sub
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            GravarNovaLinha()
+            MyBase.OnValidating(e)
         End Sub
 
         Friend Sub Ligar()

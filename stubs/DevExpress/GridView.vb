@@ -281,6 +281,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not Appearance.FocusedRow.ForeColor.IsEmpty Then t.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor
             If Appearance.HeaderPanel.Font IsNot Nothing Then t.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
             Grid.MontarFiltros(OptionsView.ShowAutoFilterRow, Sub() FiltroAutomatico = Grid.TextoDosFiltros())
+            Grid.MontarNovaLinha(OptionsView.NewItemRowPosition)
             Grid.Rodape.Visible = OptionsView.ShowFooter AndAlso Columns.Any(Function(c) c.Summary.Any(Function(s) s.SummaryType <> Data.SummaryItemType.None))
         End Sub
         Friend Overrides Sub CliqueCelula(e As DataGridViewCellMouseEventArgs, coluna As GridColumn)

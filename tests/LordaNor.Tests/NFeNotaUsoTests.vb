@@ -10,6 +10,30 @@ Public Class NFeNotaUsoTests
     Private ReadOnly wc_mensagens As New List(Of String)
     Private ReadOnly wo_vistas As New List(Of Form)
 
+#Region "Nota referenciada e janela de produtos do marketplace"
+    ' A key typed in the new item row of the referenced notes is saved with the note; the items grid,
+    ' which has the same row, gets no blank item.
+    <Fact>
+    Public Sub Chave_referenciada_digitada_na_linha_nova_e_salva()
+        Const wc_chave As String = "35260511222333000181550010000003011000003015"
+        Using tm = responder(), frm As frmNFE_Nota = nova_nota()
+            frm.Show()
+            preencher(frm, "811")
+            frm.XtraTabControl2.SelectedTabPage = frm.XtraTabPage4
+            Dim linha As DataGridView = frm.GridControl2.Controls.OfType(Of DataGridView)().First(Function(d) d.DataSource Is Nothing)
+            linha.Focus()
+            linha.CurrentCell = linha.Rows(0).Cells(0)
+            linha.BeginEdit(True)
+            linha.EditingControl.Text = wc_chave
+            frm.BarButtonItem1.PerformClick()
+        End Using
+        Assert.True(VariaveisPublicas.stNFE.confirma, String.Join(" | ", wc_mensagens))
+        Dim wn_nota As Integer = VariaveisPublicas.stNFE.codnota
+        Assert.Equal({wc_chave}, sql("select referencia from nfe_ref where cod_cabec=" & wn_nota).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal(1, sql("select codigo from nfe_itens where cod_cabec=" & wn_nota).Rows.Count)
+    End Sub
+#End Region
+
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         VariaveisPublicas.wc_tipoacesso = "D"
