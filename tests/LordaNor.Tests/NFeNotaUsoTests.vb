@@ -32,6 +32,51 @@ Public Class NFeNotaUsoTests
         Assert.Equal({wc_chave}, sql("select referencia from nfe_ref where cod_cabec=" & wn_nota).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
         Assert.Equal(1, sql("select codigo from nfe_itens where cod_cabec=" & wn_nota).Rows.Count)
     End Sub
+
+    ' Produtos Marketplace (from the ribbon) › Alterar › Cancelar: the product screen, a plain Form, ends and
+    ' gives every window back. A window left disabled is closed after 30 s, so the test fails and does not hang.
+    <Fact>
+    Public Sub Produto_do_marketplace_cancelado_devolve_as_janelas()
+        sql("insert into marca (descricao) values ('MARCA CANCELAR')")
+        sql("insert into modelo (descricao, cod_marca) values ('MODELO CANCELAR', " & sql("select max(codigo) from marca").Rows(0)(0) & ")")
+        Dim wn_modelo As Integer = sql("select max(codigo) from modelo").Rows(0)(0)
+        sql("insert into modelo_cor (cod_modelo, cor_aux) values (" & wn_modelo & ", 'AZUL')")
+        ' The listing as the product screen saves it.
+        sql("insert into mp_modelo (cod_modelo, produtomp, modelo, marca, genero, categoria, comprimento, largura, altura, peso, garantia, garantiadescr, cest, categoria1, categoria2, categoria3, descricaomp, modelo_ativo, bloqueioeditar) " &
+            "values (" & wn_modelo & ", 'PRODUTO CANCELAR', '', '', '', '', 0, 0, 0, 0, 0, '', '', '', '', '', '', 1, 0)")
+        Dim wn_produto As Integer = sql("select max(codigo) from mp_modelo").Rows(0)(0)
+        Dim dono As New Form With {.ShowInTaskbar = False}
+        dono.Show()
+        Dim wl_produtos As Boolean = False
+        Dim acoes As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmMP_Produtos), Sub(f)
+                                          Dim frm = CType(f, frmMP_Produtos)
+                                          frm.cmdBuscaTodos.PerformClick()
+                                          frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbMPModelo.Rows.IndexOf(frm.tbMPModelo.Select("codigo=" & wn_produto)(0)))
+                                          frm.cmdAlterar.PerformClick()
+                                          wl_produtos = frm.Enabled
+                                          frm.Close()
+                                      End Sub},
+            {GetType(frmMP_ProdutosManutencao), Sub(f) invocar(f, "navCancelar_LinkClicked", Nothing, Nothing)}}
+        Using tm = responder(acoes), limite As New Timer With {.Interval = 30000}
+            AddHandler limite.Tick, Sub()
+                                        limite.Stop()
+                                        wc_mensagens.Add("janelas presas")
+                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot dono).ToList()
+                                            f.Enabled = True
+                                            f.DialogResult = DialogResult.Cancel
+                                            f.Close()
+                                        Next
+                                    End Sub
+            limite.Start()
+            Using ini As New frmInicial
+                CType(GetType(frmInicial).GetProperty("BarButtonItem149", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(ini), DevExpress.XtraBars.BarItem).PerformClick()
+            End Using
+        End Using
+        Dim wl_dono As Boolean = dono.Enabled
+        dono.Dispose()
+        Assert.True(wl_produtos AndAlso wl_dono, String.Join(" | ", wc_mensagens))
+    End Sub
 #End Region
 
     Public Sub New()
