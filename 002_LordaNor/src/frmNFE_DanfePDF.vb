@@ -56,14 +56,21 @@ Public Class frmNFE_DanfePDF
 
             If tb1.Rows.Count <> 0 Then
                 wc_xml = tb1.Rows(0)("xmlsat")
+            Else
+                ' A note not yet issued has no XML: its mirror is the document its issue would send.
+                Using frm As New frmNFE_Emitir
+                    wc_xml = frm.montar_xml_espelho()
+                End Using
             End If
             If tb_emissor.Rows.Count <> 0 Then
                 wc_arquivoini = tb_emissor.Rows(0)("arquivoINI")
             End If
             ' Uses the link from the row whose cod_tipo is 1.
             wc_linkxml = find_dataset(tb_link, "cod_tipo", "link", 1)
+            fechar_aguardando()
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             Return False
         End Try
     End Function

@@ -168,6 +168,28 @@ Partial Public Class frmNFE_Emitir
         Return True
     End Function
 
+    ' The <Envio> of the note in stNFE as the issue builds it, not sent: the mirror (espelho) of a note not yet issued.
+    Public Function montar_xml_espelho() As String
+        Dim wc_tipo As String = stNFE.tipoemissao
+        Dim wl_marketplace As Boolean = stNFE.notamarketplace
+        stNFE.tipoemissao = "N"
+        stNFE.notamarketplace = False
+        frmNFE_Emitir_Load(Me, EventArgs.Empty)
+        stNFE.tipoemissao = wc_tipo
+        stNFE.notamarketplace = wl_marketplace
+        If IsDisposed Then Return ""
+        wc_tagenvio = "<Envio><ModeloDocumento>NFe</ModeloDocumento><Versao>4.00</Versao>"
+        montagem_IDE()
+        montagem_emit()
+        montagem_dest()
+        montagem_det()
+        montagem_total()
+        montagem_transportadora()
+        montagem_pag()
+        montagem_infcomplementares()
+        Return wc_tagenvio + "</Envio>"
+    End Function
+
     Public Function retorna_numero_proxima_nfe(wn_emissor As Integer) As Integer
         'Selecionar um numero de nota fiscal
         Dim wn_numero As Integer = 0

@@ -527,6 +527,37 @@ static void linha_pdf(char *conteudo, size_t n, const char *texto) {
     snprintf(conteudo + l, n - l, ") Tj T*\n");
 }
 
+/* The digits of the first of the tags named, the rightmost largura of them, zero-padded, appended to chave. */
+static void campo_chave(char *chave, const char *xml, const char *nomes, int largura) {
+    char v[512], d[64];
+    tag_xml(xml, NULL, nomes, v, sizeof v);
+    so_digitos(d, sizeof d, v);
+    int l = strlen(d);
+    for (int i = l; i < largura; i++) strcat(chave, "0");
+    strcat(chave, l > largura ? d + l - largura : d);
+}
+
+/* The key the library generates for a document that carries none (one not yet issued): cUF, AAMM of
+   dhEmi, the issuer's CNPJ, mod, serie, nNF, tpEmis, cNF and the modulus-11 check digit. */
+static void gerar_chave(const char *xml, char *chave) {
+    char v[512], d[64];
+    int soma = 0, dv;
+    chave[0] = 0;
+    campo_chave(chave, xml, "cUF", 2);
+    tag_xml(xml, NULL, "dhEmi", v, sizeof v);
+    so_digitos(d, sizeof d, v);
+    strcat(chave, strlen(d) >= 6 ? (d[6] = 0, d + 2) : "0000");
+    campo_chave(chave, xml, "CNPJ_emit", 14);
+    campo_chave(chave, xml, "mod", 2);
+    campo_chave(chave, xml, "serie", 3);
+    campo_chave(chave, xml, "nNF", 9);
+    campo_chave(chave, xml, "tpEmis", 1);
+    campo_chave(chave, xml, "cNF", 8);
+    for (int i = 0; i < 43; i++) soma += (chave[42 - i] - '0') * (2 + i % 8);
+    dv = 11 - soma % 11;
+    sprintf(chave + 43, "%d", dv >= 10 ? 0 : dv);
+}
+
 /* Each loaded note's DANFE as a one-page PDF named <access key>-nfe.pdf in the folder of DANFE
    PathPDF, else NFe PathSalvar, else the configuration file's; the last answer is its path. */
 intptr_t NFE_ImprimirPDF(void) {
@@ -540,6 +571,7 @@ intptr_t NFE_ImprimirPDF(void) {
         if (!chave[0]) {
             const char *id = strstr(xml, "Id=\"NFe");
             if (id) snprintf(chave, sizeof chave, "%.44s", id + 7);
+            else if (strstr(xml, "<ide>")) gerar_chave(xml, chave);
         }
         if (!chave[0]) { guardar("XML sem chave de acesso."); return -1; }
         strcat(conteudo, "BT /F1 10 Tf 40 800 Td 14 TL\n");

@@ -203,4 +203,35 @@ Public Class NFeNotaUsoTests
         Assert.Equal(55.5D, CDec(painel.tbNotas.Rows(0)("tot_nota")))
     End Sub
 
+    ' Imprimir Espelho of a note not yet issued: the DANFE is made from the document its issue would send, and the wait window closes.
+    <Fact>
+    Public Sub Espelho_da_nota_nao_emitida()
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "espelho" & Guid.NewGuid().ToString("N"))
+        Using tm = responder(), frm As frmNFE_Nota = nova_nota()
+            sql("update loja set cidadeibge=3550308, estado='SP', ibgeuf=35, tipologradouro='RUA', logradouro='DAS FLORES', numero='10', complemento='', bairro='CENTRO', cidade='SAO PAULO', cep='01001-000', fone='1133334444', homologacao=1, arquivoini='[DANFE]" & vbLf & "PathPDF=" & wc_pasta & "' where codigo=" & VariaveisPublicas.stNFE.codemissor)
+            sql("update nfe_cfop set entrada=0, finnfe=1, optbasenormalipi=3, optbasenormalpis=1, optbasenormalcofins=1, ibptnormal=0 where codigo=" & wn_cfop)
+            frm.Show()
+            preencher(frm, "961")
+            frm.BarButtonItem1.PerformClick()
+        End Using
+        Dim painel As frmNFE_Painel = LordaNor.My.MyProject.Forms.frmNFE_Painel
+        Dim wl_aguardando As Boolean = True
+        Using tm = responder(), tm2 As New Timer With {.Interval = 100}
+            AddHandler tm2.Tick, Sub()
+                                     For Each f In Application.OpenForms.OfType(Of frmNFE_DanfePDF)().Where(Function(x) x.Visible).ToList()
+                                         wl_aguardando = DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible
+                                         invocar(f, "cmdSair1_ItemClick", Nothing, Nothing)
+                                     Next
+                                 End Sub
+            tm2.Start()
+            painel.Show()
+            Assert.True(painel.carrega_notacodigo(VariaveisPublicas.stNFE.codnota))
+            painel.GridView1.FocusedRowHandle = 0
+            painel.cmdImprimirEspelho.PerformClick()
+        End Using
+        Assert.False(wl_aguardando, String.Join(" | ", wc_mensagens))
+        Dim wc_pdf As String = IO.File.ReadAllText(IO.Directory.GetFiles(wc_pasta, "*-nfe.pdf").Single())
+        Assert.Contains("961 / PRODUTO 961 / 1", wc_pdf)
+    End Sub
+
 End Class
