@@ -152,7 +152,7 @@ Public Class BancoNovoTerceiraRodadaTests
         Assert.Equal(Today, CDate(wo_data).Date)
 
         Dim wn_cliente As Integer = consulta("select codigo from clientes where cpf='" & wc_cpf & "'").Rows(0)("codigo")
-        consulta("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values ('LOJA " & wc_cpf & "', 'LOJA', 1, 1, 0)")
+        consulta("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values ('LJ" & Right(RotinasNFE.retorna_so_numeros(wc_cpf), 8) & "', 'LOJA', 1, 1, 0)")
         Dim wn_loja As Integer = consulta("select max(codigo) as c from loja").Rows(0)("c")
         consulta("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, codcliente) values (" & wn_loja & ", 1, 1, '" & Format(Today, "yyyy-MM-dd") & "', '10:00', 'CAIXA01', 100, 0, " & wn_cliente & ")")
         Dim wn_novos As Integer = -1
