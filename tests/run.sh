@@ -21,9 +21,10 @@ log=$(mktemp)
 set +e
 # Mono's file dialog opens where its last run left it ($HOME/.mono): the tests run with a home of their own.
 # Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then, on a new database
+# (its crash reporter can hang after such a death: a run that outlasts 10 minutes is ended)
 for vez in 1 2; do
   [ "$vez" = 1 ] || bash stubs/SqlServer/start.sh --recriar
-  HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee "$log"
+  HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a timeout -k 10 600 mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee "$log"
   rc=${PIPESTATUS[0]}
   grep -a -q "=== TEST EXECUTION SUMMARY ===" "$log" && break
   echo "run.sh: the runner ended without its summary (exit $rc)"
