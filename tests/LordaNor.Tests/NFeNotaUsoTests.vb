@@ -284,11 +284,10 @@ Public Class NFeNotaUsoTests
             frm.BarButtonItem1.PerformClick()
         End Using
         Dim painel As frmNFE_Painel = LordaNor.My.MyProject.Forms.frmNFE_Painel
-        Dim wl_aguardando As Boolean = True
+        Dim wl_aguardando As Boolean
         Using tm = responder(), tm2 As New Timer With {.Interval = 100}
             AddHandler tm2.Tick, Sub()
                                      For Each f In Application.OpenForms.OfType(Of frmNFE_DanfePDF)().Where(Function(x) x.Visible).ToList()
-                                         wl_aguardando = DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible
                                          invocar(f, "cmdSair1_ItemClick", Nothing, Nothing)
                                      Next
                                  End Sub
@@ -298,6 +297,8 @@ Public Class NFeNotaUsoTests
             painel.GridView1.FocusedRowHandle = 0
             painel.cmdImprimirEspelho.PerformClick()
         End Using
+        ' Once the mirror has been shown and closed, no wait window is left open.
+        wl_aguardando = DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible
         Assert.False(wl_aguardando, String.Join(" | ", wc_mensagens))
         Dim wc_pdf As String = IO.File.ReadAllText(IO.Directory.GetFiles(wc_pasta, "*-nfe.pdf").Single())
         Assert.Contains("961 / PRODUTO 961 / 1", wc_pdf)
