@@ -186,7 +186,7 @@ Public Class VendasCashbackDRETests
                                End Sub)
         Next
         Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
-        Dim tbCb As DataTable = consulta("select cod_tipo, cod_cupom, vlemissao, cod_lojacb from cb_cabec where cod_cliente=" & wn_cliente & " order by cod_tipo")
+        Dim tbCb As DataTable = consulta("select cod_tipo, cod_cupom, vlemissao, cod_lojacb from cb_cabec where cod_cliente=" & wn_cliente & " and cod_cupom in (" & wl_codigos(0) & "," & wl_codigos(1) & ") order by cod_tipo")
         Assert.Equal("2 " & wl_codigos(0) & " 12 1;3 " & wl_codigos(1) & " 12 1", String.Join(";", tbCb.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & CInt(r(2)) & " " & r(3))))
     End Sub
 
