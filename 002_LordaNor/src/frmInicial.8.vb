@@ -400,15 +400,9 @@ Partial Public Class frmInicial
         frmCDESC_Gerencial.ShowDialog()
     End Sub
 
-    ' The coupon list in its register mode (Criar/Editar/Status); Gerar Cupons opens it to pick one.
-    Private Sub BarButtonItem287_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem287.ItemClick
-        stCashBack.codtipocashcupom = 2
-        stCashBack.selecionacupom = False
-        frmCDESC_ListaCupom.ShowDialog()
-    End Sub
-
-    Private Sub BarButtonItem288_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem288.ItemClick
-        stCashBack.codtipocashcupom = 3
+    ' The coupon list in its register mode (Criar/Editar/Status), of coupons (2) or coupons in R$ (3); Gerar Cupons opens it to pick one.
+    Private Sub ribCuponsDesconto_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem287.ItemClick, BarButtonItem288.ItemClick
+        stCashBack.codtipocashcupom = If(e.Item Is BarButtonItem287, 2, 3)
         stCashBack.selecionacupom = False
         frmCDESC_ListaCupom.ShowDialog()
     End Sub
