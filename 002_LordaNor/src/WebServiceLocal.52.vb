@@ -327,9 +327,10 @@ Partial Module WebServiceLocal
                 With dsNota.Tables("nfe_ref").Rows(contador)
                     cmmInsNFERef.Parameters("pcod_cabec").Value = CInt(codigo_nota)
                     cmmInsNFERef.Parameters("preferencia").Value = .Item("referencia")
-                    cmmInsNFERef.Parameters("prefECF").Value = .Item("refECF")
-                    cmmInsNFERef.Parameters("pnECF").Value = .Item("nECF")
-                    cmmInsNFERef.Parameters("pnCOO").Value = .Item("nCOO")
+                    ' A key typed in the grid's new row leaves the ECF fields empty (DBNull), which the issue reads as text.
+                    cmmInsNFERef.Parameters("prefECF").Value = .Item("refECF") & ""
+                    cmmInsNFERef.Parameters("pnECF").Value = .Item("nECF") & ""
+                    cmmInsNFERef.Parameters("pnCOO").Value = .Item("nCOO") & ""
                     cmmInsNFERef.ExecuteNonQuery()
                 End With
             Next
