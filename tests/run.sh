@@ -4,8 +4,9 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 # the tests' own database and ports: the program's database (lordanor, 1433) and its SOAP service (8092) keep only their own rows
 export LN_PG_BANCO=${LN_TESTES_BANCO:-lordanor_testes} LN_SQL_PORTA=${LN_TESTES_PORTA:-1434} LN_RETAGUARDA_PORTA=${LN_TESTES_RETAGUARDA_PORTA:-8093}
-# the program reads the hub's address, which the tests' hub stand-in answers on LN_SERVICOSREST_PORTA
-export LN_PLUGG_URL=${LN_PLUGG_URL:-http://127.0.0.1:${LN_SERVICOSREST_PORTA:-8091}/plugg}
+# the program reads the hub's and the gateways' addresses, which the tests' stand-in answers on LN_SERVICOSREST_PORTA
+rest=http://127.0.0.1:${LN_SERVICOSREST_PORTA:-8091}
+export LN_PLUGG_URL=${LN_PLUGG_URL:-$rest/plugg} LN_NAPP_URL=${LN_NAPP_URL:-$rest/napp} LN_ZENVIA_URL=${LN_ZENVIA_URL:-$rest/zenvia} LN_COMTELE_URL=${LN_COMTELE_URL:-$rest/comtele} LN_WHATSGW_URL=${LN_WHATSGW_URL:-$rest/whatsgw}
 dotnet build LordaNor.sln -c Release -v q -nologo
 # the NF-e library's native stand-in, beside LordaNor.exe and the tests
 bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48
