@@ -1891,7 +1891,7 @@ create table mp_canal (
   descricaomp varchar(100),
   existerastreio bit,
   nometabelasku varchar(100) default '',
-  bloqueiofatura bit,
+  bloqueiofatura bit default 0,
   canal_ativo bit default 1
 )
 GO

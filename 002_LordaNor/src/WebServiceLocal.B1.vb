@@ -1248,12 +1248,35 @@ Partial Module WebServiceLocal
         Return ds
     End Function
 
-    ' The order with its items, channel and issuing store, for the NF-e screen.
+    ' What the sale note of an order is made from (frmMP_EmitirNFE, MP_AutoEmissaoNFE): the order, its items with the
+    ' product's fiscal data, channel, channel's seller, parameters, the automation's store rules, statuses, the issuer
+    ' (the channel account's store, else the channel's, else every store marked to issue marketplace notes), the four
+    ' CFOPs of the parameters, the states' ICMS and empty nfe_cabec/nfe_itens for the note being prepared.
     Public Function frmMP_CarregarEmissaoNFE(ByVal wn_registro As Integer, ByVal wn_codpedido As Integer, ByVal wc_conexao As String) As DataSet
-        Return wsb_conjunto(wn_registro, {"mp_pedido", "select * from mp_pedido where codigo=@pcod_pedido",
-                                          "mp_pedidoitem", "select * from mp_pedidoitem where cod_pedido=@pcod_pedido order by codigo",
-                                          "mp_canal", "select * from mp_canal where codigo in (select cod_canal from mp_pedido where codigo=@pcod_pedido)",
-                                          "loja", "select * from loja where codigo in (select cod_lojaemissaonfe from mp_canal where codigo in (select cod_canal from mp_pedido where codigo=@pcod_pedido))"}, "pcod_pedido", wn_codpedido)
+        Dim wc_emissor As String = "select isnull((select top 1 mp_contacanal.cod_lojaemissaonfe from mp_contacanal where mp_contacanal.cod_canal=mp_pedido.cod_canal and mp_contacanal.descricao=mp_pedido.conta_canal order by mp_contacanal.codigo)," &
+            "mp_canal.cod_lojaemissaonfe) as cod_emissor from mp_pedido left join mp_canal on mp_pedido.cod_canal=mp_canal.codigo where mp_pedido.codigo=@pcod_pedido"
+        Dim wc_consultas As New List(Of String) From {
+            "mp_pedido", "select * from mp_pedido where codigo=@pcod_pedido",
+            "mp_pedidoitem", "select mp_pedidoitem.codigo,mp_pedidoitem.cod_pedido,mp_pedidoitem.cod_produto,mp_pedidoitem.cod_modelo,mp_pedidoitem.sku,mp_pedidoitem.descricao,mp_pedidoitem.qtd,mp_pedidoitem.preco,mp_pedidoitem.estoquemomento," &
+                "isnull(mp_pedidoitem.tamanhonet,'') as tamanhonet,modelo.cod_regimeentrada,modelo.ncm,isnull(modelo.tributos_aproximados,0) as totalimposto,isnull(unidade.descricao,'') as descricao_unidade,modelo_cor.precocusto," &
+                "isnull(mp_modelo.produtomp,mp_pedidoitem.descricao) as descricaopai,isnull(mp_modelo.produtomp,'') as produtomp,isnull((select max(cormp) from mp_modelo_cor where cod_modelocor=produto.cod_modelocor),'') as cormp " &
+                "from mp_pedidoitem inner join produto on mp_pedidoitem.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo " &
+                "left join mp_modelo on modelo.codigo=mp_modelo.cod_modelo left join unidade on modelo.cod_unidade=unidade.codigo where mp_pedidoitem.cod_pedido=@pcod_pedido order by mp_pedidoitem.codigo",
+            "mp_canal", "select * from mp_canal where codigo in (select cod_canal from mp_pedido where codigo=@pcod_pedido)",
+            "vendedor", "select * from vendedor where codigo in (select cod_vendedor from mp_canal where codigo in (select cod_canal from mp_pedido where codigo=@pcod_pedido))",
+            "mp_parametros", "select * from mp_parametros",
+            "mp_autolojaatende", "select * from mp_autolojaatende order by ordem,codigo",
+            "mp_autolojatransfere", "select * from mp_autolojatransfere order by ordem,codigo",
+            "mp_statuspedido", "select * from mp_statuspedido",
+            "loja", "select loja.* from loja inner join (" & wc_emissor & ") e on loja.codigo=e.cod_emissor or (e.cod_emissor is null and loja.emitenfemp=1) order by loja.fantasia",
+            "nfe_estados", "select * from nfe_estados",
+            "nfe_cabec", "select * from nfe_cabec where codigo=0",
+            "nfe_itens", "select * from nfe_itens where cod_cabec=0"}
+        For Each wc_cfop As String In {"cfopdentro", "cfopdentrost", "cfopfora", "cfopforast"}
+            wc_consultas.Add("nfe_" & wc_cfop)
+            wc_consultas.Add("select * from nfe_cfop where codigo in (select " & wc_cfop & " from mp_parametros)")
+        Next
+        Return wsb_conjunto(wn_registro, wc_consultas.ToArray(), "pcod_pedido", wn_codpedido)
     End Function
 
     ' Table notas: the NF-e issued in the period, by issuer and CFOP (0 means all).

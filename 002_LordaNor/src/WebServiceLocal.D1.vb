@@ -4,7 +4,7 @@ Partial Module WebServiceLocal
 
     ' Grava o pedido do marketplace (linha de tbPai) e seus itens (tbFilho); codigo retorna o novo pedido.
     Public Function frmMP_GravarPedido(ByVal wn_registro As Integer, ByVal tbPai As DataTable, ByVal tbFilho As DataTable, ByVal wn_usuario As Integer, ByVal wl_skuantigo As Boolean) As DataTable
-        Const wc_campos As String = "idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vltotal," &
+        Const wc_campos As String = "idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal," &
             "fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
             "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone," &
             "cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie"

@@ -18,7 +18,7 @@ Public Class PedidoMarketplaceTests
         tbPai.Columns.Add("cod_canal", GetType(Integer))
         tbPai.Columns.Add("cod_status", GetType(Integer))
         tbPai.Columns.Add("vltotal", GetType(Single))
-        Dim wc_campos() As String = {"vlsubtotal", "vlfrete", "vldesconto", "fcpf", "fendereco", "fnumero", "fcomplemento", "fbairro", "fcidade", "festado", "fcep", "fddd", "ffone",
+        Dim wc_campos() As String = {"vlsubtotal", "vlfrete", "vldesconto", "vloutras", "fcpf", "fendereco", "fnumero", "fcomplemento", "fbairro", "fcidade", "festado", "fcep", "fddd", "ffone",
             "enome", "eendereco", "enumero", "ecomplemento", "ebairro", "ecidade", "eestado", "ecep", "eddd", "efone", "cod_contafull", "vlapurarcomissao", "vlapurarfrete", "vlapurartaxaitem", "descrtipoentrega", "cnpj", "ie"}
         For Each wc As String In wc_campos
             tbPai.Columns.Add(wc)

@@ -24,7 +24,7 @@ Public Class WebServiceLocalD1Tests
         sql("insert into mp_filhoantigo (codbarras,skuantigo) values (77" & wn_modelo & ",'ANTIGO-" & wn_modelo & "')")
 
         Dim tbPai As New DataTable("mp_pedido")
-        For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
+        For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
                                         "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie").Split(","c)
             tbPai.Columns.Add(wc_campo)
         Next
