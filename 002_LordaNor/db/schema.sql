@@ -2128,7 +2128,7 @@ create table mp_pedido (
   vlsubtotal decimal(18,4),
   vltotal decimal(18,4),
   cod_pedgerador int,
-  conta_canal varchar(100),
+  conta_canal varchar(100) default '',
   transferenciamultipla bit default 0,
   fibge int,
   pedidoentrelojas bit default 0,
