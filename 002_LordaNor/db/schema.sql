@@ -1595,7 +1595,7 @@ create table loja (
   dtcomunica datetime,
   dtvenda datetime,
   email varchar(100),
-  emitenfemp bit,
+  emitenfemp bit default 0,
   estado varchar(2),
   exibircasaloja varchar(100),
   exibirfotopdv bit,
