@@ -1595,7 +1595,7 @@ create table loja (
   dtcomunica datetime,
   dtvenda datetime,
   email varchar(100),
-  emitenfemp bit,
+  emitenfemp bit default 0,
   estado varchar(2),
   exibircasaloja varchar(100),
   exibirfotopdv bit,
@@ -1891,7 +1891,7 @@ create table mp_canal (
   descricaomp varchar(100),
   existerastreio bit,
   nometabelasku varchar(100) default '',
-  bloqueiofatura bit,
+  bloqueiofatura bit default 0,
   canal_ativo bit default 1
 )
 GO
@@ -2128,7 +2128,7 @@ create table mp_pedido (
   vlsubtotal decimal(18,4),
   vltotal decimal(18,4),
   cod_pedgerador int,
-  conta_canal varchar(100),
+  conta_canal varchar(100) default '',
   transferenciamultipla bit default 0,
   fibge int,
   pedidoentrelojas bit default 0,
