@@ -3,6 +3,10 @@ Module PluggTo
     Private ReadOnly tokens As New HashSet(Of String)
     Private ReadOnly produtos As New List(Of JObject)
     Private ReadOnly pedidos As New List(Of JObject)
+    Private ReadOnly campos_pessoa As String() = (From wc_lado In {"payer", "receiver"}
+                                                  From wc_campo In {"name", "lastname", "email", "phone_area", "phone", "phone2_area", "phone2", "address", "address_number", "address_complement",
+                                                                    "address_reference", "additional_info", "neighborhood", "city", "state", "zipcode", "country", "cpf"}
+                                                  Select wc_lado & "_" & wc_campo).Concat({"payer_cnpj", "payer_ie", "payer_company_name", "payer_razao_social", "payer_document"}).ToArray()
 
     Public Sub atender(ByVal ctx As HttpListenerContext, ByVal wc_caminho As String)
         Dim partes As String() = wc_caminho.Trim("/"c).Split("/"c)
@@ -50,6 +54,10 @@ Module PluggTo
                 pedido("id") = novo_id()
                 If pedido("created") Is Nothing Then pedido("created") = Date.UtcNow.ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 If pedido("ack") Is Nothing Then pedido("ack") = False
+                ' The hub's order carries every buyer and receiver field: one the channel did not give is answered as null.
+                For Each wc_campo As String In campos_pessoa
+                    If pedido(wc_campo) Is Nothing Then pedido(wc_campo) = JValue.CreateNull()
+                Next
                 pedidos.Add(pedido)
                 responder(ctx, 201, New JObject From {{"Order", pedido}})
             Case "orders:GET"

@@ -1,12 +1,8 @@
-' Tests of the marketplace order intake (WebServiceLocal.frmMP_GravarPedido) against the SQL Server stand-in started by tests/run.sh.
+' Tests of the marketplace order intake (WebServiceLocal.frmMP_GravarPedido, and Sincronizar from the hub stand-in) against the SQL Server stand-in started by tests/run.sh.
 Imports LordaNor
 
 Public Class PedidoMarketplaceTests
-
-    Public Sub New()
-        VariaveisPublicas.wc_tipoacesso = "D"
-        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
-    End Sub
+    Inherits TesteRibbon
 
     <Fact>
     Public Sub Pedido_recebido_e_gravado_com_seus_itens()
@@ -40,6 +36,56 @@ Public Class PedidoMarketplaceTests
         Assert.Equal("PLG-1", tb.Rows(0)("idplugg"))
         Assert.Equal("999001", tb.Rows(0)("sku"))
         Assert.Equal(2, CInt(tb.Rows(0)("qtd")))
+    End Sub
+
+    ' Pedidos Marketplace › Sincronizar takes an order whose buyer gave no phone, complement or e-mail: the hub answers
+    ' those fields as null (its stand-in left them out, and the reader stopped on a message box nobody closed).
+    <Fact>
+    Public Sub Pedido_sem_telefone_sincronizado()
+        consulta("update mp_parametros set cod_lojavirtual=1, campo_originalid=1, mp_avancado=0, skuantigo=0, consistenciapedidovenda=0")
+        If consulta("select codigo from mp_canal where codigo=71").Rows.Count = 0 Then
+            consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (71, 'CANAL TESTE', 'canalteste', '')")
+        End If
+        VariaveisPublicas.stMarketPlace.clienteid = "cliente" : VariaveisPublicas.stMarketPlace.clientsecret = "segredo"
+        VariaveisPublicas.stMarketPlace.apiuser = "usuario" : VariaveisPublicas.stMarketPlace.apisecret = "senha"
+        Assert.True(rotinas_plugg.autenticar_pluggto(True, False), "no answer from the marketplace stand-in")
+        Dim wc_nome As String = "SEMFONE" & Format(Now, "HHmmssfff")
+        Dim wc_pessoa As String = ""
+        For Each wc_lado As String In {"payer", "receiver"}
+            wc_pessoa &= ",'" & wc_lado & "_name':'" & wc_nome & "','" & wc_lado & "_lastname':'SOUZA','" & wc_lado & "_address':'RUA B','" & wc_lado & "_address_number':'5'," &
+                "'" & wc_lado & "_neighborhood':'CENTRO','" & wc_lado & "_city':'SANTOS','" & wc_lado & "_state':'SP','" & wc_lado & "_zipcode':'11010000'"
+        Next
+        Dim wc_json As String = ("{'channel':'canalteste','channel_account':'CONTA','original_id':'MKT-" & wc_nome & "','status':'approved','total':'40.00','total_paid':'40.00','subtotal':'40.00','shipping':'0'," &
+            "'payer_cpf':'12345678909','delivery_type':'Normal'" & wc_pessoa & ",'items':[{'sku':'SKU-SINC','name':'BERMUDA','quantity':'1','price':'40.00'}]}").Replace("'", """")
+        Using wc As New Net.WebClient
+            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
+            wc.Headers.Add("Content-Type", "application/json")
+            wc.UploadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/orders", wc_json)
+        End Using
+        Dim wl_caixas As New List(Of String)
+        Using tm As New Windows.Forms.Timer With {.Interval = 100}, frm As New frmMP_Pedidos
+            AddHandler tm.Tick, Sub()
+                                    For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
+                                        If TypeOf f Is frmConfirma Then
+                                            CType(f, frmConfirma).cmdSim.PerformClick()
+                                        ElseIf TypeOf f Is frmMensagem Then
+                                            wl_mensagens.Add(VariaveisPublicas.wc_mensagem_corpo)
+                                            CType(f, frmMensagem).cmdOk.PerformClick()
+                                        ElseIf f.GetType().Name = "MessageBoxForm" Then
+                                            wl_caixas.Add(f.GetType().FullName)
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+            tm.Start()
+            frm.Show()
+            frm.cmdSincronizar.PerformClick()
+        End Using
+        Assert.Empty(wl_caixas)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Dim tb As DataTable = consulta("select ffone, fddd, fcomplemento, cod_status from mp_pedido where fnome='" & wc_nome & " SOUZA'")
+        Assert.Equal(1, tb.Rows.Count)
+        Assert.Equal("", tb.Rows(0)("ffone"))
     End Sub
 
 End Class
