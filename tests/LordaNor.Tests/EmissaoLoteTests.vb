@@ -16,7 +16,7 @@ Public Class EmissaoLoteTests
     <Fact>
     Public Sub Pedido_conferido_emitido_em_lote()
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
-        consulta("update loja set ativo=1, emitenfemp=1, serie=1, ultimanota=800, cod_regime=3, estado='SP', razaonfe='LOJA UM LTDA', ie='ISENTO', cnpj='11.222.333/0001-81', cidadeibge=3509502, cidade='CAMPINAS', logradouro='RUA B', numero='1', bairro='CENTRO', cep='13010-000' where codigo=1")
+        consulta("update loja set ativo=1, emitenfemp=1, serie=1, ultimanota=1200, cod_regime=3, estado='SP', razaonfe='LOJA UM LTDA', ie='ISENTO', cnpj='11.222.333/0001-81', cidadeibge=3509502, cidade='CAMPINAS', logradouro='RUA B', numero='1', bairro='CENTRO', cep='13010-000' where codigo=1")
         consulta("delete from nfe_cfop where codigo=5102")
         ' The CFOP as its screen saves a new one (its defaults), with the normal regime's rates.
         consulta("insert into nfe_cfop (codigo, descricao, natureza, entrada, devolucao, cupomvinculado, reduzpiscofins, finnfe, icmszero, ibptnormal, ibptsimples, ibptsub, " &
@@ -66,7 +66,7 @@ Public Class EmissaoLoteTests
         Dim cab As DataRow = consulta("select * from nfe_cabec where cod_pedidomp=" & wn_pedido).Rows(0)
         Assert.Equal(3, CInt(cab("cod_status")))
         Assert.Equal(44, cab("chaveacesso").ToString.Length)
-        Assert.Equal(801, CInt(cab("nota")))
+        Assert.Equal(1201, CInt(cab("nota")))
         Assert.Equal(5102, CInt(cab("cod_cfop")))
         Assert.Equal({40D, 4D, 36D, 6.48D}, {CDec(cab("tot_produtos")), CDec(cab("tot_desconto")), CDec(cab("tot_nota")), CDec(cab("tot_icms"))})
         Dim item As DataRow = consulta("select * from nfe_itens where cod_cabec=" & cab("codigo")).Rows(0)
