@@ -2130,7 +2130,7 @@ create table mp_pedido (
   cod_pedgerador int,
   conta_canal varchar(100),
   transferenciamultipla bit default 0,
-  fibge int,
+  fibge int default 0,
   pedidoentrelojas bit default 0,
   vloutras decimal(18,4),
   tipofatura varchar(1),

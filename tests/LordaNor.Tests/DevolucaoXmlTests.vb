@@ -1,0 +1,93 @@
+' Troca e Devolução › Devolução with Emitir: the return note of a hub order is built and issued.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class DevolucaoXmlTests
+    Private ReadOnly wc_mensagens As New List(Of String)
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        VariaveisPublicas.wc_tipoacesso = "D"
+        VariaveisPublicas.wn_wregcliente = 2026570
+        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        VariaveisPublicas.stUsuario.codigo = 1
+        Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
+    End Sub
+
+    Private Function sql(wc As String) As DataTable
+        Return WebServiceLocal.carrega_cadastro_query(1, wc)
+    End Function
+
+    ' An order saved by the hub intake, whose city code no validation confirmed, invoiced and delivered
+    ' (its sale note linked, status 19): the return note is issued (code 100), with no city code (0).
+    <Fact>
+    Public Sub Devolucao_de_pedido_sem_cidade_confirmada_emite_a_nota()
+        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
+            "values ('LOJA DEVXML', 'LOJA DEVXML LTDA', 1, 700, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
+        Dim wn_loja As Integer = sql("select max(codigo) from loja").Rows(0)(0)
+        sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
+            "values (91202, 'DEVOLUCAO XML', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
+        sql("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91202', cfopforaE='91202', tipoitemnfe='F'")
+        sql("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9171, 'CANAL DEVXML', 'canaldevxml', '')")
+        sql("insert into unidade (codigo, descricao) values (9170, 'UN')")
+        sql("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVXML', '61091000', 9170)")
+        sql("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
+        sql("insert into tamanho (descricao, ordem) values ('M', 1)")
+        sql("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), 'DEVXML1')")
+        Dim pai As DataTable = sql("select * from mp_pedido where 1=0")
+        pai.Rows.Add(pai.NewRow())
+        For Each c In {"fcpf:123.456.789-09", "fnome:CLIENTE DEVXML", "fendereco:RUA A", "fnumero:10", "fcomplemento:", "fbairro:CENTRO", "fcidade:SANTOS", "festado:SP", "fcep:11010-000", "cnpj:", "ie:"}
+            pai.Rows(0)(c.Split(":"c)(0)) = c.Split(":"c)(1)
+        Next
+        For Each c In {"cod_status:19", "cod_canal:9171", "vlsubtotal:30", "vlfrete:0", "vldesconto:0", "vltotal:30"}
+            pai.Rows(0)(c.Split(":"c)(0)) = CInt(c.Split(":"c)(1))
+        Next
+        Dim filho As New DataTable
+        For Each c In {"sku", "descricao", "qtd", "preco"}
+            filho.Columns.Add(c)
+        Next
+        filho.Rows.Add("DEVXML1", "CAMISA", 1, 30)
+        Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(2026570, pai, filho, 1, False).Rows(0)("codigo")
+        sql("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 700, 1, '35260111222333000181550010000007001000007000', '" & Format(Today, "yyyy-MM-dd") & "', 30, 3)")
+        sql("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
+
+        Dim tm As New Timer With {.Interval = 100}
+        Dim wl_feito As Boolean = False
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    If TypeOf f Is frmConfirma Then CType(f, frmConfirma).cmdSim.PerformClick()
+                                    If TypeOf f Is frmMensagem Then
+                                        wc_mensagens.Add(VariaveisPublicas.wc_mensagem_corpo)
+                                        CType(f, frmMensagem).cmdOk.PerformClick()
+                                    End If
+                                    If TypeOf f Is frmMP_Devolucao AndAlso f.Visible AndAlso Not wl_feito AndAlso Not Application.OpenForms.OfType(Of frmAguardando).Any() Then
+                                        wl_feito = True
+                                        f.BeginInvoke(New Action(Sub()
+                                                                     Dim d = CType(f, frmMP_Devolucao)
+                                                                     d.cmbLoja.EditValue = wn_loja
+                                                                     d.optNota.EditValue = 1
+                                                                     d.optValor.EditValue = "N"
+                                                                     d.optFrete.EditValue = "N"
+                                                                     For Each wc In {"navAlterar_LinkClicked", "navSalvar_LinkClicked"}
+                                                                         d.GetType().GetMethod(wc, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {Nothing, Nothing})
+                                                                     Next
+                                                                     If Not d.IsDisposed Then d.Dispose()
+                                                                 End Sub))
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Dim pedidos As frmMP_Pedidos = LordaNor.My.MyProject.Forms.frmMP_Pedidos
+        pedidos.Show()
+        pedidos.spPedido.Value = wn_pedido
+        pedidos.cmdNumeroPedido.PerformClick()
+        pedidos.GridView1.FocusedRowHandle = 0
+        pedidos.cmdDevolucao.PerformClick()
+        pedidos.Dispose()
+        tm.Dispose()
+
+        Dim nota As DataTable = sql("select codigosefaz, d_cidadeibge from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
+        Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
+        Assert.Equal(0, CInt(nota.Rows(0)("d_cidadeibge")))
+    End Sub
+End Class
