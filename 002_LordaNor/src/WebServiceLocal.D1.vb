@@ -14,6 +14,8 @@ Partial Module WebServiceLocal
                                                wo_par.Add("p" & wc_campo)
                                                wo_par.Add(tbPai.Rows(0)(wc_campo))
                                            Next
+                                           ' Pedido sem conta full (a tela manda 0) fica com cod_contafull NULL, como o programa o lê.
+                                           If Val(tbPai.Rows(0)("cod_contafull") & "") = 0 Then wo_par(wo_par.IndexOf("pcod_contafull") + 1) = DBNull.Value
                                            wo_par.AddRange(New Object() {"pdtintegracao", Now})
                                            wsb_exec(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao)", wo_par.ToArray)
                                            Dim wn_codigo As Integer = CInt(wsb_escalar(cm, "select top 1 codigo from mp_pedido order by codigo desc"))

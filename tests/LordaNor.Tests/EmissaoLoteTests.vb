@@ -10,6 +10,21 @@ Public Class EmissaoLoteTests
         Return consulta("select max(codigo) as codigo from " & wc_tabela).Rows(0)("codigo")
     End Function
 
+    ' Two units at 20,00 with 4,00 off, no full account, as the orders screen hands the hub's order to the intake.
+    Private Function pedido_gravado(wn_canal As Integer, wc_sku As String) As Integer
+        Dim tbPai As New DataTable("pai")
+        For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
+                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie").Split(","c)
+            tbPai.Columns.Add(wc_campo)
+        Next
+        tbPai.Rows.Add(wc_sku, "MKT-" & wc_sku, Today, wn_canal, "", 1, 40, 0, 4, 0, 36, "123.456.789-09", "CLIENTE LOTE", "RUA A", "10", "", "CENTRO", "CAMPINAS", "SP", "13010-000", "19", "33330000",
+                       "CLIENTE LOTE", "RUA A", "10", "", "CENTRO", "CAMPINAS", "SP", "13010-000", "19", "33330000", 0, 0, 0, 0, "Normal", "", "")
+        Dim tbFilho As New DataTable("filho")
+        tbFilho.Columns.Add("sku") : tbFilho.Columns.Add("descricao") : tbFilho.Columns.Add("qtd", GetType(Integer)) : tbFilho.Columns.Add("preco", GetType(Single))
+        tbFilho.Rows.Add(wc_sku, "CAMISA LOTE", 2, 20.0F)
+        Return WebServiceLocal.frmMP_GravarPedido(1, tbPai, tbFilho, 1, False).Rows(0)("codigo")
+    End Function
+
     ' The batch stopped in MP_AutoConsistenciasIniciaisNota: frmMP_CarregarEmissaoNFE gave no seller, parameters,
     ' issuer, CFOPs or note tables; then on the order's vloutras, which the intake did not save, and on the channel's
     ' bloqueiofatura, which Canais de Venda does not write. The sale note is authorized with the order's figures.
@@ -33,18 +48,7 @@ Public Class EmissaoLoteTests
         consulta("insert into modelo_cor (cod_modelo, cor_aux) values (" & ultimo("modelo") & ", 'AZUL')")
         consulta("insert into produto (cod_modelocor, codbarras) values (" & ultimo("modelo_cor") & ", '" & wc_sku & "')")
 
-        ' Two units at 20,00 with 4,00 off, as the orders screen hands the hub's order to the intake.
-        Dim tbPai As New DataTable("pai")
-        For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
-                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie").Split(","c)
-            tbPai.Columns.Add(wc_campo)
-        Next
-        tbPai.Rows.Add(wc_sku, "MKT-" & wc_sku, Today, wn_canal, "", 1, 40, 0, 4, 0, 36, "123.456.789-09", "CLIENTE LOTE", "RUA A", "10", "", "CENTRO", "CAMPINAS", "SP", "13010-000", "19", "33330000",
-                       "CLIENTE LOTE", "RUA A", "10", "", "CENTRO", "CAMPINAS", "SP", "13010-000", "19", "33330000", 0, 0, 0, 0, "Normal", "", "")
-        Dim tbFilho As New DataTable("filho")
-        tbFilho.Columns.Add("sku") : tbFilho.Columns.Add("descricao") : tbFilho.Columns.Add("qtd", GetType(Integer)) : tbFilho.Columns.Add("preco", GetType(Single))
-        tbFilho.Rows.Add(wc_sku, "CAMISA LOTE", 2, 20.0F)
-        Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(1, tbPai, tbFilho, 1, False).Rows(0)("codigo")
+        Dim wn_pedido As Integer = pedido_gravado(wn_canal, wc_sku)
         ' Its town's IBGE code confirmed (Corrigir Dados), sent to store 1 (Gerenciar), accepted and checked there.
         consulta("update mp_pedido set fibge=3509502, cod_status=6, cod_loja=1, cod_lojaacao=1, cod_lojadestino=1, conferidoloja=1 where codigo=" & wn_pedido)
 
@@ -72,6 +76,46 @@ Public Class EmissaoLoteTests
         Dim item As DataRow = consulta("select * from nfe_itens where cod_cabec=" & cab("codigo")).Rows(0)
         Assert.Equal({2D, 18D, 36D}, {CDec(item("qtd")), CDec(item("precoliquido")), CDec(item("totalproduto"))})
         Assert.Equal(CInt(cab("codigo")), CInt(consulta("select cod_notavenda from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
+    End Sub
+
+    ' The intake saved an order without full account with cod_contafull 0, which the program reads as a full order
+    ' (not NULL): Corrigir Dados skipped every check and took the order to status 2 with IBGE code 0.
+    <Fact>
+    Public Sub Pedido_sem_conta_full_tem_os_dados_conferidos()
+        consulta("update mp_parametros set cod_lojavirtual=1")
+        Dim wn_canal As Integer = consulta("select isnull(max(codigo),0)+1 as c from mp_canal").Rows(0)("c")
+        consulta("insert into mp_canal (codigo, descricao, descricaomp) values (" & wn_canal & ", 'CANAL FULL', 'canalfull')")
+        Dim wn_pedido As Integer = pedido_gravado(wn_canal, "FL" & Format(Now, "HHmmssfff"))
+        Dim frm = LordaNor.My.MyProject.Forms.frmMP_Pedidos
+        Dim wl_confirmado As Boolean = False
+        Using tm As New Timer With {.Interval = 100}
+            ' Confirma with the IBGE code as the order came (0), then the dialog is closed.
+            AddHandler tm.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If TypeOf f Is frmMensagem Then
+                                            wl_mensagens.Add(wc_mensagem_corpo)
+                                            CType(f, frmMensagem).cmdOk.PerformClick()
+                                        ElseIf TypeOf f Is frmMP_PedidoValidarDados AndAlso f.Visible AndAlso Not wl_confirmado Then
+                                            wl_confirmado = True
+                                            f.BeginInvoke(New Action(Sub()
+                                                                         CType(f, frmMP_PedidoValidarDados).cmdConfirma.PerformClick()
+                                                                         If Not f.IsDisposed Then f.Dispose()
+                                                                     End Sub))
+                                        End If
+                                    Next
+                                End Sub
+            tm.Start()
+            frm.Show()
+            frm.cmdAguardandoRetaguarda.PerformClick()
+            Dim rw As DataRow = frm.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido)(0)
+            frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.dsPedido.Tables("mp_pedido").Rows.IndexOf(rw))
+            frm.cmdCorrigirDados.PerformClick()
+            frm.Dispose()
+        End Using
+        Assert.Equal("Código da Cidade do IBGE inválido.", String.Join(" | ", wl_mensagens))
+        Dim tb As DataTable = consulta("select cod_status, cod_contafull from mp_pedido where codigo=" & wn_pedido)
+        Assert.Equal(1, CInt(tb.Rows(0)("cod_status")))
+        Assert.True(IsDBNull(tb.Rows(0)("cod_contafull")))
     End Sub
 
 End Class
