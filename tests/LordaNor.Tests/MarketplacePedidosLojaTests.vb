@@ -149,7 +149,11 @@ Public Class MarketplacePedidosLojaTests
     Public Sub Pedido_do_hub_corrigido_e_direcionado_aparece_na_loja()
         Dim wc_sku As String = "LJ" & Format(Now, "HHmmssfff")
         novo_produto(wc_sku)
-        wo_respostas(GetType(frmMP_PedidoValidarDados)) = Sub(f) CType(f, frmMP_PedidoValidarDados).cmdConfirma.PerformClick()
+        ' The town's IBGE code typed, which the hub does not send and the dialog requires.
+        wo_respostas(GetType(frmMP_PedidoValidarDados)) = Sub(f)
+                                                              CType(f, frmMP_PedidoValidarDados).spfibge.EditValue = 3509502
+                                                              CType(f, frmMP_PedidoValidarDados).cmdConfirma.PerformClick()
+                                                          End Sub
         wo_respostas(GetType(frmMP_PedidoLojaAtendimento)) = Sub(f)
                                                                  Dim frm = CType(f, frmMP_PedidoLojaAtendimento)
                                                                  Dim rw = frm.DsMarketplace.loja_estoque_pai.Select("cod_loja=1")(0)
