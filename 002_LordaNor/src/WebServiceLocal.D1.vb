@@ -15,8 +15,6 @@ Partial Module WebServiceLocal
                                                ' The screen sends 0 for an order of no full account, which the program reads as NULL.
                                                wo_par.Add(If(wc_campo = "cod_contafull" AndAlso 0.Equals(tbPai.Rows(0)(wc_campo)), DBNull.Value, tbPai.Rows(0)(wc_campo)))
                                            Next
-                                           ' Pedido sem conta full (a tela manda 0) fica com cod_contafull NULL, como o programa o lê.
-                                           If Val(tbPai.Rows(0)("cod_contafull") & "") = 0 Then wo_par(wo_par.IndexOf("pcod_contafull") + 1) = DBNull.Value
                                            wo_par.AddRange(New Object() {"pdtintegracao", Now})
                                            wsb_exec(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao)", wo_par.ToArray)
                                            Dim wn_codigo As Integer = CInt(wsb_escalar(cm, "select top 1 codigo from mp_pedido order by codigo desc"))

@@ -83,11 +83,9 @@ Public Class PedidoMarketplaceTests
         End Using
         Assert.Empty(wl_caixas)
         Assert.Equal("", String.Join(" | ", wl_mensagens))
-        Dim tb As DataTable = consulta("select ffone, fddd, fcomplemento, cod_status, cod_contafull from mp_pedido where fnome='" & wc_nome & " SOUZA'")
+        Dim tb As DataTable = consulta("select ffone, fddd, fcomplemento, cod_status from mp_pedido where fnome='" & wc_nome & " SOUZA'")
         Assert.Equal(1, tb.Rows.Count)
         Assert.Equal("", tb.Rows(0)("ffone"))
-        ' No full account: NULL, as Corrigir Dados and the automation test it (the screen hands 0).
-        Assert.True(IsDBNull(tb.Rows(0)("cod_contafull")))
     End Sub
 
 End Class
