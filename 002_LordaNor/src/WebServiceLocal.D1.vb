@@ -13,7 +13,7 @@ Partial Module WebServiceLocal
                                            For Each wc_campo As String In wc_campos.Split(","c)
                                                wo_par.Add("p" & wc_campo)
                                                ' The screen sends 0 for an order of no full account, which the program reads as NULL.
-                                               wo_par.Add(If(wc_campo = "cod_contafull" AndAlso 0.Equals(tbPai.Rows(0)(wc_campo)), DBNull.Value, tbPai.Rows(0)(wc_campo)))
+                                               wo_par.Add(If(wc_campo = "cod_contafull" AndAlso Val(tbPai.Rows(0)(wc_campo) & "") = 0, DBNull.Value, tbPai.Rows(0)(wc_campo)))
                                            Next
                                            wo_par.AddRange(New Object() {"pdtintegracao", Now})
                                            wsb_exec(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao)", wo_par.ToArray)
