@@ -139,7 +139,12 @@ Namespace DevExpress.Utils
             If c Is Nothing Then Return
             If wf IsNot Nothing Then c.Font = wf
             If Not wfore.IsEmpty Then c.ForeColor = wfore
-            If Not wback.IsEmpty AndAlso wback.A = 255 Then c.BackColor = wback
+            ' A transparent colour (a box that has none of its own) puts the box's own background back.
+            If Not wback.IsEmpty AndAlso wback.A = 255 Then
+                c.BackColor = wback
+            ElseIf Not wback.IsEmpty Then
+                c.ResetBackColor()
+            End If
         End Sub
     End Class
     Public Class SerializableAppearanceObject

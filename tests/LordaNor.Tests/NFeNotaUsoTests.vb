@@ -214,7 +214,7 @@ Public Class NFeNotaUsoTests
         Assert.Equal({"802"}, itens.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
-    ' Digits typed in the CPF box take its mask; leaving the field marks an invalid CPF, and a valid one clears it.
+    ' Digits typed in the CPF box take its mask; leaving the field marks an invalid CPF in red, and a valid one clears it.
     <Fact>
     Public Sub Cpf_digitado_e_conferido_ao_sair_do_campo()
         Using tm = responder(), frm As frmNFE_Nota = nova_nota()
@@ -232,8 +232,11 @@ Public Class NFeNotaUsoTests
                 If wc.EndsWith("6") Then
                     Assert.Equal("529.982.247-26", frm.txtCPF.Text)
                     Assert.Equal("CPF inválido", frm.fraCPF.Text)
+                    Assert.Equal(Drawing.Color.Red, caixa.BackColor)
                 Else
+                    ' The red goes once the CPF is valid (the field takes a transparent colour).
                     Assert.Equal("CPF", frm.fraCPF.Text)
+                    Assert.NotEqual(Drawing.Color.Red, caixa.BackColor)
                 End If
             Next
         End Using
