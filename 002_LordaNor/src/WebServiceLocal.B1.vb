@@ -1079,6 +1079,10 @@ Partial Module WebServiceLocal
             Next
             tbRetorno.Merge(tb)
         Next
+        If tbRetorno.Columns.Count = 0 Then
+            tbRetorno = wsb_consulta(wn_registro, "produtos", wc_sql, "pcodigo", 0)
+            If tbRetorno.Columns.Count <> 0 Then tbRetorno.Columns.Add("qtde", GetType(Integer))
+        End If
         Return tbRetorno
     End Function
 

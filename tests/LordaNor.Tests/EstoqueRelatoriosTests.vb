@@ -159,4 +159,41 @@ Public Class EstoqueRelatoriosTests
         Assert.Equal("MODELO TAMANHO:AZUL:3;", wc_lista)
     End Sub
 
+    ' A general count (Novo Inventário Geral) of the readings the store's collector sent on line, of a product the store
+    ' held none of: Comparar Modelos asked the server for the counted products missing from the stock list with an empty
+    ' list, took its answer (a table without columns) for a failure and cancelled the count; it is effected with its stock.
+    <Fact>
+    Public Sub Inventario_geral_das_leituras_on_line_e_efetivado()
+        consulta("update loja set ativoretaguarda=1, inventario_inicial=0 where codigo=1")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO ONLINE', " & primeiro("marca") & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ")")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux) values (" & wn_modelo & ", " & primeiro("cor") & ", 'VERDE')")
+        Dim wc_barras As String = "ON" & Format(Now, "HHmmssfff")
+        consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values (" & consulta("select max(codigo) as c from modelo_cor").Rows(0)("c") & ", " & primeiro("tamanho") & ", '" & wc_barras & "')")
+        Dim wn_produto As Integer = consulta("select max(codigo) as c from produto").Rows(0)("c")
+        consulta("insert into inventario_online (cod_loja, cod_produto, cod_usuario, codigolido, datahora, qtde) values (1, " & wn_produto & ", 1, '" & wc_barras & "', getdate(), 4)")
+        pela_ribbon("BarButtonItem34", Sub(f)
+                                           If TypeOf f Is frmInventarios Then
+                                               CType(f, frmInventarios).cmdNovoInventarioGeral.PerformClick()
+                                           ElseIf TypeOf f Is frmLojasSelecionar Then
+                                               Dim frm = CType(f, frmLojasSelecionar)
+                                               frm.GridView1.FocusedRowHandle = frm.tbLoja.Rows.IndexOf(frm.tbLoja.Select("codigo=1")(0))
+                                               clicar(f, frm.navSelecionar)
+                                           ElseIf TypeOf f Is frmCarregaOnLine Then
+                                               clicar(f, CType(f, frmCarregaOnLine).navSalvar)
+                                           ElseIf TypeOf f Is frmTipoInventario Then
+                                               CType(f, frmTipoInventario).optTipo.EditValue = 2
+                                               CType(f, frmTipoInventario).cmdConfirma.PerformClick()
+                                           ElseIf TypeOf f Is frmInventario Then
+                                               Dim frm = CType(f, frmInventario)
+                                               frm.cmdCarregarOnLine.PerformClick()
+                                               frm.cmdAgruparProdutos.PerformClick()
+                                               frm.cmdCompararModelos.PerformClick()
+                                               frm.cmdEfetivarINventario.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.Equal("Inventário efetivado com sucesso!", String.Join(";", wl_mensagens))
+        Assert.Equal(4, CInt(consulta("select qtde from estoque where cod_loja=1 and cod_produto=" & wn_produto).Rows(0)(0)))
+    End Sub
+
 End Class
