@@ -2151,7 +2151,7 @@ create table mp_pedidoitem (
   estoquemomento int default 0,
   preco decimal(18,4),
   qtd int,
-  qtddevolver int,
+  qtddevolver int default 0,
   sku varchar(15),
   tamanhonet varchar(100),
   vltotaldevolvido decimal(18,4),

@@ -90,4 +90,87 @@ Public Class DevolucaoXmlTests
         Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
         Assert.Equal(0, CInt(nota.Rows(0)("d_cidadeibge")))
     End Sub
+
+    ' A partial return (one item of two, Devolução's grid): the items the hub intake saved had no qtddevolver (NULL),
+    ' which the screen's checks compare with 0 for every unmarked item (DBNull '<>' Integer); the return note of the
+    ' marked item is issued (code 100) and the order is partly returned (17).
+    <Fact>
+    Public Sub Devolucao_parcial_de_um_item_emite_a_nota()
+        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
+            "values ('LOJA DEVPARC', 'LOJA DEVPARC LTDA', 1, 750, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
+        Dim wn_loja As Integer = sql("select max(codigo) from loja").Rows(0)(0)
+        sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
+            "values (91203, 'DEVOLUCAO PARCIAL', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
+        sql("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91203', cfopforaE='91203', tipoitemnfe='F'")
+        sql("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9172, 'CANAL DEVPARC', 'canaldevparc', '')")
+        sql("insert into unidade (codigo, descricao) values (9172, 'UN')")
+        sql("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVPARC', '61091000', 9172)")
+        sql("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
+        sql("insert into tamanho (descricao, ordem) values ('G', 1)")
+        For Each wc In {"DEVPAR1", "DEVPAR2"}
+            sql("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), '" & wc & "')")
+        Next
+        Dim pai As DataTable = sql("select * from mp_pedido where 1=0")
+        pai.Rows.Add(pai.NewRow())
+        For Each c In {"fcpf:123.456.789-09", "fnome:CLIENTE DEVPARC", "fendereco:RUA A", "fnumero:10", "fcomplemento:", "fbairro:CENTRO", "fcidade:SANTOS", "festado:SP", "fcep:11010-000", "cnpj:", "ie:"}
+            pai.Rows(0)(c.Split(":"c)(0)) = c.Split(":"c)(1)
+        Next
+        For Each c In {"cod_status:19", "cod_canal:9172", "vlsubtotal:70", "vlfrete:0", "vldesconto:0", "vltotal:70"}
+            pai.Rows(0)(c.Split(":"c)(0)) = CInt(c.Split(":"c)(1))
+        Next
+        Dim filho As New DataTable
+        For Each c In {"sku", "descricao", "qtd", "preco"}
+            filho.Columns.Add(c)
+        Next
+        filho.Rows.Add("DEVPAR1", "CAMISA", 1, 30)
+        filho.Rows.Add("DEVPAR2", "CALCA", 1, 40)
+        Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(2026570, pai, filho, 1, False).Rows(0)("codigo")
+        sql("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 750, 1, '35260111222333000181550010000007501000007500', '" & Format(Today, "yyyy-MM-dd") & "', 70, 3)")
+        sql("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
+
+        Dim tm As New Timer With {.Interval = 100}
+        Dim wl_feito As Boolean = False
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    If TypeOf f Is frmConfirma Then CType(f, frmConfirma).cmdSim.PerformClick()
+                                    If TypeOf f Is frmMensagem Then
+                                        wc_mensagens.Add(VariaveisPublicas.wc_mensagem_corpo)
+                                        CType(f, frmMensagem).cmdOk.PerformClick()
+                                    End If
+                                    If TypeOf f Is frmMP_Devolucao AndAlso f.Visible AndAlso Not wl_feito AndAlso Not Application.OpenForms.OfType(Of frmAguardando).Any() Then
+                                        wl_feito = True
+                                        f.BeginInvoke(New Action(Sub()
+                                                                     Dim d = CType(f, frmMP_Devolucao)
+                                                                     d.cmbLoja.EditValue = wn_loja
+                                                                     d.optNota.EditValue = 1
+                                                                     d.optValor.EditValue = "S"
+                                                                     d.optFrete.EditValue = "N"
+                                                                     Dim item As DataRow = d.dsNota.Tables("mp_pedidoitem").Select("sku='DEVPAR1'")(0)
+                                                                     item("ok") = True
+                                                                     item("qtddevolver") = 1
+                                                                     Try
+                                                                         d.GetType().GetMethod("navSalvar_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {Nothing, Nothing})
+                                                                     Catch ex As Exception
+                                                                         wc_mensagens.Add(ex.InnerException.Message)
+                                                                     End Try
+                                                                     If Not d.IsDisposed Then d.Dispose()
+                                                                 End Sub))
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Dim pedidos As frmMP_Pedidos = LordaNor.My.MyProject.Forms.frmMP_Pedidos
+        pedidos.Show()
+        pedidos.spPedido.Value = wn_pedido
+        pedidos.cmdNumeroPedido.PerformClick()
+        pedidos.GridView1.FocusedRowHandle = 0
+        pedidos.cmdDevolucao.PerformClick()
+        pedidos.Dispose()
+        tm.Dispose()
+
+        Dim nota As DataTable = sql("select codigosefaz, tot_nota from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
+        Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
+        Assert.Equal(30D, CDec(nota.Rows(0)("tot_nota")))
+        Assert.Equal(17, CInt(sql("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
+    End Sub
 End Class
