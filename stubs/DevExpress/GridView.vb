@@ -287,6 +287,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Sub CliqueCelula(e As DataGridViewCellMouseEventArgs, coluna As GridColumn)
             Dim m As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
             If coluna IsNot Nothing Then RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(m, e.RowIndex, coluna, GetRowCellValue(e.RowIndex, coluna)))
+            ' A click on an editable cell reaches its column's editor (the in-place editor raises the item's Click).
+            If coluna IsNot Nothing AndAlso coluna.ColumnEdit IsNot Nothing AndAlso coluna.OptionsColumn.AllowEdit Then coluna.ColumnEdit.RaiseClick(coluna.ColumnEdit, EventArgs.Empty)
         End Sub
 
         Public Function IsGroupRow(rowHandle As Integer) As Boolean

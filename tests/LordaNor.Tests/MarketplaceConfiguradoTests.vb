@@ -85,6 +85,60 @@ Public Class MarketplaceConfiguradoTests
         Assert.Equal(-3, CInt(wn_diferenca))
     End Sub
 
+    ' A model with one colour and one size (3 in the first store), listed through Listagem de Produtos and the
+    ' product screen, which wp_tela handles before Salvar; returns the model's code.
+    Private Function anunciar(wp_tela As Action(Of frmMP_ProdutosManutencao)) As Integer
+        consulta("update mp_parametros set cod_lojavirtual=" & primeiro("loja") & ", padraodescricao=3, garantia=0, garantiadescr='', comprimento=0, largura=0, altura=0, peso=0, margempadrao=0, usarmargemdif='N', margemdif=0, igualarprecos=0")
+        Dim wc_marca As String = "AN" & Format(Now, "HHmmssfff")
+        consulta("insert into marca (descricao) values ('" & wc_marca & "')")
+        Dim wn_marca As Integer = consulta("select codigo from marca where descricao='" & wc_marca & "'").Rows(0)("codigo")
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria, cod_subcategoria, cod_colecao, ativo) values ('BLUSA " & wc_marca & "', " & wn_marca & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ", " & primeiro("subcategoria") & ", " & primeiro("colecao") & ", 1)")
+        Dim wn_modelo As Integer = consulta("select codigo from modelo where cod_marca=" & wn_marca).Rows(0)("codigo")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precovenda, precocusto) values (" & wn_modelo & ", " & primeiro("cor") & ", 'VERDE', 49.9, 20)")
+        Dim wn_modelocor As Integer = consulta("select codigo from modelo_cor where cod_modelo=" & wn_modelo).Rows(0)("codigo")
+        consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values (" & wn_modelocor & ", " & primeiro("tamanho") & ", '" & wc_marca & "')")
+        pela_ribbon("BarButtonItem140", Sub(f)
+                                            If TypeOf f Is frmMP_Estoque Then
+                                                Dim frm = CType(f, frmMP_Estoque)
+                                                frm.LookUpEdit1.EditValue = wn_marca
+                                                frm.optEAN.EditValue = 3
+                                                frm.SimpleButton5.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                clicar(frm, frm.navIncluirEditar)
+                                            ElseIf TypeOf f Is frmMP_ProdutosManutencao Then
+                                                Dim frm = CType(f, frmMP_ProdutosManutencao)
+                                                frm.SimpleButton4.PerformClick()
+                                                wp_tela(frm)
+                                                clicar(frm, frm.navSalvar)
+                                            ElseIf TypeOf f Is frmMP_FotosCor Then
+                                                ' The photo links of the colour: one typed, validated and saved.
+                                                Dim frm = CType(f, frmMP_FotosCor)
+                                                frm.MemoEdit1.Text = wc_foto
+                                                todos(frm.fraLink01).OfType(Of Button).First(Function(b) TypeOf b.Tag Is DevExpress.XtraEditors.ButtonsPanelControl.BaseButton).PerformClick()
+                                                clicar(frm, frm.navSalvar)
+                                            End If
+                                        End Sub)
+        Return wn_modelo
+    End Function
+    Private wc_foto As String = ""
+
+    ' A listed colour's photos are linked from its Fotos cell in the product screen (the only route for a colour in
+    ' use in the marketplace): the click opens Link para Fotos, whose validated link the product's Salvar keeps.
+    <Fact>
+    Public Sub Fotos_da_cor_anunciada_pela_celula_do_produto()
+        wc_foto = IO.Path.Combine(IO.Path.GetTempPath(), "foto" & Format(Now, "HHmmssfff") & ".png")
+        Using bmp As New System.Drawing.Bitmap(40, 40)
+            bmp.Save(wc_foto, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim wn_modelo As Integer = anunciar(Sub(frm)
+                                                Dim tabela = todos(frm.GridControl3).OfType(Of DataGridView).First(Function(t) t.Visible)
+                                                Dim wn_coluna As Integer = tabela.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Fotos").Index
+                                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tabela, {New DataGridViewCellMouseEventArgs(wn_coluna, 0, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                                            End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal(wc_foto, consulta("select linkimg01 from modelo_cor_fotos inner join modelo_cor on modelo_cor_fotos.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & wn_modelo).Rows(0)(0).ToString)
+    End Sub
+
     ' A channel included in Canais de Venda (by the VELMEREX user) has no SKU table name, which
     ' Pedidos Marketplace - Loja takes as "items": the screen opens and lists; the orders screen opens
     ' with the shipped way of reading the order id.
