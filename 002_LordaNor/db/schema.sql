@@ -1930,7 +1930,7 @@ GO
 create table mp_modelo (
   codigo int identity(1,1) primary key,
   altura int,
-  atualizado bit,
+  atualizado bit default 0,
   categoria varchar(100),
   categoria1 varchar(70),
   categoria2 varchar(70),

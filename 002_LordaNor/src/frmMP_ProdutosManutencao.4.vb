@@ -113,6 +113,8 @@ Partial Public Class frmMP_ProdutosManutencao
         newRow("cormp") = texto_padrao_mp(cor)
         ' A colour added here is never the default one.
         newRow("padrao") = False
+        ' A colour just added is new stock to the hub: its first send goes with quantity 0 (novoestoque, read as a flag).
+        newRow("novoestoque") = True
         ' Both price columns start from the same sale price. The two copy buttons below can then
         ' overwrite either one independently.
         newRow("preco") = preco

@@ -139,6 +139,29 @@ Public Class MarketplaceConfiguradoTests
         Assert.Equal(wc_foto, consulta("select linkimg01 from modelo_cor_fotos inner join modelo_cor on modelo_cor_fotos.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & wn_modelo).Rows(0)(0).ToString)
     End Sub
 
+    ' A product listed through the product screen is sent to the hub by Comunicação de Produtos: its colour, new to
+    ' the listing, goes as new stock (quantity 0), and the product leaves the pending list.
+    <Fact>
+    Public Sub Produto_anunciado_enviado_pela_comunicacao()
+        VariaveisPublicas.stMarketPlace.clienteid = "cliente"
+        VariaveisPublicas.stMarketPlace.clientsecret = "segredo"
+        VariaveisPublicas.stMarketPlace.apiuser = "usuario"
+        VariaveisPublicas.stMarketPlace.apisecret = "senha"
+        Dim wn_modelo As Integer = anunciar(Sub(frm)
+                                            End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.False(CBool(consulta("select atualizado from mp_modelo where cod_modelo=" & wn_modelo).Rows(0)(0)))
+        pela_ribbon("BarButtonItem134", Sub(f) clicar(f, CType(f, frmMP_ComunicaProduto).navComunicar))
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.True(CBool(consulta("select atualizado from mp_modelo where cod_modelo=" & wn_modelo).Rows(0)(0)))
+        Assert.True(rotinas_plugg.autenticar_pluggto(True, False), "no answer from the marketplace stand-in")
+        Using wc As New Net.WebClient
+            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
+            Dim produto = Newtonsoft.Json.Linq.JObject.Parse(wc.DownloadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/skus/" & wn_modelo))("Product")
+            Assert.Equal(0, CInt(produto("variations")(0)("quantity")))
+        End Using
+    End Sub
+
     ' A channel included in Canais de Venda (by the VELMEREX user) has no SKU table name, which
     ' Pedidos Marketplace - Loja takes as "items": the screen opens and lists; the orders screen opens
     ' with the shipped way of reading the order id.
