@@ -2117,7 +2117,7 @@ create table mp_pedido (
   mov_obs varchar(100),
   mov_status int,
   mov_usuario int,
-  nao_automatizar bit,
+  nao_automatizar bit default 0,
   original_id varchar(100),
   picking_ok bit default 0,
   vlapurarcomissao decimal(18,4),

@@ -206,6 +206,34 @@ Public Class MarketplacePedidosLojaTests
         Assert.True(wl_emitir)
     End Sub
 
+    ' With the advanced marketplace (which Emissão em Lote needs), Corrigir Dados of an order pulled from the hub runs the
+    ' automation once it saves: the order, which the intake leaves with no nao_automatizar flag, is taken as automated.
+    <Fact>
+    Public Sub Pedido_do_hub_corrigido_com_automacao()
+        Dim wc_sku As String = "AU" & Format(Now, "HHmmssfff")
+        novo_produto(wc_sku)
+        consulta("update mp_parametros set mp_avancado=1")
+        VariaveisPublicas.stMarketPlace.marketplaceavancado = True
+        wo_respostas(GetType(frmMP_PedidoValidarDados)) = Sub(f)
+                                                              CType(f, frmMP_PedidoValidarDados).spfibge.EditValue = 3509502
+                                                              CType(f, frmMP_PedidoValidarDados).cmdConfirma.PerformClick()
+                                                          End Sub
+        Dim wn_pedido As Integer
+        Try
+            Using tm = responder_dialogos()
+                wn_pedido = puxar_pedido(pedido_no_hub("AUTO" & wc_sku, wc_sku, ""))
+                focar(wn_pedido)
+                Pedidos.cmdCorrigirDados.PerformClick()
+                esperar(Of frmMP_PedidoValidarDados)()
+                Pedidos.Dispose()
+            End Using
+        Finally
+            VariaveisPublicas.stMarketPlace.marketplaceavancado = False
+        End Try
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal(2, CInt(consulta("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
+    End Sub
+
     ' Puxar Pedido por ID reads the hub's answer for one order, and Etiqueta Postagem then offers the order's label.
     <Fact>
     Public Sub Pedido_puxado_pelo_ID_tem_sua_etiqueta()
