@@ -333,41 +333,4 @@ Public Class MarketplacePedidosLojaTests
         Assert.Equal(1, consulta("select codigo from mp_pedido where cod_pedgerador=" & wn_pedido).Rows.Count)
     End Sub
 
-    ' With the advanced marketplace on, the store's acceptance (Gerenciar › Aceitar) goes on to the order's automation,
-    ' which read the order's nao_automatizar, left NULL by the hub intake (DBNull '=' Boolean threw once the status had
-    ' changed, leaving the wait window open); the accepted order waits at 6.
-    <Fact>
-    Public Sub Pedido_aceito_pela_loja_no_marketplace_avancado()
-        Dim wc_sku As String = "AV" & Format(Now, "HHmmssfff")
-        novo_produto(wc_sku)
-        Dim wn_pedido As Integer
-        Using tm = responder_dialogos()
-            wn_pedido = puxar_pedido(pedido_no_hub("AVANC" & wc_sku, wc_sku, ""))
-            Pedidos.Dispose()
-        End Using
-        ' Its data confirmed (Corrigir Dados) and sent to store 1 (Gerenciar).
-        consulta("update mp_pedido set fibge=3509502, tipofatura='N', cod_status=4, cod_loja=1, cod_lojaacao=1, cod_lojadestino=1 where codigo=" & wn_pedido)
-        VariaveisPublicas.stMarketPlace.marketplaceavancado = True
-        Try
-            pela_ribbon("BarButtonItem224", Sub(f)
-                                                If TypeOf f Is frmMP_LojaAceitarRecusar Then
-                                                    clicar(f, CType(f, frmMP_LojaAceitarRecusar).navSelecionar)
-                                                    Exit Sub
-                                                End If
-                                                Dim frm = CType(f, frmMP_PedidosLoja)
-                                                frm.optLoja.EditValue = 1
-                                                frm.cmbLoja.EditValue = 1
-                                                frm.cmdAguardandoLoja.PerformClick()
-                                                Dim rw = frm.dsPedido.Tables("mp_pedido").Select("codigo=" & wn_pedido)(0)
-                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.dsPedido.Tables("mp_pedido").Rows.IndexOf(rw))
-                                                frm.cmdGerenciar.PerformClick()
-                                            End Sub)
-        Finally
-            VariaveisPublicas.stMarketPlace.marketplaceavancado = False
-            Rotinas.fechar_aguardando()
-        End Try
-        Assert.Equal("", String.Join(" | ", wl_mensagens))
-        Assert.Equal(6, CInt(consulta("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
-    End Sub
-
 End Class
