@@ -1080,7 +1080,7 @@ Partial Module WebServiceLocal
             tbRetorno.Merge(tb)
         Next
         If tbRetorno.Columns.Count = 0 Then
-            tbRetorno = wsb_consulta(wn_registro, "produtos", wc_sql, "pcodigo", 0)
+            tbRetorno = wsb_consulta(wn_registro, "produtos", wc_sql & " and 1=0", "pcodigo", 0)
             If tbRetorno.Columns.Count <> 0 Then tbRetorno.Columns.Add("qtde", GetType(Integer))
         End If
         Return tbRetorno
