@@ -3,38 +3,30 @@ Imports System.Windows.Forms
 Imports LordaNor
 
 Public Class DevolucaoXmlTests
+    Inherits TesteRibbon
     Private ReadOnly wc_mensagens As New List(Of String)
 
     Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        VariaveisPublicas.wc_tipoacesso = "D"
-        VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
-        VariaveisPublicas.stUsuario.codigo = 1
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
     End Sub
-
-    Private Function sql(wc As String) As DataTable
-        Return WebServiceLocal.carrega_cadastro_query(1, wc)
-    End Function
 
     ' An order saved by the hub intake, whose city code no validation confirmed, invoiced and delivered
     ' (its sale note linked, status 19): the return note is issued (code 100), with no city code (0).
     <Fact>
     Public Sub Devolucao_de_pedido_sem_cidade_confirmada_emite_a_nota()
-        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
+        consulta("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
             "values ('LOJA DEVXML', 'LOJA DEVXML LTDA', 1, 700, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
-        Dim wn_loja As Integer = sql("select max(codigo) from loja").Rows(0)(0)
-        sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
+        Dim wn_loja As Integer = consulta("select max(codigo) from loja").Rows(0)(0)
+        consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
             "values (91202, 'DEVOLUCAO XML', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
-        sql("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91202', cfopforaE='91202', tipoitemnfe='F'")
-        sql("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9171, 'CANAL DEVXML', 'canaldevxml', '')")
-        sql("insert into unidade (codigo, descricao) values (9170, 'UN')")
-        sql("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVXML', '61091000', 9170)")
-        sql("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
-        sql("insert into tamanho (descricao, ordem) values ('M', 1)")
-        sql("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), 'DEVXML1')")
-        Dim pai As DataTable = sql("select * from mp_pedido where 1=0")
+        consulta("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91202', cfopforaE='91202', tipoitemnfe='F'")
+        consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9171, 'CANAL DEVXML', 'canaldevxml', '')")
+        consulta("insert into unidade (codigo, descricao) values (9170, 'UN')")
+        consulta("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVXML', '61091000', 9170)")
+        consulta("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
+        consulta("insert into tamanho (descricao, ordem) values ('M', 1)")
+        consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), 'DEVXML1')")
+        Dim pai As DataTable = consulta("select * from mp_pedido where 1=0")
         pai.Rows.Add(pai.NewRow())
         For Each c In {"fcpf:123.456.789-09", "fnome:CLIENTE DEVXML", "fendereco:RUA A", "fnumero:10", "fcomplemento:", "fbairro:CENTRO", "fcidade:SANTOS", "festado:SP", "fcep:11010-000", "cnpj:", "ie:"}
             pai.Rows(0)(c.Split(":"c)(0)) = c.Split(":"c)(1)
@@ -48,8 +40,8 @@ Public Class DevolucaoXmlTests
         Next
         filho.Rows.Add("DEVXML1", "CAMISA", 1, 30)
         Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(2026570, pai, filho, 1, False).Rows(0)("codigo")
-        sql("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 700, 1, '35260111222333000181550010000007001000007000', '" & Format(Today, "yyyy-MM-dd") & "', 30, 3)")
-        sql("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
+        consulta("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 700, 1, '35260111222333000181550010000007001000007000', '" & Format(Today, "yyyy-MM-dd") & "', 30, 3)")
+        consulta("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
 
         Dim tm As New Timer With {.Interval = 100}
         Dim wl_feito As Boolean = False
@@ -86,7 +78,7 @@ Public Class DevolucaoXmlTests
         pedidos.Dispose()
         tm.Dispose()
 
-        Dim nota As DataTable = sql("select codigosefaz, d_cidadeibge from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
+        Dim nota As DataTable = consulta("select codigosefaz, d_cidadeibge from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
         Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
         Assert.Equal(0, CInt(nota.Rows(0)("d_cidadeibge")))
     End Sub
@@ -96,21 +88,21 @@ Public Class DevolucaoXmlTests
     ' marked item is issued (code 100) and the order is partly returned (17).
     <Fact>
     Public Sub Devolucao_parcial_de_um_item_emite_a_nota()
-        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
+        consulta("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
             "values ('LOJA DEVPARC', 'LOJA DEVPARC LTDA', 1, 750, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
-        Dim wn_loja As Integer = sql("select max(codigo) from loja").Rows(0)(0)
-        sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
+        Dim wn_loja As Integer = consulta("select max(codigo) from loja").Rows(0)(0)
+        consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
             "values (91203, 'DEVOLUCAO PARCIAL', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
-        sql("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91203', cfopforaE='91203', tipoitemnfe='F'")
-        sql("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9172, 'CANAL DEVPARC', 'canaldevparc', '')")
-        sql("insert into unidade (codigo, descricao) values (9172, 'UN')")
-        sql("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVPARC', '61091000', 9172)")
-        sql("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
-        sql("insert into tamanho (descricao, ordem) values ('G', 1)")
+        consulta("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91203', cfopforaE='91203', tipoitemnfe='F'")
+        consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9172, 'CANAL DEVPARC', 'canaldevparc', '')")
+        consulta("insert into unidade (codigo, descricao) values (9172, 'UN')")
+        consulta("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVPARC', '61091000', 9172)")
+        consulta("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
+        consulta("insert into tamanho (descricao, ordem) values ('G', 1)")
         For Each wc In {"DEVPAR1", "DEVPAR2"}
-            sql("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), '" & wc & "')")
+            consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), '" & wc & "')")
         Next
-        Dim pai As DataTable = sql("select * from mp_pedido where 1=0")
+        Dim pai As DataTable = consulta("select * from mp_pedido where 1=0")
         pai.Rows.Add(pai.NewRow())
         For Each c In {"fcpf:123.456.789-09", "fnome:CLIENTE DEVPARC", "fendereco:RUA A", "fnumero:10", "fcomplemento:", "fbairro:CENTRO", "fcidade:SANTOS", "festado:SP", "fcep:11010-000", "cnpj:", "ie:"}
             pai.Rows(0)(c.Split(":"c)(0)) = c.Split(":"c)(1)
@@ -125,8 +117,8 @@ Public Class DevolucaoXmlTests
         filho.Rows.Add("DEVPAR1", "CAMISA", 1, 30)
         filho.Rows.Add("DEVPAR2", "CALCA", 1, 40)
         Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(2026570, pai, filho, 1, False).Rows(0)("codigo")
-        sql("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 750, 1, '35260111222333000181550010000007501000007500', '" & Format(Today, "yyyy-MM-dd") & "', 70, 3)")
-        sql("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
+        consulta("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 750, 1, '35260111222333000181550010000007501000007500', '" & Format(Today, "yyyy-MM-dd") & "', 70, 3)")
+        consulta("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
 
         Dim tm As New Timer With {.Interval = 100}
         Dim wl_feito As Boolean = False
@@ -168,9 +160,9 @@ Public Class DevolucaoXmlTests
         pedidos.Dispose()
         tm.Dispose()
 
-        Dim nota As DataTable = sql("select codigosefaz, tot_nota from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
+        Dim nota As DataTable = consulta("select codigosefaz, tot_nota from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
         Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
         Assert.Equal(30D, CDec(nota.Rows(0)("tot_nota")))
-        Assert.Equal(17, CInt(sql("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
+        Assert.Equal(17, CInt(consulta("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
     End Sub
 End Class

@@ -4,19 +4,13 @@ Imports System.Windows.Forms
 Imports LordaNor
 
 Public Class MarketplaceTerceiraRodadaTests
+    Inherits TesteRibbon
     Implements IDisposable
 
     Private Const wn_cfop As Integer = 95103
     Private ReadOnly wc_mensagens As New List(Of String)
 
     Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        VariaveisPublicas.wc_tipoacesso = "D"
-        VariaveisPublicas.wn_wregcliente = 2026570
-        VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
-        VariaveisPublicas.stUsuario.cod_tipo = 1
-        VariaveisPublicas.stUsuario.codigo = 1
-        VariaveisPublicas.wc_cnWebVelmerex = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/admservicenv.asmx"
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
     End Sub
 
@@ -25,10 +19,6 @@ Public Class MarketplaceTerceiraRodadaTests
             frm.Close()
         Next
     End Sub
-
-    Private Function sql(wc As String) As DataTable
-        Return WebServiceLocal.carrega_cadastro_query(1, wc)
-    End Function
 
     ' Answers Sim and Ok, and presses Emitir in the issue screen, which the user then leaves.
     Private Function responder() As Timer
@@ -57,17 +47,17 @@ Public Class MarketplaceTerceiraRodadaTests
     <Fact>
     Public Sub Nota_com_chave_referenciada_digitada_e_emitida()
         ' The issuer and the sale CFOP as their screens save them.
-        sql("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, cidadeibge, estado, ibgeuf, tipologradouro, logradouro, numero, complemento, bairro, cidade, cep, fone, email, chaveacesso, codigoempresa, homologacao) " &
+        consulta("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, cidadeibge, estado, ibgeuf, tipologradouro, logradouro, numero, complemento, bairro, cidade, cep, fone, email, chaveacesso, codigoempresa, homologacao) " &
             "values ('LOJA REF', 'LOJA REF LTDA', 1, 700, 3, '111222333444', '11.222.333/0001-81', 3550308, 'SP', 35, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', '01001-000', '1133334444', '', '', 0, 1)")
-        If sql("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then
-            sql("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, optbasenormalipi, optbasenormalpis, optbasenormalcofins, ibptnormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
+        If consulta("select codigo from nfe_cfop where codigo=" & wn_cfop).Rows.Count = 0 Then
+            consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_icms_cstreducao, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, opticmstabelanormal, optbasenormalipi, optbasenormalpis, optbasenormalcofins, ibptnormal, obs1normal, obs2normal, obs3normal, obs4normal) " &
                 "values (" & wn_cfop & ", 'VENDA REF', 'VENDA DE MERCADORIA', 0, 0, 1, 12, '00', '20', 0, '53', 1, '01', 3, '01', 1, 1, 3, 1, 1, 0, '', '', '', '')")
         End If
-        sql("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
+        consulta("update parametros set descricaoitemnfe=1 where descricaoitemnfe is null")
         VariaveisPublicas.stNFE = New VariaveisPublicas.StructureNFE
         VariaveisPublicas.stNFE.procedencia = "N"
         VariaveisPublicas.stNFE.operacao = "I"
-        VariaveisPublicas.stNFE.codemissor = sql("select max(codigo) from loja").Rows(0)(0)
+        VariaveisPublicas.stNFE.codemissor = consulta("select max(codigo) from loja").Rows(0)(0)
         VariaveisPublicas.stNFE.codcfop = wn_cfop
         Using tm = responder(), frm As New frmNFE_Nota
             frm.Show()
@@ -109,7 +99,7 @@ Public Class MarketplaceTerceiraRodadaTests
             painel.cmdEmitirSEFAZ.PerformClick()
         End Using
         Assert.DoesNotContain("Erro na montagem do XML de envio.", wc_mensagens)
-        Assert.Equal("100", sql("select codigosefaz from nfe_cabec where codigo=" & wn_nota).Rows(0)(0).ToString())
+        Assert.Equal("100", consulta("select codigosefaz from nfe_cabec where codigo=" & wn_nota).Rows(0)(0).ToString())
     End Sub
 
 End Class
