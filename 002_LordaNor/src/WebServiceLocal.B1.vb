@@ -370,11 +370,11 @@ Partial Module WebServiceLocal
                                        End Sub)
     End Function
     ' Shortage report of the models in tbModelo (codigo): tables modelos (per colour; per model when wn_tipo is 2, Agrupar), tamanhos (of each model) and estoque
-    ' (codmodelo, codmodelocor, codtamanho, quantidade) in the store (0 all stores); wn_negativos 0 counts negative stock as zero.
+    ' (codmodelo, codmodelocor, codtamanho, quantidade) in the store (0 all stores); wn_negativos 1 (Ignorar Estoque Negativo: Sim) counts negative stock as zero.
     Public Function frmModelos_CarregaRelatorioFaltasNovo(ByVal wn_registro As Integer, ByVal wn_tipo As Integer, ByVal wn_negativos As Integer, ByVal wn_codloja As Integer, ByVal tbModelo As DataTable) As DataSet
         Dim ds As New DataSet
         Dim wl_agrupar As Boolean = (wn_tipo = 2)
-        Dim wc_qtde As String = If(wn_negativos = 0, "sum(case when estoque.qtde>0 then estoque.qtde else 0 end)", "sum(estoque.qtde)")
+        Dim wc_qtde As String = If(wn_negativos = 1, "sum(case when estoque.qtde>0 then estoque.qtde else 0 end)", "sum(estoque.qtde)")
         Dim wc_consultas() As String = {
             "modelos", "select " & If(wl_agrupar, "distinct modelo.codigo as codmodelo,0 as codmodelocor,'' as cor_aux", "modelo.codigo as codmodelo,modelo_cor.codigo as codmodelocor,modelo_cor.cor_aux") & ",modelo.descricao as descricao_modelo,marca.descricao as descricao_marca,categoria.descricao as descricao_categoria,genero.descricao as descricao_genero from modelo inner join modelo_cor on modelo_cor.cod_modelo=modelo.codigo left join marca on modelo.cod_marca=marca.codigo left join categoria on modelo.cod_categoria=categoria.codigo left join genero on modelo.cod_genero=genero.codigo where modelo.codigo=@pcod_modelo" & If(wl_agrupar, "", " order by modelo_cor.cor_aux"),
             "tamanhos", "select distinct modelo_cor.cod_modelo as codmodelo,tamanho.codigo as codtamanho,tamanho.descricao as descricao_tamanho,tamanho.ordem from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join tamanho on produto.cod_tamanho=tamanho.codigo where modelo_cor.cod_modelo=@pcod_modelo order by tamanho.ordem",
