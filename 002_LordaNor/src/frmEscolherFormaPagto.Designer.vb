@@ -20,6 +20,10 @@ Partial Class frmEscolherFormaPagto
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.lblcalValor = New DevExpress.XtraEditors.LabelControl()
         Me.calValor = New DevExpress.XtraEditors.CalcEdit()
+        Me.lblspinParcelas = New DevExpress.XtraEditors.LabelControl()
+        Me.spinParcelas = New DevExpress.XtraEditors.SpinEdit()
+        Me.lbltxtNSU = New DevExpress.XtraEditors.LabelControl()
+        Me.txtNSU = New DevExpress.XtraEditors.TextEdit()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.coldescricao = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -28,6 +32,8 @@ Partial Class frmEscolherFormaPagto
         Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.spinParcelas.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtNSU.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -48,11 +54,40 @@ Partial Class frmEscolherFormaPagto
         Me.calValor.Properties.DisplayFormat.FormatString = "n2"
         Me.calValor.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         '
+        'lblspinParcelas
+        '
+        Me.lblspinParcelas.Location = New System.Drawing.Point(12, 47)
+        Me.lblspinParcelas.Name = "lblspinParcelas"
+        Me.lblspinParcelas.Text = "Parcelas"
+        '
+        'spinParcelas
+        '
+        Me.spinParcelas.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spinParcelas.Location = New System.Drawing.Point(150, 44)
+        Me.spinParcelas.Name = "spinParcelas"
+        Me.spinParcelas.Properties.MaxValue = New Decimal(New Integer() {12, 0, 0, 0})
+        Me.spinParcelas.Properties.MinValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spinParcelas.Size = New System.Drawing.Size(150, 22)
+        Me.spinParcelas.TabIndex = 2
+        '
+        'lbltxtNSU
+        '
+        Me.lbltxtNSU.Location = New System.Drawing.Point(12, 79)
+        Me.lbltxtNSU.Name = "lbltxtNSU"
+        Me.lbltxtNSU.Text = "NSU"
+        '
+        'txtNSU
+        '
+        Me.txtNSU.Location = New System.Drawing.Point(150, 76)
+        Me.txtNSU.Name = "txtNSU"
+        Me.txtNSU.Size = New System.Drawing.Size(150, 22)
+        Me.txtNSU.TabIndex = 3
+        '
         'PanelControl1
         '
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.Size = New System.Drawing.Size(480, 48)
+        Me.PanelControl1.Size = New System.Drawing.Size(480, 112)
         Me.PanelControl1.TabIndex = 2
         '
         'coldescricao
@@ -103,6 +138,10 @@ Partial Class frmEscolherFormaPagto
         Me.PanelControl2.TabIndex = 3
         Me.PanelControl1.Controls.Add(Me.lblcalValor)
         Me.PanelControl1.Controls.Add(Me.calValor)
+        Me.PanelControl1.Controls.Add(Me.lblspinParcelas)
+        Me.PanelControl1.Controls.Add(Me.spinParcelas)
+        Me.PanelControl1.Controls.Add(Me.lbltxtNSU)
+        Me.PanelControl1.Controls.Add(Me.txtNSU)
         Me.PanelControl2.Controls.Add(Me.cmdCancela)
         Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         '
@@ -110,7 +149,7 @@ Partial Class frmEscolherFormaPagto
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(480, 380)
+        Me.ClientSize = New System.Drawing.Size(480, 444)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.PanelControl1)
         Me.Controls.Add(Me.PanelControl2)
@@ -119,6 +158,8 @@ Partial Class frmEscolherFormaPagto
         Me.Text = "Forma de Pagamento"
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.spinParcelas.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNSU.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -129,6 +170,10 @@ Partial Class frmEscolherFormaPagto
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents lblcalValor As DevExpress.XtraEditors.LabelControl
     Friend WithEvents calValor As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblspinParcelas As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents spinParcelas As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lbltxtNSU As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNSU As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents coldescricao As DevExpress.XtraGrid.Columns.GridColumn

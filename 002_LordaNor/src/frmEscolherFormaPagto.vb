@@ -46,7 +46,8 @@ Public Class frmEscolherFormaPagto
             If tbForma.Columns.Contains("cod_grupo") Then stEscolherForma.cod_grupo = .Item("cod_grupo")
         End With
         stEscolherForma.valor = calValor.Value
-        stEscolherForma.parcelas = 1
+        stEscolherForma.parcelas = spinParcelas.Value
+        stEscolherForma.NSU = Trim(txtNSU.Text)
         stEscolherForma.confirma = True
         Me.Dispose()
     End Sub

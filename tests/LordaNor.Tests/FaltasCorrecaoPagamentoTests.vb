@@ -24,6 +24,46 @@ Public Class FaltasCorrecaoPagamentoTests
         Return sql("select max(codigo) from " & wc_tabela)
     End Function
 
+    Private Sub nav(frm As Object, wc_item As String)
+        frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+    End Sub
+
+    ' A payment form saved as Formas de Pagamento saves it (group 1 cash, 3 credit card; administrator 4 GetNet).
+    Private Function forma(wc_nome As String, wn_grupo As Integer, wn_adm As Integer) As Integer
+        Dim tbLojas As New DataTable("lojas")
+        tbLojas.Columns.Add("codigo", GetType(Integer))
+        WebServiceLocal.frmVendaPagtoManutencao_GravaINovo(1, wc_nome, "", wn_grupo, tbLojas, "S", "", 0, False, "", False, wn_adm, 0)
+        Return sql("select max(codigo) from venda_pagto")
+    End Function
+
+    ' A GetNet credit card form, its instalments 1 to wn_parcelas at 3 % every 30 days as Configurar Conciliação › Taxas Gerais
+    ' saves them.
+    Private Function cartao(wc_nome As String, wn_parcelas As Integer) As Integer
+        Dim wn_forma As Integer = forma(wc_nome, 3, 4)
+        Dim tbParcelas As New DataTable("parcelas")
+        tbParcelas.Columns.Add("qtdparcelas", GetType(Integer))
+        tbParcelas.Columns.Add("taxa", GetType(Single))
+        tbParcelas.Columns.Add("antecipar", GetType(Boolean))
+        For i As Integer = 1 To wn_parcelas
+            tbParcelas.Rows.Add(i, 3, False)
+        Next
+        Assert.True(WebServiceLocal.frmVendaPagtoParcelas_Grava(1, wn_forma, True, 30, tbParcelas).Rows(0)("vf"))
+        Return wn_forma
+    End Function
+
+    ' A store of its own with one sale of wn_valor on wd_dia, paid in cash as the point-of-sale writes it; returns the sale.
+    Private wn_loja As Integer
+    Private Function venda_em_dinheiro(wd_dia As Date, wn_valor As Decimal) As Integer
+        Dim wc As String = Format(Now, "HHmmssff")
+        wn_loja = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", "PAG " & wc)
+        Dim wn_dinheiro As Integer = forma("DIN " & wc, 1, 0)
+        Dim wn_venda As Integer = novo("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, bccomissao) values (@p0, 1, 1, @p1, '10:00', 'CAIXA01', @p2, 0, @p2)", "venda_cabec",
+                                       wn_loja, wd_dia, wn_valor)
+        sql("insert into venda_financeiro (cod_origem, cod_tipo, cod_pagto, valor, parcelas, data, cod_loja, nsu, cod_statusconcilia) values (@p0, 1, @p1, @p2, 1, @p3, @p4, '', 1)",
+            wn_venda, wn_dinheiro, wn_valor, wd_dia, wn_loja)
+        Return wn_venda
+    End Function
+
     ' Ignorar Estoque Negativo = Sim: the colour at -2 counts as 0, so the total is the other colour's 5 (3 with Não).
     <Fact>
     Public Sub Faltas_ignorando_estoque_negativo_conta_o_negativo_como_zero()
@@ -53,6 +93,36 @@ Public Class FaltasCorrecaoPagamentoTests
                                         End Sub)
         Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
         Assert.Equal("Quantidade Total: 5", wc_total)
+    End Sub
+
+    ' Lançamentos não Conciliados › Corrigir: the cash payment given in the dialog as a card of 2 instalments with its NSU keeps both,
+    ' and its instalments carry the NSU that Associar NSU and the file's pairing compare.
+    <Fact>
+    Public Sub Correcao_nao_conciliada_grava_as_parcelas_e_o_nsu_do_dialogo()
+        Dim wd_dia As New Date(2035, 4, 10)
+        Dim wn_venda As Integer = venda_em_dinheiro(wd_dia, 600)
+        Dim wn_cartao As Integer = cartao("GETNET NC " & Format(Now, "HHmmssff"), 2)
+        pela_ribbon("BarButtonItem91", Sub(f)
+                                           If TypeOf f Is frmCO_NaoConciliados Then
+                                               Dim frm = CType(f, frmCO_NaoConciliados)
+                                               frm.dtInicio.DateTime = wd_dia : frm.cmbLoja.EditValue = wn_loja
+                                               frm.SimpleButton5.PerformClick()
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(0)
+                                               nav(frm, "navCorrigir")
+                                           ElseIf TypeOf f Is frmCO_EscolherFormaPagto Then
+                                               Dim frm = CType(f, frmCO_EscolherFormaPagto)
+                                               Dim tb As DataTable = frm.GridControl1.DataSource
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(tb.Rows.IndexOf(tb.Select("codigo=" & wn_cartao)(0)))
+                                               frm.spinParcelas.Value = 2
+                                               frm.txtNSU.Text = "420002"
+                                               frm.cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        With consulta("select parcelas, nsu from venda_financeiro where cod_tipo=1 and cod_origem=" & wn_venda).Rows(0)
+            Assert.Equal("2 420002", .Item("parcelas") & " " & .Item("nsu"))
+        End With
+        Assert.Equal(2, CInt(sql("select count(*) from venda_parcelas inner join venda_financeiro on venda_financeiro.codigo=venda_parcelas.cod_financeiro where venda_financeiro.cod_origem=@p0 and venda_parcelas.nsu='420002'", wn_venda)))
     End Sub
 
 End Class
