@@ -3432,7 +3432,7 @@ create table venda_financeiro (
   cod_movimento int,
   cod_origem int,
   cod_pagto int,
-  cod_statusconcilia int,
+  cod_statusconcilia int default 1,
   cod_tipo int,
   data datetime,
   mediarecebimento decimal(18,4),
@@ -3513,7 +3513,7 @@ create table venda_pagto (
   valor_total decimal(18,4),
   valor_totaldesconto decimal(18,4),
   ativo bit default 1,
-  tabeladiferenciada int
+  tabeladiferenciada int default 0
 )
 GO
 create table venda_pagto_atualiza (

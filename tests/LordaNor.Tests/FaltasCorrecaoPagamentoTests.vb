@@ -125,4 +125,40 @@ Public Class FaltasCorrecaoPagamentoTests
         Assert.Equal(2, CInt(sql("select count(*) from venda_parcelas inner join venda_financeiro on venda_financeiro.codigo=venda_parcelas.cod_financeiro where venda_financeiro.cod_origem=@p0 and venda_parcelas.nsu='420002'", wn_venda)))
     End Sub
 
+    ' Operações de Venda › Detalhes › Corrigir: the cash sale paid again with a card form of the screens (instalment rates on,
+    ' no special due-date table) in 3 instalments saves, and the card payment stays to be reconciled (status 1).
+    <Fact>
+    Public Sub Correcao_da_venda_para_cartao_em_3_parcelas_fica_a_conciliar()
+        Dim wd_dia As New Date(2035, 4, 11)
+        Dim wn_venda As Integer = venda_em_dinheiro(wd_dia, 450)
+        Dim wn_cartao As Integer = cartao("GETNET OV " & Format(Now, "HHmmssff"), 3)
+        pela_ribbon("BarButtonItem51", Sub(f)
+                                           If TypeOf f Is frmOperacoesVenda Then
+                                               Dim frm = CType(f, frmOperacoesVenda)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.LookUpEdit2.EditValue = wn_loja
+                                               frm.SimpleButton5.PerformClick()
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(0)
+                                               nav(frm, "navDetalhes")
+                                           ElseIf TypeOf f Is frmListagemCaixaDetalheVenda Then
+                                               nav(f, "navCorrigir")
+                                           ElseIf TypeOf f Is frmMovimentoFinanceiroCorrigir Then
+                                               CType(f, frmMovimentoFinanceiroCorrigir).SimpleButton2.PerformClick()
+                                               CType(f, frmMovimentoFinanceiroCorrigir).cmdConfirma.PerformClick()
+                                           ElseIf TypeOf f Is frmEscolherFormaPagto Then
+                                               Dim frm = CType(f, frmEscolherFormaPagto)
+                                               Dim tb As DataTable = frm.GridControl1.DataSource
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(tb.Rows.IndexOf(tb.Select("codigo=" & wn_cartao)(0)))
+                                               frm.spinParcelas.Value = 3
+                                               frm.txtNSU.Text = "420003"
+                                               frm.cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.Equal("Pagamento corrigido com sucesso.", String.Join(";", wl_mensagens))
+        With consulta("select cod_pagto, parcelas, nsu, cod_statusconcilia from venda_financeiro where cod_tipo=1 and cod_origem=" & wn_venda).Rows(0)
+            Assert.Equal(wn_cartao & " 3 420003 1", .Item("cod_pagto") & " " & .Item("parcelas") & " " & .Item("nsu") & " " & .Item("cod_statusconcilia"))
+        End With
+        Assert.Equal(3, CInt(sql("select count(*) from venda_parcelas where cod_venda=@p0", wn_venda)))
+    End Sub
+
 End Class
