@@ -2929,10 +2929,10 @@ create table produto (
   cod_modelocor int,
   cod_tamanho int,
   codbarras varchar(100),
-  codean varchar(20),
-  codproprio varchar(20),
+  codean varchar(20) default '',
+  codproprio varchar(20) default '',
   estoquemp int default 0,
-  sku varchar(100)
+  sku varchar(100) default ''
 )
 GO
 create table produto_atualiza (

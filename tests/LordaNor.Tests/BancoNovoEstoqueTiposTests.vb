@@ -1,0 +1,64 @@
+' A new database (fourth round): the product codes a model's products start with, the reading layout Carregar Arquivo
+' reads, and the pay item and occurrence types no screen writes, reached from the main window's ribbon.
+Imports System.Windows.Forms
+Imports LordaNor
+
+Public Class BancoNovoEstoqueTiposTests
+    Inherits TesteRibbon
+
+    Private Function primeiro(wc_tabela As String) As Object
+        If consulta("select count(*) as n from " & wc_tabela).Rows(0)("n") = 0 Then consulta("insert into " & wc_tabela & " (descricao) values ('BASICO')")
+        Return consulta("select min(codigo) as c from " & wc_tabela).Rows(0)("c")
+    End Function
+
+    ' A default: a product made by the model screen gets its EAN and its old code from Atribuir EAN and Atribuir
+    ' Código Antigo, which compare the codes typed with the codes loaded.
+    <Fact>
+    Public Sub Produto_do_modelo_recebe_EAN_e_codigo_antigo()
+        If consulta("select count(*) as n from fornecedor").Rows(0)("n") = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN CODIGOS', 'FORN CODIGOS')")
+        If consulta("select count(*) as n from unidade").Rows(0)("n") = 0 Then consulta("insert into unidade (codigo, descricao) values (1, 'PAR')")
+        Dim wc_sufixo As String = Format(Now, "HHmmssfff")
+        Dim wc_ean As String = "789" & wc_sufixo & "1"
+        Dim wn_tamanho As Integer = primeiro("tamanho")
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                Dim frm = CType(f, frmModelos)
+                                                frm.cmdNovoProduto.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdAtribuirEAN.PerformClick()
+                                                frm.cmdAtribuirCodigoProprio.PerformClick()
+                                            ElseIf TypeOf f Is frmTamanhoEscolher Then
+                                                Dim rw As DataRow = VariaveisPublicas.tbTamanhoAux.NewRow
+                                                rw("codigo") = wn_tamanho
+                                                rw("descricao") = "UNICO"
+                                                rw("ordem") = 1
+                                                VariaveisPublicas.tbTamanhoAux.Rows.Add(rw)
+                                            ElseIf TypeOf f Is frmProduto Then
+                                                Dim frm = CType(f, frmProduto)
+                                                frm.TextEdit1.Text = "MODELO CODIGOS " & wc_sufixo
+                                                escolher(frm.LookUpEdit1, primeiro("marca"))
+                                                escolher(frm.LookUpEdit2, primeiro("grupo"))
+                                                escolher(frm.LookUpEdit3, primeiro("genero"))
+                                                escolher(frm.LookUpEdit6, primeiro("categoria"))
+                                                frm.cmbCor.EditValue = primeiro("cor")
+                                                frm.txtCor.Text = "PRETO"
+                                                frm.SimpleButton3.PerformClick()
+                                                frm.SimpleButton4.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            ElseIf TypeOf f Is frmAtribuirEAN Then
+                                                Dim frm = CType(f, frmAtribuirEAN)
+                                                frm.txtEAN.Text = wc_ean
+                                                frm.SimpleButton3.PerformClick()
+                                                frm.SimpleButton1.PerformClick()
+                                            ElseIf TypeOf f Is frmAtribuirCodProprio Then
+                                                Dim frm = CType(f, frmAtribuirCodProprio)
+                                                frm.GridView1.SetRowCellValue(0, "codproprio", wc_sufixo)
+                                                frm.SimpleButton1.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Dim r As DataRow = consulta("select codean, codproprio from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & stProduto.cod_modelo).Rows(0)
+        Assert.Equal(wc_ean & "/" & wc_sufixo, r("codean").ToString & "/" & r("codproprio").ToString)
+    End Sub
+
+End Class
