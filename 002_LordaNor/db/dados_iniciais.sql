@@ -354,6 +354,8 @@ insert into co_tolerancia (codigo,valor,dias,valor02,dias02,valor03,dias03) valu
 GO
 insert into defeito_texto (codigo,texto) values (1,'')
 GO
+insert into inventario_config (campo_inicio,codigo_pinicial,codigo_tamanho,qtde_pinicial,qtde_tamanho,separador,tamanho_linha,tipo_leitura) values (0,0,0,0,0,'',0,0)
+GO
 insert into cred_parametros (acordodeacordo,alteravalorcaixa,alteravalormargem,alteravencecaixa,alteravencemargem,diasvalidadecel,facordoparcelado,fatrasoaberto,fidade,fimpautorizacao,fimpcarne,fimpcontrato,fmaioratraso,fmediaatraso,frenda,fvendeemacordo,imppagtolojaseparado,limite1c,limite1s,limite2c,limite2s,limitealteravencimento,maxparcela,maxvalor,minparcela,minvalor,modeloautorizacao,modeloautorizacaoa,modelocarne,modelocarnea,modelocontrato,modelocontratoa,modeloquitacaoa,tipoanalisecliente,tipocalculo,usarpreanalise,vacordoparcelado,validacaocelativa,validadeconsulta,vatrasoaberto,vidade,vldiasmulta,vliniciocontagem,vlmulta,vmaioratraso,vmediaatraso,vrenda,controlecheque)
 values (0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0)
 GO

@@ -61,4 +61,45 @@ Public Class BancoNovoEstoqueTiposTests
         Assert.Equal(wc_ean & "/" & wc_sufixo, r("codean").ToString & "/" & r("codproprio").ToString)
     End Sub
 
+    ' A start row: Inventários › Inventário Geral › Carregar Arquivo reads the layout's one row, takes a code;quantity
+    ' file and finds the product by its code.
+    <Fact>
+    Public Sub Carregar_arquivo_le_a_contagem()
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO LOTE', " & primeiro("marca") & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ")")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux) values ((select max(codigo) from modelo), " & primeiro("cor") & ", 'AZUL')")
+        Dim wc_barras As String = "9" & Format(Now, "HHmmssfff")
+        consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), " & primeiro("tamanho") & ", '" & wc_barras & "')")
+        Dim wn_produto As Integer = consulta("select max(codigo) as c from produto").Rows(0)("c")
+        Dim wc_arquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "LOTE" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".TXT")
+        IO.File.WriteAllText(wc_arquivo, wc_barras & ";3" & vbCrLf)
+        Dim wc_lido As String = ""
+        Dim wc_pasta = Environment.CurrentDirectory
+        pela_ribbon("BarButtonItem34", Sub(f)
+                                           If TypeOf f Is frmInventarios Then
+                                               CType(f, frmInventarios).cmdNovoInventarioGeral.PerformClick()
+                                           ElseIf TypeOf f Is frmLojasSelecionar Then
+                                               Dim frm = CType(f, frmLojasSelecionar)
+                                               frm.GridView1.FocusedRowHandle = frm.tbLoja.Rows.IndexOf(frm.tbLoja.Select("codigo=1")(0))
+                                               clicar(f, frm.navSelecionar)
+                                           ElseIf TypeOf f Is frmInventario Then
+                                               Dim frm = CType(f, frmInventario)
+                                               frm.cmdCarregarArquivo.PerformClick()
+                                               For Each dr As DataRow In frm.DsInventario.leitura.Rows
+                                                   wc_lido &= dr("cod_produto").ToString & ":" & dr("qtde").ToString & ";"
+                                               Next
+                                           ElseIf TypeOf f Is frmCarregaLote Then
+                                               Dim frm = CType(f, frmCarregaLote)
+                                               escolher(frm.RadioGroup2, 1)
+                                               escolher(frm.TextEdit1, ";")
+                                               escolher(frm.RadioGroup1, 0)
+                                               frm.cmdConfirma.PerformClick()
+                                           Else
+                                               abrir_arquivo(f, wc_arquivo)
+                                           End If
+                                       End Sub)
+        Environment.CurrentDirectory = wc_pasta
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(wn_produto & ":3;", wc_lido)
+    End Sub
+
 End Class
