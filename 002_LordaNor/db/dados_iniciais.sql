@@ -230,6 +230,8 @@ insert into func_tipo (codigo,descricao) values (1,'GERAL')
 GO
 insert into func_tipoocorrencia (codigo,descricao) values (1,'GERAL')
 GO
+insert into func_tipopd (codigo,descricao) values (1,'GERAL')
+GO
 -- The seller function that Cadastro de Funções keeps unchanged (no screen writes vendedor): its employees are linked to a seller.
 insert into func_funcao (descricao,vendedor) values ('VENDEDOR',1)
 GO
@@ -275,6 +277,11 @@ GO
 insert into comprador (descricao) values ('GERAL')
 GO
 insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)
+GO
+-- Dar Andamento takes forward only a type with novadata (a new contact date); atualiza sets the customer's last contact. Types 2 and 3 are the negativation's.
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (4,0,'NOVA DATA',1)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (5,1,'ATUALIZA',0)
 GO
 -- Credit status codes as the credit screens and services set them.
 insert into cred_status (codigo,descricao) values (1,'PENDENTE')

@@ -808,7 +808,8 @@ create table cred_chamado (
   codusuario int,
   datacadastro date,
   datacontato date,
-  descricao varchar(100)
+  descricao varchar(100),
+  hrcadastro datetime default getdate()
 )
 GO
 create table cred_contrato (
@@ -1395,7 +1396,8 @@ create table func_pd (
   descricao varchar(100),
   lojavisualiza bit,
   pd varchar(100),
-  idfolha int
+  idfolha int,
+  idpd varchar(100) default ''
 )
 GO
 create table func_pdfuncionario (

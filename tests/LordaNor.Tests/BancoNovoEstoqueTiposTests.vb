@@ -102,4 +102,43 @@ Public Class BancoNovoEstoqueTiposTests
         Assert.Equal(wn_produto & ":3;", wc_lido)
     End Sub
 
+    ' Start rows (with the columns their screens then read): Proventos e Descontos › Incluir makes a pay item of the
+    ' type it proposes; Administração de Ocorrências › Dar Andamento takes forward an occurrence of a type that takes a
+    ' new contact date.
+    <Fact>
+    Public Sub Verba_incluida_e_ocorrencia_com_andamento()
+        consulta("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO VERBA', 1, (select isnull(max(ordem),0)+1 from cp_grupo))")
+        consulta("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB VERBA', (select max(codigo) from cp_grupo), 1, 0, 0)")
+        Dim wc_verba As String = "VERBA " & Format(Now, "HHmmssfff")
+        pela_ribbon("BarButtonItem209", Sub(f)
+                                            If TypeOf f Is frmCadastroPD Then
+                                                clicar(f, CType(f, frmCadastroPD).navIncluir)
+                                            ElseIf TypeOf f Is frmCadastroPDManutencao Then
+                                                CType(f, frmCadastroPDManutencao).txtDescricao.Text = wc_verba
+                                                CType(f, frmCadastroPDManutencao).cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(1, CInt(consulta("select cod_tipopd from func_pd where descricao='" & wc_verba & "'").Rows(0)(0)))
+
+        Dim wn_tipo As Integer = consulta("select codigo from cred_tipochamado where novadata=1").Rows(0)(0)
+        consulta("insert into clientes (nome) values ('CLIENTE ANDAMENTO')")
+        Dim wn_cliente As Integer = consulta("select max(codigo) as c from clientes").Rows(0)("c")
+        consulta("insert into cred_chamado (codcli, codtipo, codstatus, codusuario, datacadastro, datacontato, descricao) values (" & wn_cliente & ", " & wn_tipo & ", 0, 1, getdate(), getdate(), 'PRIMEIRO CONTATO')")
+        Dim wn_chamado As Integer = consulta("select max(codigo) as c from cred_chamado").Rows(0)("c")
+        pela_ribbon("BarButtonItem3", Sub(f)
+                                          If TypeOf f Is frmChamadoAdm Then
+                                              Dim frm = CType(f, frmChamadoAdm)
+                                              frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbChamado.Rows.IndexOf(frm.tbChamado.Select("codigo=" & wn_chamado)(0)))
+                                              clicar(frm, frm.navIncluir)
+                                          ElseIf TypeOf f Is frmChamadoIncluir Then
+                                              CType(f, frmChamadoIncluir).txtObs.Text = "SEGUNDO CONTATO"
+                                              CType(f, frmChamadoIncluir).cmdConfirma.PerformClick()
+                                          End If
+                                      End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(1, CInt(consulta("select codstatus from cred_chamado where codigo=" & wn_chamado).Rows(0)(0)))
+        Assert.Equal(wn_tipo, CInt(consulta("select codtipo from cred_chamado where codcli=" & wn_cliente & " and descricao='SEGUNDO CONTATO'").Rows(0)(0)))
+    End Sub
+
 End Class
