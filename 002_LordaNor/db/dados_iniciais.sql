@@ -230,6 +230,8 @@ insert into func_tipo (codigo,descricao) values (1,'GERAL')
 GO
 insert into func_tipoocorrencia (codigo,descricao) values (1,'GERAL')
 GO
+insert into func_tipopd (codigo,descricao) values (1,'GERAL')
+GO
 -- The seller function that Cadastro de Funções keeps unchanged (no screen writes vendedor): its employees are linked to a seller.
 insert into func_funcao (descricao,vendedor) values ('VENDEDOR',1)
 GO
@@ -275,6 +277,11 @@ GO
 insert into comprador (descricao) values ('GERAL')
 GO
 insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)
+GO
+-- Dar Andamento takes forward only a type with novadata (a new contact date); atualiza sets the customer's last contact. Types 2 and 3 are the negativation's.
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (4,0,'NOVA DATA',1)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (5,1,'ATUALIZA',0)
 GO
 -- Credit status codes as the credit screens and services set them.
 insert into cred_status (codigo,descricao) values (1,'PENDENTE')
@@ -353,6 +360,8 @@ GO
 insert into co_tolerancia (codigo,valor,dias,valor02,dias02,valor03,dias03) values (1,0.05,2,0.05,2,0.05,2)
 GO
 insert into defeito_texto (codigo,texto) values (1,'')
+GO
+insert into inventario_config (campo_inicio,codigo_pinicial,codigo_tamanho,qtde_pinicial,qtde_tamanho,separador,tamanho_linha,tipo_leitura) values (0,0,0,0,0,'',0,0)
 GO
 insert into cred_parametros (acordodeacordo,alteravalorcaixa,alteravalormargem,alteravencecaixa,alteravencemargem,diasvalidadecel,facordoparcelado,fatrasoaberto,fidade,fimpautorizacao,fimpcarne,fimpcontrato,fmaioratraso,fmediaatraso,frenda,fvendeemacordo,imppagtolojaseparado,limite1c,limite1s,limite2c,limite2s,limitealteravencimento,maxparcela,maxvalor,minparcela,minvalor,modeloautorizacao,modeloautorizacaoa,modelocarne,modelocarnea,modelocontrato,modelocontratoa,modeloquitacaoa,tipoanalisecliente,tipocalculo,usarpreanalise,vacordoparcelado,validacaocelativa,validadeconsulta,vatrasoaberto,vidade,vldiasmulta,vliniciocontagem,vlmulta,vmaioratraso,vmediaatraso,vrenda,controlecheque)
 values (0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0)
