@@ -1402,7 +1402,7 @@ create table func_pd (
 GO
 create table func_pdfuncionario (
   anoref int,
-  chave int,
+  chave int identity(1,1),
   cod_lojalanca int,
   cod_pd int,
   codcancela varchar(100),

@@ -172,7 +172,7 @@ Public Class frmPD_FuncionarioManutencao
                     exibir_aguardando()
                     ' wn_chave is 0 only on insert.
                     If wn_chave = 0 Then
-                        tb = WebServiceLocal.atualizar_tabelas_padrao(wn_wregcliente, tbTABELAS, tbCAMPOS, "func_pd", "codigo", wn_chave)
+                        tb = WebServiceLocal.atualizar_tabelas_padrao(wn_wregcliente, tbTABELAS, tbCAMPOS, "func_pdfuncionario", "chave", wn_chave)
                     Else
                         tb = WebServiceLocal.frmFundPD_Alterar_Verba_CPnota(wn_wregcliente, wn_chave, LookUpEdit2.EditValue, dtEmissao.DateTime, dtVencimento.DateTime, calValor.Value, MemoEdit2.Text, wn_CodCPNota, wn_Codgrupo, wn_CodSubgrupo, wn_Codlocal, wn_Codformapagto)
                     End If
@@ -190,7 +190,7 @@ Public Class frmPD_FuncionarioManutencao
                     WS = criar_obj_web(0)
 
                     If wn_chave = 0 Then
-                        tb = WS.atualizar_tabelas_padrao(wn_wregcliente, tbTABELAS, tbCAMPOS, "func_pd", "codigo", wn_chave)
+                        tb = WS.atualizar_tabelas_padrao(wn_wregcliente, tbTABELAS, tbCAMPOS, "func_pdfuncionario", "chave", wn_chave)
                     Else
                         tb = WS.frmFundPD_Alterar_Verba_CPnota(wn_wregcliente, wn_chave, LookUpEdit2.EditValue, dtEmissao.DateTime, dtVencimento.DateTime, calValor.Value, MemoEdit2.Text, wn_CodCPNota, wn_Codgrupo, wn_CodSubgrupo, wn_Codlocal, wn_Codformapagto)
                     End If

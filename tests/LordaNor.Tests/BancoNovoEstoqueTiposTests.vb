@@ -141,4 +141,37 @@ Public Class BancoNovoEstoqueTiposTests
         Assert.Equal(wn_tipo, CInt(consulta("select codtipo from cred_chamado where codcli=" & wn_cliente & " and descricao='SEGUNDO CONTATO'").Rows(0)(0)))
     End Sub
 
+    ' An identity: an employee's pay item, given through Proventos/Descontos › Incluir, is altered by its key (chave).
+    <Fact>
+    Public Sub Verba_do_funcionario_incluida_e_alterada()
+        Dim wc_nome As String = "FUNC VERBA " & Format(Now, "HHmmssfff")
+        consulta("insert into func_pd (descricao, pd, cod_tipopd) values ('" & wc_nome & "', 'P', 1)")
+        consulta("insert into func_cadastro (nome, cod_lojatrabalho, cod_lojaregistro, cod_status, cod_tipo, salario) values ('" & wc_nome & "', 1, 1, 1, 1, 1500)")
+        Dim wn_func As Integer = consulta("select max(codigo) as c from func_cadastro").Rows(0)("c")
+        Dim wn_valor As Integer = 150
+        pela_ribbon("BarButtonItem201", Sub(f)
+                                            If TypeOf f Is frmCadastroFuncionarios Then
+                                                Dim frm = CType(f, frmCadastroFuncionarios)
+                                                frm.radioStatus.EditValue = 2
+                                                frm.txtNome.Text = wc_nome
+                                                frm.SimpleButton5.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdPD.PerformClick()
+                                            ElseIf TypeOf f Is frmPD_Funcionario Then
+                                                Dim frm = CType(f, frmPD_Funcionario)
+                                                clicar(frm, frm.navIncluir)
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                wn_valor = 200
+                                                clicar(frm, frm.navAlterar)
+                                            ElseIf TypeOf f Is frmPD_FuncionarioManutencao Then
+                                                Dim frm = CType(f, frmPD_FuncionarioManutencao)
+                                                frm.LookUpEdit2.EditValue = consulta("select codigo from func_pd where descricao='" & wc_nome & "'").Rows(0)(0)
+                                                frm.calValor.Value = wn_valor
+                                                frm.cmdConfirma.PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.Equal(200, CInt(consulta("select valor from func_pdfuncionario where codfunc=" & wn_func).Rows(0)(0)))
+    End Sub
+
 End Class
