@@ -173,6 +173,8 @@ Partial Public Class frmNFE_Nota
                 ' ICMS base: the net price less the % reduction.
                 rw("baseicmsunitario") = Math.Round(wn_liquido * (100 - rw("reducaobase")) / 100, 4)
                 rw("baseicmstotal") = Math.Round(rw("baseicmsunitario") * wn_qtd, 2)
+                ' The note's freight joins the ICMS base of the first item only (less its % reduction), as frmMP_EmitirNFE does.
+                If rw Is DsNFE.nfe_itens.Rows(0) Then rw("baseicmstotal") += Math.Round(nulo_zero(dsNota.Tables("nfe_cabec").Rows(0)("tot_frete")) * (100 - rw("reducaobase")) / 100, 2)
                 rw("P_icms_aliquota") = If(wl_semaliquotaicms, 0, valor_item(rw, "P_icms_aliquota"))
                 If rw("reducaobase") <> 0 And Trim(cf(wc_prefixo & "icms_cstreducao") & "") <> "" Then
                     rw("P_icms_cst") = cf(wc_prefixo & "icms_cstreducao")

@@ -128,10 +128,10 @@ Public Class NFENotaTests
                 Assert.True(frm.consiste_campos())
                 Assert.True(frm.acerta_valores())
                 Dim rw As DataRow = frm.DsNFE.nfe_itens.Rows(0)
-                ' 25 less 40% gives a base of 15 a unit, 60 for four; ICMS 18% of it.
+                ' 25 less 40% gives a base of 15 a unit, 60 for four, and the freight 15 less 40% adds 9; ICMS 18% of it.
                 Assert.Equal(15D, CDec(rw("baseicmsunitario")))
-                Assert.Equal(60D, CDec(rw("baseicmstotal")))
-                Assert.Equal(10.8D, CDec(rw("P_icms_valor")))
+                Assert.Equal(69D, CDec(rw("baseicmstotal")))
+                Assert.Equal(12.42D, CDec(rw("P_icms_valor")))
                 Assert.Equal("20", rw("P_icms_cst"))
                 Assert.True(frm.transfere_itens())
             End Using
