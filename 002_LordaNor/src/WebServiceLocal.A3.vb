@@ -123,7 +123,7 @@ Partial Module WebServiceLocal
                            ",marca.descricao as marca_descricao,modelo.descricao as modelo_descricao,grupo.descricao as grupo_descricao,genero.descricao as genero_descricao,categoria.descricao as categoria_descricao" &
                            ",modelo.codigo as codigo_modelo,modelo.cod_marca,modelo.cod_grupo,modelo.cod_genero,modelo.cod_categoria,CAST(0 AS int) as unb_qtdevenda,cast(0 as decimal(18,2)) as unb_valorvenda,cast(0 as decimal(18,2)) as unb_valorcusto" &
                            ",CAST(0 AS int) as unb_qtdrecebe,CAST(0 AS int) as unb_qtdreceber,cast(null as date) as unb_datareceber,cast(0 as decimal(18,2)) as unb_precovenda,CAST(0 AS int) as unb_diasesgotar" &
-                           ",cast(0 as decimal(18,2)) as unb_giro,cast(0 as decimal(18,2)) as unb_giro2,cast(0 as decimal(18,2)) as unb_gmroi" &
+                           ",cast(0 as decimal(18,2)) as unb_giro,cast(0 as decimal(18,2)) as unb_giro2,cast(0 as decimal(18,2)) as unb_gmroi,cast(0 as decimal(18,2)) as unb_novoprecovenda" &
                            " from modelo_cor inner join modelo on modelo_cor.cod_modelo=modelo.codigo inner join marca on modelo.cod_marca=marca.codigo left join grupo on modelo.cod_grupo=grupo.codigo" &
                            " left join genero on modelo.cod_genero=genero.codigo left join categoria on modelo.cod_categoria=categoria.codigo left join produto on produto.cod_modelocor=modelo_cor.codigo" &
                            " left join estoque on estoque.cod_produto=produto.codigo" & wc_lojas &

@@ -1005,9 +1005,13 @@ Partial Class frmCR_Estoque
         '
         'GridColumn27
         '
-        Me.GridColumn27.Caption = ""
+        Me.GridColumn27.Caption = "Novo Preço de Venda"
+        Me.GridColumn27.DisplayFormat.FormatString = "n2"
+        Me.GridColumn27.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn27.FieldName = "unb_novoprecovenda"
         Me.GridColumn27.Name = "GridColumn27"
-        Me.GridColumn27.OptionsColumn.AllowEdit = False
+        Me.GridColumn27.Visible = True
+        Me.GridColumn27.VisibleIndex = 15
         '
         'GridColumn28
         '
