@@ -82,6 +82,28 @@ Partial Class frmCR_AgrupadoVendedor
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemLookUpEdit2, Me.RepositoryItemLookUpEdit5})
+        '
+        'RepositoryItemLookUpEdit1
+        '
+        Me.RepositoryItemLookUpEdit1.DataSource = Me.VendedorBindingSource
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        '
+        'RepositoryItemLookUpEdit2
+        '
+        Me.RepositoryItemLookUpEdit2.DataSource = Me.VendedortipoBindingSource
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit2.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
+        '
+        'RepositoryItemLookUpEdit5
+        '
+        Me.RepositoryItemLookUpEdit5.DataSource = Me.LojaBindingSource
+        Me.RepositoryItemLookUpEdit5.DisplayMember = "fantasia"
+        Me.RepositoryItemLookUpEdit5.ValueMember = "codigo"
+        Me.RepositoryItemLookUpEdit5.Name = "RepositoryItemLookUpEdit5"
         '
         'GridView1
         '
@@ -92,12 +114,13 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'colcod_loja
         '
-        Me.colcod_loja.Caption = "Cod loja"
+        Me.colcod_loja.Caption = "Loja"
+        Me.colcod_loja.ColumnEdit = Me.RepositoryItemLookUpEdit5
         Me.colcod_loja.FieldName = "cod_loja"
         Me.colcod_loja.Name = "colcod_loja"
         Me.colcod_loja.OptionsColumn.AllowEdit = False
         Me.colcod_loja.Visible = True
-        Me.colcod_loja.VisibleIndex = 0
+        Me.colcod_loja.VisibleIndex = 1
         '
         'colqtde_total
         '
@@ -107,7 +130,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colqtde_total.OptionsColumn.AllowEdit = False
         Me.colqtde_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_total", "{0:n2}")})
         Me.colqtde_total.Visible = True
-        Me.colqtde_total.VisibleIndex = 1
+        Me.colqtde_total.VisibleIndex = 3
         '
         'colqtde_vendas
         '
@@ -117,7 +140,7 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colqtde_vendas.OptionsColumn.AllowEdit = False
         Me.colqtde_vendas.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtde_vendas", "{0:n2}")})
         Me.colqtde_vendas.Visible = True
-        Me.colqtde_vendas.VisibleIndex = 2
+        Me.colqtde_vendas.VisibleIndex = 4
         '
         'colvalor_total
         '
@@ -127,23 +150,27 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colvalor_total.OptionsColumn.AllowEdit = False
         Me.colvalor_total.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valor_total", "{0:n2}")})
         Me.colvalor_total.Visible = True
-        Me.colvalor_total.VisibleIndex = 3
+        Me.colvalor_total.VisibleIndex = 5
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = "venda PU"
-        Me.GridColumn1.FieldName = "vendaPU"
+        Me.GridColumn1.Caption = "PA"
+        Me.GridColumn1.DisplayFormat.FormatString = "n2"
+        Me.GridColumn1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn1.FieldName = "valor_PA"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
-        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "vendaPU", "{0:n2}")})
         Me.GridColumn1.Visible = True
-        Me.GridColumn1.VisibleIndex = 4
+        Me.GridColumn1.VisibleIndex = 6
         '
         'GridColumn2
         '
-        Me.GridColumn2.Caption = ""
+        Me.GridColumn2.Caption = "Meta do Período"
+        Me.GridColumn2.FieldName = "metaperiodoreais"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 8
         '
         'SimpleButton5
         '
@@ -223,9 +250,13 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GridColumn3
         '
-        Me.GridColumn3.Caption = ""
+        Me.GridColumn3.Caption = "Vendedor"
+        Me.GridColumn3.ColumnEdit = Me.RepositoryItemLookUpEdit1
+        Me.GridColumn3.FieldName = "cod_vendedor"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 0
         '
         'DsCR
         '
@@ -247,16 +278,18 @@ Partial Class frmCR_AgrupadoVendedor
         Me.colmeta.OptionsColumn.AllowEdit = False
         Me.colmeta.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "meta", "{0:n2}")})
         Me.colmeta.Visible = True
-        Me.colmeta.VisibleIndex = 5
+        Me.colmeta.VisibleIndex = 7
         '
         'colatingemeta
         '
-        Me.colatingemeta.Caption = "Atingemeta"
-        Me.colatingemeta.FieldName = "atingemeta"
+        Me.colatingemeta.Caption = "% Atingido da Meta do Período"
+        Me.colatingemeta.DisplayFormat.FormatString = "n2"
+        Me.colatingemeta.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colatingemeta.FieldName = "metaperiodo"
         Me.colatingemeta.Name = "colatingemeta"
         Me.colatingemeta.OptionsColumn.AllowEdit = False
         Me.colatingemeta.Visible = True
-        Me.colatingemeta.VisibleIndex = 6
+        Me.colatingemeta.VisibleIndex = 9
         '
         'DsVenda
         '
@@ -288,9 +321,12 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GridColumn4
         '
-        Me.GridColumn4.Caption = ""
+        Me.GridColumn4.Caption = "Diferença da Meta do Período"
+        Me.GridColumn4.FieldName = "metaperiododif"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 10
         '
         'LookUpEdit3
         '
@@ -346,9 +382,13 @@ Partial Class frmCR_AgrupadoVendedor
         '
         'GridColumn5
         '
-        Me.GridColumn5.Caption = ""
+        Me.GridColumn5.Caption = "Tipo de Vendedor"
+        Me.GridColumn5.ColumnEdit = Me.RepositoryItemLookUpEdit2
+        Me.GridColumn5.FieldName = "cod_tipo"
         Me.GridColumn5.Name = "GridColumn5"
         Me.GridColumn5.OptionsColumn.AllowEdit = False
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 2
         '
         'cmbGenero
         '
