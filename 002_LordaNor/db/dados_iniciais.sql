@@ -245,7 +245,7 @@ insert into clientes_ecivil (codigo,descricao) values (1,'GERAL')
 GO
 insert into cp_formapagto (codigo,descricao) values (1,'GERAL')
 GO
-insert into cp_localtitulo (codigo,descricao) values (1,'GERAL')
+insert into cp_localtitulo (codigo,descricao,pendente) values (1,'GERAL',1)
 GO
 insert into genero (codigo,descricao,mpdescricao) values (1,'GERAL','GERAL')
 GO

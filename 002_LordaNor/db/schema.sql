@@ -754,7 +754,7 @@ create table cp_titulo (
   cod_local int,
   cod_nota int,
   cod_status int,
-  cod_statusconferenciatitulo int,
+  cod_statusconferenciatitulo int default 0,
   cod_usuariobaixa int,
   documento varchar(100),
   dtbaixa date,
