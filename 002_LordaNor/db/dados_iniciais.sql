@@ -160,6 +160,11 @@ insert into defeito_status (codigo,descricao) values (6,'PARCIAL')
 GO
 insert into sacola_status (codigo,descricao) values (3,'EFETIVADA')
 GO
+-- The bit columns' lookups (ativo and the like): descricao as the status radio groups name True and False, sim_nao as the yes/no ones.
+insert into status_geral (codigo,descricao,sim_nao) values (0,'INATIVO','NÃO')
+GO
+insert into status_geral (codigo,descricao,sim_nao) values (1,'ATIVO','SIM')
+GO
 -- Card files: the acquirers determina_administradora names, file types and statuses, transaction statuses,
 -- and the card brands of Cielo's extract (its published brand table, read at columns 12-14 of a sale line).
 insert into co_adm (codigo,descricao) values (1,'CIELO'),(2,'CREDSYSTEM'),(3,'SOROCRED'),(4,'GETNET'),(5,'REDE'),(6,'SIPAG')

@@ -381,9 +381,13 @@ Namespace DevExpress.XtraEditors.Controls
         Friend Shared Function ValoresIguais(a As Object, b As Object) As Boolean
             If a Is Nothing OrElse b Is Nothing OrElse IsDBNull(a) OrElse IsDBNull(b) Then Return (a Is Nothing OrElse IsDBNull(a)) AndAlso (b Is Nothing OrElse IsDBNull(b))
             If a.Equals(b) Then Return True
-            If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not TypeOf a Is String = TypeOf b Is String Then Return CDec(a) = CDec(b)
-            If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not TypeOf a Is String Then Return CDec(a) = CDec(b)
+            If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not TypeOf a Is String = TypeOf b Is String Then Return Numero(a) = Numero(b)
+            If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not TypeOf a Is String Then Return Numero(a) = Numero(b)
             Return String.Equals(Convert.ToString(a), Convert.ToString(b))
+        End Function
+        ' A Boolean (a bit column's value) counts as 1 or 0, so True finds the row keyed 1, as in the control.
+        Private Shared Function Numero(v As Object) As Decimal
+            Return If(TypeOf v Is Boolean, If(CBool(v), 1D, 0D), CDec(v))
         End Function
     End Class
 End Namespace

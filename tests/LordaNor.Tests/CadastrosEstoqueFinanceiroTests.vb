@@ -90,10 +90,6 @@ Public Class CadastrosEstoqueFinanceiroTests
         For Each st In {"1, 'ABERTO'", "2, 'PAGO'", "3, 'CANCELADO'"}
             If consulta("select codigo from cp_statustitulo where codigo=" & st.Substring(0, 1)).Rows.Count = 0 Then consulta("insert into cp_statustitulo (codigo, descricao) values (" & st & ")")
         Next
-        If consulta("select codigo from status_geral").Rows.Count = 0 Then
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
-        End If
         Dim wn_grupo As Integer = inserir("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO CP', 1, (select isnull(max(ordem),0)+1 from cp_grupo))", "cp_grupo")
         wn_subgrupo = inserir("insert into cp_subgrupo (descricao, cod_grupo, ativo, incidencia, iddre) values ('SUB CP', " & wn_grupo & ", 1, 0, 0)", "cp_subgrupo")
         wn_ccusto = inserir("insert into cp_ccusto (descricao, ativo, cod_loja) values ('CC CP', 1, 1)", "cp_ccusto")

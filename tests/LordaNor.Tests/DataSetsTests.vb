@@ -45,8 +45,6 @@ Public Class DataSetsTests
 
     <Fact>
     Public Sub Contas_a_pagar_filtra_titulo_do_mes_no_grid()
-        cadastro("status_geral", 0, "NAO")
-        cadastro("status_geral", 1, "SIM")
         cadastro("cp_localtitulo", 1, "GERAL")
         cadastro("cp_contacorrente", 1, "CAIXA")
         gravar("insert into fornecedor (fantasia,razao) values (@p0,@p0)", "FORN DS")
@@ -81,8 +79,6 @@ Public Class DataSetsTests
 
     <Fact>
     Public Sub Formas_de_pagamento_listadas_no_grid()
-        cadastro("status_geral", 0, "NAO")
-        cadastro("status_geral", 1, "SIM")
         cadastro("venda_pagtogrupo", 1, "DINHEIRO")
         cadastro("co_adm", 1, "ADM DS")
         Dim wc_descricao As String = "PAGTO DS " & Format(Now, "HHmmss")

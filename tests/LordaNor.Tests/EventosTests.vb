@@ -75,10 +75,6 @@ Public Class EventosTests
     Public Sub Lancamento_marcado_como_conferido_pela_retaguarda()
         VariaveisPublicas.stUsuario.cod_tipo = 1
         nova_provisao("PROVISAO NOTAS")
-        If WebServiceLocal.carrega_cadastro_query(1, "select codigo from status_geral").Rows.Count = 0 Then
-            WebServiceLocal.carrega_cadastro_query(1, "insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
-            WebServiceLocal.carrega_cadastro_query(1, "insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
-        End If
         WebServiceLocal.carrega_cadastro_query(1, "insert into cp_nota (nota, cod_statusconferencia, dtemissao, dtlanca, vlliquido) values ('EVT1', 0, '" & Format(Today, "yyyy-MM-dd") & "', '" & Format(Today, "yyyy-MM-dd") & "', 50)")
         Dim wn_codigo As Integer = ultimo_codigo("cp_nota")
 

@@ -98,10 +98,6 @@ Public Class NotasTests
     ' The payables screen loads groups, yes/no statuses and cost centres before it opens.
     Private Sub tabelas_de_contas_a_pagar()
         If consulta("select codigo from cp_grupo").Rows.Count = 0 Then consulta("insert into cp_grupo (descricao, ativo, ordem) values ('GRUPO NOTAS', 1, (select isnull(max(ordem),0)+1 from cp_grupo))")
-        If consulta("select codigo from status_geral").Rows.Count = 0 Then
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
-        End If
     End Sub
 
     <Fact>

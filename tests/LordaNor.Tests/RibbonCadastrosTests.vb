@@ -294,10 +294,6 @@ Public Class RibbonCadastrosTests
         For Each st In {"1, 'ABERTO'", "2, 'PAGO'", "3, 'CANCELADO'"}
             If consulta("select codigo from cp_statustitulo where codigo=" & st.Substring(0, 1)).Rows.Count = 0 Then consulta("insert into cp_statustitulo (codigo, descricao) values (" & st & ")")
         Next
-        If consulta("select codigo from status_geral").Rows.Count = 0 Then
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (0, 'NAO', 'N')")
-            consulta("insert into status_geral (codigo, descricao, sim_nao) values (1, 'SIM', 'S')")
-        End If
         linha_basica("cp_grupo", "descricao, ativo", "'GRUPO NOTAS', 1")
         linha_basica("cp_ccusto", "descricao, ativo", "'GERAL', 1")
         linha_basica("cp_localtitulo", "descricao", "'CARTEIRA'")
