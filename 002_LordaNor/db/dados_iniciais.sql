@@ -165,6 +165,43 @@ insert into status_geral (codigo,descricao,sim_nao) values (0,'INATIVO','NÃO')
 GO
 insert into status_geral (codigo,descricao,sim_nao) values (1,'ATIVO','SIM')
 GO
+-- Marketplace order statuses the program sets, named as its captions, messages and comments name them; statusplugg of 14 is what the note's report sends the hub.
+insert into mp_statuspedido (codigo,descricao) values (1,'NOVO PEDIDO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (2,'AGUARDANDO PROCESSAMENTO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (4,'ATENDIMENTO COMPLETO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (5,'TRANSFERÊNCIA')
+GO
+insert into mp_statuspedido (codigo,descricao) values (6,'ATENDIMENTO CONFIRMADO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (7,'AGUARDANDO LOJA')
+GO
+insert into mp_statuspedido (codigo,descricao) values (8,'EM TRÂNSITO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (9,'EMITIR NF-e')
+GO
+insert into mp_statuspedido (codigo,descricao) values (10,'TROCA DIRECIONAMENTO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (11,'DIRECIONADO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (12,'PRONTO PARA POSTAGEM')
+GO
+insert into mp_statuspedido (codigo,descricao) values (13,'AGUARDANDO NOTAS FISCAIS')
+GO
+insert into mp_statuspedido (codigo,descricao,statusplugg) values (14,'FATURADO','invoiced')
+GO
+insert into mp_statuspedido (codigo,descricao) values (16,'DEVOLUÇÃO TOTAL')
+GO
+insert into mp_statuspedido (codigo,descricao) values (17,'DEVOLUÇÃO PARCIAL')
+GO
+insert into mp_statuspedido (codigo,descricao) values (18,'AGUARDANDO ENVIO DOS ARQUIVOS XML')
+GO
+insert into mp_statuspedido (codigo,descricao) values (19,'ENVIADO')
+GO
+insert into mp_statuspedido (codigo,descricao) values (20,'CANCELADO')
+GO
 -- Card files: the acquirers determina_administradora names, file types and statuses, transaction statuses,
 -- and the card brands of Cielo's extract (its published brand table, read at columns 12-14 of a sale line).
 insert into co_adm (codigo,descricao) values (1,'CIELO'),(2,'CREDSYSTEM'),(3,'SOROCRED'),(4,'GETNET'),(5,'REDE'),(6,'SIPAG')

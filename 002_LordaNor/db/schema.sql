@@ -2190,7 +2190,8 @@ GO
 create table mp_statuspedido (
   codigo int primary key,
   acao varchar(100),
-  descricao varchar(20)
+  descricao varchar(50),
+  statusplugg varchar(50)
 )
 GO
 create table mp_statuspedidohistorico (
