@@ -36,7 +36,7 @@ Partial Module WebServiceLocal
         Next
         If Not wsb_consulta_ds(wn_registro, ds, "lojas", "select codigo,fantasia,siglaloja from loja where ativoretaguarda=1 order by codigo") OrElse
            Not wsb_consulta_ds(wn_registro, ds, "matriz", "select codigo,descricao from cp_ccusto where rateio=1 order by codigo") OrElse
-           Not wsb_consulta_ds(wn_registro, ds, "ccusto", "select * from cp_ccusto order by codigo") OrElse
+           Not wsb_consulta_ds(wn_registro, ds, "ccusto", "select codigo,cod_cc,cod_ccloja,isnull(cod_loja,0) as cod_loja,descricao,rateio,vlrateio,ativo from cp_ccusto order by codigo") OrElse
            Not wsb_consulta_ds(wn_registro, ds, "grupodre", "select codigo as codigo_grupoDRE,descricao as grupoDRE_descricao,codigo as codigo_gruporesultadoDRE,'RESULTADO - '+descricao as gruporesultadoDRE_descricao from cp_grupodre order by ordem,codigo") OrElse
            Not wsb_consulta_ds(wn_registro, ds, "grupos", "select codigo as codigo_grupo,cod_grupodre as codigo_grupoDRE,descricao as grupo_descricao from cp_grupo where cod_grupodre is not null order by ordem,descricao") OrElse
            Not wsb_consulta_ds(wn_registro, ds, "subgrupos", "select cp_subgrupo.codigo as codigo_subgrupo,cp_subgrupo.cod_grupo as codigo_grupo,cp_subgrupo.descricao as subgrupo_descricao,cast(isnull(cp_subgrupo.iddre,'0') as int) as idDRE" &

@@ -104,7 +104,7 @@ Public Class FreteEstoqueVendedorTests
     <Fact>
     Public Sub Agrupado_vendedor_nomeia_cada_vendedor()
         Dim wc_sufixo As String = Format(Now, "HHmmss")
-        consulta("insert into loja (fantasia, razaonfe, ativo, ativoretaguarda) values ('LOJA AGR" & wc_sufixo & "', '', 1, 1)")
+        consulta("insert into loja (fantasia, razaonfe, ativo, ativoretaguarda) values ('LJ AGR" & wc_sufixo & "', '', 1, 1)")
         Dim wn_loja As Integer = consulta("select max(codigo) from loja").Rows(0)(0)
         consulta("insert into modelo (descricao, cod_marca) values ('MODELO AGR" & wc_sufixo & "', 1)")
         consulta("insert into modelo_cor (cod_modelo, cor_aux) values ((select max(codigo) from modelo), 'AZUL')")
@@ -121,7 +121,7 @@ Public Class FreteEstoqueVendedorTests
                 consulta("insert into venda_item (cod_venda, cod_produto, qtde, precopadrao, precoliquido, desconto_v, precocusto, cod_operacao) values ((select max(codigo) from venda_cabec), " &
                          wn_produto & ", " & If(v = 1, par(1) - par(2) + 1, 1) & ", " & Str(par(3)) & ", " & Str(par(3)) & ", 0, 0, 1)")
             Next
-            esperado.Add(par(0) & wc_sufixo & "|LOJA AGR" & wc_sufixo & "|" & Format(par(3) * par(1), "n2") & "|" & Format(par(1) / par(2), "n2"))
+            esperado.Add(par(0) & wc_sufixo & "|LJ AGR" & wc_sufixo & "|" & Format(par(3) * par(1), "n2") & "|" & Format(par(1) / par(2), "n2"))
         Next
         Dim linhas As New List(Of String)
         Dim wl_sem_campo As New List(Of String)

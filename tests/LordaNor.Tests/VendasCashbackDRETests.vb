@@ -216,6 +216,23 @@ Public Class VendasCashbackDRETests
         Assert.Equal(244.3D, CDec(tbDre.Select("codigocor=4").Last()("MAI")))
     End Sub
 
+    ' A cost centre tied to no store (the office's, which Centro de Custo saves with no store code) leaves one store's DRE running.
+    <Fact>
+    Public Sub DRE_da_loja_com_centro_de_custo_sem_loja()
+        If CInt(sql("select count(*) from cp_subgrupo where iddre='8'")) = 0 Then WebServiceLocal.dsDRE_configurar(1)
+        WebServiceLocal.frmCP_CentroCustoManutencao_UINovo(1, 0, "ESCRITORIO DRE", 0, True, 0, 0)
+        loja()
+        pela_ribbon("BarButtonItem94", Sub(f)
+                                           If TypeOf f Is frmDRE Then
+                                               Dim frm = CType(f, frmDRE)
+                                               frm.dtVence1.DateTime = New Date(2033, 7, 1) : frm.dtVence2.DateTime = New Date(2033, 7, 31)
+                                               frm.optLoja.EditValue = 1 : frm.cmbLoja.EditValue = wn_loja
+                                               frm.SimpleButton8.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+    End Sub
+
     ' Vendas Diárias por Loja/Vendedor: the seller's Total is the sum of its days (100 and 2 x 100 - 50).
     <Fact>
     Public Sub Vendas_diarias_total_soma_os_dias()
