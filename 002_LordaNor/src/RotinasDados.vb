@@ -620,6 +620,31 @@ Module RotinasDados
     End Function
 
     ''' <summary>
+    ''' Deletes the focused entry (by codigo) as excluir_registro does and, once it is gone, the rows of each
+    ''' table in wc_dependentes that hang on it by cod_nota (its instalments and links).
+    ''' </summary>
+    Sub excluir_lancamento(ByVal tbLocal As DataTable, ByVal griddev As DevExpress.XtraGrid.Views.Grid.GridView, ByVal wc_tabelasql As String, ByVal wc_campodescricao As String, ByVal ParamArray wc_dependentes() As String)
+        Dim wn_codigo As Integer = tbLocal.Rows(wn_linhadev(griddev))("codigo")
+        Dim wn_linhas As Integer = tbLocal.Rows.Count
+        If Not excluir_registro(tbLocal, wn_linhadev(griddev), wc_tabelasql, "codigo", wc_campodescricao, griddev, True) Or tbLocal.Rows.Count = wn_linhas Then Exit Sub
+        Dim tb As New DataTable
+        For Each wc_tabela As String In wc_dependentes
+            Try
+                If wc_tipoacesso = "D" Then
+                    tb = WebServiceLocal.web_excluir_registro(wn_wregcliente, wc_tabela, "cod_nota", wn_codigo)
+                Else
+                    Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
+                    tb = svc.web_excluir_registro(wn_wregcliente, wc_tabela, "cod_nota", wn_codigo)
+                End If
+            Catch ex As Exception
+                mensagem("Atenção!", "Não foi possível conectar Servidor.")
+                Exit Sub
+            End Try
+            If tb.Rows(0)("vf") = False Then erro_comum(tb.Rows(0)("mensagem"))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Swaps the order values of row wn_linha and the row above it on the server. An empty table or
     ''' row 0 returns False and makes no call.
     ''' </summary>

@@ -2,25 +2,8 @@ Partial Public Class frmNotas
 
     Private Sub cmdExcluirLanca_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdExcluirLanca.ItemClick
         If Not linha_valida(GridView1) Then Exit Sub
-        Dim wn_codigo As Integer = tbCPNota.Rows(wn_linhadev(GridView1))("codigo")
-        Dim wn_linhas As Integer = tbCPNota.Rows.Count
-        If Not excluir_registro(tbCPNota, wn_linhadev(GridView1), "cp_nota", "codigo", "nota", GridView1, True) Or tbCPNota.Rows.Count = wn_linhas Then Exit Sub
         ' The bill's instalments and its purchase order links go with it.
-        Dim tb As New DataTable
-        For Each wc_tabela As String In {"cp_titulo", "cp_notapedido"}
-            Try
-                If wc_tipoacesso = "D" Then
-                    tb = WebServiceLocal.web_excluir_registro(wn_wregcliente, wc_tabela, "cod_nota", wn_codigo)
-                Else
-                    Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
-                    tb = svc.web_excluir_registro(wn_wregcliente, wc_tabela, "cod_nota", wn_codigo)
-                End If
-            Catch ex As Exception
-                mensagem("Atenção!", "Não foi possível conectar Servidor.")
-                Exit Sub
-            End Try
-            If tb.Rows(0)("vf") = False Then erro_comum(tb.Rows(0)("mensagem"))
-        Next
+        excluir_lancamento(tbCPNota, GridView1, "cp_nota", "nota", "cp_titulo", "cp_notapedido")
     End Sub
 
     Private Sub cmdOutroAno_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdOutroAno.ItemClick

@@ -61,23 +61,8 @@ Partial Public Class frmProvisoes
 
     Private Sub cmdExcluirLancamento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdExcluirLancamento.ItemClick
         If Not linha_valida(GridView1) Then Exit Sub
-        Dim wn_codigo As Integer = tbCPNota.Rows(wn_linhadev(GridView1))("codigo")
-        Dim wn_linhas As Integer = tbCPNota.Rows.Count
-        If Not excluir_registro(tbCPNota, wn_linhadev(GridView1), "cp_provisaocab", "codigo", "obs", GridView1, True) Or tbCPNota.Rows.Count = wn_linhas Then Exit Sub
         ' The provision's instalments go with it.
-        Dim tb As New DataTable
-        Try
-            If wc_tipoacesso = "D" Then
-                tb = WebServiceLocal.web_excluir_registro(wn_wregcliente, "cp_provisaodet", "cod_nota", wn_codigo)
-            Else
-                Dim svc As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = criar_obj_web(0)
-                tb = svc.web_excluir_registro(wn_wregcliente, "cp_provisaodet", "cod_nota", wn_codigo)
-            End If
-        Catch ex As Exception
-            mensagem("Atenção!", "Não foi possível conectar Servidor.")
-            Exit Sub
-        End Try
-        If tb.Rows(0)("vf") = False Then erro_comum(tb.Rows(0)("mensagem"))
+        excluir_lancamento(tbCPNota, GridView1, "cp_provisaocab", "obs", "cp_provisaodet")
     End Sub
 
     ''' <summary>
