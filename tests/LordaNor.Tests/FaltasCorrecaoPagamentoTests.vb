@@ -7,35 +7,6 @@ Imports LordaNor
 Public Class FaltasCorrecaoPagamentoTests
     Inherits TesteRibbon
 
-    Private Function sql(wc_sql As String, ParamArray wo() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(BancoTeste.conexao_direta())
-            cn.Open()
-            Using cm As New SqlClient.SqlCommand(wc_sql, cn)
-                For i As Integer = 0 To wo.Length - 1
-                    cm.Parameters.AddWithValue("p" & i, wo(i))
-                Next
-                Return cm.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Function novo(wc_sql As String, wc_tabela As String, ParamArray wo() As Object) As Integer
-        sql(wc_sql, wo)
-        Return sql("select max(codigo) from " & wc_tabela)
-    End Function
-
-    Private Sub nav(frm As Object, wc_item As String)
-        frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
-    End Sub
-
-    ' A payment form saved as Formas de Pagamento saves it (group 1 cash, 3 credit card; administrator 4 GetNet).
-    Private Function forma(wc_nome As String, wn_grupo As Integer, wn_adm As Integer) As Integer
-        Dim tbLojas As New DataTable("lojas")
-        tbLojas.Columns.Add("codigo", GetType(Integer))
-        WebServiceLocal.frmVendaPagtoManutencao_GravaINovo(1, wc_nome, "", wn_grupo, tbLojas, "S", "", 0, False, "", False, wn_adm, 0)
-        Return sql("select max(codigo) from venda_pagto")
-    End Function
-
     ' A GetNet credit card form, its instalments 1 to wn_parcelas at 3 % every 30 days as Configurar Conciliação › Taxas Gerais
     ' saves them.
     Private Function cartao(wc_nome As String, wn_parcelas As Integer) As Integer

@@ -21,6 +21,38 @@ Public MustInherit Class TesteRibbon
         Return WebServiceLocal.carrega_cadastro_query(1, wc_sql)
     End Function
 
+    ' One value of a parameterized statement (@p0, @p1... from wo) on the tests' database.
+    Protected Function sql(wc_sql As String, ParamArray wo() As Object) As Object
+        Using cn As New SqlClient.SqlConnection(BancoTeste.conexao_direta())
+            cn.Open()
+            Using cm As New SqlClient.SqlCommand(wc_sql, cn)
+                For i As Integer = 0 To wo.Length - 1
+                    cm.Parameters.AddWithValue("p" & i, wo(i))
+                Next
+                Return cm.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' Runs an insert and returns the table's newest code.
+    Protected Function novo(wc_sql As String, wc_tabela As String, ParamArray wo() As Object) As Integer
+        sql(wc_sql, wo)
+        Return sql("select max(codigo) from " & wc_tabela)
+    End Function
+
+    ' A payment form saved as Formas de Pagamento saves it (group 1 cash, 3 credit card; wn_adm the card administrator, 4 GetNet).
+    Protected Function forma(wc_nome As String, wn_grupo As Integer, Optional wn_adm As Integer = 0) As Integer
+        Dim tbLojas As New DataTable("lojas")
+        tbLojas.Columns.Add("codigo", GetType(Integer))
+        WebServiceLocal.frmVendaPagtoManutencao_GravaINovo(1, wc_nome, "", wn_grupo, tbLojas, "S", "", 0, False, "", False, wn_adm, 0)
+        Return sql("select max(codigo) from venda_pagto")
+    End Function
+
+    ' Raises a nav bar item's LinkClicked handler (wc_item is its field name).
+    Protected Sub nav(frm As Object, wc_item As String)
+        frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+    End Sub
+
     ' True while a screen's Load is still running: its wait window pumps messages, and a screen closed then cannot be shown.
     Private Function carregando() As Boolean
         Return New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name = "OnLoad")

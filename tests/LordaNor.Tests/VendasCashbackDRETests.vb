@@ -6,37 +6,8 @@ Imports LordaNor
 Public Class VendasCashbackDRETests
     Inherits TesteRibbon
 
-    Private Function sql(wc_sql As String, ParamArray wo() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(BancoTeste.conexao_direta())
-            cn.Open()
-            Using cm As New SqlClient.SqlCommand(wc_sql, cn)
-                For i As Integer = 0 To wo.Length - 1
-                    cm.Parameters.AddWithValue("p" & i, wo(i))
-                Next
-                Return cm.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Function novo(wc_sql As String, wc_tabela As String, ParamArray wo() As Object) As Integer
-        sql(wc_sql, wo)
-        Return sql("select max(codigo) from " & wc_tabela)
-    End Function
-
-    Private Sub nav(frm As Object, wc_item As String)
-        frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
-    End Sub
-
     Private Function campo(frm As Object, wc_nome As String) As Object
         Return frm.GetType().GetField(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)
-    End Function
-
-    ' A payment form saved as Formas de Pagamento saves it (group 1 cash, 3 credit card).
-    Private Function forma(wc_nome As String, wn_grupo As Integer) As Integer
-        Dim tbLojas As New DataTable("lojas")
-        tbLojas.Columns.Add("codigo", GetType(Integer))
-        WebServiceLocal.frmVendaPagtoManutencao_GravaINovo(1, wc_nome, "", wn_grupo, tbLojas, "S", "", 0, False, "", False, 0, 0)
-        Return sql("select max(codigo) from venda_pagto")
     End Function
 
     ' A store with a seller and one model (sold at 100, cost 40).

@@ -6,23 +6,6 @@ Imports LordaNor
 Public Class VendasPDVTests
     Inherits TesteRibbon
 
-    Private Function sql(wc_sql As String, ParamArray wo() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(BancoTeste.conexao_direta())
-            cn.Open()
-            Using cm As New SqlClient.SqlCommand(wc_sql, cn)
-                For i As Integer = 0 To wo.Length - 1
-                    cm.Parameters.AddWithValue("p" & i, wo(i))
-                Next
-                Return cm.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Function novo(wc_sql As String, wc_tabela As String, ParamArray wo() As Object) As Integer
-        sql(wc_sql, wo)
-        Return sql("select max(codigo) from " & wc_tabela)
-    End Function
-
     Private Function campo(frm As Object, wc_nome As String) As Object
         Return frm.GetType().GetField(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
     End Function
@@ -30,14 +13,6 @@ Public Class VendasPDVTests
     Private Sub nav(frm As Form, wc_item As String)
         frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
     End Sub
-
-    ' A payment form saved as Formas de Pagamento saves it.
-    Private Function forma(wc_nome As String, wn_grupo As Integer) As Integer
-        Dim tbLojas As New DataTable("lojas")
-        tbLojas.Columns.Add("codigo", GetType(Integer))
-        WebServiceLocal.frmVendaPagtoManutencao_GravaINovo(1, wc_nome, "", wn_grupo, tbLojas, "S", "", 0, False, "", False, 0, 0)
-        Return sql("select max(codigo) from venda_pagto")
-    End Function
 
     ' A store with one model in stock (6 pairs, sold at 100, cost 40), a seller and a register opened on wd_dia;
     ' two sales of that day: 2 pairs on credit card in 3 instalments, 1 pair in cash.
