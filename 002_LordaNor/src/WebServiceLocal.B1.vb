@@ -1065,10 +1065,10 @@ Partial Module WebServiceLocal
         Return wsb_consulta(wn_registro, "estoque", wc_sql, "pcod_loja", wn_codigoloja, "pcod_marca", wn_codmarca)
     End Function
 
-    ' The details of the counted products that the store's stock did not list (tbProdutos: cod_produto, qtde).
+    ' The details of the stocked products that the count did not list (tbProdutos: cod_produto, qtde in stock); cor_erro "0" marks each found.
     Public Function frmInventario_LerProdutoCodigo(ByVal wn_registro As Integer, ByVal tbProdutos As DataTable) As DataTable
         Dim tbRetorno As New DataTable("produtos")
-        Dim wc_sql As String = "select produto.codigo as cod_produto,produto.codbarras,produto.codproprio,modelo.codigo as cod_modelo,modelo.descricao as modelo,modelo_cor.cod_cor,modelo_cor.cor_aux as coraux,produto.cod_tamanho,modelo.cod_marca,modelo.cod_categoria,modelo.cod_grupo " &
+        Dim wc_sql As String = "select '0' as cor_erro,produto.codigo as cod_produto,produto.codbarras,produto.codproprio,modelo.codigo as cod_modelo,modelo.descricao as modelo,modelo_cor.cod_cor,modelo_cor.cor_aux as coraux,produto.cod_tamanho,modelo.cod_marca,modelo.cod_categoria,modelo.cod_grupo " &
                                "from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo inner join modelo on modelo_cor.cod_modelo=modelo.codigo where produto.codigo=@pcodigo"
         For Each dr As DataRow In tbProdutos.Rows
             Dim tb As DataTable = wsb_consulta(wn_registro, "produtos", wc_sql, "pcodigo", CInt(dr("cod_produto")))

@@ -6,7 +6,8 @@ Partial Module WebServiceLocal
     ''' Saves the reconciliation of a received XML (repositorio_nfe wn_codigo) with purchase orders: one receipt
     ''' per order carrying the invoice and its access key, the items received into the store's stock
     ''' (tbItens: codigo of pedcompra_item, cod_pedcompra, cod_produto, cod_modelo, recebido, precocusto,
-    ''' precovenda), the order items marked conciliadoxml and the XML set to status 2 (CONCILIADO).
+    ''' precovenda), the colours' prices and last receipt date as the order receiving sets them, the order items
+    ''' received in full marked conciliadoxml (a balance left stays open to the next note) and the XML set to status 2 (CONCILIADO).
     ''' With wl_lancarpagar the note's bill (obs wc_obs) and its duplicates go to accounts payable.
     ''' </summary>
     Public Function frmNFE_SalvarConciliacaoXML(ByVal wn_registro As Integer, ByVal wn_codigo As Integer, ByVal wn_codloja As Integer, ByVal wn_chavefornecedor As Integer, ByVal wn_usuario As Integer, ByVal tbItens As DataTable, ByVal wl_lancarpagar As Boolean, ByVal wc_obs As String) As DataTable
@@ -30,10 +31,12 @@ Partial Module WebServiceLocal
                                                         "pcod_pedcompra", wn_pedido, "pcod_loja", wn_codloja, "pdata", Today, "pusuario", wn_usuario, "pchave", wn_chavefornecedor, "pqtd", wn_qtd, "pcodigo", wn_codigo)
                                                Dim wn_cabec As Integer = wsb_escalar(cm, "select max(codigo) from pedcompra_recebecabec where cod_pedcompra=@pcod_pedcompra", "pcod_pedcompra", wn_pedido)
                                                For Each dr As DataRow In tbItens.Select("cod_pedcompra=" & wn_pedido)
-                                                   wsb_exec(cm, "update pedcompra_item set recebido=isnull(recebido,0)+@precebido,saldo=isnull(saldo,0)-@precebido,conciliadoxml=1 where codigo=@pcodigo", "precebido", CInt(dr("recebido")), "pcodigo", CInt(dr("codigo")))
+                                                   wsb_exec(cm, "update pedcompra_item set recebido=isnull(recebido,0)+@precebido,saldo=isnull(saldo,0)-@precebido,conciliadoxml=case when isnull(saldo,0)-@precebido>0 then 0 else 1 end where codigo=@pcodigo", "precebido", CInt(dr("recebido")), "pcodigo", CInt(dr("codigo")))
                                                    wsb_exec(cm, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@pcod_recebecabec,@pcod_produto,@precebido,@pprecocusto,@pprecovenda)",
                                                             "pcod_recebecabec", wn_cabec, "pcod_produto", CInt(dr("cod_produto")), "precebido", CInt(dr("recebido")), "pprecocusto", dr("precocusto"), "pprecovenda", dr("precovenda"))
                                                    wsb_entrada_estoque(cm, wn_codloja, CInt(dr("cod_produto")), CInt(dr("cod_modelo")), CInt(dr("recebido")), Today, wn_cabec)
+                                                   wsb_exec(cm, "update modelo_cor set precovenda=@pprecovenda,precocusto=@pprecocusto,dtrecebeult=@pdtrecebeult where codigo=(select cod_modelocor from produto where codigo=@pcod_produto)",
+                                                            "pprecovenda", dr("precovenda"), "pprecocusto", dr("precocusto"), "pdtrecebeult", Today, "pcod_produto", CInt(dr("cod_produto")))
                                                Next
                                                wsb_totaliza_pedcompra(cm, wn_pedido)
                                                ' As Receber Mercadoria: received in full (3) or in part (2).

@@ -94,7 +94,7 @@ Partial Public Class frmCompraXML_Conciliar
 
     ''' <summary>
     ''' Links the selected invoice items to the focused order item under one ID; the group is OK when its
-    ''' quantity and value agree with the open balance of the order items, ERRO otherwise.
+    ''' quantity is within the open balance of the order items at their cost, ERRO otherwise.
     ''' </summary>
     Sub conciliar_selecionados()
         If Not linha_valida(GridView1) Or Not linha_valida(GridView4) Then Exit Sub
@@ -140,8 +140,8 @@ Partial Public Class frmCompraXML_Conciliar
     End Sub
 
     ''' <summary>
-    ''' Sets controle of the group wc_id on both sides: OK when the invoice quantity and total equal the order
-    ''' balance and its cost, ERRO otherwise. An accepted difference (ACEITO) is kept.
+    ''' Sets controle of the group wc_id on both sides: OK when the invoice quantity is at most the order
+    ''' balance and its total is that quantity at the order's cost, ERRO otherwise. An accepted difference (ACEITO) is kept.
     ''' </summary>
     Sub conferir_conciliacao(wc_id As String)
         Dim wn_qtdnota As Integer = 0, wn_qtdpedido As Integer = 0
@@ -160,7 +160,7 @@ Partial Public Class frmCompraXML_Conciliar
             wl_linhas.Add(rw)
         Next
         Dim wc_controle As String = "ERRO"
-        If wn_qtdnota = wn_qtdpedido And Math.Round(wn_valornota, 2) = Math.Round(wn_valorpedido, 2) Then wc_controle = "OK"
+        If wn_qtdnota <= wn_qtdpedido AndAlso Math.Round(wn_valornota, 2) = Math.Round(wn_valorpedido / wn_qtdpedido * wn_qtdnota, 2) Then wc_controle = "OK"
         For Each rw As DataRow In wl_linhas
             If rw("controle") & "" <> "ACEITO" Or wc_controle = "OK" Then rw("controle") = wc_controle
         Next

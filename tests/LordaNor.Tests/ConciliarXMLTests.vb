@@ -106,7 +106,7 @@ Public Class ConciliarXMLTests
 
     <Fact>
     Public Sub Quantidade_divergente_fica_em_erro_e_nao_salva()
-        Dim wn_nota As Integer = nova_nota("22222", 8, 50)
+        Dim wn_nota As Integer = nova_nota("22222", 12, 50)
         Using frm As New frmCompraXML_Conciliar
             frm.Show()
             ' A double click on the order item links it, as the Conciliar button does.
