@@ -11,9 +11,12 @@ Partial Module WebServiceLocal
         Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by defeito.codigo", "ploja", wn_codloja, "pstatus", wn_codstatus, "pinicio", wd_dtemissao1.Date, "pfinal", wd_dtemissao2.Date)
     End Function
 
-    ' Statement lines of one bank account in the period.
+    ' Open bills (status 1) due in the period whose expected account is wn_codconta: the movements still to come
+    ' on the account's statement balance, which already holds every posted line.
     Public Function dsEntradasSaidasCC_Detalhado(ByVal wn_registro As Integer, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_codconta As Integer) As DataTable
-        Return wsb_consulta(wn_registro, "retorno", "select codigo,data,hora,descricao as descricaoauxiliar,isnull(valorc,0) as valorentrada,isnull(valord,0) as valorsaida,cod_titulo from cp_extrato where cod_cc=@pconta and data>=@pinicio and data<@pfinal order by data,codigo",
+        Return wsb_consulta(wn_registro, "retorno", "select cp_titulo.codigo,cp_titulo.dtvencimento as data,isnull(fornecedor.fantasia,'')+' '+isnull(cp_titulo.titulo,'') as descricaoauxiliar,cast(0 as decimal(18,2)) as valorentrada,isnull(cp_titulo.vloriginal,0) as valorsaida,cp_titulo.codigo as cod_titulo" &
+                           " from cp_titulo left join cp_nota on cp_titulo.cod_nota=cp_nota.codigo left join fornecedor on cp_nota.cod_fornecedor=fornecedor.codigo" &
+                           " where cp_titulo.cod_status=1 and cp_titulo.cod_cc=@pconta and cp_titulo.dtvencimento>=@pinicio and cp_titulo.dtvencimento<@pfinal order by cp_titulo.dtvencimento,cp_titulo.codigo",
                            "pconta", wn_codconta, "pinicio", wd_inicio.Date, "pfinal", wd_final.Date.AddDays(1))
     End Function
 

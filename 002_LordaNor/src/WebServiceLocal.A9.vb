@@ -51,14 +51,14 @@ Partial Module WebServiceLocal
         Return a9_iniciais(wn_registro, "JAN,FEV,MAR,ABR,MAI,JUN,JUL,AGO,SEP,OUT,NOV,DEZ,TOTAL")
     End Function
 
-    ' Columns lj01..lj10, one per store.
+    ' Columns lj01..lj10, one per store, and their percentages p01..p10.
     Public Function dsDRE_carregar_iniciais_loja(ByVal wn_registro As Integer) As DataSet
-        Return a9_iniciais(wn_registro, "lj01,lj02,lj03,lj04,lj05,lj06,lj07,lj08,lj09,lj10,TOTAL")
+        Return a9_iniciais(wn_registro, "lj01,lj02,lj03,lj04,lj05,lj06,lj07,lj08,lj09,lj10,p01,p02,p03,p04,p05,p06,p07,p08,p09,p10,TOTAL")
     End Function
 
-    ' Columns periodo1 and periodo2, for two periods side by side.
+    ' Columns periodo1 and periodo2, for two periods side by side, and their percentages por1 and por2.
     Public Function dsDRE_carregar_iniciais_semagrupar(ByVal wn_registro As Integer) As DataSet
-        Return a9_iniciais(wn_registro, "periodo1,periodo2,TOTAL")
+        Return a9_iniciais(wn_registro, "periodo1,por1,periodo2,por2,TOTAL")
     End Function
 
     ' Values of the period per month (mes): vendas, descontos, custo, taxas (debito: payment group 4,

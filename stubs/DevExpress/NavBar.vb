@@ -334,7 +334,7 @@ Namespace DevExpress.XtraNavBar
                                       End Sub
                 wPilha.Controls.Add(cab)
                 If Not (g.Expanded OrElse g Is wAtivo OrElse Groups.Count = 1) Then Continue For
-                If (g.GroupStyle = NavBarGroupStyle.ControlContainer OrElse g.GroupStyle = NavBarGroupStyle.LightGroup) AndAlso g.ControlContainer IsNot Nothing Then
+                If (g.GroupStyle = NavBarGroupStyle.ControlContainer OrElse g.GroupStyle = NavBarGroupStyle.LightGroup OrElse g.GroupStyle = NavBarGroupStyle.ListAndSmallIconText) AndAlso g.ControlContainer IsNot Nothing Then
                     Dim cc = g.ControlContainer
                     If cc.Parent IsNot wPilha Then cc.Parent?.Controls.Remove(cc)
                     cc.Height = If(g.GroupClientHeight > 0, g.GroupClientHeight, cc.Height)
