@@ -130,6 +130,22 @@ insert into pr_tipo (codigo,descricao) values (1,'DESCONTOS')
 GO
 insert into pr_tipo (codigo,descricao) values (2,'LISTA DE PRODUTOS')
 GO
+-- Combos: Novo saves status 1, Autorizar 2, Cancelar 3; the types are Novo's choices.
+insert into pr_combostatus (codigo,descricao) values (1,'PENDENTE')
+GO
+insert into pr_combostatus (codigo,descricao) values (2,'AUTORIZADO')
+GO
+insert into pr_combostatus (codigo,descricao) values (3,'CANCELADO')
+GO
+insert into pr_combotipo (codigo,descricao) values (1,'GRUPO DE PRODUTOS')
+GO
+insert into pr_combotipo (codigo,descricao) values (2,'A PARTIR DA QUANTIDADE DE ITENS')
+GO
+-- Receipts without an order (written by the stores): Estornar Recebimento takes status 1 to 2.
+insert into sp_status (codigo,descricao) values (1,'RECEBIDO')
+GO
+insert into sp_status (codigo,descricao) values (2,'ESTORNADO')
+GO
 insert into valetrocastatus (codigo,descricao) values (1,'DISPONÍVEL')
 GO
 insert into valetrocastatus (codigo,descricao) values (2,'UTILIZADO')
@@ -308,6 +324,12 @@ insert into clientes_tiporesidencia (codigo,descricao) values (1,'GERAL')
 GO
 insert into clientes_tiporesidencia (codigo,descricao) values (3,'ALUGADO')
 GO
+insert into clientes_tiporenda (codigo,descricao) values (1,'GERAL')
+GO
+insert into clientes_tipocomprovarenda (codigo,descricao) values (1,'GERAL')
+GO
+insert into clientes_tipotrabalho (codigo,descricao) values (1,'GERAL')
+GO
 insert into tamanho (descricao,ordem) values ('UNICO','1')
 GO
 insert into subcategoria (descricao) values ('GERAL')
@@ -318,12 +340,21 @@ insert into cor (descricao) values ('GERAL')
 GO
 insert into comprador (descricao) values ('GERAL')
 GO
-insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (1,0,'GERAL',0)
+-- Occurrences: status 0 open, 1 closed; a new one takes its type's statuspadrao. Dar Andamento takes forward only a type
+-- with novadata (a new contact date); atualiza sets the customer's last contact. Types 2 and 3 are the negativation's.
+insert into cred_statuschamado (codigo,descricao) values (0,'ABERTA')
 GO
--- Dar Andamento takes forward only a type with novadata (a new contact date); atualiza sets the customer's last contact. Types 2 and 3 are the negativation's.
-insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (4,0,'NOVA DATA',1)
+insert into cred_statuschamado (codigo,descricao) values (1,'FECHADA')
 GO
-insert into cred_tipochamado (codigo,atualiza,descricao,novadata) values (5,1,'ATUALIZA',0)
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata,statuspadrao) values (1,0,'GERAL',0,0)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata,statuspadrao) values (2,1,'NEGATIVAÇÃO',0,1)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata,statuspadrao) values (3,1,'RETIRADA DE NEGATIVAÇÃO',0,1)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata,statuspadrao) values (4,0,'NOVA DATA',1,0)
+GO
+insert into cred_tipochamado (codigo,atualiza,descricao,novadata,statuspadrao) values (5,1,'ATUALIZA',0,0)
 GO
 -- Credit status codes as the credit screens and services set them.
 insert into cred_status (codigo,descricao) values (1,'PENDENTE')

@@ -580,7 +580,7 @@ GO
 create table computadores (
   codigo int identity(1,1) primary key,
   autorizado bit,
-  mensagemestoquemp bit,
+  mensagemestoquemp bit default 0,
   nome varchar(20),
   serie varchar(50)
 )
@@ -1003,7 +1003,8 @@ create table cred_tipochamado (
   codigo int primary key,
   atualiza bit,
   descricao varchar(30),
-  novadata bit
+  novadata bit,
+  statuspadrao int
 )
 GO
 create table defeito (
@@ -1774,7 +1775,7 @@ create table modelo_cor (
   cor_aux varchar(100),
   dtrecebeult date,
   eanok bit default 0,
-  pontos int,
+  pontos int default 0,
   precocusto decimal(18,4) default 0,
   precovenda decimal(18,4) default 0,
   precoatacado decimal(18,4),
@@ -2114,11 +2115,6 @@ create table mp_pedido (
   fnumero varchar(20),
   idplugg varchar(30),
   linketiqueta varchar(100),
-  mov_data datetime,
-  mov_loja int,
-  mov_obs varchar(100),
-  mov_status int,
-  mov_usuario int,
   nao_automatizar bit default 0,
   original_id varchar(100),
   picking_ok bit default 0,
@@ -2217,8 +2213,6 @@ create table napp_parametros (
   cod_loja int,
   cod_tipo int,
   enviartotal bit default 0,
-  fantasia varchar(100),
-  siglaloja varchar(100),
   wchost varchar(50),
   wcsenha varchar(50),
   wcusuario varchar(50)
@@ -3139,7 +3133,14 @@ create table sp_cabec (
   codigo int primary key,
   cod_status int,
   cod_loja int,
-  datarecebe date
+  cod_lojafeito int,
+  cod_usuario int,
+  datarecebe date,
+  qtdtotal int,
+  dtdocumento date,
+  vldocumento decimal(18,4),
+  nrdocumento varchar(50),
+  obsmarca varchar(100)
 )
 GO
 create table sp_itens (
