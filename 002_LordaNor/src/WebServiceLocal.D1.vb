@@ -7,7 +7,7 @@ Partial Module WebServiceLocal
         Const wc_campos As String = "idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal," &
             "fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
             "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone," &
-            "cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie"
+            "cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie,tipofatura"
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim wo_par As New List(Of Object)
                                            For Each wc_campo As String In wc_campos.Split(","c)

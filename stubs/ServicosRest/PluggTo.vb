@@ -58,6 +58,13 @@ Module PluggTo
                 For Each wc_campo As String In campos_pessoa
                     If pedido(wc_campo) Is Nothing Then pedido(wc_campo) = JValue.CreateNull()
                 Next
+                ' Each shipment as the hub answers it: label_info first, then its fields, cfops, and its own id last.
+                For Each envio As JObject In If(TryCast(pedido("shipments"), JArray), New JArray).OfType(Of JObject)()
+                    If envio("label_info") Is Nothing Then envio.AddFirst(New JProperty("label_info", New JObject))
+                    Dim wo_cfops As JToken = If(envio("cfops"), JValue.CreateNull()), wo_id As JToken = If(envio("id"), New JValue(novo_id()))
+                    envio.Remove("cfops") : envio.Remove("id")
+                    envio("cfops") = wo_cfops : envio("id") = wo_id
+                Next
                 pedidos.Add(pedido)
                 responder(ctx, 201, New JObject From {{"Order", pedido}})
             Case "orders:GET"

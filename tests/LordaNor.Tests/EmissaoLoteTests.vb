@@ -14,7 +14,7 @@ Public Class EmissaoLoteTests
     Private Function pedido_gravado(wn_canal As Integer, wc_sku As String) As Integer
         Dim tbPai As New DataTable("pai")
         For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
-                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie").Split(","c)
+                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie,tipofatura").Split(","c)
             tbPai.Columns.Add(wc_campo)
         Next
         tbPai.Rows.Add(wc_sku, "MKT-" & wc_sku, Today, wn_canal, "", 1, 40, 0, 4, 0, 36, "123.456.789-09", "CLIENTE LOTE", "RUA A", "10", "", "CENTRO", "CAMPINAS", "SP", "13010-000", "19", "33330000",

@@ -25,7 +25,7 @@ Public Class WebServiceLocalD1Tests
 
         Dim tbPai As New DataTable("mp_pedido")
         For Each wc_campo As String In ("idplugg,original_id,dtcompra,cod_canal,conta_canal,cod_status,vlsubtotal,vlfrete,vldesconto,vloutras,vltotal,fcpf,fnome,fendereco,fnumero,fcomplemento,fbairro,fcidade,festado,fcep,fddd,ffone," &
-                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie").Split(","c)
+                                        "enome,eendereco,enumero,ecomplemento,ebairro,ecidade,eestado,ecep,eddd,efone,cod_contafull,vlapurarcomissao,vlapurarfrete,vlapurartaxaitem,descrtipoentrega,cnpj,ie,tipofatura").Split(","c)
             tbPai.Columns.Add(wc_campo)
         Next
         Dim dr As DataRow = tbPai.NewRow
