@@ -36,8 +36,8 @@ Partial Public Class ServiceNVRetaguarda
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CB_SelectContatoLoja", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function CB_SelectContatoLoja(ByVal wn_registro As Integer, ByVal wn_periodo As Integer, ByVal wd_validade1 As Date, ByVal wd_validade2 As Date, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal wn_vendedor As Integer) As System.Data.DataTable
-        Dim results() As Object = Me.Invoke("CB_SelectContatoLoja", New Object() {wn_registro, wn_periodo, wd_validade1, wd_validade2, wn_codtipo, wn_codloja, wn_vendedor})
+    Public Function CB_SelectContatoLoja(ByVal wn_registro As Integer, ByVal wn_periodo As Integer, ByVal wd_validade1 As Date, ByVal wd_validade2 As Date, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal wc_vendedor As String) As System.Data.DataTable
+        Dim results() As Object = Me.Invoke("CB_SelectContatoLoja", New Object() {wn_registro, wn_periodo, wd_validade1, wd_validade2, wn_codtipo, wn_codloja, wc_vendedor})
         Return CType(results(0),System.Data.DataTable)
     End Function
     

@@ -74,9 +74,11 @@ Partial Module WebServiceLocal
         Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by clientes.nome", wo.ToArray)
     End Function
 
-    ' Open credits of one store (0 = all) for the store to contact; periodo 1 filters the validity.
-    Public Function CB_SelectContatoLoja(ByVal wn_registro As Integer, ByVal wn_periodo As Integer, ByVal wd_validade1 As Date, ByVal wd_validade2 As Date, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal wn_vendedor As Integer) As DataTable
+    ' Open credits of one store (0 = all) for the store to contact; periodo 1 filters the validity; vendedor "S" adds the
+    ' seller of the customer's latest sale (cod_vendedor).
+    Public Function CB_SelectContatoLoja(ByVal wn_registro As Integer, ByVal wn_periodo As Integer, ByVal wd_validade1 As Date, ByVal wd_validade2 As Date, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal wc_vendedor As String) As DataTable
         Dim wc_sql As String = a1_cb_campos & " and cb_cabec.cod_tipo=@pcodtipo and cb_cabec.cod_status=1 and (cb_cabec.cod_lojacb=@pcodloja or @pcodloja=0)"
+        If wc_vendedor = "S" Then wc_sql = wc_sql.Replace(" as ultimoenvio from", " as ultimoenvio,(select top 1 venda_cabec.cod_vendedor from venda_cabec where venda_cabec.codcliente=cb_cabec.cod_cliente order by venda_cabec.dtvenda desc,venda_cabec.codigo desc) as cod_vendedor from")
         If wn_periodo = 1 Then wc_sql &= " and cb_cabec.dtvalidade>=@pvalidade1 and cb_cabec.dtvalidade<=@pvalidade2"
         Return wsb_consulta(wn_registro, "retorno", wc_sql & " order by cb_cabec.dtvalidade,clientes.nome", "pcodtipo", wn_codtipo, "pcodloja", wn_codloja, "pvalidade1", wd_validade1.Date, "pvalidade2", wd_validade2.Date)
     End Function

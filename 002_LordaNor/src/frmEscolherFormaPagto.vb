@@ -43,6 +43,7 @@ Public Class frmEscolherFormaPagto
         End If
         With tbForma.Rows(wn_linhadev(GridView1))
             stEscolherForma.cod_forma = .Item("codigo")
+            stEscolherForma.IDforma = .Item("IDpagto")
             If tbForma.Columns.Contains("cod_grupo") Then stEscolherForma.cod_grupo = .Item("cod_grupo")
         End With
         stEscolherForma.valor = calValor.Value

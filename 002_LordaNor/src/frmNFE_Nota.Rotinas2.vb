@@ -187,7 +187,7 @@ Partial Public Class frmNFE_Nota
                 rw("P_icms_valor") = wn_icms
 
                 rw("P_ipi_aliquota") = nulo_zero(cf(wc_prefixo & "ipi_aliquota"))
-                If rw("reducaobase") <> 0 And wn_regime <> 1 Then
+                If rw("reducaobase") <> 0 And wn_regime <> 1 And Trim(cf(wc_prefixo & "ipi_cstreducao") & "") <> "" Then
                     rw("P_ipi_cst") = cf(wc_prefixo & "ipi_cstreducao")
                 Else
                     rw("P_ipi_cst") = cf(wc_prefixo & "ipi_cst")

@@ -267,10 +267,33 @@ Namespace DevExpress.XtraGrid.Views.Base
                 wFiltroAuto = value : AplicarFiltro() : AtualizarRodape()
             End Set
         End Property
+        Private wFiltroLigado As Boolean = True
+        Friend Property FiltroAplicado As Boolean
+            Get
+                Return wFiltroLigado
+            End Get
+            Set(value As Boolean)
+                wFiltroLigado = value : AplicarFiltro() : AtualizarRodape()
+            End Set
+        End Property
+        Friend Overridable ReadOnly Property ModoPainelFiltro As ShowFilterPanelMode
+            Get
+                Return ShowFilterPanelMode.Default
+            End Get
+        End Property
+        ' The grid's filter panel shows the filter (in the Default mode while there is one), checked while it applies.
+        Private Sub MostrarPainelFiltro()
+            Dim g = Grid
+            If g Is Nothing OrElse g.MainView IsNot Me Then Return
+            g.PainelFiltro.Visible = ModoPainelFiltro = ShowFilterPanelMode.ShowAlways OrElse (ModoPainelFiltro = ShowFilterPanelMode.Default AndAlso wFiltro <> "")
+            g.FiltroLigado.Text = wFiltro
+            g.FiltroLigado.Checked = wFiltroLigado
+        End Sub
         Private Sub AplicarFiltro()
+            MostrarPainelFiltro()
             If wVisao Is Nothing Then Return
             Dim fonte = If(VisaoDaFonte()?.RowFilter, "")
-            Dim meu = String.Join(" AND ", {If(wFiltro = "", "", "(" & TraduzirExpressao(wFiltro) & ")"), If(wFiltroAuto = "", "", "(" & wFiltroAuto & ")")}.Where(Function(x) x <> ""))
+            Dim meu = String.Join(" AND ", {If(wFiltro = "" OrElse Not wFiltroLigado, "", "(" & TraduzirExpressao(wFiltro) & ")"), If(wFiltroAuto = "", "", "(" & wFiltroAuto & ")")}.Where(Function(x) x <> ""))
             wVisao.RowFilter = If(fonte = "", meu, If(meu = "", fonte, "(" & fonte & ") AND (" & meu & ")"))
         End Sub
         ' Criteria of the grid's expressions written as DataColumn expressions.

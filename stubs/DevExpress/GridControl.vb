@@ -30,6 +30,10 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly Tabela As New DataGridView
         Friend ReadOnly Rodape As New Label
         Friend ReadOnly Filtros As New Panel With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
+        ' The filter panel: the filter the program set, a check box that turns it off and on, and a button that clears it.
+        Friend ReadOnly PainelFiltro As New Panel With {.Dock = DockStyle.Bottom, .Height = 24, .Visible = False}
+        Friend ReadOnly FiltroLigado As New CheckBox With {.Dock = DockStyle.Fill, .AutoEllipsis = True}
+        Friend ReadOnly LimparFiltro As New Button With {.Text = "X", .Dock = DockStyle.Left, .Width = 24}
         Friend ReadOnly NovaLinha As New DataGridView With {.Visible = False, .ColumnHeadersVisible = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False, .ScrollBars = ScrollBars.None, .RowHeadersWidth = 24, .BackgroundColor = SystemColors.Window}
         Private wFonte As Object, wMembro As String = "", wView As BaseView, wIniciando As Boolean
 
@@ -50,6 +54,11 @@ Namespace DevExpress.XtraGrid
             Controls.Add(NovaLinha)
             Controls.Add(Rodape)
             Controls.Add(Filtros)
+            PainelFiltro.Controls.Add(FiltroLigado)
+            PainelFiltro.Controls.Add(LimparFiltro)
+            Controls.Add(PainelFiltro)
+            AddHandler FiltroLigado.CheckedChanged, Sub() If TypeOf wView Is ColumnView Then CType(wView, ColumnView).FiltroAplicado = FiltroLigado.Checked
+            AddHandler LimparFiltro.Click, Sub() If TypeOf wView Is ColumnView Then CType(wView, ColumnView).ActiveFilterString = ""
             AddHandler Tabela.Scroll, Sub() PosicionarFiltros()
             AddHandler Tabela.ColumnWidthChanged, Sub() PosicionarFiltros()
             AddHandler Tabela.Scroll, Sub() PosicionarNovaLinha()

@@ -266,6 +266,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property GroupCount As Integer
         Public Event RowCellClick As RowCellClickEventHandler
 
+        Friend Overrides ReadOnly Property ModoPainelFiltro As Base.ShowFilterPanelMode
+            Get
+                Return OptionsView.ShowFilterPanelMode
+            End Get
+        End Property
         Friend Overrides Sub AplicarOpcoes(t As DataGridView)
             t.MultiSelect = OptionsSelection.MultiSelect
             t.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
