@@ -38,7 +38,7 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              wsb_exec(cm, "update mp_pedido set fibge=@pfibge,cod_status=@pcod_status where codigo=@pcodigo", "pfibge", wn_codigoibge, "pcod_status", wn_codstatuspara, "pcodigo", wn_codpedido)
                                              wsb_exec(cm, "insert into mp_statuspedidohistorico (cod_pedido,cod_usuario,cod_statusde,cod_statuspara,dtmovimento,obs) values (@pcod_pedido,@pcod_usuario,@pcod_statusde,@pcod_statuspara,@pdtmovimento,@pobs)",
-                                                    "pcod_pedido", wn_codpedido, "pcod_usuario", wn_codusuario, "pcod_statusde", wn_codstatusde, "pcod_statuspara", wn_codstatuspara, "pdtmovimento", Now, "pobs", UCase(Mid(wc_obs & "", 1, 50)))
+                                                    "pcod_pedido", wn_codpedido, "pcod_usuario", wn_codusuario, "pcod_statusde", wn_codstatusde, "pcod_statuspara", wn_codstatuspara, "pdtmovimento", Today, "pobs", UCase(Mid(wc_obs & "", 1, 50)))
                                              rr("codigo") = wn_codpedido
                                          End Sub)
     End Function

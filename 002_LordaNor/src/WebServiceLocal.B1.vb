@@ -1101,7 +1101,7 @@ Partial Module WebServiceLocal
         End If
         wsb_exec(cm, "update mp_pedido set cod_status=@pcod_status where codigo=@pcodigo", "pcod_status", wn_codstatuspara, "pcodigo", wn_codpedido)
         wsb_exec(cm, "insert into mp_statuspedidohistorico (cod_pedido,cod_usuario,cod_statusde,cod_statuspara,dtmovimento,obs) values (@pcod_pedido,@pcod_usuario,@pcod_statusde,@pcod_statuspara,@pdtmovimento,@pobs)",
-                 "pcod_pedido", wn_codpedido, "pcod_usuario", wn_codusuario, "pcod_statusde", CInt(wo_atual), "pcod_statuspara", wn_codstatuspara, "pdtmovimento", Now, "pobs", Left(If(wc_obs, ""), 50))
+                 "pcod_pedido", wn_codpedido, "pcod_usuario", wn_codusuario, "pcod_statusde", CInt(wo_atual), "pcod_statuspara", wn_codstatuspara, "pdtmovimento", Today, "pobs", Left(If(wc_obs, ""), 50))
     End Sub
 
     ' Inserts one row of tb (every column but codigo) into wc_tabela and returns the new codigo.
@@ -1321,7 +1321,7 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                            Dim wn_codigo As Integer = wsb_inserir_linha(cm, "mp_pedido", tbPai.Rows(0))
                                            wsb_exec(cm, "insert into mp_statuspedidohistorico (cod_pedido,cod_usuario,cod_statusde,cod_statuspara,dtmovimento,obs) select codigo,@pcod_usuario,cod_status,cod_status,@pdata,'PEDIDO DE TROCA' from mp_pedido where codigo=@pcodigo",
-                                                    "pcod_usuario", wn_usuario, "pdata", Now, "pcodigo", wn_codigo)
+                                                    "pcod_usuario", wn_usuario, "pdata", Today, "pcodigo", wn_codigo)
                                            rr("codigo") = wn_codigo
                                        End Sub)
     End Function

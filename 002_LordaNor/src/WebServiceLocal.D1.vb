@@ -19,7 +19,7 @@ Partial Module WebServiceLocal
                                            wsb_exec(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao)", wo_par.ToArray)
                                            Dim wn_codigo As Integer = CInt(wsb_escalar(cm, "select top 1 codigo from mp_pedido order by codigo desc"))
                                            wsb_exec(cm, "insert into mp_statuspedidohistorico (cod_pedido,cod_usuario,cod_statusde,cod_statuspara,dtmovimento,obs) values (@pcod_pedido,@pcod_usuario,@pcod_statusde,@pcod_statuspara,@pdtmovimento,@pobs)",
-                                                    "pcod_pedido", wn_codigo, "pcod_usuario", wn_usuario, "pcod_statusde", 0, "pcod_statuspara", CInt(tbPai.Rows(0)("cod_status")), "pdtmovimento", Now, "pobs", "PEDIDO INTEGRADO")
+                                                    "pcod_pedido", wn_codigo, "pcod_usuario", wn_usuario, "pcod_statusde", 0, "pcod_statuspara", CInt(tbPai.Rows(0)("cod_status")), "pdtmovimento", Today, "pobs", "PEDIDO INTEGRADO")
                                            For Each dr As DataRow In tbFilho.Rows
                                                ' O sku do marketplace é o codbarras do produto, ou o sku antigo dele (mp_filhoantigo).
                                                Dim wc_codbarras As String = dr("sku")
