@@ -155,11 +155,7 @@ Public Class MarketplaceConfiguradoTests
         Assert.Equal("", String.Join(" | ", wl_mensagens))
         Assert.True(CBool(consulta("select atualizado from mp_modelo where cod_modelo=" & wn_modelo).Rows(0)(0)))
         Assert.True(rotinas_plugg.autenticar_pluggto(True, False), "no answer from the marketplace stand-in")
-        Using wc As New Net.WebClient
-            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
-            Dim produto = Newtonsoft.Json.Linq.JObject.Parse(wc.DownloadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/skus/" & wn_modelo))("Product")
-            Assert.Equal(0, CInt(produto("variations")(0)("quantity")))
-        End Using
+        Assert.Equal(0, CInt(hub("/skus/" & wn_modelo)("Product")("variations")(0)("quantity")))
     End Sub
 
     ' A channel included in Canais de Venda (by the VELMEREX user) has no SKU table name, which

@@ -5,8 +5,6 @@ Imports LordaNor
 Public Class MarketplaceFaturaEstoqueTests
     Inherits TesteRibbon
 
-    Private ReadOnly wc_rest As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg"
-
     Public Sub New()
         VariaveisPublicas.stMarketPlace.clienteid = "cliente" : VariaveisPublicas.stMarketPlace.clientsecret = "segredo"
         VariaveisPublicas.stMarketPlace.apiuser = "usuario" : VariaveisPublicas.stMarketPlace.apisecret = "senha"
@@ -15,15 +13,6 @@ Public Class MarketplaceFaturaEstoqueTests
             consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (71, 'CANAL TESTE', 'canalteste', '')")
         End If
     End Sub
-
-    ' A request to the hub stand-in as a channel or a client makes it; the answer's JSON.
-    Private Function hub(wc_caminho As String, Optional wc_metodo As String = "GET", Optional wc_json As String = Nothing) As Newtonsoft.Json.Linq.JObject
-        Using wc As New Net.WebClient
-            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
-            wc.Headers.Add("Content-Type", "application/json")
-            Return Newtonsoft.Json.Linq.JObject.Parse(If(wc_json Is Nothing, wc.DownloadString(wc_rest & wc_caminho), wc.UploadString(wc_rest & wc_caminho, wc_metodo, wc_json.Replace("'", """"))))
-        End Using
-    End Function
 
     ' Sincronizar saved the orders without their billing type (the intake left tipofatura out): N for a normal
     ' delivery, D for a delivery type named in Tipos de Entrega para uso de Declaração de Conteúdo.
@@ -57,7 +46,8 @@ Public Class MarketplaceFaturaEstoqueTests
     End Sub
 
     ' The note's report reads the shipment's id after label_info and cfops in the hub's order: an order whose channel
-    ' posted its shipment with neither is reported all the same (the hub's order invoiced, the order at 14).
+    ' posted its shipment with neither is reported all the same (the hub's order invoiced, the hub's name of 14 that
+    ' mp_statuspedido.statusplugg gives, and the order at 14).
     <Fact>
     Public Sub Nota_informada_no_envio_do_pedido()
         Dim wc_id As String = CStr(hub("/orders", "POST", "{'channel':'canalteste','status':'approved','total':'30.00','shipments':[{'shipping_company':'CORREIOS','shipping_method':'PAC'}]}")("Order")("id"))

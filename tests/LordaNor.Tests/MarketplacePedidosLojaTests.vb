@@ -6,8 +6,6 @@ Imports LordaNor
 Public Class MarketplacePedidosLojaTests
     Inherits TesteRibbon
 
-    Private ReadOnly wc_rest As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg"
-
     Public Sub New()
         VariaveisPublicas.stMarketPlace.consultagrupos = 0
         consulta("update mp_parametros set cod_lojavirtual=1, campo_originalid=1, mp_avancado=0, skuantigo=0, verpdf='N', FonteEtiquetaPostagem=1")
@@ -92,11 +90,7 @@ Public Class MarketplacePedidosLojaTests
         Dim wc_json As String = ("{'channel':'canalteste','channel_account':'CONTA','original_id':'MKT-" & wc_nome & "','status':'approved','total':'30.00','total_paid':'30.00','subtotal':'30.00','shipping':'0','discount':'0'," &
             "'payer_cpf':'12345678909','delivery_type':'Normal'" & wc_pessoa & wc_extras & ",'items':[{'sku':'" & wc_sku & "','name':'CAMISA','quantity':'1','price':'30.00','variation':{'sku':'" & wc_sku & "'}}]}").Replace("'", """")
         Assert.True(rotinas_plugg.autenticar_pluggto(True, False), "no answer from the marketplace stand-in")
-        Using wc As New Net.WebClient
-            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
-            wc.Headers.Add("Content-Type", "application/json")
-            Return CStr(Newtonsoft.Json.Linq.JObject.Parse(wc.UploadString(wc_rest & "/orders", wc_json))("Order")("id"))
-        End Using
+        Return CStr(hub("/orders", "POST", wc_json)("Order")("id"))
     End Function
 
     ' Opens the order screen (its default instance, which the order dialogs read) and pulls the hub order by its ID.

@@ -57,11 +57,7 @@ Public Class PedidoMarketplaceTests
         Next
         Dim wc_json As String = ("{'channel':'canalteste','channel_account':'CONTA','original_id':'MKT-" & wc_nome & "','status':'approved','total':'40.00','total_paid':'40.00','subtotal':'40.00','shipping':'0'," &
             "'payer_cpf':'12345678909','delivery_type':'Normal'" & wc_pessoa & ",'items':[{'sku':'SKU-SINC','name':'BERMUDA','quantity':'1','price':'40.00'}]}").Replace("'", """")
-        Using wc As New Net.WebClient
-            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
-            wc.Headers.Add("Content-Type", "application/json")
-            wc.UploadString("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg/orders", wc_json)
-        End Using
+        hub("/orders", "POST", wc_json)
         Dim wl_caixas As New List(Of String)
         Using tm As New Windows.Forms.Timer With {.Interval = 100}, frm As New frmMP_Pedidos
             AddHandler tm.Tick, Sub()

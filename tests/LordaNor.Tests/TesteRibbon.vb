@@ -40,6 +40,17 @@ Public MustInherit Class TesteRibbon
         Return sql("select max(codigo) from " & wc_tabela)
     End Function
 
+    ' A request to the hub stand-in as a channel or a client makes it (JSON written with ' for "), with the token of the
+    ' last sign-in; the answer's JSON.
+    Protected Function hub(wc_caminho As String, Optional wc_metodo As String = "GET", Optional wc_json As String = Nothing) As Newtonsoft.Json.Linq.JObject
+        Dim wc_url As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOSREST_PORTA"), "8091") & "/plugg" & wc_caminho
+        Using wc As New Net.WebClient
+            wc.Headers.Add("Authorization", "Bearer " & VariaveisPublicas.stMarketPlace.token)
+            wc.Headers.Add("Content-Type", "application/json")
+            Return Newtonsoft.Json.Linq.JObject.Parse(If(wc_json Is Nothing, wc.DownloadString(wc_url), wc.UploadString(wc_url, wc_metodo, wc_json.Replace("'", """"))))
+        End Using
+    End Function
+
     ' A payment form saved as Formas de Pagamento saves it (group 1 cash, 3 credit card; wn_adm the card administrator, 4 GetNet).
     Protected Function forma(wc_nome As String, wn_grupo As Integer, Optional wn_adm As Integer = 0) As Integer
         Dim tbLojas As New DataTable("lojas")
