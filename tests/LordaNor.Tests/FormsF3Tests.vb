@@ -227,8 +227,8 @@ Public Class FormsF3Tests
             sql("insert into func_pd (codigo,cod_tipopd,descricao,pd) values (972,97,'VALE F3','D')")
         End If
         Dim wc_venc As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
-        sql("insert into func_pdfuncionario (chave,codfunc,cod_pd,emissao,vencimento,valor,obs) values (1," & wn_func & ",971," & wc_venc & "," & wc_venc & ",1000,'')")
-        sql("insert into func_pdfuncionario (chave,codfunc,cod_pd,emissao,vencimento,valor,obs) values (2," & wn_func & ",972," & wc_venc & "," & wc_venc & ",150,'')")
+        sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs) values (" & wn_func & ",971," & wc_venc & "," & wc_venc & ",1000,'')")
+        sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs) values (" & wn_func & ",972," & wc_venc & "," & wc_venc & ",150,'')")
 
         stFuncionario.codigo = wn_func
         stFuncionario.nome = "FUNC F3"
