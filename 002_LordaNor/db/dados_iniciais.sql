@@ -146,6 +146,15 @@ insert into sp_status (codigo,descricao) values (1,'RECEBIDO')
 GO
 insert into sp_status (codigo,descricao) values (2,'ESTORNADO')
 GO
+-- Cashback and coupon statuses (cb_cabec.cod_status), as the screens name them: Gerar Crédito and Gerar Cupons record
+-- at 1 ("Cupom em Aberto"), a store's sale that uses a credit sets 3 with its "Data de Efetivação", and an open credit
+-- past its validity becomes 4 (VENCIDO). No code names a status 2.
+insert into cb_status (codigo,descricao) values (1,'EM ABERTO')
+GO
+insert into cb_status (codigo,descricao) values (3,'EFETIVADO')
+GO
+insert into cb_status (codigo,descricao) values (4,'VENCIDO')
+GO
 insert into valetrocastatus (codigo,descricao) values (1,'DISPONÍVEL')
 GO
 insert into valetrocastatus (codigo,descricao) values (2,'UTILIZADO')
