@@ -1187,10 +1187,10 @@ Partial Module WebServiceLocal
         Return wsb_consulta(wn_registro, "mp_autofilaestoque", "select top 1 codigo,cod_produto,datacriacao from mp_autofilaestoque order by codigo")
     End Function
 
-    ' The queued product's sku as its listing holds it (codbarras, or its old sku with the parameter skuantigo) and its stock in the stores that use marketplace stock.
+    ' The queued product's sku as its listing holds it (codbarras, or its old sku with the parameter skuantigo) and its stock in the stores that use marketplace stock less the standard margin (margempadrao), never below 0, as Atualizar Estoque sends it.
     Public Function frmMP_Auto_RetornarProdutoAtualizaEstoque(ByVal wn_registro As Integer, ByVal wn_codproduto As Integer) As DataTable
         Return wsb_consulta(wn_registro, "mp_autofilaestoque", "select top 1 mp_autofilaestoque.codigo,mp_autofilaestoque.cod_produto,isnull(mp_filhoantigo.skuantigo,produto.codbarras) as skufilho," &
-            "(select isnull(sum(estoque.qtde),0) from estoque inner join loja on estoque.cod_loja=loja.codigo where estoque.cod_produto=produto.codigo and loja.usaestoquemp=1) as quatity " &
+            "(select case when (isnull(sum(estoque.qtde),0)-(select top 1 cast(margempadrao as int) from mp_parametros) < 0) then 0 else isnull(sum(estoque.qtde),0)-(select top 1 cast(margempadrao as int) from mp_parametros) end from estoque inner join loja on estoque.cod_loja=loja.codigo where estoque.cod_produto=produto.codigo and loja.usaestoquemp=1) as quatity " &
             "from mp_autofilaestoque inner join produto on mp_autofilaestoque.cod_produto=produto.codigo left join mp_filhoantigo on mp_filhoantigo.codbarras=produto.codbarras and exists (select codigo from mp_parametros where skuantigo=1) " &
             "where mp_autofilaestoque.cod_produto=@pcod_produto order by mp_autofilaestoque.codigo desc", "pcod_produto", wn_codproduto)
     End Function
