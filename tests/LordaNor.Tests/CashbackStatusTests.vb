@@ -57,10 +57,11 @@ Public Class CashbackStatusTests
                                      End If
                                  End Sub)
         Next
-        ' Contato com o Cliente Cupom de Desconto, validity up to the coupon's.
+        ' Contato com o Cliente Cupom de Desconto, store 1 (the first store by name is preselected), validity up to the coupon's.
         pela_ribbon("BarButtonItem239", Sub(f)
                                             If TypeOf f Is frmCB_ContatoLoja Then
                                                 ctl(f, "dtValidade2").DateTime = Today.AddDays(30)
+                                                ctl(f, "LookUpEdit2").EditValue = 1
                                                 ctl(f, "SimpleButton5").PerformClick()
                                                 wl_status.Add(status(f, wn_cliente))
                                             End If
