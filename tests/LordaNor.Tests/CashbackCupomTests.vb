@@ -18,10 +18,6 @@ Public Class CashbackCupomTests
         frm.GetType().GetMethod(wc_item & "_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
     End Sub
 
-    Private Function ctl(frm As Form, wc_nome As String) As Object
-        Return frm.GetType().GetProperty(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
-    End Function
-
     <Fact>
     Public Sub Credito_cashback_gerado_para_venda_do_cliente_e_enviado_por_sms()
         ' The SMS account has no screen in the program; the sale, its payment and the customer come from the tills.

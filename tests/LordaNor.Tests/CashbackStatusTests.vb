@@ -6,10 +6,6 @@ Imports LordaNor
 Public Class CashbackStatusTests
     Inherits TesteRibbon
 
-    Private Function ctl(frm As Form, wc_nome As String) As Object
-        Return frm.GetType().GetProperty(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
-    End Function
-
     ' The grid's Status cell of the customer's credit, after a search by the status named.
     Private Function filtrar(frm As Form, wc_status As String, wn_cliente As Integer) As String
         For Each wc_opcao As String In {"optEmissao", "optValidade", "optDias", "optComprasPeriodo"}

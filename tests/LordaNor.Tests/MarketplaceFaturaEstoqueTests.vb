@@ -67,28 +67,36 @@ Public Class MarketplaceFaturaEstoqueTests
     End Sub
 
     ' Atualização Geral de Estoque queues the listed products and the stock timer's run sends each one's stock (its
-    ' stores that use marketplace stock) to its sku on the hub, emptying the queue; nothing was sent before.
+    ' stores that use marketplace stock) less Parâmetros Marketplace's standard margin, never below 0, to its sku on the
+    ' hub, emptying the queue: with a margin of 3, stock 5 goes as 2 and stock 2 as 0 (nothing was sent before, then
+    ' the whole stock).
     <Fact>
     Public Sub Atualizacao_geral_envia_o_estoque_ao_hub()
         Dim wc_sku As String = "EG" & Format(Now, "HHmmssfff")
-        consulta("update mp_parametros set sincro_estoque_ativo=1, programa_atualizacao=null, skuantigo=0")
+        consulta("update mp_parametros set sincro_estoque_ativo=1, programa_atualizacao=null, skuantigo=0, margempadrao=3")
         consulta("update loja set usaestoquemp=1 where codigo=1")
         Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO ESTOQUE GERAL')", "modelo")
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cor_aux) values (@p0, 'AZUL')", "modelo_cor", wn_modelo)
-        Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, codbarras) values (@p0, @p1)", "produto", wn_cor, wc_sku)
         Dim wn_mp As Integer = novo("insert into mp_modelo (cod_modelo, produtomp) values (@p0, 'MODELO ESTOQUE GERAL')", "mp_modelo", wn_modelo)
         sql("insert into mp_modelo_cor (cod_modelocor, cod_modelomp, cormp) values (@p0, @p1, 'AZUL')", wn_cor, wn_mp)
-        sql("insert into estoque (cod_loja, cod_modelo, cod_produto, qtde) values (1, @p0, @p1, 5)", wn_modelo, wn_produto)
-        hub("/skus/" & wc_sku, "PUT", "{'name':'MODELO ESTOQUE GERAL AZUL','quantity':0}")
-        pela_ribbon("BarButtonItem155", Sub(f)
-                                            Dim frm = CType(f, frmMP_AutoAtualizarEstoque)
-                                            frm.chkCiente.Checked = True
-                                            frm.cmdConfirma.PerformClick()
-                                        End Sub)
-        Assert.True(CInt(consulta("select count(*) from mp_autofilaestoque").Rows(0)(0)) > 0, String.Join(" | ", wl_mensagens))
-        automatizacao_estoque.processar_atualizar_estoque_marketplace()
-        Assert.Equal(5, CInt(hub("/skus/" & wc_sku)("Product")("quantity")))
-        Assert.Equal(0, CInt(consulta("select count(*) from mp_autofilaestoque where cod_produto=" & wn_produto).Rows(0)(0)))
+        For Each wn_qtde As Integer In {5, 2}
+            Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, codbarras) values (@p0, @p1)", "produto", wn_cor, wc_sku & wn_qtde)
+            sql("insert into estoque (cod_loja, cod_modelo, cod_produto, qtde) values (1, @p0, @p1, @p2)", wn_modelo, wn_produto, wn_qtde)
+            hub("/skus/" & wc_sku & wn_qtde, "PUT", "{'name':'MODELO ESTOQUE GERAL AZUL','quantity':9}")
+        Next
+        Try
+            pela_ribbon("BarButtonItem155", Sub(f)
+                                                Dim frm = CType(f, frmMP_AutoAtualizarEstoque)
+                                                frm.chkCiente.Checked = True
+                                                frm.cmdConfirma.PerformClick()
+                                            End Sub)
+            Assert.True(CInt(consulta("select count(*) from mp_autofilaestoque").Rows(0)(0)) > 0, String.Join(" | ", wl_mensagens))
+            automatizacao_estoque.processar_atualizar_estoque_marketplace()
+        Finally
+            consulta("update mp_parametros set margempadrao=0")
+        End Try
+        Assert.Equal({2, 0}, {CInt(hub("/skus/" & wc_sku & "5")("Product")("quantity")), CInt(hub("/skus/" & wc_sku & "2")("Product")("quantity"))})
+        Assert.Equal(0, CInt(consulta("select count(*) from mp_autofilaestoque inner join produto on mp_autofilaestoque.cod_produto=produto.codigo where produto.cod_modelocor=" & wn_cor).Rows(0)(0)))
     End Sub
 
 End Class

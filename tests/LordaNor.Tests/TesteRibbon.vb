@@ -124,6 +124,11 @@ Public MustInherit Class TesteRibbon
         Return Nothing
     End Function
 
+    ' A screen's control (or other member) by its name, public or not.
+    Protected Function ctl(frm As Form, wc_nome As String) As Object
+        Return frm.GetType().GetProperty(wc_nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+
     Protected Function todos(c As Control) As List(Of Control)
         Dim l As New List(Of Control)
         For Each x As Control In c.Controls
