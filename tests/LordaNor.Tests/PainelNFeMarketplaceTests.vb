@@ -47,7 +47,8 @@ Public Class PainelNFeMarketplaceTests
                                         CType(frm, frmMensagem).cmdOk.PerformClick()
                                     End If
                                     If Not frm.Visible OrElse wo_vistas.Contains(frm) Then Continue For
-                                    ' Posted, so that the timer goes on answering the dialogs the command opens.
+                                    ' Posted, so that the timer goes on answering the dialogs the command opens; each once its Load has filled it
+                                    ' (the Load's wait window lets the timer tick before).
                                     If TypeOf frm Is frmNFE_Emitir AndAlso CType(frm, frmNFE_Emitir).dsNota.Tables.Count > 0 Then
                                         wo_vistas.Add(frm)
                                         frm.BeginInvoke(New Action(Sub()
@@ -61,7 +62,7 @@ Public Class PainelNFeMarketplaceTests
                                                                        CType(frm, frmNFE_CartaCorrecao).SimpleButton1.PerformClick()
                                                                        If Not frm.IsDisposed Then frm.Close()
                                                                    End Sub))
-                                    ElseIf TypeOf frm Is frmNFE_Inutilizar Then
+                                    ElseIf TypeOf frm Is frmNFE_Inutilizar AndAlso CType(frm, frmNFE_Inutilizar).MemoEdit2.Text <> "" Then
                                         wo_vistas.Add(frm)
                                         frm.BeginInvoke(New Action(Sub()
                                                                        CType(frm, frmNFE_Inutilizar).spNota.Value = wn_numero
