@@ -186,7 +186,9 @@ Public Class WebServiceLocalA1Tests
 
     <Fact>
     Public Sub DRE_configurado_traz_as_linhas_do_sistema_e_as_vendas_do_mes()
-        Assert.True(WebServiceLocal.dsDRE_configurar(1).Rows(0)("vf"))
+        ' Configured once, as Velmerex's DRE button refuses a second run, and as the DRE screen tests do: a second run
+        ' doubles the report's lines, and the screen tests that follow read an empty one.
+        If CInt(sql("select count(*) from cp_subgrupo where iddre='8'").Rows(0)(0)) = 0 Then Assert.True(WebServiceLocal.dsDRE_configurar(1).Rows(0)("vf"))
         Dim dsInicio As DataSet = WebServiceLocal.dsDRE_carregar_iniciais(1)
         Assert.True(dsInicio.Tables("subgrupos").Select("idDRE=1").Length > 0)
         Assert.True(dsInicio.Tables("subgrupos").Select("mercadoria=true").Length > 0)
