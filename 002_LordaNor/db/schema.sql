@@ -1860,7 +1860,7 @@ create table mp_autofilaestoque (
   cod_produto int,
   skufilho varchar(100),
   quatity int,
-  datacriacao datetime
+  datacriacao datetime default getdate()
 )
 GO
 create table mp_autolojaatende (
