@@ -75,13 +75,8 @@ Public Class MarketplaceFaturaEstoqueTests
         Dim wc_sku As String = "EG" & Format(Now, "HHmmssfff")
         consulta("update mp_parametros set sincro_estoque_ativo=1, programa_atualizacao=null, skuantigo=0, margempadrao=3")
         consulta("update loja set usaestoquemp=1 where codigo=1")
-        Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO ESTOQUE GERAL')", "modelo")
-        Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cor_aux) values (@p0, 'AZUL')", "modelo_cor", wn_modelo)
-        Dim wn_mp As Integer = novo("insert into mp_modelo (cod_modelo, produtomp) values (@p0, 'MODELO ESTOQUE GERAL')", "mp_modelo", wn_modelo)
-        sql("insert into mp_modelo_cor (cod_modelocor, cod_modelomp, cormp) values (@p0, @p1, 'AZUL')", wn_cor, wn_mp)
+        Dim wn_cor As Integer = modelo_anunciado(wc_sku, 5, 2)
         For Each wn_qtde As Integer In {5, 2}
-            Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, codbarras) values (@p0, @p1)", "produto", wn_cor, wc_sku & wn_qtde)
-            sql("insert into estoque (cod_loja, cod_modelo, cod_produto, qtde) values (1, @p0, @p1, @p2)", wn_modelo, wn_produto, wn_qtde)
             hub("/skus/" & wc_sku & wn_qtde, "PUT", "{'name':'MODELO ESTOQUE GERAL AZUL','quantity':9}")
         Next
         Try

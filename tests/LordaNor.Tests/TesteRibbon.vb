@@ -40,6 +40,20 @@ Public MustInherit Class TesteRibbon
         Return sql("select max(codigo) from " & wc_tabela)
     End Function
 
+    ' A model listed in the marketplace (mp_modelo, mp_modelo_cor) with one product a quantity, its sku wc_sku and the
+    ' quantity, in stock in store 1; the colour's code.
+    Protected Function modelo_anunciado(wc_sku As String, ParamArray wn_qtdes() As Integer) As Integer
+        Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO ESTOQUE GERAL')", "modelo")
+        Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cor_aux) values (@p0, 'AZUL')", "modelo_cor", wn_modelo)
+        Dim wn_mp As Integer = novo("insert into mp_modelo (cod_modelo, produtomp) values (@p0, 'MODELO ESTOQUE GERAL')", "mp_modelo", wn_modelo)
+        sql("insert into mp_modelo_cor (cod_modelocor, cod_modelomp, cormp) values (@p0, @p1, 'AZUL')", wn_cor, wn_mp)
+        For Each wn_qtde As Integer In wn_qtdes
+            Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, codbarras) values (@p0, @p1)", "produto", wn_cor, wc_sku & wn_qtde)
+            sql("insert into estoque (cod_loja, cod_modelo, cod_produto, qtde) values (1, @p0, @p1, @p2)", wn_modelo, wn_produto, wn_qtde)
+        Next
+        Return wn_cor
+    End Function
+
     ' A request to the hub stand-in as a channel or a client makes it (JSON written with ' for "), with the token of the
     ' last sign-in; the answer's JSON.
     Protected Function hub(wc_caminho As String, Optional wc_metodo As String = "GET", Optional wc_json As String = Nothing) As Newtonsoft.Json.Linq.JObject
