@@ -1960,7 +1960,7 @@ create table mp_modelo (
   largura int,
   marca varchar(20),
   modelo varchar(200),
-  modelo_ativo bit,
+  modelo_ativo bit default 1,
   peso int,
   produtomp varchar(90),
   skuantigo varchar(100) default '',
