@@ -1,5 +1,5 @@
 ' Marketplace screens once configured: a product listed through the marketplace product screen shows in
-' Listagem Geral de SKU and in Atualizar Estoque; a channel made in Canais de Venda lets Pedidos
+' Listagem Geral de SKU and in Atualizar Estoque, and Produtos Marketplace queues its stock; a channel made in Canais de Venda lets Pedidos
 ' Marketplace - Loja open; Conciliar XML de Pedido de Compra lists its statuses. Through the ribbon and the screens' own handlers, against the SQL Server stand-in.
 Imports System.Windows.Forms
 Imports LordaNor
@@ -137,6 +137,24 @@ Public Class MarketplaceConfiguradoTests
                                             End Sub)
         Assert.Equal("", String.Join(" | ", wl_mensagens))
         Assert.Equal(wc_foto, consulta("select linkimg01 from modelo_cor_fotos inner join modelo_cor on modelo_cor_fotos.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & wn_modelo).Rows(0)(0).ToString)
+    End Sub
+
+    ' A listing made in the product screen (whose insert gives no modelo_ativo) is active: Produtos Marketplace's
+    ' Atualizar Estoque queues its product, with its creation time, instead of failing on an empty active flag.
+    <Fact>
+    Public Sub Produto_anunciado_atualiza_estoque_pela_fila()
+        Dim wn_modelo As Integer = anunciar(Sub(frm)
+                                            End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Dim wn_mp As Integer = sql("select codigo from mp_modelo where cod_modelo=@p0", wn_modelo)
+        pela_ribbon("BarButtonItem149", Sub(f)
+                                            Dim frm = CType(f, frmMP_Produtos)
+                                            frm.cmdBuscaTodos.PerformClick()
+                                            frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbMPModelo.Rows.IndexOf(frm.tbMPModelo.Select("codigo=" & wn_mp)(0)))
+                                            frm.BarButtonItem2.PerformClick()
+                                        End Sub)
+        Assert.Equal("Estoque direcionado para fila de atualização automática.", String.Join(" | ", wl_mensagens))
+        Assert.True(CDate(sql("select max(datacriacao) from mp_autofilaestoque inner join produto on mp_autofilaestoque.cod_produto=produto.codigo inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=@p0", wn_modelo)) > Now.AddMinutes(-5))
     End Sub
 
     ' A product listed through the product screen is sent to the hub by Comunicação de Produtos: its colour, new to
