@@ -8,7 +8,7 @@ Public Class BancoNovoLinhasTests
     ' A default: a store saved in Lojas (with the controle row licence activation writes) is listed by the stores' pick list, due for its initial inventory.
     <Fact>
     Public Sub Loja_incluida_entra_nas_listas()
-        If consulta("select codigo from controle").Rows.Count = 0 Then consulta("insert into controle (codigocliente,registro,licenca) values (2026570,'2026570','')")
+        controle_ativado()
         Dim wc_nome As String = "LJ" & Format(Now, "HHmmssfff")
         pela_ribbon("BarButtonItem13", Sub(f)
                                            If TypeOf f Is frmLojas Then

@@ -15,7 +15,7 @@ Public Class FilaEstoqueRodapeTests
         If consulta("select codigo from computadores where nome='" & wc_maquina & "'").Rows.Count = 0 Then
             sql("insert into computadores (nome, serie, autorizado) values (@p0, @p1, 1)", wc_maquina, Rotinas.serial_hd())
         End If
-        If consulta("select codigo from controle").Rows.Count = 0 Then sql("insert into controle (codigocliente, registro, licenca) values (2026570, '2026570', '')")
+        controle_ativado()
         Dim par As DataRow = consulta("select mp_avancado, estoqueautomatico, sincro_estoque_ativo, computador_estoque, sincro_estoque_data, programa_atualizacao from mp_parametros").Rows(0)
         Dim wo_marketplace As Object = consulta("select marketplace from parametros").Rows(0)(0)
         Dim pc As DataRow = consulta("select codigo, mensagemestoquemp from computadores where nome='" & wc_maquina & "'").Rows(0)

@@ -8,7 +8,7 @@ Public Class LojaEmissorNFeTests
     ' Lojas writes few of the store's columns: the issuer screen and the note's issue read the others (NF-e name, address, taxes, environment).
     <Fact>
     Public Sub Loja_incluida_emite_NFe()
-        If consulta("select codigo from controle").Rows.Count = 0 Then consulta("insert into controle (codigocliente,registro,licenca) values (2026570,'2026570','')")
+        controle_ativado()
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
         ' The note's CFOP, made in its screen with the normal regime's taxes.
         consulta("delete from nfe_cfop where codigo=5103")

@@ -40,6 +40,11 @@ Public MustInherit Class TesteRibbon
         Return sql("select max(codigo) from " & wc_tabela)
     End Function
 
+    ' The controle row that licence activation writes (client code, registration, licence), where none is there yet.
+    Protected Sub controle_ativado()
+        If consulta("select codigo from controle").Rows.Count = 0 Then consulta("insert into controle (codigocliente,registro,licenca) values (2026570,'2026570','')")
+    End Sub
+
     ' A model listed in the marketplace (mp_modelo, mp_modelo_cor) with one product a quantity, its sku wc_sku and the
     ' quantity, in stock in store 1; the colour's code.
     Protected Function modelo_anunciado(wc_sku As String, ParamArray wn_qtdes() As Integer) As Integer
