@@ -39,6 +39,11 @@ Public Class frmInicial
             End If
         Catch ex As Exception
             erro_comum(Err.Description)
+            If DsLocal.parametros.Rows.Count = 0 Then
+                DsLocal.parametros.Rows.Add()
+                DsLocal.parametros.Rows(0).Item("nome_banco") = ""
+                DsLocal.parametros.AcceptChanges()
+            End If
         End Try
         ' Value 0 is the Conexão Direta item of RadioGroup1.
         If DsLocal.parametros.Rows(0).Item("tipo_conexao") = 0 Then
@@ -113,14 +118,20 @@ Public Class frmInicial
     Function testar_conexao_direta() As Boolean
         Dim connectionString As String
         With DsLocal.parametros.Rows(0)
+            Dim csb As New SqlConnectionStringBuilder()
+            csb.UserID = "" & .Item("usuario_banco")
+            csb.Password = "" & .Item("senha_banco")
+            csb.InitialCatalog = "DB" & .Item("nome_banco")
+            csb.ConnectTimeout = 5
             If Trim(.Item("porta_banco")) <> "" Then
                 ' Example: registration 1234567, server srv, port 1433 gives Initial
                 ' Catalog=DB1234567 and Data Source=srv,1433. Connect Timeout=5 limits the wait to
                 ' 5 seconds.
-                connectionString = "User ID=" & .Item("usuario_banco") & ";PWD=" & .Item("senha_banco") & ";Initial Catalog=DB" & .Item("nome_banco") & ";Connect Timeout=5;Data Source=" & .Item("endereco_banco") & "," & .Item("porta_banco")
+                csb.DataSource = .Item("endereco_banco") & "," & .Item("porta_banco")
             Else
-                connectionString = "User ID=" & .Item("usuario_banco") & ";PWD=" & .Item("senha_banco") & ";Initial Catalog=DB" & .Item("nome_banco") & ";Connect Timeout=5;Data Source=" & .Item("endereco_banco")
+                csb.DataSource = "" & .Item("endereco_banco")
             End If
+            connectionString = csb.ConnectionString
         End With
         Dim conn As New SqlConnection
         conn.ConnectionString = connectionString
