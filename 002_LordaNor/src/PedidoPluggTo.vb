@@ -6,21 +6,21 @@ Imports Newtonsoft.Json
 
 ''' <summary>
 ''' Holds only nested types, reached as PedidoPluggTo.Rootobject and so on; a response body is read
-''' through Rootobject, then result.Order.
+''' through Rootobject, then result(i).Order.
 ''' </summary>
 Public Class PedidoPluggTo
 
 #Region "Classes Pluggto Pedidos"
 
     ''' <summary>
-    ''' Outermost shape of a response: three paging counters and one result that wraps a single
-    ''' Order.
+    ''' Outermost shape of a response: three paging counters and the result list, each entry wrapping
+    ''' one Order.
     ''' </summary>
     Public Class Rootobject
         Public Property total As Integer
         Public Property showing As Integer
         Public Property limit As Integer
-        Public Property result As Result
+        Public Property result As Result()
     End Class
 
     Public Class Result
@@ -40,12 +40,12 @@ Public Class PedidoPluggTo
         ''' JArray, JValue or Nothing), so readers must test and convert it before use.
         ''' </summary>
         Public Property status_history As Object
-        Public Property substatus_history As Substatus_History
+        Public Property substatus_history As Substatus_History()
         Public Property log_history As Object
         Public Property log_permanent As Object
-        Public Property payments As Payment
-        Public Property items As Item
-        Public Property shipments As Shipment
+        Public Property payments As Payment()
+        Public Property items As Item()
+        Public Property shipments As Shipment()
         Public Property external As Object
         Public Property channel As String
         Public Property original_id As String
@@ -192,9 +192,10 @@ Public Class PedidoPluggTo
     Public Class Substatus_History
         Public Property status As String
         ''' <summary>
-        ''' Json.NET binds by member name, and there is no JsonProperty attribute, so this reads
-        ''' only a key spelled _date.
+        ''' Json.NET binds by member name, so the JsonProperty attribute maps this member to the
+        ''' key spelled date.
         ''' </summary>
+        <JsonProperty("date")>
         Public Property _date As Date
         Public Property user_client_id As String
         Public Property id As String
