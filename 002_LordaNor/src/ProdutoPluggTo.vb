@@ -17,7 +17,7 @@ Public Class ProdutoPluggTo
         ''' </summary>
         Public Property page As Object
         Public Property limit As Integer
-        Public Property result As Result
+        Public Property result As Result()
     End Class
 
     ''' <summary>
@@ -48,12 +48,12 @@ Public Class ProdutoPluggTo
         Public Property specialprice_history As Object
         Public Property package_skus As Object
         Public Property grouped_skus As Object
-        Public Property categories As Category
+        Public Property categories As Category()
         Public Property log_history As Object
         Public Property log_permanent As Object
-        Public Property photos As Photo
-        Public Property attributes As Attribute
-        Public Property variations As Variation
+        Public Property photos As Photo()
+        Public Property attributes As Attribute()
+        Public Property variations As Variation()
         Public Property stock_history As Object
         Public Property type As String
         Public Property sku As String
@@ -281,8 +281,8 @@ Public Class ProdutoPluggTo
         Public Property price_table As Object
         Public Property suppliers_table As Object
         Public Property stock_table As Object
-        Public Property photos As Photo1
-        Public Property attributes As Attribute1
+        Public Property photos As Photo1()
+        Public Property attributes As Attribute1()
         Public Property stock_history As Object
         Public Property price_history As Object
         Public Property specialprice_history As Object
