@@ -665,8 +665,8 @@ Module Rotinas
         Return wc_retorno
     End Function
     ''' <summary>
-    ''' Writes to the directory current at call time. Write errors are ignored and the result is
-    ''' always True.
+    ''' Writes to the directory current at call time. A write error returns False; otherwise the
+    ''' result is True.
     ''' </summary>
     Public Function gravar_config() As Boolean
         Dim ds As New dsLocal
@@ -680,6 +680,7 @@ Module Rotinas
         Try
             ds.config.WriteXml(CurDir() + "\config.xml")
         Catch ex As Exception
+            Return False
         End Try
         Return True
     End Function
@@ -1960,9 +1961,9 @@ Module Rotinas
             If Char.IsDigit(strCNPJCalc(i)) = True Then 'adicionei esse bloco de validação para a rotina não acusar exceção caso haja uma letra nos últimos dois dígitos
                 varTempoVal = Asc(strCNPJCalc(i)) - &H30
             Else
-                ' A letter is valued by its distance from "A" plus 10: A counts 10, B counts 11,
+                ' A letter is valued by its character code minus 48: A counts 17, B counts 18,
                 ' and so on. A digit counts its own value.
-                varTempoVal = (Asc(strCNPJCalc(i)) - &H41) + 10
+                varTempoVal = Asc(strCNPJCalc(i)) - &H30
             End If
 
             mult += varTempoVal * pesos1(i)
@@ -1988,7 +1989,7 @@ Module Rotinas
             If Char.IsDigit(cF(i)) = True Then 'adicionei esse bloco de validação para a rotina não acusar exceção caso haja uma letra nos últimos dois dígitos
                 varTempoVal = Asc(cF(i)) - &H30
             Else
-                varTempoVal = (Asc(cF(i)) - &H41) + 10
+                varTempoVal = Asc(cF(i)) - &H30
             End If
 
             mult += varTempoVal * pesos2(i)
