@@ -470,7 +470,7 @@ Module RotinasDados
 
         If wc_retorno = False Then
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
-            Return True
+            Return False
         End If
 
         ' The server reply is read from its first row: vf is the success flag and mensagem is the
@@ -529,7 +529,7 @@ Module RotinasDados
 
         If wc_retorno = False Then
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
-            Return True
+            Return False
         End If
 
         If tbCadastro.Rows(0)!vf = False Then
@@ -602,7 +602,7 @@ Module RotinasDados
 
         If wc_retorno = False Then
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
-            Return True
+            Return False
         End If
 
         If tbCadastro.Rows(0)!vf = False Then
