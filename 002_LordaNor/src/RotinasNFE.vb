@@ -137,8 +137,9 @@ Module RotinasNFE
         Dim wc_retorno As String = ""
         Dim wc_zona As System.TimeZone = System.TimeZone.CurrentTimeZone
         ' Uses the offset in force on that date, so daylight saving applies. For example,
-        ' "-03:00:00" is cut to "-03:00".
-        wc_retorno = Mid(wc_zona.GetUtcOffset(wd_data).ToString, 1, 6)
+        ' an offset of -3 hours gives "-03:00".
+        Dim wt_offset As System.TimeSpan = wc_zona.GetUtcOffset(wd_data)
+        wc_retorno = If(wt_offset < System.TimeSpan.Zero, "-", "+") + System.Math.Abs(wt_offset.Hours).ToString("00") + ":" + System.Math.Abs(wt_offset.Minutes).ToString("00")
         Return wc_retorno
     End Function
     ''' <summary>
