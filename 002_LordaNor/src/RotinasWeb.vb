@@ -132,8 +132,7 @@ Module RotinasWeb
                     wn_cedent = Math.Round(wn_cedent, 2)
                 Else
                     wn_cedent = ((wn_valor * 100) / wn_percentualmin)
-                    wn_cedent = wn_cedent + 0.5
-                    wn_cedent = Math.Round(wn_cedent, 0)
+                    wn_cedent = Math.Ceiling(Math.Round(wn_cedent, 2))
                 End If
             Case 2 'desconto
             Case 3 'buyone
@@ -171,7 +170,7 @@ Module RotinasWeb
             End If
 
             fechar_aguardando()
-            Return True
+            Return wl_retorno
         Catch ex As Exception
             fechar_aguardando()
             Return False
