@@ -102,6 +102,7 @@ Partial Module WebServiceLocal
         Dim valor As String
         Dim param As String
         Dim w_codigo As Integer = 0
+        Dim ln_codigonovo As Integer = 0
         Dim erro_execucao As Boolean = False
         Dim l_tabela As Boolean
         For i2 = 0 To tbCampos.Rows.Count - 1
@@ -235,11 +236,17 @@ Partial Module WebServiceLocal
                         campo = campo + param + " values " + valor
                     End If
                     cm.CommandText = campo
-                    cm.ExecuteNonQuery()
+                    ' A new row of the key table returns its code in the insert's own batch.
+                    If .Item("comando") = "insert" AndAlso LCase(Trim(.Item("tabela"))) = LCase(Trim(wc_tabelacodigo)) Then
+                        cm.CommandText = campo & "; select cast(scope_identity() as int)"
+                        ln_codigonovo = cm.ExecuteScalar
+                    Else
+                        cm.ExecuteNonQuery()
+                    End If
                 End With
             Next i1
             If erro_execucao Then
-                tr.Commit()
+                tr.Rollback()
                 Rotinas.fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "ERRO DE DIGITAÇÃO DE COMANDO"
                 retorno.Rows(0).Item("vf") = False
@@ -249,7 +256,7 @@ Partial Module WebServiceLocal
                     If wc_tabelacodigo = "VOLTARCHAVE" Then
                         w_codigo = wn_voltarchave
                     Else
-                        w_codigo = cm2.ExecuteScalar
+                        w_codigo = If(ln_codigonovo <> 0, ln_codigonovo, cm2.ExecuteScalar)
                     End If
                 End If
                 tr.Commit()
@@ -266,6 +273,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
