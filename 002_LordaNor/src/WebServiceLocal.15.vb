@@ -260,7 +260,12 @@ Partial Module WebServiceLocal
                 tb_retorno.Rows(0)("vf") = True
             Catch ex As Exception
                 Try
-                    tran.Rollback()
+                    ' The server may already have ended the transaction, in which case the rollback
+                    ' throws; the connection is still closed and the original error reported.
+                    Try
+                        tran.Rollback()
+                    Catch exRollback As Exception
+                    End Try
                     fechar_cn(cn)
                     tb_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                     tb_retorno.Rows(0)("vf") = False
