@@ -172,6 +172,8 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("vf") = False
 
             Catch ex2 As Exception
+                Call fechar_cn(cn)
+
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
