@@ -53,9 +53,9 @@ Partial Module WebServiceLocal
 
         Dim cmdApaga_venda_parcelas As New SqlClient.SqlCommand
         cmdApaga_venda_parcelas.Connection = cn
-        ' Unlike the payment delete, this one has no cod_tipo filter, so every instalment with
-        ' this cod_venda is removed whichever type group the call is for.
-        cmdApaga_venda_parcelas.CommandText = "delete from venda_parcelas where cod_venda=@pcod_venda"
+        ' Like the payment delete, this one only touches instalments whose payment row belongs to
+        ' the caller's type group.
+        cmdApaga_venda_parcelas.CommandText = "delete from venda_parcelas where cod_venda=@pcod_venda and cod_financeiro in (select codigo from venda_financeiro where cod_origem=@pcod_venda" & lcomplemento_tipo & ")"
         cmdApaga_venda_parcelas.Parameters.Add("pcod_venda", SqlDbType.Int)
         cmdApaga_venda_parcelas.Parameters("pcod_venda").Value = wn_chaveretaguarda
 
@@ -485,9 +485,12 @@ Partial Module WebServiceLocal
         Catch exTR As Exception
             ' Any failure undoes the deletes as well, so the sale keeps its previous payments and
             ' instalments.
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch exROLL As Exception
+            End Try
             fechar_cn(cn)
-            tbRetorno.Rows(0).Item("mensagem") = Err.Description
+            tbRetorno.Rows(0).Item("mensagem") = exTR.Message
             tbRetorno.Rows(0).Item("vf") = False
         End Try
 
@@ -552,6 +555,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("vf") = False
 
             Catch exROLL As Exception
+                Call fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
