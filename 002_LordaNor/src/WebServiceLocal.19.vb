@@ -85,7 +85,7 @@ Partial Module WebServiceLocal
 
                     ' The group whose registering user is null never matches here. Its new and
                     ' returning counts stay zero, so all of its sales end up in qtdsemvinculo.
-                    If Not IsDBNull(lrow("cod_usuariocadastro")) Then
+                    If Not IsDBNull(lrow("cod_usuariocadastro")) AndAlso Not IsDBNull(novos.Rows(ln1)("cod_usuariocadastro")) Then
                         If lrow("cod_usuariocadastro") = novos.Rows(ln1)("cod_usuariocadastro") Then
                             lrow("qtdnovo") = novos.Rows(ln1)("qtdnovo")
                         End If
@@ -96,7 +96,7 @@ Partial Module WebServiceLocal
                 'antigos
                 For ln1 = 0 To antigos.Rows.Count - 1
 
-                    If Not IsDBNull(lrow("cod_usuariocadastro")) Then
+                    If Not IsDBNull(lrow("cod_usuariocadastro")) AndAlso Not IsDBNull(antigos.Rows(ln1)("cod_usuariocadastro")) Then
                         If lrow("cod_usuariocadastro") = antigos.Rows(ln1)("cod_usuariocadastro") Then
                             lrow("qtdantigo") = antigos.Rows(ln1)("qtdantigo")
                         End If
@@ -288,12 +288,12 @@ Partial Module WebServiceLocal
                         End If
 
                         lrow("qtdecash") = cash.Rows(ln2)("qtdecash")
-                        lrow("vlcashback") = cash.Rows(ln2)("vlvenda")
+                        lrow("vlcashback") = cash.Rows(ln2)("vlcashback")
 
                         If lrow("qtdecash") <> 0 Then
-                            ' Example: a cashback sale value of 5000 over 40 cashback records
-                            ' gives tmediocash 125.
-                            lrow("tmediocash") = cash.Rows(ln2)("vlvenda") / cash.Rows(ln2)("qtdecash")
+                            ' Example: 500.00 of cashback over 40 cashback records gives
+                            ' tmediocash 12.50, as the screen's total does.
+                            lrow("tmediocash") = cash.Rows(ln2)("vlcashback") / cash.Rows(ln2)("qtdecash")
                         Else
                             lrow("tmediocash") = 0
                         End If
