@@ -94,6 +94,7 @@ Partial Module WebServiceLocal
                 cds.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 cds.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 cds.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 cds.Rows(0).Item("vf") = False
             End Try
@@ -177,6 +178,7 @@ Partial Module WebServiceLocal
                 cds.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 cds.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 cds.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 cds.Rows(0).Item("vf") = False
             End Try
@@ -257,7 +259,8 @@ Partial Module WebServiceLocal
 
         Dim cmCAB_2 As New SqlClient.SqlCommand
         cmCAB_2.Connection = cn
-        cmCAB_2.CommandText = "select top 1 codigo from repositorio_nfe order by codigo desc"
+        cmCAB_2.CommandText = "select top 1 codigo from repositorio_nfe where chaveacessonfe=@pchaveacessonfe order by codigo desc"
+        cmCAB_2.Parameters.Add("pchaveacessonfe", SqlDbType.VarChar)
 
         Dim cmPRODUTOS As New SqlClient.SqlCommand
         cmPRODUTOS.Connection = cn
@@ -352,8 +355,9 @@ Partial Module WebServiceLocal
             ' below then runs, not even the receipt ICMS update, yet the call still reports vf
             ' True, with retorno holding a count other than 1.
             If cod_registro = 1 Then
-                ' The highest repositorio_nfe code is taken to be the header just inserted. Every
-                ' product, duplicate, info and address row below is linked to it.
+                ' The repositorio_nfe code carrying this access key is taken to be the header just
+                ' inserted. Every product, duplicate, info and address row below is linked to it.
+                cmCAB_2.Parameters("pchaveacessonfe").Value = cmCAB.Parameters("pchaveacessonfe").Value
                 Dim cod_cabec As Integer = cmCAB_2.ExecuteScalar
                 For i = 0 To ds.Tables("prod").Rows.Count - 1
                     With ds.Tables("prod").Rows(i)
@@ -456,6 +460,7 @@ Partial Module WebServiceLocal
                 dt_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt_retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt_retorno.Rows(0).Item("vf") = False
             End Try
