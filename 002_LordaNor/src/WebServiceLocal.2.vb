@@ -71,6 +71,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(conexao)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -138,6 +139,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(conexao)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
@@ -305,6 +307,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(conexao)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -409,6 +412,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(conexao)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -557,6 +561,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(conexao)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
