@@ -179,6 +179,7 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("vf") = False
             End Try
@@ -205,9 +206,9 @@ Partial Module WebServiceLocal
         ' wn_tipo 1 selects the instalment table. Any other value, not just 2, selects the cash
         ' table.
         If wn_tipo = 1 Then
-            cmInsert.CommandText = "insert into cred_faixaacordoparcelado (inicio,final,desconto) values (@pinicio,@pfinal,@pdesconto)"
+            cmInsert.CommandText = "insert into cred_faixaacordoparcelado (inicio,final,desconto) output inserted.codigo values (@pinicio,@pfinal,@pdesconto)"
         Else
-            cmInsert.CommandText = "insert into cred_faixaacordoavista (inicio,final,desconto) values (@pinicio,@pfinal,@pdesconto)"
+            cmInsert.CommandText = "insert into cred_faixaacordoavista (inicio,final,desconto) output inserted.codigo values (@pinicio,@pfinal,@pdesconto)"
         End If
         ' Both commands get the same values because only one of them runs, chosen by wn_codigo.
         cmInsert.Parameters.Add("pinicio", SqlDbType.Int)
@@ -234,16 +235,6 @@ Partial Module WebServiceLocal
         cmUpdate.Parameters("pfinal").Value = wn_final
         cmUpdate.Parameters("pdesconto").Value = wn_desconto
         cmUpdate.Parameters("pcodigo").Value = wn_codigo
-        Dim cmNovoCodigo As New SqlCommand
-        cmNovoCodigo.Connection = cn
-        ' The table is chosen three times from wn_tipo, once for each command. Change all three
-        ' conditions together, or the code may be read from a table that did not receive the
-        ' insert.
-        If wn_tipo = 1 Then
-            cmNovoCodigo.CommandText = "select top 1 codigo from cred_faixaacordoparcelado order by codigo desc"
-        Else
-            cmNovoCodigo.CommandText = "select top 1 codigo from cred_faixaacordoavista order by codigo desc"
-        End If
 
         Dim lg_transacao As SqlClient.SqlTransaction
         Dim ln_codigo As Integer
@@ -252,7 +243,6 @@ Partial Module WebServiceLocal
             lg_transacao = cn.BeginTransaction
             cmInsert.Transaction = lg_transacao
             cmUpdate.Transaction = lg_transacao
-            cmNovoCodigo.Transaction = lg_transacao
         Catch ex As Exception
             fechar_cn(cn)
             dtRetorno.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -263,11 +253,9 @@ Partial Module WebServiceLocal
         Try
             ' wn_codigo 0 means insert. Any other value means update of that codigo.
             If wn_codigo = 0 Then
-                cmInsert.ExecuteNonQuery()
-                ' The new record's code is taken as the highest codigo in the table after the
-                ' insert. It is read inside the same transaction, so the uncommitted row is
-                ' already visible to this query.
-                ln_codigo = cmNovoCodigo.ExecuteScalar
+                ' The new record's code is returned by the insert itself through its output
+                ' clause.
+                ln_codigo = cmInsert.ExecuteScalar
             Else
                 ' A codigo that matches no row updates nothing, yet the call still returns vf True
                 ' with that same codigo.
@@ -287,6 +275,7 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0)("vf") = False
                 dtRetorno.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("vf") = False
                 dtRetorno.Rows(0)("codigo") = 0
