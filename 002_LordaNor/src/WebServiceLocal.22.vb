@@ -21,7 +21,7 @@ Partial Module WebServiceLocal
 
         Dim cm_cab As New SqlCommand
         cm_cab.Connection = cn
-        cm_cab.CommandText = "insert into cred_contrato (codcli,codloja,codplano,codstatus,codusuario,tipoacordo,dtemissao,hremissao,qtdparcelas,vlcompra,vlentrada,vlsaldo,vltac,vljuros,vltotal) values (@pcodcli,@pcodloja,@pcodplano,@pcodstatus,@pcodusuario,@ptipoacordo,@pdtemissao,@phremissao,@pqtdparcelas,@pvlcompra,@pvlentrada,@pvlsaldo,@pvltac,@pvljuros,@pvltotal)"
+        cm_cab.CommandText = "insert into cred_contrato (codcli,codloja,codplano,codstatus,codusuario,tipoacordo,dtemissao,hremissao,qtdparcelas,vlcompra,vlentrada,vlsaldo,vltac,vljuros,vltotal) values (@pcodcli,@pcodloja,@pcodplano,@pcodstatus,@pcodusuario,@ptipoacordo,@pdtemissao,@phremissao,@pqtdparcelas,@pvlcompra,@pvlentrada,@pvlsaldo,@pvltac,@pvljuros,@pvltotal); select cast(scope_identity() as int)"
         cm_cab.Parameters.Add("pcodcli", SqlDbType.Int)
         cm_cab.Parameters.Add("pcodloja", SqlDbType.Int)
         cm_cab.Parameters.Add("pcodplano", SqlDbType.Int)
@@ -81,15 +81,6 @@ Partial Module WebServiceLocal
         cm_itens.Parameters.Add("pndoc", SqlDbType.VarChar)
 
 
-        Dim cm_chave As New SqlCommand
-        cm_chave.Connection = cn
-        ' The new contract's key is read back as the highest codigo for this customer. It runs in
-        ' the same transaction right after the insert, so it picks up that row only while codigo
-        ' grows with each insert.
-        cm_chave.CommandText = "select top 1 codigo from cred_contrato where codcli=@pcodcli order by codigo desc"
-        cm_chave.Parameters.Add("pcodcli", SqlDbType.Int)
-        cm_chave.Parameters("pcodcli").Value = tbContrato.Rows(0)("codcli")
-
         Dim cm_numero As New SqlCommand
         cm_numero.Connection = cn
         ' ncontrato is filled in after the insert because it is derived from the generated key.
@@ -107,7 +98,6 @@ Partial Module WebServiceLocal
             tr = cn.BeginTransaction
             cm_cab.Transaction = tr
             cm_itens.Transaction = tr
-            cm_chave.Transaction = tr
             cm_numero.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)
@@ -118,8 +108,7 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            cm_cab.ExecuteNonQuery()
-            Dim codgerado As Integer = cm_chave.ExecuteScalar
+            Dim codgerado As Integer = cm_cab.ExecuteScalar
             ' The contract number is built from codgerado by codigocompleto_modulo11 and stored as
             ' text.
             ncontrato = codigocompleto_modulo11(codgerado)
@@ -169,6 +158,7 @@ Partial Module WebServiceLocal
                 ds.Rows(0)("vf") = False
                 ds.Rows(0)("codigo") = 0
             Catch exx As Exception
+                fechar_cn(cn)
                 ds.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ds.Rows(0)("vf") = False
                 ds.Rows(0)("codigo") = 0
