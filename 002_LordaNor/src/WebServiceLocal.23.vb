@@ -93,6 +93,7 @@ Partial Module WebServiceLocal
                 dt_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt_retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt_retorno.Rows(0).Item("vf") = False
             End Try
@@ -200,6 +201,7 @@ Partial Module WebServiceLocal
                 dt_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt_retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt_retorno.Rows(0).Item("vf") = False
             End Try
