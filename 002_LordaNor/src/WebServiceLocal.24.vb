@@ -25,7 +25,7 @@ Partial Module WebServiceLocal
         Dim sql As New SqlCommand
         sql.Connection = cn
         sql.CommandText = "insert into cred_contrato (codcli,codloja,codplano,codstatus,codusuario,tipoacordo,dtemissao,hremissao,qtdparcelas,vlcompra,vlentrada,vlsaldo,vltac,vljuros,vltotal) values " &
-            "(@pcodcli,@pcodloja,@pcodplano,@pcodstatus,@pcodusuario,@ptipoacordo,@pdtemissao,@phremissao,@pqtdparcelas,@pvlcompra,@pvlentrada,@pvlsaldo,@pvltac,@pvljuros,@pvltotal)"
+            "(@pcodcli,@pcodloja,@pcodplano,@pcodstatus,@pcodusuario,@ptipoacordo,@pdtemissao,@phremissao,@pqtdparcelas,@pvlcompra,@pvlentrada,@pvlsaldo,@pvltac,@pvljuros,@pvltotal); select cast(scope_identity() as int)"
         sql.Parameters.Add("pcodcli", SqlDbType.Int)
         sql.Parameters.Add("pcodloja", SqlDbType.Int)
         sql.Parameters.Add("pcodplano", SqlDbType.Int)
@@ -83,14 +83,6 @@ Partial Module WebServiceLocal
         sqlparcela.Parameters.Add("pliberajuros", SqlDbType.Int)
         sqlparcela.Parameters.Add("pcodstatus", SqlDbType.Int)
 
-        Dim sql_insert_contrato As New SqlCommand
-        sql_insert_contrato.Connection = cn
-        ' Reads back the new contract's code as this customer's highest codigo. It runs inside the
-        ' same transaction, so it sees the row inserted at the top of the Try even before commit.
-        sql_insert_contrato.CommandText = "select top 1 codigo from cred_contrato where codcli=@pcodcli order by codigo desc"
-        sql_insert_contrato.Parameters.Add("pcodcli", SqlDbType.Int)
-        sql_insert_contrato.Parameters("pcodcli").Value = tbContrato.Rows(0)("codcli")
-
         Dim sql_update_ncontrato As New SqlCommand
         sql_update_ncontrato.Connection = cn
         sql_update_ncontrato.CommandText = "update cred_contrato set ncontrato=@pncontrato where codigo=@pcodigo"
@@ -131,7 +123,6 @@ Partial Module WebServiceLocal
             tr = cn.BeginTransaction
             sql.Transaction = tr
             sqlparcela.Transaction = tr
-            sql_insert_contrato.Transaction = tr
             sql_update_ncontrato.Transaction = tr
             sql_update_contrato_base.Transaction = tr
             sql_update_parcela_base.Transaction = tr
@@ -148,8 +139,8 @@ Partial Module WebServiceLocal
         ' back the contract insert as well. On success codigo returns the new contract's code; on
         ' failure it is 0 and vf is False.
         Try
-            sql.ExecuteNonQuery()
-            ln_codigo = sql_insert_contrato.ExecuteScalar
+            ' The insert returns the new contract's code from its own batch.
+            ln_codigo = sql.ExecuteScalar
             ' ncontrato is derived from the generated codigo, so it can only be written by a
             ' separate update after the insert and the read-back.
             lc_ncontrato = Rotinas.codigocompleto_modulo11(ln_codigo)
@@ -214,6 +205,7 @@ Partial Module WebServiceLocal
                 lt_retorno.Rows(0)("vf") = False
                 lt_retorno.Rows(0)("codigo") = 0
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 lt_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 lt_retorno.Rows(0)("vf") = False
                 lt_retorno.Rows(0)("codigo") = 0
@@ -282,6 +274,7 @@ Partial Module WebServiceLocal
                 lt_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 lt_retorno.Rows(0)("vf") = False
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 lt_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 lt_retorno.Rows(0)("vf") = False
             End Try
@@ -312,7 +305,7 @@ Partial Module WebServiceLocal
         Dim sql As New SqlCommand
         sql.Connection = cn
         sql.CommandText = "insert into cred_chamado (codcli,codtipo,codstatus,codusuario,datacadastro,datacontato,descricao) values " &
-                          "(@pcodcli,@pcodtipo,@pcodstatus,@pcodusuario,@pdatacadastro,@pdatacontato,@pdescricao)"
+                          "(@pcodcli,@pcodtipo,@pcodstatus,@pcodusuario,@pdatacadastro,@pdatacontato,@pdescricao); select cast(scope_identity() as int)"
         sql.Parameters.Add("pcodcli", SqlDbType.Int)
         sql.Parameters.Add("pcodtipo", SqlDbType.Int)
         sql.Parameters.Add("pcodstatus", SqlDbType.Int)
@@ -353,12 +346,6 @@ Partial Module WebServiceLocal
         sql_cliente_negativar.Parameters("pnegativado").Value = wn_negativar
         sql_cliente_negativar.Parameters("pcodigo").Value = wn_codcli
 
-        Dim sql_select As New SqlCommand
-        sql_select.Connection = cn
-        sql_select.CommandText = "select top 1 codigo from cred_chamado where codcli=@pcodcli order by codigo desc"
-        sql_select.Parameters.Add("pcodcli", SqlDbType.Int)
-        sql_select.Parameters("pcodcli").Value = wn_codcli
-
         Dim tr As SqlTransaction
         Dim ln_codigo As Integer = 0
 
@@ -369,7 +356,6 @@ Partial Module WebServiceLocal
             sql_chamado_base.Transaction = tr
             sql_cliente_contato.Transaction = tr
             sql_cliente_negativar.Transaction = tr
-            sql_select.Transaction = tr
         Catch ex As Exception
             Rotinas.fechar_cn(cn)
             lt_retorno.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -379,7 +365,8 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            sql.ExecuteNonQuery()
+            ' The insert returns the new contact's code from its own batch.
+            ln_codigo = sql.ExecuteScalar
             ' A wn_chamadobase of 0 means there is no earlier contact to update. Otherwise that
             ' record is set to codstatus 1 in the same transaction as the new one.
             If wn_chamadobase <> 0 Then sql_chamado_base.ExecuteNonQuery()
@@ -387,9 +374,6 @@ Partial Module WebServiceLocal
             ' A negative wn_negativar leaves the customer's negativado value unchanged. Zero or
             ' above is written as given.
             If wn_negativar >= 0 Then sql_cliente_negativar.ExecuteNonQuery()
-            ' Reads back the new contact's code as this customer's highest codigo, inside the
-            ' transaction and before commit.
-            ln_codigo = sql_select.ExecuteScalar
             tr.Commit()
             Rotinas.fechar_cn(cn)
             lt_retorno.Rows(0)("mensagem") = ""
@@ -403,6 +387,7 @@ Partial Module WebServiceLocal
                 lt_retorno.Rows(0)("vf") = False
                 lt_retorno.Rows(0)("codigo") = 0
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 lt_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 lt_retorno.Rows(0)("vf") = False
                 lt_retorno.Rows(0)("codigo") = 0
