@@ -233,6 +233,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -298,6 +299,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("vf") = False
                 tbRetorno.Rows(0).Item("codigopedido") = ""
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
                 tbRetorno.Rows(0).Item("codigopedido") = ""
@@ -448,6 +450,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
