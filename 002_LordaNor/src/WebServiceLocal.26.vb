@@ -26,7 +26,7 @@ Partial Module WebServiceLocal
         ' GRAVA O ARQUIVO
         Dim cmG1 As New SqlCommand
         cmG1.Connection = cn
-        cmG1.CommandText = "insert into co_arquivo (nome,cod_usuario,cod_tipo,cod_adm,cod_status,cod_loja,dtleitura,dtarquivo,dtinicio,dtfinal,qtd,qtdconciliado,vlliquido,vlconciliado) values (@pnome,@pcod_usuario,@pcod_tipo,@pcod_adm,@pcod_status,@pcod_loja,@pdtleitura,@pdtarquivo,@pdtinicio,@pdtfinal,@pqtd,@pqtdconciliado,@pvlliquido,@pvlconciliado)"
+        cmG1.CommandText = "insert into co_arquivo (nome,cod_usuario,cod_tipo,cod_adm,cod_status,cod_loja,dtleitura,dtarquivo,dtinicio,dtfinal,qtd,qtdconciliado,vlliquido,vlconciliado) values (@pnome,@pcod_usuario,@pcod_tipo,@pcod_adm,@pcod_status,@pcod_loja,@pdtleitura,@pdtarquivo,@pdtinicio,@pdtfinal,@pqtd,@pqtdconciliado,@pvlliquido,@pvlconciliado);select cast(scope_identity() as int)"
         cmG1.Parameters.Add("pnome", SqlDbType.VarChar)
         cmG1.Parameters.Add("pcod_usuario", SqlDbType.Int)
         cmG1.Parameters.Add("pcod_tipo", SqlDbType.Int)
@@ -41,7 +41,7 @@ Partial Module WebServiceLocal
         cmG1.Parameters.Add("pqtdconciliado", SqlDbType.Int)
         cmG1.Parameters.Add("pvlliquido", SqlDbType.Decimal)
         cmG1.Parameters.Add("pvlconciliado", SqlDbType.Decimal)
-        Dim cmG2, cmG3, cm1, cm2 As SqlCommand
+        Dim cmG2, cmG3 As SqlCommand
         Dim tran1 As SqlTransaction
         ' Only the first row of tbArquivo is read. This runs outside any Try, so an empty table
         ' raises to the caller instead of returning the retorno table.
@@ -66,7 +66,7 @@ Partial Module WebServiceLocal
         ' GRAVA AS TRANSACOES
         cmG2 = New SqlCommand
         cmG2.Connection = cn
-        cmG2.CommandText = "insert into co_transacao (cod_arquivo,cod_loja,cod_bandeira,cod_status,dtemissao,dc,ncartao,nsu,tipoTEF,qtdparcelas,vltransacao,taxa,vltaxa,vlliquido,codigoauxiliar) values (@pcod_arquivo,@pcod_loja,@pcod_bandeira,@pcod_status,@pdtemissao,@pdc,@pncartao,@pnsu,@ptipoTEF,@pqtdparcelas,@pvltransacao,@ptaxa,@pvltaxa,@pvlliquido,@pcodigoauxiliar)"
+        cmG2.CommandText = "insert into co_transacao (cod_arquivo,cod_loja,cod_bandeira,cod_status,dtemissao,dc,ncartao,nsu,tipoTEF,qtdparcelas,vltransacao,taxa,vltaxa,vlliquido,codigoauxiliar) values (@pcod_arquivo,@pcod_loja,@pcod_bandeira,@pcod_status,@pdtemissao,@pdc,@pncartao,@pnsu,@ptipoTEF,@pqtdparcelas,@pvltransacao,@ptaxa,@pvltaxa,@pvlliquido,@pcodigoauxiliar);select cast(scope_identity() as int)"
         cmG2.Parameters.Add("pcod_arquivo", SqlDbType.Int)
         cmG2.Parameters.Add("pcod_loja", SqlDbType.Int)
         cmG2.Parameters.Add("pcod_bandeira", SqlDbType.Int)
@@ -95,18 +95,6 @@ Partial Module WebServiceLocal
         cmG3.Parameters.Add("pvltaxa", SqlDbType.Decimal)
         cmG3.Parameters.Add("pvlliquido", SqlDbType.Decimal)
         cmG3.Parameters.Add("pdtvencimento", SqlDbType.SmallDateTime)
-        '
-        ' LOCALIZAR CODIGO DO ARQUIVO GRAVADO
-        cm1 = New SqlCommand
-        cm1.Connection = cn
-        ' The key of the file row just inserted is taken as the highest codigo in co_arquivo. It
-        ' runs on the same connection and transaction, so the uncommitted row is visible here.
-        cm1.CommandText = "select top 1 codigo from co_arquivo order by codigo desc"
-        '
-        ' LOCALIZAR CODIGO DA TRANSACAO GRAVADA
-        cm2 = New SqlCommand
-        cm2.Connection = cn
-        cm2.CommandText = "select top 1 codigo from co_transacao order by codigo desc"
 
         ' If opening the connection or starting the transaction fails, nothing has been written.
         ' The caller gets vf False and codigo 0.
@@ -117,8 +105,6 @@ Partial Module WebServiceLocal
             cmG1.Transaction = tran1
             cmG2.Transaction = tran1
             cmG3.Transaction = tran1
-            cm1.Transaction = tran1
-            cm2.Transaction = tran1
         Catch ex As Exception
             Rotinas.fechar_cn(cn)
             dtb.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -130,9 +116,9 @@ Partial Module WebServiceLocal
         ' From here on any failure rolls back everything. The file row, its transactions and their
         ' parcels are saved together or not at all.
         Try
-            cmG1.ExecuteNonQuery()
+            ' The insert returns the key of the file row it just created.
+            rn = cmG1.ExecuteScalar
             ' GRAVAR AS TRANSACOES
-            rn = cm1.ExecuteScalar
             ' An empty tbTransacao commits just the file row.
             For x = 0 To tbTransacao.Rows.Count - 1
                 With tbTransacao.Rows(x)
@@ -151,11 +137,10 @@ Partial Module WebServiceLocal
                     cmG2.Parameters("pvltaxa").Value = .Item("vltaxa")
                     cmG2.Parameters("pvlliquido").Value = .Item("vlliquido")
                     cmG2.Parameters("pcodigoauxiliar").Value = .Item("codigoauxiliar")
-                    cmG2.ExecuteNonQuery()
-                    ' The same highest-codigo read gives the key of the transaction row just
-                    ' inserted. Its parcels below are saved under this key, not under the incoming
+                    ' The insert returns the key of the transaction row just inserted. Its
+                    ' parcels below are saved under this key, not under the incoming
                     ' codigo.
-                    rnt = cm2.ExecuteScalar
+                    rnt = cmG2.ExecuteScalar
                     '
                     'GRAVAR AS PARCELAS
                     For p = 0 To tbParcelas.Rows.Count - 1
@@ -186,7 +171,7 @@ Partial Module WebServiceLocal
             ' On success codigo holds the key of the new co_arquivo row. On any failure it is 0.
             dtb.Rows(0)("codigo") = rn
         Catch ex As Exception
-            ' If the rollback itself throws, fechar_cn is skipped and only the generic
+            ' If the rollback itself throws, the connection is closed and only the generic
             ' communication message is returned.
             Try
                 tran1.Rollback()
@@ -195,6 +180,7 @@ Partial Module WebServiceLocal
                 dtb.Rows(0)("vf") = False
                 dtb.Rows(0)("codigo") = 0
             Catch exc As Exception
+                Rotinas.fechar_cn(cn)
                 dtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtb.Rows(0)("vf") = False
                 dtb.Rows(0)("codigo") = 0
@@ -460,6 +446,7 @@ Partial Module WebServiceLocal
                 dtb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtb.Rows(0)("vf") = False
             Catch exc As Exception
+                Rotinas.fechar_cn(cn)
                 dtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtb.Rows(0)("vf") = False
             End Try
