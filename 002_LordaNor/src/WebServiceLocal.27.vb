@@ -68,6 +68,7 @@ Partial Module WebServiceLocal
             Catch ex2 As Exception
                 ' This is reached only when the rollback itself fails, and it returns a generic
                 ' communication message.
+                fechar_cn(wcn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 Return retorno
@@ -251,6 +252,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("vf") = False
                 Return retorno
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 Return retorno
@@ -273,7 +275,7 @@ Partial Module WebServiceLocal
         retorno.Columns.Add("vf", GetType(System.Boolean))
         retorno.Columns.Add("status", GetType(System.Int32))
         retorno.Columns.Add("qtd", GetType(System.Int32))
-        retorno.Columns.Add("valor", GetType(System.Single))
+        retorno.Columns.Add("valor", GetType(System.Decimal))
 
         Dim wdt_co_transacao As New DataTable("co_transacao")
 
@@ -305,7 +307,7 @@ Partial Module WebServiceLocal
         Dim wn_status As Integer = 1
         Dim qtt As Integer = 0
         Dim qtc As Integer = 0
-        Dim valor As Single = 0
+        Dim valor As Decimal = 0
         Dim i As Integer
         Try
             abrir_cnSQL(wcn)
@@ -365,6 +367,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("vf") = False
                 Return retorno
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 Return retorno
