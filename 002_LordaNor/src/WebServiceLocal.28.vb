@@ -205,13 +205,14 @@ Partial Module WebServiceLocal
 
         Catch ex As Exception
             ' The rollback can fail too, for example when the connection is lost. In that case the
-            ' inner catch only replaces the message.
+            ' inner catch closes the connection and replaces the message.
             Try
                 tz.Rollback()
                 Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch exr As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -234,13 +235,9 @@ Partial Module WebServiceLocal
         tb.Rows(0)("mensagem") = ""
         tb.Rows(0)("vf") = False
 
-        Dim sqMaiorCodigo As New SqlClient.SqlCommand
-        sqMaiorCodigo.Connection = cn
-        sqMaiorCodigo.CommandText = "select top 1 codigo from defeito_agrupado where cod_status=1 order by codigo desc"
-
         Dim sqD As New SqlClient.SqlCommand
         sqD.Connection = cn
-        sqD.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor)"
+        sqD.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor); select cast(scope_identity() as int)"
         sqD.Parameters.Add("pdtemissao", SqlDbType.Date)
         sqD.Parameters.Add("pusuario_emissao", SqlDbType.Int)
         sqD.Parameters.Add("pcod_status", SqlDbType.Int)
@@ -282,7 +279,6 @@ Partial Module WebServiceLocal
         Try
             Rotinas.abrir_cnSQL(cn)
             tz = cn.BeginTransaction
-            sqMaiorCodigo.Transaction = tz
             sqD.Transaction = tz
             sqUp.Transaction = tz
             sqDelItens.Transaction = tz
@@ -297,11 +293,9 @@ Partial Module WebServiceLocal
 
         Try
             If wc_operacao = "I" Then
-                sqD.ExecuteNonQuery()
-                ' The new code is read back as the highest codigo with cod_status 1, the status
-                ' the insert above just set. It must therefore run after the insert and inside the
+                ' The new code is returned by the insert itself, in the same batch and inside the
                 ' same transaction.
-                vn_codigo = sqMaiorCodigo.ExecuteScalar()
+                vn_codigo = sqD.ExecuteScalar()
             Else
                 ' Any value other than "I" is treated as an update of the existing batch.
                 vn_codigo = wn_codigodefeito
@@ -338,6 +332,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch exr As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("codigo") = 0
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
@@ -464,6 +459,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch exr As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("codigo") = 0
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
