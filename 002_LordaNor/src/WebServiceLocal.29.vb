@@ -183,6 +183,7 @@ Partial Module WebServiceLocal
                 wc_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 wc_retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(wc_cn)
                 wc_retorno.Rows(0)("codigo") = 0
                 wc_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wc_retorno.Rows(0)("vf") = False
@@ -205,15 +206,9 @@ Partial Module WebServiceLocal
         wc_retorno.Rows(0)("mensagem") = ""
         wc_retorno.Rows(0)("vf") = False
 
-        Dim wc_cmdAgrupado As New SqlCommand
-        wc_cmdAgrupado.Connection = wc_cn
-        ' A new group is found by reading back the highest codigo with cod_status 1. This depends
-        ' on the row just inserted being the newest open group.
-        wc_cmdAgrupado.CommandText = "select top 1 codigo from defeito_agrupado where cod_status=1 order by codigo desc"
-
         Dim wc_cmdAgrupadoIncluir As New SqlCommand
         wc_cmdAgrupadoIncluir.Connection = wc_cn
-        wc_cmdAgrupadoIncluir.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor,cod_lojaemissao) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor,@pcod_lojaemissao)"
+        wc_cmdAgrupadoIncluir.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor,cod_lojaemissao) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor,@pcod_lojaemissao); select cast(scope_identity() as int)"
         wc_cmdAgrupadoIncluir.Parameters.Add("pdtemissao", System.Data.SqlDbType.Date)
         wc_cmdAgrupadoIncluir.Parameters.Add("pusuario_emissao", System.Data.SqlDbType.Int)
         wc_cmdAgrupadoIncluir.Parameters.Add("pcod_status", System.Data.SqlDbType.Int)
@@ -261,7 +256,6 @@ Partial Module WebServiceLocal
         Try
             Call abrir_cnSQL(wc_cn)
             wc_tran = wc_cn.BeginTransaction
-            wc_cmdAgrupado.Transaction = wc_tran
             wc_cmdAgrupadoIncluir.Transaction = wc_tran
             wc_cmdAgrupadoAtualizar.Transaction = wc_tran
             wc_cmdAgrupadoItemExcluir.Transaction = wc_tran
@@ -274,11 +268,9 @@ Partial Module WebServiceLocal
             Return wc_retorno
         End Try
         Try
-            ' The insert must run before the read-back, and both share the transaction, so the new
-            ' uncommitted row is visible to the select.
+            ' The insert returns the code of the row it just created, inside the transaction.
             If wc_operacao = "I" Then
-                wc_cmdAgrupadoIncluir.ExecuteNonQuery()
-                wn_codigodefeitoagrupado = wc_cmdAgrupado.ExecuteScalar()
+                wn_codigodefeitoagrupado = wc_cmdAgrupadoIncluir.ExecuteScalar()
             Else
                 ' An edit replaces the whole item list: every existing item of the group is
                 ' deleted, then tbProdutos is inserted again.
@@ -313,6 +305,7 @@ Partial Module WebServiceLocal
                 wc_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 wc_retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(wc_cn)
                 wc_retorno.Rows(0)("codigo") = 0
                 wc_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wc_retorno.Rows(0)("vf") = False
@@ -335,13 +328,9 @@ Partial Module WebServiceLocal
         wc_retorno.Rows(0)("mensagem") = ""
         wc_retorno.Rows(0)("vf") = False
 
-        Dim wc_cmdAgrupado As New SqlCommand
-        wc_cmdAgrupado.Connection = wc_cn
-        wc_cmdAgrupado.CommandText = "select top 1 codigo from defeito_agrupado where cod_status=1 order by codigo desc"
-
         Dim wc_cmdAgrupadoIncluir As New SqlCommand
         wc_cmdAgrupadoIncluir.Connection = wc_cn
-        wc_cmdAgrupadoIncluir.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor,cod_lojaemissao) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor,@pcod_lojaemissao)"
+        wc_cmdAgrupadoIncluir.CommandText = "insert into defeito_agrupado (dtemissao,usuario_emissao,cod_status,cod_fornecedor,qtde_pares,chavecnpjfornecedor,cod_lojaemissao) values (@pdtemissao,@pusuario_emissao,@pcod_status,@pcod_fornecedor,@pqtde_pares,@pchavecnpjfornecedor,@pcod_lojaemissao); select cast(scope_identity() as int)"
         wc_cmdAgrupadoIncluir.Parameters.Add("pdtemissao", System.Data.SqlDbType.Date)
         wc_cmdAgrupadoIncluir.Parameters.Add("pusuario_emissao", System.Data.SqlDbType.Int)
         wc_cmdAgrupadoIncluir.Parameters.Add("pcod_status", System.Data.SqlDbType.Int)
@@ -395,7 +384,6 @@ Partial Module WebServiceLocal
         Try
             Call abrir_cnSQL(wc_cn)
             wc_tran = wc_cn.BeginTransaction
-            wc_cmdAgrupado.Transaction = wc_tran
             wc_cmdAgrupadoIncluir.Transaction = wc_tran
             wc_cmdAgrupadoAtualizar.Transaction = wc_tran
             wc_cmdAgrupadoExcluir.Transaction = wc_tran
@@ -428,10 +416,9 @@ Partial Module WebServiceLocal
                 Next
             End If
 
-            ' The new group is created after the original is updated or removed. Its code is taken
-            ' as the highest open group, as in the create routine.
-            wc_cmdAgrupadoIncluir.ExecuteNonQuery()
-            wn_codigodefeitoagrupado = wc_cmdAgrupado.ExecuteScalar()
+            ' The new group is created after the original is updated or removed. Its code is returned
+            ' by the insert itself, as in the create routine.
+            wn_codigodefeitoagrupado = wc_cmdAgrupadoIncluir.ExecuteScalar()
 
             ' Each tbItemNovo row becomes an item of the new group, with no filter on qtde.
             For i = 0 To tbItemNovo.Rows.Count - 1
@@ -457,6 +444,7 @@ Partial Module WebServiceLocal
                 wc_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 wc_retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(wc_cn)
                 wc_retorno.Rows(0)("codigo") = 0
                 wc_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wc_retorno.Rows(0)("vf") = False
