@@ -4,8 +4,7 @@ Partial Module WebServiceLocal
 
     ''' <summary>
     ''' Records one transfer row per line of tbEnvio for a single model and colour, then returns
-    ''' every pending transfer row of the model. On a failure inside the transaction the returned
-    ''' table has no columns.
+    ''' every pending transfer row of the model. On a failure the returned table has no columns.
     ''' </summary>
     Public Function frmTransfenciaEstoqueLojasMultiplo_Salvar(ByVal wn_registro As Integer, ByVal wn_modelo As Integer, ByVal wn_modelocor As Integer, ByVal wn_codusuario As Integer, ByVal tbEnvio As DataTable) As DataTable
         Dim cn As SqlClient.SqlConnection = New SqlClient.SqlConnection
@@ -52,8 +51,6 @@ Partial Module WebServiceLocal
             cmdSelect.Transaction = tn
         Catch ex As Exception
             Call fechar_cn(cn)
-            tbPendente.Rows(0).Item("mensagem") = "Não foi possível conexão com o Banco de Dados."
-            tbPendente.Rows(0).Item("vf") = False
             Return tbPendente
         End Try
 
@@ -93,6 +90,7 @@ Partial Module WebServiceLocal
                 ' message row on this path.
                 tbPendente.Columns.Clear()
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tbPendente.Columns.Clear()
             End Try
         End Try
@@ -146,8 +144,8 @@ Partial Module WebServiceLocal
                 If drSelect.Read() Then
                     ' GetInt32 and GetDecimal require the sums to come back as int and decimal. A
                     ' different column type would throw here and clear the whole table.
-                    tbCodigos.Rows(i).Item("qtd_transferida") = drSelect.GetInt32(0)
-                    tbCodigos.Rows(i).Item("valor_transferido") = drSelect.GetDecimal(1)
+                    tbCodigos.Rows(i).Item("qtd_transferida") = If(drSelect.IsDBNull(0), 0, drSelect.GetInt32(0))
+                    tbCodigos.Rows(i).Item("valor_transferido") = If(drSelect.IsDBNull(1), 0D, drSelect.GetDecimal(1))
                 End If
                 ' The reader has to be closed before the next ExecuteReader on the same
                 ' connection.
@@ -242,6 +240,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -332,6 +331,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -359,7 +359,7 @@ Partial Module WebServiceLocal
         cmdInsert.CommandText = "insert into venda_movimento " &
             "(descricao,cod_tipo,IDmovimento,cod_subgrupo,cod_formapagto,cod_local)" &
             " values " &
-            "(@pdescricao,@pcod_tipo,@pIDmovimento,@pcod_subgrupo,@pcod_formapagto,@pcod_local)"
+            "(@pdescricao,@pcod_tipo,@pIDmovimento,@pcod_subgrupo,@pcod_formapagto,@pcod_local); select cast(scope_identity() as int)"
         cmdInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdInsert.Parameters.Add("pcod_tipo", SqlDbType.Int)
         cmdInsert.Parameters.Add("pIDmovimento", SqlDbType.VarChar)
@@ -374,10 +374,6 @@ Partial Module WebServiceLocal
         cmdInsert.Parameters("pcod_subgrupo").Value = IIf(wl_configurar, wn_codsubgrupo, DBNull.Value)
         cmdInsert.Parameters("pcod_formapagto").Value = IIf(wl_configurar, wn_codformapagto, DBNull.Value)
         cmdInsert.Parameters("pcod_local").Value = IIf(wl_configurar, wn_codlocal, DBNull.Value)
-
-        Dim cmdSelect As New SqlClient.SqlCommand
-        cmdSelect.Connection = cn
-        cmdSelect.CommandText = "select top 1 codigo from venda_movimento order by codigo desc"
 
         'Inserindo na tabela temporária para comunicação offline
         Dim cmdInsertAtualiza As New SqlClient.SqlCommand
@@ -399,7 +395,6 @@ Partial Module WebServiceLocal
         Try
             Call abrir_cnSQL(cn)
             tn = cn.BeginTransaction
-            cmdSelect.Transaction = tn
             cmdInsert.Transaction = tn
             cmdInsertAtualiza.Transaction = tn
             cmdUpdateLoja.Transaction = tn
@@ -412,11 +407,9 @@ Partial Module WebServiceLocal
 
         Try
 
-            cmdInsert.ExecuteNonQuery()
-
-            ' The highest codigo is read inside the same transaction right after the insert and is
-            ' taken as the key of the new row.
-            _ID = cmdSelect.ExecuteScalar
+            ' The insert returns the key of the new row from the same batch, inside the same
+            ' transaction.
+            _ID = cmdInsert.ExecuteScalar
 
             ' The queue row and the store flag are written together for each store, inside the
             ' same transaction as the insert, so either all are saved or none are.
@@ -446,6 +439,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -544,6 +538,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
