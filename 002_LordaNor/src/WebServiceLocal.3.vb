@@ -170,6 +170,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(scn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -275,6 +276,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(scn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -399,6 +401,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(scn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -497,6 +500,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(scn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
