@@ -123,6 +123,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("codigo") = 0
 
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
