@@ -115,7 +115,7 @@ Partial Module WebServiceLocal
                              "@pVMlimite," &
                              "@plimitehoraextra," &
                              "@ptituloeleitor" &
-                             ")"
+                             "); select cast(scope_identity() as int)"
         Else
             cm.CommandText = "update func_cadastro set " &
                 "nome=@pnome," &
@@ -211,13 +211,6 @@ Partial Module WebServiceLocal
         ' under the same condition further down.
         If Not wn_codigo = 0 Then cm.Parameters.Add("pcodigo", SqlDbType.Int)
 
-        Dim cmA As New SqlCommand
-        cmA.Connection = cn
-        ' Reports the highest codigo in func_cadastro as the new record's code. It runs on the
-        ' same transaction as the insert, so it can see the uncommitted row. It only reads that
-        ' row back when the inserted row holds the top codigo.
-        cmA.CommandText = "select top 1 codigo from func_cadastro order by codigo desc"
-
         Dim trans As SqlTransaction
         Dim wn_novocodigo As Integer
         Try
@@ -226,7 +219,6 @@ Partial Module WebServiceLocal
             ' before trans is used. So trans is always set when the second Try runs.
             trans = cn.BeginTransaction
             cm.Transaction = trans
-            cmA.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             tbRetorno.Rows(0).Item("codigo") = 0
@@ -287,16 +279,14 @@ Partial Module WebServiceLocal
                 If Not wn_codigo = 0 Then cm.Parameters("pcodigo").Value = wn_codigo
             End With
 
-            cm.ExecuteNonQuery()
-
             If Not wn_codigo = 0 Then
+                cm.ExecuteNonQuery()
                 wn_novocodigo = wn_codigo
             Else
-                wn_novocodigo = cmA.ExecuteScalar
+                ' The insert returns the code it has just generated.
+                wn_novocodigo = cm.ExecuteScalar
             End If
 
-            ' The commit comes after cmA has read the new code, so the insert and the read-back
-            ' succeed or fail together.
             trans.Commit()
             fechar_cn(cn)
 
@@ -314,6 +304,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex_2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("codigo") = 0
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
@@ -664,6 +655,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex_2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
