@@ -293,6 +293,7 @@ Partial Module WebServiceLocal
                 ds.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ds.Rows(0).Item("vf") = False
             Catch exc As Exception
+                Call fechar_cn(cn)
                 ds.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ds.Rows(0).Item("vf") = False
             End Try
