@@ -137,6 +137,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -239,6 +240,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -340,6 +342,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -427,6 +430,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -455,18 +459,11 @@ Partial Module WebServiceLocal
         'incluir a pessoa
         Dim cmInsert As New SqlCommand
         cmInsert.Connection = cn
-        cmInsert.CommandText = "insert into usuario_representante (descricao,ativo) values (@pdescricao,@pativo)"
+        cmInsert.CommandText = "insert into usuario_representante (descricao,ativo) values (@pdescricao,@pativo); select cast(scope_identity() as int)"
         cmInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmInsert.Parameters.Add("pativo", SqlDbType.Bit)
         cmInsert.Parameters("pdescricao").Value = wc_nomeusuario
         cmInsert.Parameters("pativo").Value = True
-
-        'capturar o ultimo
-        Dim cmUltimo As New SqlCommand
-        cmUltimo.Connection = cn
-        ' Reads the highest code inside the same transaction and takes it as the row just
-        ' inserted. The password below is bound to this code.
-        cmUltimo.CommandText = "select top 1 codigo from usuario_representante order by codigo desc"
 
         'atualizar a senha padrao
         Dim cmSenha As New SqlCommand
@@ -481,7 +478,6 @@ Partial Module WebServiceLocal
         Try
             abrir_cnSQL(cn)
             tr = cn.BeginTransaction
-            cmUltimo.Transaction = tr
             cmInsert.Transaction = tr
             cmSenha.Transaction = tr
         Catch exp As Exception
@@ -496,11 +492,9 @@ Partial Module WebServiceLocal
 
             ' The new representative is always created active and without a password. The password
             ' is written in a separate step because it is encrypted with a value built from the
-            ' new code.
-            cmInsert.ExecuteNonQuery()
-
+            ' new code, which the insert returns.
             'capture o ultimo
-            Dim xcod1 As Integer = cmUltimo.ExecuteScalar
+            Dim xcod1 As Integer = cmInsert.ExecuteScalar
 
             'senha padrao 123
             Dim xsenha1 As String = Senhas.criptografa("123", strzeron(xcod1, 4))
@@ -525,6 +519,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -597,6 +592,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -683,6 +679,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
