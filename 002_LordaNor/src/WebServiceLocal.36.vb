@@ -178,6 +178,7 @@ Partial Module WebServiceLocal
             Catch ex3 As Exception
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
+                fechar_cn(cn)
             End Try
         End Try
         Return tb
@@ -291,6 +292,7 @@ Partial Module WebServiceLocal
             Catch ex3 As Exception
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
+                fechar_cn(cn)
             End Try
         End Try
 
@@ -381,6 +383,7 @@ Partial Module WebServiceLocal
             Catch ex3 As Exception
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
+                fechar_cn(cn)
             End Try
         End Try
 
@@ -471,6 +474,7 @@ Partial Module WebServiceLocal
             Catch ex3 As Exception
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
+                fechar_cn(cn)
             End Try
         End Try
 
