@@ -22,7 +22,7 @@ Partial Module WebServiceLocal
         Dim cmdcx As New SqlClient.SqlCommand
         With cmdcx
             .Connection = acn
-            .CommandText = "insert into venda_caixa (cod_loja,cod_usuario,estacao,dtabre,dtfecha,cod_status,hrabre,hrfecha) values (@pcod_loja,@pcod_usuario,@pestacao,@pdtabre,@pdtfecha,1,'00:00','00:00')"
+            .CommandText = "insert into venda_caixa (cod_loja,cod_usuario,estacao,dtabre,dtfecha,cod_status,hrabre,hrfecha) values (@pcod_loja,@pcod_usuario,@pestacao,@pdtabre,@pdtfecha,1,'00:00','00:00'); select cast(scope_identity() as int)"
             .Parameters.Add("pcod_loja", SqlDbType.Int)
             .Parameters.Add("pcod_usuario", SqlDbType.Int)
             .Parameters.Add("pestacao", SqlDbType.VarChar)
@@ -34,16 +34,6 @@ Partial Module WebServiceLocal
             .Parameters("pdtabre").Value = wd_dtabre
             ' The session opens and closes on the same date at '00:00', with cod_status 1.
             .Parameters("pdtfecha").Value = wd_dtabre
-        End With
-
-        Dim cmdpegacx As New SqlClient.SqlCommand
-        With cmdpegacx
-            .Connection = acn
-            .CommandText = "select top 1 codigo from venda_caixa where cod_loja=@pcod_loja and estacao=@pestacao order by codigo desc"
-            .Parameters.Add("pcod_loja", SqlDbType.Int)
-            .Parameters.Add("pestacao", SqlDbType.VarChar)
-            .Parameters("pcod_loja").Value = wn_codigoloja
-            .Parameters("pestacao").Value = wc_estacao
         End With
 
         Dim cmdlog As New SqlClient.SqlCommand
@@ -74,7 +64,6 @@ Partial Module WebServiceLocal
             abrir_cnSQL(acn)
             MyTrans = acn.BeginTransaction
             cmdcx.Transaction = MyTrans
-            cmdpegacx.Transaction = MyTrans
             cmdlog.Transaction = MyTrans
             cmdloja.Transaction = MyTrans
         Catch ex As Exception
@@ -87,11 +76,9 @@ Partial Module WebServiceLocal
 
         Try
 
-            cmdcx.ExecuteNonQuery()
-
-            ' The new row's key is read back as the highest codigo for this store and station. It
-            ' is stored as chaveretaguarda so the store-side row points to this one.
-            xn_chaveCaixa = CInt(cmdpegacx.ExecuteScalar)
+            ' The new row's key is returned by the insert itself. It is stored as chaveretaguarda
+            ' so the store-side row points to this one.
+            xn_chaveCaixa = CInt(cmdcx.ExecuteScalar)
 
             ' The script is plain SQL text, so the station name is trimmed and has its single
             ' quotes doubled. The script has no cod_loja column.
@@ -118,6 +105,7 @@ Partial Module WebServiceLocal
                 dr.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dr.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(acn)
                 dr.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dr.Rows(0)("vf") = False
             End Try
@@ -176,6 +164,7 @@ Partial Module WebServiceLocal
                 dr.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dr.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(acn)
                 dr.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dr.Rows(0)("vf") = False
             End Try
