@@ -18,7 +18,7 @@ Partial Module WebServiceLocal
         Dim cm_modelo As New SqlCommand
         cm_modelo.Connection = cn
         If wn_codigomodelomp = 0 Then
-            cm_modelo.CommandText = "insert into mp_modelo (cod_modelo,produtomp,descricaomp,marca,genero,categoria,modelo,categoria1,categoria2,categoria3,garantia,garantiadescr,comprimento,largura,altura,peso,cod_atrib01,cod_atrib02,cod_atrib03,cod_atrib04,cod_atrib05,cod_atrib06,cod_atrib07,cod_atrib08,cest) values (@pcod_modelo,@pprodutomp,@pdescricaomp,@pmarca,@pgenero,@pcategoria,@pmodelo,@pcategoria1,@pcategoria2,@pcategoria3,@pgarantia,@pgarantiadescr,@pcomprimento,@plargura,@paltura,@ppeso,@pcod_atrib01,@pcod_atrib02,@pcod_atrib03,@pcod_atrib04,@pcod_atrib05,@pcod_atrib06,@pcod_atrib07,@pcod_atrib08,@pcest)"
+            cm_modelo.CommandText = "insert into mp_modelo (cod_modelo,produtomp,descricaomp,marca,genero,categoria,modelo,categoria1,categoria2,categoria3,garantia,garantiadescr,comprimento,largura,altura,peso,cod_atrib01,cod_atrib02,cod_atrib03,cod_atrib04,cod_atrib05,cod_atrib06,cod_atrib07,cod_atrib08,cest) values (@pcod_modelo,@pprodutomp,@pdescricaomp,@pmarca,@pgenero,@pcategoria,@pmodelo,@pcategoria1,@pcategoria2,@pcategoria3,@pgarantia,@pgarantiadescr,@pcomprimento,@plargura,@paltura,@ppeso,@pcod_atrib01,@pcod_atrib02,@pcod_atrib03,@pcod_atrib04,@pcod_atrib05,@pcod_atrib06,@pcod_atrib07,@pcod_atrib08,@pcest); select cast(scope_identity() as int)"
             cm_modelo.Parameters.Add("pcod_modelo", SqlDbType.Int)
             cm_modelo.Parameters("pcod_modelo").Value = tbMPmodelo.Rows(0)("cod_modelo")
         Else
@@ -142,10 +142,6 @@ Partial Module WebServiceLocal
         cm_updatemodelocor.CommandText = "update modelo_cor set ativomp=1 where codigo=@pcodigo"
         cm_updatemodelocor.Parameters.Add("pcodigo", SqlDbType.Int)
 
-        Dim cm_selectmp As New SqlCommand
-        cm_selectmp.Connection = cn
-        cm_selectmp.CommandText = "select top 1 codigo from mp_modelo order by codigo desc"
-
         Dim cm_insautofila As New SqlCommand
         cm_insautofila.Connection = cn
         cm_insautofila.CommandText = "insert into mp_autofilaestoque (cod_produto) values (@pcod_produto)"
@@ -174,7 +170,6 @@ Partial Module WebServiceLocal
             cm_updateimgmp.Transaction = trans
             cm_updatemodelo.Transaction = trans
             cm_updatemodelocor.Transaction = trans
-            cm_selectmp.Transaction = trans
             cm_insautofila.Transaction = trans
             cm_selectprodutomp.Transaction = trans
         Catch ex As Exception
@@ -193,12 +188,11 @@ Partial Module WebServiceLocal
             ' Only row 0 of tbMPmodelo is read; extra rows are ignored. pcod_modelo exists only on
             ' the insert path and pcodigo only on the update path, so each command text matches
             ' its own parameter set.
-            cm_modelo.ExecuteNonQuery()
             If wn_codigomodelomp = 0 Then
-                ' On insert, the new listing's code is taken as the highest codigo in mp_modelo,
-                ' read inside the same transaction right after the insert.
-                n_codigomp = cm_selectmp.ExecuteScalar
+                ' On insert, the command returns the new listing's code (scope_identity).
+                n_codigomp = cm_modelo.ExecuteScalar
             Else
+                cm_modelo.ExecuteNonQuery()
                 n_codigomp = wn_codigomodelomp
                 ' Colours are deleted only when editing an existing listing, then every colour in
                 ' tbMPmodelocor is reinserted. The incoming table is therefore the full colour
@@ -298,6 +292,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
@@ -354,6 +349,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = WebServiceLocal.mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
