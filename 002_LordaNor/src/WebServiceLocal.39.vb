@@ -240,6 +240,7 @@ Partial Module WebServiceLocal
                 odtRetorno.Rows(0)("vf") = False
 
             Catch ex1 As Exception
+                fechar_cn(cn)
                 odtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 odtRetorno.Rows(0)("vf") = False
 
@@ -327,6 +328,7 @@ Partial Module WebServiceLocal
 
             Catch ex1 As Exception
 
+                fechar_cn(cn)
                 odtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 odtRetorno.Rows(0)("vf") = False
 
