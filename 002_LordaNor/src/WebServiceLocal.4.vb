@@ -52,7 +52,7 @@ Partial Module WebServiceLocal
         '
         Dim cmdCabec As New SqlCommand
         cmdCabec.Connection = cn
-        cmdCabec.CommandText = "insert into pr_cabec (descricao,dtcriacao,cod_usuario,dtinicio,dtfinal,cod_status,cod_tipo) values (@pdescricao,@pdtcriacao,@pcod_usuario,@pdtinicio,@pdtfinal,@pcod_status,@pcod_tipo)"
+        cmdCabec.CommandText = "insert into pr_cabec (descricao,dtcriacao,cod_usuario,dtinicio,dtfinal,cod_status,cod_tipo) values (@pdescricao,@pdtcriacao,@pcod_usuario,@pdtinicio,@pdtfinal,@pcod_status,@pcod_tipo); select cast(scope_identity() as int)"
         cmdCabec.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdCabec.Parameters.Add("pdtcriacao", SqlDbType.SmallDateTime)
         cmdCabec.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -73,14 +73,6 @@ Partial Module WebServiceLocal
         ' The copy always starts at status 1, whatever the status of the source promotion.
         cmdCabec.Parameters("pcod_status").Value = 1
         cmdCabec.Parameters("pcod_tipo").Value = wn_codtipo
-        '
-        ' Insert select que retorna o numero da promoção.
-        Dim cmdCabecNum As New SqlCommand
-        cmdCabecNum.Connection = cn
-        ' Reads back the new header's number by taking the highest codigo. It runs on the same
-        ' transaction, so the uncommitted insert just made is visible. It also assumes the row
-        ' just inserted carries the highest codigo in pr_cabec.
-        cmdCabecNum.CommandText = "select top 1 codigo from pr_cabec order by codigo desc"
         '
         Dim cmdGrava As New SqlCommand
         cmdGrava.Connection = cn
@@ -119,7 +111,6 @@ Partial Module WebServiceLocal
             cmdItens.Transaction = trans
             cmdLojas.Transaction = trans
             cmdCabec.Transaction = trans
-            cmdCabecNum.Transaction = trans
             cmdGrava.Transaction = trans
             cmdGravaLoja.Transaction = trans
         Catch ex As Exception
@@ -132,10 +123,9 @@ Partial Module WebServiceLocal
         '
         Try
             ' grava cabeçalho
-            cmdCabec.ExecuteNonQuery()
-            ' This must run after cmdCabec and before any item or store insert, because every
-            ' copied row is stamped with this number as cod_cabec.
-            wn_cabecgravado = cmdCabecNum.ExecuteScalar()
+            ' The insert returns the new number. It must run before any item or store insert,
+            ' because every copied row is stamped with this number as cod_cabec.
+            wn_cabecgravado = cmdCabec.ExecuteScalar()
             ' Carregar as tabelas
             da = New SqlDataAdapter(cmdItens)
             ' A source code with no rows still succeeds: a header is created with no items and no
@@ -210,6 +200,7 @@ Partial Module WebServiceLocal
             Catch ex2 As Exception
                 ' Reached only when the rollback itself throws. The fixed message replaces the one
                 ' built from the original error.
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
@@ -360,6 +351,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -495,6 +487,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -522,7 +515,7 @@ Partial Module WebServiceLocal
 
         Dim cmdCabec As New SqlCommand
         cmdCabec.Connection = cn
-        cmdCabec.CommandText = "insert into pr_combocabec (descricao,dtcriacao,cod_usuario,cod_status,cod_tipo,qtd,valortotal) values (@pdescricao,@pdtcriacao,@pcod_usuario,@pcod_status,@pcod_tipo,@pqtd,@pvalortotal)"
+        cmdCabec.CommandText = "insert into pr_combocabec (descricao,dtcriacao,cod_usuario,cod_status,cod_tipo,qtd,valortotal) values (@pdescricao,@pdtcriacao,@pcod_usuario,@pcod_status,@pcod_tipo,@pqtd,@pvalortotal); select cast(scope_identity() as int)"
         cmdCabec.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdCabec.Parameters.Add("pdtcriacao", SqlDbType.SmallDateTime)
         cmdCabec.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -541,14 +534,6 @@ Partial Module WebServiceLocal
         ' parameter as 123456.8.
         cmdCabec.Parameters("pvalortotal").Value = wn_valor
         '
-        ' Insert select que retorna o numero da promoção.
-        Dim cmdCabecNum As New SqlCommand
-        cmdCabecNum.Connection = cn
-        ' The combo number is read as the highest codigo in pr_combocabec, on the same transaction
-        ' as the insert. Every pr_combolista row below is tied to it, so it must be read before
-        ' the loop.
-        cmdCabecNum.CommandText = "select top 1 codigo from pr_combocabec order by codigo desc"
-        '
         Dim cmdLista As New SqlCommand
         cmdLista.Connection = cn
         cmdLista.CommandText = "insert into pr_combolista (cod_cabec,descricao,valorlista) values (@pcod_cabec,@pdescricao,@pvalorlista)"
@@ -564,7 +549,6 @@ Partial Module WebServiceLocal
             Rotinas.abrir_cnSQL(cn)
             trans = cn.BeginTransaction
             cmdCabec.Transaction = trans
-            cmdCabecNum.Transaction = trans
             cmdLista.Transaction = trans
         Catch ex As Exception
             Rotinas.fechar_cn(cn)
@@ -575,8 +559,8 @@ Partial Module WebServiceLocal
         '
         Try
             ' grava cabeçalho
-            cmdCabec.ExecuteNonQuery()
-            wn_cabecgravado = cmdCabecNum.ExecuteScalar
+            ' The insert returns the combo number, which every pr_combolista row below carries.
+            wn_cabecgravado = cmdCabec.ExecuteScalar
             ' Carregar as tabelas
             For i = 0 To tbLista.Rows.Count - 1
                 Dim rows As DataRow
@@ -602,6 +586,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
