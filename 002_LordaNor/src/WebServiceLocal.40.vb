@@ -20,7 +20,7 @@ Partial Module WebServiceLocal
 
         Dim cmd_LojaCodNota As New SqlClient.SqlCommand()
         cmd_LojaCodNota.Connection = cn_sql
-        cmd_LojaCodNota.CommandText = "select ultimanota from loja where codigo=@pcodigo"
+        cmd_LojaCodNota.CommandText = "select ultimanota from loja with (updlock) where codigo=@pcodigo"
         cmd_LojaCodNota.Parameters.Add("pcodigo", SqlDbType.Int)
         cmd_LojaCodNota.Parameters("pcodigo").Value = dsNota.Tables("nfe_cabec").Rows(0).Item("cod_emissor")
 
@@ -196,7 +196,7 @@ Partial Module WebServiceLocal
 
         Dim cmd_InsertVendaCabec As New SqlClient.SqlCommand
         cmd_InsertVendaCabec.Connection = cn_sql
-        cmd_InsertVendaCabec.CommandText = "insert into venda_cabec (cod_tipo,cod_loja,cod_usuario,cod_vendedor,cod_caixa,pedido,estacao,dtvenda,hrvenda,vldesconto,vlliquido,comissao,bccomissao,cpfcnpj) values (@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@pcomissao,@pbccomissao,@pcpfcnpj)"
+        cmd_InsertVendaCabec.CommandText = "insert into venda_cabec (cod_tipo,cod_loja,cod_usuario,cod_vendedor,cod_caixa,pedido,estacao,dtvenda,hrvenda,vldesconto,vlliquido,comissao,bccomissao,cpfcnpj) output inserted.codigo values (@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@pcomissao,@pbccomissao,@pcpfcnpj)"
         cmd_InsertVendaCabec.Parameters.Add("pcod_tipo", SqlDbType.Int)
         cmd_InsertVendaCabec.Parameters.Add("pcod_loja", SqlDbType.Int)
         cmd_InsertVendaCabec.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -252,12 +252,6 @@ Partial Module WebServiceLocal
         cmd_InsertVendaFinanceiro.Parameters.Add("pdata", SqlDbType.Date)
         cmd_InsertVendaFinanceiro.Parameters.Add("pcod_loja", SqlDbType.Int)
         cmd_InsertVendaFinanceiro.Parameters.Add("pcod_chavevenda", SqlDbType.Int)
-
-        Dim cmd_UltimaVendaCabec As New SqlClient.SqlCommand
-        cmd_UltimaVendaCabec.Connection = cn_sql
-        cmd_UltimaVendaCabec.CommandText = "select top 1 codigo from venda_cabec where cod_loja=@pcod_loja order by codigo desc"
-        cmd_UltimaVendaCabec.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cmd_UltimaVendaCabec.Parameters("pcod_loja").Value = dsVenda.Tables("venda_cabec").Rows(0).Item("cod_loja")
 
         Dim cmd_VerificaCaixa As New SqlClient.SqlCommand
         cmd_VerificaCaixa.Connection = cn_sql
@@ -361,7 +355,6 @@ Partial Module WebServiceLocal
             cmd_InsertVendaCabec.Transaction = tran
             cmd_InsertVendaItem.Transaction = tran
             cmd_InsertVendaFinanceiro.Transaction = tran
-            cmd_UltimaVendaCabec.Transaction = tran
             cmd_VerificaCaixa.Transaction = tran
             cmd_InsertCaixa.Transaction = tran
             cmd_EstoqueVerifica.Transaction = tran
@@ -499,10 +492,8 @@ Partial Module WebServiceLocal
                     End If
 
                     cmd_InsertVendaCabec.Parameters("pcod_caixa").Value = n_codcaixa
-                    cmd_InsertVendaCabec.ExecuteNonQuery()
-                    ' The new sale code is taken as the highest codigo for the store. The insert
-                    ' just above must stay directly before this read, inside the same transaction.
-                    n_codvenda = cmd_UltimaVendaCabec.ExecuteScalar()
+                    ' The new sale code is returned by the insert itself.
+                    n_codvenda = cmd_InsertVendaCabec.ExecuteScalar()
                 End If
 
                 ' The stock exit runs for every sale item, also for orders between stores. It is
@@ -623,6 +614,7 @@ Partial Module WebServiceLocal
                 dts.Rows(0).Item("codigo2") = 0
 
             Catch ex2 As Exception
+                fechar_cn(cn_sql)
                 dts.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dts.Rows(0).Item("vf") = False
                 dts.Rows(0).Item("codigo") = 0
