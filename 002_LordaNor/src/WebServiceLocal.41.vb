@@ -140,6 +140,7 @@ Partial Module WebServiceLocal
                 ds.Rows(0)("vf") = False
                 ds.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(cn)
                 ds.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ds.Rows(0)("vf") = False
                 ds.Rows(0)("codigo") = 0
