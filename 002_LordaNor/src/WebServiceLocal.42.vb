@@ -22,7 +22,7 @@ Partial Module WebServiceLocal
         'NOTA NFE
         Dim cms As New SqlClient.SqlCommand
         cms.Connection = cn
-        cms.CommandText = "select ultimanota from loja where codigo=@pcodigo"
+        cms.CommandText = "select ultimanota from loja with (updlock, rowlock) where codigo=@pcodigo"
         cms.Parameters.Add("pcodigo", SqlDbType.Int)
         ' The store code is set only for tipo "N". For any other type, this command and the other
         ' invoice commands are never run.
@@ -682,13 +682,14 @@ Partial Module WebServiceLocal
             Try
                 ' If the rollback or the close fails, a generic connection message replaces the
                 ' detailed error. The result still reports failure.
-                tr.Rollback()
+                If tr.Connection IsNot Nothing Then tr.Rollback()
                 Call fechar_cn(cn)
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
                 dt.Rows(0)("codigo") = 0
                 dt.Rows(0)("codigo2") = 0
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
                 dt.Rows(0)("codigo") = 0
