@@ -82,6 +82,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -155,6 +156,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -221,6 +223,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -466,6 +469,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -486,10 +490,10 @@ Partial Module WebServiceLocal
         Dim filtro As String
         filtro = ""
         If wc_modelo <> "" Then
-            filtro = " where (mp_modelo.produtomp LIKE '%' + @pDescricaoModelo + '%') or  (modelo.descricao LIKE '%' + @pDescricaoModelo + '%')  "
+            filtro = " where ((mp_modelo.produtomp LIKE '%' + @pDescricaoModelo + '%') or  (modelo.descricao LIKE '%' + @pDescricaoModelo + '%'))  "
         End If
         If wn_codmarca <> 0 Then
-            filtro = " where modelo.cod_marca=@pcod_marca "
+            filtro = IIf(filtro = "", " where ", filtro & " and ") & "modelo.cod_marca=@pcod_marca "
         End If
 
         Dim da As SqlDataAdapter
@@ -572,6 +576,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
