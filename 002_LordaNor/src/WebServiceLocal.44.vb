@@ -236,6 +236,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação."
                 tbRet.Rows(0)("vf") = False
             End Try
@@ -311,6 +312,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação."
                 tbRet.Rows(0)("vf") = False
             End Try
@@ -398,6 +400,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRet.Rows(0)("vf") = False
             End Try
