@@ -55,7 +55,7 @@ Partial Module WebServiceLocal
         cmdExtra.Connection = conecta1
         ' A count with no group by always returns exactly one row, even when nothing matches, so
         ' Rows(0) below always exists.
-        cmdExtra.CommandText = "select isnull(count(codigo),0) as qtd from mp_pedido where (transferenciamultipla=1 and mp_pedido.codigo in (select cod_pedidomp from transferencia where cod_status=5))"
+        cmdExtra.CommandText = "select isnull(count(codigo),0) as qtd from mp_pedido where (transferenciamultipla=1 and mp_pedido.cod_status not in (0,1,2,10,11,12,13,18) and mp_pedido.codigo in (select cod_pedidomp from transferencia where cod_status=5))"
 
         Try
 
@@ -85,8 +85,9 @@ Partial Module WebServiceLocal
                 drp = Nothing
             Next
 
-            ' Orders with transferenciamultipla=1 whose transfer has status 5 are added to
-            ' AGUARDANDO RETAGUARDA. This matches the group 1 filter in
+            ' Orders with transferenciamultipla=1 whose transfer has status 5, and whose own status
+            ' was not already counted above, are added to AGUARDANDO RETAGUARDA. This matches the
+            ' group 1 filter in
             ' frmMP_CarregaPedidosOpcoes.
             n_qtd += ds.Tables("extra").Rows(0)("qtd")
 
