@@ -358,6 +358,7 @@ Partial Module WebServiceLocal
                 tbr.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbr.Rows(0)("vf") = False
             Catch exc As Exception
+                fechar_cn(cn)
                 tbr.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbr.Rows(0)("vf") = False
             End Try
@@ -401,9 +402,9 @@ Partial Module WebServiceLocal
         'estoque atual 1
         Dim cmea1 As New SqlClient.SqlCommand
         cmea1.Connection = cn
-        ' This total comes from estoque, not estoquefull. estoqueatual2 below holds the
+        ' This total comes from estoquefull, summed across accounts. estoqueatual2 below holds the
         ' per-account fulfilment totals.
-        cmea1.CommandText = "select isnull(sum(qtde),0) as estoqueatual from estoque where cod_modelo=@pcodmodelo"
+        cmea1.CommandText = "select isnull(sum(qtde),0) as estoqueatual from estoquefull where cod_modelo=@pcodmodelo"
         cmea1.Parameters.Add("pcodmodelo", SqlDbType.Int)
         cmea1.Parameters("pcodmodelo").Value = wn_codmodelo
 
