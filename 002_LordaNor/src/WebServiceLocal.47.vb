@@ -118,14 +118,15 @@ Partial Module WebServiceLocal
         Catch ex As Exception
             Try
                 ' The transaction always exists here, because a failure to start it has already
-                ' returned. If Rollback itself throws, the generic message replaces the original
-                ' error text.
+                ' returned. If Rollback itself throws, the connection is still closed and the
+                ' original error text is kept.
                 transac.Rollback()
                 Call fechar_cn(cn)
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
-                tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
+                Call fechar_cn(cn)
+                tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             End Try
         End Try
@@ -367,7 +368,8 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
-                tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
+                Call fechar_cn(cn)
+                tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             End Try
         End Try
@@ -434,6 +436,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
