@@ -27,7 +27,7 @@ Partial Module WebServiceLocal
         Dim cm2 As New SqlClient.SqlCommand
         cm2.Connection = cn
         cm2.CommandText = "insert into venda_cabec (cod_tipo,cod_loja,cod_usuario,cod_vendedor,cod_caixa,pedido,estacao,dtvenda,hrvenda,vldesconto,vlliquido,comissao,bccomissao,cpfcnpj) values " &
-                                                "(@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@pcomissao,@pbccomissao,@pcpfcnpj)"
+                                                "(@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@pcomissao,@pbccomissao,@pcpfcnpj); select cast(scope_identity() as int)"
         cm2.Parameters.Add("pcod_tipo", SqlDbType.Int)
         cm2.Parameters.Add("pcod_loja", SqlDbType.Int)
         cm2.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -87,13 +87,6 @@ Partial Module WebServiceLocal
         cm4.Parameters.Add("pdata", SqlDbType.Date)
         cm4.Parameters.Add("pcod_loja", SqlDbType.Int)
         cm4.Parameters.Add("pcod_chavevenda", SqlDbType.Int)
-        Dim cm5 As New SqlClient.SqlCommand 'obter cod da venda inserida
-        cm5.Connection = cn
-        ' The new sale's code is taken as the highest codigo for this store. It is read inside the
-        ' same transaction, right after the header insert.
-        cm5.CommandText = "select top 1 codigo from venda_cabec where cod_loja=@pcod_loja order by codigo desc"
-        cm5.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cm5.Parameters("pcod_loja").Value = dsVenda.Tables("venda_cabec").Rows(0)("cod_loja")
         Dim cm6 As New SqlClient.SqlCommand
         cm6.Connection = cn
         cm6.CommandText = "select top 1 codigo from venda_caixa where cod_loja=@pcod_loja and dtabre=@pdtabre order by codigo desc"
@@ -172,7 +165,6 @@ Partial Module WebServiceLocal
             cm2.Transaction = ts
             cm3.Transaction = ts
             cm4.Transaction = ts
-            cm5.Transaction = ts
             cm6.Transaction = ts
             cm7.Transaction = ts
             cm8.Transaction = ts
@@ -220,10 +212,9 @@ Partial Module WebServiceLocal
                 End If
                 'capa de venda
                 cm2.Parameters("pcod_caixa").Value = wn_codcaixa
-                ' Must run before cm5, which reads back this row's codigo.
-                cm2.ExecuteNonQuery()
+                ' Returns this row's codigo.
+                wn_codvenda = cm2.ExecuteScalar
                 '****************************
-                wn_codvenda = cm5.ExecuteScalar
                 ' Each item writes a sale line and moves warehouse stock for wn_codcontafull. No
                 ' store stock is touched here.
                 For i = 0 To dsVenda.Tables("venda_item").Rows.Count - 1
@@ -315,6 +306,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("codigo") = 0
                 tb.Rows(0)("codigo2") = 0
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
@@ -460,6 +452,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
