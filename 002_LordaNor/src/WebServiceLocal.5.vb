@@ -72,6 +72,7 @@ Partial Module WebServiceLocal
                 vtRetornoWeb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 vtRetornoWeb.Rows(0).Item("vf") = False
             Catch exc As Exception
+                fechar_cn(cnsql)
                 vtRetornoWeb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 vtRetornoWeb.Rows(0).Item("vf") = False
             End Try
@@ -146,6 +147,7 @@ Partial Module WebServiceLocal
                 vtRetornoWeb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 vtRetornoWeb.Rows(0).Item("vf") = False
             Catch exc As Exception
+                fechar_cn(cnsql)
                 vtRetornoWeb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 vtRetornoWeb.Rows(0).Item("vf") = False
             End Try
@@ -299,6 +301,7 @@ Partial Module WebServiceLocal
                 vtRetornoWeb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 vtRetornoWeb.Rows(0).Item("vf") = False
             Catch exc As Exception
+                fechar_cn(cnsql)
                 vtRetornoWeb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 vtRetornoWeb.Rows(0).Item("vf") = False
             End Try
@@ -433,6 +436,7 @@ Partial Module WebServiceLocal
                 vtRetornoWeb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 vtRetornoWeb.Rows(0).Item("vf") = False
             Catch exc As Exception
+                fechar_cn(cnsql)
                 vtRetornoWeb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 vtRetornoWeb.Rows(0).Item("vf") = False
             End Try
