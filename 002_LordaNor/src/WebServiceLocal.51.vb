@@ -43,7 +43,7 @@ Partial Module WebServiceLocal
         ' Comando UPDATE dos cabecalhos
         Dim sqlComandoCabec As New SqlClient.SqlCommand
         sqlComandoCabec.Connection = con
-        sqlComandoCabec.CommandText = "update transferenciafull set dtsaida=@pdtsaida,cod_status=2 where codigo=@pcodigo"
+        sqlComandoCabec.CommandText = "update retiradafull set dtsaida=@pdtsaida,cod_status=2 where codigo=@pcodigo"
         sqlComandoCabec.Parameters.Add("pdtsaida", SqlDbType.Date)
         sqlComandoCabec.Parameters.Add("pcodigo", SqlDbType.Int)
         sqlComandoCabec.Parameters("pdtsaida").Value = Today
@@ -248,6 +248,7 @@ Partial Module WebServiceLocal
                 dsRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dsRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(con)
                 dsRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsRetorno.Rows(0)("vf") = False
             End Try
@@ -345,6 +346,7 @@ Partial Module WebServiceLocal
                 dsRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dsRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(con)
                 dsRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsRetorno.Rows(0)("vf") = False
             End Try
@@ -536,6 +538,7 @@ Partial Module WebServiceLocal
             n = CInt(sqlComando.ExecuteScalar())
             Rotinas.fechar_cn(con)
         Catch ex As Exception
+            Rotinas.fechar_cn(con)
             n = -1
         End Try
 
