@@ -353,7 +353,8 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0)("vf") = False
                 dtRetorno.Rows(0)("codigo") = 0
             Catch ex2 As Exception
-                dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
+                Call fechar_cn(cn)
+                dtRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtRetorno.Rows(0)("vf") = False
                 dtRetorno.Rows(0)("codigo") = 0
             End Try
