@@ -20,8 +20,8 @@ Partial Module WebServiceLocal
         Dim cmdNota As New SqlClient.SqlCommand
         cmdNota.Connection = cn_V2
         ' Only the largest number above 9,999,999 is needed, so top 1 with a descending order is
-        ' enough.
-        cmdNota.CommandText = "select top 1 nota from nfe_cabec where nota>9999999 order by nota desc"
+        ' enough. The lock hints keep that range locked until commit, so other draft saves wait.
+        cmdNota.CommandText = "select top 1 nota from nfe_cabec with (updlock, holdlock) where nota>9999999 order by nota desc"
 
         Dim cmdNotaCab As New SqlClient.SqlCommand
         cmdNotaCab.Connection = cn_V2
@@ -30,7 +30,8 @@ Partial Module WebServiceLocal
             "qtdvolumes,infCpl,tot_frete,tot_desconto,tot_produtos,tot_icms,tot_ipi,tot_pis,tot_cofins,tot_nota,especie,pesol,pesob,tot_bc,voutras,tot_ibpt) values " +
             "(@pcod_emissor,@pserie,@pnota,@pdtemissao,@pcod_transportadora,@pcod_cfop,@pcod_frete,@pcod_status,@ptransp_indefinido,@pnatop,@pd_codpessoa," +
             "@pd_razaonfe,@pd_cnpj,@pd_ie,@pd_cpf,@pd_rg,@pd_cep,@pd_tipologradouro,@pd_logradouro,@pd_numero,@pd_complemento,@pd_bairro,@pd_cidade,@pd_estado,@pd_email,@pd_fone,@pd_cidadeibge," +
-            "@pqtdvolumes,@pinfCpl,@ptot_frete,@ptot_desconto,@ptot_produtos,@ptot_icms,@ptot_ipi,@ptot_pis,@ptot_cofins,@ptot_nota,@pespecie,@ppesol,@ppesob,@ptot_bc,@pvoutras,@ptot_ibpt)"
+            "@pqtdvolumes,@pinfCpl,@ptot_frete,@ptot_desconto,@ptot_produtos,@ptot_icms,@ptot_ipi,@ptot_pis,@ptot_cofins,@ptot_nota,@pespecie,@ppesol,@ppesob,@ptot_bc,@pvoutras,@ptot_ibpt); " +
+            "select cast(scope_identity() as int)"
         cmdNotaCab.Parameters.Add("pcod_emissor", SqlDbType.Int)
         cmdNotaCab.Parameters.Add("pserie", SqlDbType.Int)
         ' pnota is not set from the dataset. It gets its value only after the numbering query runs
@@ -136,14 +137,6 @@ Partial Module WebServiceLocal
             cmdNotaCab.Parameters("ptot_ibpt").Value = .Item("tot_ibpt")
         End With
 
-        Dim cmd_ult_cliped_id As New SqlClient.SqlCommand
-        cmd_ult_cliped_id.Connection = cn_V2
-        cmd_ult_cliped_id.CommandText = "select top 1 codigo from nfe_cabec where cod_emissor=@pcod_emissor order by codigo desc"
-        cmd_ult_cliped_id.Parameters.Add("pcod_emissor", SqlDbType.Int)
-        ' The emitter filter uses the same value as the header being inserted, so the lookup finds
-        ' this header and not one from another emitter.
-        cmd_ult_cliped_id.Parameters("pcod_emissor").Value = dsNota.Tables("nfe_cabec").Rows(0).Item("cod_emissor")
-
         Dim cmdNotaItens As New SqlClient.SqlCommand
         cmdNotaItens.Connection = cn_V2
         cmdNotaItens.CommandText = "insert into nfe_itens (cod_cabec,codigoproduto,descricaoproduto,ncm,unidadeproduto,qtd,precobruto,desconto,precoliquido,totalproduto,totalprodutobruto," +
@@ -198,12 +191,11 @@ Partial Module WebServiceLocal
 
         Try
             Rotinas.abrir_cnSQL(cn_V2)
-            ' All five commands must carry this transaction. SqlClient refuses to run a command on
+            ' All four commands must carry this transaction. SqlClient refuses to run a command on
             ' a connection with a pending transaction unless the command's Transaction is set.
             transaction = cn_V2.BeginTransaction
             cmdNota.Transaction = transaction
             cmdNotaCab.Transaction = transaction
-            cmd_ult_cliped_id.Transaction = transaction
             cmdNotaItens.Transaction = transaction
             cmdNotaRef.Transaction = transaction
         Catch ex As Exception
@@ -235,16 +227,14 @@ Partial Module WebServiceLocal
             ' throw.
             dr_.Close()
 
-            cmdNotaCab.ExecuteNonQuery()
-            ' This reads back the highest codigo for this emitter inside the same transaction, so
-            ' the header just inserted is visible. The newest header is taken to be the one with
-            ' the highest codigo, and that id links every item and reference below.
-            cont = cmd_ult_cliped_id.ExecuteScalar
+            ' The insert returns the new header's codigo, and that id links every item and
+            ' reference below.
+            cont = cmdNotaCab.ExecuteScalar
 
             ' An empty nfe_itens table is accepted: the header is still saved with no items.
             For i = 0 To dsNota.Tables("nfe_itens").Rows.Count - 1
                 With dsNota.Tables("nfe_itens").Rows(i)
-                    ' Each item is tied to the header id read back after the insert, not to the
+                    ' Each item is tied to the header id returned by the insert, not to the
                     ' draft number.
                     cmdNotaItens.Parameters("pcod_cabec").Value = cont
                     cmdNotaItens.Parameters("pcodigoproduto").Value = .Item("codigoproduto")
@@ -313,6 +303,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn_V2)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
