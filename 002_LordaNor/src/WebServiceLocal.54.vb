@@ -115,6 +115,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex_1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -242,6 +243,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex_1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -332,6 +334,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex_1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
