@@ -97,9 +97,10 @@ Partial Module WebServiceLocal
 
         Dim cmUltimoCodigo As New SqlClient.SqlCommand
         cmUltimoCodigo.Connection = cn
-        ' The child rows are linked to the highest codigo in repositorio_nfe, which is taken to be
-        ' the header just inserted. This holds only while codigo grows with each insert.
-        cmUltimoCodigo.CommandText = "select top 1 codigo from repositorio_nfe order by codigo desc"
+        ' The child rows are linked to the codigo of the row with this access key, which is the
+        ' header just inserted in this transaction.
+        cmUltimoCodigo.CommandText = "select top 1 codigo from repositorio_nfe where chaveacessonfe=@pchaveacessonfe order by codigo desc"
+        cmUltimoCodigo.Parameters.Add("pchaveacessonfe", SqlDbType.VarChar)
 
         Dim cmItens As New SqlClient.SqlCommand
         cmItens.Connection = cn
@@ -232,6 +233,7 @@ Partial Module WebServiceLocal
                 ' installments, notes and address for this key are not written.
                 wn_liminar = cmCabec.ExecuteNonQuery
                 If wn_liminar = 1 Then
+                    cmUltimoCodigo.Parameters("pchaveacessonfe").Value = ds.Tables("cabec").Rows(wn_codcabec0)("chaveacessonfe")
                     wn_codcabec = cmUltimoCodigo.ExecuteScalar
 
                     'gravar Itens
@@ -319,6 +321,7 @@ Partial Module WebServiceLocal
             Catch exx As Exception
                 ' This branch is reached when the rollback or the close itself throws, and it
                 ' returns a fixed message instead.
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -385,6 +388,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
