@@ -24,7 +24,7 @@ Partial Module WebServiceLocal
         c1a.Connection = cn
         ' The date is bound as SqlDbType.Date, so only the day is stored. The status and texts are
         ' fixed for every voided number.
-        c1a.CommandText = "insert into nfe_cabec (cod_emissor,serie,nota,dtemissao,cod_status,natop,mensagemsefaz) values (@pcod_emissor,@pserie,@pnota,@pdtemissao,@pcod_status,@pnatop,@pmensagemsefaz)"
+        c1a.CommandText = "insert into nfe_cabec (cod_emissor,serie,nota,dtemissao,cod_status,natop,mensagemsefaz) values (@pcod_emissor,@pserie,@pnota,@pdtemissao,@pcod_status,@pnatop,@pmensagemsefaz); select cast(scope_identity() as int)"
         c1a.Parameters.Add("pcod_emissor", SqlDbType.Int)
         c1a.Parameters.Add("pserie", SqlDbType.Int)
         c1a.Parameters.Add("pnota", SqlDbType.Int)
@@ -40,28 +40,13 @@ Partial Module WebServiceLocal
         c1a.Parameters("pnatop").Value = "INUTILIZAÇÃO"
         c1a.Parameters("pmensagemsefaz").Value = "Inutilização de número homologado"
 
-        Dim c1b As New SqlCommand
-        c1b.Connection = cn
-        ' Reads back the id of the header just inserted. It takes the highest codigo for this
-        ' emitter, so it depends on codigo growing with each insert. It runs inside the
-        ' transaction, so it sees the uncommitted row.
-        c1b.CommandText = "select top 1 codigo from nfe_cabec where cod_emissor=@pcod_emissor order by codigo desc"
-        c1b.Parameters.Add("pcod_emissor", SqlDbType.Int)
-        c1b.Parameters("pcod_emissor").Value = wn_emissor
-
         Dim c1c As New SqlCommand
         c1c.Connection = cn
-        c1c.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink)"
+        c1c.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink); select cast(scope_identity() as int)"
         c1c.Parameters.Add("pdata", SqlDbType.DateTime)
         c1c.Parameters.Add("pcod_cabec", SqlDbType.Int)
         c1c.Parameters.Add("pcod_tipo", SqlDbType.Int)
         c1c.Parameters.Add("plink", SqlDbType.VarChar)
-
-        Dim c1d As New SqlCommand
-        c1d.Connection = cn
-        ' Same read-back pattern for the link row, scoped to the header just created.
-        c1d.CommandText = "select top 1 codigo from nfe_cabeclinks where cod_cabec=@pcod_cabec order by codigo desc"
-        c1d.Parameters.Add("pcod_cabec", SqlDbType.Int)
 
         Dim c1e As New SqlCommand
         c1e.Connection = cn
@@ -82,11 +67,8 @@ Partial Module WebServiceLocal
             ' without it fails while the connection has a pending local transaction.
             trans = cn.BeginTransaction
             c1a.Transaction = trans
-            c1b.Transaction = trans
-
             c1e.Transaction = trans
             c1c.Transaction = trans
-            c1d.Transaction = trans
         Catch ex As Exception
             ' A failure here returns early, before any insert, with the connection message and vf
             ' False.
@@ -98,10 +80,9 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            c1a.ExecuteNonQuery()
-            ' The scalar result is converted to Integer. The insert above guarantees at least one
-            ' matching row.
-            wn_cabec = c1b.ExecuteScalar
+            ' The insert returns the new header's codigo as its scalar result, converted to
+            ' Integer.
+            wn_cabec = c1a.ExecuteScalar
 
             c1c.Parameters("pdata").Value = Today
             c1c.Parameters("pcod_cabec").Value = wn_cabec
@@ -109,10 +90,7 @@ Partial Module WebServiceLocal
             ' type changes.
             c1c.Parameters("pcod_tipo").Value = 3
             c1c.Parameters("plink").Value = wc_linkpublico
-            c1c.ExecuteNonQuery()
-
-            c1d.Parameters("pcod_cabec").Value = wn_cabec
-            wn_link = c1d.ExecuteScalar
+            wn_link = c1c.ExecuteScalar
 
             c1e.Parameters("pcod_cabec").Value = wn_cabec
             c1e.Parameters("pcod_link").Value = wn_link
@@ -138,6 +116,7 @@ Partial Module WebServiceLocal
                 ln.Rows(0)("vf") = False
                 ln.Rows(0)("codigo") = 0
             Catch exx As Exception
+                fechar_cn(cn)
                 ln.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ln.Rows(0)("vf") = False
                 ln.Rows(0)("codigo") = 0
@@ -173,7 +152,7 @@ Partial Module WebServiceLocal
 
         Dim c1b As New SqlCommand
         c1b.Connection = cn
-        c1b.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink)"
+        c1b.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink); select cast(scope_identity() as int)"
         c1b.Parameters.Add("pdata", SqlDbType.DateTime)
         c1b.Parameters.Add("pcod_cabec", SqlDbType.Int)
         c1b.Parameters.Add("pcod_tipo", SqlDbType.Int)
@@ -182,14 +161,6 @@ Partial Module WebServiceLocal
         c1b.Parameters("pcod_cabec").Value = wn_codnota
         c1b.Parameters("pcod_tipo").Value = 2
         c1b.Parameters("plink").Value = wc_linkpublico
-
-        Dim c1d As New SqlCommand
-        c1d.Connection = cn
-        ' Takes the newest link for this header, which is the row inserted by c1b in the same
-        ' transaction.
-        c1d.CommandText = "select top 1 codigo from nfe_cabeclinks where cod_cabec=@pcod_cabec order by codigo desc"
-        c1d.Parameters.Add("pcod_cabec", SqlDbType.Int)
-        c1d.Parameters("pcod_cabec").Value = wn_codnota
 
         Dim c2a As New SqlCommand
         c2a.Connection = cn
@@ -211,7 +182,6 @@ Partial Module WebServiceLocal
             c1a.Transaction = trans
             c2a.Transaction = trans
             c1b.Transaction = trans
-            c1d.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             ln.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -221,8 +191,7 @@ Partial Module WebServiceLocal
 
         Try
             c1a.ExecuteNonQuery()
-            c1b.ExecuteNonQuery()
-            wn_link = c1d.ExecuteScalar
+            wn_link = c1b.ExecuteScalar
 
             c2a.Parameters("pcod_link").Value = wn_link
             c2a.ExecuteNonQuery()
@@ -239,6 +208,7 @@ Partial Module WebServiceLocal
                 ln.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ln.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 ln.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ln.Rows(0)("vf") = False
             End Try
@@ -262,7 +232,7 @@ Partial Module WebServiceLocal
 
         Dim c1a As New SqlCommand
         c1a.Connection = cn
-        c1a.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link,cceseq) values (@pdata,@pcod_cabec,@pcod_tipo,@plink,@pcceseq)"
+        c1a.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link,cceseq) values (@pdata,@pcod_cabec,@pcod_tipo,@plink,@pcceseq); select cast(scope_identity() as int)"
         c1a.Parameters.Add("pdata", SqlDbType.DateTime)
         c1a.Parameters.Add("pcod_cabec", SqlDbType.Int)
         c1a.Parameters.Add("pcod_tipo", SqlDbType.Int)
@@ -273,12 +243,6 @@ Partial Module WebServiceLocal
         c1a.Parameters("pcod_tipo").Value = 4
         c1a.Parameters("plink").Value = wc_linkpublico
         c1a.Parameters("pcceseq").Value = wn_seq
-
-        Dim c1b As New SqlCommand
-        c1b.Connection = cn
-        c1b.CommandText = "select top 1 codigo from nfe_cabeclinks where cod_cabec=@pcod_cabec order by codigo desc"
-        c1b.Parameters.Add("pcod_cabec", SqlDbType.Int)
-        c1b.Parameters("pcod_cabec").Value = wn_codnota
 
         Dim c1c As New SqlCommand
         c1c.Connection = cn
@@ -299,7 +263,6 @@ Partial Module WebServiceLocal
             trans = cn.BeginTransaction
             c1c.Transaction = trans
             c1a.Transaction = trans
-            c1b.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             ln.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -308,9 +271,9 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            c1a.ExecuteNonQuery()
-            ' The link id must be read before c1c runs, because the XML row references it.
-            wn_link = c1b.ExecuteScalar
+            ' The link id is returned by its insert and must be known before c1c runs, because
+            ' the XML row references it.
+            wn_link = c1a.ExecuteScalar
 
             c1c.Parameters("pcod_link").Value = wn_link
             c1c.ExecuteNonQuery()
@@ -327,6 +290,7 @@ Partial Module WebServiceLocal
                 ln.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ln.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 ln.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ln.Rows(0)("vf") = False
             End Try
@@ -368,7 +332,7 @@ Partial Module WebServiceLocal
 
         Dim c1b As New SqlCommand
         c1b.Connection = cn
-        c1b.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink)"
+        c1b.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link) values (@pdata,@pcod_cabec,@pcod_tipo,@plink); select cast(scope_identity() as int)"
         c1b.Parameters.Add("pdata", SqlDbType.DateTime)
         c1b.Parameters.Add("pcod_cabec", SqlDbType.Int)
         c1b.Parameters.Add("pcod_tipo", SqlDbType.Int)
@@ -377,12 +341,6 @@ Partial Module WebServiceLocal
         c1b.Parameters("pcod_cabec").Value = tb.Rows(0)("codnota")
         c1b.Parameters("pcod_tipo").Value = 1
         c1b.Parameters("plink").Value = tb.Rows(0)("linkxml")
-
-        Dim c1c As New SqlCommand
-        c1c.Connection = cn
-        c1c.CommandText = "select top 1 codigo from nfe_cabeclinks where cod_cabec=@pcod_cabec order by codigo desc"
-        c1c.Parameters.Add("pcod_cabec", SqlDbType.Int)
-        c1c.Parameters("pcod_cabec").Value = tb.Rows(0)("codnota")
 
         Dim c2a As New SqlCommand
         c2a.Connection = cn
@@ -404,7 +362,6 @@ Partial Module WebServiceLocal
             c1a.Transaction = trans
             c2a.Transaction = trans
             c1b.Transaction = trans
-            c1c.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             ln.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -418,8 +375,7 @@ Partial Module WebServiceLocal
             ' Only cstat 100 writes the link and XML rows. Any other status updates the header
             ' fields alone and still commits with vf True.
             If tb.Rows(0)("cstat") = 100 Then
-                c1b.ExecuteNonQuery()
-                wn_link = c1c.ExecuteScalar
+                wn_link = c1b.ExecuteScalar
 
                 c2a.Parameters("pcod_link").Value = wn_link
                 c2a.ExecuteNonQuery()
@@ -437,6 +393,7 @@ Partial Module WebServiceLocal
                 ln.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ln.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 ln.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ln.Rows(0)("vf") = False
             End Try
@@ -469,6 +426,7 @@ Partial Module WebServiceLocal
 
             fechar_cn(cn)
         Catch ex As Exception
+            fechar_cn(cn)
         End Try
 
         Return ln
