@@ -31,7 +31,7 @@ Partial Module WebServiceLocal
 
         cms = New SqlClient.SqlCommand
         cms.Connection = cn
-        cms.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link,cceseq) values (@pdata,@pcod_cabec,@pcod_tipo,@plink,@pcceseq)"
+        cms.CommandText = "insert into nfe_cabeclinks (data,cod_cabec,cod_tipo,link,cceseq) values (@pdata,@pcod_cabec,@pcod_tipo,@plink,@pcceseq); select cast(scope_identity() as int)"
         cms.Parameters.Add("pdata", SqlDbType.DateTime)
         cms.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cms.Parameters.Add("pcod_tipo", SqlDbType.Int)
@@ -42,18 +42,6 @@ Partial Module WebServiceLocal
         cms.Parameters("pcod_tipo").Value = wn_tipo
         cms.Parameters("plink").Value = wc_linkpublico
         cms.Parameters("pcceseq").Value = wn_seq
-
-        Dim cms2 As SqlClient.SqlCommand
-
-        cms2 = New SqlClient.SqlCommand
-        cms2.Connection = cn
-        ' This must run after the link insert and inside the same transaction. It picks the
-        ' highest codigo for this note, which is taken to be the row just inserted, and that value
-        ' becomes cod_link for the XML row.
-        cms2.CommandText = "select top 1 codigo from nfe_cabeclinks where cod_cabec=@pcod_cabec order by codigo desc"
-        cms2.Parameters.Add("pcod_cabec", SqlDbType.Int)
-        cms2.Parameters("pcod_cabec").Value = wn_codnota
-
 
         Dim cms3 As SqlClient.SqlCommand
 
@@ -78,12 +66,11 @@ Partial Module WebServiceLocal
             abrir_cnSQL(cn)
 
             ' SqlClient refuses to run a command on a connection with an open local transaction
-            ' unless that command's Transaction is set. All three commands must be enlisted before
+            ' unless that command's Transaction is set. Both commands must be enlisted before
             ' any of them executes.
             tran = cn.BeginTransaction
             cms3.Transaction = tran
             cms.Transaction = tran
-            cms2.Transaction = tran
         Catch ex As Exception
             fechar_cn(cn)
             dtret.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -92,9 +79,8 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            cms.ExecuteNonQuery()
-
-            wn_codlinkprodutos = cms2.ExecuteScalar
+            ' The link insert returns its codigo, which becomes cod_link for the XML row.
+            wn_codlinkprodutos = cms.ExecuteScalar
 
             cms3.Parameters("pcod_link").Value = wn_codlinkprodutos
 
@@ -117,6 +103,7 @@ Partial Module WebServiceLocal
                 dtret.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtret.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtret.Rows(0)("vf") = False
             End Try
@@ -319,7 +306,7 @@ Partial Module WebServiceLocal
 
         Dim cms_ultimanota As SqlClient.SqlCommand = New SqlClient.SqlCommand
         cms_ultimanota.Connection = cn
-        cms_ultimanota.CommandText = "select ultimanota from loja where codigo=@pcodigo"
+        cms_ultimanota.CommandText = "select ultimanota from loja with (updlock, rowlock) where codigo=@pcodigo"
         cms_ultimanota.Parameters.Add("pcodigo", SqlDbType.Int)
         cms_ultimanota.Parameters("pcodigo").Value = wn_codemissor
 
@@ -390,6 +377,7 @@ Partial Module WebServiceLocal
                 dtret.Rows(0)("vf") = False
                 dtret.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtret.Rows(0)("vf") = False
                 dtret.Rows(0)("codigo") = 0
