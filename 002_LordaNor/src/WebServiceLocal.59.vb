@@ -111,6 +111,7 @@ Partial Module WebServiceLocal
                 dsret.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dsret.Rows(0)("vf") = False
             Catch exx As Exception
+                Rotinas.fechar_cn(local_cn)
                 dsret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsret.Rows(0)("vf") = False
             End Try
