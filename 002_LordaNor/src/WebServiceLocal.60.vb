@@ -52,7 +52,7 @@ Partial Module WebServiceLocal
 
         Dim cmdu_cpt_cd As New SqlClient.SqlCommand
         cmdu_cpt_cd.Connection = cn
-        cmdu_cpt_cd.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,103),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,103) where cod_nota=@pcod_nota"
+        cmdu_cpt_cd.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,112),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,112) where cod_nota=@pcod_nota"
         cmdu_cpt_cd.Parameters.Add("pcod_nota", SqlDbType.Int)
 
         Dim cmdu_cpt_baixa As New SqlClient.SqlCommand
@@ -75,7 +75,7 @@ Partial Module WebServiceLocal
 
         Dim cmdu_cpt_ajustadata As New SqlClient.SqlCommand
         cmdu_cpt_ajustadata.Connection = cn
-        cmdu_cpt_ajustadata.CommandText = "update cp_titulo set dtpagamento=CONVERT(VARCHAR(12),dtpagamento,103) where codigo=@pcodigo"
+        cmdu_cpt_ajustadata.CommandText = "update cp_titulo set dtpagamento=CONVERT(VARCHAR(12),dtpagamento,112) where codigo=@pcodigo"
         cmdu_cpt_ajustadata.Parameters.Add("pcodigo", SqlDbType.Int)
 
         Dim cms_cpn As New SqlClient.SqlCommand
@@ -91,7 +91,8 @@ Partial Module WebServiceLocal
                                "vlliquido,cod_pedido,cod_usuario,automatico,obs) values " &
                                "(@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo," &
                                "@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto," &
-                               "@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs)"
+                               "@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs); " &
+                               "select cast(scope_identity() as int)"
         cmdi_cpn.Parameters.Add("pnota", SqlDbType.VarChar)
         cmdi_cpn.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmdi_cpn.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -107,14 +108,9 @@ Partial Module WebServiceLocal
         cmdi_cpn.Parameters.Add("pautomatico", SqlDbType.VarChar)
         cmdi_cpn.Parameters.Add("pobs", SqlDbType.VarChar)
 
-        Dim cms_cod As New SqlClient.SqlCommand
-        cms_cod.Connection = cn
-        cms_cod.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cms_cod.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
         Dim cmde_cp_nota As New SqlClient.SqlCommand
         cmde_cp_nota.Connection = cn
-        cmde_cp_nota.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,103) where codigo=@pcodigo"
+        cmde_cp_nota.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,112) where codigo=@pcodigo"
         cmde_cp_nota.Parameters.Add("pcodigo", SqlDbType.Int)
 
         Dim n_saldo_ant As Double = 0
@@ -154,7 +150,6 @@ Partial Module WebServiceLocal
             cmdu_cpt_baixa.Transaction = trn
             cms_cpn.Transaction = trn
             cmdi_cpn.Transaction = trn
-            cms_cod.Transaction = trn
             cmde_cp_nota.Transaction = trn
             cmdu_cpt_cd.Transaction = trn
             cmdu_cpt_ajustadata.Transaction = trn
@@ -202,7 +197,7 @@ Partial Module WebServiceLocal
                     cmdu_cpt_baixa.Parameters("pcodigo").Value = .Item("codigo")
                     cmdu_cpt_baixa.ExecuteNonQuery()
 
-                    ' This round-trips dtpagamento through style 103 text (dd/mm/yyyy), so what is
+                    ' This round-trips dtpagamento through style 112 text (yyyymmdd), so what is
                     ' stored is parsed back from that text. It runs after the update above because
                     ' it reads the value just written.
                     cmdu_cpt_ajustadata.Parameters("pcodigo").Value = .Item("codigo")
@@ -253,13 +248,8 @@ Partial Module WebServiceLocal
                             ' recurring too and will create another one when it is settled.
                             cmdi_cpn.Parameters("pautomatico").Value = .Item("automatico")
                             cmdi_cpn.Parameters("pobs").Value = .Item("obs")
-                            cmdi_cpn.ExecuteNonQuery()
-
-                            ' The new note's id is taken as the highest codigo for this supplier.
-                            ' This query runs inside the same transaction, right after the insert,
-                            ' so it sees that row.
-                            cms_cod.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                            n_cod_nota_parcela = CInt(cms_cod.ExecuteScalar)
+                            ' The new note's id is returned by the insert itself.
+                            n_cod_nota_parcela = CInt(cmdi_cpn.ExecuteScalar)
 
                             cmde_cp_nota.Parameters("pcodigo").Value = n_cod_nota_parcela
                             ' The emission date is normalised the same way as the bill dates,
@@ -328,6 +318,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("vf") = False
                 dt.Rows(0)("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
                 dt.Rows(0)("codigo") = 0
@@ -396,6 +387,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -460,7 +452,7 @@ Partial Module WebServiceLocal
         cmdu_cpt_cd.Connection = cn
         ' Unlike the batch settlement, this is keyed by the bill's codigo, so other bills on the
         ' same note are not touched.
-        cmdu_cpt_cd.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,103),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,103) where codigo=@pcodigo"
+        cmdu_cpt_cd.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,112),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,112) where codigo=@pcodigo"
         cmdu_cpt_cd.Parameters.Add("pcodigo", SqlDbType.Int)
         cmdu_cpt_cd.Parameters("pcodigo").Value = wn_codigotitulo
 
@@ -499,6 +491,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
