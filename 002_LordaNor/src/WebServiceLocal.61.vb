@@ -63,6 +63,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
@@ -191,6 +192,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
@@ -295,6 +297,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
@@ -358,6 +361,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
@@ -421,6 +425,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
@@ -490,6 +495,7 @@ Partial Module WebServiceLocal
                 tabela.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tabela.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tabela.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabela.Rows(0)("vf") = False
             End Try
