@@ -44,7 +44,7 @@ Partial Module WebServiceLocal
 
         Dim cmNotaInsert As New SqlCommand
         cmNotaInsert.Connection = cn
-        cmNotaInsert.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pchavecnpj)"
+        cmNotaInsert.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pchavecnpj); select CAST(SCOPE_IDENTITY() AS int)"
         cmNotaInsert.Parameters.Add("pnota", SqlDbType.VarChar)
         cmNotaInsert.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmNotaInsert.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -62,18 +62,11 @@ Partial Module WebServiceLocal
         cmNotaInsert.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmNotaInsert.Parameters.Add("pchavecnpj", SqlDbType.Int)
 
-        Dim cmNotaMaiorCodigo As New SqlCommand
-        cmNotaMaiorCodigo.Connection = cn
-        ' The new note's code is read back as the highest codigo for the same supplier, inside the
-        ' same transaction. This assumes the row just inserted holds that highest code.
-        cmNotaMaiorCodigo.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmNotaMaiorCodigo.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
         Dim cmNotaUpdateData As New SqlCommand
         cmNotaUpdateData.Connection = cn
-        ' Runs once per copy, after the insert and keyed by the code just read back, so only the
-        ' new note is touched. Style 103 of CONVERT is dd/mm/yyyy.
-        cmNotaUpdateData.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,103) where codigo=@pcodigo"
+        ' Runs once per copy, after the insert and keyed by the code it returned, so only the
+        ' new note is touched. Style 112 of CONVERT is yyyymmdd.
+        cmNotaUpdateData.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,112) where codigo=@pcodigo"
         cmNotaUpdateData.Parameters.Add("pcodigo", SqlDbType.Int)
 
 
@@ -118,7 +111,7 @@ Partial Module WebServiceLocal
         cmTituloUpdate3.Connection = cn
         ' Covers every installment of the new note at once, so it has to run after all of them are
         ' inserted.
-        cmTituloUpdate3.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,103),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,103) where cod_nota=@pcod_nota"
+        cmTituloUpdate3.CommandText = "update cp_titulo set dtvencimento=CONVERT(VARCHAR(12),dtvencimento,112),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,112) where cod_nota=@pcod_nota"
         cmTituloUpdate3.Parameters.Add("pcod_nota", SqlDbType.Int)
 
         Dim tbNota As New DataTable("nota")
@@ -137,7 +130,6 @@ Partial Module WebServiceLocal
             cmNota.Transaction = transacao
             cmTitulos.Transaction = transacao
             cmNotaInsert.Transaction = transacao
-            cmNotaMaiorCodigo.Transaction = transacao
             cmTituloInsert1.Transaction = transacao
             cmTituloInsert2.Transaction = transacao
             cmNotaUpdateData.Transaction = transacao
@@ -198,12 +190,10 @@ Partial Module WebServiceLocal
                     cmNotaInsert.Parameters("pobs").Value = .Item("obs")
                     cmNotaInsert.Parameters("pchaveacesso").Value = .Item("chaveacesso")
                     cmNotaInsert.Parameters("pchavecnpj").Value = .Item("chavecnpj")
-                    cmNotaInsert.ExecuteNonQuery()
 
-                    cmNotaMaiorCodigo.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                    ' From here on, wn_codigonota holds the new note's code. The installments
-                    ' below and the returned codigo use this value.
-                    wn_codigonota = CInt(cmNotaMaiorCodigo.ExecuteScalar())
+                    ' From here on, wn_codigonota holds the new note's code, returned by the
+                    ' insert itself. The installments below and the returned codigo use this value.
+                    wn_codigonota = CInt(cmNotaInsert.ExecuteScalar())
 
                     cmNotaUpdateData.Parameters("pcodigo").Value = wn_codigonota
                     cmNotaUpdateData.ExecuteNonQuery()
@@ -291,6 +281,8 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("codigo") = 0
 
             Catch ex2 As Exception
+
+                fechar_cn(cn)
 
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
