@@ -21,7 +21,8 @@ Partial Module WebServiceLocal
         cmd_nota.Connection = cn
         cmd_nota.CommandText = "insert into cp_nota " +
            "(nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,chaveacesso,chavecnpj) values " +
-            "(@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pchavecnpj)"
+            "(@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pchavecnpj); " +
+            "select cast(SCOPE_IDENTITY() as int)"
         cmd_nota.Parameters.Add("pnota", SqlDbType.VarChar)
         cmd_nota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmd_nota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -39,17 +40,12 @@ Partial Module WebServiceLocal
         cmd_nota.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmd_nota.Parameters.Add("pchavecnpj", SqlDbType.Int)
         '
-        Dim cmd_retorno As New SqlClient.SqlCommand
-        cmd_retorno.Connection = cn
-        cmd_retorno.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmd_retorno.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-        '
         Dim cmd_nota_alterar_a_data As New SqlClient.SqlCommand
         cmd_nota_alterar_a_data.Connection = cn
-        ' Rewrites the stored emission date through its style 103 text form (dd/mm/yyyy), which
-        ' keeps only the day part. It must run after the insert, keyed by the code read back for
+        ' Rewrites the stored emission date through its style 112 text form (yyyymmdd), which
+        ' keeps only the day part. It must run after the insert, keyed by the code returned for
         ' that note.
-        cmd_nota_alterar_a_data.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,103) where codigo=@pcodigo"
+        cmd_nota_alterar_a_data.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,112) where codigo=@pcodigo"
         cmd_nota_alterar_a_data.Parameters.Add("pcodigo", SqlDbType.Int)
         '
         Dim cmd_titulo As New SqlClient.SqlCommand
@@ -73,10 +69,10 @@ Partial Module WebServiceLocal
         '
         Dim cmd_titulo_alterar_a_data As New SqlClient.SqlCommand
         cmd_titulo_alterar_a_data.Connection = cn
-        ' Same style 103 rewrite for both installment dates, applied to every installment of the
+        ' Same style 112 rewrite for both installment dates, applied to every installment of the
         ' given note.
         cmd_titulo_alterar_a_data.CommandText = "update cp_titulo set " +
-            "dtvencimento=CONVERT(VARCHAR(12),dtvencimento,103),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,103) where cod_nota=@pcod_nota"
+            "dtvencimento=CONVERT(VARCHAR(12),dtvencimento,112),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,112) where cod_nota=@pcod_nota"
         cmd_titulo_alterar_a_data.Parameters.Add("pcod_nota", SqlDbType.Int)
         '
         Dim transacao As SqlClient.SqlTransaction
@@ -84,7 +80,6 @@ Partial Module WebServiceLocal
             Rotinas.abrir_cnSQL(cn)
             transacao = cn.BeginTransaction()
             cmd_nota.Transaction = transacao
-            cmd_retorno.Transaction = transacao
             cmd_titulo.Transaction = transacao
             cmd_nota_alterar_a_data.Transaction = transacao
             cmd_titulo_alterar_a_data.Transaction = transacao
@@ -143,12 +138,9 @@ Partial Module WebServiceLocal
                 Else
                     cmd_nota.Parameters("pchavecnpj").Value = linha_pai("chavecnpj")
                 End If
-                cmd_nota.ExecuteNonQuery()
-                '
-                cmd_retorno.Parameters("pcod_fornecedor").Value = linha_pai("cod_fornecedor")
-                ' This read runs inside the same transaction, so it sees the note just inserted,
-                ' and that note is taken to be the supplier's highest codigo.
-                cod1 = cmd_retorno.ExecuteScalar
+                ' The code is returned by the insert itself, in the same batch, so it is the code
+                ' of the note just inserted.
+                cod1 = cmd_nota.ExecuteScalar
                 '
                 If i = 1 Then cod_primeiro = cod1
                 '
@@ -202,6 +194,7 @@ Partial Module WebServiceLocal
                 tb_ret1.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_ret1.Rows(0)("vf") = False
                 tb_ret1.Rows(0)("codigo") = 0
+                Rotinas.fechar_cn(cn)
             End Try
         End Try
         Return tb_ret1
@@ -250,7 +243,7 @@ Partial Module WebServiceLocal
         Dim cmd_alterar_a_data_titulo As New SqlClient.SqlCommand
         cmd_alterar_a_data_titulo.Connection = cn
         cmd_alterar_a_data_titulo.CommandText = "update cp_titulo set " +
-            "dtvencimento=CONVERT(VARCHAR(12),dtvencimento,103),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,103) " +
+            "dtvencimento=CONVERT(VARCHAR(12),dtvencimento,112),dtincidencia=CONVERT(VARCHAR(12),dtincidencia,112) " +
             "where codigo=@pcodigo"
         cmd_alterar_a_data_titulo.Parameters.Add("pcodigo", SqlDbType.Int)
         cmd_alterar_a_data_titulo.Parameters("pcodigo").Value = wn_codigotitulo
@@ -296,6 +289,7 @@ Partial Module WebServiceLocal
             Catch ey As Exception
                 tb_ret1.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_ret1.Rows(0)("vf") = False
+                Rotinas.fechar_cn(cn)
             End Try
         End Try
         Return tb_ret1
@@ -381,6 +375,7 @@ Partial Module WebServiceLocal
                 tb_ret1.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb_ret1.Rows(0)("vf") = False
             Catch ey As Exception
+                Rotinas.fechar_cn(cn)
                 tb_ret1.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_ret1.Rows(0)("vf") = False
             End Try
