@@ -153,6 +153,7 @@ Module WebServiceLocal
                 dtRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("vf") = False
             End Try
@@ -288,6 +289,7 @@ Module WebServiceLocal
                 dtRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dtRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("vf") = False
             End Try
