@@ -34,7 +34,7 @@ Partial Module WebServiceLocal
 
         Dim cm3 As New SqlCommand
         cm3.Connection = cn1
-        cm3.CommandText = "insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ncm,tributos_aproximados,cod_regimeentrada,grade_vitrine,ifederal,iestadual,picmscompra) values (@pdescricao,@pcod_marca,@pcod_grupo,@pcod_genero,@pcod_categoria,@pcod_subcategoria,@pcod_colecao,@pcod_unidade,@pncm,@ptributos_aproximados,@pcod_regimeentrada,@pgrade_vitrine,@pifederal,@piestadual,@ppicmscompra)"
+        cm3.CommandText = "insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ncm,tributos_aproximados,cod_regimeentrada,grade_vitrine,ifederal,iestadual,picmscompra) values (@pdescricao,@pcod_marca,@pcod_grupo,@pcod_genero,@pcod_categoria,@pcod_subcategoria,@pcod_colecao,@pcod_unidade,@pncm,@ptributos_aproximados,@pcod_regimeentrada,@pgrade_vitrine,@pifederal,@piestadual,@ppicmscompra); select cast(scope_identity() as int)"
         cm3.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cm3.Parameters.Add("pcod_marca", SqlDbType.Int)
         cm3.Parameters.Add("pcod_grupo", SqlDbType.Int)
@@ -50,10 +50,6 @@ Partial Module WebServiceLocal
         cm3.Parameters.Add("pifederal", SqlDbType.Decimal)
         cm3.Parameters.Add("piestadual", SqlDbType.Decimal)
         cm3.Parameters.Add("ppicmscompra", SqlDbType.Decimal)
-
-        Dim cm2 As New SqlCommand
-        cm2.Connection = cn1
-        cm2.CommandText = "select top 1 codigo from modelo order by codigo desc"
 
         Dim cm4 As New SqlCommand
         cm4.Connection = cn1
@@ -77,24 +73,16 @@ Partial Module WebServiceLocal
 
         Dim cm5 As New SqlCommand
         cm5.Connection = cn1
-        cm5.CommandText = "insert into modelo_cor (cod_modelo,cod_cor,cor_aux) values (@pcod_modelo,@pcod_cor,@pcor_aux)"
+        cm5.CommandText = "insert into modelo_cor (cod_modelo,cod_cor,cor_aux) values (@pcod_modelo,@pcod_cor,@pcor_aux); select cast(scope_identity() as int)"
         cm5.Parameters.Add("pcod_modelo", SqlDbType.Int)
         cm5.Parameters.Add("pcod_cor", SqlDbType.Int)
         cm5.Parameters.Add("pcor_aux", SqlDbType.VarChar)
 
-        Dim cm6 As New SqlCommand
-        cm6.Connection = cn1
-        cm6.CommandText = "select top 1 codigo from modelo_cor order by codigo desc"
-
         Dim cm8 As New SqlCommand
         cm8.Connection = cn1
-        cm8.CommandText = "insert into produto (cod_modelocor,cod_tamanho,codbarras) values (@pcod_modelocor,@pcod_tamanho,'')"
+        cm8.CommandText = "insert into produto (cod_modelocor,cod_tamanho,codbarras) values (@pcod_modelocor,@pcod_tamanho,''); select cast(scope_identity() as int)"
         cm8.Parameters.Add("pcod_modelocor", SqlDbType.Int)
         cm8.Parameters.Add("pcod_tamanho", SqlDbType.Int)
-
-        Dim cm9 As New SqlCommand
-        cm9.Connection = cn1
-        cm9.CommandText = "select top 1 codigo from produto order by codigo desc"
 
         Dim cm10 As New SqlCommand
         cm10.Connection = cn1
@@ -186,12 +174,9 @@ Partial Module WebServiceLocal
             ' local transaction and no Transaction set throws InvalidOperationException.
             tr = cn1.BeginTransaction
             cm3.Transaction = tr
-            cm2.Transaction = tr
             cm4.Transaction = tr
             cm5.Transaction = tr
-            cm6.Transaction = tr
             cm8.Transaction = tr
-            cm9.Transaction = tr
             cm10.Transaction = tr
             cm14.Transaction = tr
             cm15.Transaction = tr
@@ -229,12 +214,11 @@ Partial Module WebServiceLocal
                     cm3.Parameters("pifederal").Value = .Item("ifederal")
                     cm3.Parameters("piestadual").Value = .Item("iestadual")
                     cm3.Parameters("ppicmscompra").Value = .Item("picmscompra")
-                    cm3.ExecuteNonQuery()
+                    ' The new model's key is returned by the insert batch itself, inside the
+                    ' same transaction that inserted it. The Object from ExecuteScalar is
+                    ' converted to Integer implicitly.
+                    wn_codigomodelo = cm3.ExecuteScalar()
                 End With
-                ' The new model's key is read back as the highest codigo in modelo, inside the
-                ' same transaction that just inserted it. The Object from ExecuteScalar is
-                ' converted to Integer implicitly.
-                wn_codigomodelo = cm2.ExecuteScalar()
             Else
                 With tbModeloEnvio.Rows(0)
                     cm4.Parameters("pdescricao").Value = .Item("descricao")
@@ -289,10 +273,9 @@ Partial Module WebServiceLocal
                         cm5.Parameters("pcod_modelo").Value = wn_codigomodelo
                         cm5.Parameters("pcod_cor").Value = tbCoresEnvio.Rows(l_i).Item("cod_cor")
                         cm5.Parameters("pcor_aux").Value = tbCoresEnvio.Rows(l_i).Item("descricao_coraux")
-                        cm5.ExecuteNonQuery()
-                        ' The new modelo_cor key is read back as the highest codigo, the same way
+                        ' The new modelo_cor key is returned by the insert batch, the same way
                         ' as the model key.
-                        l_cod_modelocor = cm6.ExecuteScalar
+                        l_cod_modelocor = cm5.ExecuteScalar
                         For l_j = 0 To tbLojasEnvio.Rows.Count - 1
                             With tbLojasEnvio.Rows(l_j)
                                 cm15.Parameters("ploja").Value = .Item("codigo")
@@ -314,8 +297,7 @@ Partial Module WebServiceLocal
                             ' The product is inserted with an empty barcode because the barcode is
                             ' built from the product key, which exists only after the insert. The
                             ' update below then writes the barcode.
-                            cm8.ExecuteNonQuery()
-                            l_codigo_produto = cm9.ExecuteScalar()
+                            l_codigo_produto = cm8.ExecuteScalar()
                             cm10.Parameters("pcodbarras").Value = codigocompleto_ean13(l_codigo_produto)
                             cm10.Parameters("pcodigo").Value = l_codigo_produto
                             cm10.ExecuteNonQuery()
@@ -337,8 +319,7 @@ Partial Module WebServiceLocal
                             If tbTamanhosEnvio.Rows(l_j).Item("nova") = 0 Then
                                 cm8.Parameters("pcod_modelocor").Value = tbCoresEnvio.Rows(l_i).Item("cod_modelocor")
                                 cm8.Parameters("pcod_tamanho").Value = tbTamanhosEnvio.Rows(l_j).Item("cod_tamanho")
-                                cm8.ExecuteNonQuery()
-                                l_codigo_produto = cm9.ExecuteScalar()
+                                l_codigo_produto = cm8.ExecuteScalar()
                                 cm10.Parameters("pcodbarras").Value = codigocompleto_ean13(l_codigo_produto)
                                 cm10.Parameters("pcodigo").Value = l_codigo_produto
                                 cm10.ExecuteNonQuery()
@@ -396,6 +377,7 @@ Partial Module WebServiceLocal
                 tb1.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb1.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn1)
                 tb1.Rows(0)("codigo") = 0
                 tb1.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb1.Rows(0)("vf") = False
@@ -471,6 +453,7 @@ Partial Module WebServiceLocal
                 tb1.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb1.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn1)
                 tb1.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb1.Rows(0)("vf") = False
             End Try
