@@ -108,6 +108,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -199,6 +200,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -439,6 +441,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
