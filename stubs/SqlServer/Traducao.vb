@@ -293,6 +293,8 @@ Module Traducao
     Private Function Trad(t As List(Of Token), ini As Integer, fim As Integer, ddl As Boolean) As List(Of String)
         Dim r As New List(Of String)
         Dim limite As List(Of String) = Nothing
+        Dim retorno As List(Of String) = Nothing
+        Dim bloqueio = False
         Dim ordem = False
         Dim i = ini
         While i < fim
@@ -374,6 +376,30 @@ Module Traducao
                 If i < fim AndAlso t(i).Eh("percent") Then i += 1
                 Continue While
             End If
+            If chamada AndAlso baixo = "scope_identity" Then
+                ' the identity of this batch's last insert; another batch (command) has none
+                r.Add(If(t.Take(i).Any(Function(x) x.Eh("insert")), "lastval ( )", "cast ( null as bigint )"))
+                i = Fecha(t, i + 1) + 1
+                Continue While
+            End If
+            If Not ddl AndAlso baixo = "with" AndAlso i + 2 < fim AndAlso t(i + 1).Eh("(") AndAlso t(i + 2).Eh("updlock", "rowlock", "holdlock", "nolock") Then
+                ' table hints: UPDLOCK keeps the rows read for this transaction's update
+                Dim j = Fecha(t, i + 1)
+                bloqueio = bloqueio OrElse Enumerable.Range(i + 2, j - i - 2).Any(Function(k) t(k).Eh("updlock"))
+                i = j + 1
+                Continue While
+            End If
+            If baixo = "output" AndAlso i + 1 < fim AndAlso t(i + 1).Eh("inserted") Then
+                ' "output inserted.x" of an insert is PostgreSQL's "returning x"
+                Dim j = i + 1
+                While j < fim AndAlso Not t(j).Eh("values", "select", "default")
+                    j += 1
+                End While
+                retorno = New List(Of String) From {"returning"}
+                retorno.AddRange(Trad(t, i + 1, j, ddl).Where(Function(x) x <> "inserted" AndAlso x <> "."))
+                i = j
+                Continue While
+            End If
             If baixo = "dbo" AndAlso i + 1 < fim AndAlso t(i + 1).Eh(".") Then
                 i += 2
                 Continue While
@@ -425,6 +451,8 @@ Module Traducao
             r.Add("limit")
             r.AddRange(limite)
         End If
+        If bloqueio Then r.Add("for update")
+        If retorno IsNot Nothing Then r.AddRange(retorno)
         Return r
     End Function
 End Module
