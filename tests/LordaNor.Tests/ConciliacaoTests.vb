@@ -224,4 +224,26 @@ Public Class ConciliacaoTests
         Assert.Equal(2, sql("select count(*) from venda_parcelas where cod_financeiro=" & incompativel(1)).Rows(0)(0))
     End Sub
 
+    ' A reconciled net amount in the hundreds of thousands keeps its cents in the file header.
+    <Fact>
+    Public Sub Valor_conciliado_alto_guarda_os_centavos()
+        Dim wd As Date
+        Dim wn_arquivo As Integer = novo_arquivo(wd)
+        Dim wn_pagto As Integer = novo_pagto()
+        ' Net amount 150000.37 * 0.98 = 147000.3626.
+        par(wn_arquivo, wn_pagto, wd, "801", "801", 150000.37D, {150000.37D}, {150000.37D})
+
+        Dim tm = responder_dialogos()
+        Dim frm = LordaNor.My.MyProject.Forms.frmCO_Conciliar
+        Try
+            frm.Show()
+        Finally
+            frm.Dispose()
+            tm.Stop()
+        End Try
+
+        Assert.Equal(147000.3626D, CDec(sql("select vlconciliado from co_arquivo where codigo=" & wn_arquivo).Rows(0)(0)))
+        Assert.Equal(147000.3626D, CDec(LordaNor.My.MyProject.Forms.frmCO_LeituraArquivo.tbArquivos.Rows(0)("vlconciliado")))
+    End Sub
+
 End Class
