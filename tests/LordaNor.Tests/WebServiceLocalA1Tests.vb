@@ -166,6 +166,27 @@ Public Class WebServiceLocalA1Tests
     End Sub
 
     <Fact>
+    Public Sub Quantidades_transferidas_com_uma_transferencia_sem_itens()
+        Dim wn_produto As Integer = produto(0)
+        sql("insert into transferencia (cod_status,cod_lojasaida,cod_lojaentrada) values (3,1,1)")
+        Dim wn_com As Integer = codigo("transferencia")
+        sql("insert into transferencia_item (cod_transferencia,cod_produto,qtde) values (" & wn_com & "," & wn_produto & ",3)")
+        sql("insert into transferencia (cod_status,cod_lojasaida,cod_lojaentrada) values (3,1,1)")
+        Dim wn_sem As Integer = codigo("transferencia")
+        ' As Transferências' Carregar Quantidades sends them.
+        Dim tb As New DataTable("codigos")
+        tb.Columns.Add("codigo", GetType(Integer))
+        tb.Columns.Add("qtd_transferida", GetType(Integer))
+        tb.Columns.Add("valor_transferido", GetType(Single))
+        tb.Rows.Add(wn_com, 0, 0)
+        tb.Rows.Add(wn_sem, 0, 0)
+        tb = WebServiceLocal.frmTransferenciaQuantidadeTransferida(1, tb)
+        Assert.Equal(3, CInt(tb.Rows(0)("qtd_transferida")))
+        Assert.Equal(120D, CDec(tb.Rows(0)("valor_transferido")))
+        Assert.Equal(0, CInt(tb.Rows(1)("qtd_transferida")))
+    End Sub
+
+    <Fact>
     Public Sub Nota_repetida_do_mesmo_fornecedor_e_apontada()
         Dim wc_nota As String = "A1-" & Now.Ticks Mod 100000000
         sql("insert into cp_nota (chavecnpj,nota,chaveacesso) values (77,'" & wc_nota & "','')")
