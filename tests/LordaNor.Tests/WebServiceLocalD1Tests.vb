@@ -44,4 +44,26 @@ Public Class WebServiceLocalD1Tests
         Assert.Equal(1, sql("select count(*) from mp_statuspedidohistorico where cod_pedido=" & wn_pedido & " and cod_statuspara=1").Rows(0)(0))
     End Sub
 
+    ' Retiradas Full's Efetivar: the withdrawal is marked done and its items go from the fulfilment account to the store.
+    <Fact>
+    Public Sub Retirada_full_efetivada_marca_a_retirada_e_move_o_estoque()
+        sql("insert into modelo (descricao,ativo) values ('MODELO RETIRADA',1)")
+        Dim wn_modelo As Integer = sql("select max(codigo) from modelo").Rows(0)(0)
+        sql("insert into modelo_cor (cod_modelo,cor_aux) values (" & wn_modelo & ",'AZUL')")
+        sql("insert into produto (cod_modelocor,codbarras) values ((select max(codigo) from modelo_cor),'78" & wn_modelo & "')")
+        Dim wn_produto As Integer = sql("select max(codigo) from produto").Rows(0)(0)
+        sql("insert into mp_contafull (descricao) values ('FULL RETIRADA')")
+        Dim wn_conta As Integer = sql("select max(codigo) from mp_contafull").Rows(0)(0)
+        sql("insert into estoquefull (cod_contafull,cod_modelo,cod_produto,qtde) values (" & wn_conta & "," & wn_modelo & "," & wn_produto & ",5)")
+        sql("insert into retiradafull (dtemissao,cod_contafull,cod_lojaentrada,cod_status,qtde_total) values ('" & Format(Today, "yyyy-MM-dd") & "'," & wn_conta & ",1,1,2)")
+        Dim wn_retirada As Integer = sql("select max(codigo) from retiradafull").Rows(0)(0)
+        sql("insert into retiradafull_item (cod_retirada,cod_produto,qtde) values (" & wn_retirada & "," & wn_produto & ",2)")
+
+        Dim tb As DataTable = WebServiceLocal.frmMP_efetivar_retirada_full(1, wn_retirada, wn_conta, 1)
+        Assert.True(tb.Rows(0)("vf"), tb.Rows(0)("mensagem").ToString)
+        Assert.Equal(2, CInt(sql("select cod_status from retiradafull where codigo=" & wn_retirada).Rows(0)(0)))
+        Assert.Equal(3, CInt(sql("select qtde from estoquefull where cod_contafull=" & wn_conta & " and cod_produto=" & wn_produto).Rows(0)(0)))
+        Assert.Equal(2, CInt(sql("select qtde from estoque where cod_loja=1 and cod_produto=" & wn_produto).Rows(0)(0)))
+    End Sub
+
 End Class
