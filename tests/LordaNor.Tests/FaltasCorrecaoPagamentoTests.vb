@@ -132,4 +132,26 @@ Public Class FaltasCorrecaoPagamentoTests
         Assert.Equal(3, CInt(sql("select count(*) from venda_parcelas where cod_venda=@p0", wn_venda)))
     End Sub
 
+    ' A payment correction of a cash operation (type 5, Recebimento) whose code is also a sale's leaves that sale's instalments,
+    ' as it leaves the sale's payments.
+    <Fact>
+    Public Sub Correcao_de_operacao_mantem_as_parcelas_da_venda_de_mesmo_codigo()
+        Dim wd_dia As New Date(2035, 4, 12)
+        Dim wn_venda As Integer = venda_em_dinheiro(wd_dia, 300)
+        Dim wn_financeiro As Integer = sql("select codigo from venda_financeiro where cod_tipo=1 and cod_origem=@p0", wn_venda)
+        For i As Integer = 1 To 2
+            sql("insert into venda_parcelas (cod_tipooperacao, cod_venda, cod_financeiro, nparcela, qtdparcelas, vencimento, valorbruto, taxa, valorliquido, nsu) values (1, @p0, @p1, @p2, 2, @p3, 150, 0, 150, '')",
+                wn_venda, wn_financeiro, i, wd_dia.AddDays(30 * i))
+        Next
+        Dim tbFormas As New DataTable("novas_formas")
+        tbFormas.Columns.Add("cod_vendapagto", GetType(Integer))
+        tbFormas.Columns.Add("valor", GetType(Decimal))
+        tbFormas.Columns.Add("qtde", GetType(Integer))
+        tbFormas.Columns.Add("NSU", GetType(String))
+        tbFormas.Rows.Add(forma("DIN OP " & Format(Now, "HHmmssff"), 1, 0), 80, 1, "")
+        Dim tb As DataTable = WebServiceLocal.corrigir_pagamento_venda(1, wn_loja, 1, wn_venda, 5, wd_dia, tbFormas, False, 0)
+        Assert.True(tb.Rows(0)("vf"), tb.Rows(0)("mensagem") & "")
+        Assert.Equal(2, CInt(sql("select count(*) from venda_parcelas where cod_venda=@p0", wn_venda)))
+    End Sub
+
 End Class
