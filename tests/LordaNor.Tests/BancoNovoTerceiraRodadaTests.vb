@@ -242,4 +242,61 @@ Public Class BancoNovoTerceiraRodadaTests
         Assert.True(wc_cpf & ";" & wc_cpf = wc_achados, wc_achados & " " & String.Join(";", wl_mensagens))
     End Sub
 
+    ' A store of its own with one sale on wd_dia for each customer (registered that day by wo_usuario, Nothing for none).
+    Private Function loja_com_vendas(wd_dia As Date, ParamArray wo_usuarios() As Object) As Integer
+        Dim wc As String = Format(Now, "HHmmssff")
+        Dim wn_loja As Integer = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", "EF " & wc)
+        For Each wo As Object In wo_usuarios
+            Dim wn_cliente As Integer = novo("insert into clientes (nome, cod_usuariocadastro, datacadastroincial) values (@p0, @p1, @p2)", "clientes", "CLIENTE EF " & wc, If(wo, DBNull.Value), wd_dia)
+            sql("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, codcliente) values (@p0, 1, 1, @p1, '10:00', 'CAIXA01', 200, 0, @p2)", wn_loja, wd_dia, wn_cliente)
+        Next
+        Return wn_loja
+    End Function
+
+    ' Efetividade do Cadastro › Detalhar Usuário: a new customer whom no user registered (as the point of sale may leave
+    ' one) is counted without link, and the user's new customer still shows.
+    <Fact>
+    Public Sub Efetividade_por_usuario_com_cliente_sem_usuario_de_cadastro()
+        Dim wd_dia As New Date(2036, 5, 14)
+        Dim wn_loja As Integer = loja_com_vendas(wd_dia, 1, Nothing)
+        Dim tb As DataTable = Nothing
+        pela_ribbon("BarButtonItem48", Sub(f)
+                                           If TypeOf f Is frmClientesEfetividadeCadastro Then
+                                               Dim frm = CType(f, frmClientesEfetividadeCadastro)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.SimpleButton5.PerformClick()
+                                               frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(frm.tbCadastro.Rows.IndexOf(frm.tbCadastro.Select("cod_loja=" & wn_loja)(0)))
+                                               nav(frm, "navDetalharUsuario")
+                                           ElseIf TypeOf f Is frmClientesEfetividadeUsuario Then
+                                               tb = GetType(frmClientesEfetividadeUsuario).GetField("tbCadastro", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal("1 0", tb.Select("cod_usuariocadastro=1")(0)("qtdnovo") & " " & tb.Select("cod_usuariocadastro=1")(0)("qtdsemvinculo"))
+        Assert.Equal("0 1", tb.Select("cod_usuariocadastro is null")(0)("qtdnovo") & " " & tb.Select("cod_usuariocadastro is null")(0)("qtdsemvinculo"))
+    End Sub
+
+    ' Efetividade do Cashback: the store's cashback is the cashback issued (10 + 20 on sales of 200 and 300), its average
+    ' 15, and 30 over the store's sales of 200 gives 15 %.
+    <Fact>
+    Public Sub Efetividade_do_cashback_mostra_o_cashback_emitido()
+        Dim wd_dia As New Date(2036, 5, 15)
+        Dim wn_loja As Integer = loja_com_vendas(wd_dia, 1)
+        For Each wn() As Decimal In {New Decimal() {10, 200}, New Decimal() {20, 300}}
+            sql("insert into cb_cabec (cod_cliente, cod_lojacb, cod_status, cod_tipo, dtemissao, dtefetiva, dtvalidade, vlemissao, vlvenda) values (1, @p0, 3, 1, @p1, @p1, @p1, @p2, @p3)", wn_loja, wd_dia, wn(0), wn(1))
+        Next
+        Dim wn_valores() As Decimal = Nothing
+        pela_ribbon("BarButtonItem60", Sub(f)
+                                           If TypeOf f Is frmCB_EfetividadeCashback Then
+                                               Dim frm = CType(f, frmCB_EfetividadeCashback)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.SimpleButton5.PerformClick()
+                                               With frm.tbCadastro.Select("cod_loja=" & wn_loja)(0)
+                                                   wn_valores = {CDec(.Item("vlcashback")), CDec(.Item("tmediocash")), CDec(.Item("cash_venda"))}
+                                               End With
+                                           End If
+                                       End Sub)
+        Assert.Equal(New Decimal() {30, 15, 15}, wn_valores)
+    End Sub
+
 End Class
