@@ -42,12 +42,17 @@ Module Inicio
             If stUsuario.tipoconexao = 0 Then
                 wc_tipoacesso = "D"
                 ' A mesma string que testar_conexao_direta da janela de conexão monta.
-                Dim wc_senha As String = ObraTo.Senhas.descriptografa(campo_parametro(rw, "senha_banco"))
+                Dim csb As New SqlClient.SqlConnectionStringBuilder()
+                csb.UserID = campo_parametro(rw, "usuario_banco")
+                csb.Password = ObraTo.Senhas.descriptografa(campo_parametro(rw, "senha_banco"))
+                csb.InitialCatalog = "DB" & campo_parametro(rw, "nome_banco")
+                csb.ConnectTimeout = 5
                 If Trim(campo_parametro(rw, "porta_banco")) <> "" Then
-                    wc_cnDireta = "User ID=" & campo_parametro(rw, "usuario_banco") & ";PWD=" & wc_senha & ";Initial Catalog=DB" & campo_parametro(rw, "nome_banco") & ";Connect Timeout=5;Data Source=" & campo_parametro(rw, "endereco_banco") & "," & campo_parametro(rw, "porta_banco")
+                    csb.DataSource = campo_parametro(rw, "endereco_banco") & "," & campo_parametro(rw, "porta_banco")
                 Else
-                    wc_cnDireta = "User ID=" & campo_parametro(rw, "usuario_banco") & ";PWD=" & wc_senha & ";Initial Catalog=DB" & campo_parametro(rw, "nome_banco") & ";Connect Timeout=5;Data Source=" & campo_parametro(rw, "endereco_banco")
+                    csb.DataSource = campo_parametro(rw, "endereco_banco")
                 End If
+                wc_cnDireta = csb.ConnectionString
                 stUsuario.localconexao = campo_parametro(rw, "endereco_banco")
             Else
                 wc_tipoacesso = "W"
