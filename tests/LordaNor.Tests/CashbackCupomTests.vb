@@ -143,4 +143,11 @@ Public Class CashbackCupomTests
         Assert.Equal(2, consulta("select count(*) from cb_mensagem inner join cb_cabec on cb_mensagem.cod_cabec=cb_cabec.codigo where cb_cabec.codigocb='222222' and cb_cabec.cod_cliente=" & wn_cliente).Rows(0)(0))
     End Sub
 
+    ' CBMAXVALOR: the purchase of which the credit is the minimum percentage, in whole reais rounded up.
+    <Fact>
+    Public Sub Valor_maximo_da_mensagem_arredonda_para_cima()
+        Assert.Equal(Format(34, "n2"), RotinasWeb.gerar_mensagem_sms_cashback("CBMAXVALOR", "FULANO", Today, 10, "1", 1, 30, 2, 0, Today))
+        Assert.Equal(Format(25, "n2"), RotinasWeb.gerar_mensagem_sms_cashback("CBMAXVALOR", "FULANO", Today, 10, "1", 1, 40, 2, 0, Today))
+    End Sub
+
 End Class

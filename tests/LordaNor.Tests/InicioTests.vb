@@ -67,4 +67,29 @@ Public Class InicioTests
         Assert.False(stLogin.confirma)
     End Sub
 
+    ' The start reads parametros.xml as the connection window writes it: a database password with ; and = still connects.
+    <Fact>
+    Public Sub Parametros_com_senha_de_ponto_e_virgula_conectam()
+        Dim wc_antes As String = CurDir()
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "ln" & Format(Now, "HHmmssfff"))
+        IO.Directory.CreateDirectory(wc_pasta)
+        Dim tb As New DataTable("parametros")
+        For Each wc_campo As String In {"nome_banco", "tipo_conexao", "endereco_banco", "porta_banco", "usuario_banco", "senha_banco"}
+            tb.Columns.Add(wc_campo)
+        Next
+        tb.Rows.Add("2026570", "0", "127.0.0.1", If(Environment.GetEnvironmentVariable("LN_SQL_PORTA"), "1434"), "sa", Global.ObraTo.Senhas.criptografa("a;b=c"))
+        tb.WriteXml(IO.Path.Combine(wc_pasta, "parametros.xml"))
+        ChDir(wc_pasta)
+        Try
+            Assert.True(Inicio.ler_parametros())
+            Assert.Equal("a;b=c", New SqlClient.SqlConnectionStringBuilder(VariaveisPublicas.wc_cnDireta).Password)
+            Using cn As New SqlClient.SqlConnection(VariaveisPublicas.wc_cnDireta)
+                cn.Open()
+            End Using
+        Finally
+            ChDir(wc_antes)
+            VariaveisPublicas.wc_cnDireta = BancoTeste.conexao_direta()
+        End Try
+    End Sub
+
 End Class

@@ -119,4 +119,11 @@ Public Class LojaEmissorNFeTests
         Assert.Equal(100D, CDec(tb.Rows(0)("tot_nota")))
         Assert.Equal(1, CInt(tb.Rows(0)("nota")))
     End Sub
+
+    ' An alphanumeric CNPJ: letters count their character code less 48 (A = 17), as the Receita Federal sets.
+    <Fact>
+    Public Sub CNPJ_alfanumerico_aceito()
+        Assert.True(Rotinas.Valida_CNPJ("12.ABC.345/01DE-35"))
+        Assert.False(Rotinas.Valida_CNPJ("12.ABC.345/01DE-45"))
+    End Sub
 End Class

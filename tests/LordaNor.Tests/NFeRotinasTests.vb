@@ -51,4 +51,13 @@ Public Class NFeRotinasTests
         Assert.Equal("RUNNER AZUL 40", NFeRotinas.montar_descricao_item_nfe(3, "TENIS", "RUNNER", "AZUL", "40"))
     End Sub
 
+    ' fusoHorario: sign, hours and minutes of the zone's offset on the date (this machine's UTC gives +00:00).
+    <Fact>
+    Public Sub Fuso_horario_com_sinal()
+        Dim wd_data As Date = #1/15/2024 10:00:00 AM#
+        Dim wc_fuso As String = RotinasNFE.retorna_fuso_nfe(wd_data)
+        Assert.Matches("^[+-]\d\d:\d\d$", wc_fuso)
+        Assert.Equal(TimeZone.CurrentTimeZone.GetUtcOffset(wd_data), DateTimeOffset.Parse("2024-01-15T10:00:00" & wc_fuso, Globalization.CultureInfo.InvariantCulture).Offset)
+    End Sub
+
 End Class
