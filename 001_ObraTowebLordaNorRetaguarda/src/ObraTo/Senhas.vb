@@ -21,7 +21,7 @@ Public Class Senhas
             valTripleDES.Key = Senhas.calculaMD5(chaveSenha)
             valTripleDES.Mode = CipherMode.ECB
 
-            Dim value As Byte() = Encoding.ASCII.GetBytes(wc_string)
+            Dim value As Byte() = Encoding.UTF8.GetBytes(wc_string)
             Return Convert.ToBase64String(valTripleDES.CreateEncryptor().TransformFinalBlock(value, 0, value.Length))
         Catch ex As Exception
             Call erro_comum(Err.Description)
@@ -37,7 +37,7 @@ Public Class Senhas
 
             ' transformo o string no ByteArray original
             Dim value As Byte() = Convert.FromBase64String(wc_string)
-            Return Encoding.ASCII.GetString(valTripleDES.CreateDecryptor().TransformFinalBlock(value, 0, value.Length))
+            Return Encoding.UTF8.GetString(valTripleDES.CreateDecryptor().TransformFinalBlock(value, 0, value.Length))
         Catch ex As Exception
             Call erro_comum(Err.Description)
             Return String.Empty
