@@ -19,6 +19,12 @@ Public Class ObraToTests
         Assert.Equal("senha@123", Global.ObraTo.Senhas.descriptografa(wc_cripto))
     End Sub
 
+    ' A database password with accents comes back whole from parametros.xml.
+    <Fact>
+    Public Sub Senha_acentuada_volta_ao_original()
+        Assert.Equal("ação@123", Global.ObraTo.Senhas.descriptografa(Global.ObraTo.Senhas.criptografa("ação@123")))
+    End Sub
+
     ' The connection window's test of a direct connection, against the SQL Server stand-in started by tests/run.sh.
     <Fact>
     Public Sub Conexao_direta_com_o_servidor_local_passa_no_teste()
