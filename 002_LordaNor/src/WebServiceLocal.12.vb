@@ -105,6 +105,7 @@ Partial Module WebServiceLocal
                 ret.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ret.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 ret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ret.Rows(0)("vf") = False
             End Try
@@ -136,7 +137,7 @@ Partial Module WebServiceLocal
         Dim cmdInsere As New SqlClient.SqlCommand
         cmdInsere.Connection = cn
         cmdInsere.CommandText = "insert into categoria (descricao,tributos_aproximados,pontos,ncmpadrao)" +
-            " values (@pdescricao,@ptributos_aproximados,@ppontos,@pncmpadrao)"
+            " values (@pdescricao,@ptributos_aproximados,@ppontos,@pncmpadrao); select cast(scope_identity() as int)"
         cmdInsere.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdInsere.Parameters.Add("ptributos_aproximados", SqlDbType.Decimal)
         cmdInsere.Parameters.Add("ppontos", SqlDbType.Int)
@@ -163,8 +164,6 @@ Partial Module WebServiceLocal
 
         Dim cmdUltimoCodigo As New SqlClient.SqlCommand
         cmdUltimoCodigo.Connection = cn
-        ' After an insert, the new code is taken as the highest codigo read within the same
-        ' transaction.
         cmdUltimoCodigo.CommandText = "select top 1 codigo from categoria order by codigo desc"
 
         Dim cmdCatAtu As New SqlClient.SqlCommand
@@ -213,10 +212,9 @@ Partial Module WebServiceLocal
             Dim cod_registro As Integer
 
             If wn_codigo = 0 Then
-                cmdInsere.ExecuteNonQuery() 'Inserindo
+                cod_registro = CInt(cmdInsere.ExecuteScalar()) 'Inserindo
 
                 operacao = "I"
-                cod_registro = CInt(cmdUltimoCodigo.ExecuteScalar())
             Else
                 cmdUp.ExecuteNonQuery() 'Atualizando
 
@@ -254,6 +252,7 @@ Partial Module WebServiceLocal
                 ret.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ret.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 ret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ret.Rows(0)("vf") = False
             End Try
@@ -279,7 +278,7 @@ Partial Module WebServiceLocal
 
         Dim cmdInsere As New SqlClient.SqlCommand
         cmdInsere.Connection = cn
-        cmdInsere.CommandText = "insert into formapagto (descricao,qtdevezes) values (@pdescricao,@pqtdevezes)"
+        cmdInsere.CommandText = "insert into formapagto (descricao,qtdevezes) values (@pdescricao,@pqtdevezes); select cast(scope_identity() as int)"
         cmdInsere.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdInsere.Parameters.Add("pqtdevezes", SqlDbType.Decimal)
         cmdInsere.Parameters("pdescricao").Value = wc_descricao
@@ -336,9 +335,7 @@ Partial Module WebServiceLocal
 
             ' A new term has no day rows yet, so the delete runs only on the update path.
             If wn_codigo = 0 Then
-                cmdInsere.ExecuteNonQuery() 'Inserindo
-
-                cod_registro = CInt(cmdUltimoCodigo.ExecuteScalar())
+                cod_registro = CInt(cmdInsere.ExecuteScalar()) 'Inserindo
             Else
                 cmdUp.ExecuteNonQuery() 'Atualizando
 
@@ -373,6 +370,7 @@ Partial Module WebServiceLocal
                 ret.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 ret.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 ret.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ret.Rows(0)("vf") = False
             End Try
