@@ -23,7 +23,7 @@ Partial Module WebServiceLocal
 
         Dim cm_Inc As New SqlCommand
         cm_Inc.Connection = cn
-        cm_Inc.CommandText = "insert into loja (codigocliente,fantasia,razao,ativo,comunica,siglaloja,nomeetiqueta,deposito,desconto,titulo_pedido,subtitulo_pedido,vias_pedido,dias_alteracao,dias_cancelamento,dias_reabertura,dias_transferircaixa,dias_corrigirdata,dias_excluirnota,banca_autorizacao,bloqueiavenda,descontovm,descontosupervisor,periodorelatorioloja,exibircasaloja,permitetrocadinheiro,atacado_usar,atacado_desconto,atacado_qtdminimo,atacado_vlminimo,atacado_combo,atacado_multiplos) values (@pcodigocliente,@pfantasia,@prazao,@pativo,@pcomunica,@psiglaloja,@pnomeetiqueta,@pdeposito,@pdesconto,@ptitulo_pedido,@psubtitulo_pedido,@pvias_pedido,@pdias_alteracao,@pdias_cancelamento,@pdias_reabertura,@pdias_transferircaixa,@pdias_corrigirdata,@pdias_excluirnota,@pbanca_autorizacao,@pbloqueiavenda,@pdescontovm,@pdescontosupervisor,@pperiodorelatorioloja,@pexibircasaloja,@ppermitetrocadinheiro,@patacado_usar,@patacado_desconto,@patacado_qtdminimo,@patacado_vlminimo,@patacado_combo,@patacado_multiplos)"
+        cm_Inc.CommandText = "insert into loja (codigocliente,fantasia,razao,ativo,comunica,siglaloja,nomeetiqueta,deposito,desconto,titulo_pedido,subtitulo_pedido,vias_pedido,dias_alteracao,dias_cancelamento,dias_reabertura,dias_transferircaixa,dias_corrigirdata,dias_excluirnota,banca_autorizacao,bloqueiavenda,descontovm,descontosupervisor,periodorelatorioloja,exibircasaloja,permitetrocadinheiro,atacado_usar,atacado_desconto,atacado_qtdminimo,atacado_vlminimo,atacado_combo,atacado_multiplos) values (@pcodigocliente,@pfantasia,@prazao,@pativo,@pcomunica,@psiglaloja,@pnomeetiqueta,@pdeposito,@pdesconto,@ptitulo_pedido,@psubtitulo_pedido,@pvias_pedido,@pdias_alteracao,@pdias_cancelamento,@pdias_reabertura,@pdias_transferircaixa,@pdias_corrigirdata,@pdias_excluirnota,@pbanca_autorizacao,@pbloqueiavenda,@pdescontovm,@pdescontosupervisor,@pperiodorelatorioloja,@pexibircasaloja,@ppermitetrocadinheiro,@patacado_usar,@patacado_desconto,@patacado_qtdminimo,@patacado_vlminimo,@patacado_combo,@patacado_multiplos); select cast(scope_identity() as int)"
         ' SqlClient binds these by name, so the Add order need not follow the column order in the
         ' SQL text.
         cm_Inc.Parameters.Add("pcodigocliente", SqlDbType.Int)
@@ -225,13 +225,9 @@ Partial Module WebServiceLocal
             ' update.
             If wn_codigo = 0 Then
 
-                cm_Inc.ExecuteNonQuery()
+                ' The insert returns the new store's code.
+                wn_codigoinc = CInt(cm_Inc.ExecuteScalar)
                 tp_operacao = "I"
-
-                ' Takes the highest codigo as the new store's code, which holds only while the
-                ' inserted row gets the largest codigo. It is read inside the same transaction,
-                ' right after the insert.
-                wn_codigoinc = CInt(cm_loja_atualiza_codigo_inserido.ExecuteScalar)
 
             Else
 
@@ -266,8 +262,8 @@ Partial Module WebServiceLocal
 
             Try
 
-                ' If Rollback itself throws, the inner Catch returns a generic connection message
-                ' instead, and fechar_cn is not called on that path.
+                ' If Rollback itself throws, the inner Catch closes the connection and returns a
+                ' generic connection message instead.
                 tran.Rollback()
                 fechar_cn(cn) 'Em caso de erro, ja retorna com a conexão fechada.
 
@@ -278,6 +274,7 @@ Partial Module WebServiceLocal
 
             Catch ex0 As Exception
 
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
                 frmLojasManutencao_IU = tbRetorno
@@ -429,8 +426,8 @@ Partial Module WebServiceLocal
 
             Try
 
-                ' If Rollback itself throws, the inner Catch returns a generic connection message,
-                ' and fechar_cn is not called on that path.
+                ' If Rollback itself throws, the inner Catch closes the connection and returns a
+                ' generic connection message.
                 tran.Rollback()
                 fechar_cn(cn) 'Em caso de erro, ja retorna com a conexão fechada.
 
@@ -440,6 +437,7 @@ Partial Module WebServiceLocal
 
             Catch ex0 As Exception
 
+                fechar_cn(cn)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
                 frmLojas_Logo = tbRetorno
