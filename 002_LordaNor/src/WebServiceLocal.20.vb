@@ -40,7 +40,7 @@ Partial Module WebServiceLocal
         cmdCli.Connection = cn
 
         If situacao = "I" Then
-            cmdCli.CommandText = "insert into clientes (nome,codpessoa,cpf,cnpj,codsexo,codecivil,nascimento,diames,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,fonecelular,foneres,fonecom,email,datacadastro,cod_lojacadastro,obs,rg_numero,rg_data,rg_orgao,cpt,cptserie,nomeconjuge,cpfconjuge,nomepai,nomemae,cod_nacionalidade,naturalcidade,naturalestado,cod_escolaridade,cod_tiporesidencia,temporesidencia,valoraluguel,fantasia,contato,nascconjuge,qtdfilhos,obscrediario,celvalidado,dtcelvalidacao,cod_usuariocadastro,nomeamigo,foneamigo,contatocom) values (@pnome,@pcodpessoa,@pcpf,@pcnpj,@pcodsexo,@pcodecivil,@pnascimento,@pdiames,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado,@pfonecelular,@pfoneres,@pfonecom,@pemail,@pdatacadastro,@pcod_lojacadastro,@pobs,@prg_numero,@prg_data,@prg_orgao,@pcpt,@pcptserie,@pnomeconjuge,@pcpfconjuge,@pnomepai,@pnomemae,@pcod_nacionalidade,@pnaturalcidade,@pnaturalestado,@pcod_escolaridade,@pcod_tiporesidencia,@ptemporesidencia,@pvaloraluguel,@pfantasia,@pcontato,@pnascconjuge,@pqtdfilhos,@pobscrediario,@pcelvalidado,@pdtcelvalidacao,@pcod_usuariocadastro,@pnomeamigo,@pfoneamigo,@pcontatocom)"
+            cmdCli.CommandText = "insert into clientes (nome,codpessoa,cpf,cnpj,codsexo,codecivil,nascimento,diames,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,fonecelular,foneres,fonecom,email,datacadastro,cod_lojacadastro,obs,rg_numero,rg_data,rg_orgao,cpt,cptserie,nomeconjuge,cpfconjuge,nomepai,nomemae,cod_nacionalidade,naturalcidade,naturalestado,cod_escolaridade,cod_tiporesidencia,temporesidencia,valoraluguel,fantasia,contato,nascconjuge,qtdfilhos,obscrediario,celvalidado,dtcelvalidacao,cod_usuariocadastro,nomeamigo,foneamigo,contatocom) values (@pnome,@pcodpessoa,@pcpf,@pcnpj,@pcodsexo,@pcodecivil,@pnascimento,@pdiames,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado,@pfonecelular,@pfoneres,@pfonecom,@pemail,@pdatacadastro,@pcod_lojacadastro,@pobs,@prg_numero,@prg_data,@prg_orgao,@pcpt,@pcptserie,@pnomeconjuge,@pcpfconjuge,@pnomepai,@pnomemae,@pcod_nacionalidade,@pnaturalcidade,@pnaturalestado,@pcod_escolaridade,@pcod_tiporesidencia,@ptemporesidencia,@pvaloraluguel,@pfantasia,@pcontato,@pnascconjuge,@pqtdfilhos,@pobscrediario,@pcelvalidado,@pdtcelvalidacao,@pcod_usuariocadastro,@pnomeamigo,@pfoneamigo,@pcontatocom); select cast(scope_identity() as int)"
         Else
             cmdCli.CommandText = "update clientes set nome=@pnome,codpessoa=@pcodpessoa,cpf=@pcpf,cnpj=@pcnpj,codsexo=@pcodsexo,codecivil=@pcodecivil,nascimento=@pnascimento,diames=@pdiames,cep=@pcep,tipologradouro=@ptipologradouro,logradouro=@plogradouro,numero=@pnumero,complemento=@pcomplemento,bairro=@pbairro,cidade=@pcidade,estado=@pestado,fonecelular=@pfonecelular,foneres=@pfoneres,fonecom=@pfonecom,email=@pemail,datacadastro=@pdatacadastro,obs=@pobs,rg_numero=@prg_numero,rg_data=@prg_data,rg_orgao=@prg_orgao,cpt=@pcpt,cptserie=@pcptserie,nomeconjuge=@pnomeconjuge,cpfconjuge=@pcpfconjuge,nomepai=@pnomepai,nomemae=@pnomemae,cod_nacionalidade=@pcod_nacionalidade,naturalcidade=@pnaturalcidade,naturalestado=@pnaturalestado,cod_escolaridade=@pcod_escolaridade,cod_tiporesidencia=@pcod_tiporesidencia,temporesidencia=@ptemporesidencia,valoraluguel=@pvaloraluguel,fantasia=@pfantasia,contato=@pcontato,nascconjuge=@pnascconjuge,qtdfilhos=@pqtdfilhos,obscrediario=@pobscrediario,celvalidado=@pcelvalidado,dtcelvalidacao=@pdtcelvalidacao,nomeamigo=@pnomeamigo,foneamigo=@pfoneamigo,contatocom=@pcontatocom where codigo=@pcodigo"
         End If
@@ -169,8 +169,6 @@ Partial Module WebServiceLocal
 
         Dim cmdCodigoCliente As New SqlCommand
         cmdCodigoCliente.Connection = cn
-        ' This runs inside the same transaction right after the insert. The new customer is taken
-        ' to be the row with the highest codigo.
         cmdCodigoCliente.CommandText = "select top 1 codigo from clientes order by codigo desc"
 
         Dim cmdVerificarCadastro As New SqlCommand
@@ -341,12 +339,12 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("vf") = False
             Else
                 ' On insert this creates the row. On update it overwrites every listed column with
-                ' the values from ds.
-                cmdCli.ExecuteNonQuery()
+                ' the values from ds. The insert returns the new customer's code.
+                Dim wo_codigonovo As Object = cmdCli.ExecuteScalar
 
                 If situacao = "I" Then
                     'busco o codigo do cliente que foi cadastrado
-                    vcodigocliente = cmdCodigoCliente.ExecuteScalar
+                    vcodigocliente = wo_codigonovo
 
                     'atualizar os codigos das vendas que foram efetuadas mas não tem codigo de cliente
                     cmdVendassCodigoCliente.Parameters("pcodcliente").Value = vcodigocliente
@@ -446,6 +444,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("codigo") = 0
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("codigo") = 0
                 dt.Rows(0)("vf") = False
