@@ -167,6 +167,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -284,6 +285,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -435,6 +437,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -524,6 +527,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("vf") = False
                 tb.Rows(0).Item("codigo") = 0
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
                 tb.Rows(0).Item("codigo") = 0
