@@ -101,6 +101,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -184,6 +185,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -232,6 +234,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
