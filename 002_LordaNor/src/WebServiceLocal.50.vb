@@ -259,6 +259,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("codigo") = 0
                 tb.Rows(0).Item("codigo2") = 0
             Catch ex2 As System.Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
                 tb.Rows(0).Item("codigo") = 0
@@ -354,6 +355,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As System.Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
@@ -463,6 +465,7 @@ Partial Module WebServiceLocal
                 tb.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tb.Rows(0).Item("vf") = False
             Catch ex2 As System.Exception
+                fechar_cn(cn)
                 tb.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0).Item("vf") = False
             End Try
