@@ -130,6 +130,7 @@ Partial Module WebServiceLocal
                 venviar.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 venviar.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 venviar.Rows(0)("codigo") = 0
                 venviar.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 venviar.Rows(0)("vf") = False
