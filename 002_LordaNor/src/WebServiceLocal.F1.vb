@@ -75,6 +75,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
