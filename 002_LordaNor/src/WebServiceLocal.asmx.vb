@@ -106,6 +106,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)      'Incluido funcao "mensagem_erro_comum" para tratar erro de Lock, no caso de Timeout, 18/07/2023
                 tbRetorno.Rows(0).Item("vf") = False
             Catch exr As Exception
+                Call fechar_cn(nRegistro)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -160,6 +161,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)      'Incluido funcao "mensagem_erro_comum" para tratar erro de Lock, no caso de Timeout, 18/07/2023
                 tbRetorno.Rows(0).Item("vf") = False
             Catch exr As Exception
+                Call fechar_cn(nRegistro)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -251,6 +253,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)      'Incluido funcao "mensagem_erro_comum" para tratar erro de Lock, no caso de Timeout, 18/07/2023
                 tbRetorno.Rows(0).Item("vf") = False
             Catch exr As Exception
+                Call fechar_cn(nRegistro)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
@@ -487,6 +490,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)      'Incluido funcao "mensagem_erro_comum" para tratar erro de Lock, no caso de Timeout, 18/07/2023
                 tbRetorno.Rows(0).Item("vf") = False
             Catch exr As Exception
+                Call fechar_cn(nRegistro)
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
             End Try
