@@ -133,6 +133,7 @@ Module velmerex_testes
                 zretorno.Rows(0).Item("mensagem") = WebServiceLocal.mensagem_erro_comum(wn_registro, ex.Message, True)
                 zretorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Rotinas.fechar_cn(cn)
                 zretorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 zretorno.Rows(0).Item("vf") = False
             End Try
