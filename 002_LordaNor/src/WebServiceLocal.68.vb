@@ -48,7 +48,7 @@ Partial Module WebServiceLocal
 
         Dim cmdIns As New SqlCommand
         cmdIns.Connection = cn
-        cmdIns.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pqtde_total)"
+        cmdIns.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pqtde_total); select cast(scope_identity() as int)"
         cmdIns.Parameters.Add("pdtemissao", SqlDbType.Date)
         cmdIns.Parameters.Add("pusuario_emissao", SqlDbType.Int)
         cmdIns.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
@@ -98,11 +98,8 @@ Partial Module WebServiceLocal
 
             Try
                 If wc_operacao = "I" Then
-                    cmdIns.ExecuteNonQuery()
-                    ' The new codigo is read back as the highest codigo for this shop pair with
-                    ' cod_status 1. The lookup runs inside the same transaction, so it sees the
-                    ' row inserted just above.
-                    vn_codigo = cmdVer.ExecuteScalar()
+                    ' The insert returns the new transfer's codigo.
+                    vn_codigo = cmdIns.ExecuteScalar()
                 Else
                     ' Editing updates only the total on the header. All existing items are then
                     ' deleted and rebuilt from tbItens, so any product missing from tbItens is
@@ -141,6 +138,7 @@ Partial Module WebServiceLocal
                     tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exTrans.Message, True)
                     tbRet.Rows(0)("vf") = False
                 Catch exTranErro As Exception
+                    fechar_cn(cn)
                     tbRet.Rows(0)("codigo") = 0
                     tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                     tbRet.Rows(0)("vf") = False
@@ -257,6 +255,7 @@ Partial Module WebServiceLocal
                 ' mensagem or vf. Callers must check for an empty schema.
                 tbRet.Columns.Clear()
             Catch exTran As Exception
+                fechar_cn(cn)
                 tbRet.Columns.Clear()
             End Try
         End Try
@@ -313,6 +312,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exDadosCabec.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exTran As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRet.Rows(0)("vf") = False
             End Try
@@ -345,7 +345,7 @@ Partial Module WebServiceLocal
 
         Dim cmdIns As New SqlCommand
         cmdIns.Connection = cn
-        cmdIns.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pqtde_total)"
+        cmdIns.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pqtde_total); select cast(scope_identity() as int)"
         cmdIns.Parameters.Add("pdtemissao", SqlDbType.Date)
         cmdIns.Parameters.Add("pusuario_emissao", SqlDbType.Int)
         cmdIns.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
@@ -356,9 +356,6 @@ Partial Module WebServiceLocal
 
         Dim cmdVer As New SqlCommand
         cmdVer.Connection = cn
-        ' Unlike the lookup in frmTransfenciaIncluir_Efetivar, this query has no status filter. It
-        ' takes the newest transfer for the pair, which is the header inserted just above in this
-        ' transaction.
         cmdVer.CommandText = "select top 1 codigo from transferencia where cod_lojasaida=@pcod_lojasaida and cod_lojaentrada=@pcod_lojaentrada order by codigo desc"
         cmdVer.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
         cmdVer.Parameters.Add("pcod_lojaentrada", SqlDbType.Int)
@@ -409,11 +406,7 @@ Partial Module WebServiceLocal
                 cmdIns.Parameters("pcod_status").Value = 2
                 cmdIns.Parameters("pcod_origem").Value = 1
                 cmdIns.Parameters("pqtde_total").Value = rwCabec("qtde_total")
-                cmdIns.ExecuteNonQuery()
-
-                cmdVer.Parameters("pcod_lojasaida").Value = rwCabec("cod_lojasaida")
-                cmdVer.Parameters("pcod_lojaentrada").Value = rwCabec("cod_lojaentrada")
-                vn_codigo = cmdVer.ExecuteScalar()
+                vn_codigo = cmdIns.ExecuteScalar()
 
                 ' tbItem is scanned in full for every header. For example, 20 headers and 500
                 ' items make 10,000 comparisons. Items whose chave matches no header are never
@@ -450,6 +443,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exDadosCabec.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exTran As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRet.Rows(0)("vf") = False
             End Try
@@ -525,6 +519,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exDadosCabec.Message, True)
                 tbRet.Rows(0)("vf") = False
             Catch exTran As Exception
+                fechar_cn(cn)
                 tbRet.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRet.Rows(0)("vf") = False
             End Try
