@@ -95,6 +95,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("produto") = ""
                 dt.Rows(0).Item("vloriginal") = 0
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("fantasia") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("produto") = ""
@@ -186,6 +187,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -284,6 +286,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -363,6 +366,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -450,6 +454,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -473,7 +478,7 @@ Partial Module WebServiceLocal
 
         Dim cmd_n As New SqlCommand
         cmd_n.Connection = cn
-        cmd_n.CommandText = "insert into venda_pagto (descricao,descricao_cupom,cod_grupo,pagacomissao,IDpagto,descontoforma,descontoacumulado,cod_tef,solicitaNSU,cod_adm,cod_sistematef) values (@pdescricao,@pdescricao_cupom,@pcod_grupo,@ppagacomissao,@pIDpagto,@pdescontoforma,@pdescontoacumulado,@pcod_tef,@psolicitaNSU,@pcod_adm,@pcod_sistematef)"
+        cmd_n.CommandText = "insert into venda_pagto (descricao,descricao_cupom,cod_grupo,pagacomissao,IDpagto,descontoforma,descontoacumulado,cod_tef,solicitaNSU,cod_adm,cod_sistematef) values (@pdescricao,@pdescricao_cupom,@pcod_grupo,@ppagacomissao,@pIDpagto,@pdescontoforma,@pdescontoacumulado,@pcod_tef,@psolicitaNSU,@pcod_adm,@pcod_sistematef); select cast(scope_identity() as int)"
         cmd_n.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmd_n.Parameters.Add("pdescricao_cupom", SqlDbType.VarChar)
         cmd_n.Parameters.Add("pcod_grupo", SqlDbType.Int)
@@ -532,10 +537,8 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            cmd_n.ExecuteNonQuery()
-            ' ncod is taken as the highest codigo in venda_pagto right after the insert, inside
-            ' the same transaction. Every store row below is tied to that value.
-            ncod = cmd_a.ExecuteScalar
+            ' The insert returns the new codigo. Every store row below is tied to that value.
+            ncod = cmd_n.ExecuteScalar
 
             'inserção das lojas e status
             For i = 0 To tbLojas.Rows.Count - 1
@@ -562,6 +565,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
