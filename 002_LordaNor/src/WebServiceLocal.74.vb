@@ -248,6 +248,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -286,7 +287,7 @@ Partial Module WebServiceLocal
         'cp_provisaocab
         Dim cmdnota As New SqlClient.SqlCommand
         cmdnota.Connection = cn
-        cmdnota.CommandText = "insert into cp_provisaocab (cod_ccusto,cod_grupo,cod_subgrupo,dtlanca,vlliquido,obs,tipodc,qtdparcelas,dtprimeirovencimento,dtultimovencimento) values (@pcod_ccusto,@pcod_grupo,@pcod_subgrupo,@pdtlanca,@pvlliquido,@pobs,@ptipodc,@pqtdparcelas,@pdtprimeirovencimento,@pdtultimovencimento)"
+        cmdnota.CommandText = "insert into cp_provisaocab (cod_ccusto,cod_grupo,cod_subgrupo,dtlanca,vlliquido,obs,tipodc,qtdparcelas,dtprimeirovencimento,dtultimovencimento) values (@pcod_ccusto,@pcod_grupo,@pcod_subgrupo,@pdtlanca,@pvlliquido,@pobs,@ptipodc,@pqtdparcelas,@pdtprimeirovencimento,@pdtultimovencimento); select cast(scope_identity() as int)"
         cmdnota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmdnota.Parameters.Add("pcod_grupo", SqlDbType.Int)
         cmdnota.Parameters.Add("pcod_subgrupo", SqlDbType.Int)
@@ -385,11 +386,9 @@ Partial Module WebServiceLocal
                 cmdnota.Parameters("pqtdparcelas").Value = qtdparcelas
                 cmdnota.Parameters("pdtprimeirovencimento").Value = dtinicio
                 cmdnota.Parameters("pdtultimovencimento").Value = dtfinal
-                cmdnota.ExecuteNonQuery()
-                ' The new header's code is read back as the highest codigo in the same
-                ' transaction. The insert must therefore stay before this read. Both the detail
-                ' rows and the returned codigo depend on it.
-                wn_codigonota = cmduc.ExecuteScalar
+                ' The insert returns the new header's code. Both the detail rows and the returned
+                ' codigo depend on it.
+                wn_codigonota = cmdnota.ExecuteScalar
             End With
             'cp_provisaodet
             For i = 0 To dt_titulo.Rows.Count - 1
@@ -424,6 +423,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0).Item("codigo") = 0
 
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
