@@ -26,7 +26,7 @@ Partial Module WebServiceLocal
         Dim i As Integer
         Dim cm_1 As New SqlCommand()
         cm_1.Connection = cn
-        cm_1.CommandText = "insert into cp_provisaocab (cod_ccusto,cod_grupo,cod_subgrupo,dtlanca,vlliquido,obs,tipodc,qtdparcelas,dtprimeirovencimento,dtultimovencimento) values (@pcod_ccusto,@pcod_grupo,@pcod_subgrupo,@pdtlanca,@pvlliquido,@pobs,@ptipodc,@pqtdparcelas,@pdtprimeirovencimento,@pdtultimovencimento)"
+        cm_1.CommandText = "insert into cp_provisaocab (cod_ccusto,cod_grupo,cod_subgrupo,dtlanca,vlliquido,obs,tipodc,qtdparcelas,dtprimeirovencimento,dtultimovencimento) values (@pcod_ccusto,@pcod_grupo,@pcod_subgrupo,@pdtlanca,@pvlliquido,@pobs,@ptipodc,@pqtdparcelas,@pdtprimeirovencimento,@pdtultimovencimento); select cast(scope_identity() as int)"
         cm_1.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cm_1.Parameters.Add("pcod_grupo", SqlDbType.Int)
         cm_1.Parameters.Add("pcod_subgrupo", SqlDbType.Int)
@@ -58,8 +58,6 @@ Partial Module WebServiceLocal
         'comando pra pegar o ultimo codigo inserido
         Dim cmu As New SqlCommand()
         cmu.Connection = cn
-        ' Reads the highest codigo. This command runs inside the same transaction right after the
-        ' insert, and the value becomes cod_nota for every installment.
         cmu.CommandText = "select top 1 codigo from cp_provisaocab order by codigo desc"
 
 
@@ -148,10 +146,8 @@ Partial Module WebServiceLocal
             If wn_codigonota = 0 Then
                 'incluir cabecalho
                 With tbCabecalho.Rows(0)
-                    cm_1.ExecuteNonQuery()
-
                     'descobrir ultimo codigo inserido
-                    wn_codigonota = CInt(cmu.ExecuteScalar())
+                    wn_codigonota = CInt(cm_1.ExecuteScalar())
 
                 End With
             Else
@@ -204,6 +200,7 @@ Partial Module WebServiceLocal
                 dsRET.Rows(0).Item("codigo") = 0
 
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dsRET.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsRET.Rows(0).Item("vf") = False
                 dsRET.Rows(0).Item("codigo") = 0
