@@ -228,6 +228,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(CInt(wc_registro), ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -358,6 +359,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -381,7 +383,7 @@ Partial Module WebServiceLocal
 
         Dim cmdInsert As New SqlCommand
         cmdInsert.Connection = cn
-        cmdInsert.CommandText = "insert into acesso_personalizado (descricao) values (@pdescricao)"
+        cmdInsert.CommandText = "insert into acesso_personalizado (descricao) values (@pdescricao); select cast(scope_identity() as int)"
         cmdInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdInsert.Parameters("pdescricao").Value = wc_descricao
 
@@ -428,8 +430,7 @@ Partial Module WebServiceLocal
         End Try
         Try
             If wn_codigo = 0 Then
-                cmdInsert.ExecuteNonQuery()
-                wn_codigo = CInt(cmdUltimoCodigo.ExecuteScalar)
+                wn_codigo = CInt(cmdInsert.ExecuteScalar)
             Else
                 cmdUpdate.ExecuteNonQuery()
                 cmdDeleteItem.ExecuteNonQuery()
@@ -457,6 +458,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
