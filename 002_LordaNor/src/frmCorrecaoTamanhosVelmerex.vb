@@ -236,7 +236,7 @@ Public Class frmCorrecaoTamanhosVelmerex
         cmdInsTam.Connection = cn
         ' The barcode is inserted blank because it is built from the product code, which is only
         ' known after the insert; the update below fills it in.
-        cmdInsTam.CommandText = "insert into produto (cod_modelocor,cod_tamanho,codbarras) values (@pcod_modelocor,@pcod_tamanho,'')"
+        cmdInsTam.CommandText = "insert into produto (cod_modelocor,cod_tamanho,codbarras) values (@pcod_modelocor,@pcod_tamanho,''); select cast(scope_identity() as int)"
         cmdInsTam.Parameters.Add("pcod_modelocor", SqlDbType.Int)
         cmdInsTam.Parameters.Add("pcod_tamanho", SqlDbType.Int)
 
@@ -291,11 +291,9 @@ Public Class frmCorrecaoTamanhosVelmerex
             For i = 0 To tbFalta.Rows.Count - 1
                 cmdInsTam.Parameters("pcod_modelocor").Value = tbFalta.Rows(i).Item("cod_modelocor")
                 cmdInsTam.Parameters("pcod_tamanho").Value = tbFalta.Rows(i).Item("cod_tamanho")
-                cmdInsTam.ExecuteNonQuery()
-
-                ' The product with the highest codigo is taken to be the row just inserted, and
-                ' its code feeds the barcode and the store queue below.
-                cod_ultimo_produto_cadastrado = cmdUltimoCodigoProdutoCadastrado.ExecuteScalar()
+                ' The insert returns the new product's code, which feeds the barcode and the
+                ' store queue below.
+                cod_ultimo_produto_cadastrado = cmdInsTam.ExecuteScalar()
 
                 'atualizar codbarras
                 cmdUpdCodBarras.Parameters("pcodbarras").Value = Rotinas.codigocompleto_ean13(cod_ultimo_produto_cadastrado)
@@ -332,6 +330,7 @@ Public Class frmCorrecaoTamanhosVelmerex
                 Rotinas.erro_comum(Err.Description)
                 Return False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 Return False
             End Try
         End Try
