@@ -41,6 +41,7 @@ Partial Module WebServiceLocal
                 tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, exp.Message, True)
                 tbretorno.Rows(0)("vf") = False
             Catch expx As Exception
+                fechar_cn(cn)
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
             End Try
@@ -179,8 +180,7 @@ Partial Module WebServiceLocal
 
     Public Function frmVendedoresManutencao_GravaI(ByVal wn_registro As Integer, ByVal wc_nome As String, ByVal wn_codloja As Integer, ByVal wn_comissao As Single, ByVal tbLojas As DataTable, ByVal wn_codtipo As Integer) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
-                                           wsb_exec(cm, "insert into vendedor (descricao,cod_loja,comissao,cod_tipo,ativo) values (@pdescricao,@pcod_loja,@pcomissao,@pcod_tipo,1)", "pdescricao", wc_nome, "pcod_loja", wn_codloja, "pcomissao", wn_comissao, "pcod_tipo", wn_codtipo)
-                                           rr("codigo") = wsb_escalar(cm, "select top 1 codigo from vendedor order by codigo desc")
+                                           rr("codigo") = wsb_escalar(cm, "insert into vendedor (descricao,cod_loja,comissao,cod_tipo,ativo) values (@pdescricao,@pcod_loja,@pcomissao,@pcod_tipo,1); select cast(scope_identity() as int)", "pdescricao", wc_nome, "pcod_loja", wn_codloja, "pcomissao", wn_comissao, "pcod_tipo", wn_codtipo)
                                            wsb_atualiza_lojas(cm, "vendedor", rr("codigo"), "I", tbLojas)
                                        End Sub)
     End Function
@@ -210,8 +210,7 @@ Partial Module WebServiceLocal
 
     Public Function frmUsuarioNovo_Gravar_I(ByVal wn_registro As Integer, ByVal wc_nomeusuario As String, ByVal wn_codtipo As Integer, ByVal wn_codloja As Integer, ByVal tbLojas As DataTable) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
-                                           wsb_exec(cm, "insert into usuario (descricao,cod_tipo,cod_loja,ativo,ativoloja,ativoweb,ativowebloja,webrestrita) values (@pdescricao,@pcod_tipo,@pcod_loja,1,1,0,0,0)", "pdescricao", wc_nomeusuario, "pcod_tipo", wn_codtipo, "pcod_loja", If(wn_codloja = 0, CObj(DBNull.Value), wn_codloja))
-                                           Dim wn_codigo As Integer = wsb_escalar(cm, "select top 1 codigo from usuario order by codigo desc")
+                                           Dim wn_codigo As Integer = wsb_escalar(cm, "insert into usuario (descricao,cod_tipo,cod_loja,ativo,ativoloja,ativoweb,ativowebloja,webrestrita) values (@pdescricao,@pcod_tipo,@pcod_loja,1,1,0,0,0); select cast(scope_identity() as int)", "pdescricao", wc_nomeusuario, "pcod_tipo", wn_codtipo, "pcod_loja", If(wn_codloja = 0, CObj(DBNull.Value), wn_codloja))
                                            wsb_exec(cm, "update usuario set senha=@psenha where codigo=@pcodigo", "psenha", Senhas.criptografa("123", strzeron(wn_codigo, 4)), "pcodigo", wn_codigo)
                                            rr("codigo") = wn_codigo
                                            wsb_atualiza_lojas(cm, "usuario", wn_codigo, "I", tbLojas)
@@ -246,9 +245,8 @@ Partial Module WebServiceLocal
                                                           If wc_numero <> "" AndAlso CInt(wsb_escalar(cm, "select count(*) from valepresente where numero=@pnumero", "pnumero", wc_numero)) > 0 Then
                                                               Throw New Exception("Número de vale presente já cadastrado.")
                                                           End If
-                                                          wsb_exec(cm, "insert into valepresente (numero,cod_loja,cod_usuario,dtemissao,dtvalidade,valorinicial,valorsaldo,liberaimp,liberacomp) values (@pnumero,@pcod_loja,@pcod_usuario,@pdtemissao,@pdtvalidade,@pvalor,@pvalor,1,0)",
+                                                          Dim wn_codigo As Integer = wsb_escalar(cm, "insert into valepresente (numero,cod_loja,cod_usuario,dtemissao,dtvalidade,valorinicial,valorsaldo,liberaimp,liberacomp) values (@pnumero,@pcod_loja,@pcod_usuario,@pdtemissao,@pdtvalidade,@pvalor,@pvalor,1,0); select cast(scope_identity() as int)",
                                                                    "pnumero", wc_numero, "pcod_loja", wn_loja, "pcod_usuario", wn_usuario, "pdtemissao", Today, "pdtvalidade", wd_validade, "pvalor", wn_valor)
-                                                          Dim wn_codigo As Integer = wsb_escalar(cm, "select top 1 codigo from valepresente order by codigo desc")
                                                           If wc_numero = "" Then
                                                               wc_numero = CStr(codigocompleto_modulo11(wn_codigo))
                                                               wsb_exec(cm, "update valepresente set numero=@pnumero where codigo=@pcodigo", "pnumero", wc_numero, "pcodigo", wn_codigo)
@@ -274,9 +272,8 @@ Partial Module WebServiceLocal
 
     Public Function frmValeTroca_cadastrar(ByVal wn_registro As Integer, ByVal wn_loja As Integer, ByVal wn_usuario As Integer, ByVal wn_valor As Single, ByVal wd_validade As Date, ByVal wc_cliente As String, ByVal wc_cpf As String) As DataTable
         Return wsb_gravar(wn_registro, Sub(cm, rr)
-                                           wsb_exec(cm, "insert into valetroca (cod_loja,cod_usuario,dtemissao,dtvalidade,valor,nomecliente,cpfcliente,cod_status,pedido,valorusado,liberaimp,liberacomp) values (@pcod_loja,@pcod_usuario,@pdtemissao,@pdtvalidade,@pvalor,@pnomecliente,@pcpfcliente,1,0,0,1,0)",
+                                           Dim wn_codigo As Integer = wsb_escalar(cm, "insert into valetroca (cod_loja,cod_usuario,dtemissao,dtvalidade,valor,nomecliente,cpfcliente,cod_status,pedido,valorusado,liberaimp,liberacomp) values (@pcod_loja,@pcod_usuario,@pdtemissao,@pdtvalidade,@pvalor,@pnomecliente,@pcpfcliente,1,0,0,1,0); select cast(scope_identity() as int)",
                                                     "pcod_loja", wn_loja, "pcod_usuario", wn_usuario, "pdtemissao", Today, "pdtvalidade", wd_validade, "pvalor", wn_valor, "pnomecliente", wc_cliente, "pcpfcliente", wc_cpf)
-                                           Dim wn_codigo As Integer = wsb_escalar(cm, "select top 1 codigo from valetroca order by codigo desc")
                                            wsb_exec(cm, "update valetroca set numero=@pnumero where codigo=@pcodigo", "pnumero", CStr(codigocompleto_modulo11(wn_codigo)), "pcodigo", wn_codigo)
                                            rr("codigo") = wn_codigo
                                        End Sub)
@@ -562,8 +559,7 @@ Partial Module WebServiceLocal
                                            Next
                                            If wn_codigo = 0 Then
                                                wo_par.AddRange({"pcod_lojacadastro", wn_codigoloja, "pcod_usuariocadastro", wn_codusuario, "pdatacadastro", Now})
-                                               wsb_exec(cm, "insert into clientes (cod_lojacadastro,cod_usuariocadastro,datacadastro" & wc_campos & ") values (@pcod_lojacadastro,@pcod_usuariocadastro,@pdatacadastro" & wc_valores & ")", wo_par.ToArray)
-                                               wn_codigo = wsb_escalar(cm, "select top 1 codigo from clientes order by codigo desc")
+                                               wn_codigo = wsb_escalar(cm, "insert into clientes (cod_lojacadastro,cod_usuariocadastro,datacadastro" & wc_campos & ") values (@pcod_lojacadastro,@pcod_usuariocadastro,@pdatacadastro" & wc_valores & "); select cast(scope_identity() as int)", wo_par.ToArray)
                                            Else
                                                wo_par.AddRange({"pcodigo", wn_codigo})
                                                wsb_exec(cm, "update clientes set " & wc_set.Substring(1) & " where codigo=@pcodigo", wo_par.ToArray)
@@ -1121,8 +1117,7 @@ Partial Module WebServiceLocal
             wo_par.Add("p" & CStr(wo_extras(i)))
             wo_par.Add(wo_extras(i + 1))
         Next
-        wsb_exec(cm, "insert into " & wc_tabela & " (" & wc_campos.Substring(1) & ") values (" & wc_valores.Substring(1) & ")", wo_par.ToArray)
-        Return CInt(wsb_escalar(cm, "select top 1 codigo from " & wc_tabela & " order by codigo desc"))
+        Return CInt(wsb_escalar(cm, "insert into " & wc_tabela & " (" & wc_campos.Substring(1) & ") values (" & wc_valores.Substring(1) & "); select cast(scope_identity() as int)", wo_par.ToArray))
     End Function
 
     Public Function frmMP_PedidoMudaStatus(ByVal wn_registro As Integer, ByVal wn_codpedido As Integer, ByVal wn_codstatusde As Integer, ByVal wn_codstatuspara As Integer, ByVal wn_codusuario As Integer, ByVal wn_codloja As Integer, ByVal wc_obs As String, ByVal wn_codlojadestino As Integer, ByVal wn_codlojaacao As Integer) As DataTable
@@ -1395,8 +1390,7 @@ Partial Module WebServiceLocal
             wo_par.Add(wo_valores(k))
         Next
         If wn_codigo = 0 Then
-            wsb_exec(cm, "insert into " & wc_tabela & " (" & String.Join(",", wo_valores.Keys) & ") values (@p" & String.Join(",@p", wo_valores.Keys) & ")", wo_par.ToArray)
-            wn_codigo = CInt(wsb_escalar(cm, "select top 1 codigo from " & wc_tabela & " order by codigo desc"))
+            wn_codigo = CInt(wsb_escalar(cm, "insert into " & wc_tabela & " (" & String.Join(",", wo_valores.Keys) & ") values (@p" & String.Join(",@p", wo_valores.Keys) & "); select cast(scope_identity() as int)", wo_par.ToArray))
         ElseIf wo_valores.Count > 0 Then
             wo_par.AddRange({"pcodigo_linha", wn_codigo})
             wsb_exec(cm, "update " & wc_tabela & " set " & String.Join(",", wo_valores.Keys.Select(Function(k) k & "=@p" & k)) & " where codigo=@pcodigo_linha", wo_par.ToArray)
