@@ -138,11 +138,10 @@ Partial Module WebServiceLocal
                                                                      wn_vlvenda += wsb_escalar(cm, "select isnull(sum(vlliquido),0) from venda_cabec where codigo=@pcodigo", "pcodigo", lin("codigo"))
                                                                  Next
                                                              End If
-                                                             wsb_exec(cm, "insert into cb_cabec (cod_cliente,codigocb,celemissao,celatual,vlemissao,vlemissaoinicial,cod_tipo,cod_tipomsg,cod_status,dtemissao,hremissao,dtvalidade,cod_lojacb,vlvenda,cod_cupom,percentualmincabec,cashbackreativado)" &
-                                                                    " values (@pcod_cliente,@pcodigocb,@pcel,@pcel,@pvalor,@pvalor,@pcod_tipo,@pcod_tipomsg,@pcod_status,@pdtemissao,@phremissao,@pdtvalidade,@pcod_lojacb,@pvlvenda,@pcod_cupom,isnull((select top 1 percentualmin from cb_parametros),0),0)",
+                                                             Dim wn_codigo As Integer = wsb_escalar(cm, "insert into cb_cabec (cod_cliente,codigocb,celemissao,celatual,vlemissao,vlemissaoinicial,cod_tipo,cod_tipomsg,cod_status,dtemissao,hremissao,dtvalidade,cod_lojacb,vlvenda,cod_cupom,percentualmincabec,cashbackreativado)" &
+                                                                    " values (@pcod_cliente,@pcodigocb,@pcel,@pcel,@pvalor,@pvalor,@pcod_tipo,@pcod_tipomsg,@pcod_status,@pdtemissao,@phremissao,@pdtvalidade,@pcod_lojacb,@pvlvenda,@pcod_cupom,isnull((select top 1 percentualmin from cb_parametros),0),0); select cast(scope_identity() as int)",
                                                                     "pcod_cliente", wn_codcliente, "pcodigocb", wc_codigocb, "pcel", wc_celular, "pvalor", wn_valor, "pcod_tipo", wn_tipo, "pcod_tipomsg", wn_tipomsg, "pcod_status", wn_codstatus,
                                                                     "pdtemissao", wd_emissao, "phremissao", Now.TimeOfDay, "pdtvalidade", wd_validade, "pcod_lojacb", wn_codlojacb, "pvlvenda", wn_vlvenda, "pcod_cupom", wn_codcupom)
-                                                             Dim wn_codigo As Integer = wsb_escalar(cm, "select top 1 codigo from cb_cabec order by codigo desc")
                                                              wsb_exec(cm, "insert into cb_mensagem (cod_cabec,cod_tipomsg,dtmensagem,hrmensagem,celmensagem) values (@pcod_cabec,@pcod_tipomsg,@pdtmensagem,@phrmensagem,@pcelmensagem)",
                                                                     "pcod_cabec", wn_codigo, "pcod_tipomsg", wn_tipomsg, "pdtmensagem", wd_emissao, "phrmensagem", Now.TimeOfDay, "pcelmensagem", wc_celular)
                                                              If tbListaVendas IsNot Nothing Then
@@ -194,8 +193,7 @@ Partial Module WebServiceLocal
         Return wsb_gravar(wn_registro, Sub(cm, rr)
                                              Dim wo() As Object = {"pdescricao", wc_descricao, "pcod_marca", wn_marca, "pcod_categoria", wn_categoria, "pcod_tipomsg", wn_codmsg, "pdesconto", wn_desconto, "pvalidadedias", wn_validade, "pvlminimo", wn_vlminimo, "pvalorvariavel", wl_valorvariavel, "pcodigo", wn_codigo, "pdtcriacao", Today}
                                              If wn_codigo = 0 Then
-                                                 wsb_exec(cm, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,compraminima,cupomreais,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao)", wo)
-                                                 rr("codigo") = wsb_escalar(cm, "select top 1 codigo from cb_cupomdesconto order by codigo desc")
+                                                 rr("codigo") = wsb_escalar(cm, "insert into cb_cupomdesconto (descricao,cod_marca,cod_categoria,cod_tipomsg,desconto,validadedias,compraminima,cupomreais,ativo,dtcriacao) values (@pdescricao,@pcod_marca,@pcod_categoria,@pcod_tipomsg,@pdesconto,@pvalidadedias,@pvlminimo,@pvalorvariavel,1,@pdtcriacao); select cast(scope_identity() as int)", wo)
                                              Else
                                                  wsb_exec(cm, "update cb_cupomdesconto set descricao=@pdescricao,cod_marca=@pcod_marca,cod_categoria=@pcod_categoria,cod_tipomsg=@pcod_tipomsg,desconto=@pdesconto,validadedias=@pvalidadedias,compraminima=@pvlminimo,cupomreais=@pvalorvariavel where codigo=@pcodigo", wo)
                                                  rr("codigo") = wn_codigo
