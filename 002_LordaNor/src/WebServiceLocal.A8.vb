@@ -55,9 +55,8 @@ Partial Module WebServiceLocal
                                              For Each item As DataRow In tbProdutos.Rows
                                                  wn_qtd += item("recebido")
                                              Next
-                                             wsb_exec(cm, "insert into pedcompra_recebecabec (cod_pedcompra,cod_loja,data,usuario,numeronf,valornf,emissaonf,qtdrecebida) values (@pcod_pedcompra,@pcod_loja,@pdata,@pusuario,@pnumeronf,@pvalornf,@pemissaonf,@pqtdrecebida)",
+                                             Dim wn_cabec As Integer = wsb_escalar(cm, "insert into pedcompra_recebecabec (cod_pedcompra,cod_loja,data,usuario,numeronf,valornf,emissaonf,qtdrecebida) values (@pcod_pedcompra,@pcod_loja,@pdata,@pusuario,@pnumeronf,@pvalornf,@pemissaonf,@pqtdrecebida); select cast(scope_identity() as int)",
                                                     "pcod_pedcompra", wn_codigopedido, "pcod_loja", wn_codigoloja, "pdata", wd_datarecebeloja.Date, "pusuario", wn_codigousuario, "pnumeronf", wn_numeronf, "pvalornf", wn_valornf, "pemissaonf", wd_emissaonf.Date, "pqtdrecebida", wn_qtd)
-                                             Dim wn_cabec As Integer = wsb_escalar(cm, "select top 1 codigo from pedcompra_recebecabec order by codigo desc")
                                              For Each item As DataRow In tbProdutos.Rows
                                                  wsb_exec(cm, "update pedcompra_item set qtde=@pqtde,recebido=isnull(recebido,0)+@precebido,saldo=@pqtde-(isnull(recebido,0)+@precebido) where codigo=@pcodigo",
                                                         "pqtde", item("qtdepedida"), "precebido", item("recebido"), "pcodigo", item("codigo"))
