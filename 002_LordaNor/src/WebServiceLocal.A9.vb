@@ -13,8 +13,7 @@ Partial Module WebServiceLocal
                                              Dim wc_grupos() As String = {"RECEITAS", "ABATIMENTOS", "RATEIO ESCRITÓRIO"}
                                              Dim wn_grupo(2) As Integer
                                              For i As Integer = 0 To 2
-                                                 wsb_exec(cm, "insert into cp_grupo (descricao,cod_grupodre,ativo,ordem,mercadoria) values (@pdescricao,@pcod_grupodre,1,@pordem,'N')", "pdescricao", wc_grupos(i), "pcod_grupodre", i + 1, "pordem", i + 1)
-                                                 wn_grupo(i) = wsb_escalar(cm, "select top 1 codigo from cp_grupo order by codigo desc")
+                                                 wn_grupo(i) = wsb_escalar(cm, "insert into cp_grupo (descricao,cod_grupodre,ativo,ordem,mercadoria) values (@pdescricao,@pcod_grupodre,1,@pordem,'N'); select cast(scope_identity() as int)", "pdescricao", wc_grupos(i), "pcod_grupodre", i + 1, "pordem", i + 1)
                                              Next
                                              Dim wo_sub(,) As Object = {{"VENDAS", 0, 1, False}, {"DESCONTOS CONCEDIDOS", 1, 2, False}, {"DESCONTOS FUNCIONÁRIOS", 1, 3, False}, {"DESCONTOS CASHBACK", 1, 8, False},
                                                                         {"TAXAS CARTÃO DÉBITO", 1, 5, False}, {"TAXAS CARTÃO CRÉDITO", 1, 6, False}, {"OUTRAS TAXAS", 1, 7, False}, {"CUSTO DAS MERCADORIAS", 1, 0, True}, {"RATEIO ESCRITÓRIO", 2, 4, False}}
