@@ -16,8 +16,7 @@ Partial Module WebServiceLocal
                                                wo_par.Add(If(wc_campo = "cod_contafull" AndAlso Val(tbPai.Rows(0)(wc_campo) & "") = 0, DBNull.Value, tbPai.Rows(0)(wc_campo)))
                                            Next
                                            wo_par.AddRange(New Object() {"pdtintegracao", Now})
-                                           wsb_exec(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao)", wo_par.ToArray)
-                                           Dim wn_codigo As Integer = CInt(wsb_escalar(cm, "select top 1 codigo from mp_pedido order by codigo desc"))
+                                           Dim wn_codigo As Integer = CInt(wsb_escalar(cm, "insert into mp_pedido (" & wc_campos & ",dtintegracao) values (@p" & wc_campos.Replace(",", ",@p") & ",@pdtintegracao); select cast(scope_identity() as int)", wo_par.ToArray))
                                            wsb_exec(cm, "insert into mp_statuspedidohistorico (cod_pedido,cod_usuario,cod_statusde,cod_statuspara,dtmovimento,obs) values (@pcod_pedido,@pcod_usuario,@pcod_statusde,@pcod_statuspara,@pdtmovimento,@pobs)",
                                                     "pcod_pedido", wn_codigo, "pcod_usuario", wn_usuario, "pcod_statusde", 0, "pcod_statuspara", CInt(tbPai.Rows(0)("cod_status")), "pdtmovimento", Today, "pobs", "PEDIDO INTEGRADO")
                                            For Each dr As DataRow In tbFilho.Rows
