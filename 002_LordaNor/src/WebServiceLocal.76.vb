@@ -558,7 +558,10 @@ Partial Module WebServiceLocal
         Catch ex As Exception
             ' Reached only after the first Try succeeded, so trans is set. Rolling back undoes
             ' every mark made so far.
-            trans.Rollback()
+            Try
+                trans.Rollback()
+            Catch exROLL As Exception
+            End Try
             fechar_cn(cn)
             ds.Tables.Clear()
         End Try
