@@ -121,7 +121,10 @@ Partial Module WebServiceLocal
             Call fechar_cn(cn)
             Return True
         Catch exS As Exception
-            tran.Rollback()
+            Try
+                tran.Rollback()
+            Catch exROLL As Exception
+            End Try
             Call fechar_cn(cn)
             Return False
         End Try
