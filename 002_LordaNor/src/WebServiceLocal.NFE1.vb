@@ -48,7 +48,10 @@ Partial Module WebServiceLocal
                 ln.Rows(0)("vf") = True
             End If
         Catch ex As Exception
-            trans.Rollback()
+            Try
+                trans.Rollback()
+            Catch exROLL As Exception
+            End Try
             ln.Rows(0)("mensagem") = mensagem_erro_comum(wn_registro, ex.Message, True)
         End Try
         fechar_cn(cn)
