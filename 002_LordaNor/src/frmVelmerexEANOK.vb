@@ -131,9 +131,12 @@ Public Class frmVelmerexEANOK
             Me.Dispose()
 
         Catch ex As Exception
-            Trans.Rollback()
+            Try
+                Trans.Rollback()
+            Catch exROLL As Exception
+            End Try
             Rotinas.fechar_cn(Cn)
-            Rotinas.erro_comum(Err.Description)
+            Rotinas.erro_comum(ex.Message)
         End Try
 
     End Sub
