@@ -122,6 +122,25 @@ Public Class MPEventosTests
         Assert.True(CBool(WebServiceLocal.carrega_cadastro_query(1, "select conferidoloja from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
     End Sub
 
+    ' AGUARDANDO RETAGUARDA of the main window's marketplace panel (its refresh) and the order list's group 1.
+    Private Function aguardando_retaguarda() As Integer()
+        Assert.True(automatizacao_status.mp_auto_atualizar_dashboard())
+        Dim rw() As DataRow = LordaNor.My.MyProject.Forms.frmInicial.DsMPAuto.Tables("mp_grafico_tarefas").Select("descricao='AGUARDANDO RETAGUARDA'")
+        Dim ds As DataSet = WebServiceLocal.frmMP_CarregaPedidosOpcoes(1, 4, 0, 1, Today, Today, 0, 0, 0)
+        Return {If(rw.Length = 0, 0, CInt(rw(0)("qtd"))), ds.Tables("mp_pedido").Rows.Count}
+    End Function
+
+    <Fact>
+    Public Sub Painel_conta_uma_vez_pedido_aguardando_com_transferencia_multipla()
+        Dim wn_antes() As Integer = aguardando_retaguarda()
+        Dim wn_pedido As Integer = novo_pedido(1, "CLIENTE MULTIPLA")
+        WebServiceLocal.carrega_cadastro_query(1, "update mp_pedido set transferenciamultipla=1 where codigo=" & wn_pedido)
+        WebServiceLocal.carrega_cadastro_query(1, "insert into transferencia (cod_pedidomp, cod_status, cod_lojasaida, cod_lojaentrada) values (" & wn_pedido & ", 5, 1, 1)")
+        Dim wn_depois() As Integer = aguardando_retaguarda()
+        Assert.Equal(wn_antes(1) + 1, wn_depois(1))
+        Assert.Equal(wn_antes(0) + 1, wn_depois(0))
+    End Sub
+
     Private Function ultimo_codigo(wc_tabela As String) As Integer
         Return WebServiceLocal.carrega_cadastro_query(1, "select max(codigo) as codigo from " & wc_tabela).Rows(0)("codigo")
     End Function
