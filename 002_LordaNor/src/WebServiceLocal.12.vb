@@ -162,9 +162,6 @@ Partial Module WebServiceLocal
         cmdUp.Parameters("pncmpadrao").Value = wc_ncmpadrao
         cmdUp.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmdUltimoCodigo As New SqlClient.SqlCommand
-        cmdUltimoCodigo.Connection = cn
-        cmdUltimoCodigo.CommandText = "select top 1 codigo from categoria order by codigo desc"
 
         Dim cmdCatAtu As New SqlClient.SqlCommand
         cmdCatAtu.Connection = cn
@@ -189,7 +186,6 @@ Partial Module WebServiceLocal
             tran = cn.BeginTransaction
             cmdInsere.Transaction = tran
             cmdUp.Transaction = tran
-            cmdUltimoCodigo.Transaction = tran
 
             cmdCatAtu.Transaction = tran
             cmdLojaAtu.Transaction = tran
@@ -294,9 +290,6 @@ Partial Module WebServiceLocal
         cmdUp.Parameters("pqtdevezes").Value = wn_vezes
         cmdUp.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmdUltimoCodigo As New SqlClient.SqlCommand
-        cmdUltimoCodigo.Connection = cn
-        cmdUltimoCodigo.CommandText = "select top 1 codigo from formapagto order by codigo desc"
 
 
         Dim cmdDeleta As New SqlClient.SqlCommand
@@ -318,7 +311,6 @@ Partial Module WebServiceLocal
             tran = cn.BeginTransaction
             cmdInsere.Transaction = tran
             cmdUp.Transaction = tran
-            cmdUltimoCodigo.Transaction = tran
             cmdDeleta.Transaction = tran
             cmdInsereDias.Transaction = tran
 

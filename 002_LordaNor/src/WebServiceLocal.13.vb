@@ -168,9 +168,6 @@ Partial Module WebServiceLocal
         End With
 
 
-        Dim cm_loja_atualiza_codigo_inserido As New SqlCommand
-        cm_loja_atualiza_codigo_inserido.Connection = cn
-        cm_loja_atualiza_codigo_inserido.CommandText = "select top 1 codigo from loja order by codigo desc"
 
         Dim cm_loja_atualiza_inserir As New SqlCommand
         cm_loja_atualiza_inserir.Connection = cn
@@ -196,7 +193,6 @@ Partial Module WebServiceLocal
             ' SqlClient refuses to run a command on a connection with a pending local transaction
             ' unless the command's Transaction is set to it, so every command executed below must
             ' be listed here.
-            cm_loja_atualiza_codigo_inserido.Transaction = tran
             cm_Inc.Transaction = tran
             cm_Alt.Transaction = tran
             cm_loja_atualiza_inserir.Transaction = tran

@@ -167,9 +167,6 @@ Partial Module WebServiceLocal
             End If
         End With
 
-        Dim cmdCodigoCliente As New SqlCommand
-        cmdCodigoCliente.Connection = cn
-        cmdCodigoCliente.CommandText = "select top 1 codigo from clientes order by codigo desc"
 
         Dim cmdVerificarCadastro As New SqlCommand
         cmdVerificarCadastro.Connection = cn
@@ -298,7 +295,6 @@ Partial Module WebServiceLocal
             ' Every command must carry the transaction before it runs. SqlClient refuses to run a
             ' command on a connection with an open transaction unless the command is enlisted in
             ' it.
-            cmdCodigoCliente.Transaction = ts
             cmdVerificarCadastro.Transaction = ts
             cmdVendassCodigoCliente.Transaction = ts
             cmdDeleteClientesEnderecos.Transaction = ts

@@ -38,13 +38,6 @@ Partial Module WebServiceLocal
             vn_qtde_total += tbItens.Rows(ln)("transferir")
         Next
 
-        Dim cmdVer As New SqlCommand
-        cmdVer.Connection = cn
-        cmdVer.CommandText = "select top 1 codigo from transferencia where cod_lojasaida=@pcod_lojasaida and cod_lojaentrada=@pcod_lojaentrada and cod_status=1 order by codigo desc"
-        cmdVer.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
-        cmdVer.Parameters.Add("pcod_lojaentrada", SqlDbType.Int)
-        cmdVer.Parameters("pcod_lojasaida").Value = wn_lojaorigem
-        cmdVer.Parameters("pcod_lojaentrada").Value = wn_lojadestino
 
         Dim cmdIns As New SqlCommand
         cmdIns.Connection = cn
@@ -90,7 +83,6 @@ Partial Module WebServiceLocal
         Try
             abrir_cnSQL(cn)
             Dim trans As SqlTransaction = cn.BeginTransaction
-            cmdVer.Transaction = trans
             cmdIns.Transaction = trans
             cmdUpd.Transaction = trans
             cmdExcItem.Transaction = trans
@@ -354,11 +346,6 @@ Partial Module WebServiceLocal
         cmdIns.Parameters.Add("pcod_origem", SqlDbType.Int)
         cmdIns.Parameters.Add("pqtde_total", SqlDbType.Int)
 
-        Dim cmdVer As New SqlCommand
-        cmdVer.Connection = cn
-        cmdVer.CommandText = "select top 1 codigo from transferencia where cod_lojasaida=@pcod_lojasaida and cod_lojaentrada=@pcod_lojaentrada order by codigo desc"
-        cmdVer.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
-        cmdVer.Parameters.Add("pcod_lojaentrada", SqlDbType.Int)
 
         Dim cmdInsItem As New SqlCommand
         cmdInsItem.Connection = cn
@@ -384,7 +371,6 @@ Partial Module WebServiceLocal
             abrir_cnSQL(cn)
             trans = cn.BeginTransaction
             cmdIns.Transaction = trans
-            cmdVer.Transaction = trans
             cmdInsItem.Transaction = trans
             cmdExc.Transaction = trans
             cmdExccod_usuario.Transaction = trans

@@ -502,9 +502,6 @@ Partial Module WebServiceLocal
         cmd_n.Parameters("pcod_adm").Value = wn_codadm
         cmd_n.Parameters("pcod_sistematef").Value = wn_codsistematef
 
-        Dim cmd_a As New SqlCommand
-        cmd_a.Connection = cn
-        cmd_a.CommandText = "select top 1 codigo from venda_pagto order by codigo desc"
 
         Dim cmd_esta As New SqlCommand
         cmd_esta.Connection = cn
@@ -524,7 +521,6 @@ Partial Module WebServiceLocal
         Try
             Rotinas.abrir_cnSQL(cn)
             tr = cn.BeginTransaction
-            cmd_a.Transaction = tr
             cmd_n.Transaction = tr
             cmd_esta.Transaction = tr
             cmd_loja.Transaction = tr

@@ -298,10 +298,6 @@ Partial Module WebServiceLocal
         cmdnota.Parameters.Add("pqtdparcelas", SqlDbType.Int)
         cmdnota.Parameters.Add("pdtprimeirovencimento", SqlDbType.Date)
         cmdnota.Parameters.Add("pdtultimovencimento", SqlDbType.Date)
-        'pesquisa ultimo codigo nota
-        Dim cmduc As New SqlClient.SqlCommand
-        cmduc.Connection = cn
-        cmduc.CommandText = "select top 1 codigo from cp_provisaocab order by codigo desc"
         'titulo
         Dim cmdtitulo As New SqlClient.SqlCommand
         cmdtitulo.Connection = cn
@@ -332,7 +328,6 @@ Partial Module WebServiceLocal
             cmdpesquisacp.Transaction = tr
             cmdpesquisa.Transaction = tr
             cmdnota.Transaction = tr
-            cmduc.Transaction = tr
             cmdtitulo.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)

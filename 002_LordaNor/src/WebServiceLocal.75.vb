@@ -55,10 +55,6 @@ Partial Module WebServiceLocal
         End With
 
 
-        'comando pra pegar o ultimo codigo inserido
-        Dim cmu As New SqlCommand()
-        cmu.Connection = cn
-        cmu.CommandText = "select top 1 codigo from cp_provisaocab order by codigo desc"
 
 
         'comando update cabecalho
@@ -125,7 +121,6 @@ Partial Module WebServiceLocal
             ' Every command must carry the transaction. A command on a connection with a pending
             ' local transaction is rejected by SqlClient if its Transaction is not set.
             cm_1.Transaction = tr
-            cmu.Transaction = tr
             cm_2.Transaction = tr
             cm_3.Transaction = tr
             cm_4.Transaction = tr

@@ -395,9 +395,6 @@ Partial Module WebServiceLocal
         cmdUpdate.Parameters("pdescricao").Value = wc_descricao
         cmdUpdate.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmdUltimoCodigo As New SqlCommand
-        cmdUltimoCodigo.Connection = cn
-        cmdUltimoCodigo.CommandText = "select top 1 codigo from acesso_personalizado order by codigo desc"
 
         Dim cmdInsertItem As New SqlCommand
         cmdInsertItem.Connection = cn
@@ -419,7 +416,6 @@ Partial Module WebServiceLocal
             TRN = cn.BeginTransaction
             cmdInsert.Transaction = TRN
             cmdUpdate.Transaction = TRN
-            cmdUltimoCodigo.Transaction = TRN
             cmdInsertItem.Transaction = TRN
             cmdDeleteItem.Transaction = TRN
         Catch ex As Exception

@@ -240,9 +240,6 @@ Public Class frmCorrecaoTamanhosVelmerex
         cmdInsTam.Parameters.Add("pcod_modelocor", SqlDbType.Int)
         cmdInsTam.Parameters.Add("pcod_tamanho", SqlDbType.Int)
 
-        Dim cmdUltimoCodigoProdutoCadastrado As New SqlClient.SqlCommand
-        cmdUltimoCodigoProdutoCadastrado.Connection = cn
-        cmdUltimoCodigoProdutoCadastrado.CommandText = "select top 1 codigo from produto order by codigo desc"
 
         Dim cmdUpdCodBarras As New SqlClient.SqlCommand
         cmdUpdCodBarras.Connection = cn
@@ -274,7 +271,6 @@ Public Class frmCorrecaoTamanhosVelmerex
             trans = cn.BeginTransaction
 
             cmdInsTam.Transaction = trans
-            cmdUltimoCodigoProdutoCadastrado.Transaction = trans
             cmdUpdCodBarras.Transaction = trans
             cmdBarProdutoAtualiza.Transaction = trans
             cmdNumComunica.Transaction = trans
