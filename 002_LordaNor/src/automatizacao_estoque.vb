@@ -48,12 +48,6 @@ Module automatizacao_estoque
                 End If
             End If
 
-            If intMsg = -1 Then
-                If wt_filaestoque.Rows.Count = 0 Then
-                    intMsg = 0
-                End If
-            End If
-
             ' The checks run from most to least severe, and each applies only while intMsg is
             ' still -1, so 3 outranks 2 and 2 outranks 1. Example: last sync at 10:00 and now
             ' 10:40 gives 1 (gold); now 11:31 gives 3 (red), even if a product is also stuck.
