@@ -409,9 +409,12 @@ Partial Module automatizacao_status
             Exit Function
         End If
 
-        ' The inner Exit For leaves only the inner loop, so a later matching row overwrites an
-        ' earlier one. The result is the tied store that appears last in the rotation table.
+        ' The outer loop stops once a match is found, so the result is the tied store that
+        ' appears first in the rotation table.
         For wi As Integer = 0 To tbLojaAtende.Rows.Count - 1
+            If retornar_loja_maior_estoque_rodizio <> 0 Then
+                Exit For
+            End If
             Dim rw As DataRow = tbLojaAtende.Rows(wi)
             For wi2 As Integer = 0 To tbLojaMaiorEstoqueTotal.Rows.Count - 1
                 If rw("cod_loja") = tbLojaMaiorEstoqueTotal.Rows(wi2)("codigo") Then
