@@ -76,7 +76,8 @@ Partial Module automatizacao_status
     Public Function registrar_mensagem_marketplace(ByVal wc_fone As String) As Boolean
 
         ' Each part of the time is padded to two digits to build an hh:mm:ss string.
-        Dim wc_hora As String = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
+        Dim wd_agora As Date = Now
+        Dim wc_hora As String = strzeron(Hour(wd_agora), 2) & ":" & strzeron(Minute(wd_agora), 2) & ":" & strzeron(Second(wd_agora), 2)
         Dim tbPedido As New DataTable("tabelas")
 
         Dim tbCampos As New DataTable("campos")
