@@ -108,6 +108,7 @@ Partial Module automatizacao_status
                             ' When the priority store did not release the order, the store acting
                             ' on it must have auto_emitenf set in mp_autolojaatende.
                             l_liberar = Rotinas.find_dataset_boolean(ds_tela.Tables("mp_autolojaatende"), "cod_loja", "auto_emitenf", ds_tela.Tables("mp_pedido").Rows(0)("cod_lojaacao"))
+                            n_numitem = ds_tela.Tables("mp_parametros").Rows(0)("auto_qtdemissaoatende")
                         End If
 
                         ' An empty message with vf False means a silent skip. novostatus stays 0
@@ -116,8 +117,6 @@ Partial Module automatizacao_status
                         If Not l_liberar Then
                             dt_retorno.Rows(0)("mensagem") = ""
                             dt_retorno.Rows(0)("vf") = False
-                        Else
-                            n_numitem = ds_tela.Tables("mp_parametros").Rows(0)("auto_qtdemissaoatende")
                         End If
                     End If
                 Case 9
@@ -275,7 +274,7 @@ Partial Module automatizacao_status
         End If
 
         Dim l_entrelojas As Boolean = False
-        If ds_tela.Tables("mp_pedido").Rows(0)("pedidoentrelojas") = True Then
+        If ds_tela.Tables.Contains("mp_pedido") AndAlso ds_tela.Tables("mp_pedido").Rows(0)("pedidoentrelojas") = True Then
             l_entrelojas = True
         End If
 
@@ -380,7 +379,7 @@ Partial Module automatizacao_status
         Else
             ' With novostatus 0 the order keeps its status. A history entry with the unchanged
             ' status is written only when there is a message to record.
-            If dt_retorno.Rows(0)("mensagem") <> "" Then
+            If ds_tela.Tables.Contains("mp_pedido") AndAlso dt_retorno.Rows(0)("mensagem") <> "" Then
                 mp_auto_troca_status_pedido(wn_codigopedido, ds_tela.Tables("mp_pedido").Rows(0)("cod_status"), ds_tela.Tables("mp_pedido").Rows(0)("cod_status"), dt_retorno.Rows(0)("mensagem"))
             End If
         End If
