@@ -39,7 +39,7 @@ Partial Module automatizacao_status
             End Try
         End If
 
-        Return True
+        Return wlogico
     End Function
 
     Public Function carregar_mp_parametros() As DataTable
