@@ -32,6 +32,7 @@ Module cred_rotinas
                 Return False
             End If
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
