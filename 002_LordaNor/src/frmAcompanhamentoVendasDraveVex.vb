@@ -236,7 +236,7 @@ Public Class frmAcompanhamentoVendasDraveVex
                                 linha = 1
                             ElseIf t_valor >= 36000 AndAlso t_valor <= 39999.99 Then
                                 linha = 2
-                            ElseIf t_valor >= 32001 AndAlso t_valor <= 35999.99 Then
+                            ElseIf t_valor > 32000 AndAlso t_valor <= 35999.99 Then
                                 linha = 3
                             ElseIf t_valor <= 32000 Then
                                 linha = 4
