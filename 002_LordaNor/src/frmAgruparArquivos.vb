@@ -96,7 +96,13 @@ Public Class frmAgruparArquivos
         Dim wn_li As Integer = 0
 
         ' StreamWriter replaces any existing file with this name.
-        Dim w As New StreamWriter(wc_nome)
+        Dim w As StreamWriter
+        Try
+            w = New StreamWriter(wc_nome)
+        Catch ex As Exception
+            erro_comum(ex.Message)
+            Return False
+        End Try
         Dim wr As StreamReader
         Dim wc_nomearquivo As String
         Dim wc_l As String
