@@ -170,7 +170,7 @@ Public Class frmAlterarPontosModelo
             With tbmodelo_cor.Rows(i)
                 ' Stops at the first row whose points differ from the snapshot; unchanged values
                 ' give False.
-                If .Item("pontos") <> tbInicio.Rows(i)("pontos") Then
+                If Not Object.Equals(.Item("pontos"), tbInicio.Rows(i)("pontos")) Then
                     vmodificado = True
                     Exit For
                 End If
