@@ -94,7 +94,7 @@ Public Class frmAtribuirCodBarrasManutencao
 
     Private Sub TextEdit1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextEdit1.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
-            If atribuir_codigo() = True Then Me.Dispose()
+            SimpleButton1_Click(SimpleButton1, EventArgs.Empty)
 
         End If
     End Sub
