@@ -71,7 +71,7 @@ Public Class frmAtribuirCodProprio
         Dim vf As Boolean = True
         Dim dbRetorno As New DataTable
         Dim tbProd As New DataTable("produtos")
-        Dim codigo As Integer
+        Dim codigo As Long
         Dim codproprio As String
         tbProd.Columns.Add("codigo", GetType(Integer))
         tbProd.Columns.Add("codproprio", GetType(String))
@@ -93,8 +93,8 @@ Public Class frmAtribuirCodProprio
             For n = 0 To tbProd.Rows.Count - 1
                 With tbProd.Rows(n)
                     If IsNumeric(.Item("codproprio")) Then
-                        ' Passing through an Integer drops any leading zeros before padding to 13.
-                        ' A numeric code beyond the Integer range throws here, outside any Try.
+                        ' Passing through a Long drops any leading zeros before padding to 13.
+                        ' A numeric code beyond the Long range throws here, outside any Try.
                         codigo = .Item("codproprio")
                         codproprio = strzeron(codigo, 13)
                         .Item("codproprio") = codproprio
@@ -113,6 +113,7 @@ Public Class frmAtribuirCodProprio
         tbLoj.AcceptChanges()
         If tbProd.Rows.Count = 0 Then
             Me.Dispose()
+            Exit Sub
         End If
 
         If wc_tipoacesso = "D" Then 'Desktop
