@@ -103,7 +103,10 @@ Public Class frmAtribuirSKU
             End If
         Next
         dt_upd.AcceptChanges()
-        If dt_upd.Rows.Count = 0 Then Me.Dispose()
+        If dt_upd.Rows.Count = 0 Then
+            Me.Dispose()
+            Exit Sub
+        End If
 
         If wc_tipoacesso = "D" Then
             Try
