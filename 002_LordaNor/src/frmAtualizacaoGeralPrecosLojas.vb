@@ -74,6 +74,7 @@ Public Class frmAtualizacaoGeralPrecosLojas
 
             Call fechar_aguardando()
             Call erro_comum(ex.Message)
+            Return False
 
         End Try
 
