@@ -7,13 +7,13 @@ Public Class frmAtualizacaoGeralPrecosMarcaCategoria
 
         optMarca.EditValue = "E"
         cmbMarca.Enabled = True
-        ' Rows(0) expects at least one brand row. An empty table makes this throw when the form
-        ' loads.
-        cmbMarca.EditValue = frmAtualizacaoGeralPrecos.dsTabelas.Tables("marca").Rows(0)("codigo")
+        ' Rows(0) is read only when the brand table has at least one row; an empty table leaves
+        ' the lookup without a value.
+        If frmAtualizacaoGeralPrecos.dsTabelas.Tables("marca").Rows.Count > 0 Then cmbMarca.EditValue = frmAtualizacaoGeralPrecos.dsTabelas.Tables("marca").Rows(0)("codigo")
 
         optCategoria.EditValue = "E"
         cmbCategoria.Enabled = True
-        cmbCategoria.EditValue = frmAtualizacaoGeralPrecos.dsTabelas.Tables("categoria").Rows(0)("codigo")
+        If frmAtualizacaoGeralPrecos.dsTabelas.Tables("categoria").Rows.Count > 0 Then cmbCategoria.EditValue = frmAtualizacaoGeralPrecos.dsTabelas.Tables("categoria").Rows(0)("codigo")
 
     End Sub
     Private Sub optMarca_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optMarca.SelectedIndexChanged
