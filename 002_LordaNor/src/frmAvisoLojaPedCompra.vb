@@ -63,6 +63,7 @@ Public Class frmAvisoLojaPedCompra
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
