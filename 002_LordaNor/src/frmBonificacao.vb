@@ -10,7 +10,7 @@ Public Class frmBonificacao
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        If CalcEdit1.Value > 100 Then
+        If CalcEdit1.Value > 100 Or CalcEdit2.Value > 100 Or CalcEdit3.Value > 100 Or CalcEdit4.Value > 100 Or CalcEdit5.Value > 100 Then
             mensagem("Atenção!", "Bonificação não pode ser maior que 100%.")
         Else
             ' A first discount of exactly 100 leaves nothing to discount, so every later field
