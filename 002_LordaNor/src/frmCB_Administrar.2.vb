@@ -162,6 +162,7 @@ Partial Public Class frmCB_Administrar
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -228,6 +229,7 @@ Partial Public Class frmCB_Administrar
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
