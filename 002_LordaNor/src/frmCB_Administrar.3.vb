@@ -118,6 +118,7 @@ Partial Public Class frmCB_Administrar
         End If
 
         If vt_vf = False Then
+            mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Return False
         End If
 
