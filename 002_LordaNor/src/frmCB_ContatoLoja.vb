@@ -98,7 +98,7 @@ Public Class frmCB_ContatoLoja
             ' The limit counts whole days between the dates: 1 to 31 January is 30 and passes, 1
             ' January to 2 February is 32 and is rejected.
             Dim dias As Integer = DateDiff(DateInterval.Day, dtValidade1.DateTime, dtValidade2.DateTime)
-            If dias > 31 Then
+            If dias > 30 Then
                 mensagem("Atenção!", "Período máximo de 30 dias quando utilizar a exibição do Vendedor.")
                 Return False
             End If
