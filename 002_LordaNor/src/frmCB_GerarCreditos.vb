@@ -92,6 +92,7 @@ Public Class frmCB_GerarCreditos
             cmbLoja.Enabled = False
             carregar_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carregar_dataset = False
         End Try
@@ -147,6 +148,7 @@ Public Class frmCB_GerarCreditos
             lblLimiteMaximo.Text = Format(wn_creditosextras, "n0")
             carregar_qtd_sms = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carregar_qtd_sms = False
         End Try
