@@ -661,7 +661,7 @@ Partial Class frmCB_Parametros
         Me.spdiasvencidoreativa.Properties.MaskSettings.Set("mask", "n0")
         Me.spdiasvencidoreativa.Properties.MaxLength = 3
         Me.spdiasvencidoreativa.Properties.MaxValue = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.spdiasvencidoreativa.Properties.MinValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spdiasvencidoreativa.Properties.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.spdiasvencidoreativa.Size = New System.Drawing.Size(133, 28)
         Me.spdiasvencidoreativa.TabIndex = 20
         '
