@@ -85,6 +85,7 @@ Partial Public Class frmCB_Parametros
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -137,6 +138,7 @@ Partial Public Class frmCB_Parametros
             CbwaBindingSource.DataSource = dsTabelas.Tables("cb_wa")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
