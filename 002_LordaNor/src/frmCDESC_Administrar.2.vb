@@ -57,7 +57,7 @@ Partial Public Class frmCDESC_Administrar
         dtValidade2.Enabled = False
         ' Default validity window is the emission window shifted one month ahead.
         dtValidade1.DateTime = dtEmissao1.DateTime.AddMonths(1)
-        dtValidade2.DateTime = dtEmissao2.DateTime.AddMonths(1)
+        dtValidade2.DateTime = ultimo_dia(dtValidade1.DateTime)
         optDias.EditValue = 1
         spDias.Enabled = True
         spDias.Value = 30
