@@ -26,9 +26,9 @@ Partial Public Class frmCDESC_Administrar
                 If optStatus.EditValue = 1 Then wstatus = cmbStatus.EditValue
                 buscar_cashback_filtros(0, optTipoData.EditValue, optEmissao.EditValue, dtEmissao1.DateTime, dtEmissao2.DateTime, optValidade.EditValue, dtValidade1.DateTime, dtValidade2.DateTime, winterval, wstatus, optComprasPeriodo.EditValue, dtCompras1.DateTime, dtCompras2.DateTime)
             Case 2
-                buscar_cashback_filtros(0, 1, 2, Today, Today, 2, Today, Today, spDiasLembrete.Value, 1, 2, Today, Today)
-            Case 3
                 buscar_cashback_filtros(0, 1, 2, Today, Today, 1, dtValidadeUltima1.DateTime, dtValidadeUltima2.DateTime, spDiasUltima.Value, 1, 2, Today, Today)
+            Case 3
+                buscar_cashback_filtros(0, 1, 2, Today, Today, 2, Today, Today, spDiasLembrete.Value, 1, 2, Today, Today)
             Case 4
                 ' The label is the only sign that a customer was picked. It is filled only on a
                 ' confirmed pick and cleared on every filter type change.
@@ -183,9 +183,11 @@ Partial Public Class frmCDESC_Administrar
         End If
         ' stCliente.codigo is shared with the customer filter search, which reads it when that
         ' search runs.
+        Dim wn_codigoanterior = stCliente.codigo
         stCliente.codigo = tbCash.Rows(wn_linhadev(GridView1))("cod_cliente")
         wc_nomeform = Me.Name
         frmFichaClienteCrediario.ShowDialog()
+        stCliente.codigo = wn_codigoanterior
     End Sub
 
     Private Sub cmdBarItem4_LinkClicked(sender As Object, e As ItemClickEventArgs) Handles cmdBarItem4.ItemClick
