@@ -100,6 +100,7 @@ Partial Public Class frmCDESC_GerarCupom
             fraGrupo2.Text = dsTabelas.Tables.Item("clientes_configura").Rows(0).Item("descricaogrupo2")
             Return True
         Catch ex As Exception
+            Call Rotinas.fechar_aguardando()
             Call Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -144,6 +145,7 @@ Partial Public Class frmCDESC_GerarCupom
             lblLimiteMaximo.Text = Format(wn_creditosextras, "n0")
             Return True
         Catch ex As Exception
+            Call Rotinas.fechar_aguardando()
             Call Rotinas.erro_comum(ex.Message)
             Return False
         End Try
