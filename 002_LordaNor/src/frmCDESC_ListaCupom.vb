@@ -67,6 +67,7 @@ Public Class frmCDESC_ListaCupom
             CbtipomensagemBindingSource.DataSource = dsTabelas.Tables("cb_tipomensagem")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
