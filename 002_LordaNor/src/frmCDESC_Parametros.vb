@@ -78,6 +78,7 @@ Public Class frmCDESC_Parametros
 
             Return True
         Catch eb As Exception
+            fechar_aguardando()
             erro_comum(eb.Message)
             Return False
         End Try
@@ -111,6 +112,11 @@ Public Class frmCDESC_Parametros
 
         If Me.calmaximo.Value > 100 Then
             mensagem("Atenção!", "% Máximo do Cupom não pode ser maior que 100%.")
+            Exit Sub
+        End If
+
+        If Me.calminimo.Value > Me.calmaximo.Value Then
+            mensagem("Atenção!", "% Mínimo do Cupom não pode ser maior que o % Máximo.")
             Exit Sub
         End If
 
