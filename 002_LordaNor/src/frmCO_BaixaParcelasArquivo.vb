@@ -107,6 +107,7 @@ Public Class frmCO_BaixaParcelasArquivo
 
             '---------------------------------------------------------------
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -210,11 +211,12 @@ Public Class frmCO_BaixaParcelasArquivo
 
         exibir_aguardando()
 
+        Dim meuArquivo As StreamReader = Nothing
         Try
             '---------------------------------------------
             'ler arquivo( LOTE )
             '---------------------------------------------
-            Dim meuArquivo As New StreamReader(wc_nomearquivo, Encoding.Default)
+            meuArquivo = New StreamReader(wc_nomearquivo, Encoding.Default)
             Do
                 wc_linha = meuArquivo.ReadLine
                 Dim wl_linhavalida As Boolean = True
@@ -246,6 +248,7 @@ Public Class frmCO_BaixaParcelasArquivo
 
             Return True
         Catch ex As Exception
+            If meuArquivo IsNot Nothing Then meuArquivo.Close()
             fechar_aguardando()
             erro_comum(ex.Message)
             Return False
@@ -465,7 +468,8 @@ Public Class frmCO_BaixaParcelasArquivo
             For wn_x = 0 To tbRetorno.Rows.Count - 1
                 For wn_p = 0 To tbParcelas.Rows.Count - 1
                     With tbParcelas.Rows(wn_p)
-                        If .Item("nparcela") = tbRetorno.Rows(wn_x)("nparcela") And
+                        If .Item("cod_statusauxiliar") <> 4 And
+                           .Item("nparcela") = tbRetorno.Rows(wn_x)("nparcela") And
                            .Item("NSU") = tbRetorno.Rows(wn_x)("NSU") Then
                             .Item("codigoparcela") = tbRetorno.Rows(wn_x)("codigoparcela")
                             .Item("cod_conta") = tbRetorno.Rows(wn_x)("cod_conta")
