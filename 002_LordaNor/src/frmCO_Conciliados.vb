@@ -77,6 +77,7 @@ Public Class frmCO_Conciliados
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -144,6 +145,7 @@ Public Class frmCO_Conciliados
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
 
