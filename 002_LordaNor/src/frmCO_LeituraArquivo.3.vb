@@ -50,6 +50,7 @@ Partial Public Class frmCO_LeituraArquivo
 
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -92,6 +93,7 @@ Partial Public Class frmCO_LeituraArquivo
         Catch ex As Exception
             Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -120,6 +122,7 @@ Partial Public Class frmCO_LeituraArquivo
         Catch ex As Exception
             Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
+            Return False
         End Try
         Return True
     End Function
