@@ -168,6 +168,7 @@ Partial Public Class frmCO_LeituraArquivo
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 Me.tbTransacao.Rows.Clear()
                 Me.tbParcelas.Rows.Clear()
+                Rotinas.fechar_aguardando()
                 Return False
             End If
             Me.tbArquivo.Rows.Add()
@@ -337,6 +338,7 @@ Partial Public Class frmCO_LeituraArquivo
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 Me.tbTransacao.Rows.Clear()
                 Me.tbParcelas.Rows.Clear()
+                Rotinas.fechar_aguardando()
                 Return False
             End If
             Me.tbArquivo.Rows.Add()
