@@ -22,8 +22,7 @@ Partial Public Class frmCO_LeituraArquivo
 
         Try
 
-            Dim sr As StreamReader
-            sr = New StreamReader(wc_nomearquivo)
+            Using sr As New StreamReader(wc_nomearquivo)
 
             Dim line As String
             Do
@@ -45,7 +44,7 @@ Partial Public Class frmCO_LeituraArquivo
                 End If
 
             Loop Until line Is Nothing
-            sr.Close()
+            End Using
 
             tbArquivo.Rows.Clear()
             tbTransacao.Rows.Clear()
@@ -84,6 +83,7 @@ Partial Public Class frmCO_LeituraArquivo
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
                 ler_arquivo_CIELO_TRANSACAO_V14 = False
+                Rotinas.fechar_aguardando()
                 Exit Function
             End If
 
@@ -127,8 +127,8 @@ Partial Public Class frmCO_LeituraArquivo
         Dim wn_vltransacao As Double = 0
         Dim wn_taxa As Double = 0
         Dim wn_vltaxa As Double = 0
-        Dim wn_soma As Single = 0
-        Dim wn_soma_taxa As Single = 0
+        Dim wn_soma As Double = 0
+        Dim wn_soma_taxa As Double = 0
         Dim wn_loja As Integer
         Dim wn_periodos As Integer
 
@@ -352,6 +352,7 @@ Partial Public Class frmCO_LeituraArquivo
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
                 ler_arquivo_CIELO_TRANSACAO_PIX_V14 = False
+                Rotinas.fechar_aguardando()
                 Exit Function
             End If
 
@@ -551,6 +552,7 @@ Partial Public Class frmCO_LeituraArquivo
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
                 ler_arquivo_CREDSYSTEM_TRANSACAO = False
+                Rotinas.fechar_aguardando()
                 Exit Function
             End If
 
