@@ -61,6 +61,7 @@ Public Class frmCO_NaoConciliados
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -198,6 +199,7 @@ Public Class frmCO_NaoConciliados
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
@@ -371,7 +373,7 @@ Public Class frmCO_NaoConciliados
         tbGrupo.Columns.Add("codigo", GetType(System.Int32))
 
         With GridView1
-            For i = 0 To GridView1.RowCount - 1 Step 1
+            For i = 0 To GridView1.DataRowCount - 1 Step 1
                 If .IsRowSelected(i) = True Then
                     ' The grid is grouped and sorted, so the visible handle i is not the table
                     ' index. GetDataSourceRowIndex maps it back to the matching row of

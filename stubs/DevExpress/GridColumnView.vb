@@ -330,6 +330,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(Linhas Is Nothing, 0, Linhas.Count)
             End Get
         End Property
+        ' No group rows are shown, so every row is a data row.
+        Public ReadOnly Property DataRowCount As Integer
+            Get
+                Return RowCount
+            End Get
+        End Property
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
         End Function
