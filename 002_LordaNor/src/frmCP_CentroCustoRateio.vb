@@ -191,8 +191,8 @@ Public Class frmCP_CentroCustoRateio
         Next
 
         ' Single accumulation of two-decimal shares rarely lands exactly on 100, so any total from
-        ' 99.99 to 100.99 is accepted. Three shares of 33.33 sum to 99.99 and pass.
-        If wn_total >= 99.99 And wn_total <= 100.99 Then wl_ret = True
+        ' 99.99 to 100.01 is accepted. Three shares of 33.33 sum to 99.99 and pass.
+        If wn_total >= 99.99 And wn_total <= 100.01 Then wl_ret = True
 
         Return wl_ret
 
@@ -288,12 +288,20 @@ Public Class frmCP_CentroCustoRateio
 
         Next
 
-        ' The rounding remainder goes entirely onto the first row in description order, even if
-        ' that center had no sales. For example, 33.33 × 3 = 99.99 adds 0.01 to row 0.
+        ' The rounding remainder goes entirely onto the row with the largest share (the first one
+        ' in description order on a tie). For example, 33.33 × 3 = 99.99 adds 0.01 to row 0.
         If wn_total <> 100 Then
 
+            Dim wn_linha As Integer = 0
+
+            For wn_ind = 1 To tbCCusto.Rows.Count - 1
+
+                If tbCCusto.Rows(wn_ind).Item("vlrateio") > tbCCusto.Rows(wn_linha).Item("vlrateio") Then wn_linha = wn_ind
+
+            Next
+
             wn_ajuste = (100 - wn_total)
-            tbCCusto.Rows(0).Item("vlrateio") += wn_ajuste
+            tbCCusto.Rows(wn_linha).Item("vlrateio") += wn_ajuste
 
             tbCCusto.AcceptChanges()
 
