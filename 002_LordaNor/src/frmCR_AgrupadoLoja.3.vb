@@ -49,7 +49,7 @@ Partial Public Class frmCR_AgrupadoLoja
             wn_meses_vendas = True
         End If
 
-        If dtInicio.DateTime.Month = dtFinal.DateTime.Month Then
+        If dtInicio.DateTime.Month = dtFinal.DateTime.Month And dtInicio.DateTime.Year = dtFinal.DateTime.Year Then
             wn_meses_vendas = True
         End If
 
