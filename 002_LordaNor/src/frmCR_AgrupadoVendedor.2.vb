@@ -427,10 +427,10 @@ Partial Public Class frmCR_AgrupadoVendedor
                 wn_pesosdomes = peso_dia(wd_inicio, wn_pesododia_trabalhado)
                 Dim wn_indice As Integer = 0
                 ' Adds the weight of each day from wd_inicio onward, one day per step, for
-                ' (Today.Day - wd_inicio.Day + 1) days. Starting on day 1 with today the 10th
-                ' weighs 10 days. If today's day of month is earlier than the start day, the loop
+                ' (wd_final.Day - wd_inicio.Day + 1) days. Starting on day 1 with the period ending
+                ' on the 10th weighs 10 days. If the end day is earlier than the start day, the loop
                 ' does not run and every period target below comes out as 0.
-                For wn_i = wd_inicio.Day To Date.Today.Day
+                For wn_i = wd_inicio.Day To wd_final.Day
                     wn_pesodomes_parcial += peso_dia(wd_inicio.AddDays(wn_indice), wn_pesododia_trabalhado)
                     wn_indice += 1
                 Next
