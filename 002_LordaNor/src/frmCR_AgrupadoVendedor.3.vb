@@ -182,7 +182,7 @@ Partial Public Class frmCR_AgrupadoVendedor
                             Me.percentualMeta = 0
                         Case DevExpress.Data.CustomSummaryProcess.Calculate
                             If Me.GridView1.Columns("meta").SummaryItem.SummaryValue <> 0 Then
-                                Me.percentualMeta = ((100 * Me.GridView1.Columns("valor_total").SummaryItem.SummaryValue / Me.GridView1.Columns("meta").SummaryItem.SummaryValue) * 100)
+                                Me.percentualMeta = ((Me.GridView1.Columns("valor_total").SummaryItem.SummaryValue / Me.GridView1.Columns("meta").SummaryItem.SummaryValue) * 100)
                             End If
                         Case DevExpress.Data.CustomSummaryProcess.Finalize
                             e.TotalValue = Me.percentualMeta
