@@ -306,8 +306,8 @@ Partial Class frmCR_ComprasCategoria
         Me.GridColumn6.OptionsColumn.AllowEdit = False
         Me.GridColumn6.OptionsColumn.AllowFocus = False
         Me.GridColumn6.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
-        Me.GridColumn6.UnboundExpression = "Iif(IsNull([dtrecebeult]), 0 , GetYear([dtrecebeult]))"
-        Me.GridColumn6.UnboundType = DevExpress.Data.UnboundColumnType.Integer
+        Me.GridColumn6.UnboundExpression = ""
+        Me.GridColumn6.UnboundType = DevExpress.Data.UnboundColumnType.Bound
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 1
         Me.GridColumn6.Width = 49
