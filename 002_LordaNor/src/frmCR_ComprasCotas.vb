@@ -201,7 +201,7 @@ Public Class frmCR_ComprasCotas
 
     End Function
 
-    Public Function retorna_cota(wn_comprador As Int32) As Single
+    Public Function retorna_cota(wn_comprador As Int32) As Double
         Dim Wldbl_retorno As Double = 0
         Dim ctx As Int32
         ' The first "cotas" row for the buyer wins. A buyer with no row gets 0.
@@ -216,7 +216,7 @@ Public Class frmCR_ComprasCotas
         Return Wldbl_retorno
     End Function
 
-    Public Function retorna_somapedidos(wn_comprador As Int32) As Single
+    Public Function retorna_somapedidos(wn_comprador As Int32) As Double
         Dim Wldbl_retorno As Double = 0
         Dim ctx As Int32
         For ctx = 0 To ds.Tables("pedidos").Rows.Count - 1
