@@ -116,7 +116,7 @@ Public Class frmCR_ComprasGraficoDetalhe
                 ' Each sale total becomes a share of the month's quota: the percent is rounded to
                 ' two places first, so with sales 2,500 of 10,000 (25.00%) and a quota of 80,000
                 ' the row gets 20,000.00, and the shares may not add up exactly to the quota.
-                wp = Math.Round((.Item("valor_total") * 100) / wn, 2)
+                If wn <> 0 Then wp = Math.Round((.Item("valor_total") * 100) / wn, 2) Else wp = 0
                 wp = (wr * wp) / 100
                 ' This overwrites the sales total with the suggested amount; the sum loop above
                 ' must run before it, and the later loop copies this value into venda1.
