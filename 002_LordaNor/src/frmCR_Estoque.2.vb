@@ -141,6 +141,7 @@ Partial Public Class frmCR_Estoque
 
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
