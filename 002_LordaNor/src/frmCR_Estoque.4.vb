@@ -376,6 +376,7 @@ Partial Public Class frmCR_Estoque
                 With tbestoque_por_marca.Rows(wn_linhagrid)
                     .Item("unb_qtdreceber") = 0
                     .Item("unb_precovenda") = 0
+                    .Item("unb_datareceber") = DBNull.Value
                 End With
             Next
 
