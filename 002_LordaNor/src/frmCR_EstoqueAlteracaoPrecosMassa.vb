@@ -304,14 +304,14 @@ Public Class frmCR_EstoqueAlteracaoPrecosMassa
 
                     ' Applies the new price to the stock screen. Setting unb_novoprecovenda to 0
                     ' stops the row from being picked up again as a pending change.
-                    For i = 0 To tbAltera.Rows.Count - 1
+                    For i = 0 To tbPrecoNovo.Rows.Count - 1
 
                         For x As Integer = 0 To frmCR_Estoque.tbestoque_por_marca.Rows.Count - 1
 
                             With frmCR_Estoque.tbestoque_por_marca.Rows(x)
 
-                                If tbAltera.Rows(i).Item("codigo_modelocor") = .Item("codigo_modelocor") Then
-                                    .Item("precovenda") = tbAltera.Rows(i).Item("unb_novoprecovenda")
+                                If tbPrecoNovo.Rows(i).Item("codigo") = .Item("codigo_modelocor") Then
+                                    .Item("precovenda") = tbPrecoNovo.Rows(i).Item("precovenda")
                                     .Item("unb_novoprecovenda") = 0
                                     ' Only the first row with a matching codigo_modelocor is
                                     ' updated.
