@@ -225,22 +225,24 @@ Public Class frmCR_EstoqueDetalhado
 
             Call Rotinas.exibir_aguardando()
 
+            Dim tbconsulta As DataTable
             If wc_tipoacesso = "D" Then
-                tbestoque_por_marca = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tbtabelas, tbcampos, tbwhere, tbjoin, tborder, tbgroup)
+                tbconsulta = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tbtabelas, tbcampos, tbwhere, tbjoin, tborder, tbgroup)
             Else
                 Dim cliente As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient()
                 cliente = Rotinas.criar_obj_web(5)
-                tbestoque_por_marca = cliente.select_tabelas_padrao_unica(wn_wregcliente, tbtabelas, tbcampos, tbwhere, tbjoin, tborder, tbgroup)
+                tbconsulta = cliente.select_tabelas_padrao_unica(wn_wregcliente, tbtabelas, tbcampos, tbwhere, tbjoin, tborder, tbgroup)
             End If
 
             Call Rotinas.fechar_aguardando()
 
             'se alguma tabela estiver vazia provavelmente deu erro
-            If Rotinas.tb_Vazia(tbestoque_por_marca) Then
+            If Rotinas.tb_Vazia(tbconsulta) Then
                 Call Rotinas.erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
 
+            tbestoque_por_marca = tbconsulta
 
             EstoquedetalhadopormarcaBindingSource.DataSource = tbestoque_por_marca
 
