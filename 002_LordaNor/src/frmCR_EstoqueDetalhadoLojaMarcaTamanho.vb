@@ -98,6 +98,7 @@ Public Class frmCR_EstoqueDetalhadoLojaMarcaTamanho
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
