@@ -236,8 +236,9 @@ Public Class frmCR_EstoqueEstatisticasGrupo
 
         Try
             exibir_aguardando()
+            Dim tbConsultaEstoque As New DataTable
             If wc_tipoacesso = "D" Then
-                tbEstoque_detalhado = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tbTabelasSelectdaConsulta, tbCamposSelectdaConsulta, tbWhereSelectdaConsulta, tbJoinSelectdaConsulta, tbOrderSelectdaConsulta, tbGroupSelectdaConsulta)
+                tbConsultaEstoque = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tbTabelasSelectdaConsulta, tbCamposSelectdaConsulta, tbWhereSelectdaConsulta, tbJoinSelectdaConsulta, tbOrderSelectdaConsulta, tbGroupSelectdaConsulta)
             Else
                 'declara webservice
                 Dim wskCR As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
@@ -246,16 +247,17 @@ Public Class frmCR_EstoqueEstatisticasGrupo
                 wskCR = criar_obj_web(0)
 
                 'faz chamada
-                tbEstoque_detalhado = wskCR.select_tabelas_padrao_unica(wn_wregcliente, tbTabelasSelectdaConsulta, tbCamposSelectdaConsulta, tbWhereSelectdaConsulta, tbJoinSelectdaConsulta, tbOrderSelectdaConsulta, tbGroupSelectdaConsulta)
+                tbConsultaEstoque = wskCR.select_tabelas_padrao_unica(wn_wregcliente, tbTabelasSelectdaConsulta, tbCamposSelectdaConsulta, tbWhereSelectdaConsulta, tbJoinSelectdaConsulta, tbOrderSelectdaConsulta, tbGroupSelectdaConsulta)
             End If
             fechar_aguardando()
 
             ' On an empty result the grid keeps whatever it showed before.
-            If tb_Vazia(tbEstoque_detalhado) = True Then
+            If tb_Vazia(tbConsultaEstoque) = True Then
                 erro_comum("Não foi possível processar consulta.")
 
                 Exit Sub
             End If
+            tbEstoque_detalhado = tbConsultaEstoque
 
             ' The stock rows are reloaded here, so sales must be pulled again after each Filtrar
             ' to refill unb_qtdevenda.
