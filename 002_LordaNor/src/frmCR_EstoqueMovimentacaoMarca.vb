@@ -61,6 +61,7 @@ Public Class frmCR_EstoqueMovimentacaoMarca
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
