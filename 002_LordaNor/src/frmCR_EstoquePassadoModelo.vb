@@ -87,6 +87,7 @@ Public Class frmCR_EstoquePassadoModelo
             carregar_dataset = True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carregar_dataset = False
         End Try
