@@ -303,12 +303,10 @@ Partial Public Class frmCR_EstoqueVendaPedido
     End Sub
 
     Private Sub optModelo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optModelo.SelectedIndexChanged
-        ' Switching to option 1 discards any earlier pick, so the user has to choose a model again
-        ' through the group button.
-        If optModelo.EditValue = 1 Then
-            wn_codigomodelo = 0
-            lblModelo.Text = ""
-        End If
+        ' Switching either way discards any earlier pick: option 1 needs a model chosen again
+        ' through the group button, and option 2 sends no model to the query.
+        wn_codigomodelo = 0
+        lblModelo.Text = ""
     End Sub
 
     Public Function ordenar_colunas() As Boolean
