@@ -252,7 +252,9 @@ Partial Public Class frmCR_EstoqueVendas
 
             ' Must run before the grid is bound and before the first row is read, so both see the
             ' computed columns and the pruned rows.
-            atualizar_vendas(wd_inicio, wd_final)
+            If atualizar_vendas(wd_inicio, wd_final) = False Then
+                Return False
+            End If
 
             EstoquegeralnovoBindingSource.DataSource = dsConsulta.Tables("estoque")
             ' The store detail follows the first remaining product. It is skipped when nothing is
@@ -285,7 +287,7 @@ Partial Public Class frmCR_EstoqueVendas
             exibir_aguardando()
 
             Dim wn_difdias As Integer
-            wn_difdias = DateDiff(DateInterval.Day, wd_dtinicio, wd_dtfinal)
+            wn_difdias = DateDiff(DateInterval.Day, wd_dtinicio, wd_dtfinal) + 1
 
             ' Walks the rows backwards because rows may be deleted inside the loop, so the rows
             ' still to visit keep their indexes.
@@ -302,8 +304,8 @@ Partial Public Class frmCR_EstoqueVendas
                             .Item("unb_qtdevenda") = dsConsulta.Tables("vendas").Rows(wi2).Item("total_venda")
                             If .Item("unb_qtdevenda") > 0 Then
                                 ' Daily rate is sales divided by the day span, and days to run out
-                                ' is stock divided by that rate. For 1st to 31st the span is 30,
-                                ' so 60 sold gives 2 per day, and stock of 50 gives 25 days.
+                                ' is stock divided by that rate. For 1st to 31st the span is 31,
+                                ' so 62 sold gives 2 per day, and stock of 50 gives 25 days.
                                 Dim wn_data As Single = .Item("unb_qtdevenda") / wn_difdias
                                 wn_data = .Item("total_estoque") / wn_data
                                 .Item("unb_diasesgotar") = Math.Round(wn_data, 0)
@@ -329,6 +331,7 @@ Partial Public Class frmCR_EstoqueVendas
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
