@@ -71,6 +71,7 @@ Public Class frmCR_EstoqueVendasCascata
                 Return True
             End If
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -209,6 +210,7 @@ Public Class frmCR_EstoqueVendasCascata
         tabelas_SELECT_inserirtabela(tabelas, "venda_item", "venda_item", 0)
 
         tabelas_SELECT_inserircampos(campos, "venda_item", "modelo.cod_grupo as codigo_pai")
+        tabelas_SELECT_inserircampos(campos, "venda_item", "grupo.descricao")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde) as qtdvendas")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde * venda_item.precoliquido) as valorvendas")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde * venda_item.precocusto) as custovendas")
@@ -217,6 +219,7 @@ Public Class frmCR_EstoqueVendasCascata
         tabelas_SELECT_inserirjoin(join, "venda_item", "inner join produto on venda_item.cod_produto=produto.codigo")
         tabelas_SELECT_inserirjoin(join, "venda_item", "inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo")
         tabelas_SELECT_inserirjoin(join, "venda_item", "inner join modelo on modelo_cor.cod_modelo=modelo.codigo")
+        tabelas_SELECT_inserirjoin(join, "venda_item", "left join grupo on modelo.cod_grupo=grupo.codigo")
 
         ' Both ends of the period are inclusive.
         tabelas_SELECT_inserirwhere(where, "venda_item", "venda_cabec.dtvenda", "Date", 0, wd_inicio, "", 0, False, ">=")
@@ -231,12 +234,14 @@ Public Class frmCR_EstoqueVendasCascata
         End If
 
         tabelas_SELECT_inserirgroup(group, "venda_item", "modelo.cod_grupo")
+        tabelas_SELECT_inserirgroup(group, "venda_item", "grupo.descricao")
 
         '_________ FILHA _______________________
 
         tabelas_SELECT_inserirtabela(tabelas, "venda_item", "venda_item_filho", 0)
 
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "modelo.cod_grupo as codigo_filho")
+        tabelas_SELECT_inserircampos(campos, "venda_item_filho", "grupo.descricao")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "loja.codigo as cod_loja")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "sum(venda_item.qtde) as qtdvendas")
@@ -247,6 +252,7 @@ Public Class frmCR_EstoqueVendasCascata
         tabelas_SELECT_inserirjoin(join, "venda_item_filho", "inner join produto on venda_item.cod_produto=produto.codigo")
         tabelas_SELECT_inserirjoin(join, "venda_item_filho", "inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo")
         tabelas_SELECT_inserirjoin(join, "venda_item_filho", "inner join modelo on modelo_cor.cod_modelo=modelo.codigo")
+        tabelas_SELECT_inserirjoin(join, "venda_item_filho", "left join grupo on modelo.cod_grupo=grupo.codigo")
         tabelas_SELECT_inserirjoin(join, "venda_item_filho", "inner join loja on venda_cabec.cod_loja=loja.codigo")
 
         tabelas_SELECT_inserirwhere(where, "venda_item_filho", "venda_cabec.dtvenda", "Date", 0, wd_inicio, "", 0, False, ">=")
@@ -261,6 +267,7 @@ Public Class frmCR_EstoqueVendasCascata
         End If
 
         tabelas_SELECT_inserirgroup(group, "venda_item_filho", "modelo.cod_grupo")
+        tabelas_SELECT_inserirgroup(group, "venda_item_filho", "grupo.descricao")
         tabelas_SELECT_inserirgroup(group, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserirgroup(group, "venda_item_filho", "loja.codigo")
 
@@ -405,8 +412,9 @@ Public Class frmCR_EstoqueVendasCascata
                     .Item(wc_codcabec) = dsGrupo.Tables(wc_tbfilho).Rows(wn_pos1).Item(wc_coddetalhe)
                     If wl_inserirloja = True Then
                         .Item("cod_loja") = dsGrupo.Tables(wc_tbfilho).Rows(wn_pos1).Item("cod_loja")
+                        .Item("fantasia") = dsGrupo.Tables(wc_tbfilho).Rows(wn_pos1).Item("fantasia")
                     End If
-                    .Item("descricao") = 0
+                    .Item("descricao") = dsGrupo.Tables(wc_tbfilho).Rows(wn_pos1).Item("descricao")
                     .Item("qtdestoque") = 0
                     .Item("custoestoque") = 0
                 End With
