@@ -107,6 +107,7 @@ Public Class frmCR_EstoqueVendasCascata2
 
         tabelas_SELECT_inserirtabela(tabelas, "venda_item", "venda_item", 0)
         tabelas_SELECT_inserircampos(campos, "venda_item", "modelo.cod_categoria as codigo_pai")
+        tabelas_SELECT_inserircampos(campos, "venda_item", "categoria.descricao")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde) as qtdvendas")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde * venda_item.precoliquido) as valorvendas")
         tabelas_SELECT_inserircampos(campos, "venda_item", "sum(venda_item.qtde * venda_item.precocusto) as custovendas")
@@ -114,6 +115,7 @@ Public Class frmCR_EstoqueVendasCascata2
         tabelas_SELECT_inserirjoin(joins, "venda_item", "inner join produto on venda_item.cod_produto=produto.codigo")
         tabelas_SELECT_inserirjoin(joins, "venda_item", "inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo")
         tabelas_SELECT_inserirjoin(joins, "venda_item", "inner join modelo on modelo_cor.cod_modelo=modelo.codigo")
+        tabelas_SELECT_inserirjoin(joins, "venda_item", "left join categoria on modelo.cod_categoria=categoria.codigo")
         ' Both bounds are inclusive. The stock queries carry no date condition, so stock is not
         ' limited to the date range while sales are.
         tabelas_SELECT_inserirwhere(wheres, "venda_item", "venda_cabec.dtvenda", "Date", 0, wd_datainicio, "", 0, False, ">=")
@@ -126,9 +128,11 @@ Public Class frmCR_EstoqueVendasCascata2
             tabelas_SELECT_inserirwhere(wheres, "venda_item", "modelo.cod_genero", "Int", wn_genero, Today, "", 0, False, "=")
         End If
         tabelas_SELECT_inserirgroup(groups, "venda_item", "modelo.cod_categoria")
+        tabelas_SELECT_inserirgroup(groups, "venda_item", "categoria.descricao")
 
         tabelas_SELECT_inserirtabela(tabelas, "venda_item", "venda_item_filho", 0)
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "modelo.cod_categoria as codigo_filho")
+        tabelas_SELECT_inserircampos(campos, "venda_item_filho", "categoria.descricao")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "loja.codigo as cod_loja")
         tabelas_SELECT_inserircampos(campos, "venda_item_filho", "sum(venda_item.qtde) as qtdvendas")
@@ -138,6 +142,7 @@ Public Class frmCR_EstoqueVendasCascata2
         tabelas_SELECT_inserirjoin(joins, "venda_item_filho", "inner join produto on venda_item.cod_produto=produto.codigo")
         tabelas_SELECT_inserirjoin(joins, "venda_item_filho", "inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo")
         tabelas_SELECT_inserirjoin(joins, "venda_item_filho", "inner join modelo on modelo_cor.cod_modelo=modelo.codigo")
+        tabelas_SELECT_inserirjoin(joins, "venda_item_filho", "left join categoria on modelo.cod_categoria=categoria.codigo")
         tabelas_SELECT_inserirjoin(joins, "venda_item_filho", "inner join loja on venda_cabec.cod_loja=loja.codigo")
         tabelas_SELECT_inserirwhere(wheres, "venda_item_filho", "venda_cabec.dtvenda", "Date", 0, wd_datainicio, "", 0, False, ">=")
         tabelas_SELECT_inserirwhere(wheres, "venda_item_filho", "venda_cabec.dtvenda", "Date", 0, wd_datafinal, "", 0, False, "<=")
@@ -149,6 +154,7 @@ Public Class frmCR_EstoqueVendasCascata2
             tabelas_SELECT_inserirwhere(wheres, "venda_item_filho", "modelo.cod_genero", "Int", wn_genero, Today, "", 0, False, "=")
         End If
         tabelas_SELECT_inserirgroup(groups, "venda_item_filho", "modelo.cod_categoria")
+        tabelas_SELECT_inserirgroup(groups, "venda_item_filho", "categoria.descricao")
         tabelas_SELECT_inserirgroup(groups, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserirgroup(groups, "venda_item_filho", "loja.codigo")
 
@@ -312,10 +318,10 @@ Public Class frmCR_EstoqueVendasCascata2
                 dr1(wc_codcabec) = dsGrupo.Tables(wc_tbfilho).Rows(wn)(wc_coddetalhe)
                 If wl_inserirloja Then
                     dr1("cod_loja") = dsGrupo.Tables(wc_tbfilho).Rows(wn)("cod_loja")
+                    dr1("fantasia") = dsGrupo.Tables(wc_tbfilho).Rows(wn)("fantasia")
                 End If
-                ' The sales queries return no category description, so rows created here show 0 in
-                ' that column.
-                dr1("descricao") = 0
+                ' A category that has sales but no stock row takes its description from the sales row.
+                dr1("descricao") = dsGrupo.Tables(wc_tbfilho).Rows(wn)("descricao")
 
                 dr1("qtdestoque") = 0
                 dr1("custoestoque") = 0
