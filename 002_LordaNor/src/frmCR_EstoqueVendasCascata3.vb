@@ -132,9 +132,10 @@ Public Class frmCR_EstoqueVendasCascata3
         'consulta das vendas por modelo cabec
         tabelas_SELECT_inserirtabela(dbTabelas, "venda_item", "venda_item", 0)
 
-        ' The sales queries do not select modelo.descricao. Rows created from them get their
-        ' description from incluir_vendas_no_estoque.
+        ' The sales queries select modelo.descricao, so rows that incluir_vendas_no_estoque
+        ' creates from them carry the model description.
         tabelas_SELECT_inserircampos(dbCampos, "venda_item", "modelo.codigo as codigo_pai")
+        tabelas_SELECT_inserircampos(dbCampos, "venda_item", "modelo.descricao")
         tabelas_SELECT_inserircampos(dbCampos, "venda_item", "modelo.cod_marca")
         tabelas_SELECT_inserircampos(dbCampos, "venda_item", "modelo.cod_genero")
         tabelas_SELECT_inserircampos(dbCampos, "venda_item", "modelo.cod_subcategoria")
@@ -161,6 +162,7 @@ Public Class frmCR_EstoqueVendasCascata3
         End If
 
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item", "modelo.codigo")
+        tabelas_SELECT_inserirgroup(dbGroup, "venda_item", "modelo.descricao")
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item", "modelo.cod_marca")
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item", "modelo.cod_genero")
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item", "modelo.cod_subcategoria")
@@ -169,6 +171,7 @@ Public Class frmCR_EstoqueVendasCascata3
         tabelas_SELECT_inserirtabela(dbTabelas, "venda_item", "venda_item_filho", 0)
 
         tabelas_SELECT_inserircampos(dbCampos, "venda_item_filho", "modelo.codigo as codigo_filho")
+        tabelas_SELECT_inserircampos(dbCampos, "venda_item_filho", "modelo.descricao")
         tabelas_SELECT_inserircampos(dbCampos, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserircampos(dbCampos, "venda_item_filho", "loja.codigo as cod_loja")
 
@@ -194,6 +197,7 @@ Public Class frmCR_EstoqueVendasCascata3
         End If
 
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item_filho", "modelo.codigo")
+        tabelas_SELECT_inserirgroup(dbGroup, "venda_item_filho", "modelo.descricao")
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item_filho", "loja.fantasia")
         tabelas_SELECT_inserirgroup(dbGroup, "venda_item_filho", "loja.codigo")
 
@@ -324,15 +328,16 @@ Public Class frmCR_EstoqueVendasCascata3
                     ' for the brand, gender, subcategory and collection columns.
                     If wl_inserirloja = True Then
                         .Item("cod_loja") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("cod_loja")
+                        .Item("fantasia") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("fantasia")
                     Else
                         .Item("cod_marca") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("cod_marca")
                         .Item("cod_genero") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("cod_genero")
                         .Item("cod_subcategoria") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("cod_subcategoria")
                         .Item("cod_colecao") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("cod_colecao")
                     End If
-                    ' The sales tables have no descricao, so a model that has sales but no stock
-                    ' row gets 0 as its description.
-                    .Item("descricao") = 0
+                    ' A model that has sales but no stock row takes its description from the
+                    ' sales row.
+                    .Item("descricao") = dsGrupo.Tables(wc_tbfilho).Rows(pos1)("descricao")
                     .Item("qtdestoque") = 0
                     .Item("custoestoque") = 0
                 End With
