@@ -48,6 +48,7 @@ Public Class frmCR_EstoqueVendasCascata4
         ' Load disposes the form when loading fails, so it never shows a partial grid.
         If criar_estoque() = False Then
             Me.Dispose()
+            Exit Sub
         End If
         ' The grid is grouped by color (GroupCount 1 on colcor_aux), and all groups open expanded.
         GridView1.ExpandAllGroups()
