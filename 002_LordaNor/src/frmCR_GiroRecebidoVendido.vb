@@ -4,6 +4,8 @@ Imports DevExpress.XtraNavBar
 
 Public Class frmCR_GiroRecebidoVendido
     Private tbgiro_recebido_vendido As New DataTable
+    Private dtConsultaInicio As Date
+    Private dtConsultaFinal As Date
 
     Private Sub frmCR_GiroRecebidoVendido_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The form Name is the key for loading, saving and deleting the layout, so renaming the
@@ -15,6 +17,8 @@ Public Class frmCR_GiroRecebidoVendido
     
         dtInicio.DateTime = primeiro_dia(Today)
         dtFinal.DateTime = ultimo_dia(Today)
+        dtConsultaInicio = dtInicio.DateTime
+        dtConsultaFinal = dtFinal.DateTime
     End Sub
   
     Private Sub GroupControl1_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl1.CustomButtonClick
@@ -58,9 +62,12 @@ Public Class frmCR_GiroRecebidoVendido
             End If
             ' Close the wait indicator before any message box is shown; the Catch closes it too.
             fechar_aguardando()
+            dtConsultaInicio = lndtinicio
+            dtConsultaFinal = lndtfinal
 
             ' An empty result counts as a failed query.
             If tb_Vazia(tbgiro_recebido_vendido) Then
+                GirorecebidovendidoBindingSource.DataSource = tbgiro_recebido_vendido
                 erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
@@ -128,10 +135,10 @@ Public Class frmCR_GiroRecebidoVendido
     End Sub
 
     Private Sub navImprimir_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles navImprimir.LinkClicked
-        ' The title uses whatever dates are in the editors now, which may differ from the last
-        ' filtered range.
+        ' The title uses the dates of the last query, which may differ from the dates in the
+        ' editors now.
         Call ImpressaoDev.botao_imprimir(GridControl1, GridView1, _
-                                    "Giro do Período " & format_data(dtInicio.DateTime) & " até " & format_data(dtFinal.DateTime), True)
+                                    "Giro do Período " & format_data(dtConsultaInicio) & " até " & format_data(dtConsultaFinal), True)
 
     End Sub
 
