@@ -179,28 +179,6 @@ Partial Public Class frmCR_MelhoresModelos
                 Exit Sub
             End If
 
-            ' Average cost is total cost over total quantity, for example 1200 / 40 = 30,00. A
-            ' zero quantity shows 0,00 instead of dividing.
-            If Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue = 0 Then
-                Me.lblMediaCusto.Text = "0,00"
-            Else
-                Me.lblMediaCusto.Text = Format(Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue / Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue, "n2")
-            End If
-            If Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue = 0 Then
-                Me.lblMediaVenda.Text = "0,00"
-            Else
-                Me.lblMediaVenda.Text = Format(Me.GridView1.Columns("total_venda").SummaryItem.SummaryValue / Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue, "n2")
-            End If
-
-            ' Markup is sale total over cost total, for example 1800 / 1200 = 1,50. A zero cost
-            ' shows 0,00.
-            If Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue = 0 Then
-                Me.lblMarkupMedio.Text = "0,00"
-            Else
-                Me.lblMarkupMedio.Text = Format(Me.GridView1.Columns("total_venda").SummaryItem.SummaryValue / Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue, "n2")
-            End If
-
-
             Select Case Me.RadioGroup2.EditValue
                 Case 1 ' Quantidade
                     wl_coragrupada = False
@@ -255,6 +233,27 @@ Partial Public Class frmCR_MelhoresModelos
             tbMelhores_modelos.AcceptChanges()
 
             MelhoresmodelosBindingSource.DataSource = tbMelhores_modelos
+
+            ' Average cost is total cost over total quantity, for example 1200 / 40 = 30,00. A
+            ' zero quantity shows 0,00 instead of dividing.
+            If Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue = 0 Then
+                Me.lblMediaCusto.Text = "0,00"
+            Else
+                Me.lblMediaCusto.Text = Format(Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue / Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue, "n2")
+            End If
+            If Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue = 0 Then
+                Me.lblMediaVenda.Text = "0,00"
+            Else
+                Me.lblMediaVenda.Text = Format(Me.GridView1.Columns("total_venda").SummaryItem.SummaryValue / Me.GridView1.Columns("total_qtde").SummaryItem.SummaryValue, "n2")
+            End If
+
+            ' Markup is sale total over cost total, for example 1800 / 1200 = 1,50. A zero cost
+            ' shows 0,00.
+            If Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue = 0 Then
+                Me.lblMarkupMedio.Text = "0,00"
+            Else
+                Me.lblMarkupMedio.Text = Format(Me.GridView1.Columns("total_venda").SummaryItem.SummaryValue / Me.GridView1.Columns("total_custo").SummaryItem.SummaryValue, "n2")
+            End If
 
             ' Settings are saved only after a successful query, in the field order read back at
             ' load.
