@@ -135,6 +135,7 @@ Public Class frmCR_ModeloCorGeral
         Call tabelas_SELECT_inserirorder(stSELECTord, "modelo_cor", "modelo.descricao")
         Call tabelas_SELECT_inserirorder(stSELECTord, "modelo_cor", "grupo.descricao")
         Call tabelas_SELECT_inserirorder(stSELECTord, "modelo_cor", "genero.descricao")
+        Dim tbAnterior As DataTable = tbModelo_cor_geral
         Try
             Call exibir_aguardando()
             If wc_tipoacesso = "D" Then
@@ -147,6 +148,7 @@ Public Class frmCR_ModeloCorGeral
             Call fechar_aguardando()
             ' An empty result is reported as an error, and the grid binding is not replaced.
             If tb_Vazia(tbModelo_cor_geral) Then
+                tbModelo_cor_geral = tbAnterior
                 erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
