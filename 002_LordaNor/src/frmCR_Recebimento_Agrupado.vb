@@ -225,14 +225,14 @@ Public Class frmCR_Recebimento_Agrupado
                 tbRecebimento_agrupado = obj.select_tabelas_padrao_unica(wn_wregcliente, tbTabelas, tbCampos, tbWhere, tbJoin, tbOrder, tbGroup)
             End If
             fechar_aguardando()
+            RecebimentoagrupadoBindingSource.DataSource = tbRecebimento_agrupado
 
-            ' On an empty result the grid keeps the previous query's rows, because the DataSource
-            ' is left unchanged.
+            ' On an empty result the grid is bound to the empty table, so it no longer shows the
+            ' previous query's rows.
             If tb_Vazia(tbRecebimento_agrupado) = True Then
                 erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
-            RecebimentoagrupadoBindingSource.DataSource = tbRecebimento_agrupado
 
         Catch ex As Exception
             fechar_aguardando()
@@ -301,7 +301,7 @@ Public Class frmCR_Recebimento_Agrupado
             End If
         Next
 
-        frmNFE_Nota.tbListaTransferencia.AcceptChanges()
+        frmNFE_Nota.tbListaRecebimento.AcceptChanges()
 
         ' Disposing closes the form. The chosen receipt codes stay in
         ' frmNFE_Nota.tbListaRecebimento.
