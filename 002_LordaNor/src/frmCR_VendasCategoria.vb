@@ -8,6 +8,7 @@ Public Class frmCR_VendasCategoria
     Dim tbVendas_categoria As New DataTable
     Dim tbEstoque_categoria As New DataTable
     Dim tbLoja_resumo As New DataTable
+    Dim wc_titulo_impressao As String = ""
 
     Public wn_aux_modalidade, wn_aux_tipo, wn_aux_grafico As Integer
     Public wn_aux_inicio, wn_aux_final As Date
@@ -104,6 +105,7 @@ Public Class frmCR_VendasCategoria
         ' Clears the chart rows before the store checks, so a rejected request still leaves the
         ' grid and chart empty.
         DsCR.grafico_loja.Rows.Clear()
+        wc_titulo_impressao = ""
         If RadioGroup1.EditValue = 1 Then
             ChartControl1.Series.Item(0).Visible = True
             ChartControl1.Series.Item(1).Visible = True
@@ -193,6 +195,7 @@ Public Class frmCR_VendasCategoria
                 bNaoencontrou = True
             Else
                 popular_grafico()
+                wc_titulo_impressao = ChartControl1.Titles.Item(0).Text & " - Período de " & format_data(dAuxinicio) & " até " & format_data(dAuxfinal)
             End If
             fechar_aguardando()
             If bNaoencontrou = True Then
@@ -337,8 +340,11 @@ Public Class frmCR_VendasCategoria
 
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
         navLista.Caption = "Ocultar Lista"
+        SplitContainerControl1.SplitterPosition = 560
         GridControl1.Visible = True
-        botao_imprimir(GridControl1, GridView1, ChartControl1.Titles.Item(0).Text & " - Período de " & format_data(dtInicio.DateTime) & " até " & format_data(dtFinal.DateTime), False)
+        Dim wc_titulo As String = wc_titulo_impressao
+        If wc_titulo = "" Then wc_titulo = ChartControl1.Titles.Item(0).Text & " - Período de " & format_data(dtInicio.DateTime) & " até " & format_data(dtFinal.DateTime)
+        botao_imprimir(GridControl1, GridView1, wc_titulo, False)
     End Sub
     Private Sub navImprimirGrafico_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimirGrafico.LinkClicked
         Dim aux_texto As String = ""
