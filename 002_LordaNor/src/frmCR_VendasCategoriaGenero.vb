@@ -145,7 +145,7 @@ Public Class frmCR_VendasCategoriaGenero
         ' Types other than 1 and 2 leave the sales query unordered.
         Select Case frmCR_VendasCategoria.wn_aux_tipo
             Case 1
-                Rotinas.tabelas_SELECT_inserirorder(order, "tbVendas_categoria", "sum(venda_item.precoliquido) desc")
+                Rotinas.tabelas_SELECT_inserirorder(order, "tbVendas_categoria", "sum(venda_item.qtde * venda_item.precoliquido) desc")
             Case 2
                 Rotinas.tabelas_SELECT_inserirorder(order, "tbVendas_categoria", "sum(venda_item.qtde) desc")
         End Select
