@@ -66,6 +66,7 @@ Public Class frmCR_VendasDetalhadas
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -268,10 +269,8 @@ Public Class frmCR_VendasDetalhadas
 
 
     Private Sub optModelo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optModelo.SelectedIndexChanged
-        If optModelo.EditValue = 1 Then
-            wn_codigomodelo = 0
-            lblModelo.Text = ""
-        End If
+        wn_codigomodelo = 0
+        lblModelo.Text = ""
     End Sub
 
     Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
