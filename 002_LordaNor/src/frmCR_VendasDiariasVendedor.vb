@@ -337,7 +337,7 @@ Public Class frmCR_VendasDiariasVendedor
         For i = 0 To tbControleData.Rows.Count - 1
             With tbControleData.Rows(i)
                 'se achou retorna o índice
-                If .Item("data") = wd_data Then
+                If CDate(.Item("data")).Date = wd_data.Date Then
                     Return .Item("indice")
                 End If
             End With
