@@ -42,19 +42,22 @@ Public Class frmCR_VendasEstoque_Genero
     End Function
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
-        Filtrar_Consulta()
+        If Not Filtrar_Consulta() Then
+            fraGenero.Visible = False
+            Exit Sub
+        End If
         fraGeneroVendaGeral.Text = "Vendas " & Trim(LookUpEdit4.Text)
         fraGeneroEstoqueGeral.Text = "Estoque " & Trim(LookUpEdit4.Text)
         fraVendasGenero.Text = "Vendas " & Trim(LookUpEdit4.Text)
         fraEstoqueGenero.Text = "Estoque " & Trim(LookUpEdit4.Text)
-        ' The results panel is shown even when Filtrar_Consulta returns False.
+        ' The results panel is shown only when Filtrar_Consulta returns True.
         fraGenero.Visible = True
     End Sub
 
     Function Filtrar_Consulta() As Boolean
-        Dim vendaTotal As Single = 0
+        Dim vendaTotal As Decimal = 0
         Dim estoqueTotal As Integer = 0
-        Dim vendaGenero As Single = 0
+        Dim vendaGenero As Decimal = 0
         Dim estoqueGenero As Integer = 0
         Dim ds As New DataSet
         Dim wd_inicio As DateTime = dtInicio.DateTime
@@ -139,7 +142,7 @@ Public Class frmCR_VendasEstoque_Genero
             DsCR.comp_genero_estoque.Rows(0)("vendas") = estoqueTotal - estoqueGenero
 
             DsCR.comp_genero_estoque.Rows.Add()
-            DsCR.comp_genero_estoque.Rows(1)("marca") = "Estoque /" & Trim(LookUpEdit4.Text)
+            DsCR.comp_genero_estoque.Rows(1)("marca") = "Estoque " & Trim(LookUpEdit4.Text)
             DsCR.comp_genero_estoque.Rows(1)("vendas") = estoqueGenero
 
             Filtrar_Consulta = True
