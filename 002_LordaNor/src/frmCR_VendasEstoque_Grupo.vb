@@ -48,7 +48,10 @@ Public Class frmCR_VendasEstoque_Grupo
     End Function
 
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
-        Filtrar_Consulta()
+        If Not Filtrar_Consulta() Then
+            fraGrupo.Visible = False
+            Exit Sub
+        End If
         fraGrupoVendaGeral.Text = "Vendas " & Trim(LookUpEdit3.Text)
         fraGrupoEstoqueGeral.Text = "Estoque " & Trim(LookUpEdit3.Text)
         fraVendasGrupo.Text = "Vendas " & Trim(LookUpEdit3.Text)
@@ -58,11 +61,11 @@ Public Class frmCR_VendasEstoque_Grupo
 
     Function Filtrar_Consulta() As Boolean
 
-        ' The sales totals are inferred as Single, with about 7 significant digits. The stock
+        ' The sales totals are Decimal, so the cents are kept exactly. The stock
         ' totals are Integer, so the conversions below round any fractional quantity.
-        Dim vendasgeral = 0.0F
+        Dim vendasgeral As Decimal = 0D
         Dim estoquegeral = 0
-        Dim vendasgrupo = 0.0F
+        Dim vendasgrupo As Decimal = 0D
         Dim estoquegrupo = 0
         Dim tb_auxFiltro As New DataSet
         Dim data_inicio As Date = dtInicio.DateTime
@@ -146,7 +149,7 @@ Public Class frmCR_VendasEstoque_Grupo
             DsCR.comp_grupo_estoque.Rows(0).Item("vendas") = estoquegeral - estoquegrupo
 
             DsCR.comp_grupo_estoque.Rows.Add()
-            DsCR.comp_grupo_estoque.Rows(1).Item("marca") = "Estoque /" & Trim(LookUpEdit3.Text)
+            DsCR.comp_grupo_estoque.Rows(1).Item("marca") = "Estoque " & Trim(LookUpEdit3.Text)
             DsCR.comp_grupo_estoque.Rows(1).Item("vendas") = estoquegrupo
 
             Return True
