@@ -60,7 +60,10 @@ Public Class frmCR_VendasEstoque_Loja
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
 
-        Filtrar_Consulta()
+        If Not Filtrar_Consulta() Then
+            fraLoja.Visible = False
+            Exit Sub
+        End If
 
         fraLojaVendaGeral.Text = "Vendas " & Trim(LookUpEdit5.Text)
         fraLojaEstoqueGeral.Text = "Estoque " & Trim(LookUpEdit5.Text)
@@ -77,10 +80,10 @@ Public Class frmCR_VendasEstoque_Loja
     Function Filtrar_Consulta() As Boolean
 
 
-        Dim venda_total As Single = 0
+        Dim venda_total As Decimal = 0
         Dim estoque_total As Integer = 0
 
-        Dim loja_venda As Single = 0
+        Dim loja_venda As Decimal = 0
         Dim loja_estoque As Integer = 0
 
         Dim tabelas As New DataSet
@@ -186,7 +189,7 @@ Public Class frmCR_VendasEstoque_Loja
             DsCR.comp_loja_estoque.Rows(0).Item("vendas") = estoque_total - loja_estoque
 
             DsCR.comp_loja_estoque.Rows.Add()
-            DsCR.comp_loja_estoque.Rows(1).Item("marca") = "Estoque /" & Trim(LookUpEdit5.Text)
+            DsCR.comp_loja_estoque.Rows(1).Item("marca") = "Estoque " & Trim(LookUpEdit5.Text)
             DsCR.comp_loja_estoque.Rows(1).Item("vendas") = loja_estoque
 
             Return True
