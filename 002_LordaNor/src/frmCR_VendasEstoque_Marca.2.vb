@@ -69,9 +69,13 @@ Partial Public Class frmCR_VendasEstoque_Marca
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
 
-        ' The return value is not checked. Captions are rewritten and all three frames are shown
-        ' whether the query succeeds or not.
-        Filtrar_Consulta()
+        ' Captions are rewritten and all three frames are shown only when the query succeeds.
+        If Filtrar_Consulta() = False Then
+            fraMarca.Visible = False
+            fraCategoria.Visible = False
+            fraMarcaCategoria.Visible = False
+            Exit Sub
+        End If
 
         fraMarcaVendaGeral.Text = "Vendas " & LookUpEdit1.Text
         fraMarcaEstoqueGeral.Text = "Estoque " & LookUpEdit1.Text
@@ -102,12 +106,11 @@ Partial Public Class frmCR_VendasEstoque_Marca
     ''' </summary>
     Public Function Filtrar_Consulta() As Boolean
 
-        ' Single keeps about 7 significant digits. 1234567.89 is held as 1234567.875 and shows as
-        ' 1,234,567.88 under "n2".
-        Dim val_geral As Single = 0
+        ' Decimal keeps the cents exactly, so 1234567.89 shows as 1,234,567.89 under "n2".
+        Dim val_geral As Decimal = 0
         Dim qtd_geral As Integer = 0
 
-        Dim val_principal As Single = 0
+        Dim val_principal As Decimal = 0
         Dim qtd_principal As Integer = 0
 
         Dim ds As New DataSet
@@ -284,7 +287,7 @@ Partial Public Class frmCR_VendasEstoque_Marca
             DsCR.comp_categoria_estoque.Rows(0)("marca") = "Estoque OUTRAS"
             DsCR.comp_categoria_estoque.Rows(0)("vendas") = qtd_geral - qtd_principal
             DsCR.comp_categoria_estoque.Rows.Add()
-            DsCR.comp_categoria_estoque.Rows(1)("marca") = "Estoque /" & Trim(LookUpEdit2.Text)
+            DsCR.comp_categoria_estoque.Rows(1)("marca") = "Estoque " & Trim(LookUpEdit2.Text)
             DsCR.comp_categoria_estoque.Rows(1)("vendas") = qtd_principal
 
             Return True
