@@ -171,6 +171,8 @@ Partial Public Class frmCR_VendasModelo
             GridView5.CollapseAllGroups()
             GridView6.CollapseAllGroups()
 
+            Return True
+
         Catch ex As Exception
             ' Closes the wait indicator on the error path too, so it does not stay on screen after
             ' an exception.
@@ -320,11 +322,11 @@ Partial Public Class frmCR_VendasModelo
         ' for the first key. The delete handler uses the same keys, so the two lists must change
         ' together.
         salvar_layout_grid(GridView1, Me.Name, True)
-        salvar_layout_grid(GridView1, Me.Name + "_2", False)
-        salvar_layout_grid(GridView1, Me.Name + "_3", False)
-        salvar_layout_grid(GridView1, Me.Name + "_4", False)
-        salvar_layout_grid(GridView1, Me.Name + "_5", False)
-        salvar_layout_grid(GridView1, Me.Name + "_6", False)
+        salvar_layout_grid(GridView2, Me.Name + "_2", False)
+        salvar_layout_grid(GridView3, Me.Name + "_3", False)
+        salvar_layout_grid(GridView4, Me.Name + "_4", False)
+        salvar_layout_grid(GridView5, Me.Name + "_5", False)
+        salvar_layout_grid(GridView6, Me.Name + "_6", False)
     End Sub
 
     Private Sub cmdExcluirLayout_Click(sender As Object, e As EventArgs) Handles cmdExcluirLayout.Click
