@@ -157,12 +157,15 @@ Partial Public Class frmCadastroCliente
     End Function
     ''' <summary>
     ''' Expects the text as day, separator, month: characters 1-2 are the day and 4-5 the month, so
-    ''' "15/08" gives day 15 and month 8. The day and month parts must be numeric, because they are
-    ''' converted straight to Integer. February allows day 29 because no year is known.
+    ''' "15/08" gives day 15 and month 8. The day and month parts must be numeric, or the text is
+    ''' invalid. February allows day 29 because no year is known.
     ''' </summary>
     Public Function consiste_dia_mes() As Boolean
-        Dim wn_dia As Integer = Mid(txtDiaMes.Text, 1, 2)
-        Dim wn_mes As Integer = Mid(txtDiaMes.Text, 4, 2)
+        Dim wn_dia As Integer
+        Dim wn_mes As Integer
+        If Not Integer.TryParse(Mid(txtDiaMes.Text, 1, 2), wn_dia) OrElse Not Integer.TryParse(Mid(txtDiaMes.Text, 4, 2), wn_mes) Then
+            Return False
+        End If
         If wn_dia < 1 Or wn_dia > 31 Then
             Return False
         End If
