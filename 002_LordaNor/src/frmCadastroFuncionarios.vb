@@ -132,6 +132,7 @@ Public Class frmCadastroFuncionarios
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
