@@ -57,7 +57,7 @@ Public Class frmCadastroPD
         With tbPD.Rows(wn_linhadev(GridView1))
             ' Rows with any idPD value are protected, so deletion is refused before
             ' excluir_registro is reached.
-            If .Item("idPD") <> "" Then
+            If .Item("idPD").ToString() <> "" Then
                 mensagem("Atenção!", "Esta verba não pode ser excluída.")
                 Exit Sub
             End If
