@@ -87,6 +87,7 @@ Public Class frmCadastroPadrao
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
