@@ -74,7 +74,7 @@ Partial Class frmCapaPagamentoLoja
         Me.coltotal.Name = "coltotal"
         Me.coltotal.OptionsColumn.AllowEdit = False
         Me.coltotal.OptionsColumn.AllowFocus = False
-        Me.coltotal.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total", "{0:n2}")})
+        Me.coltotal.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valor", "{0:n2}")})
         Me.coltotal.Visible = True
         Me.coltotal.VisibleIndex = 1
         Me.coltotal.Width = 255
@@ -185,7 +185,7 @@ Partial Class frmCapaPagamentoLoja
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.GroupCount = 1
         Me.GridView1.GroupRowHeight = 28
-        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_venda", Nothing, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_comissao", Nothing, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_bccomissao", Nothing, "{0:n2}")})
+        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "valor", Nothing, "{0:n2}")})
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsCustomization.AllowRowSizing = True
         Me.GridView1.OptionsNavigation.EnterMoveNextColumn = True
