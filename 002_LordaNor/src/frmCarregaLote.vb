@@ -69,7 +69,7 @@ Public Class frmCarregaLote
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
         If consiste_campos() = False Then Return
         If carregar_arquivo() = False Then Return
-        ' If the product lookup fails, every row already added under this batch name is removed
+        ' If the product lookup fails, every row this load added under this batch name is removed
         ' again, so a half-loaded batch is not left behind.
         If importar_produtos() = False Then
             Call deletar_lote(txtNome.Text)
@@ -97,7 +97,9 @@ Public Class frmCarregaLote
         Dim codigo As String
         Dim qtde As String
         Dim wn_qtde As Integer = 0
-        wn_linhainicio = -1
+        ' The leitura index of the first row this load adds, so the lookup step only scans rows
+        ' from this file onward. It points past the end when no row is added.
+        wn_linhainicio = frmInventario.DsInventario.leitura.Rows.Count
         If File.Exists(wc_nomearquivo) Then
             If Rotinas.confirma("Carregar", "Confirma leitura do arquivo ?") = False Then
                 Return False
@@ -118,10 +120,6 @@ Public Class frmCarregaLote
                         frmInventario.DsInventario.leitura.Rows.Add()
                         Dim dr As DataRow
                         dr = frmInventario.DsInventario.leitura.Rows(frmInventario.DsInventario.leitura.Rows.Count - 1)
-                        ' Remembers the leitura index of the first row added by this load, so the
-                        ' lookup step only scans rows from this file onward. It stays -1 when no
-                        ' non-blank line was read.
-                        If wn_linhainicio = -1 Then wn_linhainicio = frmInventario.DsInventario.leitura.Rows.Count - 1
                         linha = Trim(linha)
                         dr.Item("lote") = txtNome.Text
                         dr.Item("arquivo") = wc_nomearquivoresumido
@@ -376,11 +374,11 @@ Public Class frmCarregaLote
         ' The loop runs backwards so that rows removed by Delete do not shift the indexes still to
         ' be visited. Rows added in this session leave the collection at once, while older rows
         ' are only marked until AcceptChanges.
-        For contalinha = pulalinha To 0 Step -1
+        For contalinha = pulalinha To wn_linhainicio Step -1
             Dim dr As DataRow
             dr = frmInventario.DsInventario.leitura.Rows(contalinha)
-            ' Every row with this batch name is removed, including rows from any earlier load that
-            ' used the same name, not only those added by this load.
+            ' Only rows with this batch name added by this load are removed. Rows from any earlier
+            ' load that used the same name are kept.
             If dr.Item("lote") = wc_lote Then
                 dr.Delete()
             End If
@@ -787,6 +785,10 @@ Public Class frmCarregaLote
                                 End If
                             End If
                         End If
+                        cm.Parameters("pcodbarras").Value = wc_codigoaux
+                        dt.Rows.Clear()
+                        da = New SqlDataAdapter(cm)
+                        da.Fill(dt)
                     Case 15
                         'PULA O PRIMEIRO 0 EAN + DIGITO SE NAO PESQUISA EM CODBARRAS E DEPOIS EM CODPROPRIO PESQUISANDO EM CODEAN SEM O PRIMEIO ZERO.
                         wc_codigoaux = Trim(tbCodigosLeitura.Rows(i).Item("codigoleitura"))
