@@ -123,11 +123,12 @@ Public Class frmCarregaOnLine
 
     Public Function preencher_tabela_local(tb As DataTable) As Boolean
 
+        Dim wn_inicio As Integer = frmInventario.DsInventario.leitura.Rows.Count
         Try
             For x As Integer = 0 To tb.Rows.Count - 1
 
                 ' The row is added empty and then filled as the last row. If an assignment throws,
-                ' the rows added so far stay in leitura and False is returned.
+                ' the rows added so far are removed from leitura and False is returned.
                 frmInventario.DsInventario.leitura.Rows.Add()
                 With frmInventario.DsInventario.leitura.Rows(frmInventario.DsInventario.leitura.Rows.Count - 1)
 
@@ -161,6 +162,9 @@ Public Class frmCarregaOnLine
             frmInventario.DsInventario.leitura.AcceptChanges()
             Return (True)
         Catch ex As Exception
+            While frmInventario.DsInventario.leitura.Rows.Count > wn_inicio
+                frmInventario.DsInventario.leitura.Rows.RemoveAt(frmInventario.DsInventario.leitura.Rows.Count - 1)
+            End While
             erro_comum(Err.Description)
             Return (False)
         End Try
