@@ -116,6 +116,7 @@ Public Class frmChamadoAdm
                 Return True
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
