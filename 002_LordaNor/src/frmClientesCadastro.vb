@@ -114,6 +114,7 @@ Public Class frmClientesCadastro
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
@@ -208,9 +209,10 @@ Public Class frmClientesCadastro
             End If
             Call fechar_aguardando()
 
-            ' An empty result is reported as a failure and skips the rebinding below, even though
+            ' An empty result is reported as a failure. The grid is still rebound, since
             ' tbClientes has already been replaced.
             If tb_Vazia(tbClientes) Then
+                ClientesBindingSource.DataSource = tbClientes
                 Call erro_comum("Não foi possível processar consulta.")
                 Return False
             End If
