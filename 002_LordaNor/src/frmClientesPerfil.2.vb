@@ -97,6 +97,7 @@ Partial Public Class frmClientesPerfil
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
