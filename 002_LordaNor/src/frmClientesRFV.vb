@@ -82,6 +82,7 @@ Public Class frmClientesRFV
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
