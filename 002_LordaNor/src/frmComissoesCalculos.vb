@@ -234,6 +234,10 @@ Public Class frmComissoesCalculos
 
             With dsComissoes.Tables("venda_item").Rows(i)
 
+                ' Rows are ordered by cod_venda; only the first group row of a sale adds its value
+                ' and base to the summary.
+                Dim wl_primeira_linha As Boolean = (i = 0) OrElse CInt(dsComissoes.Tables("venda_item").Rows(i - 1).Item("cod_venda")) <> CInt(.Item("cod_venda"))
+
                 ' Sales with a zero commission base still add their value to the salesperson's
                 ' total. Their percentual_item and comissao_apurada keep the zero the query
                 ' selected.
@@ -248,10 +252,10 @@ Public Class frmComissoesCalculos
 
                     .Item("percentual_item") = wn_percentual_item
                     .Item("comissao_apurada") = wn_comissao_calculada
-                    incluir_no_resumo(.Item("cod_vendedor"), .Item("vlliquido"), .Item("bccomissao"), wn_comissao_calculada)
+                    incluir_no_resumo(.Item("cod_vendedor"), If(wl_primeira_linha, CSng(.Item("vlliquido")), 0), If(wl_primeira_linha, CSng(.Item("bccomissao")), 0), wn_comissao_calculada)
 
                 Else
-                    incluir_no_resumo(.Item("cod_vendedor"), .Item("vlliquido"), 0, 0)
+                    incluir_no_resumo(.Item("cod_vendedor"), If(wl_primeira_linha, CSng(.Item("vlliquido")), 0), 0, 0)
                 End If
 
             End With
