@@ -146,9 +146,9 @@ Public Class frmComissoesPremiosEvolucao
             ' Vendor names in the grid come from the "vendedores" table of this reply.
             VendedorBindingSource.DataSource = dsConsulta.Tables("vendedores")
 
-            ' Only the pieces total is tested before dividing by the visits total. For example,
+            ' The pieces and visits totals are tested before dividing by the visits total. For example,
             ' sales 12000, visits 80 and pieces 200 give TK 150,00 and PA 2,500.
-            If GridView1.Columns("pecas").SummaryItem.SummaryValue = 0 Then
+            If GridView1.Columns("pecas").SummaryItem.SummaryValue = 0 OrElse GridView1.Columns("atendimentos").SummaryItem.SummaryValue = 0 Then
                 lblTK.Text = "0,00"
                 lblPA.Text = "0"
             Else
