@@ -106,8 +106,8 @@ Public Class frmComissoesPremiosLoja
             preencher_tabela_local()
             finalizar_premios()
             Rotinas.fechar_aguardando()
-            ' Only the pieces total is tested here; when it is zero, both labels show zero.
-            If GridView1.Columns("pecas").SummaryItem.SummaryValue = 0 Then
+            ' The pieces and attendances totals are tested here; when either is zero, both labels show zero.
+            If (GridView1.Columns("pecas").SummaryItem.SummaryValue = 0) Or (GridView1.Columns("atendimentos").SummaryItem.SummaryValue = 0) Then
                 lblTK.Text = "0,00"
                 lblPA.Text = "0"
             Else
