@@ -56,6 +56,7 @@ Public Class frmCompraGradeLivre
 
         If Not criar_estoque() Then
             Me.Dispose()
+            Exit Sub
         End If
 
         ''/// pego o valor do custo se já tiver sido previamente lançado
@@ -665,6 +666,10 @@ Public Class frmCompraGradeLivre
         tbFinal.Columns.Clear()
         tbFinal.Rows.Clear()
 
+        For Each wr_cor As DataRow In tbModelo_cor_aux.Rows
+            wr_cor("ok") = False
+        Next
+
         tbFinal.Columns.Add("cod_loja", GetType(Integer))
         tbFinal.Columns.Add("cod_modelocor", GetType(Integer))
         tbFinal.Columns.Add("cod_produto", GetType(Integer))
@@ -918,9 +923,7 @@ Public Class frmCompraGradeLivre
             End With
         Next
 
-        If Not wn_total = 0 Then
-            wr_linha("TOTAL") = wn_total
-        End If
+        wr_linha("TOTAL") = wn_total
         wr_linha = Nothing
     End Sub
 
