@@ -500,9 +500,9 @@ Partial Public Class frmCompraXML
             stRepositorioXML.codigolojadestino = find_dataset_string_int(tbLojas, "cnpjloja", "codigo", .Item("cnpjdestino"))
             stRepositorioXML.fantasialojadestino = find_dataset_string_string(tbLojas, "cnpjloja", "fantasia", .Item("cnpjdestino"))
             stRepositorioXML.codigofornecedor = find_dataset_string_int(tbFornecedores, "cnpjfornecedor", "codigopai", .Item("cnpj"))
-            ' This lookup uses the supplier code found on the line above, so these two lines must
-            ' stay in this order.
-            stRepositorioXML.codigofornecedorendereco = find_dataset_int(tbFornecedores, "codigopai", "codigofilho", stRepositorioXML.codigofornecedor)
+            ' This lookup uses the invoice CNPJ, so the address whose CNPJ matches the invoice is
+            ' taken.
+            stRepositorioXML.codigofornecedorendereco = find_dataset_string_int(tbFornecedores, "cnpjfornecedor", "codigofilho", .Item("cnpj"))
             stRepositorioXML.fantasiafornecedor = find_dataset_string_string(tbFornecedores, "cnpjfornecedor", "fantasia", .Item("cnpj"))
             stRepositorioXML.cnpjfornecedor = .Item("cnpj")
             stRepositorioXML.numeronf = .Item("numeronf")
