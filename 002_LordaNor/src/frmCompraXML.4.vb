@@ -24,7 +24,7 @@ Partial Public Class frmCompraXML
         lc_extensao = Trim(lc_extensao)
         ' Drops the leading dot, for example ".xml" becomes "xml" before the upper-case
         ' comparison.
-        lc_extensao = Mid(lc_extensao, 2, Len(lc_extensao) - 1)
+        lc_extensao = Mid(lc_extensao, 2)
         lc_extensao = UCase(lc_extensao)
         If lc_extensao <> "XML" Then
             mensagem("Atenção!", "Tipo de Arquivo inválido.")
@@ -385,9 +385,9 @@ Partial Public Class frmCompraXML
                     If drLeitura.Item("ICMS_Id") = wc_id Then
                         Dim wc As String = drLeitura.Item("vICMS")
                         ' XML values use a dot as decimal separator, and CSng reads the current
-                        ' culture's separator, so the dot is swapped for a comma first. For
-                        ' example, "123.45" becomes "123,45".
-                        wc = wc.Replace(".", ",")
+                        ' culture's separator, so the dot is swapped for that separator first.
+                        ' For example, "123.45" becomes "123,45" under pt-BR.
+                        wc = wc.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
                         wc_resp = CSng(wc)
                         Exit For
                     End If
@@ -436,15 +436,15 @@ Partial Public Class frmCompraXML
     End Function
 
     Public Function retorna_valor_nf(wc_valor As String) As Single
-        ' Same dot-to-comma swap as for item ICMS. A non-numeric or empty value makes CSng throw,
-        ' which the caller's Catch turns into a failed import.
-        wc_valor = wc_valor.Replace(".", ",")
+        ' The dot is swapped for the current culture's decimal separator. A non-numeric or empty
+        ' value makes CSng throw, which the caller's Catch turns into a failed import.
+        wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Dim wc_resp As Single
         wc_resp = CSng(wc_valor)
         Return wc_resp
     End Function
     Public Function retorna_valor_nf_inteiro(wc_valor As String) As Integer
-        wc_valor = wc_valor.Replace(".", ",")
+        wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Dim wc_resp As Single
         wc_resp = CInt(wc_valor)
         Return wc_resp
