@@ -194,6 +194,7 @@ Partial Public Class frmCompraXML_AgruparProdutos
 
         ' Old results are cleared first so an earlier grouping does not carry over into this one.
         tbAux.Rows.Clear()
+        tbRepositorioAgrupado.Rows.Clear()
         Try
 
             Rotinas.exibir_aguardando()
