@@ -112,24 +112,26 @@ Public Class frmConsultaConciliacao
         ' The time is removed so the period covers whole days from start to end.
         Dim dt_inicio As Date = data_sem_hora(dtInicio.DateTime)
         Dim dt_final As Date = data_sem_hora(dtFinal.DateTime)
+        Dim dsNovo As DataSet
         Try
 
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                dsPrevisao = dsFinanceiro_consulta_conciliacao(wn_wregcliente, dt_inicio, dt_final, CInt(optIncidencia.EditValue), CInt(optStatus.EditValue))
+                dsNovo = dsFinanceiro_consulta_conciliacao(wn_wregcliente, dt_inicio, dt_final, CInt(optIncidencia.EditValue), CInt(optStatus.EditValue))
             Else
                 Dim svc As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 svc = criar_obj_web(0)
-                dsPrevisao = svc.dsFinanceiro_consulta_conciliacao(wn_wregcliente, dt_inicio, dt_final, CInt(optIncidencia.EditValue), CInt(optStatus.EditValue))
+                dsNovo = svc.dsFinanceiro_consulta_conciliacao(wn_wregcliente, dt_inicio, dt_final, CInt(optIncidencia.EditValue), CInt(optStatus.EditValue))
             End If
             fechar_aguardando()
 
             ' When "detalhado" is empty, both grids and the chart keep the previous result.
-            If tb_Vazia(dsPrevisao.Tables("detalhado")) Then
+            If tb_Vazia(dsNovo.Tables("detalhado")) Then
                 erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
 
+            dsPrevisao = dsNovo
             ConsultaconciliacaoBindingSource.DataSource = dsPrevisao.Tables("detalhado")
             PrevisaopedidosgraficoBindingSource.DataSource = dsPrevisao.Tables("grafico")
 
