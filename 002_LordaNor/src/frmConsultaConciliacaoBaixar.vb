@@ -1,5 +1,5 @@
 Public Class frmConsultaConciliacaoBaixar
-    Dim wn_totalnaodefinido As Single
+    Dim wn_totalnaodefinido As Decimal
 
     Private Sub frmConsultaConciliacaoBaixar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
