@@ -74,16 +74,18 @@ Public Class frmContingenciaXML
             Try
                 wc_arquivo = reg("nome")
                 Rarquivo = New System.IO.StreamReader(wc_arquivo)
-                Do
-                    wc_linha = Rarquivo.ReadLine
-                    Dim wb_adicionar_linha = True
-                    If IsDBNull(wc_linha) Then wb_adicionar_linha = False
-                    ' In VB a Nothing string compares equal to "", so the end-of-file read is
-                    ' never appended either.
-                    If wc_linha = "" Then wb_adicionar_linha = False
-                    If wb_adicionar_linha Then wc_cupom = wc_cupom & wc_linha & vbCrLf
-                Loop Until wc_linha Is Nothing
-                Rarquivo.Close()
+                Using Rarquivo
+                    Do
+                        wc_linha = Rarquivo.ReadLine
+                        Dim wb_adicionar_linha = True
+                        If IsDBNull(wc_linha) Then wb_adicionar_linha = False
+                        ' In VB a Nothing string compares equal to "", so the end-of-file read is
+                        ' never appended either.
+                        If wc_linha = "" Then wb_adicionar_linha = False
+                        If wb_adicionar_linha Then wc_cupom = wc_cupom & wc_linha & vbCrLf
+                    Loop Until wc_linha Is Nothing
+                    Rarquivo.Close()
+                End Using
 
                 If wc_cupom <> "" Then
                     ' Also strips the final vbCrLf, so written files end without a line break.
@@ -111,8 +113,10 @@ Public Class frmContingenciaXML
                     wc_conteudo = wc_destino & wc_conteudo & ".xml"
                     ' An existing file with the same name is overwritten, yet it is still counted.
                     Warquivo = New System.IO.StreamWriter(wc_conteudo)
-                    Warquivo.Write(wc_cupom)
-                    Warquivo.Close()
+                    Using Warquivo
+                        Warquivo.Write(wc_cupom)
+                        Warquivo.Close()
+                    End Using
                     wi_contador = wi_contador + 1
                 End If
 
