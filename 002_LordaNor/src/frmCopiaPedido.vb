@@ -189,9 +189,9 @@ Public Class frmCopiaPedido
             Return False
         End If
 
-        ' The number check runs only when stPedido.codigo is 0; otherwise saving goes ahead
+        ' The number check runs only when the copy's codigo is 0; otherwise saving goes ahead
         ' without it.
-        If stPedido.codigo = 0 Then
+        If tbPedcompra.Rows(0).Item("codigo") = 0 Then
 
             Dim wb_verifica As Boolean = False
             Dim ws_verifica As String = ""
@@ -208,9 +208,11 @@ Public Class frmCopiaPedido
                     WebServices = criar_obj_web(0)
                     wb_verifica = WebServices.verifica_pedido_existe(wn_wregcliente, tbPedcompra.Rows(0).Item("codigopedido"))
                 End If
+                fechar_aguardando()
 
                 '
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(ex.Message)
                 Return False
             End Try
