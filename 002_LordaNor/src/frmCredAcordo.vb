@@ -73,6 +73,7 @@ Public Class frmCredAcordo
             '
             carregar_dataset = True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             carregar_dataset = False
         End Try
@@ -174,8 +175,8 @@ Public Class frmCredAcordo
                 .Item("jurosparcelado") = wn_juros
                 .Item("jurosavista") = wn_jurosavista
                 '
-                If wn_juros > 0 Then wn_valorcorrigido = .Item("valor") + wn_juros
-                If wn_jurosavista > 0 Then wn_valorcorrigidoavista = .Item("valor") + wn_jurosavista
+                If wn_valorcorrigido > .Item("valor") Then wn_valorcorrigido = .Item("valor") + wn_juros
+                If wn_valorcorrigidoavista > .Item("valor") Then wn_valorcorrigidoavista = .Item("valor") + wn_jurosavista
                 '
                 'Aqui, é o único momento que vai ter duas colunas
                 .Item("valorcorrigido") = wn_valorcorrigido
