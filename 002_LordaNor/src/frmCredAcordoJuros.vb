@@ -16,7 +16,7 @@ Public Class frmCredAcordoJuros
         End If
 
         ' Example: original interest 250.00 with a 10 percent discount gives 250 * 0.9 = 225.00.
-        Dim Valor As Single = frmCredAcordo.wn_tot_inicialjuros * Convert.ToSingle(1 - (calDescontoJuros.Value / 100))
+        Dim Valor As Decimal = Convert.ToDecimal(frmCredAcordo.wn_tot_inicialjuros) * Convert.ToDecimal(1 - (calDescontoJuros.Value / 100))
         calJuros.Value = Math.Round(Valor, 2)
     End Sub
 
@@ -25,7 +25,7 @@ Public Class frmCredAcordoJuros
             calDescontoJurosAvista.Value = 0
         End If
 
-        Dim Valor As Single = frmCredAcordo.wn_tot_inicialjurosavista * Convert.ToSingle(1 - (calDescontoJurosAvista.Value / 100))
+        Dim Valor As Decimal = Convert.ToDecimal(frmCredAcordo.wn_tot_inicialjurosavista) * Convert.ToDecimal(1 - (calDescontoJurosAvista.Value / 100))
         calJurosAvista.Value = Math.Round(Valor, 2)
     End Sub
 
