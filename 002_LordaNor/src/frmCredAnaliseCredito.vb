@@ -126,6 +126,7 @@ Partial Public Class frmCredAnaliseCredito
 
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
