@@ -46,6 +46,7 @@ Public Class frmCredAnalisesEfetuadas
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
