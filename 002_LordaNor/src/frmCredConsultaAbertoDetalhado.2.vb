@@ -115,6 +115,7 @@ Partial Public Class frmCredConsultaAbertoDetalhado
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -360,7 +361,7 @@ Partial Public Class frmCredConsultaAbertoDetalhado
 
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
         If tbParcelas.Rows.Count = 0 Then Exit Sub
-        botao_imprimir(Me.GridControl1, GridView1, "Relatório de Parcelas em Aberto", True)
+        botao_imprimir(Me.GridControl1, GridView1, If(stCrediario.tipoconsulta = "Q", "Relatório de Parcelas Recebidas", "Relatório de Parcelas em Aberto"), True)
     End Sub
 
     Private Sub navMarcar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navMarcar.LinkClicked
