@@ -125,7 +125,7 @@ Public Class frmCredConsultaAgrupado
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
-
+            Return False
         End Try
 
         Return True
