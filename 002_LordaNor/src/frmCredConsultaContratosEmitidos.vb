@@ -200,6 +200,7 @@ Public Class frmCredConsultaContratosEmitidos
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return (False)
         End Try
         Return (True)
     End Function
