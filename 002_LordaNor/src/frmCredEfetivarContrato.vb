@@ -282,13 +282,13 @@ Public Class frmCredEfetivarContrato
         ' as loaded data rather than edits.
         tbParcelaAux.AcceptChanges()
 
-        Dim vltotal As Single = tbContratoAux.Rows(0).Item("vltotal")
+        Dim vltotal As Decimal = tbContratoAux.Rows(0).Item("vltotal")
 
-        Dim vlsoma As Single = 0
+        Dim vlsoma As Decimal = 0
         For l = 0 To tbParcelaAux.Rows.Count - 1
             dr = tbParcelaAux.Rows(l)
             If dr("nparcela") <> 0 Then
-                vlsoma = vlsoma + dr("valor")
+                vlsoma = vlsoma + CDec(dr("valor"))
             End If
             dr = Nothing
         Next
@@ -298,7 +298,7 @@ Public Class frmCredEfetivarContrato
 
         If vltotal <> vlsoma Then
 
-            Dim vldif As Single = vlsoma - vltotal
+            Dim vldif As Decimal = vlsoma - vltotal
             vldif = Math.Round(vldif, 2)
 
             ' The last row takes the whole difference, so it can differ by a few cents from the
