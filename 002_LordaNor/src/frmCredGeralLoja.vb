@@ -80,6 +80,7 @@ Public Class frmCredGeralLoja
 
             preencher_tabela()
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
         End Try
     End Sub
