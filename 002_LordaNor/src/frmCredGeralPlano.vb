@@ -77,6 +77,7 @@ Public Class frmCredGeralPlano
 
             preencher_tabela()
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Exit Sub
         End Try
