@@ -43,9 +43,9 @@ Public Class frmCredIntegracaoBoaVista
 
             fechar_aguardando()
 
-            ' Loading fails only when both tables are empty, so one loaded table is enough to show
+            ' Loading fails when either table is empty, so both tables are needed to show
             ' the grid.
-            If tb_Vazia(tbStatus) And tb_Vazia(tbLoja) Then
+            If tb_Vazia(tbStatus) Or tb_Vazia(tbLoja) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
 
                 Return False
