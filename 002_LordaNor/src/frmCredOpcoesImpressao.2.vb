@@ -105,6 +105,7 @@ Partial Public Class frmCredOpcoesImpressao
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
