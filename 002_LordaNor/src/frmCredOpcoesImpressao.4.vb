@@ -10,7 +10,7 @@ Partial Public Class frmCredOpcoesImpressao
 
     ''' <summary>
     ''' Fills the financing contract, promissory note and three-slips-per-row payment booklet, then
-    ''' previews or prints it. It always returns True, even after an error.
+    ''' previews or prints it. After an error it returns False without showing or printing.
     ''' </summary>
     Public Function imprimir_contrato03() As Boolean
         ' Names the section being filled, so the error message says where a failure happened.
@@ -18,8 +18,8 @@ Partial Public Class frmCredOpcoesImpressao
 
         Dim ds1 As New dsCrediarioImp
         Dim rpt1 As New rptCredContrato03
-        ' On an exception the error is reported and execution continues below the Try. The report
-        ' is still shown or printed with whatever was filled before the failure.
+        ' On an exception the error is reported and the function returns False. The report is
+        ' not shown or printed.
         Try
             Dim texto As String
             Dim wlinha As String = ""
@@ -216,6 +216,7 @@ Partial Public Class frmCredOpcoesImpressao
 
         Catch ex As Exception
             Rotinas.erro_comum(Err.Description & " - " & onde)
+            Return False
         End Try
 
         ' Binding happens after the loop, so the report sees the complete booklet rows.
