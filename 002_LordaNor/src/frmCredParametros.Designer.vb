@@ -1572,7 +1572,7 @@ Partial Class frmCredParametros
         Me.SpinEdit11.Properties.EditFormat.FormatString = "n0"
         Me.SpinEdit11.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.SpinEdit11.Properties.Mask.EditMask = "n0"
-        Me.SpinEdit11.Properties.MaxLength = 2
+        Me.SpinEdit11.Properties.MaxLength = 3
         Me.SpinEdit11.Properties.MaxValue = New Decimal(New Integer() {120, 0, 0, 0})
         Me.SpinEdit11.Size = New System.Drawing.Size(140, 28)
         Me.SpinEdit11.TabIndex = 1
