@@ -638,8 +638,8 @@ Partial Class frmCredPreAnaliseBoaVista
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(715, 611)
-        Me.Controls.Add(Me.PanelControl2)
         Me.Controls.Add(Me.fraPlanos)
+        Me.Controls.Add(Me.PanelControl2)
         Me.Controls.Add(Me.PanelControl3)
         Me.Controls.Add(Me.PanelControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
