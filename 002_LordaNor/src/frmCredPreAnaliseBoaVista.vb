@@ -89,6 +89,7 @@ Public Class frmCredPreAnaliseBoaVista
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
