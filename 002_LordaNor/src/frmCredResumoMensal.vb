@@ -175,10 +175,10 @@ Public Class frmCredResumoMensal
 
         'TOTAIS
 
-        Dim t As Single
+        Dim t As Decimal
 
-        Dim ttotal As Single = 0
-        Dim tatrasadotodos As Single = 0
+        Dim ttotal As Decimal = 0
+        Dim tatrasadotodos As Decimal = 0
 
         For i = 0 To DsCrediarioConsulta.resumo_mensal.Rows.Count - 1
             With DsCrediarioConsulta.resumo_mensal.Rows(i)
