@@ -211,8 +211,7 @@ Partial Module WebServiceLocal
 
         Catch exC As Exception
             fechar_cn(cn)
-            tbRet.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
-            tbRet.Rows(0)("vf") = False
+            tbRet.Columns.Clear()
             Return tbRet
         End Try
 
