@@ -148,7 +148,7 @@ Partial Module WebServiceLocal
         'pesquisa saldo cc
         Dim cmdsaldo As New SqlClient.SqlCommand
         cmdsaldo.Connection = cn
-        cmdsaldo.CommandText = "select top 1 saldo from cp_extrato where cod_cc=@pcod_cc order by codigo desc"
+        cmdsaldo.CommandText = "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc"
         cmdsaldo.Parameters.Add("pcod_cc", SqlDbType.Int)
         'grava extrato
         Dim cmdextrato As New SqlClient.SqlCommand
