@@ -319,7 +319,7 @@ Public Class frmCorrecaoTamanhosVelmerex
             Return True
 
         Catch ex As Exception
-            ' If the rollback itself throws, the method returns False without showing any message.
+            ' If the rollback itself throws, the save's own error is still shown.
             Try
                 trans.Rollback()
                 Rotinas.fechar_cn(cn)
@@ -327,6 +327,7 @@ Public Class frmCorrecaoTamanhosVelmerex
                 Return False
             Catch ex2 As Exception
                 Rotinas.fechar_cn(cn)
+                Rotinas.erro_comum(ex.Message)
                 Return False
             End Try
         End Try
