@@ -466,6 +466,7 @@ Partial Module WebServiceLocal
                     wc_msg = CType(cm.ExecuteScalar, String)
                     Call fechar_cn(cn)
                 Catch ex As Exception
+                    Call fechar_cn(cn)
                     wc_msg = wc_corpo
                 End Try
 
