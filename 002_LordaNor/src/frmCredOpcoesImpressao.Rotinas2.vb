@@ -305,6 +305,7 @@ Partial Public Class frmCredOpcoesImpressao
 
         Catch ex As Exception
             Rotinas.erro_comum(Err.Description & " - " & onde)
+            Return False
         End Try
 
         rpt1.DataSource = ds1
