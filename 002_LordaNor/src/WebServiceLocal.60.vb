@@ -118,7 +118,7 @@ Partial Module WebServiceLocal
 
         Dim cms_cpext_ult As New SqlClient.SqlCommand
         cms_cpext_ult.Connection = cn
-        cms_cpext_ult.CommandText = "select top 1 saldo from cp_extrato where cod_cc=@pcod_cc order by codigo desc"
+        cms_cpext_ult.CommandText = "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc"
         cms_cpext_ult.Parameters.Add("pcod_cc", SqlDbType.Int)
 
         Dim cmdi_cpext As New SqlClient.SqlCommand

@@ -102,7 +102,7 @@ Partial Module WebServiceLocal
         Dim re As SqlDataReader
         Dim cm_cc As New SqlCommand
         cm_cc.Connection = cn
-        cm_cc.CommandText = "select top 1 saldo from cp_extrato where cod_cc=@pcod_cc order by codigo desc"
+        cm_cc.CommandText = "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc"
         cm_cc.Parameters.Add("pcod_cc", SqlDbType.Int)
 
         Dim cm_extrato As New SqlCommand

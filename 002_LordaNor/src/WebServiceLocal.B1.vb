@@ -1507,7 +1507,7 @@ Partial Module WebServiceLocal
                                                    If Not wl_baixar Then Continue For
                                                    wsb_exec(cm, "update cp_titulo set dtpagamento=dtvencimento,dtbaixa=@phoje,vlpago=vloriginal,cod_status=2 where codigo=@pcodigo", "phoje", Today, "pcodigo", wn_titulo)
                                                    ' The payment's debit on the account's statement, with the running balance, as frmTitulo_Pagar_Multiplo_Confirma posts it.
-                                                   Dim wn_saldo As Decimal = If(wsb_escalar(cm, "select top 1 saldo from cp_extrato where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", dr("cod_cc")), 0D) - CDec(dr("vloriginal"))
+                                                   Dim wn_saldo As Decimal = If(wsb_escalar(cm, "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", dr("cod_cc")), 0D) - CDec(dr("vloriginal"))
                                                    wsb_exec(cm, "insert into cp_extrato (descricao,data,hora,cod_cc,cod_titulo,cod_usuario,tipodc,valorc,valord,saldo) values (@pdescricao,@pdata,@phora,@pcod_cc,@pcod_titulo,@pcod_usuario,@ptipodc,@pvalorc,@pvalord,@psaldo)",
                                                             "pdescricao", tbCabecalho.Rows(0)("descricaoextrato"), "pdata", Today, "phora", strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2), "pcod_cc", dr("cod_cc"), "pcod_titulo", wn_titulo,
                                                             "pcod_usuario", tbCabecalho.Rows(0)("cod_usuario"), "ptipodc", "D", "pvalorc", 0, "pvalord", dr("vloriginal"), "psaldo", wn_saldo)

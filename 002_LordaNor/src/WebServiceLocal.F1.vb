@@ -13,7 +13,7 @@ Partial Module WebServiceLocal
         Dim dr As SqlClient.SqlDataReader
         Dim cmdsaldo As New SqlClient.SqlCommand
         cmdsaldo.Connection = cn
-        cmdsaldo.CommandText = "select top 1 saldo from cp_extrato where cod_cc=@pcod_cc order by codigo desc"
+        cmdsaldo.CommandText = "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc"
         cmdsaldo.Parameters.Add("pcod_cc", SqlDbType.Int)
         Dim cmdextrato As New SqlClient.SqlCommand
         cmdextrato.Connection = cn
