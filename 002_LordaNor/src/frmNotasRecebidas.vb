@@ -337,7 +337,7 @@ Public Class frmNotasRecebidas
                     If .Item("ICMS_Id") = wc_id Then
                         Dim wc_valor As String
                         wc_valor = .Item("vICMS")
-                        wc_valor = wc_valor.Replace(".", ",")
+                        wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
                         wn_valor = wc_valor
                         Exit For
                     End If
@@ -382,16 +382,16 @@ Public Class frmNotasRecebidas
         Return wc_retorno
     End Function
     Function retorna_valor_nf(ByVal wc_valor As String) As Single
-        ' This only works when the current culture uses a comma as decimal separator, because the
-        ' implicit String-to-Single conversion follows that culture. Example: "1234.56" becomes
-        ' "1234,56", read as 1234.56.
-        wc_valor = wc_valor.Replace(".", ",")
+        ' The implicit String-to-Single conversion follows the current culture, so the XML's dot
+        ' is swapped for that culture's decimal separator. Example: "1234.56" becomes "1234,56"
+        ' under pt-BR, read as 1234.56.
+        wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Return wc_valor
     End Function
     Function retorna_valor_nf_inteiro(ByVal wc_valor As String) As Integer
         ' Same culture rule as retorna_valor_nf. A fractional quantity such as "3.7500" is rounded
         ' to a whole number by the conversion.
-        wc_valor = wc_valor.Replace(".", ",")
+        wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Return wc_valor
     End Function
 
