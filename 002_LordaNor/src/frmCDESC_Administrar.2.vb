@@ -284,6 +284,7 @@ Partial Public Class frmCDESC_Administrar
         End If
 
         If wl_vok = False Then
+            mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Return False
         End If
 
