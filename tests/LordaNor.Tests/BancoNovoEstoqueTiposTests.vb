@@ -62,9 +62,11 @@ Public Class BancoNovoEstoqueTiposTests
     End Sub
 
     ' A start row: Inventários › Inventário Geral › Carregar Arquivo reads the layout's one row, takes a code;quantity
-    ' file and finds the product by its code.
-    <Fact>
-    Public Sub Carregar_arquivo_le_a_contagem()
+    ' file and finds the product by its code, also under the old system 14, which looks it up by its barcode.
+    <Theory>
+    <InlineData(0)>
+    <InlineData(14)>
+    Public Sub Carregar_arquivo_le_a_contagem(wn_sistema As Integer)
         consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values ('MODELO LOTE', " & primeiro("marca") & ", " & primeiro("grupo") & ", " & primeiro("genero") & ", " & primeiro("categoria") & ")")
         consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux) values ((select max(codigo) from modelo), " & primeiro("cor") & ", 'AZUL')")
         Dim wc_barras As String = "9" & Format(Now, "HHmmssfff")
@@ -74,6 +76,7 @@ Public Class BancoNovoEstoqueTiposTests
         IO.File.WriteAllText(wc_arquivo, wc_barras & ";3" & vbCrLf)
         Dim wc_lido As String = ""
         Dim wc_pasta = Environment.CurrentDirectory
+        VariaveisPublicas.wn_sistema_anterior = wn_sistema
         pela_ribbon("BarButtonItem34", Sub(f)
                                            If TypeOf f Is frmInventarios Then
                                                CType(f, frmInventarios).cmdNovoInventarioGeral.PerformClick()
@@ -97,6 +100,7 @@ Public Class BancoNovoEstoqueTiposTests
                                                abrir_arquivo(f, wc_arquivo)
                                            End If
                                        End Sub)
+        VariaveisPublicas.wn_sistema_anterior = 0
         Environment.CurrentDirectory = wc_pasta
         Assert.Equal("", String.Join(";", wl_mensagens))
         Assert.Equal(wn_produto & ":3;", wc_lido)

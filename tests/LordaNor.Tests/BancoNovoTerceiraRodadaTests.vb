@@ -109,19 +109,6 @@ Public Class BancoNovoTerceiraRodadaTests
         Assert.False(CBool(consulta("select ativo from venda_movimento where descricao='" & wc_mov & "'").Rows(0)(0)))
     End Sub
 
-    Private Function cpf() As String
-        Dim d As New List(Of Integer)
-        Dim r As New Random
-        For i = 1 To 9 : d.Add(r.Next(10)) : Next
-        For n = 0 To 1
-            Dim s As Integer = 0
-            For i = 0 To d.Count - 1 : s += d(i) * (d.Count + 1 - i) : Next
-            d.Add(If(s Mod 11 < 2, 0, 11 - s Mod 11))
-        Next
-        Dim c As String = String.Join("", d)
-        Return c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
-    End Function
-
     ' A default: a customer saved in Clientes shows its registration date there and counts as new in
     ' Efetividade do Cashback for a sale of the same day (the sale as the store's point of sale writes it).
     <Fact>

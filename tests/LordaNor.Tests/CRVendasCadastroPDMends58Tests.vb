@@ -50,16 +50,7 @@ Public Class CRVendasCadastroPDMends58Tests
     ' Clientes › Incluir: a day/month left incomplete ("05/") is refused with the screen's message and nothing is saved.
     <Fact>
     Public Sub Cliente_com_dia_mes_incompleto_e_recusado()
-        Dim d As New List(Of Integer)
-        Dim r As New Random
-        For i = 1 To 9 : d.Add(r.Next(10)) : Next
-        For n = 0 To 1
-            Dim s As Integer = 0
-            For i = 0 To d.Count - 1 : s += d(i) * (d.Count + 1 - i) : Next
-            d.Add(If(s Mod 11 < 2, 0, 11 - s Mod 11))
-        Next
-        Dim c As String = String.Join("", d)
-        Dim wc_cpf As String = c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
+        Dim wc_cpf As String = cpf()
         pela_ribbon("BarButtonItem220", Sub(f)
                                             If TypeOf f Is frmClientesCadastro Then
                                                 clicar(f, CType(f, frmClientesCadastro).navIncluir)

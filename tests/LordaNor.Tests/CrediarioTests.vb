@@ -5,20 +5,6 @@ Imports LordaNor
 Public Class CrediarioTests
     Inherits TesteRibbon
 
-    ' A valid CPF, masked as the form writes it.
-    Private Function cpf() As String
-        Dim d As New List(Of Integer)
-        Dim r As New Random
-        For i = 1 To 9 : d.Add(r.Next(10)) : Next
-        For n = 0 To 1
-            Dim s As Integer = 0
-            For i = 0 To d.Count - 1 : s += d(i) * (d.Count + 1 - i) : Next
-            d.Add(If(s Mod 11 < 2, 0, 11 - s Mod 11))
-        Next
-        Dim c As String = String.Join("", d)
-        Return c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
-    End Function
-
     Private Function data(wd As Date) As String
         Return "'" & Format(wd, "yyyy-MM-dd") & "'"
     End Function

@@ -385,4 +385,26 @@ Public Class RibbonCadastrosTests
         Assert.Equal("Contato com o Cliente Cashback;Contato com o Cliente Cupom de Desconto;", wc_titulos)
     End Sub
 
+    ' Modelos › Pontos on a colour saved without points: Atualizar with nothing changed closes the screen, as it does for a colour with points.
+    <Fact>
+    Public Sub Pontos_nulos_sem_alteracao_fecham_a_tela()
+        tabelas_basicas()
+        consulta("update parametros set controle_pontos=1")
+        Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_marca, cod_genero, ativo) values ('MODELO SEM PONTOS', @p0, @p1, 1)", "modelo",
+                                        sql("select min(codigo) from marca"), sql("select min(codigo) from genero"))
+        sql("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, pontos) values (@p0, @p1, 'PRETO', null)", wn_modelo, sql("select min(codigo) from cor"))
+        Dim wl_fechada As Boolean = False
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            If TypeOf f Is frmModelos Then
+                                                CType(f, frmModelos).filtrar_codigo_produto(wn_modelo)
+                                                CType(f, frmModelos).cmdPontos.PerformClick()
+                                            ElseIf TypeOf f Is frmAlterarPontosModelo Then
+                                                clicar(f, CType(f, frmAlterarPontosModelo).navAtualizar)
+                                                wl_fechada = f.IsDisposed OrElse Not f.Visible
+                                            End If
+                                        End Sub)
+        Assert.Equal("", String.Join(";", wl_mensagens))
+        Assert.True(wl_fechada)
+    End Sub
+
 End Class

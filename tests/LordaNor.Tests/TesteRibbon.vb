@@ -40,6 +40,20 @@ Public MustInherit Class TesteRibbon
         Return sql("select max(codigo) from " & wc_tabela)
     End Function
 
+    ' A valid CPF, masked as the customer form writes it.
+    Protected Function cpf() As String
+        Dim d As New List(Of Integer)
+        Dim r As New Random
+        For i = 1 To 9 : d.Add(r.Next(10)) : Next
+        For n = 0 To 1
+            Dim s As Integer = 0
+            For i = 0 To d.Count - 1 : s += d(i) * (d.Count + 1 - i) : Next
+            d.Add(If(s Mod 11 < 2, 0, 11 - s Mod 11))
+        Next
+        Dim c As String = String.Join("", d)
+        Return c.Substring(0, 3) & "." & c.Substring(3, 3) & "." & c.Substring(6, 3) & "-" & c.Substring(9)
+    End Function
+
     ' The controle row that licence activation writes (client code, registration, licence), where none is there yet.
     Protected Sub controle_ativado()
         If consulta("select codigo from controle").Rows.Count = 0 Then consulta("insert into controle (codigocliente,registro,licenca) values (2026570,'2026570','')")
