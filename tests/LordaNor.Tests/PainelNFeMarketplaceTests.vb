@@ -55,7 +55,7 @@ Public Class PainelNFeMarketplaceTests
                                                                        CType(frm, frmNFE_Emitir).cmdEmitir.PerformClick()
                                                                        If Not frm.IsDisposed Then frm.Close()
                                                                    End Sub))
-                                    ElseIf TypeOf frm Is frmNFE_CartaCorrecao Then
+                                    ElseIf TypeOf frm Is frmNFE_CartaCorrecao AndAlso CType(frm, frmNFE_CartaCorrecao).lblNota.Text <> "999" Then
                                         wo_vistas.Add(frm)
                                         frm.BeginInvoke(New Action(Sub()
                                                                        CType(frm, frmNFE_CartaCorrecao).MemoEdit2.Text = wc_texto
@@ -70,7 +70,7 @@ Public Class PainelNFeMarketplaceTests
                                                                        CType(frm, frmNFE_Inutilizar).SimpleButton1.PerformClick()
                                                                        If Not frm.IsDisposed Then frm.Close()
                                                                    End Sub))
-                                    ElseIf TypeOf frm Is frmNFE_Cancelar Then
+                                    ElseIf TypeOf frm Is frmNFE_Cancelar AndAlso CType(frm, frmNFE_Cancelar).lblNota.Text <> "999" Then
                                         wo_vistas.Add(frm)
                                         frm.BeginInvoke(New Action(Sub()
                                                                        CType(frm, frmNFE_Cancelar).MemoEdit2.Text = wc_texto
