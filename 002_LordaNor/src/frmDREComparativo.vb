@@ -263,7 +263,7 @@ Public Class frmDREComparativo
 
         'ratear valor das despesas do escritório
         wn_valor = 1
-        If wn_percentualescritorio <> 0 Then
+        If optLoja.EditValue = 1 Then
             wn_valor = wn_percentualescritorio / 100
         End If
         wn_linha = retornar_linha("idDRE", 4)
@@ -423,6 +423,8 @@ Public Class frmDREComparativo
                 .Item("por1") = 0
                 .Item("periodo2") = 0
                 .Item("por2") = 0
+                .Item("fonte") = DBNull.Value
+                .Item("incidencia") = DBNull.Value
             End With
         Next wn_cont
 
