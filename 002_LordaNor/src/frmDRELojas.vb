@@ -88,6 +88,9 @@ Public Class frmDRELojas
             Next
 
             troca_visual()
+        Else
+            ocultar_todas_colunas()
+            DsDRE.esqueletoloja.Rows.Clear()
         End If
         fechar_aguardando()
     End Sub
@@ -466,6 +469,8 @@ Public Class frmDRELojas
                 .item("p09") = 0
                 .item("lj10") = 0
                 .item("p10") = 0
+                .item("fonte") = DBNull.Value
+                .item("incidencia") = DBNull.Value
             End With
         Next
         Return True
