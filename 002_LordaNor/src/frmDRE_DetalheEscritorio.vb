@@ -84,6 +84,9 @@ Public Class frmDRE_DetalheEscritorio
         Call Rotinas.tabelas_SELECT_inserirwhere(dtSelectWhere, "cp_provisaodet", "dtvencimento", "Date", 0, dtvence2, "", 0, False, "<=")
         'apenas centro de custo rateio
         Call Rotinas.tabelas_SELECT_inserirwhere(dtSelectWhere, "cp_provisaodet", "cp_ccusto.rateio", "Bit", 0, Today, "", 0, True, "=")
+        Call Rotinas.tabelas_SELECT_inserirwhere(dtSelectWhere, "cp_provisaodet", "cp_grupo.mercadoria", "Bit", 0, Today, "", 0, False, "=")
+        Call Rotinas.tabelas_SELECT_inserirwhere(dtSelectWhere, "cp_provisaodet", "cp_subgrupo.cod_subgrupoDRE", "Int", 2, Today, "", 0, False, "=")
+        Call Rotinas.tabelas_SELECT_inserirwhere(dtSelectWhere, "cp_provisaodet", "cp_subgrupo.idDRE", "Int", 0, Today, "", 0, False, "=")
         'groupby
         Call Rotinas.tabelas_SELECT_inserirgroup(dtSelectGroup, "cp_provisaodet", "cp_grupo.descricao")
         Call Rotinas.tabelas_SELECT_inserirgroup(dtSelectGroup, "cp_provisaodet", "cp_subgrupo.descricao")
