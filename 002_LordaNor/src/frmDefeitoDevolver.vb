@@ -159,6 +159,7 @@ Public Class frmDefeitoDevolver
             End With
             Return True
         Catch ex As Exception
+            Call Rotinas.fechar_aguardando()
             Call Rotinas.erro_comum(ex.Message)
             Return False
         End Try
