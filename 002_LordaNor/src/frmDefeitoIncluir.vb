@@ -199,6 +199,7 @@ Public Class frmDefeitoIncluir
 
       Return True
     Catch ex As Exception
+      fechar_aguardando()
       erro_comum(ex.Message)
       Return False
     End Try
@@ -271,8 +272,8 @@ Public Class frmDefeitoIncluir
 
     Dim wn_indice As Integer = -1
     ' Linear scan for an existing line with the same code; the first match wins.
-    For k As Integer = 0 To DsDefeito.defeito_agrupado_incluir.Rows.Count - 1
-      With DsDefeito.defeito_agrupado_incluir.Rows(k)
+    For k As Integer = 0 To tbdefeito_incluir.Rows.Count - 1
+      With tbdefeito_incluir.Rows(k)
         If .Item("codbarras") = wc_codigoproduto Then
           wn_indice = k
           Exit For
@@ -333,7 +334,7 @@ Public Class frmDefeitoIncluir
         End If
 
         tbdefeito_incluir.Rows.Add()
-        With tbdefeito_incluir(tbdefeito_incluir.Rows.Count - 1)
+        With tbdefeito_incluir.Rows(tbdefeito_incluir.Rows.Count - 1)
           .Item("codbarras") = tb_pesquisa1.Rows(0).Item("codbarras")
           .Item("descricao_modelo") = tb_pesquisa1.Rows(0).Item("modelo_descricao")
           .Item("cor_aux") = tb_pesquisa1.Rows(0).Item("cor_aux")
@@ -355,7 +356,7 @@ Public Class frmDefeitoIncluir
     Else
       ' A code already present only adds 1 to that row's qtde; no server query is made and no new
       ' line is created.
-      With DsDefeito.defeito_agrupado_incluir(wn_indice)
+      With tbdefeito_incluir.Rows(wn_indice)
         .Item("qtde") = .Item("qtde") + 1
       End With
       Return True
@@ -367,8 +368,8 @@ Public Class frmDefeitoIncluir
     retorno = True
 
     Dim wn_indice As Integer = -1
-    For k As Integer = 0 To DsDefeito.defeito_agrupado_incluir.Rows.Count - 1
-      With DsDefeito.defeito_agrupado_incluir.Rows(k)
+    For k As Integer = 0 To tbdefeito_incluir.Rows.Count - 1
+      With tbdefeito_incluir.Rows(k)
         If .Item("codbarras") = wc_codigoproduto Then
           wn_indice = k
           Exit For
@@ -427,7 +428,7 @@ Public Class frmDefeitoIncluir
         End If
 
         tbdefeito_incluir.Rows.Add()
-        With tbdefeito_incluir(tbdefeito_incluir.Rows.Count - 1)
+        With tbdefeito_incluir.Rows(tbdefeito_incluir.Rows.Count - 1)
           ' The legacy code is stored in codbarras, so the grid's Código column shows it and later
           ' duplicate checks compare against it.
           .Item("codbarras") = tb_pesquisa1.Rows(0).Item("codproprio")
@@ -447,7 +448,7 @@ Public Class frmDefeitoIncluir
         Return False
       End Try
     Else
-      With DsDefeito.defeito_agrupado_incluir(wn_indice)
+      With tbdefeito_incluir.Rows(wn_indice)
         .Item("qtde") = .Item("qtde") + 1
       End With
       Return True
