@@ -80,7 +80,9 @@ Public Class frmDefeitosFornecedorNFE
         tabelas_SELECT_inserirwhere(wt_where, "defeito_agrupado", "dtemissao", "Date", 0, dtEmissao1.DateTime, "", 0, False, ">=")
         tabelas_SELECT_inserirwhere(wt_where, "defeito_agrupado", "dtemissao", "Date", 0, dtEmissao2.DateTime, "", 0, False, "<=")
 
-        tabelas_SELECT_inserirwhere(wt_where, "defeito_agrupado", "cod_status", "Int", 0, Today, "", 0, False, "=")
+        If optStatus.EditValue = 1 Then
+            tabelas_SELECT_inserirwhere(wt_where, "defeito_agrupado", "cod_status", "Int", LookUpEdit3.EditValue, Today, "", 0, False, "=")
+        End If
 
 
         tabelas_SELECT_inserirorder(wt_order, "defeito_agrupado", "defeito_agrupado.codigo")
