@@ -516,13 +516,15 @@ Public Class frmEstoqueVenda
                             End If
                         End If
                     Next
-                    ' A zero sum is not written, so a row with no stock or no sales keeps its
-                    ' DBNull and shows blank instead of 0.
+                    ' A zero stock sum is not written and a zero sales sum is set to DBNull, so a
+                    ' row with no stock or no sales shows blank instead of 0.
                     If wn_totallinha <> 0 Then
                         .Item("TOTAL") = wn_totallinha
                     End If
                     If wn_totallinhav <> 0 Then
                         .Item("TOTALV") = wn_totallinhav
+                    Else
+                        .Item("TOTALV") = DBNull.Value
                     End If
                 End With
             Next
