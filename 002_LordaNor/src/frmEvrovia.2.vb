@@ -26,7 +26,7 @@ Partial Public Class frmEvrovia
             ' The comparison period is the same range one year earlier. AddYears clamps leap days,
             ' so a final date of 29 February gives 28 February.
             dtInicioCompara.DateTime = dtInicio.DateTime.AddYears(-1)
-            dtFinalCompara.DateTime = dtFinal.DateTime.AddYears(-1)
+            dtFinalCompara.DateTime = ultimo_dia(dtFinal.DateTime.AddYears(-1))
 
 
             ' Option 2 sends no store list, and option 1 sends the stores checked in cmbLoja. The
