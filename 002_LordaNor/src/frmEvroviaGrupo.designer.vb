@@ -158,6 +158,7 @@ Partial Class frmEvroviaGrupo
         Me.GridView1.ColumnPanelRowHeight = 40
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colgrupo, Me.colvanterior, Me.colvatual, Me.colcustoanterior, Me.colcustoatual, Me.coldif1, Me.colqtdanterior, Me.colqtdatual, Me.coldif3, Me.coleanteriorcusto, Me.coleatualcusto, Me.coldif2, Me.colqtdestoquehoje, Me.colcustoestoquehoje, Me.colehojevenda, Me.coleatualvenda, Me.coleanteriorvenda, Me.colqtdestoqueanterior, Me.colqtdestoqueatual, Me.coldif4, Me.colpedanterior, Me.colpedatual, Me.colpedposterior, Me.colpfuturo, Me.colpedtotal, Me.colpedanteriorqtd, Me.colpedatualqtd, Me.colpedposteriorqtd, Me.colpedfuturoqtd, Me.colpedtotalqtd, Me.colpant1, Me.colpatu1, Me.colpant2, Me.colpatu2})
         GridFormatRule1.ApplyToRow = True
+        GridFormatRule1.Column = Me.colgrupo
         GridFormatRule1.Name = "Format0"
         formatConditionRuleValue2.Appearance.BackColor = System.Drawing.Color.Silver
         formatConditionRuleValue2.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
