@@ -314,7 +314,7 @@ Public Class frmExportarEstoque
             For i = 0 To tbLoja.Rows.Count - 1
                 With tbLoja.Rows(i)
                     If .Item("codigo") <> 1 Then
-                        If InStr(wc_siglaincial, .Item("siglaloja"), CompareMethod.Binary) = 0 Then
+                        If InStr("/" & wc_siglaincial & "/", "/" & .Item("siglaloja") & "/", CompareMethod.Binary) = 0 Then
                             If converte_para_todas_lojas = "" Then
                                 converte_para_todas_lojas = "-"
                             Else
