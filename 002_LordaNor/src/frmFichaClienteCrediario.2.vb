@@ -91,6 +91,7 @@ Partial Public Class frmFichaClienteCrediario
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
