@@ -166,7 +166,7 @@ Partial Public Class frmFichaClienteCrediario
                             If stCliente.codigo = 0 Then
                                 .Item("datacadastroincial") = Today
                                 If VariaveisPublicas.stUsuario.cod_loja <> 0 Then
-                                    .Item("lojacadastro") = VariaveisPublicas.stUsuario.cod_loja
+                                    .Item("cod_lojacadastro") = VariaveisPublicas.stUsuario.cod_loja
                                 Else
                                     .Item("cod_lojacadastro") = frmClientesCrediario.dsTabelas.Tables("loja").Rows(0)("codigo")
                                 End If
@@ -419,6 +419,9 @@ Partial Public Class frmFichaClienteCrediario
 
 
             Case 2 '-- SOMENTE CLIENTE NOVO
+                If stCliente.codigo <> 0 Then
+                    Return True
+                End If
 
                 With dsTabelas.Tables("clientes").Rows(0)
                     If .Item("codpessoa") = 1 Then
