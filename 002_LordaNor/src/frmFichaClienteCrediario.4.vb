@@ -70,7 +70,7 @@ Partial Public Class frmFichaClienteCrediario
             mensagem("Atenção!", "Informe o Número do celular do cliente.")
             txtFoneCel.Focus()
             Exit Sub
-        ElseIf dsTabelas.Tables("clientes").Rows(0)("celvalidado") = True Then
+        ElseIf dsTabelas.Tables("clientes").Rows(0)("celvalidado") = True AndAlso Not IsDBNull(dsTabelas.Tables("clientes").Rows(0)("dtcelvalidacao")) Then
             Dim wd_dtvalidade As Date = dsTabelas.Tables("clientes").Rows(0)("dtcelvalidacao")
             Dim wn_dias As Integer = dsTabelas.Tables("cred_parametros").Rows(0)("diasvalidadecel")
             Dim wn_dias_validados As Integer = DateDiff(DateInterval.Day, wd_dtvalidade, Today)
