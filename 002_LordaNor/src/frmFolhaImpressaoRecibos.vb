@@ -98,8 +98,8 @@ Public Class frmFolhaImpressaoRecibos
     Public Function preencher_colunas_auxiliares() As Boolean
 
         Dim i As Integer = 0
-        Dim totc As Single = 0
-        Dim totd As Single = 0
+        Dim totc As Decimal = 0
+        Dim totd As Decimal = 0
 
         For i = 0 To dsRel.Tables("rptReciboCab").Rows.Count - 1
 
@@ -119,8 +119,8 @@ Public Class frmFolhaImpressaoRecibos
                 .Item("totd") = totd
 
                 ' For example, earnings of 1500.00 and 200.00 with a 180.50 deduction give totc
-                ' 1700, totd 180.5 and liquido 1519.5. Single keeps about seven significant
-                ' digits, so large sums can round.
+                ' 1700, totd 180.5 and liquido 1519.5. The sums are kept in Decimal, so the
+                ' cents do not round.
                 .Item("liquido") = (totc - totd)
 
             End With
@@ -162,9 +162,9 @@ Public Class frmFolhaImpressaoRecibos
 
     End Function
 
-    Public Function somatoria_valores(ByVal wn_codfunc As Integer, ByVal wc_pd As String) As Single
+    Public Function somatoria_valores(ByVal wn_codfunc As Integer, ByVal wc_pd As String) As Decimal
         Dim i As Integer
-        Dim total As Single = 0
+        Dim total As Decimal = 0
         For i = 0 To dsRel.Tables("rptReciboDet").Rows.Count - 1
             With dsRel.Tables("rptReciboDet").Rows(i)
                 If .Item("codfunc") = wn_codfunc Then
