@@ -34,6 +34,7 @@ Public Class frmFornecedorExcluirEndereco
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
