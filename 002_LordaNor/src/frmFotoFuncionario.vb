@@ -221,6 +221,7 @@ Public Class frmFotoFuncionario
         OpenFileDialog1.FilterIndex = 2
         OpenFileDialog1.FileName = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF"
 
+        OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.ShowDialog()
 
         If OpenFileDialog1.FileName.ToString = "" Then
@@ -243,7 +244,7 @@ Public Class frmFotoFuncionario
         ' gives "JPEG", which the list below accepts.
         wc_extensao = Path.GetExtension(OpenFileDialog1.FileName)
         wc_extensao = Trim(wc_extensao)
-        wc_extensao = Mid(wc_extensao, 2, Len(wc_extensao) - 1)
+        wc_extensao = Mid(wc_extensao, 2)
         wc_extensao = UCase(wc_extensao)
 
         If wc_extensao <> "JPG" And
