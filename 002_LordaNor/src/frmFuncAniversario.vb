@@ -6,6 +6,7 @@ Public Class frmFuncAniversario
     Dim tbLojas As New DataTable
     Dim tbAniversariantes As New DataTable
     Dim tbStatus As New DataTable
+    Dim mesFiltrado As String = ""
 
 
     Private Sub frmFuncAniversario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -63,6 +64,7 @@ Public Class frmFuncAniversario
 
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         Me.tbAniversariantes.Rows.Clear()
+        Me.mesFiltrado = Me.cmbMes.Text
         ' The two-digit text converts to a number, e.g. "05" becomes 5.
         Dim mes As Integer = Me.cmbMes.EditValue
         Dim status As Integer = 0
@@ -95,8 +97,8 @@ Public Class frmFuncAniversario
     End Sub
 
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
-        ' The title uses the month currently in the combo, even before Filtrar is clicked.
-        ImpressaoDev.botao_imprimir(Me.GridControl1, Me.GridView1, "Aniversariantes do Mês " & Me.cmbMes.Text, False)
+        ' The title uses the month of the last Filtrar, which is the month shown in the grid.
+        ImpressaoDev.botao_imprimir(Me.GridControl1, Me.GridView1, "Aniversariantes do Mês " & Me.mesFiltrado, False)
     End Sub
 
     Private Sub radioStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radioStatus.SelectedIndexChanged
