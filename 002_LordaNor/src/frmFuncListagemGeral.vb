@@ -78,6 +78,7 @@ Public Class frmFuncListagemGeral
 
             Return True
         Catch ex As Exception
+            Call Rotinas.fechar_aguardando()
             Call Rotinas.erro_comum(ex.Message)
             Return False
         End Try
