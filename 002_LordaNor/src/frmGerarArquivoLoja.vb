@@ -58,31 +58,25 @@ Public Class frmGerarArquivoLoja
 
             exibir_aguardando()
             Dim dsTabelas As New DataSet
-            If wc_tipoacesso = "D" Then
-                dsTabelas = WebServiceLocal.carregar_tabelas_Servidor(wn_wregcliente, LookUpEdit1.EditValue, True)
-                If dsTabelas.Tables.Count = 0 Then
-                    wl_loads = False
+            Dim ws_servidor As webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient = Nothing
+            Try
+                If wc_tipoacesso = "D" Then
+                    dsTabelas = WebServiceLocal.carregar_tabelas_Servidor(wn_wregcliente, LookUpEdit1.EditValue, True)
+                    If dsTabelas.Tables.Count = 0 Then
+                        wl_loads = False
+                    End If
+                Else
+                    ws_servidor = New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
+                    ws_servidor = criar_obj_web(0)
+                    dsTabelas = ws_servidor.carregar_tabelas_Servidor(wn_wregcliente, LookUpEdit1.EditValue, True)
+                    If dsTabelas.Tables.Count = 0 Then
+                        wl_loads = False
+                    End If
                 End If
-                ' The queue is cleared only when the fetch returned at least one table, so an
-                ' empty fetch leaves the store's queue untouched.
+                ' The XML is written only when the fetch returned at least one table, and the
+                ' store's queue is cleared only after the file was written, so an empty fetch
+                ' or a failed write leaves the store's queue untouched.
                 If wl_loads Then
-                    wl_deletetabelas = WebServiceLocal.deletar_tabelas_servidor(wn_wregcliente, LookUpEdit1.EditValue)
-                End If
-            Else
-                Dim ws_servidor As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
-                ws_servidor = criar_obj_web(0)
-                dsTabelas = ws_servidor.carregar_tabelas_Servidor(wn_wregcliente, LookUpEdit1.EditValue, True)
-                If dsTabelas.Tables.Count = 0 Then
-                    wl_loads = False
-                End If
-                If wl_loads Then
-                    wl_deletetabelas = ws_servidor.deletar_tabelas_servidor(wn_wregcliente, LookUpEdit1.EditValue)
-                End If
-            End If
-            ' The XML is written only after both the fetch and the queue deletion succeeded, so
-            ' the file always follows the cleared queue.
-            If wl_loads Then
-                If wl_deletetabelas Then
 
                     Try
                         dsTabelas.WriteXml(wc_totalfilename)
@@ -90,8 +84,19 @@ Public Class frmGerarArquivoLoja
                         wl_gravarxml = False
                     End Try
 
+                    If wl_gravarxml Then
+                        If wc_tipoacesso = "D" Then
+                            wl_deletetabelas = WebServiceLocal.deletar_tabelas_servidor(wn_wregcliente, LookUpEdit1.EditValue)
+                        Else
+                            wl_deletetabelas = ws_servidor.deletar_tabelas_servidor(wn_wregcliente, LookUpEdit1.EditValue)
+                        End If
+                    End If
                 End If
-            End If
+            Catch ex As Exception
+                fechar_aguardando()
+                erro_comum(ex.Message)
+                Return
+            End Try
             fechar_aguardando()
             ' Checked in step order, so only the first failing step is reported.
             If Not wl_loads Then
