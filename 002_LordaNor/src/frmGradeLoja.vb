@@ -193,6 +193,7 @@ Public Class frmGradeLoja
                 tbLoja = nvrest.dsCadastros_loja_resumo_ativasretaguarda(wn_wregcliente)
             End If
             If tb_Vazia(tbProduto) Or tb_Vazia(tbModelo_cor_aux) Or tb_Vazia(tbLoja) Then
+                fechar_aguardando()
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Return False
             Else
@@ -666,7 +667,7 @@ Public Class frmGradeLoja
                             For i = 0 To .Rows.Count - 1
                                 If Not IsDBNull(.Rows(i)("campo" & wc_letra)) Then
                                     If .Rows(i)("campo" & wc_letra) <> 0 Then
-                                        If achar_codigo_produto(tbModelo_cor_aux.Rows(0)("codigo"), frmPedidoCompra.DsCompra.grade_letra.Rows(i)("cod_tamanho")) = 0 Then
+                                        If falta_tamanho_cor_selecionada(frmPedidoCompra.DsCompra.grade_letra.Rows(i)("cod_tamanho")) Then
                                             l_encontrado = False
                                             ' Missing sizes are collected once each by
                                             ' cod_tamanho, however many stores or letters use
@@ -830,7 +831,7 @@ Public Class frmGradeLoja
                             For i = 0 To .Rows.Count - 1
                                 If Not IsDBNull(.Rows(i)("campo" & wc_letra)) Then
                                     If .Rows(i)("campo" & wc_letra) <> 0 Then
-                                        If achar_codigo_produto(tbModelo_cor_aux.Rows(0)("codigo"), frmPedidoCompra.DsCompra.grade_letra.Rows(i)("cod_tamanho")) = 0 Then
+                                        If achar_codigo_produto(tbModelo_cor_aux.Rows(w)("codigo"), frmPedidoCompra.DsCompra.grade_letra.Rows(i)("cod_tamanho")) = 0 Then
                                             l_encontrado = False
                                             For wt = 0 To DsCompra.tamanhos_incluir.Rows.Count - 1
                                                 If DsCompra.tamanhos_incluir.Rows(wt)("cod_tamanho") = frmPedidoCompra.DsCompra.grade_letra.Rows(i)("cod_tamanho") Then
@@ -890,6 +891,15 @@ Public Class frmGradeLoja
             End With
         Next
         Return 0
+    End Function
+
+    Private Function falta_tamanho_cor_selecionada(wn_cod_tamanho As Integer) As Boolean
+        For wc = 0 To tbModelo_cor_aux.Rows.Count - 1
+            If tbModelo_cor_aux.Rows(wc)("ok") = True Then
+                If achar_codigo_produto(tbModelo_cor_aux.Rows(wc)("codigo"), wn_cod_tamanho) = 0 Then Return True
+            End If
+        Next
+        Return False
     End Function
 
     Private Sub calcBruto_EditValueChanged(sender As Object, e As EventArgs) Handles calcBruto.EditValueChanged
