@@ -77,6 +77,7 @@ Public Class frmHistoricoPrecoPeriodo
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
