@@ -19,6 +19,7 @@ Public Class frmHistoricoRecebimento
         ' list.
         If carrega_dataset(False) = False Then
             Me.Dispose()
+            Exit Sub
         End If
 
         Me.GridView1.ExpandAllGroups()
