@@ -515,7 +515,7 @@ Public Class frmImprimirPedido
                     End Select
                     ' The markup is sale price divided by net cost, rounded to 2 decimals. For
                     ' example, 150 / 60 gives 2.5.
-                    .Rows(.Rows.Count - 1).Item("mk") = Math.Round(MyRow3("precovenda") / MyRow3("precocusto"), 2)
+                    .Rows(.Rows.Count - 1).Item("mk") = If(CDec(MyRow3("precocusto")) = 0, DBNull.Value, Math.Round(MyRow3("precovenda") / MyRow3("precocusto"), 2))
                     wn_contLinha = 1
                 End With
             End If ' modelo diferente
