@@ -31,10 +31,12 @@ Public Class frmInformarMarkup
     End Sub
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
-        ' Recomputed here from the editor's current value, so the price written back always
-        ' matches the markup the caller receives.
-        wn_venda = wn_custo * Me.calMarkup.Value
-        wn_venda = Math.Round(wn_venda, 2)
+        ' Recomputed here from the editor's current value when a markup is set, so the price
+        ' written back matches the markup the caller receives; otherwise it stays at the cost.
+        If Me.calMarkup.Value <> 0 Then
+            wn_venda = wn_custo * Me.calMarkup.Value
+            wn_venda = Math.Round(wn_venda, 2)
+        End If
         Select Case wc_nomeform
             Case "frmGradeLoja"
                 With frmGradeLoja
