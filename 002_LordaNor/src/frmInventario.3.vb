@@ -390,6 +390,7 @@ Partial Public Class frmInventario
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
