@@ -128,6 +128,7 @@ Public Class frmInventarioSortidoProduto
                     End With
                 End If
 
+                fechar_aguardando()
                 Return True
             Catch ex As Exception
                 fechar_aguardando()
