@@ -61,7 +61,11 @@ Public Class frmLancarHoraExtraManutencao
         Dim wl_excluir As Boolean = False
         ' With no lunch, an empty entry time and an empty exit time are enough to delete the day.
         If chkAlmoco.Checked Then
-            If txt1.Text = "" And txt4.Text = "" Then wl_excluir = True
+            If txt1.Text = "" And txt4.Text = "" Then
+                wl_excluir = True
+                txt2.Text = ""
+                txt3.Text = ""
+            End If
         Else
             If txt1.Text = "" And txt2.Text = "" And txt3.Text = "" And txt4.Text = "" Then wl_excluir = True
         End If
