@@ -545,9 +545,9 @@ Public Class frmLinkFotosCor
             stream.Close()
             request.ContentLength = bytes.Length
             request.Credentials = New NetworkCredential(wc_usuario, wc_senha)
-            Dim reqStream As Stream = request.GetRequestStream()
-            reqStream.Write(bytes, 0, bytes.Length)
-            reqStream.Close()
+            Using reqStream As Stream = request.GetRequestStream()
+                reqStream.Write(bytes, 0, bytes.Length)
+            End Using
             Dim response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
             response.Close()
             wl_OK = True
