@@ -12,7 +12,7 @@ Public Class frmListaEmail
 
     Private Sub navCopiar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCopiar.LinkClicked
         ' Copies the memo as it stands, including any edits the user typed.
-        My.Computer.Clipboard.SetText(Me.MemoEdit1.Text)
+        If Me.MemoEdit1.Text = "" Then My.Computer.Clipboard.Clear() Else My.Computer.Clipboard.SetText(Me.MemoEdit1.Text)
 
         Call mensagem("Copiar Lista", "Lista copiada com sucesso.")
 
