@@ -198,7 +198,7 @@ Public Class frmLojaLogoTipo
         Dim wi32Size As Long
         ' Convert.ToInt32 throws OverflowException for a file longer than Int32.MaxValue bytes.
         wi32Size = Convert.ToInt32(wuniSize)
-        Dim wbyteImagem(wi32Size) As Byte
+        Dim wbyteImagem(wi32Size - 1) As Byte
         wuniFileStream.Read(wbyteImagem, 0, wi32Size)
         wuniFileStream.Close()
 
