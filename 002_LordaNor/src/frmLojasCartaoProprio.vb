@@ -208,6 +208,7 @@ Public Class frmLojasCartaoProprio
 
         ' The parameter table is built only after every check passes, from the values just
         ' validated.
+        tbEnvioParametros.Rows.Clear()
         If tbEnvioParametros.Columns.Count <> 0 Then tbEnvioParametros.Columns.Clear()
         tbEnvioParametros.Columns.Add("cod_loja", Type.GetType("System.Int32"))
         tbEnvioParametros.Columns.Add("dns", Type.GetType("System.String"))
