@@ -57,8 +57,8 @@ Partial Public Class frmLojasManutencao
                 End If
             End If
             Call fechar_aguardando()
-            ' Loading fails only when both the control table and the store table come back empty.
-            If tb_Vazia(tbControle) And tb_Vazia(tbLoja) Then
+            ' Loading fails when the control table or the store table comes back empty.
+            If tb_Vazia(tbControle) Or tb_Vazia(tbLoja) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Return False
             End If
