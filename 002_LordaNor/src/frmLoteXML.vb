@@ -164,7 +164,7 @@ Public Class frmLoteXML
 
     ''' <summary>
     ''' Builds one update per non-empty batch file with its whole content. The key is the text after
-    ''' "CFe" in the path, digits only. For example, C:\x\CFe123.xml gives 123. An error here skips
+    ''' "CFe" in the file name, digits only. For example, C:\x\CFe123.xml gives 123. An error here skips
     ''' that file and goes on to the next.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
@@ -193,7 +193,7 @@ Public Class frmLoteXML
                     Loop Until w_linha Is Nothing
                     wr_arquivo.Close()
                     If w_conteudo <> "" Then
-                        Dim wc_chave As String = wc_arquivo
+                        Dim wc_chave As String = Path.GetFileName(wc_arquivo)
                         wc_chave = RotinasTexto.conteudo_linha_apostexto(wc_chave, "CFe")
                         wc_chave = RotinasTexto.conteudo_linha_caracteres_validos_string(wc_chave, "0123456789")
                         ' Single quotes in the XML are doubled for the SQL literal. The key holds
