@@ -480,7 +480,7 @@ Public Class frmMP_AtualizarEstoque
                             Else
                                 ' The sent quantity becomes produto.estoquemp, the value the next
                                 ' filter compares against.
-                                atualizar_estoquemp_produto(tbProduto("codigo"), tbProduto("qtdtotal"))
+                                If Not (atualizar_estoquemp_produto(tbProduto("codigo"), tbProduto("qtdtotal"))) Then fechar_aguardando() : erro_comum("Não foi possível gravar o estoque do produto.") : Exit Sub
                             End If
 
                         Else : Exit Sub
@@ -504,6 +504,7 @@ Public Class frmMP_AtualizarEstoque
             Dim tbMC As DataRow = ds.Tables("modelocor").Rows(wn_x)
             Try
                 wc_skupai = tbMC("cod_modelo").ToString
+                wl_zenmetec98 = False
                 ' A skuantigo of "NETV_COR_DIFERENTE" marks a model-colour whose parent SKU is
                 ' skucorantigo. It also forces the form that sends the parent price.
                 If tbMC("usarskuantigo") = True Then
@@ -524,7 +525,7 @@ Public Class frmMP_AtualizarEstoque
                         autenticar_pluggto(True, True, False)
                         If stMarketPlace.autenticacao_ok = False Then mensagem("Autenticação", "Não foi possível fazer autenticão na plataforma de Marketplace.") : Exit Sub
                         wn_x = wn_x - 1
-                    End If
+                    Else
 
                     ' Both preco and precoesp are set to the sent price, matching the price and
                     ' special_price sent to the hub.
@@ -535,7 +536,10 @@ Public Class frmMP_AtualizarEstoque
                     If wn_registrocliente = 2054000 Then
                         wn_precov = tbMC("precovenda")
                         wn_dezcontecimal = (wn_precov - Math.Truncate(wn_precov)) * 100
-                        If wn_dezcontecimal = 98 Then zerar_estoque_98(tbMC("codigo"))
+                        If wn_dezcontecimal = 98 Then
+                            If Not (zerar_estoque_98(tbMC("codigo"))) Then fechar_aguardando() : erro_comum("Não foi possível zerar o estoque das variações.") : Exit Sub
+                        End If
+                    End If
                     End If
 
                 Else : Exit Sub
@@ -629,10 +633,9 @@ Public Class frmMP_AtualizarEstoque
             tbPreco = Nothing
         Next
         Dim wn_total_caracteres As Integer = 0
-        ' If no precos row matches, wc_json is empty and Mid is called with start 0. That raises
-        ' an ArgumentException, and the caller's Catch ends the whole run.
+        ' If no precos row matches, wc_json stays empty and the trim is skipped.
         wn_total_caracteres = Len(wc_json)
-        If Mid(wc_json, wn_total_caracteres, 1) = "," Then wc_json = Mid(wc_json, 1, wn_total_caracteres - 1)
+        If wn_total_caracteres > 0 AndAlso Mid(wc_json, wn_total_caracteres, 1) = "," Then wc_json = Mid(wc_json, 1, wn_total_caracteres - 1)
         Dim wc_preco_filho = retorna_valor_string(wn_precovenda, 2)
         ' For a default model-colour, the parent also gets price and special_price. Otherwise only
         ' the variations carry prices.
@@ -710,8 +713,9 @@ Public Class frmMP_AtualizarEstoque
                         autenticar_pluggto(True, True, False)
                         If stMarketPlace.autenticacao_ok = False Then mensagem("Autenticação", "Não foi possível fazer autenticão na plataforma de Marketplace.") : Return False : Exit Function
                         wn_x = wn_x - 1
+                    Else
+                        If Not (atualizar_estoquemp_produto(tbPreco("codigoproduto"), 0)) Then Return False
                     End If
-                    atualizar_estoquemp_produto(tbPreco("codigoproduto"), 0)
                 Else : Return False : Exit Function
                 End If
 
