@@ -134,7 +134,7 @@ Public Class frmMP_CanalLogo
         Dim filelength As Long = localfileinfo.Length
         ' Convert.ToInt32 throws OverflowException for files larger than Int32.MaxValue bytes.
         Dim tamanho As Long = Convert.ToInt32(filelength)
-        Dim bytedata(CInt(tamanho)) As Byte
+        Dim bytedata(CInt(tamanho) - 1) As Byte
         filestream.Read(bytedata, 0, CInt(tamanho))
         filestream.Close()
         Return bytedata
