@@ -139,8 +139,8 @@ Partial Public Class frmMP_ConsultaNotas
 
         Dim wi As Integer
         Dim wc_estado As String = ds.Tables("notas").Rows.Item(wn_linha).Item("d_estado")
-        Dim wn_aliq1, wn_aliqfcp As Single
-        Dim wn_totalnota As Single = ds.Tables("notas").Rows.Item(wn_linha).Item("tot_nota")
+        Dim wn_aliq1, wn_aliqfcp As Double
+        Dim wn_totalnota As Double = ds.Tables("notas").Rows.Item(wn_linha).Item("tot_nota")
 
         ' Every state row is scanned and not just the first match, so if a state code appeared
         ' twice the last row would win. A note whose d_estado matches no row keeps the values it
@@ -300,9 +300,10 @@ Partial Public Class frmMP_ConsultaNotas
             wc_arquivo = wc_pasta & wc_chaveacesso & ".xml"
             ' This StreamWriter constructor overwrites an existing file of the same name. Any
             ' failure makes the function return False and does not throw.
-            Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(wc_arquivo)
-            sw.Write(wc_xml)
-            sw.Close()
+            Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(wc_arquivo)
+                sw.Write(wc_xml)
+                sw.Close()
+            End Using
         Catch ex As System.Exception
             wl = False
         End Try
