@@ -87,19 +87,19 @@ Public Class frmMP_ContaCanal
                 With tbAuto.Rows(wCount)
                     ' Blank account names are dropped; the rest are dropped when the same channel
                     ' and name already exist.
-                    If Trim(.Item("conta_canal")) = "" Then
+                    If IsDBNull(.Item("conta_canal")) OrElse Trim(.Item("conta_canal")) = "" Then
                         .Delete()
                     Else
                         If conta_ja_cadastrada(.Item("cod_canal"), .Item("conta_canal")) = True Then .Delete()
                     End If
                 End With
             Next
+            ' Commits the deletions so the count and the insert loop see only the kept rows;
+            ' reading a deleted row's Item would throw.
+            tbAuto.AcceptChanges()
             If tbAuto.Rows.Count = 0 Then
                 Call Rotinas.mensagem("Atenção!", "Não existem contas disponíveis para cadastro.")
             Else
-                ' Commits the deletions so the insert loop sees only the kept rows; reading a
-                ' deleted row's Item would throw.
-                tbAuto.AcceptChanges()
                 For wCount As Integer = 0 To tbAuto.Rows.Count - 1
                     With tbAuto.Rows(wCount)
                         Call incluir_contas_auto(.Item("cod_canal"), .Item("conta_canal"))
