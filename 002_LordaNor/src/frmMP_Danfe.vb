@@ -64,16 +64,19 @@ Public Class frmMP_Danfe
             xtbrec.Rows(0)("wc_xml") = wc_xml
             xtbrec.Rows(0)("wc_link") = wc_linkxml
             xtbrec.Rows(0)("wc_chaveacesso") = tbNota.Rows(0)("chaveacesso")
+            Dim xcini As String = wc_arquivoini
             If gravar_logo_danfe(tbLoja, tbNota.Rows(0)("cod_emissor")) Then
                 Dim arq As String = CurDir() & "\XML\L" & strzeron(tbNota.Rows(0)("cod_emissor"), 5) & ".JPG"
 
                 ' The logo path is appended only where the INI text has "PathLogo=". Without that
                 ' key, the INI is passed on unchanged.
-                wc_arquivoini = wc_arquivoini.Replace("PathLogo=", "PathLogo=" + arq)
+                xcini = xcini.Replace("PathLogo=", "PathLogo=" + arq)
             End If
-            impressao_danfe(xtbrec, wc_arquivoini, "", True)
+            impressao_danfe(xtbrec, xcini, "", True)
         Else
-            System.Diagnostics.Process.Start(wc_linkpdf)
+            If wc_linkpdf <> "" Then
+                System.Diagnostics.Process.Start(wc_linkpdf)
+            End If
         End If
     End Sub
 
@@ -105,6 +108,7 @@ Public Class frmMP_Danfe
             End If
         Catch ex As Exception
             Call fechar_aguardando()
+            erro_comum(ex.Message)
             Return False
         End Try
     End Function
