@@ -389,9 +389,9 @@ Public Class frmMP_Devolucao
             Dim wn_ted_desconto As Single = 0
             Dim wn_ted_desconto_totaliza As Single = 0
 
-            ' Per-unit shares are rounded to cents, so their sum can drift from the order
-            ' discount. Example: 10.00 over three single units of 30.00 gives 3.33 each, 9.99 in
-            ' all, and the 0.01 gap goes to one line.
+            ' Per-unit shares are rounded to cents, so their sum can drift from the returned
+            ' items' share of the order discount. Example: 10.00 over three single units of 30.00
+            ' gives 3.33 each, 9.99 in all, and the 0.01 gap goes to one line.
             If wn_somadesconto <> 0 Then
                 For i = 0 To dsNota.Tables("nfe_itens").Rows.Count - 1
                     With dsNota.Tables("nfe_itens").Rows(i)
@@ -401,8 +401,13 @@ Public Class frmMP_Devolucao
 
                 wn_ted_desconto = Math.Round(wn_ted_desconto, 2)
 
-                If wn_ted_desconto <> wn_somadesconto Then
-                    wn_ted_desconto_totaliza = Math.Round(wn_somadesconto - wn_ted_desconto, 2)
+                Dim wn_desconto_alvo As Single = wn_somadesconto
+                If wn_totalprodutosqtd <> 1 Then
+                    wn_desconto_alvo = Math.Round(wn_somadesconto * wn_totprodutos / wn_descontonf, 2)
+                End If
+
+                If wn_ted_desconto <> wn_desconto_alvo Then
+                    wn_ted_desconto_totaliza = Math.Round(wn_desconto_alvo - wn_ted_desconto, 2)
 
                     ' The whole gap lands on the first line with qtd 1 and the loop stops there.
                     ' If no line has qtd 1, the drift stays. totalprodutobruto is left as is.
@@ -514,6 +519,7 @@ Public Class frmMP_Devolucao
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("N_cofins_cst")
                             wn_base_pis_cofins = retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("nfe_emissor").Rows(0)("cod_regime"), wn_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = (wn_base_pis_cofins * wn_aliquota) / 100
+                            wn_base = truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
                         Case 1  'SIMPLES
                             .Item("P_icms_aliquota") = wn_aliquota_icms
@@ -541,6 +547,7 @@ Public Class frmMP_Devolucao
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("S_cofins_cst")
                             wn_base_pis_cofins = retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("nfe_emissor").Rows(0)("cod_regime"), wn_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = (wn_base_pis_cofins * wn_aliquota) / 100
+                            wn_base = truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
                         Case 2  'SUBSTITUTO
                             .Item("P_icms_aliquota") = wn_aliquota_icms
@@ -572,6 +579,7 @@ Public Class frmMP_Devolucao
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("Sub_cofins_cst")
                             wn_base_pis_cofins = retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("nfe_emissor").Rows(0)("cod_regime"), wn_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = (wn_base_pis_cofins * wn_aliquota) / 100
+                            wn_base = truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
                     End Select
                 End With
