@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Public Class frmMP_EditarRastreio
 
     Private Sub frmMP_EditarRastreio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        txtDescricao.Text = frmMP_Pedidos.dsPedido.Tables("mp_pedido").Rows(wn_linhadev(frmMP_Pedidos.GridView1)).Item("codigorastreio")
+        txtDescricao.Text = frmMP_Pedidos.dsPedido.Tables("mp_pedido").Rows(wn_linhadev(frmMP_Pedidos.GridView1)).Item("codigorastreio").ToString()
     End Sub
 
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
