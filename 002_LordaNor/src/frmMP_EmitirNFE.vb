@@ -56,6 +56,9 @@ Public Class frmMP_EmitirNFE
                         ' Only the chosen store is left, so every later loja Rows(0) read refers
                         ' to it. With a single store no dialog is shown.
                         eliminar_lojas_emissoras(stNFE.codemissor)
+                        If verificar_tipo_cfop() = False Then
+                            erros = True
+                        End If
                     End If
                 End If
             Else
@@ -513,6 +516,7 @@ Public Class frmMP_EmitirNFE
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("N_cofins_cst")
                             wn_total_baseicms = NFeRotinas.retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("loja").Rows(0)("cod_regime"), wn_total_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = wn_total_baseicms * wn_aliquota / 100
+                            wn_base = RotinasNFE.truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
 
                         Case 1 'Simples Nacional
@@ -547,6 +551,7 @@ Public Class frmMP_EmitirNFE
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("S_cofins_cst")
                             wn_total_baseicms = NFeRotinas.retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("loja").Rows(0)("cod_regime"), wn_total_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = wn_total_baseicms * wn_aliquota / 100
+                            wn_base = RotinasNFE.truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
 
                         Case 2
@@ -585,6 +590,7 @@ Public Class frmMP_EmitirNFE
                             .Item("P_cofins_cst") = dsNota.Tables(wc_tabelacfop).Rows(0)("Sub_cofins_cst")
                             wn_total_baseicms = NFeRotinas.retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), dsNota.Tables("loja").Rows(0)("cod_regime"), wn_total_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                             wn_base = wn_total_baseicms * wn_aliquota / 100
+                            wn_base = RotinasNFE.truncar(wn_base)
                             .Item("P_cofins_valor") = wn_base
 
                     End Select
