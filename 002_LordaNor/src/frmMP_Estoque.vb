@@ -310,7 +310,7 @@ Public Class frmMP_Estoque
             fechar_aguardando()
             If tb_Vazia(tb_mp_modelo) = True Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
-                Return False
+                Return -1
             End If
             If tb_mp_modelo.Rows.Count = 0 Then
                 wn_codmodeloMP = 0
