@@ -26,7 +26,9 @@ Public Class frmMP_EstoqueFulfillment
         ' Preselecting the first account is safe because carregar_dataset rejects an empty account
         ' list before Load gets here.
         cmbContaCanal.EditValue = tbContasFull.Rows(0).Item("codigo")
-        cmbMarca.EditValue = dsTabelas.Tables("marca").Rows(0).Item("codigo")
+        If dsTabelas.Tables("marca").Rows.Count > 0 Then
+            cmbMarca.EditValue = dsTabelas.Tables("marca").Rows(0).Item("codigo")
+        End If
 
     End Sub
 
@@ -109,6 +111,7 @@ Public Class frmMP_EstoqueFulfillment
             Return True
 
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
