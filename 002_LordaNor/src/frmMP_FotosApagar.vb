@@ -163,6 +163,7 @@ Public Class frmMP_FotosApagar
                             stMarketPlace.autenticacao_ok = False
                             Call autenticar_pluggto(True, True, False)
                             If stMarketPlace.autenticacao_ok = False Then
+                                Rotinas.fechar_aguardando()
                                 Rotinas.mensagem("Autenticação", "Não foi possível fazer autenticão na plataforma de Marketplace.")
                                 Return False
                             End If
@@ -171,6 +172,7 @@ Public Class frmMP_FotosApagar
                             i -= 1
                         End If
                     Else
+                        Rotinas.fechar_aguardando()
                         Return False
                     End If
                 Catch ex As Exception
