@@ -228,6 +228,7 @@ Public Class frmMP_FotosCor
         End If
         OpenFileDialog1.InitialDirectory = wc_caminho
         OpenFileDialog1.FilterIndex = 2
+        OpenFileDialog1.RestoreDirectory = True
         ' FileName is preset to this pattern and the dialog result is not read. After a cancel,
         ' FileName still holds the pattern, which is why it is compared again below.
         OpenFileDialog1.FileName = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF"
@@ -376,9 +377,9 @@ Public Class frmMP_FotosCor
             ftpRequest.ContentLength = fileContents.Length
             ftpRequest.Credentials = New System.Net.NetworkCredential(wc_usuario, wc_senha)
 
-            Dim requestStream As System.IO.Stream = ftpRequest.GetRequestStream()
-            requestStream.Write(fileContents, 0, fileContents.Length)
-            requestStream.Close()
+            Using requestStream As System.IO.Stream = ftpRequest.GetRequestStream()
+                requestStream.Write(fileContents, 0, fileContents.Length)
+            End Using
 
             ' The server's reply is only read here, so an FTP error for the transfer surfaces at
             ' this point and is caught below.
