@@ -2,6 +2,7 @@ Public Class frmMP_FotosCorVerFoto
 
     Private Sub frmMP_FotosCorVerFoto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call exibir_aguardando()
+        Try
         Select Case wc_nomeform
             Case "frmMP_FotosCor"
                 Select Case stMarketPlace.indicefoto
@@ -79,7 +80,9 @@ Public Class frmMP_FotosCorVerFoto
                 End Select
 
         End Select
-        Call fechar_aguardando()
+        Finally
+            Call fechar_aguardando()
+        End Try
     End Sub
 
 End Class
