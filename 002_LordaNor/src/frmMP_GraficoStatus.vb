@@ -91,6 +91,7 @@ Public Class frmMP_GraficoStatus
     End Sub
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
         navLista.Caption = "Ocultar Lista"
+        SplitContainerControl1.SplitterPosition = 560
         Me.GridControl1.Visible = True
         botao_imprimir(GridControl1, GridView1, "Posição de Pedidos Marketplace em " & Now, False)
     End Sub
