@@ -52,7 +52,7 @@ Public Class frmMP_GraficoVendas
         tabelas_SELECT_inserirgroup(group, "mp_pedidoitem", "mp_canal.descricao")
 
         'order
-        tabelas_SELECT_inserirorder(order, "mp_pedidoitem", "sum(mp_pedido.vlsubtotal) desc")
+        tabelas_SELECT_inserirorder(order, "mp_pedidoitem", "sum((qtd - qtddevolver) * preco) desc")
 
         Try
             exibir_aguardando()
@@ -124,6 +124,7 @@ Public Class frmMP_GraficoVendas
     End Sub
     Private Sub navImprimir_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
         navLista.Caption = "Ocultar Lista"
+        SplitContainerControl1.SplitterPosition = 560
         GridControl1.Visible = True
 
         botao_imprimir(GridControl1, GridView1, ChartControl1.Titles(0).Text & " - Período de " & format_data(dtInicio.DateTime) & " até " & format_data(dtFinal.DateTime), False)
