@@ -202,8 +202,8 @@ Public Class frmMP_HomologacaoPluggTo
         End If
         wresult = atualizar_estoque_pluggto(wc_sku, wc_estoque, 0)
         If wresult Then
-            ' A 401 reply triggers a fresh authentication. The stock update itself is not sent
-            ' again here.
+            ' A 401 reply triggers a fresh authentication, after which the stock update is sent
+            ' again.
             If stMarketPlace.StatusCode = 401 Then
                 stMarketPlace.autenticacao_ok = False
                 autenticar_pluggto(True, True, False)
@@ -211,9 +211,13 @@ Public Class frmMP_HomologacaoPluggTo
                     mensagem("Autenticação", "Não foi possível fazer autenticão na plataforma de Marketplace.")
                     Exit Sub
                 End If
+                wresult = atualizar_estoque_pluggto(wc_sku, wc_estoque, 0)
+                If Not wresult OrElse stMarketPlace.StatusCode = 401 Then
+                    mensagem("Erro", "Erro no envio.")
+                End If
             End If
         Else
-
+            mensagem("Erro", "Erro no envio.")
         End If
 
     End Sub
@@ -334,16 +338,16 @@ Public Class frmMP_HomologacaoPluggTo
     End Sub
 
     ''' <summary>
-    ''' Builds the body by concatenation with single-quoted keys. For sku "A1", valor "3" and name
-    ''' "Bolsa", it returns {'sku':'A1', 'name':'Bolsa', 'handling_time':3}.
+    ''' Builds the body by concatenation with double-quoted keys and escaped text values. For sku "A1",
+    ''' valor "3" and name "Bolsa", it returns {"sku":"A1", "name":"Bolsa", "handling_time":3}.
     ''' </summary>
     Function retorna_json_manuseio(wc_skupai As String, wc_valor As String, wc_produtomp As String) As String
         Dim retorno As String = ""
 
-        retorno = retorno & "{'sku':'" & wc_skupai & "',"
-        retorno = retorno & " 'name':'" & wc_produtomp & "',"
+        retorno = retorno & "{""sku"":" & Newtonsoft.Json.JsonConvert.ToString(wc_skupai) & ","
+        retorno = retorno & " ""name"":" & Newtonsoft.Json.JsonConvert.ToString(wc_produtomp) & ","
         ' handling_time goes in without quotes, so wc_valor must be a plain number.
-        retorno = retorno & " 'handling_time':" & wc_valor
+        retorno = retorno & " ""handling_time"":" & wc_valor
 
         retorno = retorno & "}"
 
