@@ -104,6 +104,7 @@ Public Class frmMP_LancarEstoqueFull
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
