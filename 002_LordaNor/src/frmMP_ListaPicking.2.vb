@@ -27,15 +27,20 @@ Partial Public Class frmMP_ListaPicking
 
             If retornar_label_plug(tb) Then
 
+                Dim wo_linkant As Object = dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta")
                 Try
                     If tbLinksPdf.Rows.Count Then
                         ' Only the first returned link is kept; the row is updated before saving
                         ' so both hold the same value.
                         dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta") = tbLinksPdf.Rows(0).Item("linkpdf")
-                        atualizar_link_etiqueta(dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("codigo"), dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta"))
+                        If atualizar_link_etiqueta(dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("codigo"), dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta")) = False Then
+                            dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta") = wo_linkant
+                            Return False
+                        End If
                     End If
                 Catch ex As Exception
-
+                    dsPedido.Tables("mp_pedido").Rows(wn_linha).Item("linketiqueta") = wo_linkant
+                    Return False
                 End Try
 
             End If
@@ -47,7 +52,7 @@ Partial Public Class frmMP_ListaPicking
         ' as accepted, not just this row.
         dsPedido.Tables("mp_pedido").AcceptChanges()
 
-        ' The result is True whatever the fetch returned.
+        ' The result is True unless saving the fetched link failed.
         Return True
     End Function
 
@@ -147,12 +152,15 @@ Partial Public Class frmMP_ListaPicking
         If ds.Tables("pai").Rows(0).Item("linketiqueta") <> "" Then
             Try
                 With dsPedido.Tables("mp_pedido").Rows(wn_linhadev(GridView1))
-                    atualizar_link_etiqueta(.Item("codigo"), ds.Tables("pai").Rows(0).Item("linketiqueta"))
+                    If atualizar_link_etiqueta(.Item("codigo"), ds.Tables("pai").Rows(0).Item("linketiqueta")) = False Then
+                        mensagem("Atenção!", "Não foi possível gravar o link da etiqueta.")
+                        Exit Sub
+                    End If
                     .Item("linketiqueta") = ds.Tables("pai").Rows(0).Item("linketiqueta")
                     dsPedido.Tables("mp_pedido").AcceptChanges()
                 End With
             Catch ex As Exception
-
+                mensagem("Atenção!", "Não foi possível gravar o link da etiqueta.")
             End Try
         Else
             mensagem("Atenção!", "Não foram encontrados documentos para impressão.")
