@@ -101,7 +101,7 @@ Partial Public Class frmMP_Parametros
             Return False
         End If
 
-        If IsDBNull(cmbCFOPDentrost.EditValue) Then
+        If IsDBNull(cmbCFOPDentrost.EditValue) OrElse IsNothing(cmbCFOPDentrost.EditValue) Then
             mensagem("Atenção", "Selecione a CFOP para vendas Dentro do Estado com Substituição Tributária.")
             cmbCFOPDentrost.Focus()
             Return False
@@ -120,7 +120,7 @@ Partial Public Class frmMP_Parametros
             Return False
         End If
 
-        If IsDBNull(cmbCFOPForast.EditValue) Then
+        If IsDBNull(cmbCFOPForast.EditValue) OrElse IsNothing(cmbCFOPForast.EditValue) Then
             mensagem("Atenção", "Selecione a CFOP para vendas Fora do Estado com Substituição Tributária.")
             cmbCFOPForast.Focus()
             Return False
@@ -394,6 +394,7 @@ Partial Public Class frmMP_Parametros
 
         OpenFileDialog1.InitialDirectory = wc_ultimapasta
         OpenFileDialog1.FilterIndex = 2
+        OpenFileDialog1.RestoreDirectory = True
         ' FileName is preset to the filter pattern. If the dialog is cancelled, FileName keeps
         ' this pattern, and the check below catches that.
         OpenFileDialog1.FileName = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF"
@@ -405,13 +406,13 @@ Partial Public Class frmMP_Parametros
         End If
 
         Try
-            ' The folder chosen here becomes the starting folder the next time the dialog opens.
-            stMarketPlace.ultimocaminhofoto = conteudo_linha_antestexto(OpenFileDialog1.FileName, OpenFileDialog1.SafeFileName, False)
-
             wc_arquivo = OpenFileDialog1.FileName
             If wc_arquivo = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF" Then
                 Return False
             End If
+
+            ' The folder chosen here becomes the starting folder the next time the dialog opens.
+            stMarketPlace.ultimocaminhofoto = conteudo_linha_antestexto(OpenFileDialog1.FileName, OpenFileDialog1.SafeFileName, False)
 
             wc_foto = Path.GetExtension(OpenFileDialog1.FileName)
             wc_foto = Trim(wc_foto)
@@ -497,8 +498,11 @@ Partial Public Class frmMP_Parametros
             Dim ftpConteudo As System.IO.Stream
 
             ftpConteudo = ftp.GetRequestStream()
-            ftpConteudo.Write(conteudo, 0, conteudo.Length)
-            ftpConteudo.Close()
+            Try
+                ftpConteudo.Write(conteudo, 0, conteudo.Length)
+            Finally
+                ftpConteudo.Close()
+            End Try
 
             Dim ftpresponse As System.Net.FtpWebResponse
             ' The upload completes only when the response is read, and server-side errors surface
