@@ -54,6 +54,7 @@ Public Class frmMP_PedidoLojaAtendimento
 
         If carrega_dataset() = False Then
             Me.Dispose()
+            Exit Sub
         Else
             popular_estoque()
         End If
@@ -460,12 +461,11 @@ Public Class frmMP_PedidoLojaAtendimento
             End With
         Next
 
-        If vf = False Then
-            If vf Then vf = verificar_capacidade_atendimento_multiplo()
-        Else
+        If vf Then
             ' This point is reached only when every store is "-". Single selection is then hidden,
-            ' and the multiple-transfer button is shown.
+            ' and the multiple-transfer button is shown if all stores together cover the order.
             navSelecionar.Visible = False
+            vf = verificar_capacidade_atendimento_multiplo()
         End If
 
         If vf Then
