@@ -217,6 +217,7 @@ Partial Public Class frmMP_PedidoValidarDados
         txtebairro.Text = Trim(txtebairro.Text)
         txtecidade.Text = Trim(txtecidade.Text)
         txteestado.Text = Trim(txteestado.Text)
+        txtecep.Text = Trim(txtecep.Text)
 
         txtfnomej.Text = Trim(txtfnomej.Text)
         txtCNPJ.Text = Trim(txtCNPJ.Text)
