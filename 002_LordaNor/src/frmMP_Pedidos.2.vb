@@ -274,7 +274,9 @@ Partial Public Class frmMP_Pedidos
             mensagem("Atenção!", "Informe o Número do Pedido.")
             Exit Sub
         End If
-        carregar_pedidos(2, spPedido.Value, 0, "")
+        If carregar_pedidos(2, spPedido.Value, 0, "") = False Then
+            Exit Sub
+        End If
         If dsPedido.Tables("mp_pedido").Rows.Count = 0 Then
             mensagem("Atenção!", "Pedido não encontrado.")
         End If
@@ -286,7 +288,9 @@ Partial Public Class frmMP_Pedidos
             If spPedido.Value = 0 Then
                 Exit Sub
             End If
-            carregar_pedidos(2, spPedido.Value, 0, "")
+            If carregar_pedidos(2, spPedido.Value, 0, "") = False Then
+                Exit Sub
+            End If
             If dsPedido.Tables("mp_pedido").Rows.Count = 0 Then
                 mensagem("Atenção!", "Pedido não encontrado.")
             End If
