@@ -37,6 +37,7 @@ Partial Public Class frmMP_Pedidos
         Dim tb_tabelanota As New DataTable
         ' This read sits outside the Try, so a missing parameters row raises to the caller.
         Dim wc_ftphost As String = dsTabelas.Tables("mp_parametros").Rows(0)("ftp_host")
+        Dim wl_consultou As Boolean = False
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
@@ -48,6 +49,7 @@ Partial Public Class frmMP_Pedidos
             End If
 
             fechar_aguardando()
+            wl_consultou = True
 
 
             ' Only the first row gets a link. If no invoice is found, this line throws and the
@@ -57,6 +59,9 @@ Partial Public Class frmMP_Pedidos
             tb_tabelanota.AcceptChanges()
         Catch ex As Exception
             fechar_aguardando()
+            If wl_consultou = False Then
+                erro_comum(Err.Description)
+            End If
         End Try
 
 
@@ -535,7 +540,7 @@ Partial Public Class frmMP_Pedidos
         Dim wn_x As Integer
         For wn_x = 0 To dsTabelas.Tables("mp_tipoentrega").Rows.Count - 1
             Dim lrTipoEntre As DataRow = dsTabelas.Tables("mp_tipoentrega").Rows(wn_x)
-            If lrTipoEntre("descricao_api") = wc_tipoentregaplugg Then
+            If lrTipoEntre("descricao_api") = wc_tipoentrega Then
                 wc_tipoentrega = lrTipoEntre("descricao_net")
                 Exit For
             End If
