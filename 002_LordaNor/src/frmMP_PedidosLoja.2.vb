@@ -144,7 +144,7 @@ Partial Public Class frmMP_PedidosLoja
                 tbCanalAux.Rows.Add()
                 tbCanalAux.Rows(i).Item("descricaomp") = dr("descricaomp")
                 ' A blank SKU table name falls back to "items".
-                If Trim(dr("nometabelasku")) = "" Then
+                If IsDBNull(dr("nometabelasku")) OrElse Trim(dr("nometabelasku")) = "" Then
                     tbCanalAux.Rows(i).Item("nometabelasku") = "items"
                 Else
                     tbCanalAux.Rows(i).Item("nometabelasku") = dr("nometabelasku")
