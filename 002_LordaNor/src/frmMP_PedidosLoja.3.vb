@@ -30,7 +30,7 @@ Partial Public Class frmMP_PedidosLoja
                 Return False
             End If
 
-            If dsPedido.Tables("mp_pedido").Rows.Count = 0 Then
+            If dswAux.Tables("mp_pedido").Rows.Count = 0 Then
                 erro_comum("Não foi possível carregar atualização do Pedido.")
                 Return False
             End If
