@@ -359,8 +359,8 @@ Public Class frmMP_PrecoPorCanal
                            "'minimum_price': 0," & _
                            "'price': " & wc_price_unit & "," & _
                            "'special_price': " & wc_special_price & "}"
-                    If i <> tbRaiz.Rows.Count - 1 Then
-                        wc_linha = wc_linha & ","
+                    If wc_json <> "{'price_table':[" Then
+                        wc_linha = "," & wc_linha
                     End If
                     wc_json = wc_json & wc_linha
                 End If
