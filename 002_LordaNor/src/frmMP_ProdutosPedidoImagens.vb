@@ -92,7 +92,7 @@ Public Class frmMP_ProdutosPedidoImagens
             ' The timeout is in milliseconds, so 20000 is 20 seconds per image.
             _HttpWebRequest.Timeout = 20000
 
-            Dim _WebResponse As WebResponse = _HttpWebRequest.GetResponse()
+            Using _WebResponse As WebResponse = _HttpWebRequest.GetResponse()
 
             Dim _WebStream As System.IO.Stream = _WebResponse.GetResponseStream()
 
@@ -101,6 +101,7 @@ Public Class frmMP_ProdutosPedidoImagens
 
             _WebResponse.Close()
             _WebResponse.Close()
+            End Using
 
         Catch ex As Exception
 
