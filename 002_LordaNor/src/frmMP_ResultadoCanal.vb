@@ -120,7 +120,7 @@ Public Class frmMP_ResultadoCanal
     Function acertar_valoes(wn_linha As Integer) As Boolean
         Dim wn_cont As Integer
         Dim wn_ini, wn_fim As Integer
-        Dim wn_valor As Single
+        Dim wn_valor As Decimal
         wn_ini = 0
         wn_fim = tbVenda.Rows.Count - 1
         ' A value of 0 recalculates every row. Any other value recalculates only that row index,
