@@ -9,7 +9,11 @@ Public Class frmMP_ResultadoDetalhadoAlterar
             Me.CalTaxa.Value = .Item("vlapurartaxaitem")
             ' Percentage is derived back from the stored values and rounded to 2 places, e.g.
             ' commission 15.00 over net value 150.00 gives 10.00.
-            Me.calPercentual.Value = Math.Round(.Item("vlapurarcomissao") / .Item("vlliquido") * 100, 2)
+            If .Item("vlliquido") = 0 Then
+                Me.calPercentual.Value = 0
+            Else
+                Me.calPercentual.Value = Math.Round(.Item("vlapurarcomissao") / .Item("vlliquido") * 100, 2)
+            End If
         End With
     End Sub
 
