@@ -83,6 +83,7 @@ Public Class frmMP_RetiradaFullItens
             TransferenciafullitensexibirBindingSource.DataSource = tbTransferenciaItem
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
         End Try
         Return False
