@@ -81,6 +81,7 @@ Public Class frmMP_TransferenciaFull_EstoqueFull
             Return True
 
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
