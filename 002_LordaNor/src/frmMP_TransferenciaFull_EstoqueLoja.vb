@@ -63,12 +63,14 @@ Public Class frmMP_TransferenciaFull_EstoqueLoja
             TransferenciafullitensexibirBindingSource.DataSource = tbEstoque
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
     End Function
 
     Private Sub cmdConfirma_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdConfirma.ItemClick
+        GridView1.PostEditor()
         If tbEstoque.Rows.Count = 0 Then Exit Sub
         If Not confirma("Incluir", "Deseja incluir os itens na transferência ?") Then Exit Sub
         Dim n As Integer
