@@ -110,6 +110,7 @@ Public Class frmMP_TransferenciaMultipla
         Dim wn_codloja As Integer
         Dim wb_dadosuficientes As Boolean
         Dim tbitens As DataTable
+        Dim wc_erro As String = ""
 
 
         ' The status comes from the order row currently focused in the orders grid of
@@ -165,7 +166,10 @@ Public Class frmMP_TransferenciaMultipla
                         tbitem,
                         wn_codloja
                     )
+            Catch ex As System.Net.WebException
+                wb_dadosuficientes = False
             Catch ex As Exception
+                wc_erro = ex.Message
                 wb_dadosuficientes = False
             Finally
                 Rotinas.fechar_aguardando()
@@ -175,7 +179,11 @@ Public Class frmMP_TransferenciaMultipla
 
         If Not wb_dadosuficientes Then
 
-            Rotinas.mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            If wc_erro <> "" Then
+                Rotinas.erro_comum(wc_erro)
+            Else
+                Rotinas.mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            End If
 
         Else
 
