@@ -1,9 +1,10 @@
 Public Class frmMP_emissorlista
 
     Dim tbLoja As New DataTable
+    Dim codloja As Integer = 0
 
     Private Sub frmMP_emissorlista_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim codloja As Integer = 0
+        codloja = 0
         'verifica acesso
         If stNFE.mostratodosemissores = False Then
             If stUsuario.cod_loja <> 0 Then
@@ -32,6 +33,7 @@ Public Class frmMP_emissorlista
         tabelas_SELECT_inserircampos(tbCampos, "loja", "razao")
         'insere where
         tabelas_SELECT_inserirwhere(tbWhere, "loja", "emitenfemp", "Bit", 0, Today, "", 0, True, "=")
+        If codloja <> 0 Then tabelas_SELECT_inserirwhere(tbWhere, "loja", "codigo", "Int", codloja, Today, "", 0, False, "=")
         tabelas_SELECT_inserirorder(tborder, "loja", "fantasia")
         Try
             exibir_aguardando()
