@@ -67,6 +67,7 @@ Public Class frmManutencaoNapp
     ''' descricao for each code.
     ''' </summary>
     Public Function criar_tipo() As Boolean
+        tbTipo.Rows.Clear()
         tbTipo.Columns.Clear()
         tbTipo.Columns.Add("codigo", GetType(System.Int32))
         tbTipo.Columns.Add("descricao", GetType(System.String))
