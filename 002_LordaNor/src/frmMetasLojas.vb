@@ -7,6 +7,8 @@ Public Class frmMetasLojas
     Dim tbLoja As New DataTable
     Dim tbmetas_loja As New DataTable
     Dim tbmetas_loja_anterior As New DataTable
+    Dim wn_mes_carregado As Integer
+    Dim wn_ano_carregado As Integer
 
     Private Sub frmMetasLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -190,6 +192,9 @@ Public Class frmMetasLojas
 
         If Not carregar_metas(wn_mes, wn_ano) Then Exit Sub
 
+        wn_mes_carregado = wn_mes
+        wn_ano_carregado = wn_ano
+
         ' This is taken before the store rows are filled in below. After that step the count is
         ' above zero whenever any store exists.
         Dim wi_row_full As Boolean = False
@@ -337,8 +342,8 @@ Public Class frmMetasLojas
 
         End If
 
-        Dim wn_mes As Integer = cmbMes.EditValue
-        Dim wn_ano As Integer = cmbAno.EditValue
+        Dim wn_mes As Integer = wn_mes_carregado
+        Dim wn_ano As Integer = wn_ano_carregado
 
         Dim tbmetas As New DataTable("metas")
 
