@@ -4,6 +4,8 @@ Public Class frmMetasVendedores
     Dim tbmetas_vendedor As New DataTable
     Dim tbmetas_vendedor_anterior As New DataTable
     Dim wn_lojafiltro As Integer
+    Dim wn_mesfiltro As Integer
+    Dim wn_anofiltro As Integer
     Private Sub frmMetasLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If carregar_dataset() Then
             tbmetas_vendedor.Rows.Clear()
@@ -58,9 +60,11 @@ Public Class frmMetasVendedores
         If Not carregar_vendedores_loja(LookUpEdit1.EditValue) Then Exit Sub
         If Not carregar_metas(LookUpEdit1.EditValue, wn_mes, wn_ano) Then Exit Sub
         ' The save sends wn_lojafiltro, so it is set only after both loads succeed and stays on
-        ' the store of the last successful Exibir. Month and year, by contrast, are read again
-        ' from the combos at save time.
+        ' the store of the last successful Exibir. Month and year are kept the same way in
+        ' wn_mesfiltro and wn_anofiltro.
         wn_lojafiltro = LookUpEdit1.EditValue
+        wn_mesfiltro = wn_mes
+        wn_anofiltro = wn_ano
         Dim wn_existelancamento As Boolean = False
         ' Checked before the missing sellers are added with zero, because after that fill the row
         ' count would always be above zero and the copy offer below would never appear.
@@ -245,8 +249,8 @@ Public Class frmMetasVendedores
             Exit Sub
         End If
         If Not confirma("Salvar", "Pode salvar metas ?") Then Exit Sub
-        Dim wn_mes As Integer = cmbMes.EditValue
-        Dim wn_ano As Integer = cmbAno.EditValue
+        Dim wn_mes As Integer = wn_mesfiltro
+        Dim wn_ano As Integer = wn_anofiltro
         Dim tbLancamento As New DataTable("metas")
         With tbLancamento
             .Columns.Add("cod_vendedor", GetType(Int32))
