@@ -358,9 +358,9 @@ Partial Public Class frmModelos
         'POPULA MODELOS --> ATIVOS E INATIVOS
         '*******************************************************************************
         tbModelos.Columns.Add("codigo", GetType(Integer))
-        ' The codes come from GridView1 row handles 0 to RowCount - 1, not from tbmodelo, so the
+        ' The codes come from GridView1 data row handles 0 to DataRowCount - 1, not from tbmodelo, so the
         ' report is built from the rows the grid counts.
-        For wn_linha As Integer = 0 To GridView1.RowCount - 1
+        For wn_linha As Integer = 0 To GridView1.DataRowCount - 1
             ' tbModelos starts empty and gains exactly one row per pass, so the new row's index
             ' always equals wn_linha and can be addressed by it.
             tbModelos.Rows.Add()
