@@ -118,6 +118,7 @@ Public Class frmModelosFotosFTP
 
             fechar_aguardando()
             If tb_Vazia(tbModelos) Then
+                ModelofotoBindingSource.DataSource = tbModelos
                 erro_comum("Não foi possível processar consulta.")
                 Exit Sub
             End If
