@@ -17,6 +17,7 @@ Public Class frmMovimentoFinanceiroCorrigir
     Private wn_tipoes As Integer
     Dim tbVendaPagto As New DataTable
     Dim tbVendaFinanceiro As New DataTable
+    Private wl_linhasfixas As New List(Of DataRow)
 
 
     ''' <summary>
@@ -112,6 +113,7 @@ Public Class frmMovimentoFinanceiroCorrigir
                 novo_rowpedgto("qtde") = tbVendaFinanceiro.Rows(i)("parcelas")
                 novo_rowpedgto("valor") = tbVendaFinanceiro.Rows(i)("valor")
                 novo_rowpedgto("IDpagto") = wc_retorno
+                wl_linhasfixas.Add(novo_rowpedgto)
                 novo_rowpedgto("TEF") = tbVendaFinanceiro.Rows(i)("TEF")
                 wn_saldo = Math.Round(wn_saldo - tbVendaFinanceiro.Rows(i)("valor"), 2)
 
@@ -237,7 +239,7 @@ Public Class frmMovimentoFinanceiroCorrigir
     End Sub
 
     ''' <summary>
-    ''' A row with an IDpagto is never removed. A TEF row only gets a warning and can still be
+    ''' A row with an IDpagto, or one locked at load, is never removed. A TEF row only gets a warning and can still be
     ''' removed once the user confirms. Its value is then added back to the balance.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
@@ -251,6 +253,9 @@ Public Class frmMovimentoFinanceiroCorrigir
         Dim wc_retorno As String
         wc_retorno = Me.DsCaixa.pagto_venda.Rows(wn_linhadev(GridView2))("IDpagto")
         If wc_retorno <> "" Then
+            wl_temTEF = True
+        End If
+        If wl_linhasfixas.Contains(Me.DsCaixa.pagto_venda.Rows(wn_linhadev(GridView2))) Then
             wl_temTEF = True
         End If
 
@@ -423,7 +428,7 @@ Public Class frmMovimentoFinanceiroCorrigir
 
         fechar_aguardando()
 
-        If wn_codvendatipo <= 3 AndAlso tb_retorno.Rows.Count > 0 Then
+        If tb_retorno.Rows.Count > 0 Then
             ' Success is taken from the "vf" column of the first returned row. Otherwise the first
             ' row's "mensagem" is shown.
             wl_confirma = tb_retorno.Rows(0).Item("vf")
