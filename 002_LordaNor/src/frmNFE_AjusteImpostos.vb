@@ -61,9 +61,9 @@ Public Class frmNFE_AjusteImpostos
 
         ' Each total is the sum of its column over all rows, sent with the per-row values. For
         ' example, ICMS values of 1.50 and 2.25 give 3.75.
-        Dim c_total_icms As Single = 0
-        Dim c_total_pis As Single = 0
-        Dim c_total_cofins As Single = 0
+        Dim c_total_icms As Decimal = 0
+        Dim c_total_pis As Decimal = 0
+        Dim c_total_cofins As Decimal = 0
 
         Dim dtEnvio As New DataTable("envio")
         dtEnvio.Columns.Add("codigo", Type.GetType("System.Int32"))
