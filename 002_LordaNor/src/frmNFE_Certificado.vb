@@ -35,7 +35,7 @@ Public Class frmNFE_Certificado
         sExt = System.IO.Path.GetExtension(Me.OpenFileDialog1.FileName)
         sExt = Trim(sExt)
         ' This drops the leading dot, so ".pfx" becomes "PFX".
-        sExt = Mid(sExt, 2, Len(sExt) - 1)
+        sExt = Mid(sExt, 2)
         sExt = UCase(sExt)
         If sExt <> "PFX" Then
             mensagem("Atenção!", "Tipo de Arquivo inválido.")
@@ -194,9 +194,11 @@ Public Class frmNFE_Certificado
             stExtrato = stLista(i)
             If stExtrato = "[DFe]" Then
                 iSwProcura = True
+            ElseIf Mid(stExtrato, 1, 1) = "[" Then
+                iSwProcura = False
             End If
-            ' The flag is never reset, so every Senha= line after [DFe] matches, and the last one
-            ' wins.
+            ' The flag is reset at the next section, so only Senha= lines inside [DFe] match, and
+            ' the last one wins.
             If Mid(stExtrato, 1, 6) = "Senha=" And iSwProcura = True Then
                 stSenha = conteudo_linha_apostexto(stExtrato, "Senha=")
             End If
