@@ -204,6 +204,7 @@ Partial Public Class frmNFE_Emitir
             End If
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
