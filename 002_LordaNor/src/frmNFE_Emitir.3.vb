@@ -294,6 +294,8 @@ Partial Public Class frmNFE_Emitir
             Next
 
         Catch
+            lblCodigoRetorno.Text = ""
+            txtRetDocumento.Text = ""
             erro_comum(Err.Description)
         End Try
     End Sub
@@ -360,6 +362,8 @@ Partial Public Class frmNFE_Emitir
             Next
 
         Catch
+            lblCodigoRetorno.Text = ""
+            txtRetDocumento.Text = ""
             erro_comum(Err.Description)
         End Try
     End Sub
@@ -540,7 +544,7 @@ Partial Public Class frmNFE_Emitir
 
         If wl_notamp Then
             If dt_retmp.Rows(0).Item("vf") = False Then
-                wc_erro = dt_retorno.Rows(0).Item("mensagem")
+                wc_erro = dt_retmp.Rows(0).Item("mensagem")
                 Return wc_erro
             End If
         End If
