@@ -157,7 +157,7 @@ Partial Public Class frmNFE_Emitir
 
             ' A failure to store the public XML link only shows a warning. The method still
             ' returns an empty string, which means success.
-            If stMarketPlace.ativo Then
+            If stMarketPlace.ativo AndAlso stNFE.codstatus = 3 Then
                 If stMarketPlace.pedidoentrelojas = False Then
                     If Not inserir_bloco64_xml_nfe(stNFE.codnota, montar_link_publico_xml(stNFE.chaveacesso),
                                                    stNFE.chaveacesso, wc_xml) Then
@@ -285,8 +285,10 @@ Partial Public Class frmNFE_Emitir
         Dim campos As New DataTable("campos")
 
         ' Only the cce_ columns are updated, and the codstatus computed above is not saved. The
-        ' update runs even when the event was not registered. In that case cce_data gets the
-        ' note's loaded emission date and the links are empty.
+        ' update runs only when the event was registered.
+        If stNFE.codstatus <> 3 Then
+            Return wc_msg
+        End If
         tabelas_IUD_criar(tabelas, campos)
         tabelas_IUD_inserirtabela(tabelas, "update", "nfe_cabec", "codigo", stNFE.codnota)
         tabelas_IUD_inserircampo(campos, "nfe_cabec", "cce_seq", "Int", stNFE.cceseq, Today, "", 0, False)
