@@ -17,8 +17,14 @@ Public Class frmNFE_EscolherProdutoChave
         End If
 
 
-        ' Both tables must hold at least one row; an empty "cor" or "tamanho" table throws here,
-        ' outside any Try.
+        ' Both tables must hold at least one row; with an empty "cor" or "tamanho" table
+        ' the form is closed.
+        If dsCorTamanho.Tables("cor").Rows.Count = 0 OrElse dsCorTamanho.Tables("tamanho").Rows.Count = 0 Then
+            erro_comum("Modelo sem cores ou tamanhos cadastrados.")
+            Dispose()
+            Exit Sub
+        End If
+
         cmbCor.EditValue = dsCorTamanho.Tables("cor").Rows(0)("codigo")
         cmbTamanho.EditValue = dsCorTamanho.Tables("tamanho").Rows(0)("codigo")
 
