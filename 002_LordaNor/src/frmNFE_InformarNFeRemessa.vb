@@ -48,8 +48,8 @@ Public Class frmNFE_InformarNFeRemessa
         ' Each field fills the date or the text argument to match its type, and the other argument
         ' gets a filler value.
         tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "emissaonfRemessa", "Date", 0, DateEdit1.DateTime, "", 0, False)
-        tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "numeronfRemessa", "String", 0, Today, TextEdit1.Text, 0, False)
-        tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "serienfRemessa", "String", 0, Today, TextEdit2.Text, 0, False)
+        tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "numeronfRemessa", "String", 0, Today, Trim(TextEdit1.Text), 0, False)
+        tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "serienfRemessa", "String", 0, Today, Trim(TextEdit2.Text), 0, False)
         tabelas_IUD_inserircampo(cps, "pedcompra_recebecabec", "chaveacessonfeRemessa", "String", 0, Today, txtChaveAcesso.Text, 0, False)
 
         Dim wb_Comunicacao As Boolean = True
