@@ -88,6 +88,7 @@ Public Class frmNFE_Inutilizar
 
         If wlRetorno Then
             Dim tbResp As New DataTable
+            Try
             exibir_aguardando()
             tbResp = ACBr_Inutilizar("on", wc_asno, wc_cnpj, spSerie.Value, spNota.Value, wc_motivo)
             fechar_aguardando()
@@ -119,7 +120,12 @@ Public Class frmNFE_Inutilizar
 
 
             End If
-            ACBr_Finalizar("on", False)
+            Catch ex As Exception
+                fechar_aguardando()
+                erro_comum(ex.Message)
+            Finally
+                ACBr_Finalizar("on", False)
+            End Try
         End If
 
         If stNFE.confirma Then
