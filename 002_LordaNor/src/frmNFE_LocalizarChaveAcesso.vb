@@ -53,6 +53,7 @@ Public Class frmNFE_LocalizarChaveAcesso
             blRetorno = True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             blRetorno = False
         End Try
@@ -109,6 +110,7 @@ Sair:
             blRetorno = True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             blRetorno = False
         End Try
