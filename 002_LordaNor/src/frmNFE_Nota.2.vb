@@ -20,7 +20,7 @@ Partial Public Class frmNFE_Nota
         ' must already hold the loja and nfe_cfop tables, because they are read below.
         Select Case stNFE.procedencia
             Case "N"
-                If Not carrega_dataset() Then Me.Dispose()
+                If Not carrega_dataset() Then Me.Dispose() : Return
             Case "T" ' Transferencia de estoque entre lojas
 
         End Select
