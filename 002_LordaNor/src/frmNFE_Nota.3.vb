@@ -201,6 +201,7 @@ Partial Public Class frmNFE_Nota
         rw("d_estado") = stNFEDestino.estado
         rw("d_cidadeibge") = stNFEDestino.cidadeibge
         rw("d_email") = stNFEDestino.email
+        rw("d_fone") = ""
         rw = Nothing
         dsNota.Tables("nfe_cabec").AcceptChanges()
 
