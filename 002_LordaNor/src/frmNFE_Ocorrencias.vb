@@ -293,7 +293,10 @@ Public Class frmNFE_Ocorrencias
         ' False makes the dialog add an occurrence. The reload afterwards shows the new rows.
         stNFE.wl_correcao_ocorrencia = False
         frnNFE_OcorrenciasIncluir.ShowDialog()
-        carrega_dataset()
+        If Not carrega_dataset() Then
+            Dispose()
+            Exit Sub
+        End If
     End Sub
     Private Sub navCorrigir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCorrigir.LinkClicked
         If Not linha_valida(GridView1) Then
@@ -310,7 +313,10 @@ Public Class frmNFE_Ocorrencias
         ' True puts the shared dialog into correction mode for the emission record.
         stNFE.wl_correcao_ocorrencia = True
         frnNFE_OcorrenciasIncluir.ShowDialog()
-        carrega_dataset()
+        If Not carrega_dataset() Then
+            Dispose()
+            Exit Sub
+        End If
     End Sub
     Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
         Me.Dispose()
