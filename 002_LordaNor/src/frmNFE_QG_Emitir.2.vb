@@ -219,6 +219,7 @@ Partial Public Class frmNFE_QG_Emitir
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
