@@ -68,6 +68,7 @@ Partial Public Class frmNFE_QG_Emitir
                 If wn_novanota = 0 Then
                     ' retorna_numero_proxima_nfe has already closed the wait screen and shown the
                     ' error, so nothing is sent when it returns 0.
+                    cmdEmitir.Enabled = True
                     Return False
                 End If
                 drt.Item("nota") = wn_novanota
@@ -238,6 +239,7 @@ Partial Public Class frmNFE_QG_Emitir
             Next
         Catch ex1 As Exception
             erro_comum(Err.Description)
+            Throw
         End Try
 
     End Sub
@@ -301,6 +303,7 @@ Partial Public Class frmNFE_QG_Emitir
             Next
         Catch ex1 As Exception
             erro_comum(Err.Description)
+            Throw
         End Try
 
     End Sub
@@ -310,14 +313,15 @@ Partial Public Class frmNFE_QG_Emitir
     ''' hex characters through "x2".
     ''' </summary>
     Private Function GeraHashMD5(ByVal texto As String, ByVal wn_chaveacesso As String) As String
-        Dim md5 As MD5 = MD5.Create()
-        Dim data() As Byte = md5.ComputeHash(Encoding.UTF8.GetBytes(wn_chaveacesso & texto.Trim))
-        Dim sb As New StringBuilder()
-        Dim i As Integer
-        For i = 0 To data.Length - 1
-            sb.Append(data(i).ToString("x2"))
-        Next i
-        Return sb.ToString()
+        Using md5 As MD5 = MD5.Create()
+            Dim data() As Byte = md5.ComputeHash(Encoding.UTF8.GetBytes(wn_chaveacesso & texto.Trim))
+            Dim sb As New StringBuilder()
+            Dim i As Integer
+            For i = 0 To data.Length - 1
+                sb.Append(data(i).ToString("x2"))
+            Next i
+            Return sb.ToString()
+        End Using
     End Function
 
     Public Function preencher_gravar_retorno(ByVal wl_entradarotina As Boolean) As String
