@@ -323,7 +323,7 @@ Partial Public Class frmNFE_QG_Emitir
 
 
         '@Alfa          ,Tamanho=60,Decimais=0
-        wc_tagenvio += "<Email_dest>" & retorna_so_numeros(dr_def("d_email")) & "</Email_dest>"
+        wc_tagenvio += "<Email_dest>" & Trim(dr_def("d_email")) & "</Email_dest>"
 
         '@Texto          ,Tamanho=30,Decimais=0
         wc_tagenvio += "</enderDest>"
