@@ -164,7 +164,7 @@ Partial Public Class frmNFE_QG_Emitir
 
         If wl_alterarstatus Then
             If wtbPedidosMP.Rows(0)("vf") = False Then
-                wc_mensagem = wtbRetorno.Rows(0).Item("mensagem")
+                wc_mensagem = wtbPedidosMP.Rows(0).Item("mensagem")
                 preencher_gravar_retorno_consulta = wc_mensagem
                 Exit Function
             End If
