@@ -122,6 +122,8 @@ Partial Public Class frmNFE_cfopmanutencao
         tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "optBaseSubPIS", "Int", optBaseSubPIS.EditValue, Today, "", 0, False)
         tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "optBaseSubCOFINS", "Int", optBaseSubCOFINS.EditValue, Today, "", 0, False)
 
+        tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "optICMSTabelaSub", "Int", optICMSTabelaSub.EditValue, Today, "", 0, False)
+
         tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "obs1sub", "String", 0, Today, Trim(txtObs1Sub.Text), 0, False)
         tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "obs2sub", "String", 0, Today, Trim(txtObs2Sub.Text), 0, False)
         tabelas_IUD_inserircampo(tbCampos, "nfe_cfop", "obs3sub", "String", 0, Today, Trim(txtObs3Sub.Text), 0, False)
