@@ -69,6 +69,7 @@ Public Class frmNFE_destino
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
