@@ -133,6 +133,7 @@ Partial Public Class frmNFE_emissornovo
             DsNFE.endereco_exibe.AcceptChanges()
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
