@@ -184,7 +184,13 @@ Partial Public Class frmNotas
             Rotinas.mensagem("Atenção!", "Lançamento deve conter apenas números.")
             Exit Sub
         End If
-        Dim wn_lancamento As Integer = CInt(txtLancamento.Text)
+        Dim wn_lancamento As Integer
+        Try
+            wn_lancamento = CInt(txtLancamento.Text)
+        Catch ex As OverflowException
+            Rotinas.mensagem("Atenção!", "Número de Lançamento não encontrado.")
+            Exit Sub
+        End Try
         carrega_lancamento(wn_lancamento)
         ' carrega_lancamento empties the table first, so a failed load also ends here with the
         ' not-found message after the error.
@@ -209,7 +215,13 @@ Partial Public Class frmNotas
                 Rotinas.mensagem("Atenção!", "Lançamento deve conter apenas números.")
                 Exit Sub
             End If
-            Dim wn_lancamento As Integer = CInt(txtLancamento.Text)
+            Dim wn_lancamento As Integer
+            Try
+                wn_lancamento = CInt(txtLancamento.Text)
+            Catch ex As OverflowException
+                Rotinas.mensagem("Atenção!", "Número de Lançamento não encontrado.")
+                Exit Sub
+            End Try
             carrega_lancamento(wn_lancamento)
             If tbCPNota.Rows.Count = 0 Then
                 Rotinas.mensagem("Atenção!", "Número de Lançamento não encontrado.")
