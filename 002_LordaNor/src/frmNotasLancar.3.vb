@@ -113,7 +113,7 @@ Partial Public Class frmNotasLancar
 
                 tbListaPedido = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tbtabelas2, tbcampos2, tbwhere2, tbjoin2, tborder2, tbgroup2)
                 ' Addresses are loaded for the supplier set before this call. Choosing another
-                ' supplier later does not reload them.
+                ' supplier later reloads them in SimpleButton1_Click.
                 tbCNPJFornecedor = WebServiceLocal.carrega_cadastro_padrao_int(wn_wregcliente, "fornecedor_endereco", "chave", "cod_fornecedor", stPagarNota.codigofornecedor)
 
             Else
@@ -207,6 +207,19 @@ Partial Public Class frmNotasLancar
 
         stPagarNota.codigofornecedor = stFornecedor.codigo
         LabelControl3.Text = stFornecedor.fantasia
+
+        Try
+            If wc_tipoacesso = "D" Then
+                tbCNPJFornecedor = WebServiceLocal.carrega_cadastro_padrao_int(wn_wregcliente, "fornecedor_endereco", "chave", "cod_fornecedor", stPagarNota.codigofornecedor)
+            Else
+                Dim wsr As New ServiceNVRetaguardaSoapClient
+                wsr = criar_obj_web(0)
+                tbCNPJFornecedor = wsr.carrega_cadastro_padrao_int(wn_wregcliente, "fornecedor_endereco", "chave", "cod_fornecedor", stPagarNota.codigofornecedor)
+            End If
+            FornecedorenderecoBindingSource.DataSource = tbCNPJFornecedor
+        Catch ex As Exception
+            erro_comum(ex.Message)
+        End Try
 
         ' Restamps every linked order with the chosen supplier, keeping the comparison with
         ' cod_fornecedor_pedido current. AcceptChanges keeps the rows unchanged.
