@@ -187,6 +187,7 @@ Partial Public Class frmNotasLancar
                                 If .Item("vljuros") <> tbTituloCompara.Rows(x)("vljuros") Then salvannpa = True
                                 If .Item("cod_local") <> tbTituloCompara.Rows(x)("cod_local") Then salvannpa = True
                                 If .Item("documento") <> tbTituloCompara.Rows(x)("documento") Then salvannpa = True
+                                If .Item("extra").ToString() <> tbTituloCompara.Rows(x)("extra").ToString() Then salvannpa = True
 
                                 ' A null account counts as 0 on both sides, so null against 0 is
                                 ' not treated as a change.
