@@ -170,8 +170,8 @@ Partial Public Class frmNotasLancar
         Dim wl_duplicada As Boolean
         wl_duplicada = False
         If wc_tipoacesso = "D" Then
-            ' If the service call throws, wl_duplicada stays False, and the entry is treated as
-            ' not duplicated.
+            ' If the service call throws, wl_novainc becomes False, an error is shown, and the
+            ' entry is treated as duplicated so it is not saved.
             Try
                 exibir_aguardando()
                 wl_duplicada = WebServiceLocal.dsPagar_DuplicidadeNF(wn_wregcliente, CInt(cmbCNPJ.EditValue), TextEdit1.Text, CInt(stPagarNota.codnota), txtChaveAcesso.Text)
@@ -191,6 +191,10 @@ Partial Public Class frmNotasLancar
             Finally
                 fechar_aguardando()
             End Try
+        End If
+        If Not wl_novainc Then
+            erro_comum("Não foi possível verificar duplicidade da NF.")
+            wl_duplicada = True
         End If
         nota_ja_lancada = wl_duplicada
     End Function
