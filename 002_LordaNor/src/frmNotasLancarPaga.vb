@@ -322,7 +322,7 @@ Public Class frmNotasLancarPaga
             Dim l As Integer = frmNotas.tbCPNota.Rows.Count - 1
             With frmNotas.tbCPNota.Rows(l)
                 .Item("codigo") = tbRetorno.Rows(0)("codigo")
-                .Item("nota") = ""
+                .Item("nota") = Trim(txtNota.Text)
                 .Item("cod_ccusto") = LookUpEdit2.EditValue
                 .Item("cod_fornecedor") = stFornecedor.codigo
                 .Item("cod_grupo") = find_dataset_int(tbSelecionaGrupo, "codigo", "cod_grupo", SearchLookUpEdit1.EditValue)
