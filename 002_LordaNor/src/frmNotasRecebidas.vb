@@ -136,7 +136,7 @@ Public Class frmNotasRecebidas
         wc_extensao = System.IO.Path.GetExtension(OpenFileDialog1.FileName)
         wc_extensao = Trim(wc_extensao)
         ' Drops the leading dot, so ".xml" becomes "XML" after UCase.
-        wc_extensao = Mid(wc_extensao, 2, Len(wc_extensao) - 1)
+        wc_extensao = Mid(wc_extensao, 2)
         wc_extensao = UCase(wc_extensao)
         If wc_extensao <> "XML" Then
             mensagem("Atenção!", "Tipo de Arquivo inválido.")
