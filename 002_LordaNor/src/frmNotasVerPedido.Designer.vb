@@ -333,7 +333,7 @@ Partial Class frmNotasVerPedido
         Me.colrecebido.OptionsColumn.AllowEdit = False
         Me.colrecebido.OptionsColumn.AllowFocus = False
         Me.colrecebido.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Excel
-        Me.colrecebido.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "recebido", "{0:n0}")})
+        Me.colrecebido.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qtdrecebida", "{0:n0}")})
         Me.colrecebido.Visible = True
         Me.colrecebido.VisibleIndex = 6
         Me.colrecebido.Width = 97
