@@ -284,10 +284,10 @@ Public Class frmOpenToBuy
                 ' Otherwise the index is -1, Rows(-1) throws, and the caller's Catch shows the
                 ' error.
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eatualcusto", wl_somar:=False, wn_valor:=!totalcusto)
+                ds.Tables("grupocategoria").Rows(wn_indice)("eatualcusto") = CDec(!totalcusto)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eatualqtd", wl_somar:=False, wn_valor:=!totalquantidade)
                 '
-                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eanteriorcusto", wl_somar:=False, wn_valor:=!totalcusto)
+                ds.Tables("grupocategoria").Rows(wn_indice)("eanteriorcusto") = CDec(!totalcusto)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eanteriorqtd", wl_somar:=False, wn_valor:=!totalquantidade)
             End With
         Next
@@ -311,7 +311,7 @@ Public Class frmOpenToBuy
         For wn_coluna = 0 To ds.Tables("vendasatual").Rows.Count - 1
             With ds.Tables("vendasatual").Rows(wn_coluna)
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vatual", wl_somar:=False, wn_valor:=!custototal)
+                ds.Tables("grupocategoria").Rows(wn_indice)("vatual") = CDec(!custototal)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vatualqtd", wl_somar:=False, wn_valor:=!qtdvendida)
             End With
         Next
@@ -319,7 +319,7 @@ Public Class frmOpenToBuy
         For wn_coluna = 0 To ds.Tables("vendasanterior").Rows.Count - 1
             With ds.Tables("vendasanterior").Rows(wn_coluna)
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vanterior", wl_somar:=False, wn_valor:=!custototal)
+                ds.Tables("grupocategoria").Rows(wn_indice)("vanterior") = CDec(!custototal)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vanteriorqtd", wl_somar:=False, wn_valor:=!qtdvendida)
             End With
         Next
