@@ -156,6 +156,8 @@ Public Class frmOperacoesVenda
 
         Catch ex As Exception
 
+            fechar_aguardando()
+
             erro_comum(ex.Message)
 
             Return False
