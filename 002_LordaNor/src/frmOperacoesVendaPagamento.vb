@@ -85,6 +85,7 @@ Public Class frmOperacoesVendaPagamento
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
