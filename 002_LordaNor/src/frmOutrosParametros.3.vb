@@ -122,8 +122,10 @@ Partial Public Class frmOutrosParametros
 		If upload_arquivos_FTP(wc_caminhoftp, wc_caminhodestino, wc_ftp_usuario, wc_ftp_senha) Then
 			txtTesteLink.Text = wc_ftp_imagem & wc_arquivo
 			mensagem("Atenção!", "Upload efetuado com sucesso.")
+			upload_imagem = True
+		Else
+			upload_imagem = False
 		End If
-		upload_imagem = True
 	End Function
 
 	Function upload_arquivos_FTP(wc_caminhoftp As String, wc_caminholocal As String, wc_usuario As String, wc_senha As String) As Boolean
@@ -143,20 +145,24 @@ Partial Public Class frmOutrosParametros
 			FTPRequest.UseBinary = True
 
 			' read file information to upload
-			Dim stream As New FileStream(wc_caminholocal, FileMode.Open)
-			Dim reader As New BinaryReader(stream)
-			Dim bytes As Byte() = reader.ReadBytes(stream.Length)
-			reader.Close()
-			stream.Close()
+			Dim bytes As Byte()
+			Using stream As New FileStream(wc_caminholocal, FileMode.Open)
+				Using reader As New BinaryReader(stream)
+					bytes = reader.ReadBytes(stream.Length)
+					reader.Close()
+					stream.Close()
+				End Using
+			End Using
 
 			' Request length setting
 			FTPRequest.ContentLength = bytes.Length
 			FTPRequest.Credentials = New System.Net.NetworkCredential(wc_usuario, wc_senha)
 
 			' upload file
-			Dim _Stream As Stream = FTPRequest.GetRequestStream
-			_Stream.Write(bytes, 0, bytes.Length)
-			_Stream.Close()
+			Using _Stream As Stream = FTPRequest.GetRequestStream
+				_Stream.Write(bytes, 0, bytes.Length)
+				_Stream.Close()
+			End Using
 
 			Dim FTPResponse As FtpWebResponse
 			FTPResponse = FTPRequest.GetResponse
