@@ -231,10 +231,9 @@ Public Class frmDRE
 
     ' daqui pra baixo lança o rateio do escritorio
     wn_percentual = 1
-    ' Zero means no store-specific rate: all stores, head office, or a store without a matching or
-    ' nonzero vlrateio. In that case the full office amount is used. Example: a rate of 25 gives
-    ' 0.25, so 1000 becomes 250.
-    If wn_percentualescritorio <> 0 Then wn_percentual = wn_percentualescritorio / 100
+    ' All stores or head office take the full office amount; a chosen store takes its vlrateio
+    ' (none without a matching row). Example: a rate of 25 gives 0.25, so 1000 becomes 250.
+    If optLoja.EditValue = 1 Then wn_percentual = wn_percentualescritorio / 100
 
     wn_linha = retornar_linha("idDRE", 4)
     If wn_linha <> -1 Then
@@ -444,6 +443,8 @@ Public Class frmDRE
       row("NOV") = 0
       row("DEZ") = 0
       row("TOTAL") = 0
+      row("fonte") = DBNull.Value
+      row("incidencia") = DBNull.Value
       row = Nothing
     Next
     Return True
