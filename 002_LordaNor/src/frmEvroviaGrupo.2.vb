@@ -22,7 +22,7 @@ Partial Public Class frmEvroviaGrupo
             ' 01/03/2024–31/03/2024 becomes 01/03/2023–31/03/2023; AddYears(-1) turns 29 February
             ' into 28 February.
             Me.dtInicioCompara.DateTime = Me.dtInicio.DateTime.AddYears(-1)
-            Me.dtFinalCompara.DateTime = Me.dtFinal.DateTime.AddYears(-1)
+            Me.dtFinalCompara.DateTime = Rotinas.ultimo_dia(Me.dtFinal.DateTime.AddYears(-1))
             ' EditValue 2 means all stores and 1 means chosen stores; the combo is enabled only
             ' for 1.
             Me.optLoja.EditValue = 2
