@@ -47,7 +47,7 @@ Partial Public Class frmCR_AgrupadoLoja
         ' The comparison period defaults to the same dates one year back. AddYears clamps leap
         ' days, so 29/02/2024 becomes 28/02/2023.
         dtInicioAnterior.DateTime = dtInicio.DateTime.AddYears(-1)
-        dtFinalAnterior.DateTime = dtFinal.DateTime.AddYears(-1)
+        dtFinalAnterior.DateTime = ultimo_dia(dtFinal.DateTime.AddYears(-1))
 
         tbagrupado_loja.Rows.Clear()
         tbanterior.Rows.Clear()
