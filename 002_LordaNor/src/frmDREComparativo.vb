@@ -15,7 +15,7 @@ Public Class frmDREComparativo
         ' The previous period defaults to the current one moved back one year. The "-1 Ano" header
         ' button does the same.
         dtAnterior1.DateTime = dtVence1.DateTime.AddYears(-1)
-        dtAnterior2.DateTime = dtVence2.DateTime.AddYears(-1)
+        dtAnterior2.DateTime = ultimo_dia(dtVence2.DateTime.AddYears(-1))
 
         optLoja.EditValue = 2
         optProvMatriz.EditValue = "N"
