@@ -50,10 +50,14 @@ Public Class CrediarioTests
         frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(tb.Rows.IndexOf(rw))
     End Sub
 
-    <Fact>
-    Public Sub Ficha_de_credito_salva_cliente_novo()
+    ' A new customer is saved from the credit file, by the head office and by a store's user (whose store the list takes).
+    <Theory>
+    <InlineData(0)>
+    <InlineData(1)>
+    Public Sub Ficha_de_credito_salva_cliente_novo(wn_lojausuario As Integer)
         ' The deposit store the form registers the customer in, as Lojas saves it.
         consulta("update loja set deposito=1 where codigo=1")
+        VariaveisPublicas.stUsuario.cod_loja = wn_lojausuario
         Dim wc_cpf As String = cpf()
         pela_ribbon("BarButtonItem45", Sub(f)
                                            Select Case True
@@ -69,9 +73,35 @@ Public Class CrediarioTests
                                                    clicar(frm, frm.navSalvar)
                                            End Select
                                        End Sub)
-        Dim tb As DataTable = consulta("select nome, cod_statuscrediario from clientes where cpf='" & wc_cpf & "'")
+        Dim tb As DataTable = consulta("select nome, cod_statuscrediario, cod_lojacadastro from clientes where cpf='" & wc_cpf & "'")
         Assert.True(tb.Rows.Count = 1, String.Join(vbLf, wl_mensagens))
         Assert.Equal(1, tb.Rows(0)("cod_statuscrediario"))
+        Assert.Equal(1, tb.Rows(0)("cod_lojacadastro"))
+    End Sub
+
+    ' With the analysis of new customers only (2), an existing customer without RG or address is saved.
+    <Fact>
+    Public Sub Ficha_de_credito_altera_cliente_com_analise_so_de_novos()
+        Dim wc_nome As String = "CRED " & Format(Now, "HHmmssfff")
+        Dim wn_cli As Integer = novo("insert into clientes (nome, cpf, codpessoa, cod_lojacadastro, exclusaolgpd) values (@p0, @p1, 1, 1, 0)", "clientes", wc_nome, cpf())
+        Dim wo_tipoanalise As Object = sql("select tipoanalisecliente from cred_parametros")
+        consulta("update cred_parametros set tipoanalisecliente=2")
+        Try
+            pela_ribbon("BarButtonItem45", Sub(f)
+                                               Select Case True
+                                                   Case TypeOf f Is frmClientesCrediario
+                                                       CType(f, frmClientesCrediario).busca_clienteCODIGO(wn_cli)
+                                                       CType(f, frmClientesCrediario).cmdAlterar.PerformClick()
+                                                   Case TypeOf f Is frmFichaClienteCrediario
+                                                       Dim frm = CType(f, frmFichaClienteCrediario)
+                                                       frm.dsTabelas.Tables("clientes").Rows(0)("nome") = wc_nome & " B"
+                                                       clicar(frm, frm.navSalvar)
+                                               End Select
+                                           End Sub)
+        Finally
+            consulta("update cred_parametros set tipoanalisecliente=" & If(IsDBNull(wo_tipoanalise), "null", wo_tipoanalise))
+        End Try
+        Assert.True(wc_nome & " B" = CStr(sql("select nome from clientes where codigo=@p0", wn_cli)), String.Join(vbLf, wl_mensagens))
     End Sub
 
     <Fact>

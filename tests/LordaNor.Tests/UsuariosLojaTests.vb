@@ -57,4 +57,29 @@ Public Class UsuariosLojaTests
         Assert.Equal("SALARIO LOJA", wc_descricao)
     End Sub
 
+    ' A payslip of 100.000,26 and 25.000,55 in earnings totals 125.000,81 to the cent.
+    <Fact>
+    Public Sub Recibo_soma_os_proventos_ate_o_centavo()
+        Dim wn_mes = CInt(mes_padrao_combo()), wn_ano = CInt(ano_padrao_combo())
+        consulta("insert into func_pd (descricao,pd,idfolha) values ('SALARIO ALTO','P',1)")
+        consulta("insert into func_pd (descricao,pd,idfolha) values ('PREMIO ALTO','P',0)")
+        Dim wn_func As Integer = novo("insert into func_cadastro (nome,cod_lojatrabalho) values ('FUNC ALTO',1)", "func_cadastro")
+        consulta("insert into func_pdfuncionario (codfunc,cod_pd,tiporecibo,mesref,anoref,valor,obs) select " & wn_func & ",codigo,1," & wn_mes & "," & wn_ano & ",100000.26,'' from func_pd where descricao='SALARIO ALTO'")
+        consulta("insert into func_pdfuncionario (codfunc,cod_pd,tiporecibo,mesref,anoref,valor,obs) select " & wn_func & ",codigo,1," & wn_mes & "," & wn_ano & ",25000.55,'' from func_pd where descricao='PREMIO ALTO'")
+        consulta("delete from func_liberaimpressao")
+        consulta("insert into func_liberaimpressao (cod_loja,tiporecibo,mesref,anoref) values (1,1," & wn_mes & "," & wn_ano & ")")
+        VariaveisPublicas.stUsuario.cod_tipo = 50
+        VariaveisPublicas.stUsuario.cod_loja = 1
+        Dim wn_totc As Decimal = -1
+        pela_ribbon("BarButtonItem206", Sub(f)
+                                            If TypeOf f Is frmFolhaImpressaoLoja Then
+                                                botao(f, "Impressão Recibo").PerformClick()
+                                            ElseIf TypeOf f Is frmFolhaImpressaoRecibos Then
+                                                Dim dsRel As DataSet = f.GetType().GetField("dsRel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                                wn_totc = dsRel.Tables("rptReciboCab").Select("codfunc=" & wn_func)(0)("totc")
+                                            End If
+                                        End Sub)
+        Assert.True(wn_totc = 125000.81D, wn_totc & " " & String.Join(";", wl_mensagens))
+    End Sub
+
 End Class
