@@ -416,6 +416,7 @@ Public Class frmLinkFotosCor
         OpenFileDialog1.InitialDirectory = wc_inicialdirectory
         OpenFileDialog1.FilterIndex = 2
         OpenFileDialog1.FileName = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF"
+        OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.ShowDialog()
         If OpenFileDialog1.FileName.ToString = "" Then
             Return False
