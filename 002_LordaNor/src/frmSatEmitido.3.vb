@@ -369,6 +369,7 @@ Partial Public Class frmSatEmitido
         ' The preset name doubles as a cancel marker: if it comes back unchanged, no file was
         ' picked.
         OpenFileDialog1.FileName = "*.XML"
+        OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.ShowDialog()
         If OpenFileDialog1.FileName.ToString = "" Then Exit Sub
 
@@ -385,7 +386,7 @@ Partial Public Class frmSatEmitido
 
         wc_extensao = Trim(wc_extensao)
         ' Drops the leading dot and upper-cases, so ".xml" becomes "XML".
-        wc_extensao = Mid(wc_extensao, 2, Len(wc_extensao) - 1)
+        wc_extensao = Mid(wc_extensao, 2)
         wc_extensao = UCase(wc_extensao)
 
         If wc_extensao <> "XML" Then
