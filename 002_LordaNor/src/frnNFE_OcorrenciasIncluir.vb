@@ -293,7 +293,7 @@ Public Class frnNFE_OcorrenciasIncluir
         wc_fileSelecionado = Path.GetExtension(OpenFileDialog1.FileName)
         wc_fileSelecionado = Trim(wc_fileSelecionado)
         ' This strips the leading dot, so ".xml" becomes "XML" after upper-casing.
-        wc_fileSelecionado = Mid(wc_fileSelecionado, 2, Len(wc_fileSelecionado) - 1)
+        wc_fileSelecionado = Mid(wc_fileSelecionado, 2)
         wc_fileSelecionado = UCase(wc_fileSelecionado)
 
         If wc_fileSelecionado <> "XML" Then
