@@ -181,7 +181,9 @@ Public Class PrecoRecebimentoTests
     Public Sub Impressao_do_pedido_lista_seus_dois_modelos()
         cadastros_basicos()
         Dim wc_marca As String = Format(Now, "HHmmssfff")
-        stPedido.codigo = novo_pedido(wc_marca, {novo_modelo("CHINELO " & wc_marca, 10D, 30D), novo_modelo("BOTA " & wc_marca, 100D, 250D)})
+        Dim wn_brinde As Integer = novo_modelo("BRINDE " & wc_marca, 0D, 30D)
+        stPedido.codigo = novo_pedido(wc_marca, {novo_modelo("CHINELO " & wc_marca, 10D, 30D), novo_modelo("BOTA " & wc_marca, 100D, 250D), wn_brinde})
+        sql("update pedcompra_item set precocusto=0 where cod_modelocor=" & wn_brinde)
         Dim frm = LordaNor.My.MyProject.Forms.frmImprimirPedido
         frm.Show()
         Dim tm = responder_dialogos()
@@ -196,9 +198,10 @@ Public Class PrecoRecebimentoTests
         Dim wc_linhas As String() = previa.Controls.OfType(Of System.Windows.Forms.TextBox).Single().Lines
         previa.Dispose()
         frm.Dispose()
-        ' The preview lists one detail line for each model and colour of the order.
+        ' The preview lists one detail line for each model and colour of the order, a free item (net cost 0) too, its markup
+        ' left blank.
         Assert.Equal("rptPedidoCompra", previa.Text)
-        Assert.Equal(2, wc_linhas.Count(Function(l) l.Contains("CHINELO " & wc_marca) OrElse l.Contains("BOTA " & wc_marca)))
+        Assert.Equal(3, wc_linhas.Count(Function(l) l.Contains("CHINELO " & wc_marca) OrElse l.Contains("BOTA " & wc_marca) OrElse l.Contains("BRINDE " & wc_marca)))
     End Sub
 
 End Class
