@@ -75,6 +75,7 @@ Partial Module automatizacao_status
                         .Item("P_cofins_cst") = rCfop(wc_p & "cofins_cst")
                         wn_total_baseicms = NFeRotinas.retorna_BC_PIS_COFINS(dsNota.Tables(wc_tabelacfop), wn_regime, wn_total_icms, .Item("baseicmstotal"), .Item("totalproduto"), .Item("reducaobase"))
                         wn_base = wn_total_baseicms * wn_aliquota / 100
+                        wn_base = RotinasNFE.truncar(wn_base)
                         .Item("P_cofins_valor") = wn_base
                     End If
                 End With
