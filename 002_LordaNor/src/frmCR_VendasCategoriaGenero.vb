@@ -335,9 +335,10 @@ Public Class frmCR_VendasCategoriaGenero
 
     Private Sub navImprimir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navImprimir.LinkClicked
 
-        ' This resets the caption to "Ocultar Lista" and makes the grid visible, but does not move
-        ' the splitter.
+        ' This resets the caption to "Ocultar Lista", opens the grid panel again and makes the grid
+        ' visible, so the next toggle hides it.
         Me.navLista.Caption = "Ocultar Lista"
+        Me.SplitContainerControl1.SplitterPosition = 560
         Me.GridControl1.Visible = True
 
         ' The print title is built from the chart title and the period. For example: "<descrição>
