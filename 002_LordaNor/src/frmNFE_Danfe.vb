@@ -55,18 +55,19 @@ Public Class frmNFE_Danfe
             tbRet.Rows(0).Item("wc_link") = wc_linkxml
             tbRet.Rows(0).Item("wc_chaveacesso") = stNFE.wc_imp_chaveacesso
 
+            Dim wc_ini As String = wc_arquivoini
             If NFeRotinas.gravar_logo_danfe(tbLoja, stNFE.codemissor) Then
 
                 ' Built from CurDir(), so the path follows the working directory at click time.
                 Dim arquivo_logo As String = CurDir() & "\XML\L" & Rotinas.strzeron(stNFE.codemissor, 5) & ".JPG"
 
-                ' Inserts the logo path after every "PathLogo=" in the INI text. The change stays
-                ' in wc_arquivoini, so each later click inserts it again.
-                wc_arquivoini = wc_arquivoini.Replace("PathLogo=", "PathLogo=" & arquivo_logo)
+                ' Inserts the logo path after every "PathLogo=" in a copy of the INI text, so a
+                ' later click starts again from the stored text.
+                wc_ini = wc_ini.Replace("PathLogo=", "PathLogo=" & arquivo_logo)
 
             End If
 
-            NFeRotinas.impressao_danfe(tbRet, wc_arquivoini, "", True)
+            NFeRotinas.impressao_danfe(tbRet, wc_ini, "", True)
 
         Else
             Process.Start(lblPDF.Text)
