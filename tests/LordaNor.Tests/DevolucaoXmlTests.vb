@@ -85,21 +85,25 @@ Public Class DevolucaoXmlTests
 
     ' A partial return (one item of two, Devolução's grid): the items the hub intake saved had no qtddevolver (NULL),
     ' which the screen's checks compare with 0 for every unmarked item (DBNull '<>' Integer); the return note of the
-    ' marked item is issued (code 100) and the order is partly returned (17).
-    <Fact>
-    Public Sub Devolucao_parcial_de_um_item_emite_a_nota()
+    ' marked item is issued (code 100) and the order is partly returned (17). With a discount (10.00 on 30.00 + 40.00)
+    ' the returned item of 30.00 carries only its share of it (4.29), so the note totals 25.71.
+    <Theory>
+    <InlineData(0, 30.0, 0)>
+    <InlineData(10, 25.71, 1)>
+    Public Sub Devolucao_parcial_de_um_item_emite_a_nota(wn_desconto As Integer, wn_totalnota As Double, n As Integer)
+        Dim wn_nota As Integer = 750 + 10 * n
         consulta("insert into loja (fantasia, razaonfe, serie, ultimanota, cod_regime, ie, cnpj, homologacao, chaveacesso, codigoempresa, tipologradouro, logradouro, numero, complemento, bairro, cidade, cidadeibge, estado, cep, fone, ativo) " &
-            "values ('LOJA DEVPARC', 'LOJA DEVPARC LTDA', 1, 750, 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
+            "values ('LOJA DEVPAR" & n & "', 'LOJA DEVPARC LTDA', 1, " & wn_nota & ", 3, '111222333444', '11.222.333/0001-81', 1, 'CHAVE-LOJA', 77, 'RUA', 'DAS FLORES', '10', '', 'CENTRO', 'SAO PAULO', 3550308, 'SP', '01001-000', '1133334444', 1)")
         Dim wn_loja As Integer = consulta("select max(codigo) from loja").Rows(0)(0)
         consulta("insert into nfe_cfop (codigo, descricao, natureza, devolucao, entrada, finnfe, n_icms_aliquota, n_icms_cst, n_ipi_aliquota, n_ipi_cst, n_pis_aliquota, n_pis_cst, n_cofins_aliquota, n_cofins_cst, optbasenormalicms, optbasenormalipi, optbasenormalpis, optbasenormalcofins, opticmstabelanormal, reduzpiscofins, ibptnormal) " &
-            "values (91203, 'DEVOLUCAO PARCIAL', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
-        consulta("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='91203', cfopforaE='91203', tipoitemnfe='F'")
-        consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (9172, 'CANAL DEVPARC', 'canaldevparc', '')")
-        consulta("insert into unidade (codigo, descricao) values (9172, 'UN')")
-        consulta("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVPARC', '61091000', 9172)")
+            "values (" & 91203 + n & ", 'DEVOLUCAO PARCIAL', 'DEVOLUCAO DE VENDA', 1, 1, '4', 0, '00', 0, '53', 0, '01', 0, '01', 1, 1, 1, 1, 0, 0, 0)")
+        consulta("update mp_parametros set cod_lojavirtual=" & wn_loja & ", mp_avancado=0, skuantigo=0, cfopdentroE='" & 91203 + n & "', cfopforaE='" & 91203 + n & "', tipoitemnfe='F'")
+        consulta("insert into mp_canal (codigo, descricao, descricaomp, nometabelasku) values (" & 9172 + n & ", 'CANAL DEVPARC', 'canaldevparc', '')")
+        consulta("insert into unidade (codigo, descricao) values (" & 9172 + n & ", 'UN')")
+        consulta("insert into modelo (descricao, ncm, cod_unidade) values ('MODELO DEVPARC', '61091000', " & 9172 + n & ")")
         consulta("insert into modelo_cor (cod_modelo, cor_aux, precocusto) values ((select max(codigo) from modelo), 'AZUL', 10)")
-        consulta("insert into tamanho (descricao, ordem) values ('G', 1)")
-        For Each wc In {"DEVPAR1", "DEVPAR2"}
+        consulta("insert into tamanho (descricao, ordem) values ('" & {"G", "P"}(n) & "', 1)")
+        For Each wc In {"DEVPAR" & 2 * n + 1, "DEVPAR" & 2 * n + 2}
             consulta("insert into produto (cod_modelocor, cod_tamanho, codbarras) values ((select max(codigo) from modelo_cor), (select max(codigo) from tamanho), '" & wc & "')")
         Next
         Dim pai As DataTable = consulta("select * from mp_pedido where 1=0")
@@ -107,17 +111,17 @@ Public Class DevolucaoXmlTests
         For Each c In {"fcpf:123.456.789-09", "fnome:CLIENTE DEVPARC", "fendereco:RUA A", "fnumero:10", "fcomplemento:", "fbairro:CENTRO", "fcidade:SANTOS", "festado:SP", "fcep:11010-000", "cnpj:", "ie:"}
             pai.Rows(0)(c.Split(":"c)(0)) = c.Split(":"c)(1)
         Next
-        For Each c In {"cod_status:19", "cod_canal:9172", "vlsubtotal:70", "vlfrete:0", "vldesconto:0", "vltotal:70"}
+        For Each c In {"cod_status:19", "cod_canal:" & 9172 + n, "vlsubtotal:70", "vlfrete:0", "vldesconto:" & wn_desconto, "vltotal:" & 70 - wn_desconto}
             pai.Rows(0)(c.Split(":"c)(0)) = CInt(c.Split(":"c)(1))
         Next
         Dim filho As New DataTable
         For Each c In {"sku", "descricao", "qtd", "preco"}
             filho.Columns.Add(c)
         Next
-        filho.Rows.Add("DEVPAR1", "CAMISA", 1, 30)
-        filho.Rows.Add("DEVPAR2", "CALCA", 1, 40)
+        filho.Rows.Add("DEVPAR" & 2 * n + 1, "CAMISA", 1, 30)
+        filho.Rows.Add("DEVPAR" & 2 * n + 2, "CALCA", 1, 40)
         Dim wn_pedido As Integer = WebServiceLocal.frmMP_GravarPedido(2026570, pai, filho, 1, False).Rows(0)("codigo")
-        consulta("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", 750, 1, '35260111222333000181550010000007501000007500', '" & Format(Today, "yyyy-MM-dd") & "', 70, 3)")
+        consulta("insert into nfe_cabec (cod_emissor, nota, serie, chaveacesso, dtemissao, tot_nota, cod_status) values (" & wn_loja & ", " & wn_nota & ", 1, '3526011122233300018155001" & Format(wn_nota, "000000000") & "1" & Format(wn_nota, "00000000") & "0', '" & Format(Today, "yyyy-MM-dd") & "', " & 70 - wn_desconto & ", 3)")
         consulta("update mp_pedido set cod_notavenda=(select max(codigo) from nfe_cabec) where codigo=" & wn_pedido)
 
         Dim tm As New Timer With {.Interval = 100}
@@ -137,7 +141,7 @@ Public Class DevolucaoXmlTests
                                                                      d.optNota.EditValue = 1
                                                                      d.optValor.EditValue = "S"
                                                                      d.optFrete.EditValue = "N"
-                                                                     Dim item As DataRow = d.dsNota.Tables("mp_pedidoitem").Select("sku='DEVPAR1'")(0)
+                                                                     Dim item As DataRow = d.dsNota.Tables("mp_pedidoitem").Select("sku='DEVPAR" & 2 * n + 1 & "'")(0)
                                                                      item("ok") = True
                                                                      item("qtddevolver") = 1
                                                                      Try
@@ -162,7 +166,7 @@ Public Class DevolucaoXmlTests
 
         Dim nota As DataTable = consulta("select codigosefaz, tot_nota from nfe_cabec where codigo=" & VariaveisPublicas.stNFE.codnota)
         Assert.True(nota.Rows.Count = 1 AndAlso nota.Rows(0)(0).ToString() = "100", String.Join(" | ", wc_mensagens))
-        Assert.Equal(30D, CDec(nota.Rows(0)("tot_nota")))
+        Assert.Equal(wn_totalnota, CDbl(nota.Rows(0)("tot_nota")), 2)
         Assert.Equal(17, CInt(consulta("select cod_status from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
     End Sub
 End Class

@@ -88,6 +88,28 @@ Public Class MPEventosTests
         Assert.Equal(1, CInt(tb.Rows(0)("cod_lojaacao")))
     End Sub
 
+    ' An order with no tracking code yet (NULL): Editar Rastreio opens on it and saves the code typed.
+    <Fact>
+    Public Sub Rastreio_gravado_em_pedido_ainda_sem_rastreio()
+        Dim wn_pedido As Integer = novo_pedido(14, "CLIENTE RASTREIO")
+        Dim frm As frmMP_Pedidos = LordaNor.My.MyProject.Forms.frmMP_Pedidos
+        Using tm = responder_dialogos(), tm2 As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler tm2.Tick, Sub()
+                                     For Each f In System.Windows.Forms.Application.OpenForms.OfType(Of frmMP_EditarRastreio).ToList()
+                                         f.txtDescricao.Text = "BR123"
+                                         f.cmdConfirma.PerformClick()
+                                     Next
+                                 End Sub
+            tm2.Start()
+            abrir(frm)
+            focar(frm, wn_pedido)
+            frm.cmdEditarRastreio.PerformClick()
+            frm.Dispose()
+        End Using
+        Assert.Empty(wc_mensagens)
+        Assert.Equal("BR123", WebServiceLocal.carrega_cadastro_query(1, "select codigorastreio from mp_pedido where codigo=" & wn_pedido).Rows(0)(0).ToString())
+    End Sub
+
     <Fact>
     Public Sub Cancelamento_administrativo_apaga_transferencia_nao_enviada()
         Dim wn_pedido As Integer = novo_pedido(6, "CLIENTE CANCELADO")
