@@ -89,6 +89,7 @@ Public Class frmMP_TransferenciaFull_EstoqueFull
     End Function
 
     Private Sub cmdConfirma_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdConfirma.ItemClick
+        GridView1.PostEditor()
         If tbEstoque.Rows.Count = 0 Then Exit Sub
         If Not confirma("Incluir", "Deseja incluir os itens na retirada ?") Then Exit Sub
 
