@@ -90,6 +90,7 @@ Public Class frmMP_RetiradaFullItens
     End Function
 
     Private Sub cmdSalvar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles cmdSalvar.ItemClick
+        GridView1.PostEditor()
         ' With no rows there is nothing to send, so it exits without a message.
         If tbTransferenciaItem.Rows.Count = 0 Then
             Exit Sub
