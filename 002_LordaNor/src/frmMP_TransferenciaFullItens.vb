@@ -98,6 +98,7 @@ Public Class frmMP_TransferenciaFullItens
         End Try
     End Function
     Private Sub cmdSalvar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdSalvar.ItemClick
+        GridView1.PostEditor()
         ' This also covers the case where every row has been deleted after loading.
         If tbTransferenciaItem.Rows.Count = 0 Then Exit Sub
         If confirma("Salvar", "Confirma inclusão dos itens na transferência ?") = False Then Exit Sub
