@@ -161,7 +161,7 @@ Partial Class frmMP_TransferenciaFull_EstoqueLoja
         StyleFormatCondition1.Appearance.Options.UseForeColor = True
         StyleFormatCondition1.ApplyToRow = True
         StyleFormatCondition1.Condition = DevExpress.XtraGrid.FormatConditionEnum.Expression
-        StyleFormatCondition1.Expression = "[transferir] > [estoqueorigem]"
+        StyleFormatCondition1.Expression = "[qtde_transferir] > [qtde]"
         Me.GridView1.FormatConditions.AddRange(New DevExpress.XtraGrid.StyleFormatCondition() {StyleFormatCondition1})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.GroupCount = 1
