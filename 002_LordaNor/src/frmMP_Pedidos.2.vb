@@ -195,7 +195,7 @@ Partial Public Class frmMP_Pedidos
                     tbCanalAux.Rows(i)("descricaomp") = .Item("descricaomp")
                     ' A blank nometabelasku defaults to items; tbCanalAux rows stay parallel to
                     ' mp_canal by index.
-                    If Trim(.Item("nometabelasku")) = "" Then
+                    If IsDBNull(.Item("nometabelasku")) OrElse Trim(.Item("nometabelasku")) = "" Then
                         tbCanalAux.Rows(i)("nometabelasku") = "items"
                     Else
                         tbCanalAux.Rows(i)("nometabelasku") = .Item("nometabelasku")
