@@ -165,7 +165,7 @@ Public Class frmMP_ResultadoDetalhado
         Dim wn_linha1 As Integer = 0
         Dim wn_linha2 As Integer = (tbVenda.Rows.Count - 1)
         Dim wn_contador As Integer
-        Dim wn_valor As Single
+        Dim wn_valor As Decimal
 
         If wn_linha <> 0 Then
             wn_linha1 = wn_linha
