@@ -32,6 +32,7 @@ Partial Public Class frmMP_Pedidos
             Dim caminhoInicial As String = "C:"
             OpenFileDialog1.InitialDirectory = caminhoInicial
             OpenFileDialog1.FilterIndex = 2
+            OpenFileDialog1.RestoreDirectory = True
             OpenFileDialog1.FileName = "*.PDF"
             OpenFileDialog1.ShowDialog()
             If OpenFileDialog1.FileName.ToString = "" Then
