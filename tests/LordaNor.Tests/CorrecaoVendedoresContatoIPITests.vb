@@ -45,6 +45,38 @@ Public Class CorrecaoVendedoresContatoIPITests
         Assert.Equal(wn_nova & " 80", String.Join(";", consulta("select cod_pagto, valor from venda_financeiro where cod_tipo=1 and cod_origem=" & wn_venda).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
     End Sub
 
+    ' Corrigir: a payment already reconciled (status 2) but with no IDpagto stays locked; Excluir refuses it.
+    <Fact>
+    Public Sub Corrigir_nao_exclui_a_forma_conciliada()
+        Dim wd_dia As New Date(2035, 5, 21)
+        Dim wc As String = Format(Now, "HHmmssff")
+        Dim wn_loja As Integer = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", "CNC " & wc)
+        Dim wn_forma As Integer = forma("DIN C " & wc, 1)
+        Dim wn_venda As Integer = novo("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, bccomissao) values (@p0, 1, 1, @p1, '10:00', 'CAIXA01', 80, 0, 80)", "venda_cabec", wn_loja, wd_dia)
+        sql("insert into venda_financeiro (cod_origem, cod_tipo, cod_pagto, valor, parcelas, data, cod_loja, nsu, cod_statusconcilia) values (@p0, 1, @p1, 30, 1, @p2, @p3, '', 2)", wn_venda, wn_forma, wd_dia, wn_loja)
+        sql("insert into venda_financeiro (cod_origem, cod_tipo, cod_pagto, valor, parcelas, data, cod_loja, nsu, cod_statusconcilia) values (@p0, 1, @p1, 50, 1, @p2, @p3, '', 1)", wn_venda, wn_forma, wd_dia, wn_loja)
+        Dim wn_linhas As Integer = -1
+        pela_ribbon("BarButtonItem51", Sub(f)
+                                           If TypeOf f Is frmOperacoesVenda Then
+                                               Dim frm = CType(f, frmOperacoesVenda)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.LookUpEdit2.EditValue = wn_loja
+                                               frm.SimpleButton5.PerformClick()
+                                               frm.GridView1.FocusedRowHandle = 0
+                                               nav(frm, "navDetalhes")
+                                           ElseIf TypeOf f Is frmListagemCaixaDetalheVenda Then
+                                               nav(f, "navCorrigir")
+                                           ElseIf TypeOf f Is frmMovimentoFinanceiroCorrigir Then
+                                               Dim frm = CType(f, frmMovimentoFinanceiroCorrigir)
+                                               frm.GridView2.FocusedRowHandle = 0
+                                               frm.SimpleButton1.PerformClick()
+                                               wn_linhas = frm.DsCaixa.pagto_venda.Rows.Count
+                                           End If
+                                       End Sub)
+        Assert.Equal("Esta forma de pagamento não pode ser excluída.", String.Join(";", wl_mensagens))
+        Assert.Equal(1, wn_linhas)
+    End Sub
+
     ' Vendedores opens on the active sellers; its filter's check box, unticked, shows the inactive one, which Ativar/Inativar
     ' makes active again.
     <Fact>
