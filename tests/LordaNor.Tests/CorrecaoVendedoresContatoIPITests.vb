@@ -7,16 +7,19 @@ Imports LordaNor
 Public Class CorrecaoVendedoresContatoIPITests
     Inherits TesteRibbon
 
-    ' Corrigir: a cash form given in the dialog, removed with Excluir and given again, saves as the sale's payment.
-    <Fact>
-    Public Sub Corrigir_exclui_a_forma_recem_incluida()
+    ' Corrigir: a cash form given in the dialog, removed with Excluir and given again, saves as the sale's payment; also for
+    ' an operation of type 4 (above venda/delivery/pedido), whose success is read and reported.
+    <Theory>
+    <InlineData(1)>
+    <InlineData(4)>
+    Public Sub Corrigir_exclui_a_forma_recem_incluida(wn_tipo As Integer)
         Dim wd_dia As New Date(2035, 5, 20)
         Dim wc As String = Format(Now, "HHmmssff")
         Dim wn_loja As Integer = novo("insert into loja (fantasia, razao, ativo, ativoretaguarda, inventario_inicial) values (@p0, @p0, 1, 1, 0)", "loja", "EXC " & wc)
         Dim wn_antiga As Integer = forma("DIN A " & wc, 1)
         Dim wn_nova As Integer = forma("DIN B " & wc, 1)
-        Dim wn_venda As Integer = novo("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, bccomissao) values (@p0, 1, 1, @p1, '10:00', 'CAIXA01', 80, 0, 80)", "venda_cabec", wn_loja, wd_dia)
-        sql("insert into venda_financeiro (cod_origem, cod_tipo, cod_pagto, valor, parcelas, data, cod_loja, nsu, cod_statusconcilia) values (@p0, 1, @p1, 80, 1, @p2, @p3, '', 1)", wn_venda, wn_antiga, wd_dia, wn_loja)
+        Dim wn_venda As Integer = novo("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, bccomissao) values (@p0, @p1, 1, @p2, '10:00', 'CAIXA01', 80, 0, 80)", "venda_cabec", wn_loja, wn_tipo, wd_dia)
+        sql("insert into venda_financeiro (cod_origem, cod_tipo, cod_pagto, valor, parcelas, data, cod_loja, nsu, cod_statusconcilia) values (@p0, @p1, @p2, 80, 1, @p3, @p4, '', 1)", wn_venda, wn_tipo, wn_antiga, wd_dia, wn_loja)
         pela_ribbon("BarButtonItem51", Sub(f)
                                            If TypeOf f Is frmOperacoesVenda Then
                                                Dim frm = CType(f, frmOperacoesVenda)
@@ -42,7 +45,7 @@ Public Class CorrecaoVendedoresContatoIPITests
                                            End If
                                        End Sub)
         Assert.Equal("Pagamento corrigido com sucesso.", String.Join(";", wl_mensagens))
-        Assert.Equal(wn_nova & " 80", String.Join(";", consulta("select cod_pagto, valor from venda_financeiro where cod_tipo=1 and cod_origem=" & wn_venda).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
+        Assert.Equal(wn_nova & " 80", String.Join(";", consulta("select cod_pagto, valor from venda_financeiro where cod_tipo=" & wn_tipo & " and cod_origem=" & wn_venda).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
     End Sub
 
     ' Corrigir: a payment already reconciled (status 2) but with no IDpagto stays locked; Excluir refuses it.
