@@ -31,9 +31,11 @@ Public Class CadastrosFiscaisTests
         Assert.True(wl_registro)
         Assert.Equal(2, CInt(wo_basesimples))
         Assert.Equal("", String.Join(";", wl_mensagens))
-        Dim tb As DataTable = consulta("select optbasesimplesicms, opticmstabelanormal from nfe_cfop where codigo=" & wn_cfop)
+        Dim tb As DataTable = consulta("select optbasesimplesicms, opticmstabelanormal, opticmstabelasub from nfe_cfop where codigo=" & wn_cfop)
         Assert.Equal(1, tb.Rows.Count)
         Assert.Equal(2, CInt(tb.Rows(0)("optbasesimplesicms")))
+        ' The sub-regime ICMS table option is stored as the screen shows it.
+        Assert.Equal("1", tb.Rows(0)("opticmstabelasub").ToString())
         ' The list keeps the saved row with all its columns, the sub-regime ICMS table option too.
         Assert.Equal(1, CInt(lin(0)("opticmstabelasub")))
     End Sub

@@ -97,6 +97,42 @@ Public Class NotasLancamentoTests
         Assert.Equal("ALTERADA", tb.Rows(0)("obs"))
     End Sub
 
+    ' Another supplier chosen on the entry screen offers that supplier's CNPJ, not the first one's.
+    <Fact>
+    Public Sub Outro_fornecedor_oferece_o_seu_CNPJ()
+        contas_a_pagar()
+        Dim wn_nota As Integer = nota_gravada("T" & wc_sufixo)
+        consulta("insert into fornecedor (fantasia, razao) values ('OUTRO " & wc_sufixo & "', 'OUTRO " & wc_sufixo & " LTDA')")
+        Dim wn_outro As Integer = consulta("select max(codigo) as c from fornecedor").Rows(0)("c")
+        consulta("insert into fornecedor_endereco (cod_fornecedor, cnpj, razao) values (" & wn_outro & ", '" & RotinasNFE.retorna_cnpj_padrao("22" & wc_sufixo & "0001") & "', 'OUTRO " & wc_sufixo & " LTDA')")
+        Dim wn_chaveoutro As Integer = consulta("select max(chave) as c from fornecedor_endereco").Rows(0)("c")
+        Dim wc_chaves As String = ""
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                With CType(f, frmNotas)
+                                                    .txtLancamento.Text = wn_nota
+                                                    .SimpleButton2.PerformClick()
+                                                    .cmdEditarLancamento.PerformClick()
+                                                End With
+                                            ElseIf TypeOf f Is frmNotasLancar Then
+                                                With CType(f, frmNotasLancar)
+                                                    .SimpleButton1.PerformClick()
+                                                    For Each r As DataRowView In .FornecedorenderecoBindingSource.List
+                                                        wc_chaves &= r("chave") & ";"
+                                                    Next
+                                                End With
+                                            ElseIf TypeOf f Is frmFornecedor Then
+                                                Dim frm = CType(f, frmFornecedor)
+                                                For k = 0 To frm.tbFornecedor.Rows.Count - 1
+                                                    If frm.tbFornecedor.Rows(k)("codigo") = wn_outro Then frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(k)
+                                                Next
+                                                botao(f, "Selecionar").PerformClick()
+                                            End If
+                                        End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal(wn_chaveoutro & ";", wc_chaves)
+    End Sub
+
     ' A new bill saved after Filtrar joins the list with its purchase order, and Filtrar lists that order too.
     <Fact>
     Public Sub Lancamento_novo_depois_de_filtrar_lista_o_pedido()
