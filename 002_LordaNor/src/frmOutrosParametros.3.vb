@@ -59,6 +59,7 @@ Partial Public Class frmOutrosParametros
 		OpenFileDialog1.InitialDirectory = caminho_inicial
 		OpenFileDialog1.FilterIndex = 2
 		OpenFileDialog1.FileName = "*.JPG;*.BMP;*.GIF;*.PNG;*.TIF;*.JPEG;*.TIFF"
+		OpenFileDialog1.RestoreDirectory = True
 		OpenFileDialog1.ShowDialog()
 
 		If OpenFileDialog1.FileName.ToString = "" Then
