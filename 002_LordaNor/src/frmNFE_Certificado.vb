@@ -19,6 +19,7 @@ Public Class frmNFE_Certificado
         Me.OpenFileDialog1.InitialDirectory = "C:"
         Me.OpenFileDialog1.FilterIndex = 2
         Me.OpenFileDialog1.FileName = "*.PFX"
+        Me.OpenFileDialog1.RestoreDirectory = True
         Me.OpenFileDialog1.ShowDialog()
         If Me.OpenFileDialog1.FileName.ToString = "" Then
             Exit Sub
