@@ -201,7 +201,7 @@ Public Class UsoSegundaRodadaTests
                                         For Each f In Application.OpenForms.Cast(Of Form).ToList()
                                             If TypeOf f Is frmMensagem Then
                                                 wl_erros.Add(wc_mensagem_corpo) : CType(f, frmMensagem).cmdOk.PerformClick()
-                                            ElseIf f.Modal AndAlso f.Visible AndAlso Not TypeOf f Is frmAguardando AndAlso Not TypeOf f Is frmInicial Then
+                                            ElseIf f.Modal AndAlso f.Visible AndAlso Not TypeOf f Is frmAguardando AndAlso Not TypeOf f Is frmInicial AndAlso Not Application.OpenForms.OfType(Of frmAguardando).Any() Then
                                                 wl_abertas.Add(f) : f.Close()
                                             End If
                                         Next
