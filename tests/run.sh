@@ -13,9 +13,12 @@ bash stubs/ACBr/build.sh 002_LordaNor/src/bin/Release/net48
 bash stubs/ACBr/build.sh tests/LordaNor.Tests/bin/Release/net48
 bash stubs/SqlServer/start.sh --recriar
 # the other stand-ins the tests reach (each start.sh builds it if needed and waits for its port)
-for s in stubs/*/start.sh; do
-  [ "$s" = stubs/SqlServer/start.sh ] || { bash "$s" --parar; bash "$s"; }
-done
+outros() {
+  for s in stubs/*/start.sh; do
+    [ "$s" = stubs/SqlServer/start.sh ] || { bash "$s" --parar; bash "$s"; }
+  done
+}
+outros
 out=tests/LordaNor.Tests/bin/Release/net48
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 log=$(mktemp)
@@ -24,7 +27,8 @@ set +e
 # Mono now and then dies in native code (libgdiplus) before the runner's summary: the run is made once more then, on a new database
 # (its crash reporter can hang after such a death: a run that outlasts 10 minutes is ended)
 for vez in 1 2; do
-  [ "$vez" = 1 ] || bash stubs/SqlServer/start.sh --recriar
+  # (the SOAP service's pooled connections to the database stand-in end with it, so the other stand-ins start again too)
+  [ "$vez" = 1 ] || { bash stubs/SqlServer/start.sh --recriar; outros; }
   HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a timeout -k 10 600 mono "$runner" "$out/LordaNor.Tests.dll" -noshadow -nocolor -parallel none "$@" | tee "$log"
   rc=${PIPESTATUS[0]}
   grep -a -q "=== TEST EXECUTION SUMMARY ===" "$log" && break
