@@ -284,10 +284,10 @@ Public Class frmOpenToBuy
                 ' Otherwise the index is -1, Rows(-1) throws, and the caller's Catch shows the
                 ' error.
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                ds.Tables("grupocategoria").Rows(wn_indice)("eatualcusto") = CDec(!totalcusto)
+                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eatualcusto", wl_somar:=False, wn_valor:=!totalcusto)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eatualqtd", wl_somar:=False, wn_valor:=!totalquantidade)
                 '
-                ds.Tables("grupocategoria").Rows(wn_indice)("eanteriorcusto") = CDec(!totalcusto)
+                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eanteriorcusto", wl_somar:=False, wn_valor:=!totalcusto)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="eanteriorqtd", wl_somar:=False, wn_valor:=!totalquantidade)
             End With
         Next
@@ -311,7 +311,7 @@ Public Class frmOpenToBuy
         For wn_coluna = 0 To ds.Tables("vendasatual").Rows.Count - 1
             With ds.Tables("vendasatual").Rows(wn_coluna)
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                ds.Tables("grupocategoria").Rows(wn_indice)("vatual") = CDec(!custototal)
+                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vatual", wl_somar:=False, wn_valor:=!custototal)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vatualqtd", wl_somar:=False, wn_valor:=!qtdvendida)
             End With
         Next
@@ -319,7 +319,7 @@ Public Class frmOpenToBuy
         For wn_coluna = 0 To ds.Tables("vendasanterior").Rows.Count - 1
             With ds.Tables("vendasanterior").Rows(wn_coluna)
                 wn_indice = retornar_linha_tabela(wn_grupo:=!cod_grupo, wn_categoria:=!cod_categoria)
-                ds.Tables("grupocategoria").Rows(wn_indice)("vanterior") = CDec(!custototal)
+                acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vanterior", wl_somar:=False, wn_valor:=!custototal)
                 acrescentar_valor(wn_linha:=wn_indice, wc_coluna:="vanteriorqtd", wl_somar:=False, wn_valor:=!qtdvendida)
             End With
         Next
@@ -351,11 +351,10 @@ Public Class frmOpenToBuy
     End Function
 
     ''' <summary>
-    ''' Values pass through Single here, so they keep only about seven significant digits. With
-    ''' wl_somar False the cell is overwritten, so a repeated group/category pair in a source table
-    ''' keeps only its last value.
+    ''' Values pass through Decimal here, so money keeps its cents. With wl_somar False the cell is
+    ''' overwritten, so a repeated group/category pair in a source table keeps only its last value.
     ''' </summary>
-    Public Function acrescentar_valor(ByVal wn_linha As Integer, ByVal wc_coluna As String, ByVal wl_somar As Boolean, ByVal wn_valor As Single) As Boolean
+    Public Function acrescentar_valor(ByVal wn_linha As Integer, ByVal wc_coluna As String, ByVal wl_somar As Boolean, ByVal wn_valor As Decimal) As Boolean
         With ds.Tables("grupocategoria").Rows(wn_linha)
             If wl_somar Then
                 .Item(wc_coluna) += wn_valor
