@@ -15,7 +15,7 @@ Public Class PrecoRecebimentoTests
     ' Error messages shown while a command ran.
     Private erros As New List(Of String)
 
-    ' Works the dialogs that open while a command runs: a form of the given type gets the action once,
+    ' Works the dialogs that open while a command runs: a form of the given type gets the action once, after its load (no wait form open),
     ' and Sim/Ok answer the program's questions and messages.
     Private Function responder_dialogos(Optional acoes As Dictionary(Of Type, Action(Of System.Windows.Forms.Form)) = Nothing) As System.Windows.Forms.Timer
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -27,7 +27,7 @@ Public Class PrecoRecebimentoTests
                                         If VariaveisPublicas.wc_mensagem_titulo = "Erro" Then erros.Add(VariaveisPublicas.wc_mensagem_corpo)
                                         CType(frm, frmMensagem).cmdOk.PerformClick()
                                     End If
-                                    If acoes IsNot Nothing AndAlso acoes.ContainsKey(frm.GetType) AndAlso feitos.Add(frm) Then
+                                    If acoes IsNot Nothing AndAlso acoes.ContainsKey(frm.GetType) AndAlso Not System.Windows.Forms.Application.OpenForms.OfType(Of frmAguardando).Any() AndAlso feitos.Add(frm) Then
                                         Dim f As System.Windows.Forms.Form = frm
                                         f.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() acoes(f.GetType)(f)))
                                     End If
