@@ -165,7 +165,7 @@ Public Class frmPD_Funcionario
             End If
             ' With more than one installment the user must confirm them in frmMostrarParcelasVM
             ' first.
-            If tbParcelasVM.Rows.Count > 1 Then
+            If wn_grupovm <> 0 AndAlso tbParcelasVM.Rows.Count > 1 Then
                 ' Reset before the dialog so a True left by an earlier confirmation cannot carry
                 ' over.
                 stFuncionario.confirma = False
