@@ -194,13 +194,13 @@ erro_ini:
     Public Function consiste_combo() As Boolean
 
         Dim II As Integer
-        Dim wn_valortotal As Single = 0
+        Dim wn_valortotal As Decimal = 0
         Dim wl_sair As Boolean = False
 
         For II = 0 To Me.DsBancas.pr_combolista.Rows.Count - 1
 
             With DsBancas.pr_combolista.Rows(II)
-                wn_valortotal = wn_valortotal + .Item("valorlista")
+                wn_valortotal = wn_valortotal + CDec(.Item("valorlista"))
 
                 .Item("descricao") = Trim(.Item("descricao"))
 
