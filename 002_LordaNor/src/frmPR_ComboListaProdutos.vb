@@ -63,6 +63,7 @@ Public Class frmPR_ComboListaProdutos
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
         Return True
     End Function
