@@ -86,9 +86,9 @@ Public Class frmPR_Combos
     End Function
 
     Function carrega_combos() As Boolean
-        ' This empties the table the grid is bound to. If the reload then fails, for example after
-        ' a new combo is created, the grid stays empty.
-        tbCombos.Rows.Clear()
+        ' The combos are loaded into tbNovo first, so the table the grid is bound to keeps its rows
+        ' if the reload fails, for example after a new combo is created.
+        Dim tbNovo As DataTable = Nothing
 
         Try
             exibir_aguardando()
@@ -96,7 +96,7 @@ Public Class frmPR_Combos
                 ' **************************************************************************************************************************
                 ' ACESSO DIRETO
                 ' **************************************************************************************************************************
-                tbCombos = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "pr_combocabec", "descricao")
+                tbNovo = WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "pr_combocabec", "descricao")
             Else
                 ' **************************************************************************************************************************
                 ' ACESSO WEB
@@ -104,18 +104,20 @@ Public Class frmPR_Combos
 
                 Dim ws As New webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = criar_obj_web(0)
-                tbCombos = ws.carrega_cadastro_padrao(wn_wregcliente, "pr_combocabec", "descricao")
+                tbNovo = ws.carrega_cadastro_padrao(wn_wregcliente, "pr_combocabec", "descricao")
             End If
 
             fechar_aguardando()
 
             ' An empty pr_combocabec counts as a failure, so the form closes on Load when there
             ' are no combos at all.
-            If tb_Vazia(tbCombos) Then
+            If tb_Vazia(tbNovo) Then
                 erro_comum("Não foi possível carregar Promoções.")
                 carrega_combos = False
                 Exit Function
             End If
+            tbCombos.Rows.Clear()
+            tbCombos = tbNovo
             PrcombocabecBindingSource.DataSource = tbCombos
             carrega_combos = True
         Catch ex As Exception
@@ -450,6 +452,7 @@ Public Class frmPR_Combos
                 Exit Function
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(Err.Description)
             veriricar_listas_completas = False
         End Try
