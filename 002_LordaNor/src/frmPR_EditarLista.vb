@@ -113,6 +113,7 @@ Public Class frmPR_EditarLista
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
@@ -173,6 +174,7 @@ Public Class frmPR_EditarLista
 
         ' Commits the cell still in edit in the price grid, so a promotional price typed just
         ' before clicking Salvar is included in the checks and in the save.
+        GridView1.PostEditor()
         PrmodelosBindingSource.EndEdit()
 
         If Not consiste_descontos() Then Exit Sub
