@@ -111,6 +111,7 @@ Public Class frmPR_EditarListaBrinde
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
