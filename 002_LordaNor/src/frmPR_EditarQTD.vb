@@ -5,10 +5,11 @@ Public Class frmPR_EditarQTD
     Dim wl_temmarcado As Boolean
     Private Sub frmPR_EditarQTD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         wl_iniciando = True
-        ' carrega_dataset returns False only when the server sends back no tables. In that case
+        ' carrega_dataset returns False when the tables could not be loaded. In that case
         ' the form is disposed during Load.
         If carrega_dataset() = False Then
             Me.Dispose()
+            Return
         Else
             ' Rows in pr_lojas mean stores were chosen for this promotion, so they are marked in
             ' the list. With no rows the promotion applies to every store and the list starts
@@ -57,7 +58,9 @@ Public Class frmPR_EditarQTD
         GridView7.Columns(0).OptionsColumn.AllowEdit = Not stPromocao.sovisualizar
         ' This runs after the store setup above, so in view-only mode it overrides the Enabled
         ' value set there.
-        fraSelecaoMarca.Enabled = Not stPromocao.sovisualizar
+        If stPromocao.sovisualizar Then
+            fraSelecaoMarca.Enabled = False
+        End If
 
     End Sub
     Public Function carrega_lojas(ByVal wl_marcar As Boolean)
@@ -138,6 +141,7 @@ Public Class frmPR_EditarQTD
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
 
@@ -474,8 +478,8 @@ Public Class frmPR_EditarQTD
 
         ' A table with every row marked is rejected, because "all options" has to be expressed by
         ' leaving the table unmarked. For example, 4 brands with 4 marked stops the save. A table
-        ' with no rows also fails here, since 0 equals a row count of 0.
-        If wn_desc = tbPadrao.Rows.Count Then
+        ' with no rows passes, since nothing in it can be marked.
+        If wn_desc > 0 AndAlso wn_desc = tbPadrao.Rows.Count Then
             mensagem("Atenção!", "Se a for usar todas as opções de uma tabela, deixe sem nenhuma marcação. Tabela: " & wc_tabela & ".")
             Return False
         End If
