@@ -55,7 +55,7 @@ Public Class frmPR_Modelos
         If str = "" Then Return False
 
         ' Clearing first empties the grid even if the search then fails or finds nothing.
-        tbmodelo.Rows.Clear()
+        If tbmodelo IsNot Nothing Then tbmodelo.Rows.Clear()
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
@@ -79,7 +79,7 @@ Public Class frmPR_Modelos
     End Function
 
     Public Function filtrar_marca() As Boolean
-        tbmodelo.Rows.Clear()
+        If tbmodelo IsNot Nothing Then tbmodelo.Rows.Clear()
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
