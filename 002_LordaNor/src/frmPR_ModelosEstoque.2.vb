@@ -133,6 +133,7 @@ Partial Public Class frmPR_ModelosEstoque
                 Return True
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
