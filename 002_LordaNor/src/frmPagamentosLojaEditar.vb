@@ -62,7 +62,7 @@ Public Class frmPagamentosLojaEditar
             ' LookUpEdit1.ItemIndex is used as a row index into tbMovimento, which holds only
             ' while the lookup shows tbMovimento rows in the same order they were added, so don't
             ' sort or filter that source.
-            If IsDBNull(tbMovimento.Rows(LookUpEdit1.ItemIndex)("cod_subgrupo")) Then
+            If LookUpEdit1.ItemIndex < 0 OrElse IsDBNull(tbMovimento.Rows(LookUpEdit1.ItemIndex)("cod_subgrupo")) Then
                 mensagem("Atenção!", "Lançamento anterior possui lançamento automático no contas a pagar e " &
                          "este tipo de movimento não está configurado para fazer este lançamento.")
                 Exit Sub
