@@ -48,10 +48,11 @@ Public Class frmPastaDigital
 
                 Catch ex As Exception
                     erro_comum(Err.Description)
+                    wl_botaosalvar = False
                 End Try
 
 
-                cmdSalvar.Enabled = True
+                cmdSalvar.Enabled = wl_botaosalvar
 
             Else
 
@@ -91,6 +92,7 @@ Public Class frmPastaDigital
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
