@@ -119,6 +119,7 @@ Public Class frmPedeDatasConsultaCompleta
             dtInicioVendas.DateTime = stPegaData.inicio
             dtFinalVendas.DateTime = stPegaData.final
         End If
+        stPegaData.confirma = False
     End Sub
 
     Private Sub cmdRecebido_Click(sender As Object, e As EventArgs) Handles cmdRecebido.Click
@@ -132,6 +133,7 @@ Public Class frmPedeDatasConsultaCompleta
             dtInicioRecebido.DateTime = stPegaData.inicio
             dtFinalRecebido.DateTime = stPegaData.final
         End If
+        stPegaData.confirma = False
     End Sub
 
     Private Sub cmdReceber_Click(sender As Object, e As EventArgs) Handles cmdReceber.Click
@@ -145,6 +147,7 @@ Public Class frmPedeDatasConsultaCompleta
             dtInicioReceber.DateTime = stPegaData.inicio
             dtFinalReceber.DateTime = stPegaData.final
         End If
+        stPegaData.confirma = False
     End Sub
 
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
