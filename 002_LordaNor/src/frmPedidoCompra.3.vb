@@ -356,7 +356,10 @@ Partial Public Class frmPedidoCompra
                     wl_encontrou = objtbl.verifica_pedido_existe(wn_wregcliente, dsPedCompra.Tables("Pedcompra").Rows(0).Item("codigopedido"))
                 End If
 
+                fechar_aguardando()
+
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(ex.Message)
                 Return False
 
