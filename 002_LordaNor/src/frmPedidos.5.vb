@@ -1,6 +1,8 @@
 Partial Public Class frmPedidos
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private wn_codigofornecedor As Integer = 0
+
     ''' <summary>
     ''' The header button for picking a model is only shown while the reference filter is on.
     ''' </summary>
@@ -70,8 +72,8 @@ Partial Public Class frmPedidos
         Dim wn_forcodi As Integer = 0
         Dim wn_forcodi2 As Integer = 999999
         If radioFornecedor.EditValue = 1 Then
-            wn_forcodi = VariaveisPublicas.stFornecedor.codigo
-            wn_forcodi2 = VariaveisPublicas.stFornecedor.codigo
+            wn_forcodi = wn_codigofornecedor
+            wn_forcodi2 = wn_codigofornecedor
         End If
         Dim wn_codigomodelos As Integer = 0
         If optReferencia.EditValue = 1 Then
@@ -176,7 +178,7 @@ Partial Public Class frmPedidos
             Case 2 '= busca pedido por numeropedido
                 Rotinas.tabelas_SELECT_inserirwhere(objwhere, "pedcompra", "codigopedido", "String", 0, Today, wc_numeropedido, 0, False, "=")
             Case 3 '= busca pedido por cod_status
-                Rotinas.tabelas_SELECT_inserirwhere(objwhere, "pedcompra", "cod_status", "Int", 0, Today, "", 0, False, "=")
+                Rotinas.tabelas_SELECT_inserirwhere(objwhere, "pedcompra", "cod_status", "Int", wn_codigo, Today, "", 0, False, "=")
         End Select
 
         Rotinas.tabelas_SELECT_inserirorder(objorder, "pedcompra", "pedcompra.codigopedido")
@@ -217,6 +219,7 @@ Partial Public Class frmPedidos
         VariaveisPublicas.stFornecedor.nomeform = Me.Name
         frmFornecedor.ShowDialog()
         If VariaveisPublicas.stFornecedor.confirma = True Then
+            Me.wn_codigofornecedor = VariaveisPublicas.stFornecedor.codigo
             Me.lblFornecedor.Text = VariaveisPublicas.stFornecedor.fantasia
         End If
     End Sub
