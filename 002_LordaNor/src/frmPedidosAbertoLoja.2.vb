@@ -73,6 +73,7 @@ Partial Public Class frmPedidosAbertoLoja
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
