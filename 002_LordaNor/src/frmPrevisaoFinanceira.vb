@@ -374,7 +374,7 @@ Public Class frmPrevisaoFinanceira
     End Function
     Public Function finalizar_zera() As Boolean
         Dim wn_index As Integer
-        Dim wn_valorestimativa As Single
+        Dim wn_valorestimativa As Double
         Dim wn_linhacalculos As Integer
         ' A day with only receivables or only payables has a DBNull in the other column. These
         ' become 0 before the zero test and the balance sums read them.
