@@ -414,16 +414,16 @@ Public Class frmPrevisaoPedidosMes
     End Function
 
     ''' <summary>
-    ''' Reads the order from tbPedidos at the grid's row index, so it depends on grid rows matching
-    ''' tbPedidos rows one to one.
+    ''' Reads the order from the grid's own table at the grid's row index, so rows removed by
+    ''' eliminar_zerados do not shift it.
     ''' </summary>
     Private Sub navPedido_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navPedido.LinkClicked
         If linha_valida(GridView1) = False Then
             Exit Sub
         End If
-        stPedido.codigo = tbPedidos.Rows(wn_linhadev(GridView1))("codigo")
+        stPedido.codigo = DsFinanceito.previsao_pedido_mes.Rows(wn_linhadev(GridView1))("codigo")
         stPedido.confirma = False
-        stFornecedor.fantasia = tbPedidos.Rows(wn_linhadev(GridView1))("fantasia")
+        stFornecedor.fantasia = DsFinanceito.previsao_pedido_mes.Rows(wn_linhadev(GridView1))("marca")
         stPedido.baseloja = False
         stPedido.somentevisualizar = True
         frmPedidoCompra.ShowDialog()
@@ -433,7 +433,7 @@ Public Class frmPrevisaoPedidosMes
         If linha_valida(GridView1) = False Then
             Exit Sub
         End If
-        stFornecedor.codigo = tbPedidos.Rows(wn_linhadev(GridView1))("cod_fornecedor")
+        stFornecedor.codigo = DsFinanceito.previsao_pedido_mes.Rows(wn_linhadev(GridView1))("cod_fornecedor")
         stFornecedor.operacao = "A"
         stFornecedor.confirma = False
         stFornecedor.mostrarbotaosalvar = True
