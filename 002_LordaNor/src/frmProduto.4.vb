@@ -24,7 +24,7 @@ Partial Public Class frmProduto
     ''' of the purchase order.
     ''' </summary>
     Private Sub SimpleButton8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SimpleButton8.Click
-        If cmbLetra.EditValue.ToString = "" Then
+        If cmbLetra.EditValue Is Nothing OrElse cmbLetra.EditValue.ToString = "" Then
             mensagem("Atenção!", "Selecione a grade.")
             cmbLetra.Focus()
             Exit Sub
