@@ -132,7 +132,13 @@ Partial Public Class frmProvisoes
             mensagem("Atenção!", "Lançamento deve conter apenas números.")
             Exit Sub
         End If
-        Dim wlanca As Integer = CInt(txtLancamento.Text)
+        Dim wlanca As Integer
+        Try
+            wlanca = CInt(txtLancamento.Text)
+        Catch ex As OverflowException
+            mensagem("Atenção!", "Número de Lançamento não encontrado.")
+            Exit Sub
+        End Try
 
         carrega_lancamento(wlanca)
         ' A lookup that leaves tbCPNota empty is reported as an entry number that was not found.
@@ -163,7 +169,13 @@ Partial Public Class frmProvisoes
                 mensagem("Atenção!", "Lançamento deve conter apenas números.")
                 Exit Sub
             End If
-            Dim wlanca As Integer = CInt(txtLancamento.Text)
+            Dim wlanca As Integer
+            Try
+                wlanca = CInt(txtLancamento.Text)
+            Catch ex As OverflowException
+                mensagem("Atenção!", "Número de Lançamento não encontrado.")
+                Exit Sub
+            End Try
 
             carrega_lancamento(wlanca)
             If tbCPNota.Rows.Count = 0 Then
