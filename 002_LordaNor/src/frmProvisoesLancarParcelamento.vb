@@ -1,7 +1,7 @@
 Public Class frmProvisoesLancarParcelamento
 
     Private Sub frmProvisoesLancarParcelamento_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If frmProvisoesLancar.CalcEdit3.Value < 0 Then
+        If If(wc_nomeform = "frmProvisoesLancarDuplo", frmProvisoesLancarDuplo.CalcEdit3.Value, frmProvisoesLancar.CalcEdit3.Value) < 0 Then
             CalcEdit3.Value = 0
         Else
             Select Case wc_nomeform
@@ -52,9 +52,9 @@ Public Class frmProvisoesLancarParcelamento
                             .Item("dtvencimento") = retorna_vencimento(i)
                         End If
 
-                        ' Each installment is rounded on its own, so a total of 100.00 in 3
-                        ' installments gives 33.33 each, which adds up to 99.99.
-                        .Item("vloriginal") = Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2)
+                        ' Each installment is the difference of the rounded running totals, so a total
+                        ' of 100.00 in 3 installments gives 33.33, 33.34 and 33.33, which adds up to 100.00.
+                        .Item("vloriginal") = Math.Round(CalcEdit3.Value * i / SpinEdit1.Value, 2) - Math.Round(CalcEdit3.Value * (i - 1) / SpinEdit1.Value, 2)
                         ' Numbering continues from SpinEdit2, so starting at 3 with 4 installments
                         ' gives 3 to 6.
                         .Item("nparcela") = SpinEdit2.Value + (i - 1)
@@ -71,7 +71,7 @@ Public Class frmProvisoesLancarParcelamento
                             .Item("dtvencimento") = retorna_vencimento(i)
                         End If
 
-                        .Item("vloriginal") = Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2)
+                        .Item("vloriginal") = Math.Round(CalcEdit3.Value * i / SpinEdit1.Value, 2) - Math.Round(CalcEdit3.Value * (i - 1) / SpinEdit1.Value, 2)
                         .Item("nparcela") = SpinEdit2.Value + (i - 1)
                     End With
             End Select
