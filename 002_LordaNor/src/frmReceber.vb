@@ -28,6 +28,7 @@ Public Class frmReceber
         Else
             ' Load failure closes the form after the error message has already been shown.
             Me.Dispose()
+            Exit Sub
         End If
 
         ' Grouping by descricao is used only when some model spans several lines. Otherwise a
@@ -492,6 +493,11 @@ Public Class frmReceber
     End Sub
 
     Private Sub cmdLimparCor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLimparCor.ItemClick
+        If Not linha_valida(GridView1) Then
+            mensagem("Atenção!", "Selecione um Produto do Modelo/Cor que você quer limpar.")
+            Exit Sub
+        End If
+
         ' Clears receber for every line sharing the focused row's cod_modelocor.
         Dim vcodmodelocor As Integer = tb.Rows(wn_linhadev(GridView1)).Item("cod_modelocor")
 
