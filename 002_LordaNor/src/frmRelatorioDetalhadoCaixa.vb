@@ -65,7 +65,7 @@ Public Class frmRelatorioDetalhadoCaixa
     End Function
     Public Function merge_tabelas() As Boolean
         Dim wn_i As Integer, wn_j As Integer
-        Dim wn_a As Integer = -1, wn_valor As Single
+        Dim wn_a As Integer = -1, wn_valor As Decimal
         Dim dr, dr2 As DataRow
         For wn_i = 0 To ds.Tables("outras").Rows.Count - 1
             dr = ds.Tables("outras").Rows(wn_i)
