@@ -52,20 +52,20 @@ Public Class frmRepositorioNFE_Detalhes
             RepositorionfedupBindingSource.DataSource = ds.Tables("repositorio_nfe_dup")
             ' Only the first row is shown. With no row, the memo keeps the blank text set in Load.
             If ds.Tables("repositorio_nfe_info").Rows.Count <> 0 Then
-                memoInfo.Text = ds.Tables("repositorio_nfe_info").Rows(0).Item("infcpl")
+                memoInfo.Text = ds.Tables("repositorio_nfe_info").Rows(0).Item("infcpl").ToString()
             End If
             If ds.Tables("repositorio_nfe_emitente").Rows.Count <> 0 Then
                 With ds.Tables("repositorio_nfe_emitente").Rows(0)
-                    lblCEP.Text = .Item("cep")
-                    lblTipo.Text = .Item("tipologradouro")
-                    lblLogradouro.Text = .Item("logradouro")
-                    lblNumero.Text = .Item("numero")
-                    lblComplemento.Text = .Item("complemento")
-                    lblBairro.Text = .Item("bairro")
-                    lblCidade.Text = .Item("cidade")
-                    lblEstado.Text = .Item("estado")
-                    lblIBGE.Text = .Item("cidadeibge")
-                    lblIE.Text = .Item("ie")
+                    lblCEP.Text = .Item("cep").ToString()
+                    lblTipo.Text = .Item("tipologradouro").ToString()
+                    lblLogradouro.Text = .Item("logradouro").ToString()
+                    lblNumero.Text = .Item("numero").ToString()
+                    lblComplemento.Text = .Item("complemento").ToString()
+                    lblBairro.Text = .Item("bairro").ToString()
+                    lblCidade.Text = .Item("cidade").ToString()
+                    lblEstado.Text = .Item("estado").ToString()
+                    lblIBGE.Text = .Item("cidadeibge").ToString()
+                    lblIE.Text = .Item("ie").ToString()
 
                 End With
             End If
