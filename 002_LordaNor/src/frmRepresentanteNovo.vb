@@ -198,7 +198,6 @@ Public Class frmRepresentanteNovo
         ' marks it unchanged, so it is not later seen as a pending edit.
         With frmRepresentantes.tbusuario.Rows(wn_linhadev(frmRepresentantes.GridView1))
             .Item("descricao") = txtNome.Text
-            .Item("verprecovenda") = True
             frmRepresentantes.tbusuario.AcceptChanges()
         End With
 
