@@ -58,6 +58,7 @@ Public Class frmRetiradaOrigemDestino
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carregar_itens = False
         End Try
