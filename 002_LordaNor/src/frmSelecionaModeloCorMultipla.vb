@@ -86,12 +86,14 @@ Public Class frmSelecionaModeloCorMultipla
             ' A model with no colour rows counts as a load failure, the same as a server
             ' error.
             If tb_Vazia(tbmodelo_cor) Then
+                fechar_aguardando()
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 carrega_datasets = False
                 Exit Function
             End If
             ModelocorBindingSource.DataSource = tbmodelo_cor
 
+            fechar_aguardando()
             carrega_datasets = True
         Catch ex As Exception
             fechar_aguardando()
