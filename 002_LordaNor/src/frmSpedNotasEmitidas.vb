@@ -112,6 +112,7 @@ Public Class frmSpedNotasEmitidas
         wc_arquivo = Trim(FolderBrowserDialog1.SelectedPath) & "\" & wc_fantasia & "_" & data_ddmmaaaa(dtEmissao1.DateTime) & "_" & data_ddmmaaaa(dtEmissao2.DateTime) & ".txt"
         ' With append set to False, an existing file of the same name is overwritten.
         file = My.Computer.FileSystem.OpenTextFileWriter(wc_arquivo, False)
+        Try
         Dim wn_I As Integer
         Dim wc_ult_ie As String = ""
         ' These counters persist between exports, so they are zeroed before each file is written.
@@ -136,7 +137,9 @@ Public Class frmSpedNotasEmitidas
         Next
         'rodape
         Call retornar_rodape()
-        file.Close()
+        Finally
+            file.Close()
+        End Try
         mensagem("Atenção!", "Arquivo gerado com sucesso!")
     End Sub
 
@@ -197,7 +200,7 @@ Public Class frmSpedNotasEmitidas
         ' From a ddmmaaaa string, characters 3 to 8 give mmaaaa.
         Dim wc_meseano As String = Mid(wc_dt2, 3, 6)
         'c990
-        Dim wn_c990 As Integer = wn_totlinhas + 1
+        Dim wn_c990 As Integer = wn_100tot + wn_190tot + 2
         Call grava_soma_linha("|C990|" & wn_c990 & "|")
         Call grava_soma_linha("|D001|1|")
         Call grava_soma_linha("|D990|2|")
