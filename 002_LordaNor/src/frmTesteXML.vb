@@ -30,9 +30,9 @@ Public Class frmTesteXML
 
             ' Pega o conteudo 
             strtextoagrupar = MemoEdit1.Text
-            ' Empty text writes nothing and still returns True, so the caller opens the file as it
-            ' was left before.
+            ' Empty text writes nothing and returns False, so the caller opens no file.
             If strtextoagrupar = "" Then
+                Return False
             Else
                 writer = New StreamWriter(strArquivoDestino)
                 writer.Write(strtextoagrupar)
