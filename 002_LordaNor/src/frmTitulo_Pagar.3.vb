@@ -50,6 +50,7 @@ Partial Public Class frmTitulo_Pagar
     Private Sub GroupControl1_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl1.CustomButtonClick
         ' The code is reset and the dialog is set to selection only. The label changes only when a
         ' supplier is confirmed.
+        Dim wn_codigo_anterior As Integer = stFornecedor.codigo
         stFornecedor.codigo = 0
         stFornecedor.confirma = False
         stFornecedor.mostrarelecionar = True
@@ -62,7 +63,7 @@ Partial Public Class frmTitulo_Pagar
 
         frmFornecedor.ShowDialog()
 
-        If stFornecedor.confirma Then lblFornecedor.Text = stFornecedor.fantasia
+        If stFornecedor.confirma Then lblFornecedor.Text = stFornecedor.fantasia Else stFornecedor.codigo = wn_codigo_anterior
     End Sub
 
     Private Sub radioFornecedor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radioFornecedor.SelectedIndexChanged
@@ -102,8 +103,8 @@ Partial Public Class frmTitulo_Pagar
         wn_fornecedor = 0
         wn_fornecedor_at = 999999
 
-        wd_vence1 = CDate("01/01/1980")
-        wd_vence2 = CDate("31/12/2050")
+        wd_vence1 = New Date(1980, 1, 1)
+        wd_vence2 = New Date(2050, 12, 31)
 
         If radioFornecedor.EditValue = 1 Then
             ' The supplier code comes from stFornecedor, filled by the header-button dialog, and
