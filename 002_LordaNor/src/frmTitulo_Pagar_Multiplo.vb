@@ -111,9 +111,9 @@ Public Class frmTitulo_Pagar_Multiplo
 
     Function valores_cabecalho() As Boolean
 
-        Dim flValores_original As Single = 0
-        Dim flValores_desconto As Single = 0
-        Dim flValores_juros As Single = 0
+        Dim flValores_original As Decimal = 0
+        Dim flValores_desconto As Decimal = 0
+        Dim flValores_juros As Decimal = 0
 
         ' Neste For, vou somar todos os valores conforme linhas selecionadas na tela de titulo
         For intG = 0 To frmTitulo_Pagar.GridView1.RowCount() - 1
