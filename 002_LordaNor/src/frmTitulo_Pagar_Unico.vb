@@ -11,7 +11,7 @@ Public Class frmTitulo_Pagar_Unico
     ''' Holds the bill's original value so the paid amount can be recalculated whenever the discount
     ''' or interest changes.
     ''' </summary>
-    Dim wl_vloriginal As Single = 0
+    Dim wl_vloriginal As Decimal = 0
 
     Private Sub frmTitulo_Pagar_Unico_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
