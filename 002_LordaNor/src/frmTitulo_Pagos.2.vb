@@ -7,6 +7,7 @@ Partial Public Class frmTitulo_Pagos
     ''' </summary>
     Private Sub GroupControl4_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl4.CustomButtonClick
 
+        Dim wn_codanterior As Integer = stFornecedor.codigo
         stFornecedor.codigo = 0
         stFornecedor.confirma = False
         stFornecedor.mostrarelecionar = True
@@ -19,7 +20,7 @@ Partial Public Class frmTitulo_Pagos
 
         frmFornecedor.ShowDialog()
 
-        If stFornecedor.confirma = True Then lblFornecedor.Text = stFornecedor.fantasia
+        If stFornecedor.confirma = True Then lblFornecedor.Text = stFornecedor.fantasia Else stFornecedor.codigo = wn_codanterior
 
     End Sub
 
@@ -64,8 +65,8 @@ Partial Public Class frmTitulo_Pagos
         Dim wd_vencimento_2 As Date = CDate("31/12/2050")
 
         If radioFornecedor.EditValue = 1 Then
-            ' Uses whatever supplier code stFornecedor holds now. The picker resets it to 0 before
-            ' it opens.
+            ' Uses whatever supplier code stFornecedor holds now. A cancelled pick keeps the
+            ' previous code.
             wn_codfornecedor_1 = stFornecedor.codigo
             wn_codfornecedor_2 = stFornecedor.codigo
         End If
@@ -220,7 +221,7 @@ Partial Public Class frmTitulo_Pagos
         Dim x, y As Integer
         Dim wr As DataRow
         Dim vn_descricao_baixa As String = ""
-        Dim vn_valorpagamento As Single = 0
+        Dim vn_valorpagamento As Decimal = 0
         Dim vn_codcc As Integer = 0
         Dim vf_erro As Boolean
         Dim rw As DataTable
@@ -265,10 +266,10 @@ Partial Public Class frmTitulo_Pagos
             End If
         Next
 
-        ' With a single mark, the prompt names the supplier and the original value of the focused
+        ' With a single mark, the prompt names the supplier and the original value of the marked
         ' row. With several marks, it shows only the count.
         If GridView1.SelectedRowsCount = 1 Then
-            wr = tbTitulo.Rows(wn_linhadev(GridView1))
+            wr = tbTitulo.Rows(GridView1.GetDataSourceRowIndex(GridView1.GetSelectedRows()(0)))
 
             If confirma("Estornar Baixa", "Pode estornar a baixa do título do fornecedor: " & wr("fornecedor_descricao") & ", valor R$ " & Format(wr.Item("vloriginal"), "n2") & " ?") = False Then
                 wr = Nothing
