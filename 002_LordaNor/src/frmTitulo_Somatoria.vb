@@ -6,9 +6,9 @@ Public Class frmTitulo_Somatoria
 
     Function valores_cabecalho() As Boolean
         Dim nCont As Integer = 0
-        Dim nTota1 As Single = 0
-        Dim nTota2 As Single = 0
-        Dim nTota3 As Single = 0
+        Dim nTota1 As Decimal = 0
+        Dim nTota2 As Decimal = 0
+        Dim nTota3 As Decimal = 0
         For nCont = 0 To frmTitulo_Pagar.GridView1.RowCount - 1
             If frmTitulo_Pagar.GridView1.IsRowSelected(nCont) Then
                 ' GetDataSourceRowIndex maps the grid row to its table row, so sorting or
