@@ -5,10 +5,10 @@ Public Class frmTitulo_SomatoriaPagos
     End Sub
 
     Function valores_cabecalho() As Boolean
-        Dim tot_original As Single = 0
-        Dim tot_desconto As Single = 0
-        Dim tot_juros As Single = 0
-        Dim tot_pago As Single = 0
+        Dim tot_original As Decimal = 0
+        Dim tot_desconto As Decimal = 0
+        Dim tot_juros As Decimal = 0
+        Dim tot_pago As Decimal = 0
 
         ' Grid row order differs from tbTitulo after sorting or filtering; GetDataSourceRowIndex
         ' maps each view row back. No selection leaves all totals at zero.
