@@ -582,7 +582,7 @@ Public Class frmTransferenciaEstoque
         If ((e.Button & Windows.Forms.MouseButtons.Right) = 0) = False And info.InRow = True And GridView1.IsGroupRow(info.RowHandle) = False Then
 
             wc_coluna_down = info.Column.FieldName
-            wn_linha_down = info.RowHandle
+            wn_linha_down = GridView1.GetDataSourceRowIndex(info.RowHandle)
 
             wc_lojaorigem = ds.Tables("grade_loja_cor").Rows(wn_linha_down).Item("fantasia")
             ' The source store is stored here on mouse-down, and the drop handlers and
@@ -655,9 +655,9 @@ Public Class frmTransferenciaEstoque
         If ((e.Button & Windows.Forms.MouseButtons.Right) = 0) = False And info.InRow = True And GridView1.IsGroupRow(info.RowHandle) = False Then
 
             wc_coluna_up = info.Column.FieldName
-            wn_linha_up = info.RowHandle
+            wn_linha_up = GridView1.GetDataSourceRowIndex(info.RowHandle)
 
-            wc_cor_up = ds.Tables("grade_loja_cor").Rows(info.RowHandle).Item("cor_aux")
+            wc_cor_up = ds.Tables("grade_loja_cor").Rows(wn_linha_up).Item("cor_aux")
 
 
             If Mid(wc_coluna_down, 1, 4) = "XWXZ" Then
@@ -868,11 +868,13 @@ Public Class frmTransferenciaEstoque
                                             End If
 
                                             'gerar tabela para efetivar movimento
-                                            tbEnvio.Rows.Add()
-                                            tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojaentrada") = stTransferenciaAuto.cod_lojaentrada
-                                            tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojasaida") = ds.Tables("grade_loja_cor").Rows(wn_1).Item("codigo")
-                                            tbEnvio.Rows(tbEnvio.Rows.Count - 1)("qtd") = wn_qtdorigem
-                                            tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_tamanho") = wn_codtamanho
+                                            If wn_qtdorigem > 0 Then
+                                                tbEnvio.Rows.Add()
+                                                tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojaentrada") = stTransferenciaAuto.cod_lojaentrada
+                                                tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojasaida") = ds.Tables("grade_loja_cor").Rows(wn_1).Item("codigo")
+                                                tbEnvio.Rows(tbEnvio.Rows.Count - 1)("qtd") = wn_qtdorigem
+                                                tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_tamanho") = wn_codtamanho
+                                            End If
                                         End If
 
                                     End If
@@ -1047,7 +1049,7 @@ Public Class frmTransferenciaEstoque
         If confirma("Desfazer", "Deseja desfazer última operação registrada ?") = False Then Exit Sub
         ' The group handle is taken before the grid is rebuilt, because the rebuild loses the
         ' focused row.
-        If wn_linhafoco >= 0 Then wn_linhafoco = retorna_grupo_atual()
+        wn_linhafoco = retorna_grupo_atual()
 
         Dim wl_conec As Boolean = True
         Dim tbDescartar As DataTable = New DataTable
@@ -1101,6 +1103,7 @@ Public Class frmTransferenciaEstoque
         Next
 
         'Recriar, focando na linha atual
+        GridView1.GroupSummary.Clear()
         criar_estoque(False, wn_linhafoco)
 
 
