@@ -185,6 +185,7 @@ Public Class frmTransferenciaIncluir
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -311,6 +312,7 @@ Public Class frmTransferenciaIncluir
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
