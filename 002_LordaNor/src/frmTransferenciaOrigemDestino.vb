@@ -44,6 +44,7 @@ Public Class frmTransferenciaOrigemDestino
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
