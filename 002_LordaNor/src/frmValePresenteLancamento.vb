@@ -28,7 +28,7 @@ Public Class frmValePresenteLancamento
         Dim vf As Boolean = True
         Dim tbRetorno As New DataTable
 
-        Dim wn_valor As Single = calValor.Value
+        Dim wn_valor As Decimal = calValor.Value
         Dim ws_tipo As String = Rotinas.find_dataset(frmValePresente.tbOperacao, "codigo", "tipo", LookUpEdit1.EditValue)
         ' Debit operations ("D") flip the sign, so 50.00 is sent to the service and added to the
         ' balance as -50.00.
