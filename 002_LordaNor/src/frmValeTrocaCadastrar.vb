@@ -230,8 +230,8 @@ Public Class frmValeTrocaCadastrar
                 wrowvale("liberaimp") = 1
                 wrowvale("liberacomp") = 0
                 wrowvale("valorusado") = 0
+                wrowvale("pedido") = 0
             End If
-            wrowvale("pedido") = 0
 
             ' The server already holds the change, so the local row is marked unchanged.
             wrowvale.AcceptChanges()
