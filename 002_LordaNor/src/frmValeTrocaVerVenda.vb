@@ -72,7 +72,9 @@ Public Class frmValeTrocaVerVenda
             lblVendedor.Text = ds.Tables("cabec").Rows(0)("descricao")
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
 
         Return True
