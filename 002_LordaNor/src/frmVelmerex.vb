@@ -478,7 +478,7 @@ Public Class frmVelmerex
             Return False
         End If
         If tb_Vazia(tb) Then
-            erro_comum(tb.Rows(0).Item("mensagem"))
+            erro_comum("Não foi possível carregar tabelas do Servidor.")
             Return False
         Else
             If tb.Rows.Count <> 0 Then
