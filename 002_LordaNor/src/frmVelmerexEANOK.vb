@@ -51,6 +51,11 @@ Public Class frmVelmerexEANOK
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
 
+        If Rotinas.tb_Vazia(tbModeloCor) Then
+            Rotinas.erro_comum("Carregue a lista antes de processar.")
+            Exit Sub
+        End If
+
         If Not Rotinas.confirma("Processar", "Confirma acerto do campo EAN OK ?") Then
             Exit Sub
         End If
@@ -58,8 +63,8 @@ Public Class frmVelmerexEANOK
         ProgressBarControl1.EditValue = 0
         ProgressBarControl1.Properties.Step = 1
         ProgressBarControl1.Properties.PercentView = True
-        ' If the grid was never loaded, the table is empty and the loop does nothing, but the
-        ' reset above still clears every flag and commits.
+        ' An empty table is rejected above, so the reset below never runs without the loop
+        ' that sets the flags again.
         ProgressBarControl1.Properties.Maximum = tbModeloCor.Rows.Count
         ProgressBarControl1.Properties.Minimum = 0
 
