@@ -216,8 +216,11 @@ Public Class frmVelmerexTesteFuncoes
                         ' The destination folder must already exist. Otherwise this throws, the
                         ' Catch returns 0, and any files written before stay on disk.
                         tb_gravarx = New StreamWriter(wc_nomearquivo)
-                        tb_gravarx.Write(wc_conteudoarquivo)
-                        tb_gravarx.Close()
+                        Try
+                            tb_gravarx.Write(wc_conteudoarquivo)
+                        Finally
+                            tb_gravarx.Close()
+                        End Try
                         wn_totalarquivos = wn_totalarquivos + 1
                     End If
 
@@ -425,8 +428,10 @@ Public Class frmVelmerexTesteFuncoes
         Catch ex As Exception
 
             ' On failure the columns are removed, so the returned table carries no schema. The
-            ' grid keeps whatever it showed before.
+            ' grid is emptied and the error is shown.
             tb.Columns.Clear()
+            GridControl4.DataSource = Nothing
+            Rotinas.erro_comum(ex.Message)
         End Try
 
         Return tb
@@ -462,7 +467,7 @@ Public Class frmVelmerexTesteFuncoes
 
         wc_cmd.Connection = wn_conecta
         ' percentual starts at 0 in the query and is filled in by the loops below.
-        wc_cmd.CommandText = "select sum(venda_item.qtde + venda_item.precoliquido) as valor, venda_cabec.cod_loja, loja.fantasia, " &
+        wc_cmd.CommandText = "select sum(venda_item.qtde * venda_item.precoliquido) as valor, venda_cabec.cod_loja, loja.fantasia, " &
                                 "modelo.cod_grupo, grupo.descricao, cast(0 as decimal) as percentual from " &
                                 " venda_item " &
                                 " inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
@@ -482,7 +487,7 @@ Public Class frmVelmerexTesteFuncoes
         wc_cmd.Parameters("pfinal").Value = wd_final
 
         wc_cmd2.Connection = wn_conecta
-        wc_cmd2.CommandText = "select sum(venda_item.qtde + venda_item.precoliquido) as valor, " &
+        wc_cmd2.CommandText = "select sum(venda_item.qtde * venda_item.precoliquido) as valor, " &
                                 "modelo.cod_grupo, grupo.descricao, cast(0 as decimal) as percentual from " &
                                 " venda_item " &
                                 " inner join venda_cabec on venda_item.cod_venda=venda_cabec.codigo" &
@@ -565,6 +570,9 @@ Public Class frmVelmerexTesteFuncoes
 
             ' On failure every table is removed, so the returned DataSet is empty.
             ds.Tables.Clear()
+            GridControl5.DataSource = Nothing
+            GridControl6.DataSource = Nothing
+            Rotinas.erro_comum(ex.Message)
         End Try
 
         Return ds
