@@ -90,6 +90,7 @@ Public Class frmVendaPagtoConciliacao
 
 
         Dim retorno As Boolean = True
+        Dim msgErro As String = ""
         Dim tbRetorno As New DataTable
         If wc_tipoacesso = "D" Then
             Try
@@ -99,6 +100,7 @@ Public Class frmVendaPagtoConciliacao
 
             Catch ex As Exception
                 retorno = False
+                msgErro = ex.Message
             Finally
                 fechar_aguardando()
             End Try
@@ -119,7 +121,11 @@ Public Class frmVendaPagtoConciliacao
 
         ' This flag is cleared only by an exception, in local mode as well as remote.
         If retorno = False Then
-            mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            If msgErro <> "" Then
+                erro_comum(msgErro)
+            Else
+                mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            End If
             Exit Sub
         End If
 
