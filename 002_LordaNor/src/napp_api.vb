@@ -27,10 +27,10 @@ Module napp_api
             request.AddHeader("Content-Type", "application/json")
 
             'cria o corpo da requisição (passar parametros na forma definida no protocolo)
-            Dim wc_json As String = "{'username':'" & wc_usuario & "','password':'" & wc_senha & "'}"
+            Dim wc_json As String = "{'username':" & JsonConvert.ToString(wc_usuario) & ",'password':" & JsonConvert.ToString(wc_senha) & "}"
 
-            ' JObject.Parse accepts the single-quoted text. A username or password containing a
-            ' quote breaks the parse, and the catch then returns an empty string.
+            ' JObject.Parse accepts the single-quoted text. The username and password are written
+            ' as escaped JSON strings, so quotes in them stay part of the values.
             Dim obj As Object = JObject.Parse(wc_json)
 
             'preenche o corpo da requisição
