@@ -765,7 +765,7 @@ Public Class frmTransferenciaEstoque
                                         End If
 
                                         ' Same available-quantity rule as a single-size drag:
-                                        ' stock plus pending. Sizes that end at 0 are not sent.
+                                        ' stock plus pending. Sizes that end at 0 or below are not sent.
                                         If wn_qtdorigem <> 0 Then
 
                                             If wc_numero <> "" Then
@@ -776,7 +776,7 @@ Public Class frmTransferenciaEstoque
                                                 End If
                                             End If
 
-                                            If wn_qtdorigem <> 0 Then
+                                            If wn_qtdorigem > 0 Then
                                                 tbEnvio.Rows.Add()
                                                 tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojaentrada") = stTransferenciaAuto.cod_lojaentrada
                                                 tbEnvio.Rows(tbEnvio.Rows.Count - 1)("cod_lojasaida") = stTransferenciaAuto.cod_lojasaida
