@@ -255,6 +255,46 @@ Public Class CadastrosEstoqueFinanceiroTests
         End Using
     End Sub
 
+    ' Reopening the supplier picker and cancelling keeps the supplier picked before for the search.
+    <Fact>
+    Public Sub Contas_pagas_do_fornecedor_apos_cancelar_o_seletor()
+        Dim wn_ccusto, wn_subgrupo, wn_local As Integer
+        tabelas_contas_pagar(wn_ccusto, wn_subgrupo, wn_local)
+        Dim wn_fornecedor As Integer = inserir("insert into fornecedor (fantasia, razao) values ('FORN SELETOR', 'FORN SELETOR LTDA')", "fornecedor")
+        Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
+        Dim wc_nota As String = "PS" & unico()
+        Dim wn_nota As Integer = inserir("insert into cp_nota (nota, cod_ccusto, cod_fornecedor, cod_grupo, cod_subgrupo, dtemissao, dtlanca, vlbruto, vldesconto, vlliquido) values ('" & wc_nota & "', " & wn_ccusto & ", " & wn_fornecedor & ", " & ultimo_codigo("cp_grupo") & ", " & wn_subgrupo & ", " & wc_hoje & ", " & wc_hoje & ", 80, 0, 80)", "cp_nota")
+        consulta("insert into cp_titulo (cod_nota, nparcela, titulo, cod_local, cod_status, extra, dtvencimento, dtpagamento, vloriginal, vlpago, vldesconto, vljuros) values (" & wn_nota & ", 1, '" & wc_nota & "', " & wn_local & ", 2, 'N', " & wc_hoje & ", " & wc_hoje & ", 80, 80, 0, 0)")
+        Dim wl_mensagens As New List(Of String)
+        Dim wn_aberturas As Integer = 0
+        Using tm = responder_dialogos(wl_mensagens, Sub(f)
+                                                        If TypeOf f Is frmFornecedor Then
+                                                            wn_aberturas += 1
+                                                            With CType(f, frmFornecedor)
+                                                                If wn_aberturas = 1 Then
+                                                                    .GridView1.FocusedRowHandle = .GridView1.GetRowHandle(.tbFornecedor.Rows.IndexOf(.tbFornecedor.Select("codigo=" & wn_fornecedor)(0)))
+                                                                    clicar(f, .navSelecionar)
+                                                                Else
+                                                                    clicar(f, .navSair)
+                                                                End If
+                                                            End With
+                                                        End If
+                                                    End Sub)
+            Using frm As New frmTitulo_Pagos
+                frm.Show()
+                frm.radioFornecedor.EditValue = 1
+                frm.radioVence.EditValue = 2
+                For i = 1 To 2
+                    GetType(frmTitulo_Pagos).GetMethod("GroupControl4_CustomButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+                Next
+                frm.SimpleButton5.PerformClick()
+                Assert.Equal(2, wn_aberturas)
+                Assert.Empty(wl_mensagens)
+                Assert.Single(frm.tbTitulo.Select("titulo='" & wc_nota & "'"))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Nota_lancada_aparece_em_contas_a_pagar()
         Dim wn_ccusto, wn_subgrupo, wn_local As Integer
