@@ -178,4 +178,42 @@ Public Class BancoNovoEstoqueTiposTests
         Assert.Equal(200, CInt(consulta("select valor from func_pdfuncionario where codfunc=" & wn_func).Rows(0)(0)))
     End Sub
 
+    ' Cancelling a single entry after a grouped one (its installments left unconfirmed) shows no installments and
+    ' stamps the cancellation code on the single entry.
+    <Fact>
+    Public Sub Cancelamento_avulso_depois_de_um_agrupado()
+        Dim wc_nome As String = "FUNC CANCELA " & Format(Now, "HHmmssfff")
+        consulta("insert into func_pd (descricao, pd, cod_tipopd) values ('" & wc_nome & "', 'D', 1)")
+        Dim wn_pd As Integer = sql("select max(codigo) from func_pd")
+        consulta("insert into func_cadastro (nome, cod_lojatrabalho, cod_lojaregistro, cod_status, cod_tipo, salario) values ('" & wc_nome & "', 1, 1, 1, 1, 1500)")
+        Dim wn_func As Integer = sql("select max(codigo) from func_cadastro")
+        For Each wn_valor In {50, 60}
+            sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs,cod_lojalanca,grupovm) values (@p0,@p1,@p2,@p2,@p3,'',1,@p0)", wn_func, wn_pd, Today, wn_valor)
+        Next
+        Dim wn_grupo As Integer = sql("select max(chave) from func_pdfuncionario")
+        sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs,cod_lojalanca) values (@p0,@p1,@p2,@p2,70,'',1)", wn_func, wn_pd, Today)
+        Dim wn_avulso As Integer = sql("select max(chave) from func_pdfuncionario")
+        Dim wn_parcelas As Integer = 0
+        pela_ribbon("BarButtonItem201", Sub(f)
+                                            If TypeOf f Is frmCadastroFuncionarios Then
+                                                Dim frm = CType(f, frmCadastroFuncionarios)
+                                                frm.radioStatus.EditValue = 2
+                                                frm.txtNome.Text = wc_nome
+                                                frm.SimpleButton5.PerformClick()
+                                                frm.GridView1.FocusedRowHandle = 0
+                                                frm.cmdPD.PerformClick()
+                                            ElseIf TypeOf f Is frmPD_Funcionario Then
+                                                Dim frm = CType(f, frmPD_Funcionario)
+                                                For Each wn_chave In {wn_grupo, wn_avulso}
+                                                    frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(frm.tbPD.Rows.IndexOf(frm.tbPD.Select("chave=" & wn_chave)(0)))
+                                                    clicar(frm, frm.navCancelar)
+                                                Next
+                                            ElseIf TypeOf f Is frmMostrarParcelasVM Then
+                                                wn_parcelas += 1
+                                            End If
+                                        End Sub)
+        Assert.Equal(1, wn_parcelas)
+        Assert.False(IsDBNull(consulta("select codcancela from func_pdfuncionario where chave=" & wn_avulso).Rows(0)(0)), String.Join(";", wl_mensagens))
+    End Sub
+
 End Class

@@ -83,6 +83,27 @@ Public Class BancoNovoQuintaRodadaTests
         Assert.Equal("A PARTIR DA QUANTIDADE DE ITENS/PENDENTE", wc_nomes)
     End Sub
 
+    ' A combo of product lists whose cents add up to its value (1,10 + 2,20 = 3,30) is saved.
+    <Fact>
+    Public Sub Combo_de_listas_com_centavos_salva()
+        pela_ribbon("BarButtonItem66", Sub(f)
+                                           If TypeOf f Is frmPR_Combos Then
+                                               CType(f, frmPR_Combos).cmdNovo.PerformClick()
+                                           ElseIf TypeOf f Is frmPR_ComboCriar Then
+                                               Dim frm = CType(f, frmPR_ComboCriar)
+                                               frm.txtDescricao.Text = "COMBO CENTAVOS"
+                                               frm.optTipo.EditValue = 1
+                                               frm.calQtd.Value = 2
+                                               frm.calValor.Value = 3.3D
+                                               frm.SimpleButton1.PerformClick()
+                                               frm.DsBancas.pr_combolista.Rows(0)("valorlista") = 1.1D
+                                               frm.DsBancas.pr_combolista.Rows(1)("valorlista") = 2.2D
+                                               frm.SimpleButton2.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.True(1 = CInt(sql("select count(*) from pr_combocabec where descricao='COMBO CENTAVOS'")), String.Join(";", wl_mensagens))
+    End Sub
+
     ' Defaults: points given to a new model's colour in Modelos › Pontos are listed by Produtos Pontuados; Configuração
     ' de Marketplace Avançado saves with a computer authorized as licence activation writes it.
     <Fact>
