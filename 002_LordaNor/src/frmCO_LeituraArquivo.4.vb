@@ -161,10 +161,9 @@ Partial Public Class frmCO_LeituraArquivo
 
             'ARQUIVO......
             Dim dt_arquivo As Date = Rotinas.data_concilia_cieloV15(Mid(tb.Rows(wn_inicio_lote)("linha"), 12, 8), "0")
-            ' The literal is day/month/year and CDate parses it with the current culture. A
-            ' rejected file has already been parsed, so its transactions and instalments are
+            ' A rejected file has already been parsed, so its transactions and instalments are
             ' cleared and no file row is added.
-            If dt_arquivo <= CDate("29/02/2020") Then
+            If dt_arquivo <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 Me.tbTransacao.Rows.Clear()
                 Me.tbParcelas.Rows.Clear()
@@ -334,7 +333,7 @@ Partial Public Class frmCO_LeituraArquivo
 
             'ARQUIVO......
             Dim dt_arquivo As Date = Rotinas.data_concilia_cieloV15(Mid(tb.Rows(wn_inicio_lote)("linha"), 12, 8), "0")
-            If dt_arquivo <= CDate("29/02/2020") Then
+            If dt_arquivo <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 Me.tbTransacao.Rows.Clear()
                 Me.tbParcelas.Rows.Clear()

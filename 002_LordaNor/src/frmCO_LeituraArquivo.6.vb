@@ -39,7 +39,7 @@ Partial Public Class frmCO_LeituraArquivo
 
             'ARQUIVO...... (header: creation date at columns 2-9, DDMMAAAA)
             Dim dt_arquivo As Date = Rotinas.data_concilia_getnetextrato(Mid(tb.Rows(wn_inicio_lote)("linha"), 2, 8))
-            If dt_arquivo <= CDate("29/02/2020") Then
+            If dt_arquivo <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 Me.tbTransacao.Rows.Clear()
                 Me.tbParcelas.Rows.Clear()
