@@ -67,6 +67,31 @@ Public Class CadastrosFiscaisTests
         End Using
     End Sub
 
+    ' The SPED file of a month with one cancelled note: block C counts its own lines (C001, C100, C990).
+    <Fact>
+    Public Sub Sped_de_nota_cancelada_conta_o_bloco_C()
+        Dim wn_loja As Integer = novo("insert into loja (fantasia, razao, siglaloja, ativo, regime_tributario, razaonfe, cnpj, ie, cep, tipologradouro, logradouro, numero, bairro, estado, fantasiasped) values (@p0, @p0, 'SP" & Format(Now, "fff") & "', 0, 'N', @p0, '11.222.333/0001-81', '110042490114', '01001-000', 'RUA', 'DIREITA', '10', 'SE', 'SP', @p0)", "loja", "SPED " & Format(Now, "ssfff"))
+        sql("insert into nfe_cabec (nota, serie, cod_status, cod_emissor, dtemissao, chaveacesso) values (7, 1, 4, @p0, @p1, '35260111222333000181550010000000071000000070')", wn_loja, Today)
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "sped" & Format(Now, "HHmmssfff"))
+        IO.Directory.CreateDirectory(wc_pasta)
+        Dim tela As frmSpedNotasEmitidas = Nothing
+        pela_ribbon("BarButtonItem130", Sub(f)
+                                            If TypeOf f Is frmSpedNotasEmitidas Then
+                                                tela = CType(f, frmSpedNotasEmitidas)
+                                                tela.LookUpEdit2.EditValue = wn_loja
+                                                tela.SimpleButton5.PerformClick()
+                                                clicar(tela, tela.navGerar)
+                                            ElseIf tela IsNot Nothing AndAlso todos(f).OfType(Of TreeView).Any() Then
+                                                tela.FolderBrowserDialog1.SelectedPath = wc_pasta
+                                                todos(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+                                            End If
+                                        End Sub)
+        Dim wc_linhas() As String = IO.File.ReadAllLines(IO.Directory.GetFiles(wc_pasta)(0))
+        IO.Directory.Delete(wc_pasta, True)
+        Assert.Equal("Arquivo gerado com sucesso!", String.Join(";", wl_mensagens))
+        Assert.Contains("|C990|3|", wc_linhas)
+    End Sub
+
     ' Any other regime (Simples) takes the store out of the SPED list.
     <Fact>
     Public Sub Emissor_no_Simples_fica_fora_do_Sped()

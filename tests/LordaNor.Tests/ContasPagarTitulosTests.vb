@@ -103,6 +103,28 @@ Public Class ContasPagarTitulosTests
         Assert.Equal("0,1", String.Join(",", consulta("select cod_statusconferenciatitulo as s from cp_titulo where cod_nota=" & wn_nota & " order by dtvencimento desc").Rows.Cast(Of DataRow).Select(Function(r) r("s"))))
     End Sub
 
+    ' The supplier picker opened again and cancelled keeps the supplier shown, and the search lists its titles.
+    <Fact>
+    Public Sub Fornecedor_mantido_ao_cancelar_nova_escolha()
+        contas_a_pagar()
+        conta_gravada()
+        stFornecedor.codigo = wn_fornecedor
+        Dim wn_titulos As Integer = -1
+        pela_ribbon("BarButtonItem81", Sub(f)
+                                           If TypeOf f Is frmTitulo_Pagar Then
+                                               Dim frm = CType(f, frmTitulo_Pagar)
+                                               frm.radioFornecedor.EditValue = 1
+                                               frm.radioVence.EditValue = 2
+                                               Dim hb = frm.GroupControl1.CustomHeaderButtons(0)
+                                               todos(frm.GroupControl1).OfType(Of System.Windows.Forms.Button).First(Function(b) b.Tag Is hb).PerformClick()
+                                               frm.SimpleButton5.PerformClick()
+                                               wn_titulos = frm.tbTitulo.Rows.Count
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal(2, wn_titulos)
+    End Sub
+
     ' A deletion: Excluir Lançamento takes the bill's instalments and purchase order links with it.
     <Fact>
     Public Sub Lancamento_excluido_leva_parcelas_e_pedidos()
