@@ -78,7 +78,7 @@ Partial Public Class frmCO_LeituraArquivo
             wd_primeiro = Rotinas.data_concilia(Mid(tbleitura.Rows(wn_linha1)("linha"), 14, 6))
             ' Files dated up to 29/02/2020 are rejected: the transactions and instalments built
             ' above are discarded and no file row is added.
-            If wd_primeiro <= "29/02/2020" Then
+            If wd_primeiro <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
@@ -347,7 +347,7 @@ Partial Public Class frmCO_LeituraArquivo
 
             Dim wd_primeiro As Date
             wd_primeiro = Rotinas.data_concilia(Mid(tbleitura.Rows(wn_linha1)("linha"), 14, 6))
-            If wd_primeiro <= "29/02/2020" Then
+            If wd_primeiro <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
@@ -547,7 +547,7 @@ Partial Public Class frmCO_LeituraArquivo
             Dim wd_primeiro As Date
             ' The header date sits in columns 9-16 and has its own parser.
             wd_primeiro = Rotinas.data_concilia_credsystem(Mid(tbleitura.Rows(wn_linha1)("linha"), 9, 8))
-            If wd_primeiro <= "29/02/2020" Then
+            If wd_primeiro <= New Date(2020, 2, 29) Then
                 Rotinas.mensagem("Atenção!", "Data do arquivo deve ser a partir de Março/2020")
                 tbTransacao.Rows.Clear()
                 tbParcelas.Rows.Clear()
