@@ -166,9 +166,9 @@ Public Class frmChamadoAdm
     Public Function filtrar_chamados() As Boolean
         'filtros
         Dim vl_datacontato1 As Date = "01/01/1980"
-        Dim vl_datacontato2 As Date = "31/12/2050"
+        Dim vl_datacontato2 As Date = New Date(2050, 12, 31)
         Dim vl_dataultimocontato1 As Date = "01/01/1980"
-        Dim vl_dataultimocontato2 As Date = "31/12/2050"
+        Dim vl_dataultimocontato2 As Date = New Date(2050, 12, 31)
         Dim vl_status1 As Integer = 0
         Dim vl_status2 As Integer = 1
 
