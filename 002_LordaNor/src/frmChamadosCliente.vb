@@ -92,7 +92,7 @@ Public Class frmChamadosCliente
         ' These wide bounds apply only when "Todas" (value 2) is selected; with "Escolher" (value
         ' 1) the pickers replace them.
         Dim d1 As Date = "01/01/1980"
-        Dim d2 As Date = "31/12/2050"
+        Dim d2 As Date = New Date(2050, 12, 31)
 
         If radioVence.EditValue = 1 Then
             d1 = dtVence1.DateTime
