@@ -7,7 +7,7 @@ Partial Public Class frmNotas
         Dim wn_codgrupo1 As Integer = 0
         Dim wn_codgrupo2 As Integer = 999999999
         Dim wd_inicio As Date = "01/01/1980"
-        Dim wd_final As Date = "31/12/2075"
+        Dim wd_final As Date = New Date(2075, 12, 31)
 
         If radioFornecedor.EditValue = 1 Then
             If lblFornecedor.Text = "" Or stFornecedor.codigo = 0 Then
