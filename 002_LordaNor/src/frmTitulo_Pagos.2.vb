@@ -62,7 +62,7 @@ Partial Public Class frmTitulo_Pagos
         Dim wn_codfornecedor_2 As Integer = 999999
 
         Dim wd_vencimento_1 As Date = CDate("01/01/1980")
-        Dim wd_vencimento_2 As Date = CDate("31/12/2050")
+        Dim wd_vencimento_2 As Date = New Date(2050, 12, 31)
 
         If radioFornecedor.EditValue = 1 Then
             ' Uses whatever supplier code stFornecedor holds now. A cancelled pick keeps the
