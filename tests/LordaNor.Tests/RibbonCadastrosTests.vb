@@ -236,6 +236,47 @@ Public Class RibbonCadastrosTests
         Assert.Equal("rptPedidoCompra:" & consulta("select codigo from pedcompra where codigopedido='" & wc_pedido & "'").Rows(0)("codigo"), wc_impresso)
     End Sub
 
+    ' The orders list filtered by a supplier, after a second supplier pick was cancelled, lists the first supplier's order.
+    <Fact>
+    Public Sub Pedidos_do_fornecedor_escolhido_apos_escolha_cancelada()
+        ' The orders screen lists the active stores.
+        consulta("update loja set ativo=1, ativoretaguarda=1 where codigo=1")
+        Dim wn_forn As Integer = novo("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN FILTRO', 'FORN FILTRO', 1)", "fornecedor")
+        Dim wc_pedido As String = "PF" & Format(Now, "HHmmssfff")
+        Dim wn_outro As Integer = novo("insert into fornecedor (fantasia, razao, usarpedcompra) values ('FORN OUTRO', 'FORN OUTRO', 1)", "fornecedor")
+        For Each wn_f In {wn_forn, wn_outro}
+            novo("insert into pedcompra (codigopedido, cod_fornecedor, cod_status, dtemissao, dtentrega, qtde, saldo, recebido, usuario) values (@p0, @p1, 1, @p2, @p2, 6, 6, 0, 1)", "pedcompra", If(wn_f = wn_forn, wc_pedido, wc_pedido & "X"), wn_f, Today)
+        Next
+        Dim wn_escolhas As Integer = 0
+        Dim wc_lista As String = ""
+        pela_ribbon("BarButtonItem210", Sub(f)
+                                            If TypeOf f Is frmPedidos Then
+                                                Dim frm = CType(f, frmPedidos)
+                                                frm.radioFornecedor.EditValue = 1
+                                                frm.radioComSemData.EditValue = 2
+                                                Dim escolher_fornecedor = GetType(frmPedidos).GetMethod("fraFornecedor_CustomButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                escolher_fornecedor.Invoke(frm, {Nothing, Nothing})
+                                                escolher_fornecedor.Invoke(frm, {Nothing, Nothing})
+                                                frm.SimpleButton5.PerformClick()
+                                                For Each r As DataRow In frm.tbPedcompra_consulta.Rows
+                                                    wc_lista &= r("codigopedido") & ";"
+                                                Next
+                                            ElseIf TypeOf f Is frmFornecedor Then
+                                                ' The first pick chooses the supplier, the second is left without choosing.
+                                                wn_escolhas += 1
+                                                If wn_escolhas = 1 Then
+                                                    Dim frm = CType(f, frmFornecedor)
+                                                    For k = 0 To frm.tbFornecedor.Rows.Count - 1
+                                                        If frm.tbFornecedor.Rows(k)("codigo") = wn_forn Then frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(k)
+                                                    Next
+                                                    botao(f, "Selecionar").PerformClick()
+                                                End If
+                                            End If
+                                        End Sub)
+        Assert.Equal(2, wn_escolhas)
+        Assert.Equal(wc_pedido & ";", wc_lista)
+    End Sub
+
     <Fact>
     Public Sub Nova_NFe_feita_pelo_painel()
         If consulta("select codigo from nfe_status").Rows.Count = 0 Then

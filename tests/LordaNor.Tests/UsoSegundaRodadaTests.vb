@@ -113,9 +113,12 @@ Public Class UsoSegundaRodadaTests
         End Using
     End Sub
 
-    ' A provision parcelled in three keeps its note, its first and last due dates and its debit type.
-    <Fact>
-    Public Sub Provisao_parcelada_guarda_observacao_e_vencimentos()
+    ' A provision parcelled in three keeps its note, its first and last due dates and its debit type; its
+    ' instalments add up to its value.
+    <Theory>
+    <InlineData(300)>
+    <InlineData(100)>
+    Public Sub Provisao_parcelada_guarda_observacao_e_vencimentos(wn_valor As Integer)
         Dim wc_obs As String = "PROV " & Format(Now, "HHmmssfff")
         If consulta("select count(*) as n from cp_ccusto").Rows(0)("n") = 0 Then consulta("insert into cp_ccusto (descricao) values ('GERAL')")
         If consulta("select count(*) as n from cp_subgrupo").Rows(0)("n") = 0 Then consulta("insert into cp_subgrupo (descricao, cod_grupo) values ('GERAL', " & primeiro("cp_grupo") & ")")
@@ -125,7 +128,7 @@ Public Class UsoSegundaRodadaTests
                                            ElseIf TypeOf f Is frmProvisoesLancar Then
                                                Dim frm = CType(f, frmProvisoesLancar)
                                                frm.txtObs.Text = wc_obs
-                                               frm.CalcEdit3.Value = 300
+                                               frm.CalcEdit3.Value = wn_valor
                                                frm.lookCentroCusto.EditValue = consulta("select min(codigo) as c from cp_ccusto").Rows(0)("c")
                                                frm.lookSubgrupo.EditValue = consulta("select min(codigo) as c from cp_subgrupo").Rows(0)("c")
                                                clicar(frm, frm.navParcelar)
@@ -142,6 +145,7 @@ Public Class UsoSegundaRodadaTests
         Assert.Equal(New Date(2026, 3, 10), CDate(r("dtprimeirovencimento")))
         Assert.Equal(New Date(2026, 5, 10), CDate(r("dtultimovencimento")))
         Assert.Equal("D", r("tipodc").ToString)
+        Assert.Equal(CDec(wn_valor), CDec(consulta("select sum(vloriginal) as s from cp_provisaodet where cod_nota=" & r("codigo")).Rows(0)("s")))
     End Sub
 
     ' Two employees entered one after the other are saved and listed.
