@@ -267,9 +267,9 @@ Public Class frmNotasLancarParcelamento
                     Rnt.Item("dtvencimento") = retorna_vencimento(wn_nParcela)
                 End If
             End If
-            ' Each row gets the rounded quotient. For example, 100.00 over 3 installments gives
-            ' 33.33 per row.
-            Rnt.Item("vloriginal") = Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2)
+            ' Each row gets the difference of the rounded running totals. For example, 100.00 over
+            ' 3 installments gives 33.33, 33.34 and 33.33.
+            Rnt.Item("vloriginal") = Math.Round(CalcEdit3.Value * wn_nParcela / SpinEdit1.Value, 2) - Math.Round(CalcEdit3.Value * (wn_nParcela - 1) / SpinEdit1.Value, 2)
             Rnt.Item("vldesconto") = 0
             Rnt.Item("vljuros") = 0
             Rnt.Item("documento") = ""
