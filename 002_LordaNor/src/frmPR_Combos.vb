@@ -116,7 +116,6 @@ Public Class frmPR_Combos
                 carrega_combos = False
                 Exit Function
             End If
-            tbCombos.Rows.Clear()
             tbCombos = tbNovo
             PrcombocabecBindingSource.DataSource = tbCombos
             carrega_combos = True
