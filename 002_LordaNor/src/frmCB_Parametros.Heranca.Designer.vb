@@ -1,4 +1,0 @@
-Partial Class frmCB_Parametros
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

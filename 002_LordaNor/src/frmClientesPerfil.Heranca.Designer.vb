@@ -1,4 +1,0 @@
-Partial Class frmClientesPerfil
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmCompraXML_Conciliar
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmCredAnaliseCredito
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

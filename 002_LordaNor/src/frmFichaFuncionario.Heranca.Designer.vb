@@ -1,4 +1,0 @@
-Partial Class frmFichaFuncionario
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

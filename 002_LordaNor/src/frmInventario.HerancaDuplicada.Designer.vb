@@ -1,4 +1,0 @@
-Partial Class frmInventario
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmMP_ConsultaNotas
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmMP_Pedidos
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmNFE_Nota
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

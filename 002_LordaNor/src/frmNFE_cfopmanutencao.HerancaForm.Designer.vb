@@ -1,4 +1,0 @@
-Partial Class frmNFE_cfopmanutencao
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

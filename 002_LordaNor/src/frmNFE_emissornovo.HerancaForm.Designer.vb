@@ -1,4 +1,0 @@
-Partial Class frmNFE_emissornovo
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

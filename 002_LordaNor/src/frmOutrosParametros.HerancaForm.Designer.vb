@@ -1,4 +1,0 @@
-Partial Class frmOutrosParametros
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

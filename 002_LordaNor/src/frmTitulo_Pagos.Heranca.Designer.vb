@@ -1,4 +1,0 @@
-Partial Class frmTitulo_Pagos
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
