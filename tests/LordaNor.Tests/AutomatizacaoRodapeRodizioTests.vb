@@ -2,7 +2,7 @@
 ' routing by highest stock in rotation (automatizacao_status).
 Imports LordaNor
 
-Public Class AutomatizacaoMends58Tests
+Public Class AutomatizacaoRodapeRodizioTests
     Inherits TesteRibbon
 
     ' An empty queue is the usual state: a stock sync last recorded two hours ago still turns the footer red.
