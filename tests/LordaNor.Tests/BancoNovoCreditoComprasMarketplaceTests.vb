@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class BancoNovoQuintaRodadaTests
+Public Class BancoNovoCreditoComprasMarketplaceTests
     Inherits TesteRibbon
 
     ' Start rows: a customer's income entered in the credit form sets its income-based limit; the customer negativated
