@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class BancoNovoTerceiraRodadaTests
+Public Class BancoNovoPastaClientesTests
     Inherits TesteRibbon
 
     ' A folder: the start, in a new run folder, makes XML (where layouts go); there Operações de Venda and the crediário
