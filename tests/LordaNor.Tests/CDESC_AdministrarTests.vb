@@ -2,7 +2,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class CDESC_AdministrarMends58Tests
+Public Class CDESC_AdministrarTests
     Inherits TesteRibbon
 
     <Fact>
