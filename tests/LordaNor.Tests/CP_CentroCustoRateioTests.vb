@@ -2,7 +2,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class CP_CentroCustoRateioMends58Tests
+Public Class CP_CentroCustoRateioTests
     Inherits TesteRibbon
 
     <Fact>
