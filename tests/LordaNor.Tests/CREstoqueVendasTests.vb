@@ -4,7 +4,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class CREstoqueMends58Tests
+Public Class CREstoqueVendasTests
     Inherits TesteRibbon
 
     ' A brand of its own with one model in stock in store 1 (6 pairs, sold at 100, cost 40) and a sale of 3 pairs
