@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class CRVendasCadastroPDMends58Tests
+Public Class CRVendasCadastroPDClienteTests
     Inherits TesteRibbon
 
     ' Gráficos de Vendas/Estoque Loja: a store's one sale of 1.234.567,89 on a day of its own shows to the cent.
