@@ -2,7 +2,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class ComissoesMends58Tests
+Public Class ComissoesCalculosTests
     Inherits TesteRibbon
 
     ' Comissões › Cálculos: a sale of 100 with items of two groups counts 100 once in its salesperson's total.
