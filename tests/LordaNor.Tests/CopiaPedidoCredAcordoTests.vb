@@ -2,7 +2,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class CredCopiaPedidoMends58Tests
+Public Class CopiaPedidoCredAcordoTests
     Inherits TesteRibbon
 
     ' Pedidos de Compra › Salvar Cópia with the number of an order already saved: the copy is refused.
