@@ -1,7 +1,7 @@
 ' The last commands of issue 10 whose job the code states (NF-e panel's ICMS complement, note editor's Acrescentar Marca), through their own bar items against the SQL Server stand-in.
 Imports LordaNor
 
-Public Class EventosRestantesTests
+Public Class ComplementoICMSAcrescentarMarcaTests
 
     Private Const wn_cfop As Integer = 95102
 
