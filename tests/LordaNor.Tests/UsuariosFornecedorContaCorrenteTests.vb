@@ -1,7 +1,7 @@
 ' Screens written for issue 7 (users, suppliers, current account), through their own load and save code against the SQL Server stand-in.
 Imports LordaNor
 
-Public Class FormsF1Tests
+Public Class UsuariosFornecedorContaCorrenteTests
 
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
