@@ -1,7 +1,7 @@
 ' A screen whose designer reads the form's own resources (ComponentResourceManager) opens and does its job.
 Imports LordaNor
 
-Public Class FormsF2Tests
+Public Class PegaDataUnicaTests
 
     <Fact>
     Public Sub Tela_de_data_abre_com_seus_recursos_e_devolve_a_data()
