@@ -1,7 +1,7 @@
 ' Screens completed for issue 7 (user access, bill edit, bag items, employee receipt, order with photos, mass client filter), through their own load and save code against the SQL Server stand-in.
 Imports LordaNor
 
-Public Class FormsF3Tests
+Public Class AcessoTituloSacolaReciboTests
 
     Public Sub New()
         System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
