@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class MarketplaceTerceiraRodadaTests
+Public Class PainelNFeChaveReferenciadaTests
     Inherits TesteRibbon
     Implements IDisposable
 
