@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class UsoSegundaRodadaTests
+Public Class FornecedorProvisaoFuncionarioFotoTests
     Inherits TesteRibbon
 
     Private Function primeiro(wc_tabela As String) As Object
