@@ -2,7 +2,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class ValeTrocaMends62Tests
+Public Class ValeTrocaTests
     Inherits TesteRibbon
 
     ' Alterar Valor of a voucher linked to an order keeps the order in the list, so Ver Pedido still opens it (the
