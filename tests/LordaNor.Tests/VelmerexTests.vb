@@ -3,7 +3,7 @@
 Imports System.Windows.Forms
 Imports LordaNor
 
-Public Class VelmerexMends62Tests
+Public Class VelmerexTests
     Inherits TesteRibbon
 
     ' EAN OK: Processar before Carregar keeps the flags (it cleared every model/colour's eanok and set none again).
