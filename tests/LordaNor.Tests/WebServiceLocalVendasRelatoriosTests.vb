@@ -1,7 +1,7 @@
 ' Tests of WebServiceLocal report, cashback, sale and receiving functions (and RotinasTexto) against the SQL Server stand-in started by tests/run.sh.
 Imports LordaNor
 
-Public Class WebServiceLocalA1Tests
+Public Class WebServiceLocalVendasRelatoriosTests
 
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
