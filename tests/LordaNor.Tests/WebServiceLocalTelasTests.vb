@@ -1,7 +1,7 @@
 ' Tests of WebServiceLocal functions of screens (frm...) against the SQL Server stand-in started by tests/run.sh.
 Imports LordaNor
 
-Public Class WebServiceLocalB1Tests
+Public Class WebServiceLocalTelasTests
 
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
