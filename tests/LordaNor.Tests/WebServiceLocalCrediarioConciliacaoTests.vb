@@ -2,7 +2,7 @@
 Imports System.Data.SqlClient
 Imports LordaNor
 
-Public Class WebServiceLocalC1Tests
+Public Class WebServiceLocalCrediarioConciliacaoTests
 
     Public Sub New()
         VariaveisPublicas.wc_tipoacesso = "D"
