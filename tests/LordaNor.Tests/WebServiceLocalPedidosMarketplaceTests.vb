@@ -1,7 +1,7 @@
 ' Tests of WebServiceLocal marketplace order functions (frmMP_...) against the SQL Server stand-in started by tests/run.sh.
 Imports LordaNor
 
-Public Class WebServiceLocalD1Tests
+Public Class WebServiceLocalPedidosMarketplaceTests
 
     Public Sub New()
         ' The order's fields come as text in the machine's format, day first.
