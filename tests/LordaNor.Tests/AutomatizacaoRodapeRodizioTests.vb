@@ -1,4 +1,4 @@
-' The marketplace automation's rules that the issue 58 mends set right: the stock footer (automatizacao_estoque) and the
+' The marketplace automation's rules: the stock footer (automatizacao_estoque) and the
 ' routing by highest stock in rotation (automatizacao_status).
 Imports LordaNor
 
