@@ -1,4 +1,4 @@
-' Issue 58: the store sales chart keeps its cents in the millions, a pay item with no idPD is deleted and a customer's
+' The store sales chart keeps its cents in the millions, a pay item with no idPD is deleted and a customer's
 ' incomplete day/month is refused.
 Imports System.Windows.Forms
 Imports LordaNor
