@@ -1,4 +1,4 @@
-' Issue 58 mends of the purchase order copy and the store credit agreement, through the ribbon.
+' The purchase order copy and the store credit agreement, through the ribbon.
 Imports System.Windows.Forms
 Imports LordaNor
 
