@@ -1,4 +1,4 @@
-' Central de Lançamentos - Contas a Pagar › Parcela Única Paga (issue 50): the instalment entered paid is debited on its account's statement.
+' Central de Lançamentos - Contas a Pagar › Parcela Única Paga: the instalment entered paid is debited on its account's statement.
 Imports LordaNor
 
 Public Class ParcelaUnicaPagaTests
