@@ -1,5 +1,5 @@
 ' The main window's stock footer (automatizacao_estoque.verificacao_comunicacao, run at login and by the stock timer)
-' while Atualização Geral de Estoque's queue waits: each queued product carries its creation time (issue 53).
+' while Atualização Geral de Estoque's queue waits: each queued product carries its creation time.
 Imports LordaNor
 
 Public Class FilaEstoqueRodapeTests
