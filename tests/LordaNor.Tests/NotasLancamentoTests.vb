@@ -1,4 +1,4 @@
-' Central de Lançamentos - Contas a Pagar (issue 36), from its ribbon item: a bill edited, a new bill after Filtrar,
+' Central de Lançamentos - Contas a Pagar, from its ribbon item: a bill edited, a new bill after Filtrar,
 ' the XML and repository entries, the single open instalment and the digital archive.
 Imports LordaNor
 
