@@ -1,4 +1,4 @@
-' Purchasing, staff, provisions, supplier defects and store credit (issue 36), each from its ribbon item or screen.
+' Purchasing, staff, provisions, supplier defects and store credit, each from its ribbon item or screen.
 Imports System.Windows.Forms
 Imports LordaNor
 
