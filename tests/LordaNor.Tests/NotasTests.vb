@@ -1,4 +1,4 @@
-' NF-e panel and payables screens (issue 10) and the forms completed for issue 7, through their own code against the SQL Server stand-in.
+' NF-e panel and payables screens and other forms, through their own code against the SQL Server stand-in.
 Imports LordaNor
 
 Public Class NotasTests
