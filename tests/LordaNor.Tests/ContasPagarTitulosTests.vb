@@ -1,4 +1,4 @@
-' Central de Lançamentos and Contas à Pagar (issues 41 and 42): the instalments of an XML entry listed for payment,
+' Central de Lançamentos and Contas à Pagar: the instalments of an XML entry listed for payment,
 ' Conferido Retaguarda on a new title, and a bill deleted with its instalments and purchase order links.
 Imports LordaNor
 
