@@ -1,4 +1,4 @@
-' Jobs of the faults issue's second round, each from its ribbon item: supplier contacts, printouts, gift picker,
+' Jobs reached each from its ribbon item: supplier contacts, printouts, gift picker,
 ' provisions, employees, score bands, screens opened twice and model photos.
 Imports System.Windows.Forms
 Imports LordaNor
