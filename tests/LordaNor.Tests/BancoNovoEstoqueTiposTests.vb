@@ -1,4 +1,4 @@
-' A new database (fourth round): the product codes a model's products start with, the reading layout Carregar Arquivo
+' A new database: the product codes a model's products start with, the reading layout Carregar Arquivo
 ' reads, and the pay item and occurrence types no screen writes, reached from the main window's ribbon.
 Imports System.Windows.Forms
 Imports LordaNor
