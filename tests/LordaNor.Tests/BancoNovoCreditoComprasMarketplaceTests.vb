@@ -1,4 +1,4 @@
-' A new database (fifth round): the start rows, defaults and columns that the credit, promotion, purchasing and
+' A new database: the start rows, defaults and columns that the credit, promotion, purchasing and
 ' marketplace screens read, reached from the main window's ribbon.
 Imports System.Windows.Forms
 Imports LordaNor
