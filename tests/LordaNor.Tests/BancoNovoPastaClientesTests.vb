@@ -1,4 +1,4 @@
-' A new run folder and a new database (third round): the folders the start makes, column defaults, and the customers'
+' A new run folder and a new database: the folders the start makes, column defaults, and the customers'
 ' lookup tables in the generic register, reached from the main window's ribbon.
 Imports System.Windows.Forms
 Imports LordaNor
