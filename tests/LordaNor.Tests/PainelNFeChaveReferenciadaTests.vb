@@ -1,5 +1,5 @@
-' Issue 37's list taken again on a new database: a note whose referenced key was typed in the grid's new row is
-' issued from the panel (its row left the ECF fields NULL, which the issue read as text).
+' On a new database, a note whose referenced key was typed in the grid's new row (a row that leaves the ECF fields
+' NULL) is issued from the panel.
 Imports System.Windows.Forms
 Imports LordaNor
 
