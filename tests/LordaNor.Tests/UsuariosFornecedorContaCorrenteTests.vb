@@ -1,4 +1,4 @@
-' Screens written for issue 7 (users, suppliers, current account), through their own load and save code against the SQL Server stand-in.
+' Users, suppliers and the current account, through their screens' own load and save code against the SQL Server stand-in.
 Imports LordaNor
 
 Public Class UsuariosFornecedorContaCorrenteTests
