@@ -1,4 +1,4 @@
-' Screens completed for issue 7 (user access, bill edit, bag items, employee receipt, order with photos, mass client filter), through their own load and save code against the SQL Server stand-in.
+' User access, bill edit, bag items, employee receipt, order with photos and mass client filter, through their screens' own load and save code against the SQL Server stand-in.
 Imports LordaNor
 
 Public Class AcessoTituloSacolaReciboTests
