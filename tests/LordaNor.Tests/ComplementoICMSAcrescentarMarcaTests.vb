@@ -1,4 +1,4 @@
-' The last commands of issue 10 whose job the code states (NF-e panel's ICMS complement, note editor's Acrescentar Marca), through their own bar items against the SQL Server stand-in.
+' The NF-e panel's ICMS complement and the note editor's Acrescentar Marca, through their own bar items against the SQL Server stand-in.
 Imports LordaNor
 
 Public Class ComplementoICMSAcrescentarMarcaTests
