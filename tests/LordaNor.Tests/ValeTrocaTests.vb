@@ -5,8 +5,7 @@ Imports LordaNor
 Public Class ValeTrocaTests
     Inherits TesteRibbon
 
-    ' Alterar Valor of a voucher linked to an order keeps the order in the list, so Ver Pedido still opens it (the
-    ' list's row took order 0, though the save leaves the order alone).
+    ' Alterar Valor of a voucher linked to an order keeps the order in the list, so Ver Pedido still opens it.
     <Fact>
     Public Sub Alterar_valor_mantem_o_pedido_do_vale()
         Dim wc_cpf As String = cpf()
