@@ -6,7 +6,7 @@ Imports LordaNor
 Public Class VelmerexTests
     Inherits TesteRibbon
 
-    ' EAN OK: Processar before Carregar keeps the flags (it cleared every model/colour's eanok and set none again).
+    ' EAN OK: Processar before Carregar keeps the flags.
     <Fact>
     Public Sub Ean_ok_sem_lista_carregada_mantem_as_marcas()
         Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO EANOK M62')", "modelo")
@@ -22,7 +22,7 @@ Public Class VelmerexTests
         Assert.Equal("Carregue a lista antes de processar.", String.Join(" | ", wl_mensagens))
     End Sub
 
-    ' Teste Funções, vendas por grupo: 3 pairs at 100 are 300 (the sum took quantity plus price, 103).
+    ' Teste Funções, vendas por grupo: 3 pairs at 100 are 300.
     <Fact>
     Public Sub Vendas_por_grupo_somam_quantidade_vezes_preco()
         Dim wc_grupo As String = "GRUPO M62 " & Format(Now, "HHmmssfff")
