@@ -21,8 +21,7 @@ Public Class CREstoqueVendasTests
         Return wn_marca
     End Function
 
-    ' Estoque x Vendas of today only: 3 sold in one day and 6 in stock run out in 2 days (the span counted 0 days,
-    ' and the division by it showed 0, as for a product without sales).
+    ' Estoque x Vendas of today only: 3 sold in one day and 6 in stock run out in 2 days.
     <Fact>
     Public Sub Estoque_vendas_de_um_dia_calcula_os_dias_para_esgotar()
         Dim wn_marca As Integer = marcaComVenda()
@@ -38,8 +37,7 @@ Public Class CREstoqueVendasTests
         Assert.Equal(2, CInt(wo_dias))
     End Sub
 
-    ' Melhores Modelos: the first query's average cost, average sale and markup come from its own rows (they read the
-    ' grid's totals before the new rows were bound, and so showed 0,00).
+    ' Melhores Modelos: the first query's average cost, average sale and markup come from its own rows.
     <Fact>
     Public Sub Melhores_modelos_mostra_as_medias_da_primeira_consulta()
         Dim wn_marca As Integer = marcaComVenda()
@@ -57,7 +55,7 @@ Public Class CREstoqueVendasTests
     End Sub
 
     ' Relatórios › Estoque, Alteração de Preço: a row whose new price is cleared there is not sent, and the stock screen
-    ' keeps its price (it took the cleared 0 as the new price); the other row's new price is saved and shown.
+    ' keeps its price; the other row's new price is saved and shown.
     <Fact>
     Public Sub Alteracao_de_preco_sem_um_novo_preco_mantem_o_preco_da_linha()
         Dim wc_marca As String = "MASSA58" & Format(Now, "HHmmssfff")
@@ -100,7 +98,7 @@ Public Class CREstoqueVendasTests
     End Sub
 
     ' Estoque x Vendas em Cascata: a group of its own sold today at store 1 with no stock anywhere gets a row of its own,
-    ' named as the group, with the store's row named as the store (the row showed 0 and a blank store).
+    ' named as the group, with the store's row named as the store.
     <Fact>
     Public Sub Cascata_nomeia_grupo_e_loja_vendidos_sem_estoque()
         Dim wc As String = Format(Now, "HHmmssfff")
