@@ -5,8 +5,8 @@ Imports LordaNor
 Public Class InventarioComprasXMLTests
     Inherits TesteRibbon
 
-    ' Inventário Geral of a model whose second size the count missed: Comparar Modelos answered that cor_erro was no
-    ' column of the products and Efetivar then failed on the missed size. The stock is set to the count, with the differences.
+    ' Inventário Geral of a model whose second size the count missed: Comparar Modelos and Efetivar set the stock to the
+    ' count, with the differences.
     <Fact>
     Public Sub Inventario_com_produto_nao_contado_efetivado()
         sql("update loja set ativoretaguarda=1, inventario_inicial=0 where codigo=1")
@@ -90,8 +90,8 @@ Public Class InventarioComprasXMLTests
         Assert.Equal(4, CInt(sql("select qtde from estoque where cod_produto=(select cod_produto from pedcompra_item where codigo=@p0)", wn_item)))
     End Sub
 
-    ' Compras por Categoria showed cost and sale price 0,00 for a model received through the XML reconciliation, whose
-    ' receiving left the colour's prices as they were.
+    ' Compras por Categoria shows the cost and sale price of a model received through the XML reconciliation, whose
+    ' receiving leaves the colour's prices as they were.
     <Fact>
     Public Sub Compras_por_categoria_mostra_os_precos_do_modelo_recebido_por_XML()
         Dim wn_item As Integer = conciliar(10, "")
