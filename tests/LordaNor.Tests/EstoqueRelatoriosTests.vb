@@ -160,8 +160,7 @@ Public Class EstoqueRelatoriosTests
     End Sub
 
     ' A general count (Novo Inventário Geral) of the readings the store's collector sent on line, of a product the store
-    ' held none of: Comparar Modelos asked the server for the counted products missing from the stock list with an empty
-    ' list, took its answer (a table without columns) for a failure and cancelled the count; it is effected with its stock.
+    ' held none of, is effected with its stock.
     <Fact>
     Public Sub Inventario_geral_das_leituras_on_line_e_efetivado()
         consulta("update loja set ativoretaguarda=1, inventario_inicial=0 where codigo=1")
