@@ -138,7 +138,7 @@ Public Class MarketplacePedidosLojaTests
 
     ' A new order pulled from the hub, its data confirmed by Corrigir Dados (status 2, in the history), goes to store 1
     ' through Gerenciar (the store's choice) and is listed by that store under Aguardando Loja; the store accepts it
-    ' through its Gerenciar (the item without photo links no longer throws), checks it (Conferido) and finds it under Emitir NF-e.
+    ' through its Gerenciar (its item has no photo links), checks it (Conferido) and finds it under Emitir NF-e.
     <Fact>
     Public Sub Pedido_do_hub_corrigido_e_direcionado_aparece_na_loja()
         Dim wc_sku As String = "LJ" & Format(Now, "HHmmssfff")
