@@ -78,8 +78,8 @@ Public Class EmissaoLoteTests
         Assert.Equal(CInt(cab("codigo")), CInt(consulta("select cod_notavenda from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
     End Sub
 
-    ' The intake saved an order without full account with cod_contafull 0, which the program reads as a full order
-    ' (not NULL): Corrigir Dados skipped every check and took the order to status 2 with IBGE code 0.
+    ' An order without full account taken in with cod_contafull 0: Corrigir Dados checks its data, refuses IBGE code 0
+    ' and leaves the order at status 1, its full account NULL.
     <Fact>
     Public Sub Pedido_sem_conta_full_tem_os_dados_conferidos()
         consulta("update mp_parametros set cod_lojavirtual=1")
