@@ -1,4 +1,4 @@
-' Faults found by use: Operações de Venda › Detalhes › Corrigir's Excluir of a form just added, Vendedores' filter, the
+' Operações de Venda › Detalhes › Corrigir's Excluir of a form just added, Vendedores' filter, the
 ' Contato com o Cliente screens' Filtrar and Nova Nota's IPI CST of a reduced item; through the ribbon and the note's Salvar
 ' against the SQL Server stand-in.
 Imports System.Windows.Forms
