@@ -25,9 +25,9 @@ Public Class EmissaoLoteTests
         Return WebServiceLocal.frmMP_GravarPedido(1, tbPai, tbFilho, 1, False).Rows(0)("codigo")
     End Function
 
-    ' The batch stopped in MP_AutoConsistenciasIniciaisNota: frmMP_CarregarEmissaoNFE gave no seller, parameters,
-    ' issuer, CFOPs or note tables; then on the order's vloutras, which the intake did not save, and on the channel's
-    ' bloqueiofatura, which Canais de Venda does not write. The sale note is authorized with the order's figures.
+    ' The batch's checks (MP_AutoConsistenciasIniciaisNota) pass on the seller, parameters, issuer, CFOPs and note tables
+    ' that frmMP_CarregarEmissaoNFE gives, the order's vloutras and the channel's bloqueiofatura, which Canais de Venda
+    ' does not write. The sale note is authorized with the order's figures.
     <Fact>
     Public Sub Pedido_conferido_emitido_em_lote()
         Environment.SetEnvironmentVariable("LN_WEBHOMOLOGACAO_URL", "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("LN_SERVICOS_PORTA"), "8090") & "/invoicy/homologacao")
@@ -78,8 +78,8 @@ Public Class EmissaoLoteTests
         Assert.Equal(CInt(cab("codigo")), CInt(consulta("select cod_notavenda from mp_pedido where codigo=" & wn_pedido).Rows(0)(0)))
     End Sub
 
-    ' An order without full account taken in with cod_contafull 0: Corrigir Dados checks its data, refuses IBGE code 0
-    ' and leaves the order at status 1, its full account NULL.
+    ' An order without full account (the orders screen sends cod_contafull 0, saved as NULL): Corrigir Dados checks its
+    ' data, refuses IBGE code 0 and leaves the order at status 1.
     <Fact>
     Public Sub Pedido_sem_conta_full_tem_os_dados_conferidos()
         consulta("update mp_parametros set cod_lojavirtual=1")
