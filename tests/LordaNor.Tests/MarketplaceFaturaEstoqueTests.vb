@@ -14,7 +14,7 @@ Public Class MarketplaceFaturaEstoqueTests
         End If
     End Sub
 
-    ' Sincronizar saved the orders without their billing type (the intake left tipofatura out): N for a normal
+    ' Sincronizar saves the orders with their billing type (tipofatura): N for a normal
     ' delivery, D for a delivery type named in Tipos de Entrega para uso de Declaração de Conteúdo.
     <Fact>
     Public Sub Pedidos_sincronizados_com_o_tipo_de_fatura()
