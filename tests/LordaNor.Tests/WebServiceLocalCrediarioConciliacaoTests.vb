@@ -1,4 +1,4 @@
-' Tests of the WebServiceLocal.C1 functions against the SQL Server stand-in started by tests/run.sh, and of the size-label text rule.
+' Tests of the WebServiceLocal functions of WebServiceLocal.ClientesConciliacaoCrediarioPagar.vb against the SQL Server stand-in started by tests/run.sh, and of the size-label text rule.
 Imports System.Data.SqlClient
 Imports LordaNor
 
