@@ -65,9 +65,9 @@ Public Class AcessoTituloSacolaReciboTests
     <Fact>
     Public Sub Menus_marcados_passam_a_ser_o_acesso_do_usuario()
         sql("delete from acesso_principal where codigo in (990701,990702)")
-        sql("insert into acesso_principal (codigo,descricao,grupo) values (990701,'MENU F3 A','F3')")
-        sql("insert into acesso_principal (codigo,descricao,grupo) values (990702,'MENU F3 B','F3')")
-        Dim wn_usuario As Integer = novo_usuario("F3P")
+        sql("insert into acesso_principal (codigo,descricao,grupo) values (990701,'MENU ACESSO A','ACESSO')")
+        sql("insert into acesso_principal (codigo,descricao,grupo) values (990702,'MENU ACESSO B','ACESSO')")
+        Dim wn_usuario As Integer = novo_usuario("MENU")
         sql("insert into acesso_usuario_principal (cod_principal,cod_usuario) values (990701," & wn_usuario & ")")
 
         Dim pai = abrir_controle_acesso(wn_usuario)
@@ -93,11 +93,11 @@ Public Class AcessoTituloSacolaReciboTests
     <Fact>
     Public Sub Acessos_copiados_de_outro_usuario_substituem_os_do_destino()
         sql("delete from acesso_principal where codigo in (990711,990712,990713)")
-        sql("insert into acesso_principal (codigo,descricao,grupo) values (990711,'MENU F3 C','F3')")
-        sql("insert into acesso_principal (codigo,descricao,grupo) values (990712,'MENU F3 D','F3')")
-        sql("insert into acesso_principal (codigo,descricao,grupo) values (990713,'MENU F3 E','F3')")
-        Dim wn_origem As Integer = novo_usuario("F3O")
-        Dim wn_destino As Integer = novo_usuario("F3D")
+        sql("insert into acesso_principal (codigo,descricao,grupo) values (990711,'MENU ACESSO C','ACESSO')")
+        sql("insert into acesso_principal (codigo,descricao,grupo) values (990712,'MENU ACESSO D','ACESSO')")
+        sql("insert into acesso_principal (codigo,descricao,grupo) values (990713,'MENU ACESSO E','ACESSO')")
+        Dim wn_origem As Integer = novo_usuario("ORIG")
+        Dim wn_destino As Integer = novo_usuario("DEST")
         sql("insert into acesso_usuario_principal (cod_principal,cod_usuario) values (990711," & wn_origem & ")")
         sql("insert into acesso_usuario_principal (cod_principal,cod_usuario) values (990712," & wn_origem & ")")
         sql("insert into acesso_usuario_principal (cod_principal,cod_usuario) values (990713," & wn_destino & ")")
@@ -124,16 +124,16 @@ Public Class AcessoTituloSacolaReciboTests
     <Fact>
     Public Sub Titulo_editado_gravado_e_atualizado_na_lista()
         Dim wc_hoje As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
-        sql("insert into fornecedor (fantasia,razao) values ('FORN F3','FORN F3')")
+        sql("insert into fornecedor (fantasia,razao) values ('FORN TITULO','FORN TITULO')")
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
-        sql("insert into cp_grupo (descricao,ativo,ordem) values ('GRUPO F3',1,(select isnull(max(ordem),0)+1 from cp_grupo))")
+        sql("insert into cp_grupo (descricao,ativo,ordem) values ('GRUPO TITULO',1,(select isnull(max(ordem),0)+1 from cp_grupo))")
         Dim wn_grupo As Integer = ultimo_codigo("cp_grupo")
-        sql("insert into cp_subgrupo (descricao,cod_grupo,ativo) values ('SUB F3'," & wn_grupo & ",1)")
+        sql("insert into cp_subgrupo (descricao,cod_grupo,ativo) values ('SUB TITULO'," & wn_grupo & ",1)")
         Dim wn_subgrupo As Integer = ultimo_codigo("cp_subgrupo")
-        sql("insert into cp_ccusto (descricao,ativo,cod_loja) values ('CC F3',1,1)")
+        sql("insert into cp_ccusto (descricao,ativo,cod_loja) values ('CC TITULO',1,1)")
         Dim wn_ccusto As Integer = ultimo_codigo("cp_ccusto")
-        If sql("select codigo from cp_localtitulo where codigo=97").Rows.Count = 0 Then sql("insert into cp_localtitulo (codigo,descricao) values (97,'LOCAL F3')")
-        sql("insert into cp_nota (nota,cod_fornecedor,cod_grupo,cod_subgrupo,cod_ccusto,dtemissao,vlliquido) values ('NF3'," & wn_fornecedor & "," & wn_grupo & "," & wn_subgrupo & "," & wn_ccusto & "," & wc_hoje & ",300)")
+        If sql("select codigo from cp_localtitulo where codigo=97").Rows.Count = 0 Then sql("insert into cp_localtitulo (codigo,descricao) values (97,'LOCAL TITULO')")
+        sql("insert into cp_nota (nota,cod_fornecedor,cod_grupo,cod_subgrupo,cod_ccusto,dtemissao,vlliquido) values ('NF TITULO'," & wn_fornecedor & "," & wn_grupo & "," & wn_subgrupo & "," & wn_ccusto & "," & wc_hoje & ",300)")
         Dim wn_nota As Integer = ultimo_codigo("cp_nota")
         sql("insert into cp_titulo (cod_nota,cod_local,cod_status,dtvencimento,vloriginal,documento,nparcela) values (" & wn_nota & ",97,1," & wc_hoje & ",300,'DOC1',1)")
         Dim wn_titulo As Integer = ultimo_codigo("cp_titulo")
@@ -176,22 +176,22 @@ Public Class AcessoTituloSacolaReciboTests
     ' Model, colour and product rows shared by the bag and order tests.
     Private Function novo_produto(ByRef wn_modelo As Integer, ByRef wn_modelocor As Integer, wc_tamanho As String) As Integer
         If wn_modelo = 0 Then
-            sql("insert into marca (descricao) values ('MARCA F3')")
+            sql("insert into marca (descricao) values ('MARCA ITENS')")
             Dim wn_marca As Integer = ultimo_codigo("marca")
-            sql("insert into modelo (descricao,cod_marca,ativo) values ('MODELO F3'," & wn_marca & ",1)")
+            sql("insert into modelo (descricao,cod_marca,ativo) values ('MODELO ITENS'," & wn_marca & ",1)")
             wn_modelo = ultimo_codigo("modelo")
             sql("insert into modelo_cor (cod_modelo,cor_aux,precocusto,precovenda) values (" & wn_modelo & ",'AZUL',40,100)")
             wn_modelocor = ultimo_codigo("modelo_cor")
         End If
         sql("insert into tamanho (descricao,ordem) values ('" & wc_tamanho & "','" & wc_tamanho & "')")
         Dim wn_tamanho As Integer = ultimo_codigo("tamanho")
-        sql("insert into produto (cod_modelocor,cod_tamanho,codbarras) values (" & wn_modelocor & "," & wn_tamanho & ",'F3" & wc_tamanho & "')")
+        sql("insert into produto (cod_modelocor,cod_tamanho,codbarras) values (" & wn_modelocor & "," & wn_tamanho & ",'ITENS" & wc_tamanho & "')")
         Return ultimo_codigo("produto")
     End Function
 
     <Fact>
     Public Sub Itens_da_sacola_listados_com_saida_e_retorno()
-        sql("insert into clientes (nome) values ('CLIENTE SACOLA F3')")
+        sql("insert into clientes (nome) values ('CLIENTE SACOLA TESTE')")
         Dim wn_cliente As Integer = ultimo_codigo("clientes")
         Dim wn_sacola As Integer = sql("select coalesce(max(codigo),0)+1 as codigo from sacola_cabec").Rows(0)("codigo")
         sql("insert into sacola_cabec (codigo,cod_loja,cod_status,codcliente,dtsaida) values (" & wn_sacola & ",1,1," & wn_cliente & ",'" & Format(Today, "yyyy-MM-dd") & "')")
@@ -210,7 +210,7 @@ Public Class AcessoTituloSacolaReciboTests
             Assert.Equal(2, frm.tbItens.Rows.Count)
             Assert.Equal({"38", "39"}, frm.tbItens.Rows.Cast(Of DataRow).Select(Function(r) r("descricao_tamanho").ToString).ToArray())
             Assert.Equal(3, frm.tbItens.Compute("sum(qtdsaida)", ""))
-            Assert.Contains("CLIENTE SACOLA F3", frm.Text)
+            Assert.Contains("CLIENTE SACOLA TESTE", frm.Text)
         Finally
             frm.Dispose()
             pai.Dispose()
@@ -221,17 +221,17 @@ Public Class AcessoTituloSacolaReciboTests
     Public Sub Recibo_do_funcionario_totaliza_proventos_menos_descontos()
         Dim wn_func As Integer = 97000 + Now.Second
         sql("delete from func_pdfuncionario where codfunc=" & wn_func)
-        If sql("select codigo from func_tipopd where codigo=97").Rows.Count = 0 Then sql("insert into func_tipopd (codigo,descricao) values (97,'TIPO F3')")
+        If sql("select codigo from func_tipopd where codigo=97").Rows.Count = 0 Then sql("insert into func_tipopd (codigo,descricao) values (97,'TIPO RECIBO')")
         If sql("select codigo from func_pd where codigo=971").Rows.Count = 0 Then
-            sql("insert into func_pd (codigo,cod_tipopd,descricao,pd) values (971,97,'SALARIO F3','P')")
-            sql("insert into func_pd (codigo,cod_tipopd,descricao,pd) values (972,97,'VALE F3','D')")
+            sql("insert into func_pd (codigo,cod_tipopd,descricao,pd) values (971,97,'SALARIO RECIBO','P')")
+            sql("insert into func_pd (codigo,cod_tipopd,descricao,pd) values (972,97,'VALE RECIBO','D')")
         End If
         Dim wc_venc As String = "'" & Format(Today, "yyyy-MM-dd") & "'"
         sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs) values (" & wn_func & ",971," & wc_venc & "," & wc_venc & ",1000,'')")
         sql("insert into func_pdfuncionario (codfunc,cod_pd,emissao,vencimento,valor,obs) values (" & wn_func & ",972," & wc_venc & "," & wc_venc & ",150,'')")
 
         stFuncionario.codigo = wn_func
-        stFuncionario.nome = "FUNC F3"
+        stFuncionario.nome = "FUNC RECIBO"
         Dim pai = LordaNor.My.MyProject.Forms.frmPD_Funcionario
         Dim frm As New frmPD_FuncionarioRecibo
         Try
@@ -240,7 +240,7 @@ Public Class AcessoTituloSacolaReciboTests
             frm.Show()
             Assert.Equal(850D, frm.wn_total)
             Assert.Equal("Valor líquido: R$ 850,00", frm.lblTotal.Text)
-            Assert.Equal("Recibo - FUNC F3", frm.Text)
+            Assert.Equal("Recibo - FUNC RECIBO", frm.Text)
         Finally
             frm.Dispose()
             pai.Dispose()
@@ -252,14 +252,14 @@ Public Class AcessoTituloSacolaReciboTests
         Dim wn_modelo, wn_modelocor As Integer
         Dim wn_p1 As Integer = novo_produto(wn_modelo, wn_modelocor, "40")
         Dim wn_p2 As Integer = novo_produto(wn_modelo, wn_modelocor, "41")
-        sql("insert into fornecedor (fantasia,razao) values ('FORN FOTO F3','FORN FOTO F3')")
+        sql("insert into fornecedor (fantasia,razao) values ('FORN FOTO TESTE','FORN FOTO TESTE')")
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
-        sql("insert into pedcompra (codigopedido,cod_fornecedor,dtemissao) values ('PF3'," & wn_fornecedor & ",'" & Format(Today, "yyyy-MM-dd") & "')")
+        sql("insert into pedcompra (codigopedido,cod_fornecedor,dtemissao) values ('PFOTO'," & wn_fornecedor & ",'" & Format(Today, "yyyy-MM-dd") & "')")
         Dim wn_pedido As Integer = ultimo_codigo("pedcompra")
         sql("insert into pedcompra_item (cod_pedcompra,cod_produto,cod_modelo,cod_modelocor,qtde,precocusto,precovenda) values (" & wn_pedido & "," & wn_p1 & "," & wn_modelo & "," & wn_modelocor & ",2,40,100)")
         sql("insert into pedcompra_item (cod_pedcompra,cod_produto,cod_modelo,cod_modelocor,qtde,precocusto,precovenda) values (" & wn_pedido & "," & wn_p2 & "," & wn_modelo & "," & wn_modelocor & ",3,40,100)")
 
-        Dim wc_pasta As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "fotosF3_" & Now.Ticks)
+        Dim wc_pasta As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "fotos_pedido_" & Now.Ticks)
         System.IO.Directory.CreateDirectory(wc_pasta)
         Using bmp As New System.Drawing.Bitmap(4, 4)
             bmp.Save(System.IO.Path.Combine(wc_pasta, "M" & Rotinas.strzeron(wn_modelo, 10) & "_001.png"), System.Drawing.Imaging.ImageFormat.Png)
@@ -270,7 +270,7 @@ Public Class AcessoTituloSacolaReciboTests
         Dim frm As New frmImprimirPedidoFoto
         Try
             frm.Show()
-            Assert.Equal("Pedido de Compra Nº PF3 - FORN FOTO F3", frm.Text)
+            Assert.Equal("Pedido de Compra Nº PFOTO - FORN FOTO TESTE", frm.Text)
             Assert.Equal(1, frm.tbItens.Rows.Count)
             Assert.Equal(5, CInt(frm.tbItens.Rows(0)("qtde_total")))
             Assert.False(IsDBNull(frm.tbItens.Rows(0)("foto")))
