@@ -11,8 +11,8 @@ Public Class CREstoqueVendasTests
     ' today; the brand's code.
     Private Function marcaComVenda() As Integer
         Dim wc As String = Format(Now, "HHmmssfff")
-        Dim wn_marca As Integer = novo("insert into marca (descricao) values (@p0)", "marca", "MARCA M58 " & wc)
-        Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values (@p0, @p1, (select min(codigo) from grupo), (select min(codigo) from genero), (select min(codigo) from categoria))", "modelo", "MODELO M58 " & wc, wn_marca)
+        Dim wn_marca As Integer = novo("insert into marca (descricao) values (@p0)", "marca", "VENDA " & wc)
+        Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values (@p0, @p1, (select min(codigo) from grupo), (select min(codigo) from genero), (select min(codigo) from categoria))", "modelo", "MODELO VENDA " & wc, wn_marca)
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precovenda, precocusto) values (@p0, (select min(codigo) from cor), 'PRETO', 100, 40)", "modelo_cor", wn_modelo)
         Dim wn_produto As Integer = novo("insert into produto (cod_modelocor, cod_tamanho) values (@p0, (select min(codigo) from tamanho))", "produto", wn_cor)
         sql("insert into estoque (cod_loja, cod_produto, cod_modelo, cod_marca, qtde) values (1, @p0, @p1, @p2, 6)", wn_produto, wn_modelo, wn_marca)
@@ -58,7 +58,7 @@ Public Class CREstoqueVendasTests
     ' keeps its price; the other row's new price is saved and shown.
     <Fact>
     Public Sub Alteracao_de_preco_sem_um_novo_preco_mantem_o_preco_da_linha()
-        Dim wc_marca As String = "MASSA58" & Format(Now, "HHmmssfff")
+        Dim wc_marca As String = "PRECO" & Format(Now, "HHmmssfff")
         If consulta("select count(*) from fornecedor").Rows(0)(0) = 0 Then consulta("insert into fornecedor (fantasia, razao) values ('FORN MASSA', 'FORN MASSA')")
         Dim wn_marca As Integer = novo("insert into marca (descricao) values (@p0)", "marca", wc_marca)
         Dim novos As New Dictionary(Of Integer, Decimal)
@@ -102,7 +102,7 @@ Public Class CREstoqueVendasTests
     <Fact>
     Public Sub Cascata_nomeia_grupo_e_loja_vendidos_sem_estoque()
         Dim wc As String = Format(Now, "HHmmssfff")
-        Dim wn_grupo As Integer = novo("insert into grupo (codigo, descricao) select isnull(max(codigo),0)+1, @p0 from grupo", "grupo", "GRUPO M58 " & wc)
+        Dim wn_grupo As Integer = novo("insert into grupo (codigo, descricao) select isnull(max(codigo),0)+1, @p0 from grupo", "grupo", "GRUPO CASC " & wc)
         Dim wn_marca As Integer = novo("insert into marca (descricao) values (@p0)", "marca", "MARCA CASC " & wc)
         Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria) values (@p0, @p1, @p2, (select min(codigo) from genero), (select min(codigo) from categoria))", "modelo", "MODELO CASC " & wc, wn_marca, wn_grupo)
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precovenda, precocusto) values (@p0, (select min(codigo) from cor), 'PRETO', 100, 40)", "modelo_cor", wn_modelo)
@@ -120,7 +120,7 @@ Public Class CREstoqueVendasTests
                                             wc_linhas = pai("descricao") & " " & pai("qtdvendas") & " | " & filho("fantasia") & " " & filho("qtdvendas")
                                         End Sub)
         Assert.Equal("", String.Join(" | ", wl_mensagens))
-        Assert.Equal("GRUPO M58 " & wc & " 2 | " & sql("select fantasia from loja where codigo=1") & " 2", wc_linhas)
+        Assert.Equal("GRUPO CASC " & wc & " 2 | " & sql("select fantasia from loja where codigo=1") & " 2", wc_linhas)
     End Sub
 
 End Class
