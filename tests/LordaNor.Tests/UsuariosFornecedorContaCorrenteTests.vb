@@ -26,7 +26,7 @@ Public Class UsuariosFornecedorContaCorrenteTests
     Public Sub Lista_de_usuarios_mostra_usuario_novo()
         Dim tbLojas As New DataTable("lojas")
         tbLojas.Columns.Add("codigo", GetType(Integer))
-        Dim wc_nome As String = "F1U" & Format(Now, "HHmmss")
+        Dim wc_nome As String = "USUNOVO" & Format(Now, "HHmmss")
         Dim tbRet As DataTable = WebServiceLocal.frmUsuarioNovo_Gravar_I(2026570, wc_nome, 20, 0, tbLojas)
         Assert.True(tbRet.Rows(0)("vf"), tbRet.Rows(0)("mensagem").ToString)
 
@@ -44,7 +44,7 @@ Public Class UsuariosFornecedorContaCorrenteTests
 
     <Fact>
     Public Sub Fornecedor_novo_gravado_e_listado()
-        Dim wc_fantasia As String = "FORN F1 " & Format(Now, "HHmmss")
+        Dim wc_fantasia As String = "FORN NOVO " & Format(Now, "HHmmss")
         stFornecedor.codigo = 0
         stFornecedor.operacao = "I"
         stFornecedor.mostrarbotaosalvar = True
@@ -84,7 +84,7 @@ Public Class UsuariosFornecedorContaCorrenteTests
         Dim tbConta = WebServiceLocal.carrega_cadastro_query(2026570, "select max(codigo) as codigo from cp_contacorrente")
         Dim wn_conta As Integer
         If IsDBNull(tbConta.Rows(0)("codigo")) Then
-            WebServiceLocal.carrega_cadastro_query(2026570, "insert into cp_contacorrente (codigo, descricao) values (1, 'CONTA F1')")
+            WebServiceLocal.carrega_cadastro_query(2026570, "insert into cp_contacorrente (codigo, descricao) values (1, 'CONTA AVULSA')")
             wn_conta = 1
         Else
             wn_conta = tbConta.Rows(0)("codigo")
@@ -94,8 +94,8 @@ Public Class UsuariosFornecedorContaCorrenteTests
                         Return If(tb.Rows.Count = 0, 0D, CDec(tb.Rows(tb.Rows.Count - 1)("saldo")))
                     End Function
         Dim wn_inicial As Decimal = saldo()
-        Assert.True(WebServiceLocal.frmContaCorrente_Lancar(2026570, wn_conta, "CREDITO F1", "C", 100, 1).Rows(0)("vf"))
-        Assert.True(WebServiceLocal.frmContaCorrente_Lancar(2026570, wn_conta, "DEBITO F1", "D", 30, 1).Rows(0)("vf"))
+        Assert.True(WebServiceLocal.frmContaCorrente_Lancar(2026570, wn_conta, "CREDITO AVULSO", "C", 100, 1).Rows(0)("vf"))
+        Assert.True(WebServiceLocal.frmContaCorrente_Lancar(2026570, wn_conta, "DEBITO AVULSO", "D", 30, 1).Rows(0)("vf"))
         Assert.Equal(wn_inicial + 70D, saldo())
     End Sub
 
