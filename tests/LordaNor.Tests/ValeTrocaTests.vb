@@ -10,7 +10,7 @@ Public Class ValeTrocaTests
     Public Sub Alterar_valor_mantem_o_pedido_do_vale()
         Dim wc_cpf As String = cpf()
         sql("insert into valetroca (cpfcliente, dtvalidade, liberacomp, liberaimp, nomecliente, valor, numero, cod_loja, pedido, dtemissao, cod_status, valorusado, cod_usuario) " &
-            "values (@p0, @p1, 0, 1, 'CLIENTE M62', 50, '1', 1, 4321, @p2, 1, 0, 1)", wc_cpf, Today.AddDays(30), Today)
+            "values (@p0, @p1, 0, 1, 'CLIENTE VALE', 50, '1', 1, 4321, @p2, 1, 0, 1)", wc_cpf, Today.AddDays(30), Today)
         Dim wo_pedido As Object = Nothing
         pela_ribbon("BarButtonItem59", Sub(f)
                                            If TypeOf f Is frmValeTroca Then
