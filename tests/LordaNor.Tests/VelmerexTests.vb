@@ -9,7 +9,7 @@ Public Class VelmerexTests
     ' EAN OK: Processar before Carregar keeps the flags.
     <Fact>
     Public Sub Ean_ok_sem_lista_carregada_mantem_as_marcas()
-        Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO EANOK M62')", "modelo")
+        Dim wn_modelo As Integer = novo("insert into modelo (descricao) values ('MODELO EANOK')", "modelo")
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cor_aux, eanok) values (@p0, 'AZUL', 1)", "modelo_cor", wn_modelo)
         pela_ribbon("ribVELMEREX", Sub(f)
                                        If TypeOf f Is frmVelmerex Then
@@ -25,9 +25,9 @@ Public Class VelmerexTests
     ' Teste Funções, vendas por grupo: 3 pairs at 100 are 300.
     <Fact>
     Public Sub Vendas_por_grupo_somam_quantidade_vezes_preco()
-        Dim wc_grupo As String = "GRUPO M62 " & Format(Now, "HHmmssfff")
+        Dim wc_grupo As String = "GRUPO VENDAS " & Format(Now, "HHmmssfff")
         Dim wn_grupo As Integer = novo("insert into grupo (codigo, descricao) select isnull(max(codigo),0)+1, @p0 from grupo", "grupo", wc_grupo)
-        Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_grupo) values ('MODELO GRUPO M62', @p0)", "modelo", wn_grupo)
+        Dim wn_modelo As Integer = novo("insert into modelo (descricao, cod_grupo) values ('MODELO GRUPO VENDAS', @p0)", "modelo", wn_grupo)
         Dim wn_cor As Integer = novo("insert into modelo_cor (cod_modelo, cor_aux, precovenda) values (@p0, 'AZUL', 100)", "modelo_cor", wn_modelo)
         Dim wn_produto As Integer = novo("insert into produto (cod_modelocor) values (@p0)", "produto", wn_cor)
         Dim wn_venda As Integer = novo("insert into venda_cabec (cod_loja, cod_tipo, cod_usuario, dtvenda, hrvenda, estacao, vlliquido, vldesconto, bccomissao) values (1, 1, 1, @p0, '10:00', 'CAIXA01', 300, 0, 300)", "venda_cabec", Today)
