@@ -16,7 +16,7 @@ Public Class WebServiceLocalPedidosMarketplaceTests
 
     <Fact>
     Public Sub Pedido_integrado_liga_o_item_ao_produto_pelo_sku_antigo()
-        sql("insert into modelo (descricao,ativo) values ('MODELO D1',1)")
+        sql("insert into modelo (descricao,ativo) values ('MODELO SKU ANTIGO',1)")
         Dim wn_modelo As Integer = sql("select max(codigo) from modelo").Rows(0)(0)
         sql("insert into modelo_cor (cod_modelo,cor_aux) values (" & wn_modelo & ",'PRETO')")
         sql("insert into produto (cod_modelocor,codbarras) values ((select max(codigo) from modelo_cor),'77" & wn_modelo & "')")
@@ -29,11 +29,11 @@ Public Class WebServiceLocalPedidosMarketplaceTests
             tbPai.Columns.Add(wc_campo)
         Next
         Dim dr As DataRow = tbPai.NewRow
-        dr("idplugg") = "D1-1" : dr("dtcompra") = Today : dr("cod_canal") = 1 : dr("cod_status") = 1
+        dr("idplugg") = "SKUANTIGO-1" : dr("dtcompra") = Today : dr("cod_canal") = 1 : dr("cod_status") = 1
         tbPai.Rows.Add(dr)
         Dim tbFilho As New DataTable("mp_pedidoitem")
         tbFilho.Columns.Add("sku") : tbFilho.Columns.Add("descricao") : tbFilho.Columns.Add("qtd", GetType(Integer)) : tbFilho.Columns.Add("preco", GetType(Decimal))
-        tbFilho.Rows.Add("ANTIGO-" & wn_modelo, "CAMISETA D1", 1, 59.9D)
+        tbFilho.Rows.Add("ANTIGO-" & wn_modelo, "CAMISETA SKU ANTIGO", 1, 59.9D)
 
         Dim tb As DataTable = WebServiceLocal.frmMP_GravarPedido(1, tbPai, tbFilho, 1, True)
         Assert.True(tb.Rows(0)("vf"), tb.Rows(0)("mensagem").ToString)
