@@ -27,10 +27,10 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     ' A product (model, colour, size) with stock at store 1; returns the product code.
     Private Function produto(ByVal wn_qtde As Integer) As Integer
-        sql("insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,ativo) values ('MODELO A1',1,1,1,1,1)")
+        sql("insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,ativo) values ('MODELO RELATORIO',1,1,1,1,1)")
         Dim wn_modelo As Integer = codigo("modelo")
         sql("insert into modelo_cor (cod_modelo,cor_aux,precovenda,precocusto) values (" & wn_modelo & ",'AZUL',100,40)")
-        sql("insert into produto (cod_modelocor,codbarras) values (" & codigo("modelo_cor") & ",'A1" & wn_modelo & "')")
+        sql("insert into produto (cod_modelocor,codbarras) values (" & codigo("modelo_cor") & ",'RELATORIO" & wn_modelo & "')")
         Dim wn_produto As Integer = codigo("produto")
         sql("insert into estoque (cod_loja,cod_produto,cod_modelo,qtde) values (1," & wn_produto & "," & wn_modelo & "," & wn_qtde & ")")
         Return wn_produto
@@ -38,7 +38,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     ' A store of its own, so that totals of one test are not mixed with others'.
     Private Function loja() As Integer
-        sql("insert into loja (fantasia,siglaloja,ativo,ativoretaguarda) values ('LOJA A1','A1',1,1)")
+        sql("insert into loja (fantasia,siglaloja,ativo,ativoretaguarda) values ('LOJA RELATORIO','RELAT',1,1)")
         Return codigo("loja")
     End Function
 
@@ -52,7 +52,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Cashback_registrado_prende_as_vendas_e_apagado_as_solta()
-        sql("insert into clientes (nome,fonecelular) values ('CLIENTE A1','11911112222')")
+        sql("insert into clientes (nome,fonecelular) values ('CLIENTE CASHBACK','11911112222')")
         Dim wn_cliente As Integer = codigo("clientes")
         Dim wn_venda As Integer = venda(New Date(2031, 3, 10), produto(5), 2, wn_cliente)
 
@@ -64,7 +64,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
         Dim tbAdm As DataTable = WebServiceLocal.CB_SelectAdministrar(1, wn_cliente, 1, 2, Today, Today, 2, Today, Today, -1, 1, 1, 0, 0, Today, 0, 0, 0, lista(), 2, Today, Today)
         Assert.Equal(1, tbAdm.Rows.Count)
-        Assert.Equal("CLIENTE A1", tbAdm.Rows(0)("nome"))
+        Assert.Equal("CLIENTE CASHBACK", tbAdm.Rows(0)("nome"))
         ' the sale is no longer offered for a new credit
         Dim ds As DataSet = WebServiceLocal.CB_SelectGerarCredito(1, New Date(2031, 3, 1), New Date(2031, 3, 31), 0, lista(), "S", True)
         Assert.Equal(0, ds.Tables("vendas").Select("codigo=" & wn_venda).Length)
@@ -109,12 +109,12 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Pedido_recebido_atualiza_itens_estoque_e_status()
-        sql("insert into fornecedor (fantasia) values ('FORNECEDOR A1')")
+        sql("insert into fornecedor (fantasia) values ('FORNECEDOR PEDIDO')")
         Dim wn_fornecedor As Integer = codigo("fornecedor")
         Dim wn_produto As Integer = produto(0)
         Dim tbProd As DataTable = sql("select produto.cod_modelocor,modelo_cor.cod_modelo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where produto.codigo=" & wn_produto)
         Dim wn_modelocor As Integer = tbProd.Rows(0)(0), wn_modelo As Integer = tbProd.Rows(0)(1)
-        sql("insert into pedcompra (codigopedido,cod_fornecedor,qtde,recebido,saldo,dtemissao,dtentrega) values ('A1R1'," & wn_fornecedor & ",4,0,4,'2031-01-05','2031-01-20')")
+        sql("insert into pedcompra (codigopedido,cod_fornecedor,qtde,recebido,saldo,dtemissao,dtentrega) values ('RECEBE1'," & wn_fornecedor & ",4,0,4,'2031-01-05','2031-01-20')")
         Dim wn_pedido As Integer = codigo("pedcompra")
         sql("insert into pedcompra_item (cod_pedcompra,cod_produto,cod_modelo,cod_modelocor,cod_loja,qtde,recebido,saldo,precocusto,precovenda) values (" & wn_pedido & "," & wn_produto & "," & wn_modelo & "," & wn_modelocor & ",1,4,0,4,40,100)")
         Dim wn_item As Integer = codigo("pedcompra_item")
@@ -132,7 +132,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
         tbNCM.Columns.Add("codigo", GetType(Integer)) : tbNCM.Columns.Add("ncm", GetType(String))
         tbNCM.Rows.Add(wn_modelo, "42022100")
 
-        Dim tb As DataTable = WebServiceLocal.recebimento_pedido(1, 1, wn_pedido, 1, "A1R1", 123, 180, New Date(2031, 1, 21), tbModelos, tbItens, tbNCM, True, New Date(2031, 1, 22), 0)
+        Dim tb As DataTable = WebServiceLocal.recebimento_pedido(1, 1, wn_pedido, 1, "RECEBE1", 123, 180, New Date(2031, 1, 21), tbModelos, tbItens, tbNCM, True, New Date(2031, 1, 22), 0)
         Assert.True(tb.Rows(0)("vf"), tb.Rows(0)("mensagem").ToString)
         Dim tbPed As DataTable = sql("select recebido,saldo,cod_statusrecebe from pedcompra where codigo=" & wn_pedido)
         Assert.Equal(4, CInt(tbPed.Rows(0)("recebido")))
@@ -188,7 +188,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Nota_repetida_do_mesmo_fornecedor_e_apontada()
-        Dim wc_nota As String = "A1-" & Now.Ticks Mod 100000000
+        Dim wc_nota As String = "NF-" & Now.Ticks Mod 100000000
         sql("insert into cp_nota (chavecnpj,nota,chaveacesso) values (77,'" & wc_nota & "','')")
         Dim wn_nota As Integer = codigo("cp_nota")
         Assert.True(WebServiceLocal.dsPagar_DuplicidadeNF(1, 77, wc_nota, 0, ""))
@@ -198,11 +198,11 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Numero_de_pedido_novo_segue_o_maior_e_existente_e_reconhecido()
-        sql("insert into fornecedor (fantasia) values ('FORNECEDOR A1')")
-        sql("insert into pedcompra (codigopedido,ordem_codigo,cod_fornecedor) values ('A1-9000',9000," & codigo("fornecedor") & ")")
+        sql("insert into fornecedor (fantasia) values ('FORNECEDOR PEDIDO')")
+        sql("insert into pedcompra (codigopedido,ordem_codigo,cod_fornecedor) values ('PED-9000',9000," & codigo("fornecedor") & ")")
         Assert.True(CInt(WebServiceLocal.novo_numero_pedido(1)) > 9000)
-        Assert.True(WebServiceLocal.verifica_pedido_existe(1, "A1-9000"))
-        Assert.False(WebServiceLocal.verifica_pedido_existe(1, "A1-9001"))
+        Assert.True(WebServiceLocal.verifica_pedido_existe(1, "PED-9000"))
+        Assert.False(WebServiceLocal.verifica_pedido_existe(1, "PED-9001"))
     End Sub
 
     <Fact>
