@@ -560,7 +560,7 @@ End Class
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
-Public Class BoaVistaConsultaScalviViapletedEventArgs
+Public Class BoaVistaConsultaScoreCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
 
     Private results() As Object

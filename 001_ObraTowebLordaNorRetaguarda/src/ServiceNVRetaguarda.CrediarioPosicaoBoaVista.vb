@@ -337,9 +337,9 @@ Partial Public Class ServiceNVRetaguarda
     End Sub
     
     Private Sub OnBoaVistaConsultaScoreOperationCompleted(ByVal arg As Object)
-        If (Not (Me.BoaVistaConsultaScalviViapletedEvent) Is Nothing) Then
+        If (Not (Me.BoaVistaConsultaScoreCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-            RaiseEvent BoaVistaConsultaScalviViapleted(Me, New BoaVistaConsultaScalviViapletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            RaiseEvent BoaVistaConsultaScoreCompleted(Me, New BoaVistaConsultaScoreCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     

@@ -2303,7 +2303,7 @@ Partial Public Class ServiceNVRetaguarda
     Public Event BoaVistaConsultaRestricaoCompleted As BoaVistaConsultaRestricaoCompletedEventHandler
     
     '''<remarks/>
-    Public Event BoaVistaConsultaScalviViapleted As BoaVistaConsultaScalviViapletedEventHandler
+    Public Event BoaVistaConsultaScoreCompleted As BoaVistaConsultaScoreCompletedEventHandler
     
     '''<remarks/>
     Public Event novo_numero_pedidoCompleted As novo_numero_pedidoCompletedEventHandler
