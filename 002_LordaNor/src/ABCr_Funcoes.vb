@@ -5,7 +5,7 @@ Imports System.IO
 ' events, cancelling, voiding and printing. Replies come back as INI text (Secao / Chave=Valor)
 ' and are turned into a one-row table: processado, CStat, XMotivo, xmlsatcancela (the XML of the
 ' event) and NomeArq (the file the library saved).
-Module ABCr_Funcoes
+Module ACBr_Funcoes
     Private Const wn_tamanhobuffer As Integer = 65536
 
     ' The library's configuration file, in the current folder (frmNFE_Certificado reads it back).
@@ -46,7 +46,7 @@ Module ABCr_Funcoes
         Return True
     End Function
 
-    Public Function ABCr_GravarValor(ByVal wc_sessao As String, ByVal wc_chave As String, ByVal wc_valor As String) As Boolean
+    Public Function ACBr_GravarValor(ByVal wc_sessao As String, ByVal wc_chave As String, ByVal wc_valor As String) As Boolean
         If ACbrClasse.NFE_ConfigGravarValor(wc_sessao, wc_chave, wc_valor) <> 0 Then
             Return ACBr_Erro(True)
         End If
@@ -54,7 +54,7 @@ Module ABCr_Funcoes
     End Function
 
     ' Writes the configuration set by ABCr_GravarValor to the configuration file.
-    Public Function ABCr_Persistir() As Boolean
+    Public Function ACBr_Persistir() As Boolean
         If ACbrClasse.NFE_ConfigGravar(ACBr_ArquivoConfig()) <> 0 Then
             Return ACBr_Erro(True)
         End If

@@ -51,7 +51,7 @@ Module NFeRotinas
     Public Function impressao_danfe(ByVal tbXML As DataTable, ByVal wc_arquivoini As String, ByVal wc_nomearquivo As String, ByVal wl_visualizar As Boolean) As Boolean
         Try
             If Not ACBr_Inicializar("on", wc_arquivoini, 55, True, "") Then Return False
-            If wc_nomearquivo <> "" AndAlso Not ABCr_GravarValor("DANFE", "PathPDF", wc_nomearquivo) Then Return False
+            If wc_nomearquivo <> "" AndAlso Not ACBr_GravarValor("DANFE", "PathPDF", wc_nomearquivo) Then Return False
             For Each lin As DataRow In tbXML.Rows
                 Dim wc_xml As String = lin("wc_xml") & ""
                 If Trim(wc_xml) = "" Then wc_xml = LerXmlDaInternet(lin("wc_link") & "")

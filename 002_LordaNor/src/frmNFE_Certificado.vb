@@ -114,24 +114,24 @@ Public Class frmNFE_Certificado
         If ACBr_Inicializar("on", "", 65, True, "") = False Then
             Return False
         End If
-        If ABCr_GravarValor("DFe", "SSLCryptLib", "1") = False Then
+        If ACBr_GravarValor("DFe", "SSLCryptLib", "1") = False Then
             Return False
         End If
-        If ABCr_GravarValor("DFe", "SSLHttpLib", "3") = False Then
+        If ACBr_GravarValor("DFe", "SSLHttpLib", "3") = False Then
             Return False
         End If
-        If ABCr_GravarValor("DFe", "SSLXmlSignLib", "4") = False Then
+        If ACBr_GravarValor("DFe", "SSLXmlSignLib", "4") = False Then
             Return False
         End If
         ' senha para acessar contéudo do certificado 
-        If ABCr_GravarValor("DFe", "Senha", Me.txtSenha.Text) = False Then
+        If ACBr_GravarValor("DFe", "Senha", Me.txtSenha.Text) = False Then
             Return False
         End If
         ' dados binários do certificado
-        If ABCr_GravarValor("DFe", "DadosPFX", stCertificadoConversao64) = False Then
+        If ACBr_GravarValor("DFe", "DadosPFX", stCertificadoConversao64) = False Then
             Return False
         End If
-        If ABCr_Persistir() = False Then
+        If ACBr_Persistir() = False Then
             Return False
         End If
         ' This reads back what ACBr_Persistir wrote, so it must come after it.

@@ -191,10 +191,10 @@ Public Class frmNFE_Ocorrencias
             End If
 
             If ACBr_Inicializar("on", wc_ParametroINI, 55, True, "") Then
-                ABCr_Funcoes.ACBr_ImprimirInutilizacao(wc_link)
+                ACBr_Funcoes.ACBr_ImprimirInutilizacao(wc_link)
             End If
             ' Finalize runs even when initialization returned False.
-            ABCr_Funcoes.ACBr_Finalizar("on", False)
+            ACBr_Funcoes.ACBr_Finalizar("on", False)
 
             deletar_Arquivo_xml_provisorio(wc_nomearquivoprovisorio_envio)
         Else
@@ -238,9 +238,9 @@ Public Class frmNFE_Ocorrencias
             End If
 
             If ACBr_Inicializar("on", wc_ParametroINI, 55, True, "") Then
-                ABCr_Funcoes.ACBr_ImprimirEvento(wc_link_nota, wc_link)
+                ACBr_Funcoes.ACBr_ImprimirEvento(wc_link_nota, wc_link)
             End If
-            ABCr_Funcoes.ACBr_Finalizar("on", False)
+            ACBr_Funcoes.ACBr_Finalizar("on", False)
 
             deletar_Arquivo_xml_provisorio(wc_nomearquivoprovisorio_nota)
             deletar_Arquivo_xml_provisorio(wc_nomearquivoprovisorio_envio)
