@@ -285,7 +285,7 @@ Partial Module WebServiceLocal
             ' it removes the items it had.
             For c = 0 To dsNota.Tables("nfe_itens").Rows.Count - 1
                 With dsNota.Tables("nfe_itens").Rows(c)
-                    cmmInsNFEItens.Parameters("pcod_cabec").Value = CInt(codigo_nota)
+                    cmmInsNFEItens.Parameters("pcod_cabec").Value = codigo_nota
                     cmmInsNFEItens.Parameters("pcodigoproduto").Value = .Item("codigoproduto")
                     cmmInsNFEItens.Parameters("pdescricaoproduto").Value = .Item("descricaoproduto")
                     cmmInsNFEItens.Parameters("pncm").Value = .Item("ncm")
@@ -325,7 +325,7 @@ Partial Module WebServiceLocal
             ' leaves none.
             For contador = 0 To dsNota.Tables("nfe_ref").Rows.Count - 1
                 With dsNota.Tables("nfe_ref").Rows(contador)
-                    cmmInsNFERef.Parameters("pcod_cabec").Value = CInt(codigo_nota)
+                    cmmInsNFERef.Parameters("pcod_cabec").Value = codigo_nota
                     cmmInsNFERef.Parameters("preferencia").Value = .Item("referencia")
                     ' A key typed in the grid's new row leaves the ECF fields empty (DBNull), which the issue reads as text.
                     cmmInsNFERef.Parameters("prefECF").Value = .Item("refECF") & ""
@@ -342,7 +342,7 @@ Partial Module WebServiceLocal
             dtRetorno.Rows(0)("vf") = True
             ' On insert this is the id read back by cmmGetCodigoNota; on update it is
             ' wn_codigonota.
-            dtRetorno.Rows(0)("codigo") = CInt(codigo_nota)
+            dtRetorno.Rows(0)("codigo") = codigo_nota
         Catch ex As Exception
             Try
                 ' Rolls back the header, the store number, and all deletes and inserts made so

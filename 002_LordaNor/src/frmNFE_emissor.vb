@@ -144,7 +144,7 @@ Public Class frmNFE_emissor
         Dim tbWEnvio As New DataTable("tabelas")
         Dim tbWEnvioCampos As New DataTable("campos")
         tabelas_IUD_criar(tbWEnvio, tbWEnvioCampos) ' Criar schema da Tabela tbWenvio
-        tabelas_IUD_inserirtabela(tbWEnvio, "update", "loja", "codigo", CInt(wn_codigoloja))
+        tabelas_IUD_inserirtabela(tbWEnvio, "update", "loja", "codigo", wn_codigoloja)
         ' Address and document fields are sent from tbEndereco row 0, which holds any changes made
         ' through the edit button. Issuer fields are sent from the form controls.
         With tbEndereco.Rows(0)
