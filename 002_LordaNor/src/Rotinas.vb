@@ -1377,8 +1377,7 @@ Module Rotinas
         Dim wc_data As String = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
         ' CDate reads dd/mm/aaaa with the current culture, so this relies on a day-first culture,
         ' unlike primeira_hora, which fixes the format.
-        Dim wd_retorno As Date = CDate(wc_data)
-        Return wd_retorno
+        Return CDate(wc_data)
     End Function
 
     ''' <summary>
