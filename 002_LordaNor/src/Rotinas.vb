@@ -1356,22 +1356,16 @@ Module Rotinas
         Return wc_anted & Trim(wc_var)
     End Function
     Public Function format_data(ByVal wd_data As Date) As String
-        Dim wc_retorno As String
-        wc_retorno = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
-        Return wc_retorno
+        Return strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
     End Function
     Public Function data_completa() As String
         Return Format(Now, "g")
     End Function
     Public Function hora_minuto_segundo() As String
-        Dim wc_retorno As String = ""
-        wc_retorno = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
-        Return wc_retorno
+        Return strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
     End Function
     Public Function hora_minuto() As String
-        Dim wc_retorno As String = ""
-        wc_retorno = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2)
-        Return wc_retorno
+        Return strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2)
     End Function
     Public Function data_sem_hora(ByVal wd_data As Date) As Date
         Dim wc_data As String = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
