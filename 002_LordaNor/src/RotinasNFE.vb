@@ -82,9 +82,7 @@ Module RotinasNFE
 
 
     Public Function retorna_so_numeros(wc_string As String) As String
-        Dim wc_retorno As String = ""
-        wc_retorno = conteudo_linha_caracteres_validos_string(wc_string, "0123456789")
-        Return wc_retorno
+        Return conteudo_linha_caracteres_validos_string(wc_string, "0123456789")
     End Function
     Public Function CNPJSemFormatacao(cnpj As String) As String
         If String.IsNullOrWhiteSpace(cnpj) Then
