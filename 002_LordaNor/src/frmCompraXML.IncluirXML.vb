@@ -439,9 +439,7 @@ Partial Public Class frmCompraXML
         ' The dot is swapped for the current culture's decimal separator. A non-numeric or empty
         ' value makes CSng throw, which the caller's Catch turns into a failed import.
         wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
-        Dim wc_resp As Single
-        wc_resp = CSng(wc_valor)
-        Return wc_resp
+        Return CSng(wc_valor)
     End Function
     Public Function retorna_valor_nf_inteiro(wc_valor As String) As Integer
         wc_valor = wc_valor.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
