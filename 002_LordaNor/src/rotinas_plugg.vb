@@ -2123,9 +2123,7 @@ Module rotinas_plugg
     ''' Date-only text as year-month-day, with month and day passed through strzeron at width 2.
     ''' </summary>
     Public Function retorna_data_padrao_json(ByVal wd_data As Date) As String
-        Dim wc_retorno As String
-        wc_retorno = wd_data.Year & "-" & strzeron(wd_data.Month, 2) & "-" & strzeron(wd_data.Day, 2)
-        Return wc_retorno
+        Return wd_data.Year & "-" & strzeron(wd_data.Month, 2) & "-" & strzeron(wd_data.Day, 2)
     End Function
 
     ''' <summary>
