@@ -53,7 +53,7 @@ Module ACBr_Funcoes
         Return True
     End Function
 
-    ' Writes the configuration set by ABCr_GravarValor to the configuration file.
+    ' Writes the configuration set by ACBr_GravarValor to the configuration file.
     Public Function ACBr_Persistir() As Boolean
         If ACbrClasse.NFE_ConfigGravar(ACBr_ArquivoConfig()) <> 0 Then
             Return ACBr_Erro(True)
