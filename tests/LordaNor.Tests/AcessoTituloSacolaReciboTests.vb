@@ -252,7 +252,7 @@ Public Class AcessoTituloSacolaReciboTests
         Dim wn_modelo, wn_modelocor As Integer
         Dim wn_p1 As Integer = novo_produto(wn_modelo, wn_modelocor, "40")
         Dim wn_p2 As Integer = novo_produto(wn_modelo, wn_modelocor, "41")
-        sql("insert into fornecedor (fantasia,razao) values ('FORN FOTO TESTE','FORN FOTO TESTE')")
+        sql("insert into fornecedor (fantasia,razao) values ('FORN FOTO','FORN FOTO')")
         Dim wn_fornecedor As Integer = ultimo_codigo("fornecedor")
         sql("insert into pedcompra (codigopedido,cod_fornecedor,dtemissao) values ('PFOTO'," & wn_fornecedor & ",'" & Format(Today, "yyyy-MM-dd") & "')")
         Dim wn_pedido As Integer = ultimo_codigo("pedcompra")
@@ -270,7 +270,7 @@ Public Class AcessoTituloSacolaReciboTests
         Dim frm As New frmImprimirPedidoFoto
         Try
             frm.Show()
-            Assert.Equal("Pedido de Compra Nº PFOTO - FORN FOTO TESTE", frm.Text)
+            Assert.Equal("Pedido de Compra Nº PFOTO - FORN FOTO", frm.Text)
             Assert.Equal(1, frm.tbItens.Rows.Count)
             Assert.Equal(5, CInt(frm.tbItens.Rows(0)("qtde_total")))
             Assert.False(IsDBNull(frm.tbItens.Rows(0)("foto")))

@@ -30,7 +30,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
         sql("insert into modelo (descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,ativo) values ('MODELO RELATORIO',1,1,1,1,1)")
         Dim wn_modelo As Integer = codigo("modelo")
         sql("insert into modelo_cor (cod_modelo,cor_aux,precovenda,precocusto) values (" & wn_modelo & ",'AZUL',100,40)")
-        sql("insert into produto (cod_modelocor,codbarras) values (" & codigo("modelo_cor") & ",'RELATORIO" & wn_modelo & "')")
+        sql("insert into produto (cod_modelocor,codbarras) values (" & codigo("modelo_cor") & ",'REL" & wn_modelo & "')")
         Dim wn_produto As Integer = codigo("produto")
         sql("insert into estoque (cod_loja,cod_produto,cod_modelo,qtde) values (1," & wn_produto & "," & wn_modelo & "," & wn_qtde & ")")
         Return wn_produto
@@ -38,7 +38,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     ' A store of its own, so that totals of one test are not mixed with others'.
     Private Function loja() As Integer
-        sql("insert into loja (fantasia,siglaloja,ativo,ativoretaguarda) values ('LOJA RELATORIO','RELAT',1,1)")
+        sql("insert into loja (fantasia,siglaloja,ativo,ativoretaguarda) values ('LOJA RELAT','RELAT',1,1)")
         Return codigo("loja")
     End Function
 
@@ -109,7 +109,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Pedido_recebido_atualiza_itens_estoque_e_status()
-        sql("insert into fornecedor (fantasia) values ('FORNECEDOR PEDIDO')")
+        sql("insert into fornecedor (fantasia) values ('FORN PEDIDO')")
         Dim wn_fornecedor As Integer = codigo("fornecedor")
         Dim wn_produto As Integer = produto(0)
         Dim tbProd As DataTable = sql("select produto.cod_modelocor,modelo_cor.cod_modelo from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where produto.codigo=" & wn_produto)
@@ -198,7 +198,7 @@ Public Class WebServiceLocalVendasRelatoriosTests
 
     <Fact>
     Public Sub Numero_de_pedido_novo_segue_o_maior_e_existente_e_reconhecido()
-        sql("insert into fornecedor (fantasia) values ('FORNECEDOR PEDIDO')")
+        sql("insert into fornecedor (fantasia) values ('FORN PEDIDO')")
         sql("insert into pedcompra (codigopedido,ordem_codigo,cod_fornecedor) values ('PED-9000',9000," & codigo("fornecedor") & ")")
         Assert.True(CInt(WebServiceLocal.novo_numero_pedido(1)) > 9000)
         Assert.True(WebServiceLocal.verifica_pedido_existe(1, "PED-9000"))
