@@ -66,7 +66,7 @@ Public Class frmCO_BaixaParcelasArquivo
         tbExtrato.Columns.Add("cod_grupo", GetType(Integer))
         tbExtrato.Columns.Add("cod_conta", GetType(Integer))
         tbExtrato.Columns.Add("descricao", GetType(String))
-        tbExtrato.Columns.Add("valor", GetType(Single))
+        tbExtrato.Columns.Add("valor", GetType(Decimal))
 
         'STATUS
         StatusbaixaBindingSource.DataSource = tbStatus

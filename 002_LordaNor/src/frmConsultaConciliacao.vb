@@ -40,7 +40,7 @@ Public Class frmConsultaConciliacao
         tbExtrato.Columns.Add("cod_grupo", GetType(System.Int32))
         tbExtrato.Columns.Add("cod_conta", GetType(System.Int32))
         tbExtrato.Columns.Add("descricao", GetType(System.String))
-        tbExtrato.Columns.Add("valor", GetType(System.Single))
+        tbExtrato.Columns.Add("valor", GetType(System.Decimal))
 
     End Sub
 

@@ -120,7 +120,7 @@ Public Class frmConsultaConciliacaoBaixar
         End Try
     End Function
 
-    Public Function incluir_extrato(wn_codpagto As Integer, wn_codgrupo As Integer, wn_codconta As Integer, wn_valor As Single) As Boolean
+    Public Function incluir_extrato(wn_codpagto As Integer, wn_codgrupo As Integer, wn_codconta As Integer, wn_valor As Decimal) As Boolean
         Dim wr_registro As DataRow
         Dim II As Integer
         Dim ls_grupo As String = ""
@@ -172,7 +172,7 @@ Public Class frmConsultaConciliacaoBaixar
         incluir_extrato = True
     End Function
 
-    Public Function incluir_extratobaixaautomatica(wn_codpagto As Integer, wn_codconta As Integer, wn_valor As Single) As Boolean
+    Public Function incluir_extratobaixaautomatica(wn_codpagto As Integer, wn_codconta As Integer, wn_valor As Decimal) As Boolean
         Dim wr_registro As DataRow
         Dim II As Integer
         Dim ls_grupo As String = ""

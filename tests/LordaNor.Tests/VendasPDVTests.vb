@@ -292,4 +292,32 @@ Public Class VendasPDVTests
         Assert.Equal(wc_grupo, tb.Select("cod_grupovendedor=" & wn_grupo)(0)("descricao"))
     End Sub
 
+    ' Consulta Parcelas de Venda › Baixar: an instalment netting 123.456,78 into an account goes to the account's statement with its cents.
+    <Fact>
+    Public Sub Baixa_lanca_no_extrato_o_valor_com_centavos()
+        Dim wd_dia As Date = Today.AddDays(-8)
+        lojaComVendas(wd_dia)
+        Dim wn_conta As Integer = CInt(sql("select isnull(max(codigo),0) + 1 from cp_contacorrente"))
+        sql("insert into cp_contacorrente (codigo, descricao, ativo) values (@p0, @p1, 1)", wn_conta, "CONTA " & wc_loja)
+        Dim wn_parcela As Integer = sql("select min(codigo) from venda_parcelas where cod_venda=@p0", wn_venda1)
+        sql("update venda_parcelas set cod_conta=@p0, valorliquido=123456.78 where codigo=@p1", wn_conta, wn_parcela)
+        pela_ribbon("BarButtonItem89", Sub(f)
+                                           If TypeOf f Is frmConsultaConciliacao Then
+                                               Dim frm = CType(f, frmConsultaConciliacao)
+                                               frm.optIncidencia.EditValue = 2
+                                               frm.optStatus.EditValue = 1
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.SimpleButton5.PerformClick()
+                                               Dim tb As DataTable = frm.dsPrevisao.Tables("detalhado")
+                                               frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(tb.Rows.IndexOf(tb.Select("codigovendaparcela=" & wn_parcela)(0)))
+                                               nav(frm, "navBaixar")
+                                           ElseIf TypeOf f Is frmConsultaConciliacaoBaixar Then
+                                               CType(f, frmConsultaConciliacaoBaixar).cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal(2, CInt(sql("select cod_status from venda_parcelas where codigo=@p0", wn_parcela)))
+        Assert.Equal(123456.78D, CDec(sql("select valorc from cp_extrato where cod_cc=@p0", wn_conta)))
+    End Sub
+
 End Class
