@@ -59,10 +59,8 @@ Public Class frmMP_ProdutosAtrelamentoGeral
         tabelas_SELECT_inserirorder(doo, "mp_modelo", "tamanho.ordem")
 
         tabelas_SELECT_inserirtabela(dt, "mp_filhoantigo", "mp_filhoantigo", 0)
+        ' Every model is listed, so the legacy child SKUs of every model are read.
         tabelas_SELECT_inserircampos(dc, "mp_filhoantigo", "*")
-
-        ' Limits the legacy child SKU table to the model held in stMarketPlace.codmodelo.
-        tabelas_SELECT_inserirwhere(dw, "mp_filhoantigo", "cod_modelo", "Int", VariaveisPublicas.stMarketPlace.codmodelo, Today, "", 0, False, "=")
 
 
         Try

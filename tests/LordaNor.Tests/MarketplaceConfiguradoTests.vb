@@ -122,6 +122,24 @@ Public Class MarketplaceConfiguradoTests
     End Function
     Private wc_foto As String = ""
 
+    ' A listed model's legacy child SKU (mp_filhoantigo) shows in Listagem Geral de SKU, which lists every model,
+    ' whatever model the marketplace screens last held.
+    <Fact>
+    Public Sub SKU_filho_antigo_na_listagem_geral()
+        Dim wn_modelo As Integer = anunciar(Sub(frm)
+                                            End Sub)
+        Dim wc_codbarras As String = consulta("select produto.codbarras from produto inner join modelo_cor on produto.cod_modelocor=modelo_cor.codigo where modelo_cor.cod_modelo=" & wn_modelo).Rows(0)(0)
+        sql("insert into mp_filhoantigo (codbarras, cod_modelo, skuantigo) values (@p0, @p1, @p2)", wc_codbarras, wn_modelo, "ANT" & wc_codbarras)
+        VariaveisPublicas.stMarketPlace.codmodelo = 0
+        Dim wc_sku As String = ""
+        pela_ribbon("BarButtonItem141", Sub(f)
+                                            Dim tb As DataTable = CType(CType(f, frmMP_ProdutosAtrelamentoGeral).AtrelamentoprodutosBindingSource.DataSource, DataTable)
+                                            wc_sku = String.Join(";", tb.Select("cod_modelo=" & wn_modelo).Select(Function(r) r("sku_filho").ToString))
+                                        End Sub)
+        Assert.Equal("", String.Join(" | ", wl_mensagens))
+        Assert.Equal("ANT" & wc_codbarras, wc_sku)
+    End Sub
+
     ' A listed colour's photos are linked from its Fotos cell in the product screen (the only route for a colour in
     ' use in the marketplace): the click opens Link para Fotos, whose validated link the product's Salvar keeps.
     <Fact>
