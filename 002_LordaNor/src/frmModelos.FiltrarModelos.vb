@@ -301,7 +301,7 @@ Partial Public Class frmModelos
         If TextEdit3.Text = "" Then Exit Sub
 
         If optCodigo.EditValue = 4 Then
-            If Not Rotinas.my_isnumeric(TextEdit3.Text) Then
+            If Not Rotinas.my_isnumeric(TextEdit3.Text) OrElse Val(TextEdit3.Text) > Integer.MaxValue Then
                 mensagem("Atenção!", "Informe o Código do Modelo apenas com números")
                 Exit Sub
             End If
@@ -327,7 +327,7 @@ Partial Public Class frmModelos
             If TextEdit3.Text = "" Then Exit Sub
 
             If optCodigo.EditValue = 4 Then
-                If Not Rotinas.my_isnumeric(TextEdit3.Text) Then
+                If Not Rotinas.my_isnumeric(TextEdit3.Text) OrElse Val(TextEdit3.Text) > Integer.MaxValue Then
                     mensagem("Atenção!", "Informe o Código do Modelo apenas com números")
                     Exit Sub
                 End If

@@ -75,6 +75,20 @@ Public Class ModelosTests
         Assert.True(stProduto.confirma)
     End Sub
 
+    ' A barcode searched as a model code (more digits than a model code holds), by the button and by Enter, is
+    ' refused as an invalid model code, as a text with letters is, instead of ending the search with an overflow.
+    <Fact>
+    Public Sub Codigo_de_barras_buscado_como_codigo_do_modelo()
+        pela_ribbon("BarButtonItem212", Sub(f)
+                                            Dim frm = CType(f, frmModelos)
+                                            frm.optCodigo.EditValue = 4
+                                            frm.TextEdit3.Text = "7891234567895"
+                                            frm.SimpleButton2.PerformClick()
+                                            frm.GetType().GetMethod("TextEdit3_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {frm.TextEdit3, New KeyPressEventArgs(Convert.ToChar(Keys.Return))})
+                                        End Sub)
+        Assert.Equal("Informe o Código do Modelo apenas com números | Informe o Código do Modelo apenas com números", String.Join(" | ", wl_mensagens))
+    End Sub
+
     ' The shipped category opens in its edit screen.
     <Fact>
     Public Sub Categoria_inicial_abre_para_alterar()
