@@ -2318,7 +2318,8 @@ Module rotinas_plugg
     End Function
 
     ''' <summary>
-    ''' Builds the parent JSON with single-quoted keys and values, which JObject.Parse accepts.
+    ''' Builds the parent JSON with single-quoted keys and values, which JObject.Parse accepts; the
+    ''' product's own texts are written as escaped JSON strings, so an apostrophe in them is kept.
     ''' Parent prices and photos come from the padrao colour row, or row 0 when no row is padrao.
     ''' </summary>
     Public Function JSON_produto_pai(ByVal ds As DataSet, ByVal wc_cormp As String) As String
@@ -2368,16 +2369,16 @@ Module rotinas_plugg
             wc_retorno = wc_retorno & " 'ncm':'" & ds.Tables("modelo").Rows(0).Item("ncm") & "',"
             wc_retorno = wc_retorno & " 'cest':'" & Trim(.Item("cest")) & "',"
 
-            wc_retorno = wc_retorno & " 'name':'" & .Item("produtomp") & wc_cormp & "',"
+            wc_retorno = wc_retorno & " 'name':" & JsonConvert.ToString(.Item("produtomp") & wc_cormp) & ","
             wc_retorno = wc_retorno & "'special_price':" & retorna_valor_string(ds.Tables("mp_modelo_cor").Rows(wn_linhapadrao).Item("precoesp"), 2) & ","
             wc_retorno = wc_retorno & "'price':" & retorna_valor_string(ds.Tables("mp_modelo_cor").Rows(wn_linhapadrao).Item("preco"), 2) & ","
             wc_retorno = wc_retorno & "'cost':" & retorna_valor_string(ds.Tables("mp_modelo_cor").Rows(wn_linhapadrao).Item("precocusto"), 2) & ","
 
-            wc_retorno = wc_retorno & " 'description': '" & incluir_tag_BR(.Item("descricaomp")) & "',"
-            wc_retorno = wc_retorno & " 'brand':'" & .Item("marca") & "',"
-            wc_retorno = wc_retorno & " 'model':'" & .Item("modelo") & "',"
+            wc_retorno = wc_retorno & " 'description': " & JsonConvert.ToString(incluir_tag_BR(.Item("descricaomp"))) & ","
+            wc_retorno = wc_retorno & " 'brand':" & JsonConvert.ToString(.Item("marca") & "") & ","
+            wc_retorno = wc_retorno & " 'model':" & JsonConvert.ToString(.Item("modelo") & "") & ","
             wc_retorno = wc_retorno & " 'warranty_time':" & .Item("garantia") & ","
-            wc_retorno = wc_retorno & " 'warranty_message':'" & .Item("garantiadescr") & "',"
+            wc_retorno = wc_retorno & " 'warranty_message':" & JsonConvert.ToString(.Item("garantiadescr") & "") & ","
             wc_retorno = wc_retorno & " 'handling_time':" & ds.Tables("mp_parametros").Rows(0).Item("prazomanuseio") & ","
 
 
@@ -2617,7 +2618,7 @@ Module rotinas_plugg
                     wc_retorno = wc_retorno & "{"
                     wc_retorno = wc_retorno & "'sku':'" & wc_codfilho & "',"
                     wc_retorno = wc_retorno & "'ean':'" & .Item("codEAN") & "',"
-                    wc_retorno = wc_retorno & "'name':'" & wc_nomepai & " " & tbModeloCor.Rows(wn_linhamodelocor).Item("cormp") & " " & .Item("descricao") & "',"
+                    wc_retorno = wc_retorno & "'name':" & JsonConvert.ToString(wc_nomepai & " " & tbModeloCor.Rows(wn_linhamodelocor).Item("cormp") & " " & .Item("descricao")) & ","
                     ' quantity 0 is sent only while novoestoque is set; otherwise no quantity is
                     ' sent.
                     If wl_novoestoque Then wc_retorno = wc_retorno & "'quantity':0,"
@@ -3071,7 +3072,7 @@ Module rotinas_plugg
 
         If wl_nova_rotina_usarskuantigo = False Then
             Try
-                wc_json = "{'sku':'" & wc_sku & "','description': '" & wc_descricao & "'}"
+                wc_json = "{'sku':'" & wc_sku & "','description': " & JsonConvert.ToString(wc_descricao) & "}"
                 enviar_pai_unico_descricaoQG(wc_json, wc_sku)
                 Return True
             Catch ex As Exception
@@ -3082,7 +3083,7 @@ Module rotinas_plugg
             Try
                 Dim wn As Integer
                 For wn = 0 To dt.Rows.Count - 1
-                    wc_json = "{'sku':'" & dt.Rows(wn).Item("skucorantigo") & "','description': '" & wc_descricao & "'}"
+                    wc_json = "{'sku':'" & dt.Rows(wn).Item("skucorantigo") & "','description': " & JsonConvert.ToString(wc_descricao) & "}"
                     enviar_pai_unico_descricaoQG(wc_json, dt.Rows(wn).Item("skucorantigo"))
                 Next
                 Return True
