@@ -159,6 +159,9 @@ Public Class frmCO_Conciliar
             Return False
         End If
 
+        ' The pairs are saved: only pairs found from now on are sent the next time.
+        tbNovosConciliados.Rows.Clear()
+
         atualiza_cabec_arquivo(stConcilia.codigoarquivo)
 
         wl_confirma = True

@@ -224,6 +224,49 @@ Public Class ConciliacaoTests
         Assert.Equal(2, sql("select count(*) from venda_parcelas where cod_financeiro=" & incompativel(1)).Rows(0)(0))
     End Sub
 
+    ' A pair saved on load and then reconciled within tolerance stays reconciled when Associar NSU saves the pair it makes.
+    <Fact>
+    Public Sub Par_gravado_ao_carregar_nao_e_regravado_ao_associar_NSU()
+        Dim wd As Date
+        Dim wn_arquivo As Integer = novo_arquivo(wd)
+        Dim wn_pagto As Integer = novo_pagto()
+        Dim tolerancia = par(wn_arquivo, wn_pagto, wd, "901", "901", 100D, {50D, 50D}, {50.03D, 49.97D})
+        ' The store's NSU typed wrong: paired once the acquirer's NSU is associated.
+        Dim avulso = par(wn_arquivo, wn_pagto, wd, "902", "209", 80D, {40D, 40D}, {40D, 40D})
+
+        ' The NSU dialog, confirmed with the acquirer's NSU it opens with.
+        Dim tmN As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler tmN.Tick, Sub()
+                                 For Each f In System.Windows.Forms.Application.OpenForms.OfType(Of frmCO_AssociarNSU)().ToList()
+                                     If f.Visible Then f.cmdConfirma.PerformClick()
+                                 Next
+                             End Sub
+        Dim tm = responder_dialogos()
+        tmN.Start()
+        Dim frm = LordaNor.My.MyProject.Forms.frmCO_Conciliar
+        Try
+            frm.Show()
+            Assert.Equal(4, status_financeiro(tolerancia(1)))
+            botao(frm.NavBarControl1, "Conciliar ""Dentro Tolerância""").PerformClick()
+            Assert.Equal(2, status_financeiro(tolerancia(1)))
+
+            For i = 0 To frm.ds.Tables("co_transacao").Rows.Count - 1
+                If frm.ds.Tables("co_transacao").Rows(i)("codigo") = avulso(0) Then frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(i)
+            Next
+            For i = 0 To frm.ds.Tables("venda_financeiro").Rows.Count - 1
+                If frm.ds.Tables("venda_financeiro").Rows(i)("codigo") = avulso(1) Then frm.GridView2.FocusedRowHandle = frm.GridView2.GetRowHandle(i)
+            Next
+            botao(frm.NavBarControl1, "Associar NSU").PerformClick()
+        Finally
+            frm.Dispose()
+            tmN.Stop()
+            tm.Stop()
+        End Try
+
+        Assert.Equal(2, status_financeiro(avulso(1)))
+        Assert.Equal(2, status_financeiro(tolerancia(1)))
+    End Sub
+
     ' A reconciled net amount in the hundreds of thousands keeps its cents in the file header.
     <Fact>
     Public Sub Valor_conciliado_alto_guarda_os_centavos()
