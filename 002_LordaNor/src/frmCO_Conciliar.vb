@@ -712,7 +712,7 @@ Public Class frmCO_Conciliar
             With ds.Tables("venda_financeiro").Rows(i)
                 ' Status 4 is the within-tolerance result set by verificacao_conciliacao.
                 If .Item("cod_statusconcilia") = 4 Then
-                    vf = criar_ds_conciliacao(stConcilia.codigoarquivo, .Item("cod_concilia"), .Item("codigo"), 0, 0, ds.Tables("co_transacao"), ds.Tables("co_parcelas"), ds.Tables("venda_financeiro"), ds.Tables("venda_parcelas"))
+                    If Not criar_ds_conciliacao(stConcilia.codigoarquivo, .Item("cod_concilia"), .Item("codigo"), 0, 0, ds.Tables("co_transacao"), ds.Tables("co_parcelas"), ds.Tables("venda_financeiro"), ds.Tables("venda_parcelas")) Then vf = False
                     wn_qtd += 1
                 End If
             End With
