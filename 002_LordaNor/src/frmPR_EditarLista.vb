@@ -442,8 +442,8 @@ Public Class frmPR_EditarLista
         tabelas_SELECT_inserirjoin(tb_join, "modelo", "inner Join marca on modelo.cod_marca=marca.codigo")
         tabelas_SELECT_inserirjoin(tb_join, "modelo", "inner Join genero on modelo.cod_genero=genero.codigo")
         tabelas_SELECT_inserirjoin(tb_join, "modelo", "inner Join categoria on modelo.cod_categoria=categoria.codigo")
-        ' The join to modelo_cor returns one row per modelo_cor row of a model, and each returned
-        ' row becomes a list entry.
+        ' The join to modelo_cor returns one row per modelo_cor row of a model; selecionar_modelo
+        ' lists each model once.
         tabelas_SELECT_inserirjoin(tb_join, "modelo", "inner Join modelo_cor on modelo.codigo=modelo_cor.cod_modelo")
 
         tabelas_SELECT_inserirwhere(tb_where, "modelo", "modelo.ativo", "Bit", 0, Today, "", 0, True, "=")
@@ -551,6 +551,8 @@ Public Class frmPR_EditarLista
         With tb
             For wn_cont = 0 To tb.Rows.Count - 1
                 With tb.Rows(wn_cont)
+                    ' A model already in the list is skipped, so a model with several colours is listed once.
+                    If dsPromo.Tables("pr_modelos").Select("cod_modelo=" & .Item("codigo_modelo")).Length > 0 Then Continue For
                     dsPromo.Tables("pr_modelos").Rows.Add()
                     dsPromo.Tables("pr_modelos").Rows(dsPromo.Tables("pr_modelos").Rows.Count - 1)("cod_modelo") = .Item("codigo_modelo")
                     dsPromo.Tables("pr_modelos").Rows(dsPromo.Tables("pr_modelos").Rows.Count - 1)("descricao") = .Item("modelo_descricao")

@@ -67,6 +67,31 @@ Public Class PromocoesTests
         End Using
     End Sub
 
+    ' Incluir Todos Produtos lists a model with two colours priced above the price given once.
+    <Fact>
+    Public Sub Todos_os_produtos_listam_o_modelo_de_duas_cores_uma_vez()
+        Dim wc_nome As String = "PROMO " & Format(Now, "HHmmssfff")
+        consulta("insert into pr_cabec (descricao, dtinicio, dtfinal, dtcriacao, cod_status, cod_usuario, cod_tipo) values ('" & wc_nome & "', '2026-12-01', '2026-12-31', '2026-12-01', 1, 1, 2)")
+        VariaveisPublicas.stPromocao.codcabec = consulta("select codigo from pr_cabec where descricao='" & wc_nome & "'").Rows(0)("codigo")
+        VariaveisPublicas.stPromocao.sovisualizar = False
+        consulta("insert into modelo (descricao, cod_marca, cod_grupo, cod_genero, cod_categoria, ativo) values ('MODELO DUAS CORES', 1, 1, 1, 1, 1)")
+        Dim wn_modelo As Integer = consulta("select max(codigo) as c from modelo").Rows(0)("c")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precocusto, precovenda) values (" & wn_modelo & ", 1, 'PRETO', 10, 99001)")
+        consulta("insert into modelo_cor (cod_modelo, cod_cor, cor_aux, precocusto, precovenda) values (" & wn_modelo & ", 1, 'AZUL', 10, 99002)")
+        Using tm As New Windows.Forms.Timer With {.Interval = 200}, frm As New frmPR_EditarLista
+            AddHandler tm.Tick, Sub()
+                                    For Each p In Windows.Forms.Application.OpenForms.OfType(Of frmPR_InformarPreco).ToList()
+                                        p.CalcEdit1.Value = 99000
+                                        p.SimpleButton1.PerformClick()
+                                    Next
+                                End Sub
+            tm.Start()
+            frm.Show()
+            frm.GetType().GetMethod("navIncluirTodosProdutos_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, Nothing})
+            Assert.Equal(1, frm.dsPromo.Tables("pr_modelos").Select("cod_modelo=" & wn_modelo).Length)
+        End Using
+    End Sub
+
     ' The gift list's model search shows the average markup of the stock: its sale value over its cost.
     <Fact>
     Public Sub Modelos_da_lista_mostram_markup_medio_do_estoque()
