@@ -119,7 +119,7 @@ Partial Public Class frmEvrovia
     ''' <summary>
     ''' wl_somar True adds to the current cell value, False replaces it.
     ''' </summary>
-    Public Function acrescentar_valor(wn_linha As Integer, wc_coluna As String, wl_somar As Boolean, wn_valor As Single) As Boolean
+    Public Function acrescentar_valor(wn_linha As Integer, wc_coluna As String, wl_somar As Boolean, wn_valor As Decimal) As Boolean
         Dim linha As DataRow = ds.Tables("grupocategoria").Rows(wn_linha)
         If wl_somar = True Then
             linha(wc_coluna) += wn_valor

@@ -320,4 +320,23 @@ Public Class VendasPDVTests
         Assert.Equal(123456.78D, CDec(sql("select valorc from cp_extrato where cod_cc=@p0", wn_conta)))
     End Sub
 
+    ' Evrovia (Categoria): the period's sales of 123.656,78 in the model's group and category keep their cents.
+    <Fact>
+    Public Sub Evrovia_soma_venda_alta_com_centavos()
+        Dim wd_dia As Date = Today.AddDays(-9)
+        lojaComVendas(wd_dia)
+        sql("update venda_item set precoliquido=123456.78 where cod_venda=@p0", wn_venda2)
+        Dim wn_vatual As Decimal = -1
+        pela_ribbon("BarButtonItem47", Sub(f)
+                                           If TypeOf f Is frmEvrovia Then
+                                               Dim frm = CType(f, frmEvrovia)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.SimpleButton5.PerformClick()
+                                               wn_vatual = CType(campo(frm, "ds"), DataSet).Tables("grupocategoria").Select("categoria=" & wn_categoria)(0)("vatual")
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal(123656.78D, wn_vatual)
+    End Sub
+
 End Class
