@@ -352,7 +352,7 @@ Partial Public Class frmEvroviaGrupo
 
     ''' <summary>
     ''' Fills grupocategoria rows, matched by group code, from the sales, stock and order tables.
-    ''' CSng keeps about 7 significant digits, and a DBNull in any converted field throws.
+    ''' A DBNull in any converted field throws.
     ''' </summary>
     Public Function preencher_colunas() As Boolean
         Dim wn_linha, wn_contador As Integer
@@ -364,9 +364,9 @@ Partial Public Class frmEvroviaGrupo
 
             wn_linha = retornar_linha_tabela(CInt(dw("cod_grupo")))
 
-            acrescentar_valor(wn_linha, "vatual", False, CSng(dw("valorvenda")))
-            acrescentar_valor(wn_linha, "qtdatual", False, CSng(dw("qtdvendida")))
-            acrescentar_valor(wn_linha, "custoatual", False, CSng(dw("custototal")))
+            acrescentar_valor(wn_linha, "vatual", False, CDec(dw("valorvenda")))
+            acrescentar_valor(wn_linha, "qtdatual", False, CDec(dw("qtdvendida")))
+            acrescentar_valor(wn_linha, "custoatual", False, CDec(dw("custototal")))
 
             dw = Nothing
         Next wn_contador
@@ -375,9 +375,9 @@ Partial Public Class frmEvroviaGrupo
             dw = ds.Tables("vendasanterior").Rows(wn_contador)
 
             wn_linha = retornar_linha_tabela(CInt(dw("cod_grupo")))
-            acrescentar_valor(wn_linha, "vanterior", False, CSng(dw("valorvenda")))
-            acrescentar_valor(wn_linha, "qtdanterior", False, CSng(dw("qtdvendida")))
-            acrescentar_valor(wn_linha, "custoanterior", False, CSng(dw("custototal")))
+            acrescentar_valor(wn_linha, "vanterior", False, CDec(dw("valorvenda")))
+            acrescentar_valor(wn_linha, "qtdanterior", False, CDec(dw("qtdvendida")))
+            acrescentar_valor(wn_linha, "custoanterior", False, CDec(dw("custototal")))
 
             dw = Nothing
         Next wn_contador
@@ -388,18 +388,18 @@ Partial Public Class frmEvroviaGrupo
             dw = ds.Tables("estoqueatual").Rows(wn_contador)
             wn_linha = retornar_linha_tabela(CInt(dw("cod_grupo")))
 
-            acrescentar_valor(wn_linha, "custoestoquehoje", False, CSng(dw("totalcusto")))
-            acrescentar_valor(wn_linha, "qtdestoquehoje", False, CSng(dw("totalquantidade")))
+            acrescentar_valor(wn_linha, "custoestoquehoje", False, CDec(dw("totalcusto")))
+            acrescentar_valor(wn_linha, "qtdestoquehoje", False, CDec(dw("totalquantidade")))
 
-            acrescentar_valor(wn_linha, "eatualcusto", False, CSng(dw("totalcusto")))
-            acrescentar_valor(wn_linha, "qtdestoqueatual", False, CSng(dw("totalquantidade")))
+            acrescentar_valor(wn_linha, "eatualcusto", False, CDec(dw("totalcusto")))
+            acrescentar_valor(wn_linha, "qtdestoqueatual", False, CDec(dw("totalquantidade")))
 
-            acrescentar_valor(wn_linha, "eanteriorcusto", False, CSng(dw("totalcusto")))
-            acrescentar_valor(wn_linha, "qtdestoqueanterior", False, CSng(dw("totalquantidade")))
+            acrescentar_valor(wn_linha, "eanteriorcusto", False, CDec(dw("totalcusto")))
+            acrescentar_valor(wn_linha, "qtdestoqueanterior", False, CDec(dw("totalquantidade")))
 
-            acrescentar_valor(wn_linha, "eanteriorvenda", False, CSng(dw("totalvenda")))
-            acrescentar_valor(wn_linha, "eatualvenda", False, CSng(dw("totalvenda")))
-            acrescentar_valor(wn_linha, "ehojevenda", False, CSng(dw("totalvenda")))
+            acrescentar_valor(wn_linha, "eanteriorvenda", False, CDec(dw("totalvenda")))
+            acrescentar_valor(wn_linha, "eatualvenda", False, CDec(dw("totalvenda")))
+            acrescentar_valor(wn_linha, "ehojevenda", False, CDec(dw("totalvenda")))
 
             dw = Nothing
         Next wn_contador

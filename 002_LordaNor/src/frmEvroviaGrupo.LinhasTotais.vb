@@ -14,7 +14,7 @@ Imports DevExpress.XtraPdfViewer
 Partial Public Class frmEvroviaGrupo
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Function acrescentar_valor(wn_linha As Integer, wc_coluna As String, wl_somar As Boolean, wn_valor As Single) As Boolean
+    Public Function acrescentar_valor(wn_linha As Integer, wc_coluna As String, wl_somar As Boolean, wn_valor As Decimal) As Boolean
         With ds.Tables("grupocategoria").Rows(wn_linha)
             If wl_somar = True Then
                 .Item(wc_coluna) += wn_valor

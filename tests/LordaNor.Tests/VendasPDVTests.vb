@@ -339,4 +339,25 @@ Public Class VendasPDVTests
         Assert.Equal(123656.78D, wn_vatual)
     End Sub
 
+    ' Evrovia (Grupo): the same high sale in a group of its own keeps its cents.
+    <Fact>
+    Public Sub Evrovia_grupo_soma_venda_alta_com_centavos()
+        Dim wd_dia As Date = Today.AddDays(-9)
+        lojaComVendas(wd_dia)
+        Dim wn_grupo As Integer = novo("insert into grupo (descricao) values (@p0)", "grupo", "GRUPO " & wc_loja)
+        sql("update modelo set cod_grupo=@p0 where codigo=@p1", wn_grupo, wn_modelo)
+        sql("update venda_item set precoliquido=123456.78 where cod_venda=@p0", wn_venda2)
+        Dim wn_vatual As Decimal = -1
+        pela_ribbon("BarButtonItem46", Sub(f)
+                                           If TypeOf f Is frmEvroviaGrupo Then
+                                               Dim frm = CType(f, frmEvroviaGrupo)
+                                               frm.dtInicio.DateTime = wd_dia : frm.dtFinal.DateTime = wd_dia
+                                               frm.SimpleButton5.PerformClick()
+                                               wn_vatual = CType(campo(frm, "ds"), DataSet).Tables("grupocategoria").Select("grupo=" & wn_grupo)(0)("vatual")
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal(123656.78D, wn_vatual)
+    End Sub
+
 End Class
