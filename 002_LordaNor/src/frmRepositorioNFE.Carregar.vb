@@ -75,9 +75,10 @@ Partial Public Class frmRepositorioNFE
         For x As Integer = 0 To Me.tbEmissor.Rows.Count - 1
             With tbEmissor.Rows(x)
                 ' Stores whose arquivoINI is null are skipped without looking at
-                ' ativarDistribuicao.
+                ' ativarDistribuicao; a null ativarDistribuicao (a store never set in the
+                ' distribution list) counts as off.
                 If Not IsDBNull(.Item("arquivoINI")) Then
-                    If .Item("arquivoINI") <> "" And .Item("ativarDistribuicao") = True Then
+                    If .Item("arquivoINI") <> "" And .Item("ativarDistribuicao").Equals(True) Then
                         lExisteINI = True
                         Exit For
                     End If

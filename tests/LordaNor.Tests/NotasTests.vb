@@ -212,6 +212,17 @@ Public Class NotasTests
         Assert.Equal(950D, CDec(tb.Rows(0)("valornf")))
     End Sub
 
+    ' A store made in Lojas leaves its distribution flag unset; with its NF-e configuration saved (Emissores de NF-e)
+    ' the repository still opens.
+    <Fact>
+    Public Sub Repositorio_abre_com_loja_configurada_sem_distribuicao_marcada()
+        consulta("insert into loja (fantasia, cnpj, ativo, arquivoini) values ('LOJA INI', '', 1, '[NFe]" & vbLf & "Ambiente=1')")
+        Using frm As New frmRepositorioNFE
+            frm.Show()
+            Assert.False(frm.IsDisposed)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Tag_velmerex_guardada_sem_quebras_de_linha()
         stNFE.TAG_Velmerex = ""
