@@ -34,14 +34,14 @@ Partial Public Class frmRepositorioNFE
             If wc_tipoacesso = "D" Then
                 Me.tbManifesto = LordaNor.WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "repositorio_nfe_tipomanifesto", "codigo")
                 Me.tbStatus = LordaNor.WebServiceLocal.carrega_cadastro_padrao(wn_wregcliente, "repositorio_nfe_status", "codigo")
-                Me.tbEmissor = LordaNor.WebServiceLocal.carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "arquivoINI,ativarDistribuicao", "codigo", "")
+                Me.tbEmissor = LordaNor.WebServiceLocal.carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "arquivoINI,ativarDistribuicao,cnpj", "codigo", "")
                 Me.tbParametros = LordaNor.WebServiceLocal.carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "manifestarAuto", "codigo", "")
             Else
                 Dim ws As New LordaNor.webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient
                 ws = CType(criar_obj_web(0), LordaNor.webLordaNorRetaguarda.ServiceNVRetaguardaSoapClient)
                 Me.tbManifesto = ws.carrega_cadastro_padrao(wn_wregcliente, "repositorio_nfe_tipomanifesto", "codigo")
                 Me.tbStatus = ws.carrega_cadastro_padrao(wn_wregcliente, "repositorio_nfe_status", "codigo")
-                Me.tbEmissor = ws.carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "arquivoINI,ativarDistribuicao", "codigo", "")
+                Me.tbEmissor = ws.carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "arquivoINI,ativarDistribuicao,cnpj", "codigo", "")
                 Me.tbParametros = ws.carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "manifestarAuto", "codigo", "")
             End If
             ' The wait indicator is closed before any error message is shown. The Catch closes it

@@ -114,8 +114,9 @@ Partial Public Class frmRepositorioNFE
         wc_cnpj = tbRepositorio.Rows(wn_linhadev(GridView1)).Item("cnpjdestino")
         wc_ini = criar_ini_envento_manifesto(1, wc_cnpj, wc_chave)
         dsretorno = New DataTable
-        ' The ACBr configuration file is chosen from tbEmissor by the invoice's destination CNPJ.
-        Dim wc_arquivo As String = find_dataset_string_string(tbEmissor, "cnpj", "arquivoINI", wc_cnpj)
+        ' The ACBr configuration file is chosen from tbEmissor by the invoice's destination CNPJ,
+        ' which the summary holds as digits and the store holds formatted.
+        Dim wc_arquivo As String = find_dataset_string_string(tbEmissor, "cnpj", "arquivoINI", retorna_cnpj_padrao(wc_cnpj))
         ' If initialization returns False, nothing is sent, shown or changed.
         If ACBr_Inicializar("on", wc_arquivo, 55, True, "") Then
             dsretorno = ACBr_EnviarEvento("on", wc_ini)

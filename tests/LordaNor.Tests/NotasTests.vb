@@ -223,6 +223,31 @@ Public Class NotasTests
         End Using
     End Sub
 
+    ' Ciência da Operação on a summary that the distribution saved (status RESUMO, manifest pending, the recipient's
+    ' CNPJ as digits): the event goes with the NF-e configuration of the store of that CNPJ.
+    <Fact>
+    Public Sub Manifesto_de_ciencia_com_a_configuracao_da_loja_destinataria()
+        Dim wc_cnpj As String = "97" & Format(Now, "HHmmssfff") & "000"
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "ev" & Format(Now, "HHmmssfff"))
+        consulta("insert into loja (fantasia, cnpj, ativo, arquivoini, ativardistribuicao) values ('LOJA MANIF', '" & RotinasNFE.retorna_cnpj_padrao(wc_cnpj) & "', 1, '[NFe]" & vbLf & "PathEvento=" & wc_pasta & "', 0)")
+        Dim wc_chave As String = "3526119876543200019155001" & Format(Now, "HHmmssfff") & "112345678"
+        wc_chave &= Rotinas.gera_digito_modulo11(wc_chave)
+        consulta("insert into repositorio_nfe (datainclusao, chaveacessonfe, numeronf, serienf, valornf, emissaonf, cnpj, razao, cnpjdestino, cod_status, cod_tipomanifesto) " &
+                 "values ('" & Format(Today, "yyyy-MM-dd") & "', '" & wc_chave & "', 77, '1', 100, '" & Format(Today, "yyyy-MM-dd") & "', '98765432000191', 'FORNECEDOR RESUMO', '" & wc_cnpj & "', 10, 1)")
+
+        Using frm As New frmRepositorioNFE
+            frm.Show()
+            frm.SimpleButton5.PerformClick()
+            Dim tb As DataTable = frm.RepositorionfeBindingSource.DataSource
+            frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(tb.Rows.IndexOf(tb.Select("chaveacessonfe='" & wc_chave & "'")(0)))
+            Using tm = responder_dialogos()
+                frm.cmdManifestarCiencia.PerformClick()
+            End Using
+        End Using
+        Assert.True(IO.File.Exists(IO.Path.Combine(wc_pasta, Format(Now, "yyyyMM"), "210210" & wc_chave & "01-procEventoNFe.xml")))
+        Assert.Equal(3, CInt(consulta("select cod_tipomanifesto from repositorio_nfe where chaveacessonfe='" & wc_chave & "'").Rows(0)(0)))
+    End Sub
+
     <Fact>
     Public Sub Tag_velmerex_guardada_sem_quebras_de_linha()
         stNFE.TAG_Velmerex = ""
