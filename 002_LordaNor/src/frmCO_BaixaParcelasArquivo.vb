@@ -514,7 +514,7 @@ Public Class frmCO_BaixaParcelasArquivo
     ''' </summary>
     Private Sub navBaixar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navBaixar.LinkClicked
         Dim wn_x As Integer
-        Dim wn_total As Single = 0
+        Dim wn_total As Decimal = 0
 
         If tbParcelas.Rows.Count = 0 Then
             Exit Sub

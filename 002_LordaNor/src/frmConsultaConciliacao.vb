@@ -10,7 +10,7 @@ Public Class frmConsultaConciliacao
     Public tbConta As New DataTable
     Dim tbRelacao As New DataTable("relacao")
     Public tbExtrato As New DataTable("extrato")
-    Dim wn_totalbaixa As Single
+    Dim wn_totalbaixa As Decimal
     Private Sub frmConsultaConciliacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The saved layout is keyed by Me.Name, the same key used by the save and delete buttons.
         Call carregar_layout_grid(Me.GridView1, Me.Name)

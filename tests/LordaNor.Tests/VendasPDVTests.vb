@@ -292,7 +292,7 @@ Public Class VendasPDVTests
         Assert.Equal(wc_grupo, tb.Select("cod_grupovendedor=" & wn_grupo)(0)("descricao"))
     End Sub
 
-    ' Consulta Parcelas de Venda › Baixar: an instalment netting 123.456,78 into an account goes to the account's statement with its cents.
+    ' Consulta Parcelas de Venda › Baixar: an instalment netting 123.456,78 into an account goes to the confirmation's total and the account's statement with its cents.
     <Fact>
     Public Sub Baixa_lanca_no_extrato_o_valor_com_centavos()
         Dim wd_dia As Date = Today.AddDays(-8)
@@ -301,6 +301,7 @@ Public Class VendasPDVTests
         sql("insert into cp_contacorrente (codigo, descricao, ativo) values (@p0, @p1, 1)", wn_conta, "CONTA " & wc_loja)
         Dim wn_parcela As Integer = sql("select min(codigo) from venda_parcelas where cod_venda=@p0", wn_venda1)
         sql("update venda_parcelas set cod_conta=@p0, valorliquido=123456.78 where codigo=@p1", wn_conta, wn_parcela)
+        Dim wn_total As Object = Nothing
         pela_ribbon("BarButtonItem89", Sub(f)
                                            If TypeOf f Is frmConsultaConciliacao Then
                                                Dim frm = CType(f, frmConsultaConciliacao)
@@ -311,6 +312,7 @@ Public Class VendasPDVTests
                                                Dim tb As DataTable = frm.dsPrevisao.Tables("detalhado")
                                                frm.GridView1.FocusedRowHandle = frm.GridView1.GetRowHandle(tb.Rows.IndexOf(tb.Select("codigovendaparcela=" & wn_parcela)(0)))
                                                nav(frm, "navBaixar")
+                                               wn_total = campo(frm, "wn_totalbaixa")
                                            ElseIf TypeOf f Is frmConsultaConciliacaoBaixar Then
                                                CType(f, frmConsultaConciliacaoBaixar).cmdConfirma.PerformClick()
                                            End If
@@ -318,6 +320,7 @@ Public Class VendasPDVTests
         Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
         Assert.Equal(2, CInt(sql("select cod_status from venda_parcelas where codigo=@p0", wn_parcela)))
         Assert.Equal(123456.78D, CDec(sql("select valorc from cp_extrato where cod_cc=@p0", wn_conta)))
+        Assert.Equal(123456.78D, CDec(wn_total))
     End Sub
 
     ' Evrovia (Categoria): the period's sales of 123.656,78 in the model's group and category keep their cents.
@@ -344,7 +347,7 @@ Public Class VendasPDVTests
     Public Sub Evrovia_grupo_soma_venda_alta_com_centavos()
         Dim wd_dia As Date = Today.AddDays(-9)
         lojaComVendas(wd_dia)
-        Dim wn_grupo As Integer = novo("insert into grupo (descricao) values (@p0)", "grupo", "GRUPO " & wc_loja)
+        Dim wn_grupo As Integer = novo("insert into grupo (codigo, descricao) select isnull(max(codigo),0)+1, @p0 from grupo", "grupo", "GRUPO " & wc_loja)
         sql("update modelo set cod_grupo=@p0 where codigo=@p1", wn_grupo, wn_modelo)
         sql("update venda_item set precoliquido=123456.78 where cod_venda=@p0", wn_venda2)
         Dim wn_vatual As Decimal = -1
