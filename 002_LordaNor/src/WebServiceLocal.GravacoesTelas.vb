@@ -890,9 +890,11 @@ Partial Module WebServiceLocal
                                            For Each dr As DataRow In tbExtrato.Rows
                                                Dim wn_valor As Decimal = CDec(dr("valor"))
                                                Dim wc_dc As String = If(wn_tipo = 1, "D", "C")
-                                               wsb_exec(cm, "insert into cp_extrato (cod_cc,cod_usuario,data,hora,descricao,tipodc,valorc,valord) values (@pcod_cc,@pcod_usuario,@pdata,@phora,@pdescricao,@ptipodc,@pvalorc,@pvalord)",
+                                               ' The account's running balance is carried on, as Conta Corrente's entries read it from the last row.
+                                               Dim wn_saldo As Decimal = If(wsb_escalar(cm, "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", dr("cod_conta")), 0D) + If(wc_dc = "C", wn_valor, -wn_valor)
+                                               wsb_exec(cm, "insert into cp_extrato (cod_cc,cod_usuario,data,hora,descricao,tipodc,valorc,valord,saldo) values (@pcod_cc,@pcod_usuario,@pdata,@phora,@pdescricao,@ptipodc,@pvalorc,@pvalord,@psaldo)",
                                                         "pcod_cc", dr("cod_conta"), "pcod_usuario", wn_usuario, "pdata", wd_data.Date, "phora", Format(Now, "HH:mm:ss"), "pdescricao", dr("descricao").ToString, "ptipodc", wc_dc,
-                                                        "pvalorc", If(wc_dc = "C", wn_valor, 0D), "pvalord", If(wc_dc = "D", wn_valor, 0D))
+                                                        "pvalorc", If(wc_dc = "C", wn_valor, 0D), "pvalord", If(wc_dc = "D", wn_valor, 0D), "psaldo", wn_saldo)
                                            Next
                                        End Sub)
     End Function

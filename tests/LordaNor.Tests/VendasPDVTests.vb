@@ -321,6 +321,8 @@ Public Class VendasPDVTests
         Assert.Equal(2, CInt(sql("select cod_status from venda_parcelas where codigo=@p0", wn_parcela)))
         Assert.Equal(123456.78D, CDec(sql("select valorc from cp_extrato where cod_cc=@p0", wn_conta)))
         Assert.Equal(123456.78D, CDec(wn_total))
+        ' The new account's running balance starts from the settlement, so Conta Corrente's next entry carries it on.
+        Assert.Equal(123456.78D, CDec(sql("select saldo from cp_extrato where cod_cc=@p0", wn_conta)))
     End Sub
 
     ' Evrovia (Categoria): the period's sales of 123.656,78 in the model's group and category keep their cents.
