@@ -92,6 +92,11 @@ Partial Module WebServiceLocal
         Return wo_retorno
     End Function
 
+    ' The running balance on the last row of the account's statement (0 when it has none), locked until the transaction ends.
+    Private Function wsb_saldo_conta(cm As SqlCommand, wo_conta As Object) As Decimal
+        Return If(wsb_escalar(cm, "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", wo_conta), 0D)
+    End Function
+
     Private Function wsb_tabela(cm As SqlCommand, wc_tabela As String, wc_sql As String, ParamArray wo_parametros() As Object) As DataTable
         wsb_preparar(cm, wc_sql, wo_parametros)
         Dim tb As New DataTable(wc_tabela)
@@ -891,7 +896,7 @@ Partial Module WebServiceLocal
                                                Dim wn_valor As Decimal = CDec(dr("valor"))
                                                Dim wc_dc As String = If(wn_tipo = 1, "D", "C")
                                                ' The account's running balance is carried on, as Conta Corrente's entries read it from the last row.
-                                               Dim wn_saldo As Decimal = If(wsb_escalar(cm, "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", dr("cod_conta")), 0D) + If(wc_dc = "C", wn_valor, -wn_valor)
+                                               Dim wn_saldo As Decimal = wsb_saldo_conta(cm, dr("cod_conta")) + If(wc_dc = "C", wn_valor, -wn_valor)
                                                wsb_exec(cm, "insert into cp_extrato (cod_cc,cod_usuario,data,hora,descricao,tipodc,valorc,valord,saldo) values (@pcod_cc,@pcod_usuario,@pdata,@phora,@pdescricao,@ptipodc,@pvalorc,@pvalord,@psaldo)",
                                                         "pcod_cc", dr("cod_conta"), "pcod_usuario", wn_usuario, "pdata", wd_data.Date, "phora", Format(Now, "HH:mm:ss"), "pdescricao", dr("descricao").ToString, "ptipodc", wc_dc,
                                                         "pvalorc", If(wc_dc = "C", wn_valor, 0D), "pvalord", If(wc_dc = "D", wn_valor, 0D), "psaldo", wn_saldo)
@@ -1509,7 +1514,7 @@ Partial Module WebServiceLocal
                                                    If Not wl_baixar Then Continue For
                                                    wsb_exec(cm, "update cp_titulo set dtpagamento=dtvencimento,dtbaixa=@phoje,vlpago=vloriginal,cod_status=2 where codigo=@pcodigo", "phoje", Today, "pcodigo", wn_titulo)
                                                    ' The payment's debit on the account's statement, with the running balance, as frmTitulo_Pagar_Multiplo_Confirma posts it.
-                                                   Dim wn_saldo As Decimal = If(wsb_escalar(cm, "select top 1 saldo from cp_extrato with (updlock, holdlock) where cod_cc=@pcod_cc order by codigo desc", "pcod_cc", dr("cod_cc")), 0D) - CDec(dr("vloriginal"))
+                                                   Dim wn_saldo As Decimal = wsb_saldo_conta(cm, dr("cod_cc")) - CDec(dr("vloriginal"))
                                                    wsb_exec(cm, "insert into cp_extrato (descricao,data,hora,cod_cc,cod_titulo,cod_usuario,tipodc,valorc,valord,saldo) values (@pdescricao,@pdata,@phora,@pcod_cc,@pcod_titulo,@pcod_usuario,@ptipodc,@pvalorc,@pvalord,@psaldo)",
                                                             "pdescricao", tbCabecalho.Rows(0)("descricaoextrato"), "pdata", Today, "phora", strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2), "pcod_cc", dr("cod_cc"), "pcod_titulo", wn_titulo,
                                                             "pcod_usuario", tbCabecalho.Rows(0)("cod_usuario"), "ptipodc", "D", "pvalorc", 0, "pvalord", dr("vloriginal"), "psaldo", wn_saldo)
