@@ -150,7 +150,7 @@ Public Class frmSpedNotasEmitidas
     Dim wn_100tot As Integer
     Dim wn_190tot As Integer
     Dim wn_totlinhas As Integer
-    Dim wn_toticms As Single
+    Dim wn_toticms As Decimal
     Public Function retornar_cabec() As Boolean
         Dim wn_ie As String = ""
         Dim wn_I As Integer
@@ -374,7 +374,7 @@ Public Class frmSpedNotasEmitidas
     ''' FormatNumber uses the current culture. The literal "0,00" fields assume a comma decimal
     ''' separator, with no grouping and a leading zero. Under that culture, 1234.5 gives "1234,50".
     ''' </summary>
-    Public Function decimal_sped(wn_valor As Single) As String
+    Public Function decimal_sped(wn_valor As Decimal) As String
         Dim wc_texto As String = ""
         wc_texto = FormatNumber(wn_valor, 2, TriState.True, TriState.False, TriState.False)
         wc_texto = Trim(wc_texto)

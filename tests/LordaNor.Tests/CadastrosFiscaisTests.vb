@@ -92,6 +92,35 @@ Public Class CadastrosFiscaisTests
         Assert.Contains("|C990|3|", wc_linhas)
     End Sub
 
+    ' The SPED file of a note whose ICMS runs into the hundreds of thousands keeps its cents in C100, C190, E110 and E116.
+    <Fact>
+    Public Sub Sped_de_nota_grande_com_centavos()
+        Dim wn_loja As Integer = novo("insert into loja (fantasia, razao, siglaloja, ativo, regime_tributario, razaonfe, cnpj, ie, cep, tipologradouro, logradouro, numero, bairro, estado, fantasiasped) values (@p0, @p0, 'SG" & Format(Now, "fff") & "', 0, 'N', @p0, '11.222.333/0001-81', '110042490114', '01001-000', 'RUA', 'DIREITA', '10', 'SE', 'SP', @p0)", "loja", "SPEDG " & Format(Now, "ssfff"))
+        Dim wn_nota As Integer = novo("insert into nfe_cabec (nota, serie, cod_status, cod_emissor, cod_cfop, dtemissao, chaveacesso, d_cnpj, d_cpf, tot_nota, tot_desconto, tot_produtos, tot_frete, tot_bc, tot_icms, tot_pis, tot_cofins) values (8, 1, 3, @p0, 5102, @p1, '35260111222333000181550010000000081000000080', '11.222.333/0001-81', '', 685871, 0, 685871, 0, 685871, 123456.78, 0, 0)", "nfe_cabec", wn_loja, Today)
+        sql("insert into nfe_itens (cod_cabec, p_icms_cst, p_icms_aliquota, totalproduto, baseicmstotal, p_icms_valor) values (@p0, '00', 18, 685871, 685871, 123456.78)", wn_nota)
+        Dim wc_pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "sped" & Format(Now, "HHmmssfff"))
+        IO.Directory.CreateDirectory(wc_pasta)
+        Dim tela As frmSpedNotasEmitidas = Nothing
+        pela_ribbon("BarButtonItem130", Sub(f)
+                                            If TypeOf f Is frmSpedNotasEmitidas Then
+                                                tela = CType(f, frmSpedNotasEmitidas)
+                                                tela.LookUpEdit2.EditValue = wn_loja
+                                                tela.SimpleButton5.PerformClick()
+                                                clicar(tela, tela.navGerar)
+                                            ElseIf tela IsNot Nothing AndAlso todos(f).OfType(Of TreeView).Any() Then
+                                                tela.FolderBrowserDialog1.SelectedPath = wc_pasta
+                                                todos(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+                                            End If
+                                        End Sub)
+        Dim wc_linhas() As String = IO.File.ReadAllLines(IO.Directory.GetFiles(wc_pasta)(0))
+        IO.Directory.Delete(wc_pasta, True)
+        Assert.Equal("Arquivo gerado com sucesso!", String.Join(";", wl_mensagens))
+        Assert.EndsWith("|685871,00|123456,78|0,00|0,00|0,00|0,00|0,00|0,00|0,00|", wc_linhas.First(Function(l) l.StartsWith("|C100|")))
+        Assert.Contains("|C190|000|5102|18,00|685871,00|685871,00|123456,78|0,00|0,00|0,00|0,00||", wc_linhas)
+        Assert.Contains("|E110|123456,78|0,00|0,00|0,00|0,00|0,00|0,00|0,00|0,00|123456,78|0,00|123456,78|0,00|0,00|", wc_linhas)
+        Assert.Contains("|E116|000|123456,78|", wc_linhas.First(Function(l) l.StartsWith("|E116|")))
+    End Sub
+
     ' Any other regime (Simples) takes the store out of the SPED list.
     <Fact>
     Public Sub Emissor_no_Simples_fica_fora_do_Sped()
