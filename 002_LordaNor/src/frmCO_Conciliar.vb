@@ -585,6 +585,7 @@ Public Class frmCO_Conciliar
         My.Forms.frmCO_VerParcela.ShowDialog()
         If stConcilia.confirma Then
             carrega_dataset()
+            grava_conciliados()
             atualiza_cabec_arquivo(stConcilia.codigoarquivo)
             GridView1.CollapseAllGroups()
             GridView2.CollapseAllGroups()
@@ -631,6 +632,7 @@ Public Class frmCO_Conciliar
         My.Forms.frmCO_VerParcela.ShowDialog()
         If stConcilia.confirma Then
             carrega_dataset()
+            grava_conciliados()
             atualiza_cabec_arquivo(stConcilia.codigoarquivo)
             GridView1.CollapseAllGroups()
             GridView2.CollapseAllGroups()
@@ -780,8 +782,9 @@ Public Class frmCO_Conciliar
         End If
 
         ' After the server accepts the batch, everything is reloaded so the grids and the
-        ' automatic matching reflect the stored state.
+        ' automatic matching reflect the stored state, and the pairs the matching finds are saved.
         carrega_dataset()
+        grava_conciliados()
         atualiza_cabec_arquivo(stConcilia.codigoarquivo)
         GridView1.CollapseAllGroups()
         GridView2.CollapseAllGroups()
@@ -910,6 +913,7 @@ Public Class frmCO_Conciliar
         My.Forms.frmCO_VerParcela.ShowDialog()
         If stConcilia.confirma Then
             carrega_dataset()
+            grava_conciliados()
             atualiza_cabec_arquivo(stConcilia.codigoarquivo)
             GridView1.CollapseAllGroups()
             GridView2.CollapseAllGroups()

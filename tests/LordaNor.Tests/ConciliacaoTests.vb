@@ -267,6 +267,32 @@ Public Class ConciliacaoTests
         Assert.Equal(2, status_financeiro(tolerancia(1)))
     End Sub
 
+    ' A pair that only the reload after Conciliar "Dentro Tolerância" finds is saved on the store entry too.
+    <Fact>
+    Public Sub Par_achado_ao_recarregar_e_gravado()
+        Dim wd As Date
+        Dim wn_arquivo As Integer = novo_arquivo(wd)
+        Dim wn_pagto As Integer = novo_pagto()
+        par(wn_arquivo, wn_pagto, wd, "911", "911", 100D, {50D, 50D}, {50.03D, 49.97D})
+
+        Dim novo As Integer()
+        Dim tm = responder_dialogos()
+        Dim frm = LordaNor.My.MyProject.Forms.frmCO_Conciliar
+        Try
+            frm.Show()
+            ' Posted while the screen is open, as a sale of the store: only the reload can pair it.
+            novo = par(wn_arquivo, wn_pagto, wd, "912", "912", 80D, {80D}, {80D})
+            botao(frm.NavBarControl1, "Conciliar ""Dentro Tolerância""").PerformClick()
+        Finally
+            frm.Dispose()
+            tm.Stop()
+        End Try
+
+        Assert.Equal(2, CInt(sql("select cod_status from co_transacao where codigo=" & novo(0)).Rows(0)(0)))
+        Assert.Equal(2, status_financeiro(novo(1)))
+        Assert.Equal(novo(0), CInt(sql("select cod_concilia from venda_financeiro where codigo=" & novo(1)).Rows(0)(0)))
+    End Sub
+
     ' A reconciled net amount in the hundreds of thousands keeps its cents in the file header.
     <Fact>
     Public Sub Valor_conciliado_alto_guarda_os_centavos()
