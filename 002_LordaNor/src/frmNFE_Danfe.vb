@@ -20,8 +20,8 @@ Public Class frmNFE_Danfe
 
         If Not carrega_dataset() Then
             Rotinas.erro_comum("Não foi possível carregar tabelas.")
-            ' The form closes itself from inside Load when the tables can't be read.
-            Me.Dispose()
+            ' Closed, not disposed, from inside Load: ShowDialog returns Cancel and the next open loads again.
+            Me.Close()
         Else
             txtChaveAcesso.Text = stNFE.wc_imp_chaveacesso
 
