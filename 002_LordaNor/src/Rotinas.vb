@@ -114,9 +114,7 @@ Module Rotinas
         tbCampos.Columns.Add("vlint", GetType(Integer))
         tbCampos.Columns.Add("vldate", GetType(Date))
         tbCampos.Columns.Add("vlstring", GetType(String))
-        ' Single keeps about seven significant digits, so larger or finer values are rounded when
-        ' stored.
-        tbCampos.Columns.Add("vldecimal", GetType(Single))
+        tbCampos.Columns.Add("vldecimal", GetType(Decimal))
         tbCampos.Columns.Add("vlbit", GetType(Boolean))
         Return True
     End Function
@@ -139,7 +137,7 @@ Module Rotinas
     ''' </summary>
     Public Function tabelas_IUD_inserircampo(ByRef tbCampos As DataTable, ByVal wc_tabela As String, ByVal wc_campo As String,
                                              ByVal wc_tipo As String, ByVal wn_vlint As Integer, ByVal wd_vldate As Date,
-                                             ByVal wc_vlstring As String, ByVal wn_vldecimal As Single, ByVal wl_vlbit As Boolean) As Boolean
+                                             ByVal wc_vlstring As String, ByVal wn_vldecimal As Decimal, ByVal wl_vlbit As Boolean) As Boolean
 
         tbCampos.Rows.Add()
         tbCampos.Rows(tbCampos.Rows.Count - 1)("tabela") = wc_tabela

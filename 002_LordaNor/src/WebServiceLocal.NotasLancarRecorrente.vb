@@ -204,7 +204,7 @@ Partial Module WebServiceLocal
     ''' Updates one installment and renames a note in one transaction. The note is addressed by
     ''' wn_codigonota as given, independently of the installment code.
     ''' </summary>
-    Function frmCP_TituloEditar_com_Nota(ByVal wn_registro As Integer, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As DateTime, ByVal wn_vloriginal As Single, ByVal wn_vldesconto As Single, ByVal wn_vljuros As Single, ByVal wn_codlocal As Integer, ByVal wc_documento As String, ByVal wc_extra As String, ByVal wd_dtincidencia As DateTime, ByVal wn_codigonota As Integer, ByVal wc_nota As String) As DataTable
+    Function frmCP_TituloEditar_com_Nota(ByVal wn_registro As Integer, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As DateTime, ByVal wn_vloriginal As Decimal, ByVal wn_vldesconto As Decimal, ByVal wn_vljuros As Decimal, ByVal wn_codlocal As Integer, ByVal wc_documento As String, ByVal wc_extra As String, ByVal wd_dtincidencia As DateTime, ByVal wn_codigonota As Integer, ByVal wc_nota As String) As DataTable
         Dim cn As New SqlClient.SqlConnection
         cn.ConnectionString = string_conexao(wn_registro)
         Dim tb_ret1 As New dsRetornoWeb.retornoDataTable

@@ -1,5 +1,6 @@
 ' Central de Lançamentos and Contas à Pagar: the instalments of an XML entry listed for payment,
-' Conferido Retaguarda on a new title, and a bill deleted with its instalments and purchase order links.
+' Conferido Retaguarda on a new title, a bill deleted with its instalments and purchase order links, and an
+' instalment edited keeping its cents.
 Imports LordaNor
 
 Public Class ContasPagarTitulosTests
@@ -139,6 +140,34 @@ Public Class ContasPagarTitulosTests
                                         End Sub)
         Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
         Assert.Equal("0 0 0", String.Join(" ", {"cp_nota where codigo", "cp_titulo where cod_nota", "cp_notapedido where cod_nota"}.Select(Function(w) consulta("select count(*) as n from " & w & "=" & wn_nota).Rows(0)("n"))))
+    End Sub
+
+    ' An instalment in the hundreds of thousands keeps its cents, edited by both edit functions, and then by
+    ' Contas à Pagar › Editar Título changing only its document.
+    <Fact>
+    Public Sub Parcela_editada_guarda_os_centavos()
+        contas_a_pagar()
+        Dim wn_nota As Integer = conta_gravada()
+        Dim t = consulta("select codigo from cp_titulo where cod_nota=" & wn_nota & " order by nparcela").Rows
+        WebServiceLocal.frmCP_TituloEditar(1, t(0)("codigo"), 1, "001", Today.AddDays(30), 123456.78D, 100000.01D, 200000.02D, 1, "", "", Today.AddDays(30))
+        WebServiceLocal.frmCP_TituloEditar_com_Nota(1, t(1)("codigo"), 2, "002", Today.AddDays(60), 123456.78D, 100000.01D, 200000.02D, 1, "", "", Today.AddDays(60), wn_nota, "N" & wc_sufixo)
+        stFornecedor.codigo = wn_fornecedor
+        pela_ribbon("BarButtonItem81", Sub(f)
+                                           If TypeOf f Is frmTitulo_Pagar Then
+                                               With CType(f, frmTitulo_Pagar)
+                                                   .radioFornecedor.EditValue = 1
+                                                   .radioVence.EditValue = 2
+                                                   .SimpleButton5.PerformClick()
+                                                   .GridView1.FocusedRowHandle = 0
+                                                   .cmdEditarTitulo.PerformClick()
+                                               End With
+                                           ElseIf TypeOf f Is frmTitulo_Editar Then
+                                               CType(f, frmTitulo_Editar).txtDocumento.Text = "DOC"
+                                               CType(f, frmTitulo_Editar).cmdConfirma.PerformClick()
+                                           End If
+                                       End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Assert.Equal("DOC 123456,78 100000,01 200000,02; 123456,78 100000,01 200000,02", String.Join(";", consulta("select documento, vloriginal, vldesconto, vljuros from cp_titulo where cod_nota=" & wn_nota & " order by nparcela").Rows.Cast(Of DataRow).Select(Function(r) r("documento") & " " & Format(r("vloriginal"), "0.00") & " " & Format(r("vldesconto"), "0.00") & " " & Format(r("vljuros"), "0.00"))))
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 ' Central de Lançamentos - Contas a Pagar, from its ribbon item: a bill edited, a new bill after Filtrar,
-' the XML and repository entries, the single open instalment and the digital archive.
+' an instalment's cents, the XML and repository entries, the single open instalment and the digital archive.
 Imports LordaNor
 
 Public Class NotasLancamentoTests
@@ -95,6 +95,32 @@ Public Class NotasLancamentoTests
         Assert.Equal(wn_nota, CInt(tb.Rows(0)("codigo")))
         Assert.Equal(wc_nota & "X", tb.Rows(0)("nota"))
         Assert.Equal("ALTERADA", tb.Rows(0)("obs"))
+    End Sub
+
+    ' An instalment edited in the hundreds of thousands on Editar Lançamento keeps its cents.
+    <Fact>
+    Public Sub Parcela_editada_guarda_os_centavos()
+        contas_a_pagar()
+        Dim wn_nota As Integer = nota_gravada("C" & wc_sufixo)
+        pela_ribbon("BarButtonItem217", Sub(f)
+                                            If TypeOf f Is frmNotas Then
+                                                With CType(f, frmNotas)
+                                                    .txtLancamento.Text = wn_nota
+                                                    .SimpleButton2.PerformClick()
+                                                    .cmdEditarLancamento.PerformClick()
+                                                End With
+                                            ElseIf TypeOf f Is frmNotasLancar Then
+                                                With CType(f, frmNotasLancar)
+                                                    .tbTitulo.Rows(0)("vloriginal") = 123456.78D
+                                                    .tbTitulo.Rows(0)("vldesconto") = 100000.01D
+                                                    .tbTitulo.Rows(0)("vljuros") = 200000.02D
+                                                    clicar(f, .navSalvar)
+                                                End With
+                                            End If
+                                        End Sub)
+        Assert.True(wl_mensagens.Count = 0, String.Join(";", wl_mensagens))
+        Dim r As DataRow = consulta("select vloriginal, vldesconto, vljuros from cp_titulo where cod_nota=" & wn_nota).Rows(0)
+        Assert.Equal("123456,78 100000,01 200000,02", Format(r("vloriginal"), "0.00") & " " & Format(r("vldesconto"), "0.00") & " " & Format(r("vljuros"), "0.00"))
     End Sub
 
     ' Another supplier chosen on the entry screen offers that supplier's CNPJ, not the first one's.
